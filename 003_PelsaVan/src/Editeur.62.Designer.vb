@@ -1,0 +1,63 @@
+Partial Class Editeur
+    Inherits PESLib.Player.FormExtended
+
+    Friend WithEvents ExportPlayerToHTMLFormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox162 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox163 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UsefulLinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PesdatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FootballSquadsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FootballDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EvoWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModdingWayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishSupportForumEvoWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrenchSupportForumproevoxoiitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitButton2 As wyDay.Controls.SplitButton
+    Friend WithEvents ContextMenuStripSearchPSD As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataColumn2158 As System.Data.DataColumn
+    Friend WithEvents DataColumn2159 As System.Data.DataColumn
+    Friend WithEvents DataColumn2160 As System.Data.DataColumn
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+    Friend WithEvents SplitButton3 As wyDay.Controls.SplitButton
+    Friend WithEvents ContextMenuStripAddPlayers As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox_krun As System.Windows.Forms.TextBox
+    Friend WithEvents Label929 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_sides As System.Windows.Forms.TextBox
+    Friend WithEvents Label917 As System.Windows.Forms.Label
+    Friend WithEvents DataColumn2161 As System.Data.DataColumn
+    Friend WithEvents DataColumn2162 As System.Data.DataColumn
+    Friend WithEvents ComboBox_Teams_Comparison As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox171 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label930 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Team1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Team1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Team2 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_Team2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Team3 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_Team3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Nb_Team3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Nb_Team2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Nb_Team1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Attack_Awareness As System.Windows.Forms.Label
+    Friend WithEvents GroupBox170 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox43 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox188 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label931 As System.Windows.Forms.Label
+    Friend WithEvents Label934 As System.Windows.Forms.Label
+    Friend WithEvents Label932 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown181 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox44 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label933 As System.Windows.Forms.Label
+    Friend WithEvents Label1037 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox45 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox214 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1314 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox46 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox47 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1418 As System.Windows.Forms.Label
+
+End Class

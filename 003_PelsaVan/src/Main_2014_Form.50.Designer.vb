@@ -1,0 +1,84 @@
+Partial Class Main_2014_Form
+    Inherits PESLib.Player.FormExtended
+
+    Friend WithEvents DataColumn1891 As System.Data.DataColumn
+    Friend WithEvents DataColumn1892 As System.Data.DataColumn
+    Friend WithEvents DataColumn1893 As System.Data.DataColumn
+    Friend WithEvents DataColumn1894 As System.Data.DataColumn
+    Friend WithEvents DataColumn1895 As System.Data.DataColumn
+    Friend WithEvents DataColumn1896 As System.Data.DataColumn
+    Friend WithEvents DataColumn1897 As System.Data.DataColumn
+    Friend WithEvents DataColumn1898 As System.Data.DataColumn
+    Friend WithEvents DataColumn1899 As System.Data.DataColumn
+    Friend WithEvents DataColumn1900 As System.Data.DataColumn
+    Friend WithEvents DataColumn1901 As System.Data.DataColumn
+    Friend WithEvents DataColumn1902 As System.Data.DataColumn
+    Friend WithEvents DataColumn1903 As System.Data.DataColumn
+    Friend WithEvents DataColumn1904 As System.Data.DataColumn
+    Friend WithEvents DataColumn1905 As System.Data.DataColumn
+    Friend WithEvents DataColumn1906 As System.Data.DataColumn
+    Friend WithEvents DataColumn1907 As System.Data.DataColumn
+    Friend WithEvents DataColumn1908 As System.Data.DataColumn
+    Friend WithEvents DataColumn1909 As System.Data.DataColumn
+    Friend WithEvents DataColumn1910 As System.Data.DataColumn
+    Friend WithEvents DataColumn1911 As System.Data.DataColumn
+    Friend WithEvents DataColumn1912 As System.Data.DataColumn
+    Friend WithEvents DataColumn1913 As System.Data.DataColumn
+    Friend WithEvents DataColumn1914 As System.Data.DataColumn
+    Friend WithEvents DataColumn1915 As System.Data.DataColumn
+    Friend WithEvents DataColumn1916 As System.Data.DataColumn
+    Friend WithEvents DataColumn1917 As System.Data.DataColumn
+    Friend WithEvents DataColumn1918 As System.Data.DataColumn
+    Friend WithEvents DataColumn1919 As System.Data.DataColumn
+    Friend WithEvents DataColumn1920 As System.Data.DataColumn
+    Friend WithEvents DataColumn1921 As System.Data.DataColumn
+    Friend WithEvents DataColumn1922 As System.Data.DataColumn
+    Friend WithEvents DataColumn1923 As System.Data.DataColumn
+    Friend WithEvents DataColumn1924 As System.Data.DataColumn
+    Friend WithEvents DataColumn1925 As System.Data.DataColumn
+    Friend WithEvents DataColumn1926 As System.Data.DataColumn
+
+    Friend WithEvents DataTable7 As System.Data.DataTable
+    Friend WithEvents DataColumn1927 As System.Data.DataColumn
+    Friend WithEvents DataColumn1928 As System.Data.DataColumn
+    Friend WithEvents DataColumn1929 As System.Data.DataColumn
+    Friend WithEvents DataColumn1930 As System.Data.DataColumn
+    Friend WithEvents DataColumn1931 As System.Data.DataColumn
+    Friend WithEvents DataColumn1932 As System.Data.DataColumn
+    Friend WithEvents DataColumn1933 As System.Data.DataColumn
+    Friend WithEvents DataColumn1934 As System.Data.DataColumn
+    Friend WithEvents DataColumn1935 As System.Data.DataColumn
+    Friend WithEvents DataColumn1936 As System.Data.DataColumn
+    Friend WithEvents DataColumn1937 As System.Data.DataColumn
+    Friend WithEvents DataColumn1938 As System.Data.DataColumn
+    Friend WithEvents DataColumn1939 As System.Data.DataColumn
+    Friend WithEvents DataColumn1940 As System.Data.DataColumn
+    Friend WithEvents DataColumn1941 As System.Data.DataColumn
+    Friend WithEvents DataColumn1942 As System.Data.DataColumn
+    Friend WithEvents DataColumn1943 As System.Data.DataColumn
+    Friend WithEvents DataColumn1944 As System.Data.DataColumn
+    Friend WithEvents DataColumn1945 As System.Data.DataColumn
+    Friend WithEvents DataColumn1946 As System.Data.DataColumn
+
+    Friend WithEvents DataColumn1947 As System.Data.DataColumn
+    Friend WithEvents DataColumn1948 As System.Data.DataColumn
+    Friend WithEvents DataColumn1949 As System.Data.DataColumn
+    Friend WithEvents DataColumn1950 As System.Data.DataColumn
+    Friend WithEvents DataColumn1951 As System.Data.DataColumn
+    Friend WithEvents DataColumn1952 As System.Data.DataColumn
+    Friend WithEvents DataColumn1953 As System.Data.DataColumn
+    Friend WithEvents DataColumn1954 As System.Data.DataColumn
+    Friend WithEvents DataColumn1955 As System.Data.DataColumn
+    Friend WithEvents DataColumn1956 As System.Data.DataColumn
+    Friend WithEvents DataColumn1957 As System.Data.DataColumn
+    Friend WithEvents DataColumn1958 As System.Data.DataColumn
+    Friend WithEvents DataColumn1959 As System.Data.DataColumn
+    Friend WithEvents DataColumn1960 As System.Data.DataColumn
+    Friend WithEvents DataColumn1961 As System.Data.DataColumn
+    Friend WithEvents DataColumn1962 As System.Data.DataColumn
+    Friend WithEvents DataColumn1963 As System.Data.DataColumn
+    Friend WithEvents DataColumn1964 As System.Data.DataColumn
+    Friend WithEvents DataColumn1965 As System.Data.DataColumn
+    Friend WithEvents DataColumn1966 As System.Data.DataColumn
+
+End Class

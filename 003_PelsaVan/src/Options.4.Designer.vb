@@ -1,0 +1,4 @@
+Partial Class Options
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Imports VB = Microsoft.VisualBasic
+Partial Class Options
+    Inherits System.Windows.Forms.Form
+
+End Class

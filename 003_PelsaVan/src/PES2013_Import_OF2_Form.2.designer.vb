@@ -1,0 +1,49 @@
+Partial Class PES2013_Import_OF2_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NUDPoids As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAge As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDSpacing As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents TextProgres As System.Windows.Forms.TextBox
+    Friend WithEvents ComboPiedFort As System.Windows.Forms.ComboBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextNomDos As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextNom As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label1034 As System.Windows.Forms.Label
+    Friend WithEvents NUDPrecisionTir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVtPasseLongue As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDJeuEquipe As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTechniqueGardien As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDMental As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Attack_Resistance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTechnique As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDetente As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTete As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDEffet As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecisionCF As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPuissanceTir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAttaque As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrPasseLongue As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVtPasseCourte As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrPasseCourte As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVtDribble As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrDribble As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAgilite As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDReaction As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Defence_Resistance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVitesseMaximum As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDConditionPhysique As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDEquilibre As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDefense As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+End Class

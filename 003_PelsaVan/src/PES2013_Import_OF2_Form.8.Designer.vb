@@ -1,0 +1,55 @@
+Partial Class PES2013_Import_OF2_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckEdit_S02 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S04 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S13 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P18 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupControl19 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripStatusLabel_DLC_Version As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TextBox_ID_Hex As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_SS_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_AMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_GK_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SW_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ImageList_Save As System.Windows.Forms.ImageList
+    Friend WithEvents GroupControl21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEdit_S16 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S26 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S24 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S25 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S19 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S20 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S21 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S15 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S18 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S22 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S23 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RadioButton_Left_Foot As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_Right_Foot As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolStripComboBox_Search_Mode As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,53 @@
+Partial Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextNom As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label_Remind_Cards As System.Windows.Forms.Label
+    Friend WithEvents Label739 As System.Windows.Forms.Label
+    Friend WithEvents NUD_StatsIndiv As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ButtonM10 As System.Windows.Forms.Button
+    Friend WithEvents ButtonM5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonP10 As System.Windows.Forms.Button
+    Friend WithEvents ButtonM2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonP5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonP2 As System.Windows.Forms.Button
+    Friend WithEvents BtnSave_Skills As System.Windows.Forms.Button
+    Friend WithEvents NUD_Finishing As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Saving As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Goalkeeping As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Tenacity As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Ball_Control As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Jump As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Header As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Controlled_Spin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Place_Kicking As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Kicking_Power As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Attacking_Prowess As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Lofted_Pass As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Ball_Winning As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Low_Pass As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Dribbling As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Explosive_Power As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Speed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Stamina As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Body_Balance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Defensive_Prowess As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+End Class

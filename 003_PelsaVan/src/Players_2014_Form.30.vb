@@ -1,0 +1,1161 @@
+Partial Public Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+    Private Sub ExportPlayerToHTMLFormatToClipBoardNEWGENERATIONToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportPlayerToHTMLFormatToClipBoardNEWGENERATIONToolStripMenuItem.Click
+
+        '////////////////////////////////////////////////
+        '     COPIER JOUEUR DANS LE PRESSE-PAPIER 
+        '////////////////////////////////////////////////
+
+        Dim dtw As DataView
+        ' This stays at its default of 0 when no list entry is selected (ligne_select is -1) or
+        ' when Combosaison matches none of the cases below. In both situations the export reads
+        ' row 0 of Table_Players_2014.
+        Dim ligne_reelle_selectionne As Integer
+        Dim NumeroEquipe As Integer
+        Dim T As String
+
+        Dim TP01 As String
+        Dim TP02 As String
+        Dim TP04 As String
+        Dim TP05 As String
+        Dim TP06 As String
+        Dim TP07 As String
+        Dim TP08 As String
+        Dim TP09 As String
+        Dim TP10 As String
+        Dim TP11 As String
+        Dim TP12 As String
+
+        Dim TP13 As String
+        Dim TP14 As String
+
+        Dim TP15 As String
+        Dim TP38 As String
+        Dim TP39 As String
+        Dim TP40 As String
+        Dim ChaineChaine As String
+        Dim ChainePieds As String
+        Dim ChaineFaibles As String
+        Dim PieddEquipe As String
+        Dim PositionJoueur As String
+
+        Dim Combosaison As Integer
+        Dim Comboequipes As Integer
+        Dim ligne_select As Integer
+
+        ' These three indexes are read once at the start, so the export reflects the selection at
+        ' the moment of the click.
+        Combosaison = Me.ToolStripComboBox1.SelectedIndex
+        Comboequipes = Me.ToolStripComboSelec.SelectedIndex
+        ' SelectedIndex is -1 when nothing is selected, which is why every branch below checks
+        ' ligne_select >= 0 before indexing.
+        ligne_select = Me.ToolStripListPlayer.SelectedIndex
+
+        Select Case Combosaison
+            ' Modes 0, 1, 2, 4 to 8 and 12 all share the sorted view vue_triee. Only modes 3, 9,
+            ' 10 and 11 have their own tables. A new mode must be added to one of these cases, or
+            ' the index stays 0.
+            Case Is = 0, 1, 2, 4, 5, 6, 7, 8, 12
+                If ligne_select >= 0 Then
+                    ' Each list mode fills the player list from its own source, and that source's
+                    ' "Index" column maps a list position back to a row of Table_Players_2014. For
+                    ' this to pick the right player, the list order must match the row order of
+                    ' vue_triee, the formation table, tableDuplicate, tableDuplicate2 or
+                    ' tableSearch, whichever fits the mode.
+                    ligne_reelle_selectionne = vue_triee(ligne_select)("Index")
+                End If
+            Case Is = 3
+                If ligne_select >= 0 Then
+                    ligne_reelle_selectionne = Main_Form.TableFormationListPlayer_2014.Rows(ligne_select)("Index")
+                End If
+            Case Is = 9
+                If ligne_select >= 0 Then
+                    ligne_reelle_selectionne = tableDuplicate.Rows(ligne_select)("Index")
+                End If
+            Case Is = 10
+                If ligne_select >= 0 Then
+                    ligne_reelle_selectionne = tableDuplicate2.Rows(ligne_select)("Index")
+                End If
+            Case Is = 11
+                If ligne_select >= 0 Then
+                    ligne_reelle_selectionne = tableSearch.Rows(ligne_select)("Index")
+                End If
+        End Select
+
+        ' Team holds a row number in Table_Teams_2013. It is not looked up by key, so the team
+        ' table's row order must stay aligned with the stored team numbers.
+        NumeroEquipe = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Team")
+
+        Dim EquipeFaite As String
+        ' A negative team number means the player has no team. It gives an empty name instead of
+        ' indexing the team table with a negative row.
+        If NumeroEquipe >= 0 Then
+            ' The team name is taken from the Teamname1 column of the row at the player's team
+            ' number.
+            EquipeFaite = Main_Form.Table_Teams_2013.Rows(NumeroEquipe)("Teamname1").ToString()
+        Else
+            EquipeFaite = ""
+        End If
+
+
+        ' Every position piece starts empty, so a position whose flag is False adds nothing to the
+        ' joined string. Each non-empty piece carries its own leading ", " so no separator is
+        ' needed when joining.
+        ChaineChaine = ""
+        TP01 = ""
+        TP02 = ""
+        TP04 = ""
+        TP05 = ""
+        TP06 = ""
+        TP07 = ""
+        TP08 = ""
+        TP09 = ""
+        TP10 = ""
+        TP11 = ""
+        TP12 = ""
+        TP13 = ""
+        TP14 = ""
+        TP15 = ""
+
+        ' Colours follow the line of the pitch: orange for GK, blue for SW, CB, LB and RB, green
+        ' for DMF, CMF, LMF, RMF and AMF, and red for LWF, RWF, SS and CF. Each case writes the
+        ' registered position in its colour and blanks that position's own flag, so it is not
+        ' listed a second time after the asterisk.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position")
+            ' In the GK case TP01 stays empty even when the GK flag is set, because GK is already
+            ' shown as the registered position.
+            Case Is = "GK"
+                ChaineChaine = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the SW case TP02 is blanked, and GK, if flagged, is listed in orange among the
+            ' extra positions.
+            Case Is = "SW"
+                ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the CB case TP04 is blanked. All other flagged positions keep their usual
+            ' colours.
+            Case Is = "CB"
+                ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+
+            ' In the LB case TP05 is blanked.
+            Case Is = "LB"
+                ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the RB case TP06 is blanked.
+            Case Is = "RB"
+                ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' The midfield cases start here. In the DMF case TP07 is blanked and the registered
+            ' position is written in green.
+            Case Is = "DMF"
+                ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the CMF case TP08 is blanked.
+            Case Is = "CMF"
+                ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the LMF case TP09 is blanked.
+            Case Is = "LMF"
+                ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the RMF case TP10 is blanked.
+            Case Is = "RMF"
+                ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the AMF case TP11 is blanked.
+            Case Is = "AMF"
+                ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' The forward cases start here. In the LWF case TP12 is blanked and the registered
+            ' position is written in red.
+            Case Is = "LWF"
+                ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the RWF case TP13 is blanked.
+            Case Is = "RWF"
+                ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+
+            ' In the SS case TP14 is blanked.
+            Case Is = "SS"
+                ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ""
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ", [color=red]CF[/color]"
+                End If
+
+            ' In the CF case TP15 is blanked.
+            Case Is = "CF"
+                ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                    TP01 = ", [color=orange]GK[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                    TP02 = ", [color=blue]SW[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                    TP04 = ", [color=blue]CB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                    TP05 = ", [color=blue]LB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                    TP06 = ", [color=blue]RB[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                    TP07 = ", [color=green]DMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                    TP08 = ", [color=green]CMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                    TP09 = ", [color=green]LMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                    TP10 = ", [color=green]RMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                    TP11 = ", [color=green]AMF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                    TP12 = ", [color=red]LWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                    TP13 = ", [color=red]RWF[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                    TP14 = ", [color=red]SS[/color]"
+                End If
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                    TP15 = ""
+                End If
+
+        End Select
+
+        ' The registered position comes first in its line colour, then a yellow asterisk, then the
+        ' other flagged positions, always in the fixed order GK to CF. For example, a registered
+        ' CB with the LB and DMF flags set gives "[color=blue]CB[/color][color=yellow]*[/color],
+        ' [color=blue]LB[/color], [color=green]DMF[/color]". If Registered_Position matches no
+        ' case, only the asterisk is written.
+        PositionJoueur = ChaineChaine & "[color=yellow]*[/color]" & TP01 & TP02 & TP04 & TP05 & TP06 & TP07 & TP08 & TP09 & TP10 & TP11 & TP12 & TP13 & TP14 & TP15
+
+        ChainePieds = ""
+
+        ' Only "Left" and "Right" are mapped, to L and R. Any other stored value leaves the Foot
+        ' line empty.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PiedFort")
+            Case Is = "Left"
+                ChainePieds = "L"
+            Case Is = "Right"
+                ChainePieds = "R"
+        End Select
+
+        PieddEquipe = ""
+
+        ' Side accepts "Left", "Right" and "Both", giving L, R or B. Any other value leaves the
+        ' Side line empty.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Coteprefere")
+            Case Is = "Left"
+                PieddEquipe = "L"
+            Case Is = "Right"
+                PieddEquipe = "R"
+            Case Is = "Both"
+                PieddEquipe = "B"
+        End Select
+
+        Dim combien As Integer
+        Dim Nationalite As String
+
+        dtw = New DataView(Main_Form.Table_Nationalites_2013)
+        ' Find searches only the sort key, so the sort must be "ID" for the Nationality value
+        ' below to match the nationality ID.
+        dtw.Sort = "ID"
+        ' DataView.Find returns -1 when no row has this ID. The index is used directly on the next
+        ' line, so every Nationality value in the player table must exist in
+        ' Table_Nationalites_2013.
+        combien = dtw.Find(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Nationality"))
+        ' The nationality text is the name and the flag code joined by one space, for example
+        ' "France" plus a space plus the flag code.
+        Nationalite = dtw(combien)("Nationalite_PSD") & " " & dtw(combien)("Flag_PSD")
+
+        Dim Anneedate As Date = Date.Now
+        ' Only a birth year can be derived from Age, so the day and month are printed as "xx/xx".
+        ' For example, Age 25 gives the current clock year minus 25. The value depends on the
+        ' machine clock at export time.
+        Dim AnneeMoinsAge As Integer = Anneedate.Year - Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Age")
+
+        T = ""
+
+        ' Injury frequency 3 is shown in red and 2 in orange, while 1 is shown as a plain number.
+        ' Any other value leaves T empty, so the Injury Tolerance line shows only empty bold tags.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure")
+
+            Case Is = 3
+                ' The raw number is wrapped in colour tags and the tags are not stripped later, so
+                ' the forum renders the colour.
+                T = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure") & "[/color]"
+
+            Case Is = 2
+                T = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure") & "[/color]"
+
+            Case Is = 1
+                T = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure")
+
+        End Select
+
+        ChaineFaibles = ""
+
+        ' Endurance 8 is shown in red, 7 in orange and 6 in yellow. Every other value, including
+        ' values below 6, is written as a plain number. The result is printed on the "Form" line
+        ' further down.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance")
+
+            Case Is = 8
+                ChaineFaibles = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+
+            Case Is = 7
+                ChaineFaibles = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+
+            Case Is = 6
+                ChaineFaibles = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+
+            Case Else
+                ' The Else branch also covers values above 8, which are shown uncoloured like low
+                ' values.
+                ChaineFaibles = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance")
+        End Select
+
+
+        TP38 = ""
+
+        ' Weak foot accuracy uses the same 8 red, 7 orange and 6 yellow scale as endurance. Any
+        ' other value is shown uncoloured.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible")
+            Case Is = 8
+                TP38 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+            Case Is = 7
+                TP38 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+            Case Is = 6
+                TP38 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+            Case Else
+                TP38 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible")
+        End Select
+
+        TP39 = ""
+
+        ' Weak foot frequency uses the same 8, 7 and 6 colour scale. Any other value is shown
+        ' uncoloured.
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible")
+            Case Is = 8
+                TP39 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+            Case Is = 7
+                TP39 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+            Case Is = 6
+                TP39 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+            Case Else
+                TP39 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible")
+        End Select
+
+        ' This builds the whole export as forum BBCode, with [b], [u], [i] and [color=...] tags
+        ' and lines separated by vbNewLine (carriage return plus line feed). Each printed label is
+        ' fixed text paired with the column named beside it. The label text alone decides what the
+        ' reader sees, so moving a line changes both the label and the value it shows.
+        TP40 = "Name: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Name") & "[/b]" _
+        & vbNewLine & "Shirt Name: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("NomDos") & "[/b]" _
+        & vbNewLine & "Shirt Number: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("NumeroClub") & "[/b]" _
+        & vbNewLine & "Nationality: [b]" & Nationalite & "[/b]" _
+        & vbNewLine & "Height: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Height") & " cm" & "[/b]" _
+        & vbNewLine & "Weight: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weight") & " kg" & "[/b]" _
+        & vbNewLine & "Age: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Age") & " (xx/xx/" & AnneeMoinsAge & ")" & "[/b]" _
+        & vbNewLine & "Foot: [b]" & ChainePieds & "[/b]" _
+        & vbNewLine & "Side: [b]" & PieddEquipe & "[/b]" _
+        & vbNewLine & "Positions: [b]" & PositionJoueur & "[/b]" _
+        & vbNewLine & vbNewLine & "[b][u][i]TECHNIQUE[/i][/u][/b]" _
+        & vbNewLine & "Attack: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Attacking_Prowess")) _
+        & vbNewLine & "Defence: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Ball_Control")) _
+        & vbNewLine & "Header Accuracy: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Stamina")) _
+        & vbNewLine & "Dribble Accuracy: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Header")) _
+        & vbNewLine & "Short Pass Accuracy: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Ball_Winning")) _
+        & vbNewLine & "Short Pass Speed: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Kicking_Power")) _
+        & vbNewLine & "Long Pass Accuracy: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Speed")) _
+        & vbNewLine & "Long Pass Speed: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Explosive_Power")) _
+        & vbNewLine & "Shot Accuracy: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Body_Balance")) _
+        & vbNewLine & "Place Kicking: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Saving")) _
+        & vbNewLine & "Swerve: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Tenacity")) _
+        & vbNewLine & "Ball Control: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance")) _
+        & vbNewLine & "Goal Keeping Skills: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("TechniqueGardien")) _
+        & vbNewLine & "Weak Foot Accuracy: [b]" & TP38 & "[/b]" _
+        & vbNewLine & "Weak Foot Frequency: [b]" & TP39 & "[/b]" _
+        & vbNewLine & "[b][u][i]SPEED[/i][/u][/b]" _
+        & vbNewLine & "Response: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Place_Kicking")) _
+        & vbNewLine & "Explosive Power: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Controlled_Spin")) _
+        & vbNewLine & "Dribble Speed: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Defensive_Prowess")) _
+        & vbNewLine & "Top Speed: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Lofted_Pass")) _
+        & vbNewLine & "[b][u][i]PHYSICAL[/i][/u][/b]" _
+        & vbNewLine & "Body Balance: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Dribbling")) _
+        & vbNewLine & "Stamina: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Low_Pass")) _
+        & vbNewLine & "Kicking Power: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Jump")) _
+        & vbNewLine & "Jump: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form")) _
+        & vbNewLine & "Injury Tolerance: [b]" & T & "[/b]" _
+        & vbNewLine & "[b][u][i]RESISTANCE[/i][/u][/b]" _
+        & vbNewLine & "Attack Awareness: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage")) _
+        & vbNewLine & "Defence Awareness: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Finishing")) _
+        & vbNewLine & "Form: [b]" & ChaineFaibles & "[/b]" _
+        & vbNewLine & "Tenacity: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy")) _
+        & vbNewLine & "Teamwork: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Jeud'equipe")) _
+        & vbNewLine & vbNewLine & "[b][u][i]PLAYER INDEX CARDS:[/i][/u][/b]" & vbNewLine
+
+        ' Si le joueur a la P01
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("P01") = True Then
+            ' Card lines are appended only for flags set to True, in the fixed order P01 to P18
+            ' and then S01 to S26. The code and name printed come from the literal text, not from
+            ' the column name tested above. A player with no cards gets only the heading followed
+            ' by a blank line.
+            TP40 = TP40 & "[color=orange][b]P01[/b][/color] - Classic n°10" & vbNewLine
+        End If
+        ' Si le joueur a la P02
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Trickster") = True Then
+            ' The printed "P02 - Anchor Man" text is tied to the Trickster column. Changing either
+            ' one alone changes which flag produces this line.
+            TP40 = TP40 & "[color=orange][b]P02[/b][/color] - Anchor Man" & vbNewLine
+        End If
+        ' Si le joueur a la P03
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Mazing_Run") = True Then
+            TP40 = TP40 & "[color=orange][b]P03[/b][/color] - Trickster" & vbNewLine
+        End If
+        ' Si le joueur a la P04
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Speeding_Bullet") = True Then
+            TP40 = TP40 & "[color=orange][b]P04[/b][/color] - Darting Run" & vbNewLine
+        End If
+        ' Si le joueur a la P05
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Incisive_Run") = True Then
+            TP40 = TP40 & "[color=orange][b]P05[/b][/color] - Mazing Run" & vbNewLine
+        End If
+        ' Si le joueur a la P06
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Long_Ball_Expert") = True Then
+            TP40 = TP40 & "[color=orange][b]P06[/b][/color] - Pinpoint Pass" & vbNewLine
+        End If
+        ' Si le joueur a la P07
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Early_Cross") = True Then
+            TP40 = TP40 & "[color=orange][b]P07[/b][/color] - Early Cross" & vbNewLine
+        End If
+        ' Si le joueur a la P08
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Long_Ranger") = True Then
+            ' The printed "P08 - Box To Box" text is tied to the Long_Ranger column.
+            TP40 = TP40 & "[color=orange][b]P08[/b][/color] - Box To Box" & vbNewLine
+        End If
+        ' Si le joueur a la P09
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Scissors_Feint") = True Then
+            TP40 = TP40 & "[color=orange][b]P09[/b][/color] - Incisive Run" & vbNewLine
+        End If
+        ' Si le joueur a la P10
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Flip_Flap") = True Then
+            ' The printed "P10 - Long Ranger" text is tied to the Flip_Flap column.
+            TP40 = TP40 & "[color=orange][b]P10[/b][/color] - Long Ranger" & vbNewLine
+        End If
+        ' Si le joueur a la P11
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Marseille_Turn") = True Then
+            TP40 = TP40 & "[color=orange][b]P11[/b][/color] - Enforcer" & vbNewLine
+        End If
+        ' Si le joueur a la P12
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Sombrero") = True Then
+            TP40 = TP40 & "[color=orange][b]P12[/b][/color] - Goal Poacher" & vbNewLine
+        End If
+
+        ' Si le joueur a la P13
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Precise_Touch") = True Then
+            TP40 = TP40 & "[color=orange][b]P13[/b][/color] - Dummy Runner" & vbNewLine
+        End If
+        ' Si le joueur a la P14
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Long_Range_Drive") = True Then
+            TP40 = TP40 & "[color=orange][b]P14[/b][/color] - Free Roaming" & vbNewLine
+        End If
+        ' Si le joueur a la P15
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Knuckle_Shot") = True Then
+            TP40 = TP40 & "[color=orange][b]P15[/b][/color] - Talisman" & vbNewLine
+        End If
+        ' Si le joueur a la P16
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Acrobatic_Finishing") = True Then
+            TP40 = TP40 & "[color=orange][b]P16[/b][/color] - Fox In The Box" & vbNewLine
+        End If
+        ' Si le joueur a la P17
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("First_Time_Shot") = True Then
+            TP40 = TP40 & "[color=orange][b]P17[/b][/color] - Offensive Fullback" & vbNewLine
+        End If
+
+        ' Si le joueur a la P18
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("One_Touch_Pass") = True Then
+            TP40 = TP40 & "[color=orange][b]P18[/b][/color] - Track Back" & vbNewLine
+        End If
+
+        ' Si le joueur a la S01
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Passesanscontrole") = True Then
+            ' S cards are coloured green to set them apart from the orange P cards.
+            TP40 = TP40 & "[color=green][b]S01[/b][/color] - One Touch Play" & vbNewLine
+        End If
+        ' Si le joueur a la S02
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Exterieur") = True Then
+            TP40 = TP40 & "[color=green][b]S02[/b][/color] - Outside Curve" & vbNewLine
+        End If
+        ' Si le joueur a la S03
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("ToucheLongue") = True Then
+            TP40 = TP40 & "[color=green][b]S03[/b][/color] - Long Throw" & vbNewLine
+        End If
+        ' Si le joueur a la S04
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weighted_Pass") = True Then
+            ' The printed "S04 - Super-Sub" text is tied to the Weighted_Pass column.
+            TP40 = TP40 & "[color=green][b]S04[/b][/color] - Super-Sub" & vbNewLine
+        End If
+        ' Si le joueur a la S05
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Pinpoint_Crossing") = True Then
+            TP40 = TP40 & "[color=green][b]S05[/b][/color] - Speed Merchant" & vbNewLine
+        End If
+        ' Si le joueur a la S06
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Outside_Curler") = True Then
+            TP40 = TP40 & "[color=green][b]S06[/b][/color] - Long Range Drive" & vbNewLine
+        End If
+        ' Si le joueur a la S07
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Low_Punt_Trajectory") = True Then
+            TP40 = TP40 & "[color=green][b]S07[/b][/color] - Shoulder Feint Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S08
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Long_Throw") = True Then
+            TP40 = TP40 & "[color=green][b]S08[/b][/color] - Turning Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S09
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK_Long_Throw") = True Then
+            TP40 = TP40 & "[color=green][b]S09[/b][/color] - Roulette Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S10
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Man_Marking") = True Then
+            TP40 = TP40 & "[color=green][b]S10[/b][/color] - Flip Flap Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S11
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Track_Back") = True Then
+            TP40 = TP40 & "[color=green][b]S11[/b][/color] - Flicking Skills" & vbNewLine
+        End If
+
+        ' Si le joueur a la S12
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Captaincy") = True Then
+            TP40 = TP40 & "[color=green][b]S12[/b][/color] - Scissors Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S13
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Super_Sub") = True Then
+            ' The printed "S13 - Step On Skills" text is tied to the Super_Sub column.
+            TP40 = TP40 & "[color=green][b]S13[/b][/color] - Step On Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S14
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S14") = True Then
+            ' From S14 to S26 the column names match the printed card codes one to one.
+            TP40 = TP40 & "[color=green][b]S14[/b][/color] - Deft Touch Skills" & vbNewLine
+        End If
+        ' Si le joueur a la S15
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S15") = True Then
+            TP40 = TP40 & "[color=green][b]S15[/b][/color] - Knuckle Shot" & vbNewLine
+        End If
+        ' Si le joueur a la S16
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S16") = True Then
+            TP40 = TP40 & "[color=green][b]S16[/b][/color] - Jumping Volley" & vbNewLine
+        End If
+        ' Si le joueur a la S17
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S17") = True Then
+            TP40 = TP40 & "[color=green][b]S17[/b][/color] - Scissor Kick" & vbNewLine
+        End If
+        ' Si le joueur a la S18
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S18") = True Then
+            TP40 = TP40 & "[color=green][b]S18[/b][/color] - Heel Flick" & vbNewLine
+        End If
+        ' Si le joueur a la S19
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S19") = True Then
+            TP40 = TP40 & "[color=green][b]S19[/b][/color] - Weighted Pass" & vbNewLine
+        End If
+        ' Si le joueur a la S20
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S20") = True Then
+            TP40 = TP40 & "[color=green][b]S20[/b][/color] - Double Touch" & vbNewLine
+        End If
+        ' Si le joueur a la S21
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S21") = True Then
+            TP40 = TP40 & "[color=green][b]S21[/b][/color] - Run Around" & vbNewLine
+        End If
+        ' Si le joueur a la S22
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S22") = True Then
+            TP40 = TP40 & "[color=green][b]S22[/b][/color] - Sombrero" & vbNewLine
+        End If
+        ' Si le joueur a la S23
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S23") = True Then
+            TP40 = TP40 & "[color=green][b]S23[/b][/color] - 180 Drag" & vbNewLine
+        End If
+        ' Si le joueur a la S24
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S24") = True Then
+            TP40 = TP40 & "[color=green][b]S24[/b][/color] - Lunging Tackle" & vbNewLine
+        End If
+        ' Si le joueur a la S25
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S25") = True Then
+            TP40 = TP40 & "[color=green][b]S25[/b][/color] - Diving Header" & vbNewLine
+        End If
+        ' Si le joueur a la S26
+        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S26") = True Then
+            TP40 = TP40 & "[color=green][b]S26[/b][/color] - GK Long Throw" & vbNewLine
+        End If
+
+
+        ' The motion style values are copied as stored, with no colour and no mapping. An empty
+        ' column gives a label with nothing after it.
+        TP40 = TP40 & vbNewLine & "[b][u][i]MOTION STYLE:[/b][/u][/i]" & vbNewLine
+        ' Each motion style line ends with vbNewLine, so the export ends with a line break after
+        ' the penalty style.
+        TP40 = TP40 & "Dribble Style: " & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("MouvDribble") & vbNewLine
+        TP40 = TP40 & "Free Kick Style: " & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CoupFranc") & vbNewLine
+        TP40 = TP40 & "Penalty Kick Style: " & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("TirauBut") & vbNewLine
+
+        ' Passing False for copy means the text is not kept on the clipboard once this application
+        ' exits. Clipboard access needs the STA UI thread, which a menu click handler runs on.
+        Clipboard.SetDataObject(TP40, False)
+
+    End Sub
+
+End Class

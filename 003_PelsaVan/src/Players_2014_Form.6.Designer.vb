@@ -1,0 +1,55 @@
+Partial Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_Boots_Player As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox_Gloves As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Undershorts As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Tape As System.Windows.Forms.CheckBox
+    Friend WithEvents NUDCF As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDribble As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTAB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDeg As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDAB1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDAB2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabelNumberPlayers As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelFreePlayers As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl_Combinated_Ablity_Player As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckEdit_Long_Ball_Expert As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Long_Ranger As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Incisive_Run As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Early_Cross As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Pinpoint_Crossing As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Mazing_Run As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Speeding_Bullet As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Trickster As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Captaincy As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ImportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportPlayerAsplayer14FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopyPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PastePlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErasePlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SearchOnPSDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchOnPSDForumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PasteClipboardDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents NUD_Weak_Foot_Acc As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+End Class

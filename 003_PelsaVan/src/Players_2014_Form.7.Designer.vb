@@ -1,0 +1,56 @@
+Partial Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NUD_Weak_Foot_Usage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents NUD_Form As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_Injury_Resistance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PictureBox_GK As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_CB As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_RB As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_LB As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_DMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_CMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_RMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_LMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_AMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_RWF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_LWF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_SS As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_CF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Registered_Position As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupControl_Boots As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl_Strip_Style As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl_Accessories As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LinkLabel_Edit_Countries As System.Windows.Forms.LinkLabel
+    Friend WithEvents ImageComboBox_Nationality_Player As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents ImageList_Nationalities_2014 As System.Windows.Forms.ImageList
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl13 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl16 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckEdit_Flip_Flap As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Marseille_Turn As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Long_Range_Drive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Low_Punt_Trajectory As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Long_Throw As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Outside_Curler As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_One_Touch_Pass As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Super_Sub As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Scissors_Feint As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Track_Back As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Precise_Touch As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ImportPlayerFromplayer13FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportPlayerFromplayer11FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportPlayerFromplayer10FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupControl19 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GeneratePlayersToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

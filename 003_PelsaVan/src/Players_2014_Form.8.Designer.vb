@@ -1,0 +1,56 @@
+Partial Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CreateNewPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel_Edited_Players As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TextBox_ID_Hex As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_SS_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_AMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_GK_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GroupControl20 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Button_Equal As System.Windows.Forms.Button
+    Friend WithEvents Button_Moins_Pourcent As System.Windows.Forms.Button
+    Friend WithEvents Button_Plus_Pourcent As System.Windows.Forms.Button
+    Friend WithEvents Button_Moins As System.Windows.Forms.Button
+    Friend WithEvents Button_Plus As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ImportPlayerFromplayer12FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList_Save As System.Windows.Forms.ImageList
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox_Hairs_Preview As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupControl21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckEdit_Acrobatic_Finishing As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_GK_Long_Throw As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Weighted_Pass As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_First_Time_Shot As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Man_Marking As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Knuckle_Shot As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_Sombrero As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RadioButton_Left_Foot As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_Right_Foot As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolStripComboBox_Search_Mode As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExportAllPlayersInCsvToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_Edit_Teams1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents EditTeam1_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip_Logo As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton_Export_PNG As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_Import_PNG As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+End Class

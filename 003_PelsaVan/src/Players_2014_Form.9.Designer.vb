@@ -1,0 +1,53 @@
+Partial Class Players_2014_Form
+    Inherits System.Windows.Forms.Form
+
+  Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+  Friend WithEvents ToolStripButton_Show_Hair_Texture As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripButton_Show_Face_Texture As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+  Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+  Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+  Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+  Friend WithEvents RemoveDuplicatePlayersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents RemoveFakePlayersNamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents TextBox_Japanese_Name As System.Windows.Forms.TextBox
+  Friend WithEvents Label3 As System.Windows.Forms.Label
+  Friend WithEvents ToolStripButton_Refresh As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripButtonSearchExact As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+  Friend WithEvents ContextMenuStrip_Edit_Teams2 As System.Windows.Forms.ContextMenuStrip
+  Friend WithEvents EditTeam2_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ContextMenuStrip_Edit_Teams3 As System.Windows.Forms.ContextMenuStrip
+  Friend WithEvents EditTeam3_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+  Friend WithEvents ToolStripButton_Show_Boots As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+  Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+  Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+  Friend WithEvents PictureBox_Callnames As System.Windows.Forms.PictureBox
+  Friend WithEvents ImageList_Countries As System.Windows.Forms.ImageList
+  Friend WithEvents ContextMenuStrip_Countries As System.Windows.Forms.ContextMenuStrip
+  Friend WithEvents BrasilianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents EnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents FrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents GermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents GreekToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents JapaneseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents MexicanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents PortugueseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents SpanishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+  Friend WithEvents ExportCallnamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents LockedPlayersManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+  Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+  Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+  Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+  Friend WithEvents ExportPlayerToHTMLFormatToClipBoardNEWGENERATIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ComboBox_CF As System.Windows.Forms.ComboBox
+  Friend WithEvents ComboBox_AMF As System.Windows.Forms.ComboBox
+  Friend WithEvents ComboBox_RWF As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,58 @@
+''' <summary>
+''' Wraps one call name record: a 16-byte ID text at offset 0 and a 64-byte name at 16. The array
+''' needs at least 80 bytes.
+''' </summary>
+Public Class Callnames14
+
+    Dim Callnames_ID_Offset As Integer = 0
+    Dim Callnames_ID_Lenght As Integer = 16
+    Dim Callnames_Name_Offset As Integer = 16
+    Dim Callnames_Name_Lenght As Integer = 64
+
+
+    Public CallnamesData() As Byte = {}
+
+
+    Public Property Name As String
+        Get
+
+            Dim token2 As String
+
+            Dim shorty As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght)
+            token2 = shorty.Split(Chr(0))(0)
+
+
+            Return token2
+        End Get
+        Set(value As String)
+
+            ' Zeroed first because GetBytes writes no terminator after the new name.
+            For i = Callnames_Name_Offset To Callnames_Name_Offset + Callnames_Name_Lenght - 1
+                CallnamesData(i) = 0
+            Next
+
+            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, (CallnamesData), Callnames_Name_Offset)
+        End Set
+    End Property
+
+    Public Property ID As Integer
+        Get
+            Dim shorty As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_ID_Offset, Callnames_ID_Lenght)
+            Dim token2 As String = shorty.Split(Chr(0))(0)
+
+            ' Needs at least 14 characters before the first NUL, or Substring throws. The five
+            ' characters are converted to Integer on return, and text that is not numeric throws.
+            Return token2.Substring(9, 5)
+
+        End Get
+        Set(value As Integer)
+
+            For i = Callnames_Name_Offset To Callnames_Name_Lenght - 1
+                CallnamesData(i) = 0
+            Next
+
+        End Set
+    End Property
+
+    
+End Class
