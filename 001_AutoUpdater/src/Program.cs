@@ -37,7 +37,7 @@ namespace AutoUpdater
                     if (c == null)
                         throw new ArgumentException("Config is not loaded.");
 
-                    UpdateChecker checker = new UpdateChecker("ClientConfig.xml", new Version(c.ClientCurrentVersion));
+                    UpdateChecker checker = new UpdateChecker(config, new Version(c.ClientCurrentVersion));
                     checker.Check();
                     Application.Run(new UpdateForm() { Checker = checker });
                 }

@@ -55,6 +55,7 @@ Partial Class Editeur
     Friend WithEvents Label690 As System.Windows.Forms.Label
     Friend WithEvents Label691 As System.Windows.Forms.Label
     Friend WithEvents ExportTeamcsvFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportTeamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ImportTeamRostersFromcsvFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -11,7 +11,6 @@ Imports PESTeam = PES2014Lib.Team
 Imports PESPlayer = PES2014Lib.Player
 Imports PESTraduction = PES2014Lib.Traduction
 Imports PESConvert = PES2014Lib.PESConvert
-Imports PESLib = PES2014Lib.PESConst
 Imports DataClass = PelsaVan.Data
 Imports PES2008Lib.SpecialChars
 Imports PESCommentaire = PES2014Lib.Player.CommentaireJoueur

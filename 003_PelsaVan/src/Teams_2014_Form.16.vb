@@ -9,7 +9,7 @@ Partial Public Class Teams_2014_Form
 #Region "-Criticals functions :"
 #Region "GK"
 
-    Private Sub LabelControl_GK_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_GK_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_GK.Click
         ' Gives the list focus before selecting. With the ListView default HideSelection, the
         ' highlight is hidden while the list lacks focus. Items(0) pairs with the GK marker; an
         ' empty list makes Items(0) throw ArgumentOutOfRangeException.
@@ -99,7 +99,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P2_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P2_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P2.Click
         ' Same as the GK handler but for item 1. Each P handler selects the item at its number
         ' minus one, up to Items(8) for P9, so the list must already hold that many entries.
         Me.ListViewForm.Focus()

@@ -47,10 +47,12 @@ Public Class Callnames14
         End Get
         Set(value As Integer)
 
-            For i = Callnames_Name_Offset To Callnames_Name_Lenght - 1
+            ' The first nine characters of the ID text are kept; the five digits after them are
+            ' what the getter reads.
+            For i = Callnames_ID_Offset + 9 To Callnames_ID_Offset + Callnames_ID_Lenght - 1
                 CallnamesData(i) = 0
             Next
-
+            System.Text.Encoding.UTF8.GetBytes(Format(value, "00000"), 0, 5, CallnamesData, Callnames_ID_Offset + 9)
         End Set
     End Property
 

@@ -36,7 +36,7 @@ Public Class Stadium14
         Set(value As String)
             ' The field is zeroed first so that a shorter new name leaves no tail of the old one
             ' after its terminator.
-            For lp As Integer = Stadium_Name_Offset To Stadium_Name_Offset + Stadium_Name_Lenght
+            For lp As Integer = Stadium_Name_Offset To Stadium_Name_Offset + Stadium_Name_Lenght - 1
                 StadiumData(lp) = 0
             Next lp
             ' value.Length counts characters, but UTF-8 writes as many bytes as the text needs,

@@ -1,0 +1,7 @@
+Namespace CriToolpack
+
+    Public Class EndianReader
+
+    End Class
+
+End Namespace

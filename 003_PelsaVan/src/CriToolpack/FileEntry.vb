@@ -1,0 +1,7 @@
+Namespace CriToolpack
+
+    Public Class FileEntry
+
+    End Class
+
+End Namespace

@@ -1,0 +1,7 @@
+Namespace CriToolpack
+
+    Public Class Tools
+
+    End Class
+
+End Namespace

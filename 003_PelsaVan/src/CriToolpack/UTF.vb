@@ -1,0 +1,7 @@
+Namespace CriToolpack
+
+    Public Class UTF
+
+    End Class
+
+End Namespace

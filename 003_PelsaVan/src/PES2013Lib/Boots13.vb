@@ -1,0 +1,7 @@
+Namespace Global.PES2013Lib
+
+    Public Class Boots13
+
+    End Class
+
+End Namespace

@@ -1,0 +1,7 @@
+Namespace Global.PES2013Lib
+
+    Public Class Team13DB
+
+    End Class
+
+End Namespace

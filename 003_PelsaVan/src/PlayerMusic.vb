@@ -1,0 +1,4 @@
+Public Class PlayerMusic
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,6 @@
+namespace PES2010Lib
+{
+    public class Formation10DB
+    {
+    }
+}

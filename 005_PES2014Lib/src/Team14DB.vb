@@ -1,0 +1,3 @@
+Public Class Team14DB
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Team_Stadium_Name14
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Teams_Location14
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Teams_Manager14
+
+End Class

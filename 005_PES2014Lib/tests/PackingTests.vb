@@ -1,0 +1,119 @@
+Imports System.Text
+
+''' <summary>
+''' The packing rules the record classes rest on: fields that share bytes write only their own bits,
+''' multi-byte fields sit at the offsets the classes define, string fields are cut and padded.
+''' </summary>
+Public Class PackingTests
+
+    Private Shared Function Filled(n As Integer, b As Byte) As Byte()
+        Dim a(n - 1) As Byte
+        For i = 0 To n - 1 : a(i) = b : Next
+        Return a
+    End Function
+
+    <Fact>
+    Public Sub Stadium_name_is_cleared_within_its_60_bytes()
+        Dim s As New Stadium14 With {.StadiumData = Filled(128, &HFF)}
+        s.Stadium_Name = "Anfield"
+        Assert.Equal("Anfield", s.Stadium_Name)
+        Assert.Equal(0, s.StadiumData(63))
+        Assert.Equal(&HFF, s.StadiumData(64))
+    End Sub
+
+    <Fact>
+    Public Sub Callname_ID_is_stored_and_the_name_kept()
+        Dim c As New Callnames14 With {.CallnamesData = New Byte(79) {}}
+        Encoding.UTF8.GetBytes("callname_00042", 0, 14, c.CallnamesData, 0)
+        c.Name = "Smith"
+        c.ID = 7
+        Assert.Equal(7, c.ID)
+        Assert.Equal("Smith", c.Name)
+    End Sub
+
+    <Fact>
+    Public Sub Roster_and_number_slots_sit_at_their_offsets()
+        For n = 1 To 32
+            Dim r As New Rosters14 With {.RosterData = New Byte(127) {}}
+            Dim nb As New Numbers14 With {.NumberData = New Byte(31) {}}
+            CallByName(r, "Pl" & n, CallType.Let, CUInt(&H1020304))
+            CallByName(nb, "NPl" & n, CallType.Let, 99)
+            Assert.Equal(CUInt(&H1020304), BitConverter.ToUInt32(r.RosterData, (n - 1) * 4))
+            Assert.Equal(10, r.RosterData.Sum(Function(b) CInt(b)))
+            Assert.Equal(CUInt(&H1020304), CallByName(r, "Pl" & n, CallType.Get))
+            Assert.Equal(99, nb.NumberData(n - 1))
+            Assert.Equal(99, nb.NumberData.Sum(Function(b) CInt(b)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Formation_fields_sit_at_their_offsets()
+        Dim f As New Formation14_DB With {.formationData = New Byte(&H1F5) {}}
+        f.IDTeam = 300
+        Assert.Equal(44, f.TeamID)
+        Assert.Equal(1, f.IDActiv)
+        f.Support_Range_PT1 = 15
+        Assert.Equal(5, f.formationData(&H5C))
+        Assert.Equal(15, f.Support_Range_PT1)
+        For n = 2 To 11
+            CallByName(f, "PlayerPosition" & n, CallType.Let, n)
+            CallByName(f, "PlayerPosition" & n & "X", CallType.Let, 100 + n)
+            CallByName(f, "PlayerPosition" & n & "Y", CallType.Let, 200 + n)
+            Assert.Equal(n, f.formationData(&H2 + 4 * (n - 1)))
+            Assert.Equal(100 + n, f.formationData(&H2E + 4 * (n - 1)))
+            Assert.Equal(200 + n, f.formationData(&H30 + 4 * (n - 1)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Team_flags_keep_their_neighbour_bits_and_names_their_field()
+        Dim t As New Team14 With {.teamData = Filled(1460, &H5)}
+        t.Activ_Edited_Logo = True
+        Assert.Equal(&H85, t.teamData(1447))
+        t.Activ_Edited_Logo = False
+        Assert.Equal(&H5, t.teamData(1447))
+        t.teamData(11) = &H40
+        t.Edited = True
+        Assert.Equal(3, t.teamData(10))
+        Assert.Equal(&H60, t.teamData(11))
+        Assert.True(t.Edited)
+        t.TeamName = "Ajax"
+        Assert.Equal("Ajax", t.TeamName)
+        Assert.Equal(0, t.teamData(148))
+        Assert.Equal(&H5, t.teamData(149))
+        t.TeamAbrev = "AJA"
+        Assert.Equal("AJA", t.TeamAbrev)
+        Assert.Equal(&H5, t.teamData(193))
+    End Sub
+
+    <Fact>
+    Public Sub Player_hair_slot_keeps_high_bits_and_names_are_padded()
+        Dim p As New Player144 With {.playerData = Filled(228, &H41)}
+        Buffer.BlockCopy(BitConverter.GetBytes(CUShort(2565)), 0, p.playerData, &HA8, 2)
+        p.HairSlot = 100
+        Assert.Equal(2148, BitConverter.ToUInt16(p.playerData, &HA8))
+        Assert.Equal(100, p.HairSlot)
+        p.PlayerName = "Xavi"
+        Assert.Equal("Xavi", p.PlayerName)
+        Assert.Equal(&H41, p.playerData(&H5C))
+        p.ShirtName = " XAVI"
+        Assert.Equal("XAVI", p.ShirtName)
+    End Sub
+
+    <Fact>
+    Public Sub Kit_fields_cover_the_88_bytes_without_overlap()
+        Dim seen(87) As Byte
+        For Each p In GetType(Kits14).GetProperties()
+            Dim k As New Kits14 With {.KitsData = New Byte(87) {}}
+            Dim wide = p.Name.EndsWith("Color") OrElse p.Name.EndsWith("3DModel") OrElse p.Name = "IDTeam"
+            p.SetValue(k, If(p.PropertyType Is GetType(Boolean), CObj(True), CObj(If(wide, 65535, 255))))
+            Assert.NotEqual(0, CInt(p.GetValue(k)))
+            For i = 0 To 87
+                Assert.Equal(0, seen(i) And k.KitsData(i))
+                seen(i) = seen(i) Or k.KitsData(i)
+            Next
+        Next
+        Assert.All(seen, Sub(b) Assert.Equal(255, b))
+    End Sub
+
+End Class
