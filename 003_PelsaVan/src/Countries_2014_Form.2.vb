@@ -23,7 +23,7 @@ Imports PES2014Lib
 Partial Public Class Countries_2014_Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub Countries_2014_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Countries_2014_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Double buffering with full painting in WM_PAINT reduces flicker when the maximised form
         ' redraws.

@@ -390,7 +390,7 @@ Partial Public Class Editeur
             ' Reloading from the written data replaces the edited rows, so the form shows what was
             ' actually stored.
             ChargerTeamdansTableFormationTMP(ListTeam.SelectedIndex)
-            AfficherListTeamFormation(ListTeam.SelectedIndex)
+            Parametres_Generaux.Teams_Form.AfficherListTeamFormation(ListTeam.SelectedIndex)
 
         Catch ex As Exception
             MsgBox("Select a Team to save !")

@@ -167,7 +167,7 @@ Partial Public Class Editeur
             ' The table and list are refreshed only after the save returns without throwing. The
             ' refresh uses the current selection again rather than idx.
             ChargerTeamdansTableFormationTMP(ListTeam.SelectedIndex)
-            AfficherListTeamFormation(ListTeam.SelectedIndex)
+            Parametres_Generaux.Teams_Form.AfficherListTeamFormation(ListTeam.SelectedIndex)
 
         Catch ex As Exception
             ' Any exception in the save or the refresh lands here, including a bad cell value. It

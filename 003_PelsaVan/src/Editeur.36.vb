@@ -299,7 +299,7 @@ Partial Public Class Editeur
                 Afficher_Banner()
             End If
 
-            AfficherListTeamFormation(Selected_Team) 'formatio.OF
+            Parametres_Generaux.Teams_Form.AfficherListTeamFormation(Selected_Team) 'formatio.OF
             AfficherNbJoueurListTeamFormation()
 
             AfficherJoueursSpeciaux()

@@ -184,7 +184,7 @@ Partial Public Class Editeur
                         LabelP11.Text = CStr(TableFormationTmp.Rows(sic)("N°"))
                 End Select
                 ChargerTeamdansTableFormationTMP(ListTeam.SelectedIndex)
-                AfficherListTeamFormation(ListTeam.SelectedIndex)
+                Parametres_Generaux.Teams_Form.AfficherListTeamFormation(ListTeam.SelectedIndex)
                 AfficherListTeam1()
                 AfficherListTeam2()
                 Dim max As Integer

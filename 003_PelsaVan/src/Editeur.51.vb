@@ -66,7 +66,7 @@ Partial Public Class Editeur
                 Next
                 ' Saves before redrawing, so the list is rebuilt from the new order.
                 SaveTeamdansTableFormationTMP(PasSaveTeam)
-                AfficherListTeamFormation(PasSaveTeam)
+                Parametres_Generaux.Teams_Form.AfficherListTeamFormation(PasSaveTeam)
 
             End If
         ElseIf (Parametres_Generaux.DB_Load_TMP) = True Then
@@ -116,7 +116,7 @@ Partial Public Class Editeur
                 ' Saves the swapped rows, reloads TableFormationTmp from the team, then redraws
                 ' the list so it shows the stored result.
                 ChargerTeamdansTableFormationTMP(PasSaveTeam)
-                AfficherListTeamFormation(PasSaveTeam)
+                Parametres_Generaux.Teams_Form.AfficherListTeamFormation(PasSaveTeam)
             End If
 
         End If
@@ -181,16 +181,16 @@ Partial Public Class Editeur
                                         ' is left as it was.
                                         If rowselect2 < 11 Then
                                             ComboBoxPosition.Enabled = True
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPosition")))
-                                            AfficherPanelPositionJoueur(rowselect2)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPosition")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect2)
                                         Else
                                             ComboBoxPosition.Enabled = False
                                         End If
                                     Case 1
                                         If rowselect2 < 11 Then
                                             ComboBoxPosition.Enabled = True
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPositionPA")))
-                                            AfficherPanelPositionJoueur(rowselect2)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPositionPA")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect2)
                                         Else
                                             ComboBoxPosition.Enabled = False
                                         End If
@@ -198,8 +198,8 @@ Partial Public Class Editeur
                                     Case 2
                                         If rowselect2 < 11 Then
                                             ComboBoxPosition.Enabled = True
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPositionPB")))
-                                            AfficherPanelPositionJoueur(rowselect2)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect2).Item("PlayerPositionPB")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect2)
                                         Else
                                             ComboBoxPosition.Enabled = False
                                         End If
@@ -289,16 +289,16 @@ Partial Public Class Editeur
                                             ' dvOrder. Both must therefore list the players in the
                                             ' same row order, or the position shown belongs to
                                             ' another player.
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPosition")))
-                                            AfficherPanelPositionJoueur(rowselect)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPosition")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect)
                                         Else
                                             ComboBoxPosition.Enabled = False
                                         End If
                                     Case 1
                                         If rowselect < 11 Then
                                             ComboBoxPosition.Enabled = True
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPositionPA")))
-                                            AfficherPanelPositionJoueur(rowselect)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPositionPA")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect)
                                         Else
                                             ComboBoxPosition.Enabled = False
                                         End If
@@ -306,8 +306,8 @@ Partial Public Class Editeur
                                     Case 2
                                         If rowselect < 11 Then
                                             ComboBoxPosition.Enabled = True
-                                            AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPositionPB")))
-                                            AfficherPanelPositionJoueur(rowselect)
+                                            Parametres_Generaux.Teams_Form.AfficherPlayerPosition(CInt(TableFormationTmp.Rows(rowselect).Item("PlayerPositionPB")))
+                                            Parametres_Generaux.Teams_Form.AfficherPanelPositionJoueur(rowselect)
                                         Else
                                             GroupBox84.Enabled = False
                                             ComboBoxPosition.Enabled = False

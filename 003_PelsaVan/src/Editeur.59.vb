@@ -215,49 +215,49 @@ Partial Class Editeur
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb451A1)
-                        AfficherPlayerPositionPredefini(tb451A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A1P)
                     Case 1
                         AfficherFormationPredefini(tb451A2)
-                        AfficherPlayerPositionPredefini(tb451A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A2P)
                     Case 2
                         AfficherFormationPredefini(tb451A3)
-                        AfficherPlayerPositionPredefini(tb451A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A3P)
                     Case 3
                         AfficherFormationPredefini(tb451A4)
-                        AfficherPlayerPositionPredefini(tb451A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A4P)
                     Case 4
                         AfficherFormationPredefini(tb451A5)
-                        AfficherPlayerPositionPredefini(tb451A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A5P)
                     Case 5
                         AfficherFormationPredefini(tb451A6)
-                        AfficherPlayerPositionPredefini(tb451A6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451A6P)
                     Case 6
                         AfficherFormationPredefini(tb451B1)
-                        AfficherPlayerPositionPredefini(tb451B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451B1P)
                     Case 7
                         AfficherFormationPredefini(tb451B2)
-                        AfficherPlayerPositionPredefini(tb451B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451B2P)
                     Case 8
                         AfficherFormationPredefini(tb451B3)
-                        AfficherPlayerPositionPredefini(tb451B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451B3P)
                     Case 9
                         AfficherFormationPredefini(tb451B4)
-                        AfficherPlayerPositionPredefini(tb451B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451B4P)
                     Case 10
                         AfficherFormationPredefini(tb451B5)
-                        AfficherPlayerPositionPredefini(tb451B5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451B5P)
                     Case 11
                         AfficherFormationPredefini(tb451C1)
-                        AfficherPlayerPositionPredefini(tb451C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451C1P)
                     Case 12
                         AfficherFormationPredefini(tb451C2)
-                        AfficherPlayerPositionPredefini(tb451C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451C2P)
                     Case 13
                         AfficherFormationPredefini(tb451C3)
-                        AfficherPlayerPositionPredefini(tb451C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451C3P)
                     Case 14
                         AfficherFormationPredefini(tb451C4)
-                        AfficherPlayerPositionPredefini(tb451C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb451C4P)
                 End Select
             ' Case numbers follow the fifteen labels added for family 2: 0 to 4 are group A, 5 to
             ' 8 group B, 9 to 14 group C.
@@ -265,49 +265,49 @@ Partial Class Editeur
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb442A1)
-                        AfficherPlayerPositionPredefini(tb442A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442A1P)
                     Case 1
                         AfficherFormationPredefini(tb442A2)
-                        AfficherPlayerPositionPredefini(tb442A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442A2P)
                     Case 2
                         AfficherFormationPredefini(tb442A3)
-                        AfficherPlayerPositionPredefini(tb442A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442A3P)
                     Case 3
                         AfficherFormationPredefini(tb442A4)
-                        AfficherPlayerPositionPredefini(tb442A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442A4P)
                     Case 4
                         AfficherFormationPredefini(tb442A5)
-                        AfficherPlayerPositionPredefini(tb442A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442A5P)
                     Case 5
                         AfficherFormationPredefini(tb442B1)
-                        AfficherPlayerPositionPredefini(tb442B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442B1P)
                     Case 6
                         AfficherFormationPredefini(tb442B2)
-                        AfficherPlayerPositionPredefini(tb442B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442B2P)
                     Case 7
                         AfficherFormationPredefini(tb442B3)
-                        AfficherPlayerPositionPredefini(tb442B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442B3P)
                     Case 8
                         AfficherFormationPredefini(tb442B4)
-                        AfficherPlayerPositionPredefini(tb442B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442B4P)
                     Case 9
                         AfficherFormationPredefini(tb442C1)
-                        AfficherPlayerPositionPredefini(tb442C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C1P)
                     Case 10
                         AfficherFormationPredefini(tb442C2)
-                        AfficherPlayerPositionPredefini(tb442C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C2P)
                     Case 11
                         AfficherFormationPredefini(tb442C3)
-                        AfficherPlayerPositionPredefini(tb442C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C3P)
                     Case 12
                         AfficherFormationPredefini(tb442C4)
-                        AfficherPlayerPositionPredefini(tb442C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C4P)
                     Case 13
                         AfficherFormationPredefini(tb442C5)
-                        AfficherPlayerPositionPredefini(tb442C5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C5P)
                     Case 14
                         AfficherFormationPredefini(tb442C6)
-                        AfficherPlayerPositionPredefini(tb442C6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb442C6P)
                 End Select
             ' Case numbers follow the eleven labels added for family 3: 0 to 3 are A, 4 and 5 are
             ' B, 6 to 10 are C.
@@ -315,246 +315,246 @@ Partial Class Editeur
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb433A1)
-                        AfficherPlayerPositionPredefini(tb433A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433A1P)
                     Case 1
                         AfficherFormationPredefini(tb433A2)
-                        AfficherPlayerPositionPredefini(tb433A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433A2P)
                     Case 2
                         AfficherFormationPredefini(tb433A3)
-                        AfficherPlayerPositionPredefini(tb433A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433A3P)
                     Case 3
                         AfficherFormationPredefini(tb433A4)
-                        AfficherPlayerPositionPredefini(tb433A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433A4P)
                     Case 4
                         AfficherFormationPredefini(tb433B1)
-                        AfficherPlayerPositionPredefini(tb433B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433B1P)
                     Case 5
                         AfficherFormationPredefini(tb433B2)
-                        AfficherPlayerPositionPredefini(tb433B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433B2P)
                     Case 6
                         AfficherFormationPredefini(tb433C1)
-                        AfficherPlayerPositionPredefini(tb433C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433C1P)
                     Case 7
                         AfficherFormationPredefini(tb433C2)
-                        AfficherPlayerPositionPredefini(tb433C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433C2P)
                     Case 8
                         AfficherFormationPredefini(tb433C3)
-                        AfficherPlayerPositionPredefini(tb433C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433C3P)
                     Case 9
                         AfficherFormationPredefini(tb433C4)
-                        AfficherPlayerPositionPredefini(tb433C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433C4P)
                     Case 10
                         AfficherFormationPredefini(tb433C5)
-                        AfficherPlayerPositionPredefini(tb433C5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb433C5P)
                 End Select
             ' No C group for this family; Cases 5 to 10 are B-1 to B-6.
             Case 4
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb361A1)
-                        AfficherPlayerPositionPredefini(tb361A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361A1P)
                     Case 1
                         AfficherFormationPredefini(tb361A2)
-                        AfficherPlayerPositionPredefini(tb361A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361A2P)
                     Case 2
                         AfficherFormationPredefini(tb361A3)
-                        AfficherPlayerPositionPredefini(tb361A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361A3P)
                     Case 3
                         AfficherFormationPredefini(tb361A4)
-                        AfficherPlayerPositionPredefini(tb361A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361A4P)
                     Case 4
                         AfficherFormationPredefini(tb361A5)
-                        AfficherPlayerPositionPredefini(tb361A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361A5P)
                     Case 5
                         AfficherFormationPredefini(tb361B1)
-                        AfficherPlayerPositionPredefini(tb361B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B1P)
                     Case 6
                         AfficherFormationPredefini(tb361B2)
-                        AfficherPlayerPositionPredefini(tb361B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B2P)
                     Case 7
                         AfficherFormationPredefini(tb361B3)
-                        AfficherPlayerPositionPredefini(tb361B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B3P)
                     Case 8
                         AfficherFormationPredefini(tb361B4)
-                        AfficherPlayerPositionPredefini(tb361B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B4P)
                     Case 9
                         AfficherFormationPredefini(tb361B5)
-                        AfficherPlayerPositionPredefini(tb361B5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B5P)
                     Case 10
                         AfficherFormationPredefini(tb361B6)
-                        AfficherPlayerPositionPredefini(tb361B6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb361B6P)
                 End Select
             ' Group A runs to 6 here, so B-1 is Case 6, not Case 5 as in families 2 and 4.
             Case 5
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb352A1)
-                        AfficherPlayerPositionPredefini(tb352A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A1P)
                     Case 1
                         AfficherFormationPredefini(tb352A2)
-                        AfficherPlayerPositionPredefini(tb352A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A2P)
                     Case 2
                         AfficherFormationPredefini(tb352A3)
-                        AfficherPlayerPositionPredefini(tb352A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A3P)
                     Case 3
                         AfficherFormationPredefini(tb352A4)
-                        AfficherPlayerPositionPredefini(tb352A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A4P)
                     Case 4
                         AfficherFormationPredefini(tb352A5)
-                        AfficherPlayerPositionPredefini(tb352A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A5P)
                     Case 5
                         AfficherFormationPredefini(tb352A6)
-                        AfficherPlayerPositionPredefini(tb352A6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352A6P)
                     Case 6
                         AfficherFormationPredefini(tb352B1)
-                        AfficherPlayerPositionPredefini(tb352B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352B1P)
                     Case 7
                         AfficherFormationPredefini(tb352B2)
-                        AfficherPlayerPositionPredefini(tb352B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352B2P)
                     Case 8
                         AfficherFormationPredefini(tb352B3)
-                        AfficherPlayerPositionPredefini(tb352B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352B3P)
                     Case 9
                         AfficherFormationPredefini(tb352B4)
-                        AfficherPlayerPositionPredefini(tb352B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352B4P)
                     Case 10
                         AfficherFormationPredefini(tb352B5)
-                        AfficherPlayerPositionPredefini(tb352B5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb352B5P)
                 End Select
             ' Same index layout as family 2: B-1 is Case 5 and C-1 is Case 9.
             Case 6
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb343A1)
-                        AfficherPlayerPositionPredefini(tb343A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343A1P)
                     Case 1
                         AfficherFormationPredefini(tb343A2)
-                        AfficherPlayerPositionPredefini(tb343A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343A2P)
                     Case 2
                         AfficherFormationPredefini(tb343A3)
-                        AfficherPlayerPositionPredefini(tb343A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343A3P)
                     Case 3
                         AfficherFormationPredefini(tb343A4)
-                        AfficherPlayerPositionPredefini(tb343A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343A4P)
                     Case 4
                         AfficherFormationPredefini(tb343A5)
-                        AfficherPlayerPositionPredefini(tb343A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343A5P)
                     Case 5
                         AfficherFormationPredefini(tb343B1)
-                        AfficherPlayerPositionPredefini(tb343B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343B1P)
                     Case 6
                         AfficherFormationPredefini(tb343B2)
-                        AfficherPlayerPositionPredefini(tb343B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343B2P)
                     Case 7
                         AfficherFormationPredefini(tb343B3)
-                        AfficherPlayerPositionPredefini(tb343B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343B3P)
                     Case 8
                         AfficherFormationPredefini(tb343B4)
-                        AfficherPlayerPositionPredefini(tb343B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343B4P)
                     Case 9
                         AfficherFormationPredefini(tb343C1)
-                        AfficherPlayerPositionPredefini(tb343C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C1P)
                     Case 10
                         AfficherFormationPredefini(tb343C2)
-                        AfficherPlayerPositionPredefini(tb343C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C2P)
                     Case 11
                         AfficherFormationPredefini(tb343C3)
-                        AfficherPlayerPositionPredefini(tb343C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C3P)
                     Case 12
                         AfficherFormationPredefini(tb343C4)
-                        AfficherPlayerPositionPredefini(tb343C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C4P)
                     Case 13
                         AfficherFormationPredefini(tb343C5)
-                        AfficherPlayerPositionPredefini(tb343C5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C5P)
                     Case 14
                         AfficherFormationPredefini(tb343C6)
-                        AfficherPlayerPositionPredefini(tb343C6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb343C6P)
                 End Select
             ' Same index layout as families 2 and 6, with the tb541 tables.
             Case 7
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb541A1)
-                        AfficherPlayerPositionPredefini(tb541A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541A1P)
                     Case 1
                         AfficherFormationPredefini(tb541A2)
-                        AfficherPlayerPositionPredefini(tb541A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541A2P)
                     Case 2
                         AfficherFormationPredefini(tb541A3)
-                        AfficherPlayerPositionPredefini(tb541A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541A3P)
                     Case 3
                         AfficherFormationPredefini(tb541A4)
-                        AfficherPlayerPositionPredefini(tb541A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541A4P)
                     Case 4
                         AfficherFormationPredefini(tb541A5)
-                        AfficherPlayerPositionPredefini(tb541A5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541A5P)
                     Case 5
                         AfficherFormationPredefini(tb541B1)
-                        AfficherPlayerPositionPredefini(tb541B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541B1P)
                     Case 6
                         AfficherFormationPredefini(tb541B2)
-                        AfficherPlayerPositionPredefini(tb541B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541B2P)
                     Case 7
                         AfficherFormationPredefini(tb541B3)
-                        AfficherPlayerPositionPredefini(tb541B3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541B3P)
                     Case 8
                         AfficherFormationPredefini(tb541B4)
-                        AfficherPlayerPositionPredefini(tb541B4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541B4P)
                     Case 9
                         AfficherFormationPredefini(tb541C1)
-                        AfficherPlayerPositionPredefini(tb541C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C1P)
                     Case 10
                         AfficherFormationPredefini(tb541C2)
-                        AfficherPlayerPositionPredefini(tb541C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C2P)
                     Case 11
                         AfficherFormationPredefini(tb541C3)
-                        AfficherPlayerPositionPredefini(tb541C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C3P)
                     Case 12
                         AfficherFormationPredefini(tb541C4)
-                        AfficherPlayerPositionPredefini(tb541C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C4P)
                     Case 13
                         AfficherFormationPredefini(tb541C5)
-                        AfficherPlayerPositionPredefini(tb541C5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C5P)
                     Case 14
                         AfficherFormationPredefini(tb541C6)
-                        AfficherPlayerPositionPredefini(tb541C6P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb541C6P)
                 End Select
             ' Same index layout as family 3, with the tb532 tables.
             Case 8
                 Select Case UChoixDeta
                     Case 0
                         AfficherFormationPredefini(tb532A1)
-                        AfficherPlayerPositionPredefini(tb532A1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532A1P)
                     Case 1
                         AfficherFormationPredefini(tb532A2)
-                        AfficherPlayerPositionPredefini(tb532A2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532A2P)
                     Case 2
                         AfficherFormationPredefini(tb532A3)
-                        AfficherPlayerPositionPredefini(tb532A3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532A3P)
                     Case 3
                         AfficherFormationPredefini(tb532A4)
-                        AfficherPlayerPositionPredefini(tb532A4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532A4P)
                     Case 4
                         AfficherFormationPredefini(tb532B1)
-                        AfficherPlayerPositionPredefini(tb532B1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532B1P)
                     Case 5
                         AfficherFormationPredefini(tb532B2)
-                        AfficherPlayerPositionPredefini(tb532B2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532B2P)
                     Case 6
                         AfficherFormationPredefini(tb532C1)
-                        AfficherPlayerPositionPredefini(tb532C1P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532C1P)
                     Case 7
                         AfficherFormationPredefini(tb532C2)
-                        AfficherPlayerPositionPredefini(tb532C2P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532C2P)
                     Case 8
                         AfficherFormationPredefini(tb532C3)
-                        AfficherPlayerPositionPredefini(tb532C3P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532C3P)
                     Case 9
                         AfficherFormationPredefini(tb532C4)
-                        AfficherPlayerPositionPredefini(tb532C4P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532C4P)
                     Case 10
                         AfficherFormationPredefini(tb532C5)
-                        AfficherPlayerPositionPredefini(tb532C5P)
+                        Parametres_Generaux.Teams_Form.AfficherPlayerPositionPredefini(tb532C5P)
                 End Select
 
         End Select

@@ -107,7 +107,7 @@ Partial Public Class Editeur
             Stream_dt06.Seek(Position_File_Stadiums, SeekOrigin.Begin)
             Stream_dt06.Read(FileTmp, 0, Size_File_Stadiums)
             Stream_dt06.Close()
-            Stadiums_bin_Unz = New Zlib().DeCompress(FileTmp)
+            Stadiums_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
             ' Header of the unpacked archive: a UInt32 count at byte 0, then 12-byte entries from
             ' byte 8. Each entry holds the offset at +0 and the size at +4. For Index 2 the offset
@@ -366,7 +366,7 @@ Partial Public Class Editeur
         Next
 
         ' The whole buffer is recompressed and written over the file the data was loaded from.
-        IO.File.WriteAllBytes(Parametres_Generaux.Path_Boots_Data_DB, New Zlib().Compress(src_Boots))
+        IO.File.WriteAllBytes(Parametres_Generaux.Path_Boots_Data_DB, New PESLib.Misc.Zlib().Compress(src_Boots))
         MessageBox.Show("File saved", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -406,7 +406,7 @@ Partial Public Class Editeur
         My.Computer.FileSystem.CopyFile(Parametres_Generaux.Path_Boots_Preview_File, Application.StartupPath & "\tmp\tmp2" & "\boots99.unz", True)
         mZlib.BeforeDecompress(Application.StartupPath & "\tmp\tmp2" & "\boots99.unz")
 
-        IO.File.WriteAllBytes(Application.StartupPath & "\tmp\tmp2" & "\boots99.unz", New Zlib().DeCompress(IO.File.ReadAllBytes(Application.StartupPath & "\tmp\tmp2" & "\boots99.unz")))
+        IO.File.WriteAllBytes(Application.StartupPath & "\tmp\tmp2" & "\boots99.unz", New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Application.StartupPath & "\tmp\tmp2" & "\boots99.unz")))
 
         Dim NB_Boots_Preview As Integer
 

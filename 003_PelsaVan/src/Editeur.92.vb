@@ -38,7 +38,7 @@ Partial Public Class Editeur
 
         Stream_dt0c.Close()
 
-        Boots_bin_Unz = New Zlib().DeCompress(FileTmp)
+        Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
         ' In the decompressed data, bytes 8 and 12 hold the offset and size of the first subfile,
         ' which is the image. The value at byte 0 is read but not used.
@@ -76,7 +76,7 @@ Partial Public Class Editeur
             ' Every match is decoded in turn and the last one's image is what stays shown.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Boots_IMG, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr((First_Boot_Slot + Index)) + ".bin")
 
-                Boots_bin_Unz = New Zlib().DeCompress(File.ReadAllBytes(foundFile))
+                Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile))
 
                 Dim File_Size_u As Integer = BitConverter.ToUInt32(Boots_bin_Unz, Nothing)
 
@@ -106,7 +106,7 @@ Partial Public Class Editeur
             ' First_ExtraBoot_Slot.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Extra_DLC_IMG_Name, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr(((First_ExtraBoot_Slot + Index) - NB_Boots_Base)) + ".bin")
 
-                Boots_bin_Unz = New Zlib().DeCompress(File.ReadAllBytes(foundFile))
+                Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile))
 
                 Dim File_Size_u As Integer = BitConverter.ToUInt32(Boots_bin_Unz, Nothing)
 
@@ -315,7 +315,7 @@ Partial Public Class Editeur
 
         ' The whole buffer, headers and all blocks, is recompressed. It then overwrites the file
         ' it was loaded from, with no separate backup copy.
-        Data_Compress_Bis = New Zlib().Compress(src_Balls)
+        Data_Compress_Bis = New PESLib.Misc.Zlib().Compress(src_Balls)
 
         File.WriteAllBytes(Path_Balls_Data_DB, Data_Compress_Bis)
 
@@ -446,7 +446,7 @@ Partial Public Class Editeur
 
         Stream_dt0c.Close()
 
-        Boots_bin_Unz = New Zlib().DeCompress(FileTmp)
+        Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
         Dim File_Size_u As Integer = BitConverter.ToUInt32(Boots_bin_Unz, Nothing)
 
@@ -482,7 +482,7 @@ Partial Public Class Editeur
             ' found is the image left displayed.
             For Each foundFile1 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Balls_IMG, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr((First_Ball_Slot + Index)) + ".bin")
 
-                Balls_bin_Unz = New Zlib().DeCompress(File.ReadAllBytes(foundFile1))
+                Balls_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile1))
 
                 Dim Subfile_Size_u As Integer = BitConverter.ToUInt32(Balls_bin_Unz, Nothing)
 
@@ -510,7 +510,7 @@ Partial Public Class Editeur
 
             For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Extra_DLC_IMG_Name, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr(((First_ExtraBall_Slot + Index) - NB_Balls_Base)) + ".bin")
 
-                Balls_bin_Unz = New Zlib().DeCompress(File.ReadAllBytes(foundFile2))
+                Balls_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile2))
 
                 Dim Subfiles_Size_u As Integer = BitConverter.ToUInt32(Balls_bin_Unz, Nothing)
 

@@ -264,7 +264,7 @@ Partial Public Class Editeur
         ' path equals the input and the input is overwritten.
         Dim outfile As String = OpenFileDialog11.FileName.Replace(".unz", "_new.bin")
 
-        System.IO.File.WriteAllBytes(OpenFileDialog11.FileName.Replace(".unz", "_new.bin"), (New Zlib).Compress(System.IO.File.ReadAllBytes(OpenFileDialog11.FileName)))
+        System.IO.File.WriteAllBytes(OpenFileDialog11.FileName.Replace(".unz", "_new.bin"), (New PESLib.Misc.Zlib).Compress(System.IO.File.ReadAllBytes(OpenFileDialog11.FileName)))
         MessageBox.Show(file + " have been compress and save here :" + vbNewLine + vbNewLine + outfile, "PEES Compress Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
@@ -281,7 +281,7 @@ Partial Public Class Editeur
 
         mZlib.BeforeDecompress(OpenFileDialog12.FileName)
 
-        System.IO.File.WriteAllBytes(OpenFileDialog12.FileName + ".unz", (New Zlib).DeCompress(System.IO.File.ReadAllBytes(OpenFileDialog12.FileName)))
+        System.IO.File.WriteAllBytes(OpenFileDialog12.FileName + ".unz", (New PESLib.Misc.Zlib).DeCompress(System.IO.File.ReadAllBytes(OpenFileDialog12.FileName)))
         MessageBox.Show(file + " have been decompress and save here :" + vbNewLine + vbNewLine + outfile, "PEES Decompress Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub

@@ -354,8 +354,8 @@ Partial Public Class Editeur
                             kitSlot = CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 2 + Slots_First_Kits_GK
                             FontSlot = CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + Slots_First_Fonts_GKHome
                             Number = CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + Slots_First_Numbers_GKHome
-                            Lire_Kits_Data(kitSlot, True)
-                            Lire_Font_Data(FontSlot)
+                            Parametres_Generaux.Teams_Form.Lire_Kits_Data(kitSlot, True)
+                            Parametres_Generaux.Teams_Form.Lire_Font_Data(FontSlot)
                             Lire_Numbers_Data(Number)
                     End Select
                 Case 1

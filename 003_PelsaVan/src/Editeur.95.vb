@@ -64,8 +64,8 @@ Partial Public Class Editeur
                             Dim add2 As Integer = CInt(DtTeam.Rows(T)("GKAwayLoc")) * 4 + Parametres_2011.Slots_First_Fonts_GKAway
                             Dim add3 As Integer = CInt(DtTeam.Rows(T)("GKAwayLoc")) * 4 + Parametres_2011.Slots_First_Numbers_GKAway
 
-                            Lire_Kits_Data(add1, False)
-                            Lire_Font_Data(add2)
+                            Parametres_Generaux.Teams_Form.Lire_Kits_Data(add1, False)
+                            Parametres_Generaux.Teams_Form.Lire_Font_Data(add2)
                             Lire_Numbers_Data(add3)
 
                     End Select
@@ -178,8 +178,8 @@ Partial Public Class Editeur
                             Dim add2 As Integer = CInt(DtTeam.Rows(T)("PlHomeLoc")) * 4 + Parametres_2011.Slots_First_Fonts_PlHome
                             Dim add3 As Integer = CInt(DtTeam.Rows(T)("PlHomeLoc")) * 4 + Parametres_2011.Slots_First_Numbers_PlHome
 
-                            Lire_Kits_Data(add1, True)
-                            Lire_Font_Data(add2)
+                            Parametres_Generaux.Teams_Form.Lire_Kits_Data(add1, True)
+                            Parametres_Generaux.Teams_Form.Lire_Font_Data(add2)
                             Lire_Numbers_Data(add3)
 
                     End Select

@@ -60,8 +60,8 @@ Partial Public Class Editeur
                         Dim p2 As Integer = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + Slots_First_Fonts_PlAway
                         Dim p3 As Integer = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + Slots_First_Numbers_PlAway
 
-                        Lire_Kits_Data(p1, False)
-                        Lire_Font_Data(p2)
+                        Parametres_Generaux.Teams_Form.Lire_Kits_Data(p1, False)
+                        Parametres_Generaux.Teams_Form.Lire_Font_Data(p2)
                         Lire_Numbers_Data(p3)
 
                     End If

@@ -18,149 +18,9 @@ Partial Public Class Editeur
 
 #Region " Partie Kits_View"
 
-    ''' <summary>
-    ''' Shows the home kit (Home = True) or the away kit of archive entry Index on both kit panels.
-    ''' The entry is decompressed as a whole, and a table of 12-byte records inside it then locates
-    ''' each kit.
-    ''' </summary>
-    Private Sub Lire_Kits_Data(ByVal Index As Integer, ByVal Home As Boolean)
-
-
-        Dim NewSub_Index As Int32
-        Dim Away_Kits_Offset As Long
-        Dim Home_Kits_Offset As Long
-        Dim Away_Kits_Length As Long
-        Dim Home_Kits_Length As Long
-        Dim Decompressed_Length As Int32
-
-        Dim Stream_Kits As FileStream
-
-        ' FileShare.ReadWrite lets other handles read and write the archive while this one is
-        ' open.
-        Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-
-        ' For either kit side, this variable holds the entry's start in the archive and
-        ' Away_Kits_Length holds its compressed size in bytes, read from the Offset and Taille
-        ' columns.
-        Home_Kits_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Kits_Length = table_dt0c.Rows(Index).Item("Taille")
-
-        ' An empty entry shows the base kit image on both panels and nothing is decoded.
-        If Away_Kits_Length = 0 Then
-            Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
-
-            KitsView.Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
-
-            Exit Sub
-
-        Else
-
-
-            ReDim FileTmp(Away_Kits_Length - 1)
-
-            Stream_dt0c.Seek(Home_Kits_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Kits_Length)
-            ' The archive is closed straight after the read; decompression and decoding work on
-            ' the copy in memory.
-            Stream_dt0c.Close()
-
-            Kits_bin_Unz = New Zlib().DeCompress(FileTmp)
-
-            Decompressed_Length = BitConverter.ToUInt32(Kits_bin_Unz, 0)
-            If Home = False Then
-                NewSub_Index = 1
-            ElseIf Home = True Then
-                NewSub_Index = 0
-            End If
-
-            ' Records in the decompressed container are 12 bytes long, with the subfile offset at
-            ' byte 8 and its length at byte 12 of the table. The home kit is record 0 (bytes 8 and
-            ' 12) and the away kit is record 1 (bytes 20 and 24).
-            Away_Kits_Offset = BitConverter.ToUInt32(Kits_bin_Unz, 8 + (NewSub_Index * 12))
-            Home_Kits_Length = BitConverter.ToUInt32(Kits_bin_Unz, 12 + (NewSub_Index * 12))
-
-            ' A zero length would make the upper bound -1, so a one-byte buffer is allocated
-            ' instead. BlockCopy then copies nothing, and the buffer holds a single zero byte.
-            If Home_Kits_Length = 0 Then
-                ReDim Kits_Subfile(Home_Kits_Length)
-            Else
-                ReDim Kits_Subfile(Home_Kits_Length - 1)
-            End If
-
-            System.Buffer.BlockCopy(Kits_bin_Unz, Away_Kits_Offset, Kits_Subfile, 0, Home_Kits_Length)
-
-            Panel_Kit.BackgroundImage = Image.FromStream(Lire_Image_Kits2(Kits_Subfile))
-
-            ' Each panel decodes from its own stream, so the two panels never share one Image
-            ' object.
-            KitsView.Panel_Kit.BackgroundImage = Image.FromStream(Lire_Image_Kits2(Kits_Subfile))
-
-        End If
-
-    End Sub
-
 #End Region
 
 #Region " Partie Fonts View"
-
-    ''' <summary>
-    ''' Shows the font image of archive entry Index; an empty entry clears the preview.
-    ''' </summary>
-    Private Sub Lire_Font_Data(ByVal Index As Integer)
-
-        Dim NewSub_Index As Int32
-        Dim Away_Face_Offset As Long
-        Dim Home_Face_Offset As Long
-        Dim Away_Face_Length As Long
-        Dim Home_Face_Length As Long
-        Dim Decompressed_Length As Int32
-
-        Dim Stream_Face As FileStream
-
-        Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-
-        Home_Face_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Face_Length = table_dt0c.Rows(Index).Item("Taille")
-
-        If Away_Face_Length = 0 Then
-            PictureBoxFont.BackgroundImage = Nothing
-
-
-            Exit Sub
-
-        Else
-
-
-            ReDim FileTmp(Away_Face_Length - 1)
-
-            Stream_dt0c.Seek(Home_Face_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
-            Stream_dt0c.Close()
-
-            Font_bin_Unz = New Zlib().DeCompress(FileTmp)
-
-            Decompressed_Length = BitConverter.ToUInt32(Font_bin_Unz, 0)
-
-            ' Fonts always use the first record of the container, with the offset at byte 8 and
-            ' the length at byte 12.
-            NewSub_Index = 0
-
-            Away_Face_Offset = BitConverter.ToUInt32(Font_bin_Unz, 8 + NewSub_Index * 12)
-            Home_Face_Length = BitConverter.ToUInt32(Font_bin_Unz, 12 + NewSub_Index * 12)
-
-            If Home_Face_Length = 0 Then
-                ReDim Font_Subfile(Home_Face_Length)
-            Else
-                ReDim Font_Subfile(Home_Face_Length - 1)
-            End If
-
-            System.Buffer.BlockCopy(Font_bin_Unz, Away_Face_Offset, Font_Subfile, 0, Home_Face_Length)
-
-            PictureBoxFont.BackgroundImage = Image.FromStream(Lire_Image_Kits2(Font_Subfile))
-
-        End If
-
-    End Sub
 
 #End Region
 
@@ -199,7 +59,7 @@ Partial Public Class Editeur
             Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
             Stream_dt0c.Close()
 
-            Number_bin_Unz = New Zlib().DeCompress(FileTmp)
+            Number_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
             Decompressed_Length = BitConverter.ToUInt32(Number_bin_Unz, 0)
             ' Numbers always use the first record, with the offset at byte 8 and the length at
@@ -552,7 +412,7 @@ Partial Public Class Editeur
             Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
             Stream_dt0c.Close()
 
-            Face_bin_Unz = New Zlib().DeCompress(FileTmp)
+            Face_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
             Decompressed_Length = BitConverter.ToUInt32(Face_bin_Unz, 0)
 
@@ -720,7 +580,7 @@ Partial Public Class Editeur
 
         ' Unlike kits, fonts, numbers and faces, each logo record is compressed on its own, so it
         ' is cut out first and decompressed afterwards.
-        Logo128_bin_Unz = New Zlib().DeCompress(Logo128_Subfile)
+        Logo128_bin_Unz = New PESLib.Misc.Zlib().DeCompress(Logo128_Subfile)
 
         PictureBoxLogo128.Image = Image.FromStream(Decode_Image(Logo128_bin_Unz))
 
@@ -753,7 +613,7 @@ Partial Public Class Editeur
         ' relative by 16, but reads from un23_dt04.
         System.Buffer.BlockCopy(un23_dt04, Logo64_EntryStartPosition, Logo64_Subfile, 0, SubFileLength)
 
-        Logo64_bin_Unz = New Zlib().DeCompress(Logo64_Subfile)
+        Logo64_bin_Unz = New PESLib.Misc.Zlib().DeCompress(Logo64_Subfile)
 
         PictureBoxLogo64.Image = Image.FromStream(Decode_Image(Logo64_bin_Unz))
 

@@ -54,12 +54,12 @@ Partial Public Class Main_2014_Form
         For team = 0 To Table_View.Count - 1
 
             Dim Data_index As Integer = CInt(Table_View.Item(team).Item("Index"))
-            Teams_Location12.Teams_L_Data = Teams_Location_OF2013(Data_index)
+            Teams_Location13.Teams_L_Data = Teams_Location_OF2013(Data_index)
 
-            Teams_Location12.ID = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("ID_Team"))
-            Teams_Location12.Map_Texture = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Map_Texture"))
-            Teams_Location12.Position_X = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Position_X"))
-            Teams_Location12.Position_Y = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Position_Y"))
+            Teams_Location13.ID = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("ID_Team"))
+            Teams_Location13.Map_Texture = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Map_Texture"))
+            Teams_Location13.Position_X = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Position_X"))
+            Teams_Location13.Position_Y = CInt(Main_Form.Table_Teams_Location_2013.Rows(Data_index).Item("Position_Y"))
 
             ' The source is the record at the row's own index, but the destination slot is its
             ' sorted position team. Edits reach the file only through
@@ -75,7 +75,7 @@ Partial Public Class Main_2014_Form
         Dim buffer_lenght As Integer
         Dim buffer_Offset As Integer
 
-        Dim Zl2 As New Zlib
+        Dim Zl2 As New PESLib.Misc.Zlib
         buffer_Data = Zl2.Compress(Teams_Location_dt04_Unz)
 
         buffer_Offset = CInt(table_dt04.Rows(Teams_Location_DB_2013)("Offset"))

@@ -7,6 +7,7 @@ Imports AutoUpdaterDotNET
 Imports PES_DocEditor.AppDomainHelper
 Imports Be.Windows.Forms
 Imports PES2014Lib.CustomLog
+Imports PelsaVan.cLog
 Imports checksum
 
 Partial Public Class Main_2014_Form
@@ -360,7 +361,7 @@ Partial Public Class Main_2014_Form
             BeforeDecompress(Path_Balls_Preview_File)
             ' A missing file takes the else branch, which leaves this buffer untouched. On a
             ' repeated call, the earlier contents stay in place.
-            Parametres_2014.Balls_bin_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Balls_Preview_File))
+            Parametres_2014.Balls_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Balls_Preview_File))
             MyLog.Write(Path.GetFileName(Path_Balls_Preview_File) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Balls_Preview_Filename_2013 & " not found", LEVEL._WARNING)
@@ -369,7 +370,7 @@ Partial Public Class Main_2014_Form
             BeforeDecompress(Path_Boots_Preview_File)
             ' The boots preview buffer goes into Parametres_2014, like the balls preview. The
             ' banners buffer further down is assigned without that qualifier.
-            Parametres_2014.Boots_bin_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Boots_Preview_File))
+            Parametres_2014.Boots_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Boots_Preview_File))
             MyLog.Write(Path.GetFileName(Path_Boots_Preview_File) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Boots_Preview_Filename_2013 & " not found", LEVEL._WARNING)
@@ -408,7 +409,7 @@ Partial Public Class Main_2014_Form
         ' file name. A missing file only produces a warning and does not stop the later loads.
         If File.Exists(Path_CL_Kits_Data_DB) Then
             BeforeDecompress(Path_CL_Kits_Data_DB)
-            CL_Kits_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_CL_Kits_Data_DB))
+            CL_Kits_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_CL_Kits_Data_DB))
             MyLog.Write(Path.GetFileName(Path_CL_Kits_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & CL_Kits_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -420,7 +421,7 @@ Partial Public Class Main_2014_Form
         If File.Exists(Path_Balls_Data_DB) Then
             BeforeDecompress(Path_Balls_Data_DB)
 
-            Balls_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Balls_Data_DB))
+            Balls_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Balls_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Balls_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Balls_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -430,7 +431,7 @@ Partial Public Class Main_2014_Form
 #Region "Nationalities"
         If File.Exists(Path_Nationalities_Data_DB) Then
             BeforeDecompress(Path_Nationalities_Data_DB)
-            Nationalities_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Nationalities_Data_DB))
+            Nationalities_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Nationalities_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Nationalities_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Nationalities_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -440,7 +441,7 @@ Partial Public Class Main_2014_Form
 #Region "Nationalities_Groups"
         If File.Exists(Path_Nationalities_Groups_DB) Then
             BeforeDecompress(Path_Nationalities_Groups_DB)
-            Nationalities_Groups_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Nationalities_Groups_DB))
+            Nationalities_Groups_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Nationalities_Groups_DB))
             MyLog.Write(Path.GetFileName(Path_Nationalities_Groups_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Nationalities_Groups_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -450,7 +451,7 @@ Partial Public Class Main_2014_Form
 #Region "Boots"
         If File.Exists(Path_Boots_Data_DB) Then
             BeforeDecompress(Path_Boots_Data_DB)
-            Boots_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Boots_Data_DB))
+            Boots_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Boots_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Boots_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Boots_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -460,7 +461,7 @@ Partial Public Class Main_2014_Form
 #Region "Players"
         If File.Exists(Path_Players_Data_DB) Then
             BeforeDecompress(Path_Players_Data_DB)
-            Players_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Players_Data_DB))
+            Players_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Players_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Players_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Players_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -470,7 +471,7 @@ Partial Public Class Main_2014_Form
 #Region "Formations"
         If File.Exists(Path_Formations_Data_DB) Then
             BeforeDecompress(Path_Formations_Data_DB)
-            Formations_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Formations_Data_DB))
+            Formations_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Formations_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Formations_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Formations_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -480,7 +481,7 @@ Partial Public Class Main_2014_Form
 #Region "TeamsNames"
         If File.Exists(Path_TeamsNames_Data_DB) Then
             BeforeDecompress(Path_TeamsNames_Data_DB)
-            Teams_Names_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_TeamsNames_Data_DB))
+            Teams_Names_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_TeamsNames_Data_DB))
             MyLog.Write(Path.GetFileName(Path_TeamsNames_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Teams_Names_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -490,7 +491,7 @@ Partial Public Class Main_2014_Form
 #Region "Rosters"
         If File.Exists(Path_Rosters_Data_DB) Then
             BeforeDecompress(Path_Rosters_Data_DB)
-            Rosters_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Rosters_Data_DB))
+            Rosters_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Rosters_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Rosters_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Rosters_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -500,7 +501,7 @@ Partial Public Class Main_2014_Form
 #Region "Teams"
         If File.Exists(Path_Teams_Data_DB_2013) Then
             BeforeDecompress(Path_Teams_Data_DB_2013)
-            Teams_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Teams_Data_DB_2013))
+            Teams_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Teams_Data_DB_2013))
             MyLog.Write(Path.GetFileName(Path_Teams_Data_DB_2013) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Teams_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -510,7 +511,7 @@ Partial Public Class Main_2014_Form
 #Region "Leagues"
         If File.Exists(Path_Leagues_Data_DB) Then
             BeforeDecompress(Path_Leagues_Data_DB)
-            Leagues_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Leagues_Data_DB))
+            Leagues_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Leagues_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Leagues_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Leagues_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -520,7 +521,7 @@ Partial Public Class Main_2014_Form
 #Region "Kits"
         If File.Exists(Path_Kits_Data_DB) Then
             BeforeDecompress(Path_Kits_Data_DB)
-            Kits_DB_dt04_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Kits_Data_DB))
+            Kits_DB_dt04_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Kits_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Kits_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Kits_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -542,7 +543,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists((Path_Banners_Preview_File)) Then
             BeforeDecompress(Path_Banners_Preview_File)
-            Banners_bin_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Banners_Preview_File))
+            Banners_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Banners_Preview_File))
             MyLog.Write(Path.GetFileName(Path_Banners_Preview_File) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Banners_Preview_Filename_2013 & " not found", LEVEL._WARNING)
@@ -556,7 +557,7 @@ Partial Public Class Main_2014_Form
         ' The two sets are filled independently, so one can be loaded while the other is missing.
         If File.Exists(Path_Extra_DLC_CL_Kits_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_CL_Kits_Data_DB)
-            Extra_DLC_CL_Kits_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_CL_Kits_Data_DB))
+            Extra_DLC_CL_Kits_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_CL_Kits_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_CL_Kits_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_CL_Kits_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -567,7 +568,7 @@ Partial Public Class Main_2014_Form
         If File.Exists(Path_Extra_DLC_Balls_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Balls_Data_DB)
 
-            Extra_DLC_Balls_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Balls_Data_DB))
+            Extra_DLC_Balls_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Balls_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Balls_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Balls_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -577,7 +578,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Locked_Players"
         If File.Exists(Path_Extra_DLC_Locked_Players_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Locked_Players_Data_DB)
-            Extra_DLC_Locked_Players_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Locked_Players_Data_DB))
+            Extra_DLC_Locked_Players_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Locked_Players_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Locked_Players_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Locked_Players_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -587,7 +588,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Players"
         If File.Exists(Path_Extra_DLC_Players_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Players_Data_DB)
-            Extra_DLC_Players_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Players_Data_DB))
+            Extra_DLC_Players_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Players_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Players_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Players_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -597,7 +598,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Boots"
         If File.Exists(Path_Extra_DLC_Boots_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Boots_Data_DB)
-            Extra_DLC_Boots_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Boots_Data_DB))
+            Extra_DLC_Boots_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Boots_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Boots_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Boots_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -607,7 +608,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Formations"
         If File.Exists(Path_Extra_DLC_Formations_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Formations_Data_DB)
-            Extra_DLC_Formations_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Formations_Data_DB))
+            Extra_DLC_Formations_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Formations_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Formations_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Formations_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -617,7 +618,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_TeamsNames"
         If File.Exists(Path_Extra_DLC_TeamsNames_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_TeamsNames_Data_DB)
-            Extra_DLC_Teams_Names_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_TeamsNames_Data_DB))
+            Extra_DLC_Teams_Names_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_TeamsNames_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_TeamsNames_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Teams_Names_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -627,7 +628,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Rosters"
         If File.Exists(Path_Extra_DLC_Rosters_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Rosters_Data_DB)
-            Extra_DLC_Rosters_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Rosters_Data_DB))
+            Extra_DLC_Rosters_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Rosters_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Rosters_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Rosters_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -637,7 +638,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Teams"
         If File.Exists(Path_Extra_DLC_Teams_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Teams_Data_DB)
-            Extra_DLC_Teams_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Teams_Data_DB))
+            Extra_DLC_Teams_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Teams_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Teams_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Teams_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -647,7 +648,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Leagues"
         If File.Exists(Path_Extra_DLC_Leagues_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Leagues_Data_DB)
-            Extra_DLC_Leagues_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Leagues_Data_DB))
+            Extra_DLC_Leagues_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Leagues_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Leagues_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Leagues_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -657,7 +658,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Kits"
         If File.Exists(Path_Extra_DLC_Kits_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Kits_Data_DB)
-            Extra_DLC_Kits_DB_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Kits_Data_DB))
+            Extra_DLC_Kits_DB_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Kits_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Kits_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Kits_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -677,7 +678,7 @@ Partial Public Class Main_2014_Form
 #Region "Extra_DLC_Chants"
         If File.Exists(Path_Extra_DLC_Chants_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Chants_Data_DB)
-            Extra_DLC_Chants_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Chants_Data_DB))
+            Extra_DLC_Chants_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Chants_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Chants_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Chants_DB_Filename_2013 & " not found", LEVEL._WARNING)
@@ -690,7 +691,7 @@ Partial Public Class Main_2014_Form
         ' boots preview held in Parametres_2014.
         If File.Exists(Path_Extra_DLC_Boots_Preview_File) Then
             BeforeDecompress(Path_Extra_DLC_Boots_Preview_File)
-            Extra_DLC_Boots_Preview_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Boots_Preview_File))
+            Extra_DLC_Boots_Preview_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Boots_Preview_File))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Boots_Preview_File) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Boots_Preview_Filename_2013 & " not found", LEVEL._WARNING)
@@ -701,7 +702,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_BRA_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_BRA_Data_DB)
-            Extra_DLC_Callnames_DB_BRA_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_BRA_Data_DB))
+            Extra_DLC_Callnames_DB_BRA_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_BRA_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_BRA_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_BRA_Filename_2013 & " not found", LEVEL._WARNING)
@@ -712,7 +713,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_ENG_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_ENG_Data_DB)
-            Extra_DLC_Callnames_DB_ENG_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_ENG_Data_DB))
+            Extra_DLC_Callnames_DB_ENG_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_ENG_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_ENG_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_ENG_Filename_2013 & " not found", LEVEL._WARNING)
@@ -723,7 +724,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_FRE_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_FRE_Data_DB)
-            Extra_DLC_Callnames_DB_FRE_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_FRE_Data_DB))
+            Extra_DLC_Callnames_DB_FRE_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_FRE_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_FRE_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_FRE_Filename_2013 & " not found", LEVEL._WARNING)
@@ -734,7 +735,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_GER_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_GER_Data_DB)
-            Extra_DLC_Callnames_DB_GER_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_GER_Data_DB))
+            Extra_DLC_Callnames_DB_GER_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_GER_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_GER_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_GER_Filename_2013 & " not found", LEVEL._WARNING)
@@ -745,7 +746,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_GRE_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_GRE_Data_DB)
-            Extra_DLC_Callnames_DB_GRE_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_GRE_Data_DB))
+            Extra_DLC_Callnames_DB_GRE_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_GRE_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_GRE_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_GRE_Filename_2013 & " not found", LEVEL._WARNING)
@@ -756,7 +757,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_ITA_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_ITA_Data_DB)
-            Extra_DLC_Callnames_DB_ITA_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_ITA_Data_DB))
+            Extra_DLC_Callnames_DB_ITA_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_ITA_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_ITA_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_ITA_Filename_2013 & " not found", LEVEL._WARNING)
@@ -767,7 +768,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_JAP_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_JAP_Data_DB)
-            Extra_DLC_Callnames_DB_JAP_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_JAP_Data_DB))
+            Extra_DLC_Callnames_DB_JAP_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_JAP_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_JAP_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_JAP_Filename_2013 & " not found", LEVEL._WARNING)
@@ -778,7 +779,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_MEX_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_MEX_Data_DB)
-            Extra_DLC_Callnames_DB_MEX_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_MEX_Data_DB))
+            Extra_DLC_Callnames_DB_MEX_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_MEX_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_MEX_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_MEX_Filename_2013 & " not found", LEVEL._WARNING)
@@ -789,7 +790,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_POR_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_POR_Data_DB)
-            Extra_DLC_Callnames_DB_POR_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_POR_Data_DB))
+            Extra_DLC_Callnames_DB_POR_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_POR_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_POR_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_POR_Filename_2013 & " not found", LEVEL._WARNING)
@@ -800,7 +801,7 @@ Partial Public Class Main_2014_Form
 
         If File.Exists(Path_Extra_DLC_Callnames_SPA_Data_DB) Then
             BeforeDecompress(Path_Extra_DLC_Callnames_SPA_Data_DB)
-            Extra_DLC_Callnames_DB_SPA_dt0f_Unz = (New Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_SPA_Data_DB))
+            Extra_DLC_Callnames_DB_SPA_dt0f_Unz = (New PESLib.Misc.Zlib).DeCompress(File.ReadAllBytes(Path_Extra_DLC_Callnames_SPA_Data_DB))
             MyLog.Write(Path.GetFileName(Path_Extra_DLC_Callnames_SPA_Data_DB) & " found", LEVEL._EVENT)
         Else
             MyLog.Write("unnamed" & Extra_DLC_Callnames_DB_SPA_Filename_2013 & " not found", LEVEL._WARNING)

@@ -32,10 +32,10 @@ Partial Public Class Main_2014_Form
             ' file to the extra-content path.
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Boots_Data_DB, New Zlib().Compress(Boots_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Boots_Data_DB, New PESLib.Misc.Zlib().Compress(Boots_dt04_Unz), False)
                     MyLog.Write("Boots File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Boots_Data_DB, New Zlib().Compress(Boots_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Boots_Data_DB, New PESLib.Misc.Zlib().Compress(Boots_dt04_Unz), False)
                     MyLog.Write("DLC Boots File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -46,10 +46,10 @@ Partial Public Class Main_2014_Form
             Save_Balls_DB()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Balls_Data_DB, New Zlib().Compress(Balls_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Balls_Data_DB, New PESLib.Misc.Zlib().Compress(Balls_dt04_Unz), False)
                     MyLog.Write("Balls File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Balls_Data_DB, New Zlib().Compress(Balls_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Balls_Data_DB, New PESLib.Misc.Zlib().Compress(Balls_dt04_Unz), False)
                     MyLog.Write("DLC Balls File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -63,14 +63,14 @@ Partial Public Class Main_2014_Form
             Save_Nationalities_Groups_Data_DB()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Data_DB, New Zlib().Compress(Nationalities_DB_dt04_Unz), False)
-                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Groups_DB, New Zlib().Compress(Nationalities_Groups_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Data_DB, New PESLib.Misc.Zlib().Compress(Nationalities_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Groups_DB, New PESLib.Misc.Zlib().Compress(Nationalities_Groups_DB_dt04_Unz), False)
                     MyLog.Write("Countries File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 ' Both branches write the base country paths, so countries go to the same files
                 ' whatever the DLC version.
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Data_DB, New Zlib().Compress(Nationalities_DB_dt04_Unz), False)
-                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Groups_DB, New Zlib().Compress(Nationalities_Groups_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Data_DB, New PESLib.Misc.Zlib().Compress(Nationalities_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Nationalities_Groups_DB, New PESLib.Misc.Zlib().Compress(Nationalities_Groups_DB_dt04_Unz), False)
                     MyLog.Write("Countries File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -81,10 +81,10 @@ Partial Public Class Main_2014_Form
             Save_Teams_DB_Datas_In_Database()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Teams_Data_DB_2013, New Zlib().Compress(Teams_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Teams_Data_DB_2013, New PESLib.Misc.Zlib().Compress(Teams_DB_dt04_Unz), False)
                     MyLog.Write("Teams DB File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Teams_Data_DB, New Zlib().Compress(Teams_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Teams_Data_DB, New PESLib.Misc.Zlib().Compress(Teams_DB_dt04_Unz), False)
                     MyLog.Write("DLC Teams DB File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -111,10 +111,10 @@ Partial Public Class Main_2014_Form
             Save_Leagues_Data_DB()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Leagues_Data_DB, New Zlib().Compress(Leagues_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Leagues_Data_DB, New PESLib.Misc.Zlib().Compress(Leagues_DB_dt04_Unz), False)
                     MyLog.Write("Leagues Structures File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Leagues_Data_DB, New Zlib().Compress(Leagues_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Leagues_Data_DB, New PESLib.Misc.Zlib().Compress(Leagues_DB_dt04_Unz), False)
                     MyLog.Write("DLC Leagues Structures File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -125,10 +125,10 @@ Partial Public Class Main_2014_Form
             Save_Chants_DB()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Chants_Data_DB, New Zlib().Compress(Chants_dt03_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Chants_Data_DB, New PESLib.Misc.Zlib().Compress(Chants_dt03_Unz), False)
                     MyLog.Write("Teams Chants File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Chants_Data_DB, New Zlib().Compress(Chants_dt03_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Chants_Data_DB, New PESLib.Misc.Zlib().Compress(Chants_dt03_Unz), False)
                     MyLog.Write("DLC Teams Chants File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -139,10 +139,10 @@ Partial Public Class Main_2014_Form
             Save_CL_Kits_DB()
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_CL_Kits_Data_DB, New Zlib().Compress(CL_Kits_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_CL_Kits_Data_DB, New PESLib.Misc.Zlib().Compress(CL_Kits_DB_dt04_Unz), False)
                     MyLog.Write("CL Kits File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_CL_Kits_Data_DB, New Zlib().Compress(CL_Kits_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_CL_Kits_Data_DB, New PESLib.Misc.Zlib().Compress(CL_Kits_DB_dt04_Unz), False)
                     MyLog.Write("DLC CL Kits File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -156,7 +156,7 @@ Partial Public Class Main_2014_Form
                 ' only ever written to the extra-content path.
                 Case "0.00"
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Locked_Players_Data_DB, New Zlib().Compress(Extra_DLC_Locked_Players_DB_dt0f_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Locked_Players_Data_DB, New PESLib.Misc.Zlib().Compress(Extra_DLC_Locked_Players_DB_dt0f_Unz), False)
                     MyLog.Write("DLC Locked Players File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -168,10 +168,10 @@ Partial Public Class Main_2014_Form
         Else
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Players_Data_DB, New Zlib().Compress(Players_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Players_Data_DB, New PESLib.Misc.Zlib().Compress(Players_DB_dt04_Unz), False)
                     MyLog.Write("DB Players File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Players_Data_DB, New Zlib().Compress(Players_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Players_Data_DB, New PESLib.Misc.Zlib().Compress(Players_DB_dt04_Unz), False)
                     MyLog.Write("DLC DB Players File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -181,10 +181,10 @@ Partial Public Class Main_2014_Form
         Else
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Formations_Data_DB, New Zlib().Compress(Formations_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Formations_Data_DB, New PESLib.Misc.Zlib().Compress(Formations_DB_dt04_Unz), False)
                     MyLog.Write("Formations File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Formations_Data_DB, New Zlib().Compress(Formations_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Formations_Data_DB, New PESLib.Misc.Zlib().Compress(Formations_DB_dt04_Unz), False)
                     MyLog.Write("DLC Formations File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -194,10 +194,10 @@ Partial Public Class Main_2014_Form
         Else
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_TeamsNames_Data_DB, New Zlib().Compress(Teams_Names_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_TeamsNames_Data_DB, New PESLib.Misc.Zlib().Compress(Teams_Names_DB_dt04_Unz), False)
                     MyLog.Write("Teams Names File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_TeamsNames_Data_DB, New Zlib().Compress(Teams_Names_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_TeamsNames_Data_DB, New PESLib.Misc.Zlib().Compress(Teams_Names_DB_dt04_Unz), False)
                     MyLog.Write("DLC Teams Names File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -207,10 +207,10 @@ Partial Public Class Main_2014_Form
         Else
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Rosters_Data_DB, New Zlib().Compress(Rosters_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Rosters_Data_DB, New PESLib.Misc.Zlib().Compress(Rosters_DB_dt04_Unz), False)
                     MyLog.Write("Rosters ans Numbers File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Rosters_Data_DB, New Zlib().Compress(Rosters_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Rosters_Data_DB, New PESLib.Misc.Zlib().Compress(Rosters_DB_dt04_Unz), False)
                     MyLog.Write("DLC Rosters ans Numbers File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If
@@ -220,10 +220,10 @@ Partial Public Class Main_2014_Form
         Else
             Select Case DLC_Version_OF2014
                 Case "0.00"
-                    My.Computer.FileSystem.WriteAllBytes(Path_Kits_Data_DB, New Zlib().Compress(Parametres_2014.Kits_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Kits_Data_DB, New PESLib.Misc.Zlib().Compress(Parametres_2014.Kits_DB_dt04_Unz), False)
                     MyLog.Write("Kits File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
                 Case Else
-                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Kits_Data_DB, New Zlib().Compress(Kits_DB_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Path_Extra_DLC_Kits_Data_DB, New PESLib.Misc.Zlib().Compress(Kits_DB_dt04_Unz), False)
                     MyLog.Write("DLC Kits File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
             End Select
         End If

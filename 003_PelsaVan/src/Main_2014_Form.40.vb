@@ -92,7 +92,7 @@ Partial Public Class Main_2014_Form
         ' ============================================================================================================================================================
         Dim New_Src As Byte() = New Byte(0 To src.Length - 1) {}
         ' encryptFile returns the array that is written to disk.
-        New_Src = BinFileUtility.BinFile.encryptFile(src)
+        New_Src = OptionsFileUtility.EditFile.encryptFile(src)
 
         MyLog.Write("[PES 2014] Option File Encrypted", cLog.LEVEL._EVENT)
 
@@ -149,7 +149,7 @@ Partial Public Class Main_2014_Form
             '
             ' ============================================================================================================================================================
             Dim New_Src As Byte() = New Byte(0 To src.Length - 1) {}
-            New_Src = BinFileUtility.BinFile.encryptFile(src)
+            New_Src = OptionsFileUtility.EditFile.encryptFile(src)
 
             MyLog.Write("[PES 2014] Option File Encrypted", cLog.LEVEL._EVENT)
 
@@ -388,7 +388,7 @@ Partial Public Class Main_2014_Form
         Dim EncryptFilename As String = OriginalFilename.Replace(Filename_without_path, "encrypted_" + Filename_without_path)
 
         Dim File_Data As Byte() = File.ReadAllBytes(OriginalFilename)
-        Dim File_Data_Encrypted As Byte() = BinFileUtility.BinFile.encryptFile(File_Data)
+        Dim File_Data_Encrypted As Byte() = OptionsFileUtility.EditFile.encryptFile(File_Data)
 
         My.Computer.FileSystem.WriteAllBytes(EncryptFilename, File_Data_Encrypted, False)
         MessageBox.Show(Filename_without_path + " have been encrypted and save here :" + vbCrLf + vbCrLf + EncryptFilename, "PEES Compress Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -413,7 +413,7 @@ Partial Public Class Main_2014_Form
         Dim DecryptFilename As String = OriginalFilename.Replace(Filename_without_path, "decrypted_" + Filename_without_path)
 
         Dim File_Data As Byte() = File.ReadAllBytes(OriginalFilename)
-        Dim File_Data_Decrypted As Byte() = BinFileUtility.BinFile.decryptFile(File_Data)
+        Dim File_Data_Decrypted As Byte() = OptionsFileUtility.EditFile.decryptFile(File_Data)
 
         My.Computer.FileSystem.WriteAllBytes(DecryptFilename, File_Data_Decrypted, False)
         MessageBox.Show(Filename_without_path + " have been decrypted and save here :" + vbCrLf + vbCrLf + DecryptFilename, "PEES Compress Info", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -11,7 +11,7 @@ Partial Module ModuleBase
 
         Dim vue2 As DataView
         vue2 = New DataView
-        vue2.Table = Main_Form.Table_Players_Appearance
+        vue2.Table = Main_Form.Table_Players_Appearance_2014
 
         Dim ID2 As String
         ID2 = Player_ID.ToString

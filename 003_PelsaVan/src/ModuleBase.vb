@@ -1034,7 +1034,7 @@ Partial Module ModuleBase
                 Case Else
                     ' Asc minus 55 maps "A" to "F" onto 10 to 15, so only uppercase letters land
                     ' in the hex range.
-                    ASC = Asc(Mid(HexVal, i, 1)) - 55
+                    ASC = Strings.Asc(Mid(HexVal, i, 1)) - 55
             End Select
             Dec = Dec * 16 + ASC
         Next i

@@ -868,4 +868,15 @@ Partial Module Traitement_Images
         Return ReturnImage
     End Function
 
+    ''' <summary>
+    ''' CRC of a PNG chunk (its type and data, as the callers pass them), in the big-endian byte
+    ''' order PNG stores it after the chunk.
+    ''' </summary>
+    Public Function GetCRC(ByVal Chunk_Data As Byte()) As Byte()
+        Dim CRC As UInteger = Convert.ToUInt32(GetCRC32(New MemoryStream(Chunk_Data)), 16)
+        Dim CRC_Bytes() As Byte = BitConverter.GetBytes(CRC)
+        Array.Reverse(CRC_Bytes)
+        Return CRC_Bytes
+    End Function
+
 End Module

@@ -12,20 +12,20 @@ Partial Public Class ZlibEditor
     ''' bytes and multi files need at least 20.
     ''' </summary>
     Private Sub Info_Mainfile()
-        ToolStripStatusLabel1.Text = IMG_Explorer.Full_Path_IMG & " [" & _filename & "]"
+        ToolStripStatusLabel1.Text = PES_Explorer_2014_Form.Full_Path_IMG & " [" & _filename & "]"
         Label13.Text = _filename
 
         Select Case type_file_Niveau_0
             Case "Packed Multi Files"
                 Label14.Text = "Packed Multi Files"
-                Label15.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_0.Length)
-                Label20.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_0, &H8))
-                Label21.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_0, &HC))
+                Label15.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_0.Length)
+                Label20.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_0, &H8))
+                Label21.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_0, &HC))
                 Label1.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_0, &H0)
 
             Case "Multi Files"
                 Label14.Text = "Multi Files"
-                Label15.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_0.Length)
+                Label15.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_0.Length)
                 Label20.Text = "Subfiles : " & BitConverter.ToUInt32(SubFile_Niveau_0, &H10)
                 Label21.Text = ""
                 Label1.Text = ""
@@ -189,84 +189,84 @@ Partial Public Class ZlibEditor
 
             Case "Packed Multi Files"
                 Label3.Text = "Packed Multi Files"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
-                Label5.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
-                Label6.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label5.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
+                Label6.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
                 Label7.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_1, &H0)
 
             Case "Multi Files"
                 Label3.Text = "Multi Files"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = "Subfiles : " & BitConverter.ToUInt32(SubFile_Niveau_1, &H10)
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "Packed File"
                 Label3.Text = "Packed File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
-                Label5.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
-                Label6.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label5.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
+                Label6.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
                 Label7.Text = ""
 
             Case "Zlib High Compressed File"
                 Label3.Text = "Zlib High Compressed File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
-                Label5.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
-                Label6.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label5.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &H8))
+                Label6.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, &HC))
                 Label7.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_1, &H0)
 
             Case "Texture File"
                 Label3.Text = "Texture File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "System File"
                 Label3.Text = "System File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "3D model File"
                 Label3.Text = "3D model File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "3D animation File"
                 Label3.Text = "3D animation File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "Compiled Vertex Shader File"
                 Label3.Text = "Compiled Vertex Shader File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "String File"
                 Label3.Text = "String File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "Unknown File"
                 Label3.Text = "Unknown File"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""
 
             Case "-"
                 Label3.Text = "-"
-                Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label4.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_1.Length)
                 Label5.Text = ""
                 Label6.Text = ""
                 Label7.Text = ""

@@ -36,7 +36,7 @@ Public Class cLog
         Log_Level = Level
     End Sub
 
-    Public Sub Write(ByVal Message As String, ByVal Level As LEVEL)
+    Public Sub Write(ByVal Message As String, Optional ByVal Level As LEVEL = LEVEL._NORMAL)
         If Not Log_Enabled OrElse Level > Log_Level Then Exit Sub
         File.AppendAllText(Log_Path, Now.ToString("yyyy-MM-dd HH:mm:ss") & " [" & Level.ToString.TrimStart("_"c) & "] " & Message & Environment.NewLine)
     End Sub

@@ -17,8 +17,8 @@ Public Class PackingTests
         Dim s As New Stadium14 With {.StadiumData = Filled(128, &HFF)}
         s.Stadium_Name = "Anfield"
         Assert.Equal("Anfield", s.Stadium_Name)
-        Assert.Equal(0, s.StadiumData(63))
-        Assert.Equal(&HFF, s.StadiumData(64))
+        Assert.Equal(0, CInt(s.StadiumData(63)))
+        Assert.Equal(&HFF, CInt(s.StadiumData(64)))
     End Sub
 
     <Fact>
@@ -40,8 +40,8 @@ Public Class PackingTests
             CallByName(nb, "NPl" & n, CallType.Let, 99)
             Assert.Equal(CUInt(&H1020304), BitConverter.ToUInt32(r.RosterData, (n - 1) * 4))
             Assert.Equal(10, r.RosterData.Sum(Function(b) CInt(b)))
-            Assert.Equal(CUInt(&H1020304), CallByName(r, "Pl" & n, CallType.Get))
-            Assert.Equal(99, nb.NumberData(n - 1))
+            Assert.Equal(CUInt(&H1020304), CUInt(CallByName(r, "Pl" & n, CallType.Get)))
+            Assert.Equal(99, CInt(nb.NumberData(n - 1)))
             Assert.Equal(99, nb.NumberData.Sum(Function(b) CInt(b)))
         Next
     End Sub
@@ -53,15 +53,15 @@ Public Class PackingTests
         Assert.Equal(44, f.TeamID)
         Assert.Equal(1, f.IDActiv)
         f.Support_Range_PT1 = 15
-        Assert.Equal(5, f.formationData(&H5C))
+        Assert.Equal(5, CInt(f.formationData(&H5C)))
         Assert.Equal(15, f.Support_Range_PT1)
         For n = 2 To 11
             CallByName(f, "PlayerPosition" & n, CallType.Let, n)
             CallByName(f, "PlayerPosition" & n & "X", CallType.Let, 100 + n)
             CallByName(f, "PlayerPosition" & n & "Y", CallType.Let, 200 + n)
-            Assert.Equal(n, f.formationData(&H2 + 4 * (n - 1)))
-            Assert.Equal(100 + n, f.formationData(&H2E + 4 * (n - 1)))
-            Assert.Equal(200 + n, f.formationData(&H30 + 4 * (n - 1)))
+            Assert.Equal(n, CInt(f.formationData(&H2 + 4 * (n - 1))))
+            Assert.Equal(100 + n, CInt(f.formationData(&H2E + 4 * (n - 1))))
+            Assert.Equal(200 + n, CInt(f.formationData(&H30 + 4 * (n - 1))))
         Next
     End Sub
 
@@ -69,21 +69,21 @@ Public Class PackingTests
     Public Sub Team_flags_keep_their_neighbour_bits_and_names_their_field()
         Dim t As New Team14 With {.teamData = Filled(1460, &H5)}
         t.Activ_Edited_Logo = True
-        Assert.Equal(&H85, t.teamData(1447))
+        Assert.Equal(&H85, CInt(t.teamData(1447)))
         t.Activ_Edited_Logo = False
-        Assert.Equal(&H5, t.teamData(1447))
+        Assert.Equal(&H5, CInt(t.teamData(1447)))
         t.teamData(11) = &H40
         t.Edited = True
-        Assert.Equal(3, t.teamData(10))
-        Assert.Equal(&H60, t.teamData(11))
+        Assert.Equal(3, CInt(t.teamData(10)))
+        Assert.Equal(&H60, CInt(t.teamData(11)))
         Assert.True(t.Edited)
         t.TeamName = "Ajax"
         Assert.Equal("Ajax", t.TeamName)
-        Assert.Equal(0, t.teamData(148))
-        Assert.Equal(&H5, t.teamData(149))
+        Assert.Equal(0, CInt(t.teamData(148)))
+        Assert.Equal(&H5, CInt(t.teamData(149)))
         t.TeamAbrev = "AJA"
         Assert.Equal("AJA", t.TeamAbrev)
-        Assert.Equal(&H5, t.teamData(193))
+        Assert.Equal(&H5, CInt(t.teamData(193)))
     End Sub
 
     <Fact>
@@ -91,11 +91,11 @@ Public Class PackingTests
         Dim p As New Player144 With {.playerData = Filled(228, &H41)}
         Buffer.BlockCopy(BitConverter.GetBytes(CUShort(2565)), 0, p.playerData, &HA8, 2)
         p.HairSlot = 100
-        Assert.Equal(2148, BitConverter.ToUInt16(p.playerData, &HA8))
+        Assert.Equal(2148, CInt(BitConverter.ToUInt16(p.playerData, &HA8)))
         Assert.Equal(100, p.HairSlot)
         p.PlayerName = "Xavi"
         Assert.Equal("Xavi", p.PlayerName)
-        Assert.Equal(&H41, p.playerData(&H5C))
+        Assert.Equal(&H41, CInt(p.playerData(&H5C)))
         p.ShirtName = " XAVI"
         Assert.Equal("XAVI", p.ShirtName)
     End Sub
@@ -109,11 +109,11 @@ Public Class PackingTests
             p.SetValue(k, If(p.PropertyType Is GetType(Boolean), CObj(True), CObj(If(wide, 65535, 255))))
             Assert.NotEqual(0, CInt(p.GetValue(k)))
             For i = 0 To 87
-                Assert.Equal(0, seen(i) And k.KitsData(i))
+                Assert.Equal(0, CInt(seen(i) And k.KitsData(i)))
                 seen(i) = seen(i) Or k.KitsData(i)
             Next
         Next
-        Assert.All(seen, Sub(b) Assert.Equal(255, b))
+        Assert.All(seen, Sub(b) Assert.Equal(255, CInt(b)))
     End Sub
 
 End Class

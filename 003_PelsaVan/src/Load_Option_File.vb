@@ -1,0 +1,47 @@
+Imports System.IO
+
+''' <summary>
+''' Reads option files into the shared buffers: src for PES 2014, src_OF2013 for a PES 2013 OF2.
+''' Each loader returns False, and leaves its buffer as it was, when the file is not one it can
+''' read.
+''' </summary>
+Module Load_Option_File
+
+    ''' <summary>
+    ''' Decrypts a PES 2014 PC option file into src (the plain buffer every reader and Save use).
+    ''' </summary>
+    Public Function Load_OF2014_PC(ByVal filename As String) As Boolean
+        Try
+            Dim File_Data As Byte() = File.ReadAllBytes(filename)
+            ' A file too short or whose section lengths run past its end is not an option file:
+            ' decryptFile throws on it.
+            Dim Decrypted_Data As Byte() = OptionsFileUtility.EditFile.decryptFile(File_Data)
+            src = Decrypted_Data
+            OF_Lenght_2014 = src.Length
+            MyLog.Write("[PES 2014] Option File Decrypted", cLog.LEVEL._EVENT)
+            Return True
+        Catch ex As Exception
+            MyLog.Write("[PES 2014] Option File not loaded : " & ex.Message, cLog.LEVEL._ERROR)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Reads a PES 2013 PC option file into src_OF2013. Every 2013 offset assumes the exact length
+    ''' OF_Lenght_2013, so a file of any other size is refused.
+    ''' </summary>
+    Public Function Load_OF2013(ByVal filename As String) As Boolean
+        Try
+            Dim File_Data As Byte() = File.ReadAllBytes(filename)
+            If File_Data.Length <> OF_Lenght_2013 Then
+                Return False
+            End If
+            src_OF2013 = File_Data
+            Return True
+        Catch ex As Exception
+            MyLog.Write("[PES 2013] Option File not loaded : " & ex.Message, cLog.LEVEL._ERROR)
+            Return False
+        End Try
+    End Function
+
+End Module
