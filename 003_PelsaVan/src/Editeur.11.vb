@@ -60,7 +60,7 @@ Partial Public Class Editeur
         'Charger la liste des ID de la base Konami
         LireIDTeams()
         'Charger la liste des joueurs de la base Konami
-        Lire_Konami_DB_Players()
+        PES_DB_2014_Form.Lire_Konami_DB_Players()
         'Charger les call-names
         LireCallnames()
         ' The setting is compared as the exact string "True". Only these controls are enabled

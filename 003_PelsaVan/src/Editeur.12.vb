@@ -435,53 +435,6 @@ Partial Public Class Editeur
         sr.Close()
     End Sub
 
-    Public Sub Lire_Konami_DB_Players()
-
-        Dim ligne As String
-
-
-        TableIDPlayers.Clear()
-
-        '//Lecture des table des joueurs//////////////////
-
-        Dim sr As StreamReader = New StreamReader(Path_Konami_Players_DB, System.Text.Encoding.UTF8)
-
-        Dim x As Integer = 0
-        ' Reads to the end of the file rather than a fixed count, so the table size follows the
-        ' file. The first line is skipped. Every other line needs at least four fields, and a
-        ' missing fifth leaves Nationality empty.
-        While sr.EndOfStream = False
-
-            ligne = sr.ReadLine
-
-            tbIDPlayers = Split(ligne, ";")
-            If x > 0 Then
-                IProw = TableIDPlayers.NewRow
-
-                IProw("Index") = tbIDPlayers(0)
-                IProw("ID") = tbIDPlayers(1)
-                IProw("Name") = tbIDPlayers(2)
-                IProw("Real_Name") = tbIDPlayers(3)
-
-                If tbIDPlayers.Length < 5 Then
-                    IProw("Nationality") = ""
-                Else
-                    IProw("Nationality") = tbIDPlayers(4)
-
-                End If
-
-                TableIDPlayers.Rows.Add(IProw)
-            End If
-            x += 1
-        End While
-
-
-        sr.Close()
-
-        '///////////////////////////////////////////////
-
-    End Sub
-
     Sub LireChants()
 
         Dim ligne, ligne2 As String

@@ -39,7 +39,7 @@ Partial Public Class Options
 
         ' Only Cancel is tested. Closing the window also returns Cancel, so any other result
         ' counts as a confirmed pick.
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         ' Stored before TestFiles runs so the check sees the new path.
@@ -56,7 +56,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Teams_Names_CLB_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Teams_Names_CLB_DB_Filename_2013 & ")|*" & Extra_DLC_Teams_Names_CLB_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_TeamsNames_CLB_Data_DB = OpenFileDialog1.FileName
@@ -73,7 +73,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Rosters_CLB_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Rosters_CLB_DB_Filename_2013 & ")|*" & Extra_DLC_Rosters_CLB_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Rosters_CLB_Data_DB = OpenFileDialog1.FileName
@@ -89,7 +89,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Teams_CLB_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Teams_CLB_DB_Filename_2013 & ")|*" & Extra_DLC_Teams_CLB_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Teams_CLB_Data_DB = OpenFileDialog1.FileName
@@ -106,7 +106,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Leagues_CLB_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Leagues_CLB_DB_Filename_2013 & ")|*" & Extra_DLC_Leagues_CLB_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Leagues_CLB_Data_DB = OpenFileDialog1.FileName
@@ -123,7 +123,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Kits_CLB_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Kits_CLB_DB_Filename_2013 & ")|*" & Extra_DLC_Kits_CLB_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Kits_CLB_Data_DB = OpenFileDialog1.FileName
@@ -141,7 +141,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Chants_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Chants_DB_Filename_2013 & ")|*" & Extra_DLC_Chants_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Chants_Data_DB = OpenFileDialog1.FileName
@@ -159,7 +159,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_BRA_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_BRA_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_BRA_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_BRA_Data_DB = OpenFileDialog1.FileName
@@ -175,7 +175,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_ENG_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_ENG_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_ENG_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_ENG_Data_DB = OpenFileDialog1.FileName
@@ -191,7 +191,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_FRE_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_FRE_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_FRE_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_FRE_Data_DB = OpenFileDialog1.FileName
@@ -207,7 +207,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_GER_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_GER_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_GER_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_GER_Data_DB = OpenFileDialog1.FileName
@@ -223,7 +223,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_GRE_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_GRE_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_GRE_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_GRE_Data_DB = OpenFileDialog1.FileName
@@ -239,7 +239,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_ITA_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_ITA_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_ITA_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_ITA_Data_DB = OpenFileDialog1.FileName
@@ -255,7 +255,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_JAP_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_JAP_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_JAP_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_JAP_Data_DB = OpenFileDialog1.FileName
@@ -271,7 +271,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_MEX_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_MEX_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_MEX_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_MEX_Data_DB = OpenFileDialog1.FileName
@@ -287,7 +287,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_POR_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_POR_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_POR_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_POR_Data_DB = OpenFileDialog1.FileName
@@ -303,7 +303,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Callnames_DB_SPA_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Extra_DLC_Callnames_DB_SPA_Filename_2013 & ")|*" & Extra_DLC_Callnames_DB_SPA_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Extra_DLC_Callnames_SPA_Data_DB = OpenFileDialog1.FileName
@@ -322,7 +322,7 @@ Partial Public Class Options
         ' The browser opens at whatever is typed in TextBoxKitserverIMG, not at the stored folder
         ' path.
         FolderBrowser1.SelectedPath = TextBoxKitserverIMG.Text
-        If (FolderBrowser1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (FolderBrowser1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
 
@@ -344,7 +344,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "unnamed" & Chants_DB_Filename_2013
         OpenFileDialog1.Filter = "database file (*" & Chants_DB_Filename_2013 & ")|*" & Chants_DB_Filename_2013 & "|All files (*.*)|*.*"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Chants_Data_DB = OpenFileDialog1.FileName
@@ -376,7 +376,7 @@ Partial Public Class Options
         ' Only .txt files are listed, with no all-files entry as the database pickers have.
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         ' Any confirmed .txt file is accepted; its name is not required to be map.txt.
@@ -394,7 +394,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Kitserver_Map_Faces = OpenFileDialog1.FileName
@@ -411,7 +411,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Kitserver_Map_Boots = OpenFileDialog1.FileName
@@ -428,7 +428,7 @@ Partial Public Class Options
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
 
-        If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+        If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel) Then
             Return
         End If
         Path_Kitserver_Map_Balls = OpenFileDialog1.FileName

@@ -6,7 +6,7 @@ Partial Public Class Options
     ''' Fills the window from the stored settings, then lists every .lng file found directly in the
     ''' Languages folder under the startup path.
     ''' </summary>
-    Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Values are emptied before Load_Parametres runs and shown only after it, so the display
         ' reflects what was just loaded.

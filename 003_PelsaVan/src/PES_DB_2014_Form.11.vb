@@ -163,7 +163,7 @@ Partial Public Class PES_DB_2014_Form
         End If
     End Sub
 
-    Private Sub ImageComboBox_Country_Teams_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ImageComboBox_Country_Teams_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ImageComboBox_Country_Teams.SelectedIndexChanged
 
 
         Dim dataView As DataView = New DataView(Parametres_Generaux.Main_Form.Table_Nationalites_2013)
@@ -192,7 +192,7 @@ Partial Public Class PES_DB_2014_Form
     End Sub
 
 
-    Private Sub CheckEdit27_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckEdit27_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit27.CheckedChanged
 
         Dim vraifaux As Boolean = True
 

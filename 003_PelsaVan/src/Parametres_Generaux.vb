@@ -827,6 +827,10 @@ Module Parametres_Generaux
                     '' Returns Check_Updates 
                     Check_Updates = LireINI4("General", "Check_Updates", File_PEES_INI)
 
+                    '' Returns Serveur_URL (the update server; the address above stays when PEES.ini names none)
+                    Dim Update_Server As String = LireINI4("General", "Serveur_URL", File_PEES_INI)
+                    If Update_Server <> "" Then Serveur_URL = Update_Server
+
                     '' Returns Language_Editor 
                     Language_Editor = LireINI4("General", "Language_Editor", File_PEES_INI)
 
@@ -932,6 +936,9 @@ Module Parametres_Generaux
 
             '' Save Check_Updates 
             EcrireINI(File_PEES_INI, "General", "Check_Updates", Check_Updates)
+
+            '' Save Serveur_URL
+            EcrireINI(File_PEES_INI, "General", "Serveur_URL", Serveur_URL)
 
             ''  Save Language_Editor
             EcrireINI(File_PEES_INI, "General", "Language_Editor", Language_Editor)

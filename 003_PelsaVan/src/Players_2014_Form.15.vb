@@ -44,7 +44,7 @@ Partial Public Class Players_2014_Form
             '------------------------------------------------------------
             'charge l'image dans le picturebox
             '------------------------------------------------------------
-            Dim logo_128 As Byte() = New Zlib().DeCompress(Logo128_Subfile)
+            Dim logo_128 As Byte() = New PESLib.Misc.Zlib().DeCompress(Logo128_Subfile)
             Logo128_bin_Unz = logo_128
             Dim bit As Image = Image.FromStream(Decode_Image(logo_128))
             panel.BackgroundImage = bit
@@ -139,7 +139,7 @@ Partial Public Class Players_2014_Form
 
             'lecture du fichier
 
-            Dim data_unz() As Byte = New Zlib().DeCompress(FileTmp)
+            Dim data_unz() As Byte = New PESLib.Misc.Zlib().DeCompress(FileTmp)
             Face_bin_Unz = data_unz
 
 
@@ -200,7 +200,7 @@ Partial Public Class Players_2014_Form
 
             'lecture du fichier
 
-            Dim data_unz() As Byte = New Zlib().DeCompress(FileTmp)
+            Dim data_unz() As Byte = New PESLib.Misc.Zlib().DeCompress(FileTmp)
             Hair_bin_Unz = data_unz
 
 
@@ -257,7 +257,7 @@ Partial Public Class Players_2014_Form
             mZlib.BeforeDecompress(Path_Faces)
 
             'lecture du fichier
-            Dim data_unz() As Byte = New Zlib().DeCompress(File.ReadAllBytes(Path_Faces))
+            Dim data_unz() As Byte = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(Path_Faces))
             Face_bin_Unz = data_unz
 
             Dim FileCount As Integer
