@@ -148,15 +148,15 @@ Partial Public Class Main_2014_Form
     End Sub
 
     Public Sub Save_Balls_DB()
-        For Index As Integer = 0 To Main_Form.Table_Balls_2013.Rows.Count - 1
+        For Index As Integer = 0 To Main_Form.Table_Balls_2014.Rows.Count - 1
 
-            Balls13.BallsData = balls_OF2013(Index)
-            Balls13.ID = CInt(Main_Form.Table_Balls_2013.Rows(Index).Item("ID"))
-            Balls13.Name = CStr(Main_Form.Table_Balls_2013.Rows(Index).Item("Nom"))
-            Balls13.Brand = CStr(Main_Form.Table_Balls_2013.Rows(Index).Item("Brand"))
+            Balls14.BallsData = balls_OF2014(Index)
+            Balls14.ID = CInt(Main_Form.Table_Balls_2014.Rows(Index).Item("ID"))
+            Balls14.Name = CStr(Main_Form.Table_Balls_2014.Rows(Index).Item("Nom"))
+            Balls14.Brand = CStr(Main_Form.Table_Balls_2014.Rows(Index).Item("Brand"))
 
-            ' Row i is written into slot i, so the table row order must match balls_OF2013.
-            Buffer.BlockCopy(balls_OF2013(Index), 0, Balls_dt04_Unz, Offset_DB_04_Balls_2013 + (Data_Balls_Lenght_2013 * (Index)), Data_Balls_Lenght_2013)
+            ' Row i is written into slot i, so the table row order must match balls_OF2014.
+            Buffer.BlockCopy(balls_OF2014(Index), 0, Balls_dt04_Unz, Offset_DB_04_Balls_2014 + (Data_Balls_Lenght_2014 * (Index)), Data_Balls_Lenght_2014)
 
         Next
 
