@@ -17,9 +17,9 @@ Partial Public Class Boots_2014_Form
         ' Cleared first so that reloading the file does not add a second copy of every row.
         Main_Form.Table_Boots_2014.Clear()
 
-        ' The whole file is read at once; offset 0 below means it is copied in full, with no
-        ' header skipped.
-        Boots_dt04_Unz = File.ReadAllBytes("C:\Users\User\Downloads\Full Game\pes14_win_dat\common\etc\pesdb\Boots.bin.unz")
+        ' Boots_dt04_Unz holds the boots DB file of the profile (Path_Boots_Data_DB), unpacked
+        ' when the mode was opened; offset 0 below means it is copied in full, with no header
+        ' skipped.
         Offset_DB_04_Boots_2014 = 0
         ReDim Boots_Data_OF2014(Boots_dt04_Unz.Length - 1)
         Buffer.BlockCopy(Boots_dt04_Unz, Offset_DB_04_Boots_2014, Boots_Data_OF2014, 0, Boots_dt04_Unz.Length)
@@ -43,7 +43,7 @@ Partial Public Class Boots_2014_Form
             ' order.
             row.Item("Index") = i + 1
             row.Item("ID") = Boots14.ID
-            row.Item("Nom") = Boots14.BootsName
+            row.Item("Name") = Boots14.BootsName
             row.Item("Material") = Boots14.Material
             row.Item("Color") = Boots14.Color
             row.Item("Order") = Boots14.Order
@@ -119,7 +119,7 @@ Partial Public Class Boots_2014_Form
         vue_triee.Sort = "Index ASC"
 
         For i = 0 To vue_triee.Count - 1
-            ToolStripListBoots.Items.Add(vue_triee(i).Item("Nom"))
+            ToolStripListBoots.Items.Add(vue_triee(i).Item("Name"))
         Next
 
     End Sub
@@ -137,7 +137,7 @@ Partial Public Class Boots_2014_Form
         vue_triee.RowFilter = "Brand =  '" & nWord & "' "
 
         For i = 0 To vue_triee.Count - 1
-            ToolStripListBoots.Items.Add(vue_triee(i).Item("Nom"))
+            ToolStripListBoots.Items.Add(vue_triee(i).Item("Name"))
         Next
 
     End Sub
@@ -150,7 +150,7 @@ Partial Public Class Boots_2014_Form
         ToolStripListBoots.Items.Clear()
 
         For i = 0 To Main_Form.Table_Boots_2014.Rows.Count - 1
-            ToolStripListBoots.Items.Add(Main_Form.Table_Boots_2014.Rows(i)("Nom"))
+            ToolStripListBoots.Items.Add(Main_Form.Table_Boots_2014.Rows(i)("Name"))
         Next
 
         ' NB_Boots follows the table row count, which can differ from the count read from the file
@@ -179,7 +179,7 @@ Partial Public Class Boots_2014_Form
         index = ToolStripListBoots.SelectedIndex
 
         TextBox_Boots_ID.Text = Main_Form.Table_Boots_2014.Rows(index)("ID").ToString
-        TextBox_Boots_Name.Text = Main_Form.Table_Boots_2014.Rows(index)("Nom").ToString
+        TextBox_Boots_Name.Text = Main_Form.Table_Boots_2014.Rows(index)("Name").ToString
         TextBox_Boots_Material.Text = Main_Form.Table_Boots_2014.Rows(index)("Material").ToString
         TextBox_Boots_Color.Text = Main_Form.Table_Boots_2014.Rows(index)("Color").ToString
         ComboBox_Boots_Brand.SelectedItem = Main_Form.Table_Boots_2014.Rows(index)("Brand")
@@ -325,7 +325,7 @@ Partial Public Class Boots_2014_Form
             ' Only Table_Boots_2014 is changed here; the byte arrays read from the file are left
             ' as they were.
             Main_Form.Table_Boots_2014.Rows(index)("ID") = TextBox_Boots_ID.Text
-            Main_Form.Table_Boots_2014.Rows(index)("Nom") = TextBox_Boots_Name.Text
+            Main_Form.Table_Boots_2014.Rows(index)("Name") = TextBox_Boots_Name.Text
             Main_Form.Table_Boots_2014.Rows(index)("Material") = TextBox_Boots_Material.Text
             Main_Form.Table_Boots_2014.Rows(index)("Color") = TextBox_Boots_Color.Text
             Main_Form.Table_Boots_2014.Rows(index)("Brand") = ComboBox_Boots_Brand.SelectedItem

@@ -34,13 +34,13 @@ Partial Public Class Boots_2014_Form
                     ' entry 3.
                     Select Case index ' Utilisation du Slot de la boots pour choisir la miniature sélectionnée
 
-                        Case 0 To Parametres_2011.NB_Boots_Base - 1
+                        Case 0 To NB_Boots_DB_2014 - 1
 
                             PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Block_Boots_Preview(index)))
 
                         Case Else
 
-                            PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Block_Extra_DLC_Boots_Preview(index - Parametres_2011.NB_Boots_Base)))
+                            PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Block_Extra_DLC_Boots_Preview(index - NB_Boots_DB_2014)))
 
                     End Select
                 End If

@@ -185,7 +185,7 @@ Partial Public Class Leagues_2014_Form
 
         If File.Exists(Parametres_2014.Path_Leagues_Emblems) Then
             BeforeDecompress(Parametres_2014.Path_Leagues_Emblems)
-            Parametres_2014.Leagues_Emblems_Unz = New Zlib().DeCompress(File.ReadAllBytes(Parametres_2014.Path_Leagues_Emblems))
+            Parametres_2014.Leagues_Emblems_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(Parametres_2014.Path_Leagues_Emblems))
 
             ' The header fields are little-endian UInt32 values; offset 8 holds where the emblem
             ' subfile starts and offset 12 holds its length.

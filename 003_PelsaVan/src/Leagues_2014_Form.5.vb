@@ -124,6 +124,8 @@ Partial Public Class Leagues_2014_Form
 
         LabelControl2.Text = "Nb Teams: " & ListView5.Items.Count
         DataGridView16.DataSource = tableBlockTmp
+        ' A changed structure can now be accepted into the OF.
+        Button_Save_Leagues_Structure_OF.Enabled = (Modified_Leagues_Structure = 1)
 
 
     End Sub

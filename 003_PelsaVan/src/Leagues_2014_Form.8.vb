@@ -503,6 +503,16 @@ Partial Public Class Leagues_2014_Form
         My.Computer.FileSystem.WriteAllBytes(Path_Leagues_Emblems, New PESLib.Misc.Zlib().Compress(Leagues_Emblems_Unz), False)
     End Sub
 
+    ''' <summary>
+    ''' The drops have already put each change in Block_Leagues_OF; Accept writes the blocks into
+    ''' the option file data, which the OF save then writes to disk.
+    ''' </summary>
+    Private Sub Button_Save_Leagues_Structure_OF_Click(sender As Object, e As EventArgs) Handles Button_Save_Leagues_Structure_OF.Click
+        Save_Leagues_Structure_OF()
+        Button_Save_Leagues_Structure_OF.Enabled = False
+        MessageBox.Show("Leagues structure accepted !" & vbNewLine & "Save your OF to keep it.", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
     Private Sub Button_Save_Leagues_Structure_DB_Click(sender As Object, e As EventArgs) Handles Button_Save_Leagues_Structure_DB.Click
 
 

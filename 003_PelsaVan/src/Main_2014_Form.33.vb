@@ -127,7 +127,7 @@ Partial Public Class Main_2014_Form
 
             Teams_DB_Datas_2013.Load_Teams_DB_Datas_2013()
 
-            Teams_2014_Form.Lire_DB_Teams_Manager_2013()
+            Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
 
             ' Chants
             Teams_2014_Form.Lire_Teams_Chants_DB()

@@ -144,7 +144,7 @@ Partial Public Class Main_2014_Form
         Else
             Teams_2014_Form.AddTeamsManagerToolStripMenuItem.Enabled = True
             Teams_DB_Datas_2013.Load_Teams_DB_Datas_2013()
-            Teams_2014_Form.Lire_DB_Teams_Manager_2013()
+            Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
             Teams_2014_Form.Lire_DB_Teams_Banners()
             Parametres_Generaux.MyLog.Write("Read Teams DB [Kitserver Mode]", cLog.LEVEL._NORMAL)
         End If

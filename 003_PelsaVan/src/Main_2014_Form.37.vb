@@ -173,7 +173,7 @@ Partial Public Class Main_2014_Form
             ' This runs before the two readers, only when the teams table is present.
             Teams_DB_Datas_2013.Load_Teams_DB_Datas_2013()
 
-            Teams_2014_Form.Lire_DB_Teams_Manager_2013()
+            Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
             Teams_2014_Form.Lire_DB_Teams_Banners()
 
             Parametres_Generaux.MyLog.Write("Read Teams DB [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)

@@ -112,7 +112,7 @@ Partial Public Class Main_2014_Form
         If Players_DB_dt04_Unz IsNot Nothing And Rosters_DB_dt04_Unz IsNot Nothing Then Players_2014_Form.FindPlayerInTeamAndClub()
         If Teams_DB_dt04_Unz IsNot Nothing Then
             Teams_DB_Datas_2013.Load_Teams_DB_Datas_2013()
-            Teams_2014_Form.Lire_DB_Teams_Manager_2013()
+            Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
         End If
         If Chants_dt03_Unz IsNot Nothing Then Teams_2014_Form.Lire_Teams_Chants_DB()
         If Flags_128_dt04 IsNot Nothing Then Add_Logos_Manager_2013.Load_Logos128_Data_From_DB()

@@ -318,7 +318,7 @@ Partial Public Class Options
 
         Dim FolderBrowser1 As New FolderBrowserDialog
 
-        FolderBrowser1.Description = "Select the extra DLC img folder in Kitserver - " & Extra_DLC_IMG_Name
+        FolderBrowser1.Description = "Select the extra DLC img folder in Kitserver - " & Extra_DLC_IMG_Name_2013
         ' The browser opens at whatever is typed in TextBoxKitserverIMG, not at the stored folder
         ' path.
         FolderBrowser1.SelectedPath = TextBoxKitserverIMG.Text

@@ -1063,7 +1063,6 @@ Partial Class Players_2014_Form
         Me.GroupControl2.Controls.Add(Me.PictureBox33)
         Me.GroupControl2.Controls.Add(Me.Button_Calculate_Reputation)
         Me.GroupControl2.Controls.Add(Me.Button_character_Map)
-        Me.GroupControl2.Controls.Add(Me.NumericUpDown1)
         Me.GroupControl2.Controls.Add(Me.BtnSave_Basic_Infos)
         Me.GroupControl2.Controls.Add(Me.Label43)
         Me.GroupControl2.Controls.Add(Me.Label1113)
@@ -1080,11 +1079,12 @@ Partial Class Players_2014_Form
         Me.GroupControl2.Controls.Add(Me.Label4)
         Me.GroupControl2.Controls.Add(Me.Label2)
         Me.GroupControl2.Controls.Add(Me.Label1)
-        Me.GroupControl2.Controls.Add(Me.Label9)
-        Me.GroupControl2.Controls.Add(Me.Label3)
+        Me.GroupControl2.Controls.Add(Me.Label739)
+        Me.GroupControl2.Controls.Add(Me.Label37)
+        Me.GroupControl2.Controls.Add(Me.Label38)
         Me.GroupControl2.Location = New System.Drawing.Point(6, 6)
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(574, 472)
+        Me.GroupControl2.Size = New System.Drawing.Size(772, 474)
         Me.GroupControl2.TabIndex = 5
         Me.GroupControl2.Text = "Player"
         '
@@ -1106,7 +1106,7 @@ Partial Class Players_2014_Form
         '
         'CheckBox_Edit_Player_ID
         '
-        Me.CheckBox_Edit_Player_ID.Location = New System.Drawing.Point(6, 72)
+        Me.CheckBox_Edit_Player_ID.Location = New System.Drawing.Point(264, 46)
         Me.CheckBox_Edit_Player_ID.Name = "CheckBox_Edit_Player_ID"
         Me.CheckBox_Edit_Player_ID.Size = New System.Drawing.Size(24, 20)
         Me.CheckBox_Edit_Player_ID.TabIndex = 8
@@ -1115,7 +1115,7 @@ Partial Class Players_2014_Form
         '
         'TextBox_ID_Hex
         '
-        Me.TextBox_ID_Hex.Location = New System.Drawing.Point(130, 98)
+        Me.TextBox_ID_Hex.Location = New System.Drawing.Point(130, 72)
         Me.TextBox_ID_Hex.Name = "TextBox_ID_Hex"
         Me.TextBox_ID_Hex.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_ID_Hex.TabIndex = 9
@@ -1123,7 +1123,7 @@ Partial Class Players_2014_Form
         '
         'TextBox_Real_Player_ID
         '
-        Me.TextBox_Real_Player_ID.Location = New System.Drawing.Point(130, 124)
+        Me.TextBox_Real_Player_ID.Location = New System.Drawing.Point(130, 98)
         Me.TextBox_Real_Player_ID.Name = "TextBox_Real_Player_ID"
         Me.TextBox_Real_Player_ID.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_Real_Player_ID.TabIndex = 10
@@ -1131,7 +1131,7 @@ Partial Class Players_2014_Form
         '
         'TextBoxPlayerType
         '
-        Me.TextBoxPlayerType.Location = New System.Drawing.Point(130, 150)
+        Me.TextBoxPlayerType.Location = New System.Drawing.Point(130, 124)
         Me.TextBoxPlayerType.Name = "TextBoxPlayerType"
         Me.TextBoxPlayerType.Size = New System.Drawing.Size(130, 20)
         Me.TextBoxPlayerType.TabIndex = 11
@@ -1139,35 +1139,35 @@ Partial Class Players_2014_Form
         '
         'TextNom
         '
-        Me.TextNom.Location = New System.Drawing.Point(130, 176)
+        Me.TextNom.Location = New System.Drawing.Point(130, 150)
         Me.TextNom.Name = "TextNom"
         Me.TextNom.Size = New System.Drawing.Size(130, 20)
         Me.TextNom.TabIndex = 12
         '
         'TextBox_Japanese_Name
         '
-        Me.TextBox_Japanese_Name.Location = New System.Drawing.Point(130, 202)
+        Me.TextBox_Japanese_Name.Location = New System.Drawing.Point(130, 176)
         Me.TextBox_Japanese_Name.Name = "TextBox_Japanese_Name"
         Me.TextBox_Japanese_Name.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_Japanese_Name.TabIndex = 13
         '
         'TextNomDos
         '
-        Me.TextNomDos.Location = New System.Drawing.Point(130, 228)
+        Me.TextNomDos.Location = New System.Drawing.Point(130, 202)
         Me.TextNomDos.Name = "TextNomDos"
         Me.TextNomDos.Size = New System.Drawing.Size(130, 20)
         Me.TextNomDos.TabIndex = 14
         '
         'ComboBoxCommentaire
         '
-        Me.ComboBoxCommentaire.Location = New System.Drawing.Point(130, 254)
+        Me.ComboBoxCommentaire.Location = New System.Drawing.Point(130, 228)
         Me.ComboBoxCommentaire.Name = "ComboBoxCommentaire"
         Me.ComboBoxCommentaire.Size = New System.Drawing.Size(150, 21)
         Me.ComboBoxCommentaire.TabIndex = 15
         '
         'PictureBox_Callnames
         '
-        Me.PictureBox_Callnames.Location = New System.Drawing.Point(6, 281)
+        Me.PictureBox_Callnames.Location = New System.Drawing.Point(284, 228)
         Me.PictureBox_Callnames.Name = "PictureBox_Callnames"
         Me.PictureBox_Callnames.Size = New System.Drawing.Size(32, 20)
         Me.PictureBox_Callnames.TabIndex = 16
@@ -1176,7 +1176,7 @@ Partial Class Players_2014_Form
         '
         'NUDSpacing
         '
-        Me.NUDSpacing.Location = New System.Drawing.Point(130, 307)
+        Me.NUDSpacing.Location = New System.Drawing.Point(130, 255)
         Me.NUDSpacing.Name = "NUDSpacing"
         Me.NUDSpacing.Size = New System.Drawing.Size(60, 20)
         Me.NUDSpacing.TabIndex = 17
@@ -1185,14 +1185,14 @@ Partial Class Players_2014_Form
         '
         'ImageComboBox_Nationality_Player
         '
-        Me.ImageComboBox_Nationality_Player.Location = New System.Drawing.Point(130, 333)
+        Me.ImageComboBox_Nationality_Player.Location = New System.Drawing.Point(130, 281)
         Me.ImageComboBox_Nationality_Player.Name = "ImageComboBox_Nationality_Player"
         Me.ImageComboBox_Nationality_Player.Size = New System.Drawing.Size(150, 21)
         Me.ImageComboBox_Nationality_Player.TabIndex = 18
         '
         'LinkLabel_Edit_Countries
         '
-        Me.LinkLabel_Edit_Countries.Location = New System.Drawing.Point(6, 360)
+        Me.LinkLabel_Edit_Countries.Location = New System.Drawing.Point(284, 281)
         Me.LinkLabel_Edit_Countries.Name = "LinkLabel_Edit_Countries"
         Me.LinkLabel_Edit_Countries.Size = New System.Drawing.Size(120, 20)
         Me.LinkLabel_Edit_Countries.TabIndex = 19
@@ -1200,7 +1200,7 @@ Partial Class Players_2014_Form
         '
         'NUDAge
         '
-        Me.NUDAge.Location = New System.Drawing.Point(130, 386)
+        Me.NUDAge.Location = New System.Drawing.Point(130, 308)
         Me.NUDAge.Name = "NUDAge"
         Me.NUDAge.Size = New System.Drawing.Size(60, 20)
         Me.NUDAge.TabIndex = 20
@@ -1209,7 +1209,7 @@ Partial Class Players_2014_Form
         '
         'NUDTaille
         '
-        Me.NUDTaille.Location = New System.Drawing.Point(130, 412)
+        Me.NUDTaille.Location = New System.Drawing.Point(130, 334)
         Me.NUDTaille.Name = "NUDTaille"
         Me.NUDTaille.Size = New System.Drawing.Size(60, 20)
         Me.NUDTaille.TabIndex = 21
@@ -1218,7 +1218,7 @@ Partial Class Players_2014_Form
         '
         'NUDPoids
         '
-        Me.NUDPoids.Location = New System.Drawing.Point(130, 438)
+        Me.NUDPoids.Location = New System.Drawing.Point(130, 360)
         Me.NUDPoids.Name = "NUDPoids"
         Me.NUDPoids.Size = New System.Drawing.Size(60, 20)
         Me.NUDPoids.TabIndex = 22
@@ -1227,7 +1227,7 @@ Partial Class Players_2014_Form
         '
         'ComboPiedFort
         '
-        Me.ComboPiedFort.Location = New System.Drawing.Point(416, 20)
+        Me.ComboPiedFort.Location = New System.Drawing.Point(130, 386)
         Me.ComboPiedFort.Name = "ComboPiedFort"
         Me.ComboPiedFort.Size = New System.Drawing.Size(150, 21)
         Me.ComboPiedFort.TabIndex = 23
@@ -1236,7 +1236,7 @@ Partial Class Players_2014_Form
         '
         'RadioButton_Right_Foot
         '
-        Me.RadioButton_Right_Foot.Location = New System.Drawing.Point(292, 47)
+        Me.RadioButton_Right_Foot.Location = New System.Drawing.Point(284, 386)
         Me.RadioButton_Right_Foot.Name = "RadioButton_Right_Foot"
         Me.RadioButton_Right_Foot.Size = New System.Drawing.Size(70, 20)
         Me.RadioButton_Right_Foot.TabIndex = 24
@@ -1244,7 +1244,7 @@ Partial Class Players_2014_Form
         '
         'RadioButton_Left_Foot
         '
-        Me.RadioButton_Left_Foot.Location = New System.Drawing.Point(292, 73)
+        Me.RadioButton_Left_Foot.Location = New System.Drawing.Point(358, 386)
         Me.RadioButton_Left_Foot.Name = "RadioButton_Left_Foot"
         Me.RadioButton_Left_Foot.Size = New System.Drawing.Size(70, 20)
         Me.RadioButton_Left_Foot.TabIndex = 25
@@ -1252,7 +1252,7 @@ Partial Class Players_2014_Form
         '
         'TextProgres
         '
-        Me.TextProgres.Location = New System.Drawing.Point(416, 99)
+        Me.TextProgres.Location = New System.Drawing.Point(130, 413)
         Me.TextProgres.Name = "TextProgres"
         Me.TextProgres.Size = New System.Drawing.Size(130, 20)
         Me.TextProgres.TabIndex = 26
@@ -1260,14 +1260,14 @@ Partial Class Players_2014_Form
         '
         'ComboBoxGrowthType
         '
-        Me.ComboBoxGrowthType.Location = New System.Drawing.Point(416, 125)
+        Me.ComboBoxGrowthType.Location = New System.Drawing.Point(130, 439)
         Me.ComboBoxGrowthType.Name = "ComboBoxGrowthType"
         Me.ComboBoxGrowthType.Size = New System.Drawing.Size(150, 21)
         Me.ComboBoxGrowthType.TabIndex = 27
         '
         'NumericUpDownReputation
         '
-        Me.NumericUpDownReputation.Location = New System.Drawing.Point(292, 152)
+        Me.NumericUpDownReputation.Location = New System.Drawing.Point(564, 20)
         Me.NumericUpDownReputation.Name = "NumericUpDownReputation"
         Me.NumericUpDownReputation.Size = New System.Drawing.Size(60, 20)
         Me.NumericUpDownReputation.TabIndex = 28
@@ -1276,7 +1276,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox24
         '
-        Me.PictureBox24.Location = New System.Drawing.Point(292, 178)
+        Me.PictureBox24.Location = New System.Drawing.Point(628, 20)
         Me.PictureBox24.Name = "PictureBox24"
         Me.PictureBox24.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox24.TabIndex = 29
@@ -1284,7 +1284,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox25
         '
-        Me.PictureBox25.Location = New System.Drawing.Point(292, 200)
+        Me.PictureBox25.Location = New System.Drawing.Point(648, 20)
         Me.PictureBox25.Name = "PictureBox25"
         Me.PictureBox25.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox25.TabIndex = 30
@@ -1292,7 +1292,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox28
         '
-        Me.PictureBox28.Location = New System.Drawing.Point(292, 222)
+        Me.PictureBox28.Location = New System.Drawing.Point(668, 20)
         Me.PictureBox28.Name = "PictureBox28"
         Me.PictureBox28.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox28.TabIndex = 31
@@ -1300,7 +1300,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox30
         '
-        Me.PictureBox30.Location = New System.Drawing.Point(292, 244)
+        Me.PictureBox30.Location = New System.Drawing.Point(688, 20)
         Me.PictureBox30.Name = "PictureBox30"
         Me.PictureBox30.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox30.TabIndex = 32
@@ -1308,7 +1308,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox31
         '
-        Me.PictureBox31.Location = New System.Drawing.Point(292, 266)
+        Me.PictureBox31.Location = New System.Drawing.Point(708, 20)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox31.TabIndex = 33
@@ -1316,7 +1316,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox32
         '
-        Me.PictureBox32.Location = New System.Drawing.Point(292, 288)
+        Me.PictureBox32.Location = New System.Drawing.Point(728, 20)
         Me.PictureBox32.Name = "PictureBox32"
         Me.PictureBox32.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox32.TabIndex = 34
@@ -1324,7 +1324,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox33
         '
-        Me.PictureBox33.Location = New System.Drawing.Point(292, 310)
+        Me.PictureBox33.Location = New System.Drawing.Point(748, 20)
         Me.PictureBox33.Name = "PictureBox33"
         Me.PictureBox33.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox33.TabIndex = 35
@@ -1332,7 +1332,7 @@ Partial Class Players_2014_Form
         '
         'Button_Calculate_Reputation
         '
-        Me.Button_Calculate_Reputation.Location = New System.Drawing.Point(292, 332)
+        Me.Button_Calculate_Reputation.Location = New System.Drawing.Point(440, 46)
         Me.Button_Calculate_Reputation.Name = "Button_Calculate_Reputation"
         Me.Button_Calculate_Reputation.Size = New System.Drawing.Size(90, 23)
         Me.Button_Calculate_Reputation.TabIndex = 36
@@ -1341,28 +1341,19 @@ Partial Class Players_2014_Form
         '
         'Button_character_Map
         '
-        Me.Button_character_Map.Location = New System.Drawing.Point(386, 332)
+        Me.Button_character_Map.Location = New System.Drawing.Point(534, 46)
         Me.Button_character_Map.Name = "Button_character_Map"
         Me.Button_character_Map.Size = New System.Drawing.Size(90, 23)
         Me.Button_character_Map.TabIndex = 37
         Me.Button_character_Map.Text = "Character Map"
         Me.Button_character_Map.UseVisualStyleBackColor = True
         '
-        'NumericUpDown1
-        '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(292, 361)
-        Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown1.TabIndex = 38
-        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        '
         'BtnSave_Basic_Infos
         '
-        Me.BtnSave_Basic_Infos.Location = New System.Drawing.Point(292, 387)
+        Me.BtnSave_Basic_Infos.Location = New System.Drawing.Point(628, 46)
         Me.BtnSave_Basic_Infos.Name = "BtnSave_Basic_Infos"
         Me.BtnSave_Basic_Infos.Size = New System.Drawing.Size(90, 23)
-        Me.BtnSave_Basic_Infos.TabIndex = 39
+        Me.BtnSave_Basic_Infos.TabIndex = 38
         Me.BtnSave_Basic_Infos.Text = "Save"
         Me.BtnSave_Basic_Infos.UseVisualStyleBackColor = True
         '
@@ -1371,7 +1362,7 @@ Partial Class Players_2014_Form
         Me.Label43.Location = New System.Drawing.Point(6, 22)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(120, 18)
-        Me.Label43.TabIndex = 40
+        Me.Label43.TabIndex = 39
         Me.Label43.Text = "Index"
         '
         'Label1113
@@ -1379,128 +1370,136 @@ Partial Class Players_2014_Form
         Me.Label1113.Location = New System.Drawing.Point(6, 48)
         Me.Label1113.Name = "Label1113"
         Me.Label1113.Size = New System.Drawing.Size(120, 18)
-        Me.Label1113.TabIndex = 41
+        Me.Label1113.TabIndex = 40
         Me.Label1113.Text = "ID"
         '
         'Label1112
         '
-        Me.Label1112.Location = New System.Drawing.Point(6, 100)
+        Me.Label1112.Location = New System.Drawing.Point(6, 74)
         Me.Label1112.Name = "Label1112"
         Me.Label1112.Size = New System.Drawing.Size(120, 18)
-        Me.Label1112.TabIndex = 42
+        Me.Label1112.TabIndex = 41
         Me.Label1112.Text = "ID (Hex)"
         '
         'Label1079
         '
-        Me.Label1079.Location = New System.Drawing.Point(6, 126)
+        Me.Label1079.Location = New System.Drawing.Point(6, 100)
         Me.Label1079.Name = "Label1079"
         Me.Label1079.Size = New System.Drawing.Size(120, 18)
-        Me.Label1079.TabIndex = 43
+        Me.Label1079.TabIndex = 42
         Me.Label1079.Text = "First ID"
         '
         'Label405
         '
-        Me.Label405.Location = New System.Drawing.Point(6, 152)
+        Me.Label405.Location = New System.Drawing.Point(6, 126)
         Me.Label405.Name = "Label405"
         Me.Label405.Size = New System.Drawing.Size(120, 18)
-        Me.Label405.TabIndex = 44
+        Me.Label405.TabIndex = 43
         Me.Label405.Text = "Player Type"
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(6, 178)
+        Me.Label55.Location = New System.Drawing.Point(6, 152)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(120, 18)
-        Me.Label55.TabIndex = 45
+        Me.Label55.TabIndex = 44
         Me.Label55.Text = "Name"
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(6, 204)
+        Me.Label42.Location = New System.Drawing.Point(6, 178)
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(120, 18)
-        Me.Label42.TabIndex = 46
+        Me.Label42.TabIndex = 45
         Me.Label42.Text = "Japanese Name"
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(6, 230)
+        Me.Label36.Location = New System.Drawing.Point(6, 204)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(120, 18)
-        Me.Label36.TabIndex = 47
+        Me.Label36.TabIndex = 46
         Me.Label36.Text = "Shirt Name"
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(6, 256)
+        Me.Label35.Location = New System.Drawing.Point(6, 230)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(120, 18)
-        Me.Label35.TabIndex = 48
+        Me.Label35.TabIndex = 47
         Me.Label35.Text = "Callname"
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(6, 309)
+        Me.Label8.Location = New System.Drawing.Point(6, 257)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(120, 18)
-        Me.Label8.TabIndex = 49
+        Me.Label8.TabIndex = 48
         Me.Label8.Text = "Letter Spacing"
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(6, 335)
+        Me.Label7.Location = New System.Drawing.Point(6, 283)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(120, 18)
-        Me.Label7.TabIndex = 50
+        Me.Label7.TabIndex = 49
         Me.Label7.Text = "Nationality"
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(6, 388)
+        Me.Label5.Location = New System.Drawing.Point(6, 310)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(120, 18)
-        Me.Label5.TabIndex = 51
+        Me.Label5.TabIndex = 50
         Me.Label5.Text = "Age"
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(6, 414)
+        Me.Label4.Location = New System.Drawing.Point(6, 336)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(120, 18)
-        Me.Label4.TabIndex = 52
+        Me.Label4.TabIndex = 51
         Me.Label4.Text = "Height"
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(6, 440)
+        Me.Label2.Location = New System.Drawing.Point(6, 362)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(120, 18)
-        Me.Label2.TabIndex = 53
+        Me.Label2.TabIndex = 52
         Me.Label2.Text = "Weight"
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(292, 22)
+        Me.Label1.Location = New System.Drawing.Point(6, 388)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(120, 18)
-        Me.Label1.TabIndex = 54
+        Me.Label1.TabIndex = 53
         Me.Label1.Text = "Stronger Foot"
         '
-        'Label9
+        'Label739
         '
-        Me.Label9.Location = New System.Drawing.Point(292, 101)
-        Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(120, 18)
-        Me.Label9.TabIndex = 55
-        Me.Label9.Text = "Growth Type"
+        Me.Label739.Location = New System.Drawing.Point(6, 415)
+        Me.Label739.Name = "Label739"
+        Me.Label739.Size = New System.Drawing.Size(120, 18)
+        Me.Label739.TabIndex = 54
+        Me.Label739.Text = "Growth Type"
         '
-        'Label3
+        'Label37
         '
-        Me.Label3.Location = New System.Drawing.Point(292, 127)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(120, 18)
-        Me.Label3.TabIndex = 56
-        Me.Label3.Text = "Growth Type"
+        Me.Label37.Location = New System.Drawing.Point(6, 441)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(120, 18)
+        Me.Label37.TabIndex = 55
+        Me.Label37.Text = "Growth Type"
+        '
+        'Label38
+        '
+        Me.Label38.Location = New System.Drawing.Point(440, 22)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(120, 18)
+        Me.Label38.TabIndex = 56
+        Me.Label38.Text = "Reputation"
         '
         'GroupControl19
         '
@@ -1508,9 +1507,9 @@ Partial Class Players_2014_Form
         Me.GroupControl19.Controls.Add(Me.PanelControl2)
         Me.GroupControl19.Controls.Add(Me.PanelControl3)
         Me.GroupControl19.Controls.Add(Me.ToolStrip_Logo)
-        Me.GroupControl19.Location = New System.Drawing.Point(588, 6)
+        Me.GroupControl19.Location = New System.Drawing.Point(6, 488)
         Me.GroupControl19.Name = "GroupControl19"
-        Me.GroupControl19.Size = New System.Drawing.Size(470, 173)
+        Me.GroupControl19.Size = New System.Drawing.Size(842, 173)
         Me.GroupControl19.TabIndex = 57
         Me.GroupControl19.Text = "Teams"
         '
@@ -1519,9 +1518,11 @@ Partial Class Players_2014_Form
         Me.PanelControl1.Controls.Add(Me.Panel_Team1)
         Me.PanelControl1.Controls.Add(Me.TextBox_Team1)
         Me.PanelControl1.Controls.Add(Me.TextBox_Nb_Team1)
+        Me.PanelControl1.Controls.Add(Me.Label32)
+        Me.PanelControl1.Controls.Add(Me.Label33)
         Me.PanelControl1.Location = New System.Drawing.Point(6, 45)
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.Size = New System.Drawing.Size(144, 120)
+        Me.PanelControl1.Size = New System.Drawing.Size(268, 120)
         Me.PanelControl1.TabIndex = 58
         '
         'Panel_Team1
@@ -1535,7 +1536,7 @@ Partial Class Players_2014_Form
         '
         'TextBox_Team1
         '
-        Me.TextBox_Team1.Location = New System.Drawing.Point(6, 60)
+        Me.TextBox_Team1.Location = New System.Drawing.Point(130, 60)
         Me.TextBox_Team1.Name = "TextBox_Team1"
         Me.TextBox_Team1.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_Team1.TabIndex = 60
@@ -1544,90 +1545,142 @@ Partial Class Players_2014_Form
         '
         'TextBox_Nb_Team1
         '
-        Me.TextBox_Nb_Team1.Location = New System.Drawing.Point(6, 86)
+        Me.TextBox_Nb_Team1.Location = New System.Drawing.Point(130, 86)
         Me.TextBox_Nb_Team1.Name = "TextBox_Nb_Team1"
         Me.TextBox_Nb_Team1.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_Nb_Team1.TabIndex = 61
         Me.TextBox_Nb_Team1.ReadOnly = True
+        '
+        'Label32
+        '
+        Me.Label32.Location = New System.Drawing.Point(6, 62)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(120, 18)
+        Me.Label32.TabIndex = 62
+        Me.Label32.Text = "Team 1"
+        '
+        'Label33
+        '
+        Me.Label33.Location = New System.Drawing.Point(6, 88)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(120, 18)
+        Me.Label33.TabIndex = 63
+        Me.Label33.Text = "Nb Team 1"
         '
         'PanelControl2
         '
         Me.PanelControl2.Controls.Add(Me.Panel_Team2)
         Me.PanelControl2.Controls.Add(Me.TextBox_Team2)
         Me.PanelControl2.Controls.Add(Me.TextBox_Nb_Team2)
-        Me.PanelControl2.Location = New System.Drawing.Point(158, 45)
+        Me.PanelControl2.Controls.Add(Me.Label34)
+        Me.PanelControl2.Controls.Add(Me.Label29)
+        Me.PanelControl2.Location = New System.Drawing.Point(282, 45)
         Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(144, 120)
-        Me.PanelControl2.TabIndex = 62
+        Me.PanelControl2.Size = New System.Drawing.Size(268, 120)
+        Me.PanelControl2.TabIndex = 64
         '
         'Panel_Team2
         '
         Me.Panel_Team2.Location = New System.Drawing.Point(6, 6)
         Me.Panel_Team2.Name = "Panel_Team2"
         Me.Panel_Team2.Size = New System.Drawing.Size(48, 48)
-        Me.Panel_Team2.TabIndex = 63
+        Me.Panel_Team2.TabIndex = 65
         Me.Panel_Team2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Panel_Team2.ContextMenuStrip = Me.ContextMenuStrip_Edit_Teams2
         '
         'TextBox_Team2
         '
-        Me.TextBox_Team2.Location = New System.Drawing.Point(6, 60)
+        Me.TextBox_Team2.Location = New System.Drawing.Point(130, 60)
         Me.TextBox_Team2.Name = "TextBox_Team2"
         Me.TextBox_Team2.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Team2.TabIndex = 64
+        Me.TextBox_Team2.TabIndex = 66
         Me.TextBox_Team2.ReadOnly = True
         Me.TextBox_Team2.ContextMenuStrip = Me.ContextMenuStrip_Edit_Teams2
         '
         'TextBox_Nb_Team2
         '
-        Me.TextBox_Nb_Team2.Location = New System.Drawing.Point(6, 86)
+        Me.TextBox_Nb_Team2.Location = New System.Drawing.Point(130, 86)
         Me.TextBox_Nb_Team2.Name = "TextBox_Nb_Team2"
         Me.TextBox_Nb_Team2.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Nb_Team2.TabIndex = 65
+        Me.TextBox_Nb_Team2.TabIndex = 67
         Me.TextBox_Nb_Team2.ReadOnly = True
+        '
+        'Label34
+        '
+        Me.Label34.Location = New System.Drawing.Point(6, 62)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(120, 18)
+        Me.Label34.TabIndex = 68
+        Me.Label34.Text = "Team 2"
+        '
+        'Label29
+        '
+        Me.Label29.Location = New System.Drawing.Point(6, 88)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(120, 18)
+        Me.Label29.TabIndex = 69
+        Me.Label29.Text = "Nb Team 2"
         '
         'PanelControl3
         '
         Me.PanelControl3.Controls.Add(Me.Panel_Team3)
         Me.PanelControl3.Controls.Add(Me.TextBox_Team3)
         Me.PanelControl3.Controls.Add(Me.TextBox_Nb_Team3)
-        Me.PanelControl3.Location = New System.Drawing.Point(310, 45)
+        Me.PanelControl3.Controls.Add(Me.Label30)
+        Me.PanelControl3.Controls.Add(Me.Label31)
+        Me.PanelControl3.Location = New System.Drawing.Point(558, 45)
         Me.PanelControl3.Name = "PanelControl3"
-        Me.PanelControl3.Size = New System.Drawing.Size(144, 120)
-        Me.PanelControl3.TabIndex = 66
+        Me.PanelControl3.Size = New System.Drawing.Size(268, 120)
+        Me.PanelControl3.TabIndex = 70
         '
         'Panel_Team3
         '
         Me.Panel_Team3.Location = New System.Drawing.Point(6, 6)
         Me.Panel_Team3.Name = "Panel_Team3"
         Me.Panel_Team3.Size = New System.Drawing.Size(48, 48)
-        Me.Panel_Team3.TabIndex = 67
+        Me.Panel_Team3.TabIndex = 71
         Me.Panel_Team3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Panel_Team3.ContextMenuStrip = Me.ContextMenuStrip_Edit_Teams3
         '
         'TextBox_Team3
         '
-        Me.TextBox_Team3.Location = New System.Drawing.Point(6, 60)
+        Me.TextBox_Team3.Location = New System.Drawing.Point(130, 60)
         Me.TextBox_Team3.Name = "TextBox_Team3"
         Me.TextBox_Team3.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Team3.TabIndex = 68
+        Me.TextBox_Team3.TabIndex = 72
         Me.TextBox_Team3.ReadOnly = True
         Me.TextBox_Team3.ContextMenuStrip = Me.ContextMenuStrip_Edit_Teams3
         '
         'TextBox_Nb_Team3
         '
-        Me.TextBox_Nb_Team3.Location = New System.Drawing.Point(6, 86)
+        Me.TextBox_Nb_Team3.Location = New System.Drawing.Point(130, 86)
         Me.TextBox_Nb_Team3.Name = "TextBox_Nb_Team3"
         Me.TextBox_Nb_Team3.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Nb_Team3.TabIndex = 69
+        Me.TextBox_Nb_Team3.TabIndex = 73
         Me.TextBox_Nb_Team3.ReadOnly = True
+        '
+        'Label30
+        '
+        Me.Label30.Location = New System.Drawing.Point(6, 62)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(120, 18)
+        Me.Label30.TabIndex = 74
+        Me.Label30.Text = "Team 3"
+        '
+        'Label31
+        '
+        Me.Label31.Location = New System.Drawing.Point(6, 88)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(120, 18)
+        Me.Label31.TabIndex = 75
+        Me.Label31.Text = "Nb Team 3"
         '
         'ToolStrip_Logo
         '
         Me.ToolStrip_Logo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Export_PNG, Me.ToolStripButton_Import_PNG, Me.ToolStripSeparator11})
         Me.ToolStrip_Logo.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip_Logo.Name = "ToolStrip_Logo"
-        Me.ToolStrip_Logo.TabIndex = 70
+        Me.ToolStrip_Logo.TabIndex = 76
         '
         'ToolStripButton_Export_PNG
         '
@@ -1675,16 +1728,24 @@ Partial Class Players_2014_Form
         Me.GroupControl6.Controls.Add(Me.PictureBox_SS)
         Me.GroupControl6.Controls.Add(Me.ComboBox_CF)
         Me.GroupControl6.Controls.Add(Me.PictureBox_CF)
-        Me.GroupControl6.Controls.Add(Me.Label41)
-        Me.GroupControl6.Controls.Add(Me.Label25)
-        Me.GroupControl6.Controls.Add(Me.Label54)
-        Me.GroupControl6.Controls.Add(Me.Label53)
-        Me.GroupControl6.Controls.Add(Me.Label52)
-        Me.GroupControl6.Controls.Add(Me.Label51)
-        Me.GroupControl6.Location = New System.Drawing.Point(6, 486)
+        Me.GroupControl6.Controls.Add(Me.Label19)
+        Me.GroupControl6.Controls.Add(Me.Label20)
+        Me.GroupControl6.Controls.Add(Me.Label21)
+        Me.GroupControl6.Controls.Add(Me.Label22)
+        Me.GroupControl6.Controls.Add(Me.Label23)
+        Me.GroupControl6.Controls.Add(Me.Label24)
+        Me.GroupControl6.Controls.Add(Me.Label26)
+        Me.GroupControl6.Controls.Add(Me.Label14)
+        Me.GroupControl6.Controls.Add(Me.Label15)
+        Me.GroupControl6.Controls.Add(Me.Label16)
+        Me.GroupControl6.Controls.Add(Me.Label17)
+        Me.GroupControl6.Controls.Add(Me.Label18)
+        Me.GroupControl6.Controls.Add(Me.Label13)
+        Me.GroupControl6.Controls.Add(Me.Label12)
+        Me.GroupControl6.Location = New System.Drawing.Point(6, 669)
         Me.GroupControl6.Name = "GroupControl6"
-        Me.GroupControl6.Size = New System.Drawing.Size(450, 467)
-        Me.GroupControl6.TabIndex = 71
+        Me.GroupControl6.Size = New System.Drawing.Size(570, 458)
+        Me.GroupControl6.TabIndex = 77
         Me.GroupControl6.Text = "Positions"
         '
         'ComboPosEnreg
@@ -1692,299 +1753,363 @@ Partial Class Players_2014_Form
         Me.ComboPosEnreg.Location = New System.Drawing.Point(130, 20)
         Me.ComboPosEnreg.Name = "ComboPosEnreg"
         Me.ComboPosEnreg.Size = New System.Drawing.Size(150, 21)
-        Me.ComboPosEnreg.TabIndex = 72
+        Me.ComboPosEnreg.TabIndex = 78
         Me.ComboPosEnreg.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboPosEnreg.Items.AddRange(New Object() {"GK", "CB", "LB", "RB", "DMF", "CMF", "LMF", "RMF", "AMF", "LWF", "RWF", "SS", "CF"})
         '
         'PictureBox_Registered_Position
         '
-        Me.PictureBox_Registered_Position.Location = New System.Drawing.Point(6, 47)
+        Me.PictureBox_Registered_Position.Location = New System.Drawing.Point(284, 20)
         Me.PictureBox_Registered_Position.Name = "PictureBox_Registered_Position"
         Me.PictureBox_Registered_Position.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox_Registered_Position.TabIndex = 73
+        Me.PictureBox_Registered_Position.TabIndex = 79
         Me.PictureBox_Registered_Position.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'ComboBox_GK
         '
-        Me.ComboBox_GK.Location = New System.Drawing.Point(130, 117)
+        Me.ComboBox_GK.Location = New System.Drawing.Point(130, 90)
         Me.ComboBox_GK.Name = "ComboBox_GK"
-        Me.ComboBox_GK.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_GK.TabIndex = 74
+        Me.ComboBox_GK.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_GK.TabIndex = 80
         Me.ComboBox_GK.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_GK.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_GK
         '
-        Me.PictureBox_GK.Location = New System.Drawing.Point(6, 144)
+        Me.PictureBox_GK.Location = New System.Drawing.Point(184, 90)
         Me.PictureBox_GK.Name = "PictureBox_GK"
         Me.PictureBox_GK.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_GK.TabIndex = 75
+        Me.PictureBox_GK.TabIndex = 81
         Me.PictureBox_GK.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_GK.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_CB
         '
-        Me.ComboBox_CB.Location = New System.Drawing.Point(130, 174)
+        Me.ComboBox_CB.Location = New System.Drawing.Point(130, 120)
         Me.ComboBox_CB.Name = "ComboBox_CB"
-        Me.ComboBox_CB.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_CB.TabIndex = 76
+        Me.ComboBox_CB.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_CB.TabIndex = 82
         Me.ComboBox_CB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_CB.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_CB
         '
-        Me.PictureBox_CB.Location = New System.Drawing.Point(6, 201)
+        Me.PictureBox_CB.Location = New System.Drawing.Point(184, 120)
         Me.PictureBox_CB.Name = "PictureBox_CB"
         Me.PictureBox_CB.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_CB.TabIndex = 77
+        Me.PictureBox_CB.TabIndex = 83
         Me.PictureBox_CB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_CB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_LB
         '
-        Me.ComboBox_LB.Location = New System.Drawing.Point(130, 231)
+        Me.ComboBox_LB.Location = New System.Drawing.Point(130, 150)
         Me.ComboBox_LB.Name = "ComboBox_LB"
-        Me.ComboBox_LB.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_LB.TabIndex = 78
+        Me.ComboBox_LB.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_LB.TabIndex = 84
         Me.ComboBox_LB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_LB.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_LB
         '
-        Me.PictureBox_LB.Location = New System.Drawing.Point(6, 258)
+        Me.PictureBox_LB.Location = New System.Drawing.Point(184, 150)
         Me.PictureBox_LB.Name = "PictureBox_LB"
         Me.PictureBox_LB.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_LB.TabIndex = 79
+        Me.PictureBox_LB.TabIndex = 85
         Me.PictureBox_LB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_LB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_RB
         '
-        Me.ComboBox_RB.Location = New System.Drawing.Point(130, 288)
+        Me.ComboBox_RB.Location = New System.Drawing.Point(130, 180)
         Me.ComboBox_RB.Name = "ComboBox_RB"
-        Me.ComboBox_RB.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_RB.TabIndex = 80
+        Me.ComboBox_RB.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_RB.TabIndex = 86
         Me.ComboBox_RB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_RB.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_RB
         '
-        Me.PictureBox_RB.Location = New System.Drawing.Point(6, 315)
+        Me.PictureBox_RB.Location = New System.Drawing.Point(184, 180)
         Me.PictureBox_RB.Name = "PictureBox_RB"
         Me.PictureBox_RB.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_RB.TabIndex = 81
+        Me.PictureBox_RB.TabIndex = 87
         Me.PictureBox_RB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_RB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_DMF
         '
-        Me.ComboBox_DMF.Location = New System.Drawing.Point(130, 345)
+        Me.ComboBox_DMF.Location = New System.Drawing.Point(130, 210)
         Me.ComboBox_DMF.Name = "ComboBox_DMF"
-        Me.ComboBox_DMF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_DMF.TabIndex = 82
+        Me.ComboBox_DMF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_DMF.TabIndex = 88
         Me.ComboBox_DMF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_DMF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_DMF
         '
-        Me.PictureBox_DMF.Location = New System.Drawing.Point(6, 372)
+        Me.PictureBox_DMF.Location = New System.Drawing.Point(184, 210)
         Me.PictureBox_DMF.Name = "PictureBox_DMF"
         Me.PictureBox_DMF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_DMF.TabIndex = 83
+        Me.PictureBox_DMF.TabIndex = 89
         Me.PictureBox_DMF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_DMF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_CMF
         '
-        Me.ComboBox_CMF.Location = New System.Drawing.Point(6, 402)
+        Me.ComboBox_CMF.Location = New System.Drawing.Point(130, 240)
         Me.ComboBox_CMF.Name = "ComboBox_CMF"
-        Me.ComboBox_CMF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_CMF.TabIndex = 84
+        Me.ComboBox_CMF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_CMF.TabIndex = 90
         Me.ComboBox_CMF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_CMF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_CMF
         '
-        Me.PictureBox_CMF.Location = New System.Drawing.Point(6, 429)
+        Me.PictureBox_CMF.Location = New System.Drawing.Point(184, 240)
         Me.PictureBox_CMF.Name = "PictureBox_CMF"
         Me.PictureBox_CMF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_CMF.TabIndex = 85
+        Me.PictureBox_CMF.TabIndex = 91
         Me.PictureBox_CMF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_CMF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_LMF
         '
-        Me.ComboBox_LMF.Location = New System.Drawing.Point(292, 20)
+        Me.ComboBox_LMF.Location = New System.Drawing.Point(130, 270)
         Me.ComboBox_LMF.Name = "ComboBox_LMF"
-        Me.ComboBox_LMF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_LMF.TabIndex = 86
+        Me.ComboBox_LMF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_LMF.TabIndex = 92
         Me.ComboBox_LMF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_LMF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_LMF
         '
-        Me.PictureBox_LMF.Location = New System.Drawing.Point(292, 47)
+        Me.PictureBox_LMF.Location = New System.Drawing.Point(184, 270)
         Me.PictureBox_LMF.Name = "PictureBox_LMF"
         Me.PictureBox_LMF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_LMF.TabIndex = 87
+        Me.PictureBox_LMF.TabIndex = 93
         Me.PictureBox_LMF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_LMF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_RMF
         '
-        Me.ComboBox_RMF.Location = New System.Drawing.Point(292, 77)
+        Me.ComboBox_RMF.Location = New System.Drawing.Point(130, 300)
         Me.ComboBox_RMF.Name = "ComboBox_RMF"
-        Me.ComboBox_RMF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_RMF.TabIndex = 88
+        Me.ComboBox_RMF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_RMF.TabIndex = 94
         Me.ComboBox_RMF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_RMF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_RMF
         '
-        Me.PictureBox_RMF.Location = New System.Drawing.Point(292, 104)
+        Me.PictureBox_RMF.Location = New System.Drawing.Point(184, 300)
         Me.PictureBox_RMF.Name = "PictureBox_RMF"
         Me.PictureBox_RMF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_RMF.TabIndex = 89
+        Me.PictureBox_RMF.TabIndex = 95
         Me.PictureBox_RMF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_RMF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_AMF
         '
-        Me.ComboBox_AMF.Location = New System.Drawing.Point(292, 134)
+        Me.ComboBox_AMF.Location = New System.Drawing.Point(130, 330)
         Me.ComboBox_AMF.Name = "ComboBox_AMF"
-        Me.ComboBox_AMF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_AMF.TabIndex = 90
+        Me.ComboBox_AMF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_AMF.TabIndex = 96
         Me.ComboBox_AMF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_AMF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_AMF
         '
-        Me.PictureBox_AMF.Location = New System.Drawing.Point(292, 161)
+        Me.PictureBox_AMF.Location = New System.Drawing.Point(184, 330)
         Me.PictureBox_AMF.Name = "PictureBox_AMF"
         Me.PictureBox_AMF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_AMF.TabIndex = 91
+        Me.PictureBox_AMF.TabIndex = 97
         Me.PictureBox_AMF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_AMF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_LWF
         '
-        Me.ComboBox_LWF.Location = New System.Drawing.Point(292, 191)
+        Me.ComboBox_LWF.Location = New System.Drawing.Point(130, 360)
         Me.ComboBox_LWF.Name = "ComboBox_LWF"
-        Me.ComboBox_LWF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_LWF.TabIndex = 92
+        Me.ComboBox_LWF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_LWF.TabIndex = 98
         Me.ComboBox_LWF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_LWF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_LWF
         '
-        Me.PictureBox_LWF.Location = New System.Drawing.Point(292, 218)
+        Me.PictureBox_LWF.Location = New System.Drawing.Point(184, 360)
         Me.PictureBox_LWF.Name = "PictureBox_LWF"
         Me.PictureBox_LWF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_LWF.TabIndex = 93
+        Me.PictureBox_LWF.TabIndex = 99
         Me.PictureBox_LWF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_LWF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_RWF
         '
-        Me.ComboBox_RWF.Location = New System.Drawing.Point(292, 248)
+        Me.ComboBox_RWF.Location = New System.Drawing.Point(130, 390)
         Me.ComboBox_RWF.Name = "ComboBox_RWF"
-        Me.ComboBox_RWF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_RWF.TabIndex = 94
+        Me.ComboBox_RWF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_RWF.TabIndex = 100
         Me.ComboBox_RWF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_RWF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_RWF
         '
-        Me.PictureBox_RWF.Location = New System.Drawing.Point(292, 275)
+        Me.PictureBox_RWF.Location = New System.Drawing.Point(184, 390)
         Me.PictureBox_RWF.Name = "PictureBox_RWF"
         Me.PictureBox_RWF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_RWF.TabIndex = 95
+        Me.PictureBox_RWF.TabIndex = 101
         Me.PictureBox_RWF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_RWF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_SS
         '
-        Me.ComboBox_SS.Location = New System.Drawing.Point(292, 305)
+        Me.ComboBox_SS.Location = New System.Drawing.Point(130, 420)
         Me.ComboBox_SS.Name = "ComboBox_SS"
-        Me.ComboBox_SS.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_SS.TabIndex = 96
+        Me.ComboBox_SS.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_SS.TabIndex = 102
         Me.ComboBox_SS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_SS.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_SS
         '
-        Me.PictureBox_SS.Location = New System.Drawing.Point(292, 332)
+        Me.PictureBox_SS.Location = New System.Drawing.Point(184, 420)
         Me.PictureBox_SS.Name = "PictureBox_SS"
         Me.PictureBox_SS.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_SS.TabIndex = 97
+        Me.PictureBox_SS.TabIndex = 103
         Me.PictureBox_SS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_SS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ComboBox_CF
         '
-        Me.ComboBox_CF.Location = New System.Drawing.Point(292, 362)
+        Me.ComboBox_CF.Location = New System.Drawing.Point(484, 20)
         Me.ComboBox_CF.Name = "ComboBox_CF"
-        Me.ComboBox_CF.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_CF.TabIndex = 98
+        Me.ComboBox_CF.Size = New System.Drawing.Size(50, 21)
+        Me.ComboBox_CF.TabIndex = 104
         Me.ComboBox_CF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_CF.Items.AddRange(New Object() {"C", "B", "A"})
         '
         'PictureBox_CF
         '
-        Me.PictureBox_CF.Location = New System.Drawing.Point(292, 389)
+        Me.PictureBox_CF.Location = New System.Drawing.Point(538, 20)
         Me.PictureBox_CF.Name = "PictureBox_CF"
         Me.PictureBox_CF.Size = New System.Drawing.Size(24, 24)
-        Me.PictureBox_CF.TabIndex = 99
+        Me.PictureBox_CF.TabIndex = 105
         Me.PictureBox_CF.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_CF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
-        'Label41
+        'Label19
         '
-        Me.Label41.Location = New System.Drawing.Point(6, 22)
-        Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(120, 18)
-        Me.Label41.TabIndex = 100
-        Me.Label41.Text = "Registered Position"
+        Me.Label19.Location = New System.Drawing.Point(6, 22)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(120, 18)
+        Me.Label19.TabIndex = 106
+        Me.Label19.Text = "Registered Position"
         '
-        'Label25
+        'Label20
         '
-        Me.Label25.Location = New System.Drawing.Point(6, 119)
-        Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(120, 18)
-        Me.Label25.TabIndex = 101
-        Me.Label25.Text = "GK"
+        Me.Label20.Location = New System.Drawing.Point(6, 92)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(120, 18)
+        Me.Label20.TabIndex = 107
+        Me.Label20.Text = "GK"
         '
-        'Label54
+        'Label21
         '
-        Me.Label54.Location = New System.Drawing.Point(6, 176)
-        Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(120, 18)
-        Me.Label54.TabIndex = 102
-        Me.Label54.Text = "CB"
+        Me.Label21.Location = New System.Drawing.Point(6, 122)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(120, 18)
+        Me.Label21.TabIndex = 108
+        Me.Label21.Text = "CB"
         '
-        'Label53
+        'Label22
         '
-        Me.Label53.Location = New System.Drawing.Point(6, 233)
-        Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(120, 18)
-        Me.Label53.TabIndex = 103
-        Me.Label53.Text = "LB"
+        Me.Label22.Location = New System.Drawing.Point(6, 152)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(120, 18)
+        Me.Label22.TabIndex = 109
+        Me.Label22.Text = "LB"
         '
-        'Label52
+        'Label23
         '
-        Me.Label52.Location = New System.Drawing.Point(6, 290)
-        Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(120, 18)
-        Me.Label52.TabIndex = 104
-        Me.Label52.Text = "RB"
+        Me.Label23.Location = New System.Drawing.Point(6, 182)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(120, 18)
+        Me.Label23.TabIndex = 110
+        Me.Label23.Text = "RB"
         '
-        'Label51
+        'Label24
         '
-        Me.Label51.Location = New System.Drawing.Point(6, 347)
-        Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(120, 18)
-        Me.Label51.TabIndex = 105
-        Me.Label51.Text = "DMF"
+        Me.Label24.Location = New System.Drawing.Point(6, 212)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(120, 18)
+        Me.Label24.TabIndex = 111
+        Me.Label24.Text = "DMF"
+        '
+        'Label26
+        '
+        Me.Label26.Location = New System.Drawing.Point(6, 242)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(120, 18)
+        Me.Label26.TabIndex = 112
+        Me.Label26.Text = "CMF"
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(6, 272)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(120, 18)
+        Me.Label14.TabIndex = 113
+        Me.Label14.Text = "LMF"
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(6, 302)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(120, 18)
+        Me.Label15.TabIndex = 114
+        Me.Label15.Text = "RMF"
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(6, 332)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(120, 18)
+        Me.Label16.TabIndex = 115
+        Me.Label16.Text = "AMF"
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(6, 362)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(120, 18)
+        Me.Label17.TabIndex = 116
+        Me.Label17.Text = "LWF"
+        '
+        'Label18
+        '
+        Me.Label18.Location = New System.Drawing.Point(6, 392)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(120, 18)
+        Me.Label18.TabIndex = 117
+        Me.Label18.Text = "RWF"
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(6, 422)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(120, 18)
+        Me.Label13.TabIndex = 118
+        Me.Label13.Text = "SS"
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(360, 22)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(120, 18)
+        Me.Label12.TabIndex = 119
+        Me.Label12.Text = "CF"
         '
         'GroupBox1
         '
@@ -2001,115 +2126,232 @@ Partial Class Players_2014_Form
         Me.GroupBox1.Controls.Add(Me.TextBox_RWF_Rating)
         Me.GroupBox1.Controls.Add(Me.TextBox_SS_Rating)
         Me.GroupBox1.Controls.Add(Me.TextBox_CF_Rating)
-        Me.GroupBox1.Location = New System.Drawing.Point(464, 486)
+        Me.GroupBox1.Controls.Add(Me.Label11)
+        Me.GroupBox1.Controls.Add(Me.Label10)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.Controls.Add(Me.Label414)
+        Me.GroupBox1.Controls.Add(Me.Label415)
+        Me.GroupBox1.Controls.Add(Me.Label416)
+        Me.GroupBox1.Controls.Add(Me.Label417)
+        Me.GroupBox1.Controls.Add(Me.Label418)
+        Me.GroupBox1.Controls.Add(Me.Label419)
+        Me.GroupBox1.Controls.Add(Me.Label420)
+        Me.GroupBox1.Controls.Add(Me.Label421)
+        Me.GroupBox1.Controls.Add(Me.Label422)
+        Me.GroupBox1.Controls.Add(Me.Label423)
+        Me.GroupBox1.Location = New System.Drawing.Point(584, 669)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(144, 366)
-        Me.GroupBox1.TabIndex = 106
+        Me.GroupBox1.Size = New System.Drawing.Size(268, 366)
+        Me.GroupBox1.TabIndex = 120
         Me.GroupBox1.Text = "Position Ratings"
         '
         'TextBox_GK_Rating
         '
-        Me.TextBox_GK_Rating.Location = New System.Drawing.Point(6, 20)
+        Me.TextBox_GK_Rating.Location = New System.Drawing.Point(130, 20)
         Me.TextBox_GK_Rating.Name = "TextBox_GK_Rating"
         Me.TextBox_GK_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_GK_Rating.TabIndex = 107
+        Me.TextBox_GK_Rating.TabIndex = 121
         Me.TextBox_GK_Rating.ReadOnly = True
         '
         'TextBox_CB_Rating
         '
-        Me.TextBox_CB_Rating.Location = New System.Drawing.Point(6, 46)
+        Me.TextBox_CB_Rating.Location = New System.Drawing.Point(130, 46)
         Me.TextBox_CB_Rating.Name = "TextBox_CB_Rating"
         Me.TextBox_CB_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_CB_Rating.TabIndex = 108
+        Me.TextBox_CB_Rating.TabIndex = 122
         Me.TextBox_CB_Rating.ReadOnly = True
         '
         'TextBox_LB_Rating
         '
-        Me.TextBox_LB_Rating.Location = New System.Drawing.Point(6, 72)
+        Me.TextBox_LB_Rating.Location = New System.Drawing.Point(130, 72)
         Me.TextBox_LB_Rating.Name = "TextBox_LB_Rating"
         Me.TextBox_LB_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_LB_Rating.TabIndex = 109
+        Me.TextBox_LB_Rating.TabIndex = 123
         Me.TextBox_LB_Rating.ReadOnly = True
         '
         'TextBox_RB_Rating
         '
-        Me.TextBox_RB_Rating.Location = New System.Drawing.Point(6, 98)
+        Me.TextBox_RB_Rating.Location = New System.Drawing.Point(130, 98)
         Me.TextBox_RB_Rating.Name = "TextBox_RB_Rating"
         Me.TextBox_RB_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_RB_Rating.TabIndex = 110
+        Me.TextBox_RB_Rating.TabIndex = 124
         Me.TextBox_RB_Rating.ReadOnly = True
         '
         'TextBox_DMF_Rating
         '
-        Me.TextBox_DMF_Rating.Location = New System.Drawing.Point(6, 124)
+        Me.TextBox_DMF_Rating.Location = New System.Drawing.Point(130, 124)
         Me.TextBox_DMF_Rating.Name = "TextBox_DMF_Rating"
         Me.TextBox_DMF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_DMF_Rating.TabIndex = 111
+        Me.TextBox_DMF_Rating.TabIndex = 125
         Me.TextBox_DMF_Rating.ReadOnly = True
         '
         'TextBox_CMF_Rating
         '
-        Me.TextBox_CMF_Rating.Location = New System.Drawing.Point(6, 150)
+        Me.TextBox_CMF_Rating.Location = New System.Drawing.Point(130, 150)
         Me.TextBox_CMF_Rating.Name = "TextBox_CMF_Rating"
         Me.TextBox_CMF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_CMF_Rating.TabIndex = 112
+        Me.TextBox_CMF_Rating.TabIndex = 126
         Me.TextBox_CMF_Rating.ReadOnly = True
         '
         'TextBox_LMF_Rating
         '
-        Me.TextBox_LMF_Rating.Location = New System.Drawing.Point(6, 176)
+        Me.TextBox_LMF_Rating.Location = New System.Drawing.Point(130, 176)
         Me.TextBox_LMF_Rating.Name = "TextBox_LMF_Rating"
         Me.TextBox_LMF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_LMF_Rating.TabIndex = 113
+        Me.TextBox_LMF_Rating.TabIndex = 127
         Me.TextBox_LMF_Rating.ReadOnly = True
         '
         'TextBox_RMF_Rating
         '
-        Me.TextBox_RMF_Rating.Location = New System.Drawing.Point(6, 202)
+        Me.TextBox_RMF_Rating.Location = New System.Drawing.Point(130, 202)
         Me.TextBox_RMF_Rating.Name = "TextBox_RMF_Rating"
         Me.TextBox_RMF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_RMF_Rating.TabIndex = 114
+        Me.TextBox_RMF_Rating.TabIndex = 128
         Me.TextBox_RMF_Rating.ReadOnly = True
         '
         'TextBox_AMF_Rating
         '
-        Me.TextBox_AMF_Rating.Location = New System.Drawing.Point(6, 228)
+        Me.TextBox_AMF_Rating.Location = New System.Drawing.Point(130, 228)
         Me.TextBox_AMF_Rating.Name = "TextBox_AMF_Rating"
         Me.TextBox_AMF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_AMF_Rating.TabIndex = 115
+        Me.TextBox_AMF_Rating.TabIndex = 129
         Me.TextBox_AMF_Rating.ReadOnly = True
         '
         'TextBox_LWF_Rating
         '
-        Me.TextBox_LWF_Rating.Location = New System.Drawing.Point(6, 254)
+        Me.TextBox_LWF_Rating.Location = New System.Drawing.Point(130, 254)
         Me.TextBox_LWF_Rating.Name = "TextBox_LWF_Rating"
         Me.TextBox_LWF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_LWF_Rating.TabIndex = 116
+        Me.TextBox_LWF_Rating.TabIndex = 130
         Me.TextBox_LWF_Rating.ReadOnly = True
         '
         'TextBox_RWF_Rating
         '
-        Me.TextBox_RWF_Rating.Location = New System.Drawing.Point(6, 280)
+        Me.TextBox_RWF_Rating.Location = New System.Drawing.Point(130, 280)
         Me.TextBox_RWF_Rating.Name = "TextBox_RWF_Rating"
         Me.TextBox_RWF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_RWF_Rating.TabIndex = 117
+        Me.TextBox_RWF_Rating.TabIndex = 131
         Me.TextBox_RWF_Rating.ReadOnly = True
         '
         'TextBox_SS_Rating
         '
-        Me.TextBox_SS_Rating.Location = New System.Drawing.Point(6, 306)
+        Me.TextBox_SS_Rating.Location = New System.Drawing.Point(130, 306)
         Me.TextBox_SS_Rating.Name = "TextBox_SS_Rating"
         Me.TextBox_SS_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_SS_Rating.TabIndex = 118
+        Me.TextBox_SS_Rating.TabIndex = 132
         Me.TextBox_SS_Rating.ReadOnly = True
         '
         'TextBox_CF_Rating
         '
-        Me.TextBox_CF_Rating.Location = New System.Drawing.Point(6, 332)
+        Me.TextBox_CF_Rating.Location = New System.Drawing.Point(130, 332)
         Me.TextBox_CF_Rating.Name = "TextBox_CF_Rating"
         Me.TextBox_CF_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_CF_Rating.TabIndex = 119
+        Me.TextBox_CF_Rating.TabIndex = 133
         Me.TextBox_CF_Rating.ReadOnly = True
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(6, 22)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(120, 18)
+        Me.Label11.TabIndex = 134
+        Me.Label11.Text = "GK Rating"
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(6, 48)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(120, 18)
+        Me.Label10.TabIndex = 135
+        Me.Label10.Text = "CB Rating"
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(6, 74)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(120, 18)
+        Me.Label6.TabIndex = 136
+        Me.Label6.Text = "LB Rating"
+        '
+        'Label414
+        '
+        Me.Label414.Location = New System.Drawing.Point(6, 100)
+        Me.Label414.Name = "Label414"
+        Me.Label414.Size = New System.Drawing.Size(120, 18)
+        Me.Label414.TabIndex = 137
+        Me.Label414.Text = "RB Rating"
+        '
+        'Label415
+        '
+        Me.Label415.Location = New System.Drawing.Point(6, 126)
+        Me.Label415.Name = "Label415"
+        Me.Label415.Size = New System.Drawing.Size(120, 18)
+        Me.Label415.TabIndex = 138
+        Me.Label415.Text = "DMF Rating"
+        '
+        'Label416
+        '
+        Me.Label416.Location = New System.Drawing.Point(6, 152)
+        Me.Label416.Name = "Label416"
+        Me.Label416.Size = New System.Drawing.Size(120, 18)
+        Me.Label416.TabIndex = 139
+        Me.Label416.Text = "CMF Rating"
+        '
+        'Label417
+        '
+        Me.Label417.Location = New System.Drawing.Point(6, 178)
+        Me.Label417.Name = "Label417"
+        Me.Label417.Size = New System.Drawing.Size(120, 18)
+        Me.Label417.TabIndex = 140
+        Me.Label417.Text = "LMF Rating"
+        '
+        'Label418
+        '
+        Me.Label418.Location = New System.Drawing.Point(6, 204)
+        Me.Label418.Name = "Label418"
+        Me.Label418.Size = New System.Drawing.Size(120, 18)
+        Me.Label418.TabIndex = 141
+        Me.Label418.Text = "RMF Rating"
+        '
+        'Label419
+        '
+        Me.Label419.Location = New System.Drawing.Point(6, 230)
+        Me.Label419.Name = "Label419"
+        Me.Label419.Size = New System.Drawing.Size(120, 18)
+        Me.Label419.TabIndex = 142
+        Me.Label419.Text = "AMF Rating"
+        '
+        'Label420
+        '
+        Me.Label420.Location = New System.Drawing.Point(6, 256)
+        Me.Label420.Name = "Label420"
+        Me.Label420.Size = New System.Drawing.Size(120, 18)
+        Me.Label420.TabIndex = 143
+        Me.Label420.Text = "LWF Rating"
+        '
+        'Label421
+        '
+        Me.Label421.Location = New System.Drawing.Point(6, 282)
+        Me.Label421.Name = "Label421"
+        Me.Label421.Size = New System.Drawing.Size(120, 18)
+        Me.Label421.TabIndex = 144
+        Me.Label421.Text = "RWF Rating"
+        '
+        'Label422
+        '
+        Me.Label422.Location = New System.Drawing.Point(6, 308)
+        Me.Label422.Name = "Label422"
+        Me.Label422.Size = New System.Drawing.Size(120, 18)
+        Me.Label422.TabIndex = 145
+        Me.Label422.Text = "SS Rating"
+        '
+        'Label423
+        '
+        Me.Label423.Location = New System.Drawing.Point(6, 334)
+        Me.Label423.Name = "Label423"
+        Me.Label423.Size = New System.Drawing.Size(120, 18)
+        Me.Label423.TabIndex = 146
+        Me.Label423.Text = "CF Rating"
         '
         'GroupControl7
         '
@@ -2119,16 +2361,16 @@ Partial Class Players_2014_Form
         Me.GroupControl7.Controls.Add(Me.NUDDeg)
         Me.GroupControl7.Controls.Add(Me.NUDDAB1)
         Me.GroupControl7.Controls.Add(Me.NUDDAB2)
-        Me.GroupControl7.Controls.Add(Me.Label59)
-        Me.GroupControl7.Controls.Add(Me.Label60)
-        Me.GroupControl7.Controls.Add(Me.Label58)
-        Me.GroupControl7.Controls.Add(Me.Label62)
-        Me.GroupControl7.Controls.Add(Me.Label57)
-        Me.GroupControl7.Controls.Add(Me.Label63)
-        Me.GroupControl7.Location = New System.Drawing.Point(616, 486)
+        Me.GroupControl7.Controls.Add(Me.Label1375)
+        Me.GroupControl7.Controls.Add(Me.Label1376)
+        Me.GroupControl7.Controls.Add(Me.Label1377)
+        Me.GroupControl7.Controls.Add(Me.Label1396)
+        Me.GroupControl7.Controls.Add(Me.Label1397)
+        Me.GroupControl7.Controls.Add(Me.Label1398)
+        Me.GroupControl7.Location = New System.Drawing.Point(860, 669)
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(198, 184)
-        Me.GroupControl7.TabIndex = 120
+        Me.GroupControl7.TabIndex = 147
         Me.GroupControl7.Text = "Motions"
         '
         'NUDDribble
@@ -2136,7 +2378,7 @@ Partial Class Players_2014_Form
         Me.NUDDribble.Location = New System.Drawing.Point(130, 20)
         Me.NUDDribble.Name = "NUDDribble"
         Me.NUDDribble.Size = New System.Drawing.Size(60, 20)
-        Me.NUDDribble.TabIndex = 121
+        Me.NUDDribble.TabIndex = 148
         Me.NUDDribble.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDDribble.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -2145,7 +2387,7 @@ Partial Class Players_2014_Form
         Me.NUDCF.Location = New System.Drawing.Point(130, 46)
         Me.NUDCF.Name = "NUDCF"
         Me.NUDCF.Size = New System.Drawing.Size(60, 20)
-        Me.NUDCF.TabIndex = 122
+        Me.NUDCF.TabIndex = 149
         Me.NUDCF.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDCF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -2154,7 +2396,7 @@ Partial Class Players_2014_Form
         Me.NUDTAB.Location = New System.Drawing.Point(130, 72)
         Me.NUDTAB.Name = "NUDTAB"
         Me.NUDTAB.Size = New System.Drawing.Size(60, 20)
-        Me.NUDTAB.TabIndex = 123
+        Me.NUDTAB.TabIndex = 150
         Me.NUDTAB.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDTAB.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -2163,7 +2405,7 @@ Partial Class Players_2014_Form
         Me.NUDDeg.Location = New System.Drawing.Point(130, 98)
         Me.NUDDeg.Name = "NUDDeg"
         Me.NUDDeg.Size = New System.Drawing.Size(60, 20)
-        Me.NUDDeg.TabIndex = 124
+        Me.NUDDeg.TabIndex = 151
         Me.NUDDeg.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDDeg.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -2172,7 +2414,7 @@ Partial Class Players_2014_Form
         Me.NUDDAB1.Location = New System.Drawing.Point(130, 124)
         Me.NUDDAB1.Name = "NUDDAB1"
         Me.NUDDAB1.Size = New System.Drawing.Size(60, 20)
-        Me.NUDDAB1.TabIndex = 125
+        Me.NUDDAB1.TabIndex = 152
         Me.NUDDAB1.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDDAB1.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -2181,57 +2423,57 @@ Partial Class Players_2014_Form
         Me.NUDDAB2.Location = New System.Drawing.Point(130, 150)
         Me.NUDDAB2.Name = "NUDDAB2"
         Me.NUDDAB2.Size = New System.Drawing.Size(60, 20)
-        Me.NUDDAB2.TabIndex = 126
+        Me.NUDDAB2.TabIndex = 153
         Me.NUDDAB2.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUDDAB2.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label59
+        'Label1375
         '
-        Me.Label59.Location = New System.Drawing.Point(6, 22)
-        Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(120, 18)
-        Me.Label59.TabIndex = 127
-        Me.Label59.Text = "Dribbling Motion"
+        Me.Label1375.Location = New System.Drawing.Point(6, 22)
+        Me.Label1375.Name = "Label1375"
+        Me.Label1375.Size = New System.Drawing.Size(120, 18)
+        Me.Label1375.TabIndex = 154
+        Me.Label1375.Text = "Dribbling Motion"
         '
-        'Label60
+        'Label1376
         '
-        Me.Label60.Location = New System.Drawing.Point(6, 48)
-        Me.Label60.Name = "Label60"
-        Me.Label60.Size = New System.Drawing.Size(120, 18)
-        Me.Label60.TabIndex = 128
-        Me.Label60.Text = "Free Kick Motion"
+        Me.Label1376.Location = New System.Drawing.Point(6, 48)
+        Me.Label1376.Name = "Label1376"
+        Me.Label1376.Size = New System.Drawing.Size(120, 18)
+        Me.Label1376.TabIndex = 155
+        Me.Label1376.Text = "Free Kick Motion"
         '
-        'Label58
+        'Label1377
         '
-        Me.Label58.Location = New System.Drawing.Point(6, 74)
-        Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(120, 18)
-        Me.Label58.TabIndex = 129
-        Me.Label58.Text = "Penalty Kick Motion"
+        Me.Label1377.Location = New System.Drawing.Point(6, 74)
+        Me.Label1377.Name = "Label1377"
+        Me.Label1377.Size = New System.Drawing.Size(120, 18)
+        Me.Label1377.TabIndex = 156
+        Me.Label1377.Text = "Penalty Kick Motion"
         '
-        'Label62
+        'Label1396
         '
-        Me.Label62.Location = New System.Drawing.Point(6, 100)
-        Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(120, 18)
-        Me.Label62.TabIndex = 130
-        Me.Label62.Text = "Punt Kick Motion"
+        Me.Label1396.Location = New System.Drawing.Point(6, 100)
+        Me.Label1396.Name = "Label1396"
+        Me.Label1396.Size = New System.Drawing.Size(120, 18)
+        Me.Label1396.TabIndex = 157
+        Me.Label1396.Text = "Punt Kick Motion"
         '
-        'Label57
+        'Label1397
         '
-        Me.Label57.Location = New System.Drawing.Point(6, 126)
-        Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(120, 18)
-        Me.Label57.TabIndex = 131
-        Me.Label57.Text = "Goal Celebration 1"
+        Me.Label1397.Location = New System.Drawing.Point(6, 126)
+        Me.Label1397.Name = "Label1397"
+        Me.Label1397.Size = New System.Drawing.Size(120, 18)
+        Me.Label1397.TabIndex = 158
+        Me.Label1397.Text = "Goal Celebration 1"
         '
-        'Label63
+        'Label1398
         '
-        Me.Label63.Location = New System.Drawing.Point(6, 152)
-        Me.Label63.Name = "Label63"
-        Me.Label63.Size = New System.Drawing.Size(120, 18)
-        Me.Label63.TabIndex = 132
-        Me.Label63.Text = "Goal Celebration 2"
+        Me.Label1398.Location = New System.Drawing.Point(6, 152)
+        Me.Label1398.Name = "Label1398"
+        Me.Label1398.Size = New System.Drawing.Size(120, 18)
+        Me.Label1398.TabIndex = 159
+        Me.Label1398.Text = "Goal Celebration 2"
         '
         'TabPage4
         '
@@ -2249,7 +2491,7 @@ Partial Class Players_2014_Form
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Size = New System.Drawing.Size(1254, 1135)
-        Me.TabPage4.TabIndex = 133
+        Me.TabPage4.TabIndex = 160
         Me.TabPage4.AutoScroll = True
         Me.TabPage4.Text = "Abilities / Skills"
         Me.TabPage4.UseVisualStyleBackColor = True
@@ -2294,31 +2536,36 @@ Partial Class Players_2014_Form
         Me.GroupControl20.Controls.Add(Me.Button_Moins_Pourcent)
         Me.GroupControl20.Controls.Add(Me.Button_Equal)
         Me.GroupControl20.Controls.Add(Me.BtnSave_Skills)
-        Me.GroupControl20.Controls.Add(Me.Label739)
-        Me.GroupControl20.Controls.Add(Me.Label37)
-        Me.GroupControl20.Controls.Add(Me.Label38)
-        Me.GroupControl20.Controls.Add(Me.Label32)
-        Me.GroupControl20.Controls.Add(Me.Label33)
-        Me.GroupControl20.Controls.Add(Me.Label34)
-        Me.GroupControl20.Controls.Add(Me.Label29)
-        Me.GroupControl20.Controls.Add(Me.Label30)
-        Me.GroupControl20.Controls.Add(Me.Label31)
-        Me.GroupControl20.Controls.Add(Me.Label19)
-        Me.GroupControl20.Controls.Add(Me.Label20)
-        Me.GroupControl20.Controls.Add(Me.Label21)
-        Me.GroupControl20.Controls.Add(Me.Label22)
-        Me.GroupControl20.Controls.Add(Me.Label23)
-        Me.GroupControl20.Controls.Add(Me.Label24)
-        Me.GroupControl20.Controls.Add(Me.Label26)
-        Me.GroupControl20.Controls.Add(Me.Label14)
-        Me.GroupControl20.Controls.Add(Me.Label27)
-        Me.GroupControl20.Controls.Add(Me.Label40)
-        Me.GroupControl20.Controls.Add(Me.Label28)
-        Me.GroupControl20.Controls.Add(Me.Label39)
+        Me.GroupControl20.Controls.Add(Me.Label1362)
+        Me.GroupControl20.Controls.Add(Me.Label1363)
+        Me.GroupControl20.Controls.Add(Me.Label1364)
+        Me.GroupControl20.Controls.Add(Me.Label1365)
+        Me.GroupControl20.Controls.Add(Me.Label1366)
+        Me.GroupControl20.Controls.Add(Me.Label1367)
+        Me.GroupControl20.Controls.Add(Me.Label1368)
+        Me.GroupControl20.Controls.Add(Me.Label1369)
+        Me.GroupControl20.Controls.Add(Me.Label413)
+        Me.GroupControl20.Controls.Add(Me.Label411)
+        Me.GroupControl20.Controls.Add(Me.Label1354)
+        Me.GroupControl20.Controls.Add(Me.Label412)
+        Me.GroupControl20.Controls.Add(Me.Label408)
+        Me.GroupControl20.Controls.Add(Me.Label355)
+        Me.GroupControl20.Controls.Add(Me.Label1313)
+        Me.GroupControl20.Controls.Add(Me.Label1312)
+        Me.GroupControl20.Controls.Add(Me.Label1311)
+        Me.GroupControl20.Controls.Add(Me.Label1413)
+        Me.GroupControl20.Controls.Add(Me.Label1414)
+        Me.GroupControl20.Controls.Add(Me.Label1415)
+        Me.GroupControl20.Controls.Add(Me.Label1416)
+        Me.GroupControl20.Controls.Add(Me.Label1408)
+        Me.GroupControl20.Controls.Add(Me.Label1409)
+        Me.GroupControl20.Controls.Add(Me.Label1410)
+        Me.GroupControl20.Controls.Add(Me.Label1411)
+        Me.GroupControl20.Controls.Add(Me.Label1412)
         Me.GroupControl20.Location = New System.Drawing.Point(6, 6)
         Me.GroupControl20.Name = "GroupControl20"
-        Me.GroupControl20.Size = New System.Drawing.Size(178, 820)
-        Me.GroupControl20.TabIndex = 134
+        Me.GroupControl20.Size = New System.Drawing.Size(258, 791)
+        Me.GroupControl20.TabIndex = 161
         Me.GroupControl20.Text = "Abilities"
         '
         'NUD_Attacking_Prowess
@@ -2326,7 +2573,7 @@ Partial Class Players_2014_Form
         Me.NUD_Attacking_Prowess.Location = New System.Drawing.Point(120, 20)
         Me.NUD_Attacking_Prowess.Name = "NUD_Attacking_Prowess"
         Me.NUD_Attacking_Prowess.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Attacking_Prowess.TabIndex = 135
+        Me.NUD_Attacking_Prowess.TabIndex = 162
         Me.NUD_Attacking_Prowess.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Attacking_Prowess.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2335,7 +2582,7 @@ Partial Class Players_2014_Form
         Me.NUD_Ball_Control.Location = New System.Drawing.Point(120, 46)
         Me.NUD_Ball_Control.Name = "NUD_Ball_Control"
         Me.NUD_Ball_Control.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Ball_Control.TabIndex = 136
+        Me.NUD_Ball_Control.TabIndex = 163
         Me.NUD_Ball_Control.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Ball_Control.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2344,7 +2591,7 @@ Partial Class Players_2014_Form
         Me.NUD_Dribbling.Location = New System.Drawing.Point(120, 72)
         Me.NUD_Dribbling.Name = "NUD_Dribbling"
         Me.NUD_Dribbling.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Dribbling.TabIndex = 137
+        Me.NUD_Dribbling.TabIndex = 164
         Me.NUD_Dribbling.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Dribbling.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2353,7 +2600,7 @@ Partial Class Players_2014_Form
         Me.NUD_Low_Pass.Location = New System.Drawing.Point(120, 98)
         Me.NUD_Low_Pass.Name = "NUD_Low_Pass"
         Me.NUD_Low_Pass.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Low_Pass.TabIndex = 138
+        Me.NUD_Low_Pass.TabIndex = 165
         Me.NUD_Low_Pass.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Low_Pass.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2362,7 +2609,7 @@ Partial Class Players_2014_Form
         Me.NUD_Lofted_Pass.Location = New System.Drawing.Point(120, 124)
         Me.NUD_Lofted_Pass.Name = "NUD_Lofted_Pass"
         Me.NUD_Lofted_Pass.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Lofted_Pass.TabIndex = 139
+        Me.NUD_Lofted_Pass.TabIndex = 166
         Me.NUD_Lofted_Pass.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Lofted_Pass.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2371,7 +2618,7 @@ Partial Class Players_2014_Form
         Me.NUD_Finishing.Location = New System.Drawing.Point(120, 150)
         Me.NUD_Finishing.Name = "NUD_Finishing"
         Me.NUD_Finishing.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Finishing.TabIndex = 140
+        Me.NUD_Finishing.TabIndex = 167
         Me.NUD_Finishing.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Finishing.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2380,7 +2627,7 @@ Partial Class Players_2014_Form
         Me.NUD_Place_Kicking.Location = New System.Drawing.Point(120, 176)
         Me.NUD_Place_Kicking.Name = "NUD_Place_Kicking"
         Me.NUD_Place_Kicking.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Place_Kicking.TabIndex = 141
+        Me.NUD_Place_Kicking.TabIndex = 168
         Me.NUD_Place_Kicking.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Place_Kicking.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2389,7 +2636,7 @@ Partial Class Players_2014_Form
         Me.NUD_Controlled_Spin.Location = New System.Drawing.Point(120, 202)
         Me.NUD_Controlled_Spin.Name = "NUD_Controlled_Spin"
         Me.NUD_Controlled_Spin.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Controlled_Spin.TabIndex = 142
+        Me.NUD_Controlled_Spin.TabIndex = 169
         Me.NUD_Controlled_Spin.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Controlled_Spin.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2398,7 +2645,7 @@ Partial Class Players_2014_Form
         Me.NUD_Header.Location = New System.Drawing.Point(120, 228)
         Me.NUD_Header.Name = "NUD_Header"
         Me.NUD_Header.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Header.TabIndex = 143
+        Me.NUD_Header.TabIndex = 170
         Me.NUD_Header.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Header.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2407,7 +2654,7 @@ Partial Class Players_2014_Form
         Me.NUD_Defensive_Prowess.Location = New System.Drawing.Point(120, 254)
         Me.NUD_Defensive_Prowess.Name = "NUD_Defensive_Prowess"
         Me.NUD_Defensive_Prowess.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Defensive_Prowess.TabIndex = 144
+        Me.NUD_Defensive_Prowess.TabIndex = 171
         Me.NUD_Defensive_Prowess.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Defensive_Prowess.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2416,7 +2663,7 @@ Partial Class Players_2014_Form
         Me.NUD_Ball_Winning.Location = New System.Drawing.Point(120, 280)
         Me.NUD_Ball_Winning.Name = "NUD_Ball_Winning"
         Me.NUD_Ball_Winning.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Ball_Winning.TabIndex = 145
+        Me.NUD_Ball_Winning.TabIndex = 172
         Me.NUD_Ball_Winning.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Ball_Winning.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2425,7 +2672,7 @@ Partial Class Players_2014_Form
         Me.NUD_Kicking_Power.Location = New System.Drawing.Point(120, 306)
         Me.NUD_Kicking_Power.Name = "NUD_Kicking_Power"
         Me.NUD_Kicking_Power.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Kicking_Power.TabIndex = 146
+        Me.NUD_Kicking_Power.TabIndex = 173
         Me.NUD_Kicking_Power.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Kicking_Power.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2434,7 +2681,7 @@ Partial Class Players_2014_Form
         Me.NUD_Speed.Location = New System.Drawing.Point(120, 332)
         Me.NUD_Speed.Name = "NUD_Speed"
         Me.NUD_Speed.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Speed.TabIndex = 147
+        Me.NUD_Speed.TabIndex = 174
         Me.NUD_Speed.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Speed.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2443,7 +2690,7 @@ Partial Class Players_2014_Form
         Me.NUD_Explosive_Power.Location = New System.Drawing.Point(120, 358)
         Me.NUD_Explosive_Power.Name = "NUD_Explosive_Power"
         Me.NUD_Explosive_Power.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Explosive_Power.TabIndex = 148
+        Me.NUD_Explosive_Power.TabIndex = 175
         Me.NUD_Explosive_Power.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Explosive_Power.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2452,7 +2699,7 @@ Partial Class Players_2014_Form
         Me.NUD_Body_Balance.Location = New System.Drawing.Point(120, 384)
         Me.NUD_Body_Balance.Name = "NUD_Body_Balance"
         Me.NUD_Body_Balance.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Body_Balance.TabIndex = 149
+        Me.NUD_Body_Balance.TabIndex = 176
         Me.NUD_Body_Balance.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Body_Balance.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2461,7 +2708,7 @@ Partial Class Players_2014_Form
         Me.NUD_Jump.Location = New System.Drawing.Point(120, 410)
         Me.NUD_Jump.Name = "NUD_Jump"
         Me.NUD_Jump.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Jump.TabIndex = 150
+        Me.NUD_Jump.TabIndex = 177
         Me.NUD_Jump.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Jump.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2470,7 +2717,7 @@ Partial Class Players_2014_Form
         Me.NUD_Goalkeeping.Location = New System.Drawing.Point(120, 436)
         Me.NUD_Goalkeeping.Name = "NUD_Goalkeeping"
         Me.NUD_Goalkeeping.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Goalkeeping.TabIndex = 151
+        Me.NUD_Goalkeeping.TabIndex = 178
         Me.NUD_Goalkeeping.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Goalkeeping.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2479,7 +2726,7 @@ Partial Class Players_2014_Form
         Me.NUD_Saving.Location = New System.Drawing.Point(120, 462)
         Me.NUD_Saving.Name = "NUD_Saving"
         Me.NUD_Saving.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Saving.TabIndex = 152
+        Me.NUD_Saving.TabIndex = 179
         Me.NUD_Saving.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Saving.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2488,7 +2735,7 @@ Partial Class Players_2014_Form
         Me.NUD_Tenacity.Location = New System.Drawing.Point(120, 488)
         Me.NUD_Tenacity.Name = "NUD_Tenacity"
         Me.NUD_Tenacity.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Tenacity.TabIndex = 153
+        Me.NUD_Tenacity.TabIndex = 180
         Me.NUD_Tenacity.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Tenacity.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2497,7 +2744,7 @@ Partial Class Players_2014_Form
         Me.NUD_Stamina.Location = New System.Drawing.Point(120, 514)
         Me.NUD_Stamina.Name = "NUD_Stamina"
         Me.NUD_Stamina.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Stamina.TabIndex = 154
+        Me.NUD_Stamina.TabIndex = 181
         Me.NUD_Stamina.Minimum = New Decimal(New Integer() {40, 0, 0, 0})
         Me.NUD_Stamina.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2506,51 +2753,51 @@ Partial Class Players_2014_Form
         Me.NUD_Form.Location = New System.Drawing.Point(120, 540)
         Me.NUD_Form.Name = "NUD_Form"
         Me.NUD_Form.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Form.TabIndex = 155
+        Me.NUD_Form.TabIndex = 182
         Me.NUD_Form.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NUD_Form.Maximum = New Decimal(New Integer() {8, 0, 0, 0})
         '
         'NUD_Injury_Resistance
         '
-        Me.NUD_Injury_Resistance.Location = New System.Drawing.Point(6, 566)
+        Me.NUD_Injury_Resistance.Location = New System.Drawing.Point(120, 566)
         Me.NUD_Injury_Resistance.Name = "NUD_Injury_Resistance"
         Me.NUD_Injury_Resistance.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Injury_Resistance.TabIndex = 156
+        Me.NUD_Injury_Resistance.TabIndex = 183
         Me.NUD_Injury_Resistance.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NUD_Injury_Resistance.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
         '
         'NUD_Weak_Foot_Usage
         '
-        Me.NUD_Weak_Foot_Usage.Location = New System.Drawing.Point(6, 592)
+        Me.NUD_Weak_Foot_Usage.Location = New System.Drawing.Point(120, 592)
         Me.NUD_Weak_Foot_Usage.Name = "NUD_Weak_Foot_Usage"
         Me.NUD_Weak_Foot_Usage.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Weak_Foot_Usage.TabIndex = 157
+        Me.NUD_Weak_Foot_Usage.TabIndex = 184
         Me.NUD_Weak_Foot_Usage.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NUD_Weak_Foot_Usage.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
+        Me.NUD_Weak_Foot_Usage.Maximum = New Decimal(New Integer() {8, 0, 0, 0})
         '
         'NUD_Weak_Foot_Acc
         '
-        Me.NUD_Weak_Foot_Acc.Location = New System.Drawing.Point(6, 618)
+        Me.NUD_Weak_Foot_Acc.Location = New System.Drawing.Point(120, 618)
         Me.NUD_Weak_Foot_Acc.Name = "NUD_Weak_Foot_Acc"
         Me.NUD_Weak_Foot_Acc.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_Weak_Foot_Acc.TabIndex = 158
+        Me.NUD_Weak_Foot_Acc.TabIndex = 185
         Me.NUD_Weak_Foot_Acc.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NUD_Weak_Foot_Acc.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
+        Me.NUD_Weak_Foot_Acc.Maximum = New Decimal(New Integer() {8, 0, 0, 0})
         '
         'TextBox_Overall_Rating
         '
-        Me.TextBox_Overall_Rating.Location = New System.Drawing.Point(6, 644)
+        Me.TextBox_Overall_Rating.Location = New System.Drawing.Point(120, 644)
         Me.TextBox_Overall_Rating.Name = "TextBox_Overall_Rating"
         Me.TextBox_Overall_Rating.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Overall_Rating.TabIndex = 159
+        Me.TextBox_Overall_Rating.TabIndex = 186
         Me.TextBox_Overall_Rating.ReadOnly = True
         '
         'NUD_StatsIndiv
         '
-        Me.NUD_StatsIndiv.Location = New System.Drawing.Point(6, 670)
+        Me.NUD_StatsIndiv.Location = New System.Drawing.Point(120, 670)
         Me.NUD_StatsIndiv.Name = "NUD_StatsIndiv"
         Me.NUD_StatsIndiv.Size = New System.Drawing.Size(50, 20)
-        Me.NUD_StatsIndiv.TabIndex = 160
+        Me.NUD_StatsIndiv.TabIndex = 187
         Me.NUD_StatsIndiv.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NUD_StatsIndiv.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         '
@@ -2559,7 +2806,7 @@ Partial Class Players_2014_Form
         Me.ButtonM10.Location = New System.Drawing.Point(6, 696)
         Me.ButtonM10.Name = "ButtonM10"
         Me.ButtonM10.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonM10.TabIndex = 161
+        Me.ButtonM10.TabIndex = 188
         Me.ButtonM10.Text = "-10%"
         Me.ButtonM10.UseVisualStyleBackColor = True
         '
@@ -2568,7 +2815,7 @@ Partial Class Players_2014_Form
         Me.ButtonM5.Location = New System.Drawing.Point(62, 696)
         Me.ButtonM5.Name = "ButtonM5"
         Me.ButtonM5.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonM5.TabIndex = 162
+        Me.ButtonM5.TabIndex = 189
         Me.ButtonM5.Text = "-5%"
         Me.ButtonM5.UseVisualStyleBackColor = True
         '
@@ -2577,258 +2824,298 @@ Partial Class Players_2014_Form
         Me.ButtonM2.Location = New System.Drawing.Point(118, 696)
         Me.ButtonM2.Name = "ButtonM2"
         Me.ButtonM2.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonM2.TabIndex = 163
+        Me.ButtonM2.TabIndex = 190
         Me.ButtonM2.Text = "-2%"
         Me.ButtonM2.UseVisualStyleBackColor = True
         '
         'ButtonP2
         '
-        Me.ButtonP2.Location = New System.Drawing.Point(6, 725)
+        Me.ButtonP2.Location = New System.Drawing.Point(174, 696)
         Me.ButtonP2.Name = "ButtonP2"
         Me.ButtonP2.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonP2.TabIndex = 164
+        Me.ButtonP2.TabIndex = 191
         Me.ButtonP2.Text = "+2%"
         Me.ButtonP2.UseVisualStyleBackColor = True
         '
         'ButtonP5
         '
-        Me.ButtonP5.Location = New System.Drawing.Point(62, 725)
+        Me.ButtonP5.Location = New System.Drawing.Point(6, 725)
         Me.ButtonP5.Name = "ButtonP5"
         Me.ButtonP5.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonP5.TabIndex = 165
+        Me.ButtonP5.TabIndex = 192
         Me.ButtonP5.Text = "+5%"
         Me.ButtonP5.UseVisualStyleBackColor = True
         '
         'ButtonP10
         '
-        Me.ButtonP10.Location = New System.Drawing.Point(118, 725)
+        Me.ButtonP10.Location = New System.Drawing.Point(62, 725)
         Me.ButtonP10.Name = "ButtonP10"
         Me.ButtonP10.Size = New System.Drawing.Size(52, 23)
-        Me.ButtonP10.TabIndex = 166
+        Me.ButtonP10.TabIndex = 193
         Me.ButtonP10.Text = "+10%"
         Me.ButtonP10.UseVisualStyleBackColor = True
         '
         'Button_Plus
         '
-        Me.Button_Plus.Location = New System.Drawing.Point(6, 754)
+        Me.Button_Plus.Location = New System.Drawing.Point(118, 725)
         Me.Button_Plus.Name = "Button_Plus"
         Me.Button_Plus.Size = New System.Drawing.Size(52, 23)
-        Me.Button_Plus.TabIndex = 167
+        Me.Button_Plus.TabIndex = 194
         Me.Button_Plus.Text = "+"
         Me.Button_Plus.UseVisualStyleBackColor = True
         '
         'Button_Moins
         '
-        Me.Button_Moins.Location = New System.Drawing.Point(62, 754)
+        Me.Button_Moins.Location = New System.Drawing.Point(174, 725)
         Me.Button_Moins.Name = "Button_Moins"
         Me.Button_Moins.Size = New System.Drawing.Size(52, 23)
-        Me.Button_Moins.TabIndex = 168
+        Me.Button_Moins.TabIndex = 195
         Me.Button_Moins.Text = "-"
         Me.Button_Moins.UseVisualStyleBackColor = True
         '
         'Button_Plus_Pourcent
         '
-        Me.Button_Plus_Pourcent.Location = New System.Drawing.Point(118, 754)
+        Me.Button_Plus_Pourcent.Location = New System.Drawing.Point(6, 754)
         Me.Button_Plus_Pourcent.Name = "Button_Plus_Pourcent"
         Me.Button_Plus_Pourcent.Size = New System.Drawing.Size(52, 23)
-        Me.Button_Plus_Pourcent.TabIndex = 169
+        Me.Button_Plus_Pourcent.TabIndex = 196
         Me.Button_Plus_Pourcent.Text = "+%"
         Me.Button_Plus_Pourcent.UseVisualStyleBackColor = True
         '
         'Button_Moins_Pourcent
         '
-        Me.Button_Moins_Pourcent.Location = New System.Drawing.Point(6, 783)
+        Me.Button_Moins_Pourcent.Location = New System.Drawing.Point(62, 754)
         Me.Button_Moins_Pourcent.Name = "Button_Moins_Pourcent"
         Me.Button_Moins_Pourcent.Size = New System.Drawing.Size(52, 23)
-        Me.Button_Moins_Pourcent.TabIndex = 170
+        Me.Button_Moins_Pourcent.TabIndex = 197
         Me.Button_Moins_Pourcent.Text = "-%"
         Me.Button_Moins_Pourcent.UseVisualStyleBackColor = True
         '
         'Button_Equal
         '
-        Me.Button_Equal.Location = New System.Drawing.Point(62, 783)
+        Me.Button_Equal.Location = New System.Drawing.Point(118, 754)
         Me.Button_Equal.Name = "Button_Equal"
         Me.Button_Equal.Size = New System.Drawing.Size(52, 23)
-        Me.Button_Equal.TabIndex = 171
+        Me.Button_Equal.TabIndex = 198
         Me.Button_Equal.Text = "="
         Me.Button_Equal.UseVisualStyleBackColor = True
         '
         'BtnSave_Skills
         '
-        Me.BtnSave_Skills.Location = New System.Drawing.Point(118, 783)
+        Me.BtnSave_Skills.Location = New System.Drawing.Point(174, 754)
         Me.BtnSave_Skills.Name = "BtnSave_Skills"
         Me.BtnSave_Skills.Size = New System.Drawing.Size(52, 23)
-        Me.BtnSave_Skills.TabIndex = 172
+        Me.BtnSave_Skills.TabIndex = 199
         Me.BtnSave_Skills.Text = "Save"
         Me.BtnSave_Skills.UseVisualStyleBackColor = True
         '
-        'Label739
+        'Label1362
         '
-        Me.Label739.Location = New System.Drawing.Point(6, 22)
-        Me.Label739.Name = "Label739"
-        Me.Label739.Size = New System.Drawing.Size(110, 18)
-        Me.Label739.TabIndex = 173
-        Me.Label739.Text = "Attacking Prowess"
+        Me.Label1362.Location = New System.Drawing.Point(6, 22)
+        Me.Label1362.Name = "Label1362"
+        Me.Label1362.Size = New System.Drawing.Size(110, 18)
+        Me.Label1362.TabIndex = 200
+        Me.Label1362.Text = "Attacking Prowess"
         '
-        'Label37
+        'Label1363
         '
-        Me.Label37.Location = New System.Drawing.Point(6, 48)
-        Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(110, 18)
-        Me.Label37.TabIndex = 174
-        Me.Label37.Text = "Ball Control"
+        Me.Label1363.Location = New System.Drawing.Point(6, 48)
+        Me.Label1363.Name = "Label1363"
+        Me.Label1363.Size = New System.Drawing.Size(110, 18)
+        Me.Label1363.TabIndex = 201
+        Me.Label1363.Text = "Ball Control"
         '
-        'Label38
+        'Label1364
         '
-        Me.Label38.Location = New System.Drawing.Point(6, 74)
-        Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(110, 18)
-        Me.Label38.TabIndex = 175
-        Me.Label38.Text = "Dribbling"
+        Me.Label1364.Location = New System.Drawing.Point(6, 74)
+        Me.Label1364.Name = "Label1364"
+        Me.Label1364.Size = New System.Drawing.Size(110, 18)
+        Me.Label1364.TabIndex = 202
+        Me.Label1364.Text = "Dribbling"
         '
-        'Label32
+        'Label1365
         '
-        Me.Label32.Location = New System.Drawing.Point(6, 100)
-        Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(110, 18)
-        Me.Label32.TabIndex = 176
-        Me.Label32.Text = "Low Pass"
+        Me.Label1365.Location = New System.Drawing.Point(6, 100)
+        Me.Label1365.Name = "Label1365"
+        Me.Label1365.Size = New System.Drawing.Size(110, 18)
+        Me.Label1365.TabIndex = 203
+        Me.Label1365.Text = "Low Pass"
         '
-        'Label33
+        'Label1366
         '
-        Me.Label33.Location = New System.Drawing.Point(6, 126)
-        Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(110, 18)
-        Me.Label33.TabIndex = 177
-        Me.Label33.Text = "Lofted Pass"
+        Me.Label1366.Location = New System.Drawing.Point(6, 126)
+        Me.Label1366.Name = "Label1366"
+        Me.Label1366.Size = New System.Drawing.Size(110, 18)
+        Me.Label1366.TabIndex = 204
+        Me.Label1366.Text = "Lofted Pass"
         '
-        'Label34
+        'Label1367
         '
-        Me.Label34.Location = New System.Drawing.Point(6, 152)
-        Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(110, 18)
-        Me.Label34.TabIndex = 178
-        Me.Label34.Text = "Finishing"
+        Me.Label1367.Location = New System.Drawing.Point(6, 152)
+        Me.Label1367.Name = "Label1367"
+        Me.Label1367.Size = New System.Drawing.Size(110, 18)
+        Me.Label1367.TabIndex = 205
+        Me.Label1367.Text = "Finishing"
         '
-        'Label29
+        'Label1368
         '
-        Me.Label29.Location = New System.Drawing.Point(6, 178)
-        Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(110, 18)
-        Me.Label29.TabIndex = 179
-        Me.Label29.Text = "Place Kicking"
+        Me.Label1368.Location = New System.Drawing.Point(6, 178)
+        Me.Label1368.Name = "Label1368"
+        Me.Label1368.Size = New System.Drawing.Size(110, 18)
+        Me.Label1368.TabIndex = 206
+        Me.Label1368.Text = "Place Kicking"
         '
-        'Label30
+        'Label1369
         '
-        Me.Label30.Location = New System.Drawing.Point(6, 204)
-        Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(110, 18)
-        Me.Label30.TabIndex = 180
-        Me.Label30.Text = "Controlled Spin"
+        Me.Label1369.Location = New System.Drawing.Point(6, 204)
+        Me.Label1369.Name = "Label1369"
+        Me.Label1369.Size = New System.Drawing.Size(110, 18)
+        Me.Label1369.TabIndex = 207
+        Me.Label1369.Text = "Controlled Spin"
         '
-        'Label31
+        'Label413
         '
-        Me.Label31.Location = New System.Drawing.Point(6, 230)
-        Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(110, 18)
-        Me.Label31.TabIndex = 181
-        Me.Label31.Text = "Header"
+        Me.Label413.Location = New System.Drawing.Point(6, 230)
+        Me.Label413.Name = "Label413"
+        Me.Label413.Size = New System.Drawing.Size(110, 18)
+        Me.Label413.TabIndex = 208
+        Me.Label413.Text = "Header"
         '
-        'Label19
+        'Label411
         '
-        Me.Label19.Location = New System.Drawing.Point(6, 256)
-        Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(110, 18)
-        Me.Label19.TabIndex = 182
-        Me.Label19.Text = "Defensive Prowess"
+        Me.Label411.Location = New System.Drawing.Point(6, 256)
+        Me.Label411.Name = "Label411"
+        Me.Label411.Size = New System.Drawing.Size(110, 18)
+        Me.Label411.TabIndex = 209
+        Me.Label411.Text = "Defensive Prowess"
         '
-        'Label20
+        'Label1354
         '
-        Me.Label20.Location = New System.Drawing.Point(6, 282)
-        Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(110, 18)
-        Me.Label20.TabIndex = 183
-        Me.Label20.Text = "Ball Winning"
+        Me.Label1354.Location = New System.Drawing.Point(6, 282)
+        Me.Label1354.Name = "Label1354"
+        Me.Label1354.Size = New System.Drawing.Size(110, 18)
+        Me.Label1354.TabIndex = 210
+        Me.Label1354.Text = "Ball Winning"
         '
-        'Label21
+        'Label412
         '
-        Me.Label21.Location = New System.Drawing.Point(6, 308)
-        Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(110, 18)
-        Me.Label21.TabIndex = 184
-        Me.Label21.Text = "Kicking Power"
+        Me.Label412.Location = New System.Drawing.Point(6, 308)
+        Me.Label412.Name = "Label412"
+        Me.Label412.Size = New System.Drawing.Size(110, 18)
+        Me.Label412.TabIndex = 211
+        Me.Label412.Text = "Kicking Power"
         '
-        'Label22
+        'Label408
         '
-        Me.Label22.Location = New System.Drawing.Point(6, 334)
-        Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(110, 18)
-        Me.Label22.TabIndex = 185
-        Me.Label22.Text = "Speed"
+        Me.Label408.Location = New System.Drawing.Point(6, 334)
+        Me.Label408.Name = "Label408"
+        Me.Label408.Size = New System.Drawing.Size(110, 18)
+        Me.Label408.TabIndex = 212
+        Me.Label408.Text = "Speed"
         '
-        'Label23
+        'Label355
         '
-        Me.Label23.Location = New System.Drawing.Point(6, 360)
-        Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(110, 18)
-        Me.Label23.TabIndex = 186
-        Me.Label23.Text = "Explosive Power"
+        Me.Label355.Location = New System.Drawing.Point(6, 360)
+        Me.Label355.Name = "Label355"
+        Me.Label355.Size = New System.Drawing.Size(110, 18)
+        Me.Label355.TabIndex = 213
+        Me.Label355.Text = "Explosive Power"
         '
-        'Label24
+        'Label1313
         '
-        Me.Label24.Location = New System.Drawing.Point(6, 386)
-        Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(110, 18)
-        Me.Label24.TabIndex = 187
-        Me.Label24.Text = "Body Balance"
+        Me.Label1313.Location = New System.Drawing.Point(6, 386)
+        Me.Label1313.Name = "Label1313"
+        Me.Label1313.Size = New System.Drawing.Size(110, 18)
+        Me.Label1313.TabIndex = 214
+        Me.Label1313.Text = "Body Balance"
         '
-        'Label26
+        'Label1312
         '
-        Me.Label26.Location = New System.Drawing.Point(6, 412)
-        Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(110, 18)
-        Me.Label26.TabIndex = 188
-        Me.Label26.Text = "Jump"
+        Me.Label1312.Location = New System.Drawing.Point(6, 412)
+        Me.Label1312.Name = "Label1312"
+        Me.Label1312.Size = New System.Drawing.Size(110, 18)
+        Me.Label1312.TabIndex = 215
+        Me.Label1312.Text = "Jump"
         '
-        'Label14
+        'Label1311
         '
-        Me.Label14.Location = New System.Drawing.Point(6, 438)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(110, 18)
-        Me.Label14.TabIndex = 189
-        Me.Label14.Text = "Goalkeeping"
+        Me.Label1311.Location = New System.Drawing.Point(6, 438)
+        Me.Label1311.Name = "Label1311"
+        Me.Label1311.Size = New System.Drawing.Size(110, 18)
+        Me.Label1311.TabIndex = 216
+        Me.Label1311.Text = "Goalkeeping"
         '
-        'Label27
+        'Label1413
         '
-        Me.Label27.Location = New System.Drawing.Point(6, 464)
-        Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(110, 18)
-        Me.Label27.TabIndex = 190
-        Me.Label27.Text = "Saving"
+        Me.Label1413.Location = New System.Drawing.Point(6, 464)
+        Me.Label1413.Name = "Label1413"
+        Me.Label1413.Size = New System.Drawing.Size(110, 18)
+        Me.Label1413.TabIndex = 217
+        Me.Label1413.Text = "Saving"
         '
-        'Label40
+        'Label1414
         '
-        Me.Label40.Location = New System.Drawing.Point(6, 490)
-        Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(110, 18)
-        Me.Label40.TabIndex = 191
-        Me.Label40.Text = "Tenacity"
+        Me.Label1414.Location = New System.Drawing.Point(6, 490)
+        Me.Label1414.Name = "Label1414"
+        Me.Label1414.Size = New System.Drawing.Size(110, 18)
+        Me.Label1414.TabIndex = 218
+        Me.Label1414.Text = "Tenacity"
         '
-        'Label28
+        'Label1415
         '
-        Me.Label28.Location = New System.Drawing.Point(6, 516)
-        Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(110, 18)
-        Me.Label28.TabIndex = 192
-        Me.Label28.Text = "Stamina"
+        Me.Label1415.Location = New System.Drawing.Point(6, 516)
+        Me.Label1415.Name = "Label1415"
+        Me.Label1415.Size = New System.Drawing.Size(110, 18)
+        Me.Label1415.TabIndex = 219
+        Me.Label1415.Text = "Stamina"
         '
-        'Label39
+        'Label1416
         '
-        Me.Label39.Location = New System.Drawing.Point(6, 542)
-        Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(110, 18)
-        Me.Label39.TabIndex = 193
-        Me.Label39.Text = "Form"
+        Me.Label1416.Location = New System.Drawing.Point(6, 542)
+        Me.Label1416.Name = "Label1416"
+        Me.Label1416.Size = New System.Drawing.Size(110, 18)
+        Me.Label1416.TabIndex = 220
+        Me.Label1416.Text = "Form"
+        '
+        'Label1408
+        '
+        Me.Label1408.Location = New System.Drawing.Point(6, 568)
+        Me.Label1408.Name = "Label1408"
+        Me.Label1408.Size = New System.Drawing.Size(110, 18)
+        Me.Label1408.TabIndex = 221
+        Me.Label1408.Text = "Injury Resistance"
+        '
+        'Label1409
+        '
+        Me.Label1409.Location = New System.Drawing.Point(6, 594)
+        Me.Label1409.Name = "Label1409"
+        Me.Label1409.Size = New System.Drawing.Size(110, 18)
+        Me.Label1409.TabIndex = 222
+        Me.Label1409.Text = "Weak Foot Usage"
+        '
+        'Label1410
+        '
+        Me.Label1410.Location = New System.Drawing.Point(6, 620)
+        Me.Label1410.Name = "Label1410"
+        Me.Label1410.Size = New System.Drawing.Size(110, 18)
+        Me.Label1410.TabIndex = 223
+        Me.Label1410.Text = "Weak Foot Accuracy"
+        '
+        'Label1411
+        '
+        Me.Label1411.Location = New System.Drawing.Point(6, 646)
+        Me.Label1411.Name = "Label1411"
+        Me.Label1411.Size = New System.Drawing.Size(110, 18)
+        Me.Label1411.TabIndex = 224
+        Me.Label1411.Text = "Overall Rating"
+        '
+        'Label1412
+        '
+        Me.Label1412.Location = New System.Drawing.Point(6, 672)
+        Me.Label1412.Name = "Label1412"
+        Me.Label1412.Size = New System.Drawing.Size(110, 18)
+        Me.Label1412.TabIndex = 225
+        Me.Label1412.Text = "Step"
         '
         'GroupControl_Combinated_Ablity_Player
         '
@@ -2850,24 +3137,28 @@ Partial Class Players_2014_Form
         Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.TextBox_Free_Kick)
         Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.TextBox_Corner_Kick)
         Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.TextBox_Penalties)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label50)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label49)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label48)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label47)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label46)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label45)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label44)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label68)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label69)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label70)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label71)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label72)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label73)
-        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label74)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1395)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1378)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1379)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1387)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1388)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1389)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1390)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1391)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1392)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1393)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1394)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1361)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1274)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1282)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1353)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1283)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1370)
+        Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1371)
         Me.GroupControl_Combinated_Ablity_Player.Location = New System.Drawing.Point(338, 90)
         Me.GroupControl_Combinated_Ablity_Player.Name = "GroupControl_Combinated_Ablity_Player"
-        Me.GroupControl_Combinated_Ablity_Player.Size = New System.Drawing.Size(400, 470)
-        Me.GroupControl_Combinated_Ablity_Player.TabIndex = 194
+        Me.GroupControl_Combinated_Ablity_Player.Size = New System.Drawing.Size(514, 470)
+        Me.GroupControl_Combinated_Ablity_Player.TabIndex = 226
         Me.GroupControl_Combinated_Ablity_Player.Text = "Combined Abilities"
         '
         'TextBox_Scoring_Instinct
@@ -2875,7 +3166,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Scoring_Instinct.Location = New System.Drawing.Point(120, 20)
         Me.TextBox_Scoring_Instinct.Name = "TextBox_Scoring_Instinct"
         Me.TextBox_Scoring_Instinct.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Scoring_Instinct.TabIndex = 195
+        Me.TextBox_Scoring_Instinct.TabIndex = 227
         Me.TextBox_Scoring_Instinct.ReadOnly = True
         '
         'TextBox_Header
@@ -2883,7 +3174,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Header.Location = New System.Drawing.Point(120, 46)
         Me.TextBox_Header.Name = "TextBox_Header"
         Me.TextBox_Header.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Header.TabIndex = 196
+        Me.TextBox_Header.TabIndex = 228
         Me.TextBox_Header.ReadOnly = True
         '
         'TextBox_Ball_Retention
@@ -2891,7 +3182,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Ball_Retention.Location = New System.Drawing.Point(120, 72)
         Me.TextBox_Ball_Retention.Name = "TextBox_Ball_Retention"
         Me.TextBox_Ball_Retention.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Ball_Retention.TabIndex = 197
+        Me.TextBox_Ball_Retention.TabIndex = 229
         Me.TextBox_Ball_Retention.ReadOnly = True
         '
         'TextBox_Elusiveness
@@ -2899,7 +3190,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Elusiveness.Location = New System.Drawing.Point(120, 98)
         Me.TextBox_Elusiveness.Name = "TextBox_Elusiveness"
         Me.TextBox_Elusiveness.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Elusiveness.TabIndex = 198
+        Me.TextBox_Elusiveness.TabIndex = 230
         Me.TextBox_Elusiveness.ReadOnly = True
         '
         'TextBox_Dribble_Speed
@@ -2907,7 +3198,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Dribble_Speed.Location = New System.Drawing.Point(120, 124)
         Me.TextBox_Dribble_Speed.Name = "TextBox_Dribble_Speed"
         Me.TextBox_Dribble_Speed.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Dribble_Speed.TabIndex = 199
+        Me.TextBox_Dribble_Speed.TabIndex = 231
         Me.TextBox_Dribble_Speed.ReadOnly = True
         '
         'TextBox_Final_Ball
@@ -2915,7 +3206,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Final_Ball.Location = New System.Drawing.Point(120, 150)
         Me.TextBox_Final_Ball.Name = "TextBox_Final_Ball"
         Me.TextBox_Final_Ball.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Final_Ball.TabIndex = 200
+        Me.TextBox_Final_Ball.TabIndex = 232
         Me.TextBox_Final_Ball.ReadOnly = True
         '
         'TextBox_Vision
@@ -2923,7 +3214,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Vision.Location = New System.Drawing.Point(120, 176)
         Me.TextBox_Vision.Name = "TextBox_Vision"
         Me.TextBox_Vision.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Vision.TabIndex = 201
+        Me.TextBox_Vision.TabIndex = 233
         Me.TextBox_Vision.ReadOnly = True
         '
         'TextBox_Penetration
@@ -2931,7 +3222,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Penetration.Location = New System.Drawing.Point(120, 202)
         Me.TextBox_Penetration.Name = "TextBox_Penetration"
         Me.TextBox_Penetration.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Penetration.TabIndex = 202
+        Me.TextBox_Penetration.TabIndex = 234
         Me.TextBox_Penetration.ReadOnly = True
         '
         'TextBox_Work_Rate
@@ -2939,7 +3230,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Work_Rate.Location = New System.Drawing.Point(120, 228)
         Me.TextBox_Work_Rate.Name = "TextBox_Work_Rate"
         Me.TextBox_Work_Rate.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Work_Rate.TabIndex = 203
+        Me.TextBox_Work_Rate.TabIndex = 235
         Me.TextBox_Work_Rate.ReadOnly = True
         '
         'TextBox_Intercepting
@@ -2947,7 +3238,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Intercepting.Location = New System.Drawing.Point(120, 254)
         Me.TextBox_Intercepting.Name = "TextBox_Intercepting"
         Me.TextBox_Intercepting.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Intercepting.TabIndex = 204
+        Me.TextBox_Intercepting.TabIndex = 236
         Me.TextBox_Intercepting.ReadOnly = True
         '
         'TextBox_Physical_Strength
@@ -2955,7 +3246,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Physical_Strength.Location = New System.Drawing.Point(120, 280)
         Me.TextBox_Physical_Strength.Name = "TextBox_Physical_Strength"
         Me.TextBox_Physical_Strength.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Physical_Strength.TabIndex = 205
+        Me.TextBox_Physical_Strength.TabIndex = 237
         Me.TextBox_Physical_Strength.ReadOnly = True
         '
         'TextBox_Covering
@@ -2963,7 +3254,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Covering.Location = New System.Drawing.Point(120, 306)
         Me.TextBox_Covering.Name = "TextBox_Covering"
         Me.TextBox_Covering.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Covering.TabIndex = 206
+        Me.TextBox_Covering.TabIndex = 238
         Me.TextBox_Covering.ReadOnly = True
         '
         'TextBox_Strength_In_The_Air
@@ -2971,7 +3262,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Strength_In_The_Air.Location = New System.Drawing.Point(120, 332)
         Me.TextBox_Strength_In_The_Air.Name = "TextBox_Strength_In_The_Air"
         Me.TextBox_Strength_In_The_Air.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Strength_In_The_Air.TabIndex = 207
+        Me.TextBox_Strength_In_The_Air.TabIndex = 239
         Me.TextBox_Strength_In_The_Air.ReadOnly = True
         '
         'TextBox_Long_Ball_Accuracy
@@ -2979,152 +3270,184 @@ Partial Class Players_2014_Form
         Me.TextBox_Long_Ball_Accuracy.Location = New System.Drawing.Point(120, 358)
         Me.TextBox_Long_Ball_Accuracy.Name = "TextBox_Long_Ball_Accuracy"
         Me.TextBox_Long_Ball_Accuracy.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Long_Ball_Accuracy.TabIndex = 208
+        Me.TextBox_Long_Ball_Accuracy.TabIndex = 240
         Me.TextBox_Long_Ball_Accuracy.ReadOnly = True
         '
         'TextBox_Speed_And_Agility
         '
-        Me.TextBox_Speed_And_Agility.Location = New System.Drawing.Point(6, 384)
+        Me.TextBox_Speed_And_Agility.Location = New System.Drawing.Point(120, 384)
         Me.TextBox_Speed_And_Agility.Name = "TextBox_Speed_And_Agility"
         Me.TextBox_Speed_And_Agility.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Speed_And_Agility.TabIndex = 209
+        Me.TextBox_Speed_And_Agility.TabIndex = 241
         Me.TextBox_Speed_And_Agility.ReadOnly = True
         '
         'TextBox_Free_Kick
         '
-        Me.TextBox_Free_Kick.Location = New System.Drawing.Point(6, 410)
+        Me.TextBox_Free_Kick.Location = New System.Drawing.Point(120, 410)
         Me.TextBox_Free_Kick.Name = "TextBox_Free_Kick"
         Me.TextBox_Free_Kick.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Free_Kick.TabIndex = 210
+        Me.TextBox_Free_Kick.TabIndex = 242
         Me.TextBox_Free_Kick.ReadOnly = True
         '
         'TextBox_Corner_Kick
         '
-        Me.TextBox_Corner_Kick.Location = New System.Drawing.Point(6, 436)
+        Me.TextBox_Corner_Kick.Location = New System.Drawing.Point(120, 436)
         Me.TextBox_Corner_Kick.Name = "TextBox_Corner_Kick"
         Me.TextBox_Corner_Kick.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Corner_Kick.TabIndex = 211
+        Me.TextBox_Corner_Kick.TabIndex = 243
         Me.TextBox_Corner_Kick.ReadOnly = True
         '
         'TextBox_Penalties
         '
-        Me.TextBox_Penalties.Location = New System.Drawing.Point(262, 20)
+        Me.TextBox_Penalties.Location = New System.Drawing.Point(376, 20)
         Me.TextBox_Penalties.Name = "TextBox_Penalties"
         Me.TextBox_Penalties.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Penalties.TabIndex = 212
+        Me.TextBox_Penalties.TabIndex = 244
         Me.TextBox_Penalties.ReadOnly = True
         '
-        'Label50
+        'Label1395
         '
-        Me.Label50.Location = New System.Drawing.Point(6, 22)
-        Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(110, 18)
-        Me.Label50.TabIndex = 213
-        Me.Label50.Text = "Scoring Instinct"
+        Me.Label1395.Location = New System.Drawing.Point(6, 22)
+        Me.Label1395.Name = "Label1395"
+        Me.Label1395.Size = New System.Drawing.Size(110, 18)
+        Me.Label1395.TabIndex = 245
+        Me.Label1395.Text = "Scoring Instinct"
         '
-        'Label49
+        'Label1378
         '
-        Me.Label49.Location = New System.Drawing.Point(6, 48)
-        Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(110, 18)
-        Me.Label49.TabIndex = 214
-        Me.Label49.Text = "Header"
+        Me.Label1378.Location = New System.Drawing.Point(6, 48)
+        Me.Label1378.Name = "Label1378"
+        Me.Label1378.Size = New System.Drawing.Size(110, 18)
+        Me.Label1378.TabIndex = 246
+        Me.Label1378.Text = "Header"
         '
-        'Label48
+        'Label1379
         '
-        Me.Label48.Location = New System.Drawing.Point(6, 74)
-        Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(110, 18)
-        Me.Label48.TabIndex = 215
-        Me.Label48.Text = "Ball Retention"
+        Me.Label1379.Location = New System.Drawing.Point(6, 74)
+        Me.Label1379.Name = "Label1379"
+        Me.Label1379.Size = New System.Drawing.Size(110, 18)
+        Me.Label1379.TabIndex = 247
+        Me.Label1379.Text = "Ball Retention"
         '
-        'Label47
+        'Label1387
         '
-        Me.Label47.Location = New System.Drawing.Point(6, 100)
-        Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(110, 18)
-        Me.Label47.TabIndex = 216
-        Me.Label47.Text = "Elusiveness"
+        Me.Label1387.Location = New System.Drawing.Point(6, 100)
+        Me.Label1387.Name = "Label1387"
+        Me.Label1387.Size = New System.Drawing.Size(110, 18)
+        Me.Label1387.TabIndex = 248
+        Me.Label1387.Text = "Elusiveness"
         '
-        'Label46
+        'Label1388
         '
-        Me.Label46.Location = New System.Drawing.Point(6, 126)
-        Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(110, 18)
-        Me.Label46.TabIndex = 217
-        Me.Label46.Text = "Dribble Speed"
+        Me.Label1388.Location = New System.Drawing.Point(6, 126)
+        Me.Label1388.Name = "Label1388"
+        Me.Label1388.Size = New System.Drawing.Size(110, 18)
+        Me.Label1388.TabIndex = 249
+        Me.Label1388.Text = "Dribble Speed"
         '
-        'Label45
+        'Label1389
         '
-        Me.Label45.Location = New System.Drawing.Point(6, 152)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(110, 18)
-        Me.Label45.TabIndex = 218
-        Me.Label45.Text = "Final Ball"
+        Me.Label1389.Location = New System.Drawing.Point(6, 152)
+        Me.Label1389.Name = "Label1389"
+        Me.Label1389.Size = New System.Drawing.Size(110, 18)
+        Me.Label1389.TabIndex = 250
+        Me.Label1389.Text = "Final Ball"
         '
-        'Label44
+        'Label1390
         '
-        Me.Label44.Location = New System.Drawing.Point(6, 178)
-        Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(110, 18)
-        Me.Label44.TabIndex = 219
-        Me.Label44.Text = "Vision"
+        Me.Label1390.Location = New System.Drawing.Point(6, 178)
+        Me.Label1390.Name = "Label1390"
+        Me.Label1390.Size = New System.Drawing.Size(110, 18)
+        Me.Label1390.TabIndex = 251
+        Me.Label1390.Text = "Vision"
         '
-        'Label68
+        'Label1391
         '
-        Me.Label68.Location = New System.Drawing.Point(6, 204)
-        Me.Label68.Name = "Label68"
-        Me.Label68.Size = New System.Drawing.Size(110, 18)
-        Me.Label68.TabIndex = 220
-        Me.Label68.Text = "Penetration"
+        Me.Label1391.Location = New System.Drawing.Point(6, 204)
+        Me.Label1391.Name = "Label1391"
+        Me.Label1391.Size = New System.Drawing.Size(110, 18)
+        Me.Label1391.TabIndex = 252
+        Me.Label1391.Text = "Penetration"
         '
-        'Label69
+        'Label1392
         '
-        Me.Label69.Location = New System.Drawing.Point(6, 230)
-        Me.Label69.Name = "Label69"
-        Me.Label69.Size = New System.Drawing.Size(110, 18)
-        Me.Label69.TabIndex = 221
-        Me.Label69.Text = "Work Rate"
+        Me.Label1392.Location = New System.Drawing.Point(6, 230)
+        Me.Label1392.Name = "Label1392"
+        Me.Label1392.Size = New System.Drawing.Size(110, 18)
+        Me.Label1392.TabIndex = 253
+        Me.Label1392.Text = "Work Rate"
         '
-        'Label70
+        'Label1393
         '
-        Me.Label70.Location = New System.Drawing.Point(6, 256)
-        Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(110, 18)
-        Me.Label70.TabIndex = 222
-        Me.Label70.Text = "Intercepting"
+        Me.Label1393.Location = New System.Drawing.Point(6, 256)
+        Me.Label1393.Name = "Label1393"
+        Me.Label1393.Size = New System.Drawing.Size(110, 18)
+        Me.Label1393.TabIndex = 254
+        Me.Label1393.Text = "Intercepting"
         '
-        'Label71
+        'Label1394
         '
-        Me.Label71.Location = New System.Drawing.Point(6, 282)
-        Me.Label71.Name = "Label71"
-        Me.Label71.Size = New System.Drawing.Size(110, 18)
-        Me.Label71.TabIndex = 223
-        Me.Label71.Text = "Physical Strength"
+        Me.Label1394.Location = New System.Drawing.Point(6, 282)
+        Me.Label1394.Name = "Label1394"
+        Me.Label1394.Size = New System.Drawing.Size(110, 18)
+        Me.Label1394.TabIndex = 255
+        Me.Label1394.Text = "Physical Strength"
         '
-        'Label72
+        'Label1361
         '
-        Me.Label72.Location = New System.Drawing.Point(6, 308)
-        Me.Label72.Name = "Label72"
-        Me.Label72.Size = New System.Drawing.Size(110, 18)
-        Me.Label72.TabIndex = 224
-        Me.Label72.Text = "Covering"
+        Me.Label1361.Location = New System.Drawing.Point(6, 308)
+        Me.Label1361.Name = "Label1361"
+        Me.Label1361.Size = New System.Drawing.Size(110, 18)
+        Me.Label1361.TabIndex = 256
+        Me.Label1361.Text = "Covering"
         '
-        'Label73
+        'Label1274
         '
-        Me.Label73.Location = New System.Drawing.Point(6, 334)
-        Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(110, 18)
-        Me.Label73.TabIndex = 225
-        Me.Label73.Text = "Strength In The Air"
+        Me.Label1274.Location = New System.Drawing.Point(6, 334)
+        Me.Label1274.Name = "Label1274"
+        Me.Label1274.Size = New System.Drawing.Size(110, 18)
+        Me.Label1274.TabIndex = 257
+        Me.Label1274.Text = "Strength In The Air"
         '
-        'Label74
+        'Label1282
         '
-        Me.Label74.Location = New System.Drawing.Point(6, 360)
-        Me.Label74.Name = "Label74"
-        Me.Label74.Size = New System.Drawing.Size(110, 18)
-        Me.Label74.TabIndex = 226
-        Me.Label74.Text = "Long Ball Accuracy"
+        Me.Label1282.Location = New System.Drawing.Point(6, 360)
+        Me.Label1282.Name = "Label1282"
+        Me.Label1282.Size = New System.Drawing.Size(110, 18)
+        Me.Label1282.TabIndex = 258
+        Me.Label1282.Text = "Long Ball Accuracy"
+        '
+        'Label1353
+        '
+        Me.Label1353.Location = New System.Drawing.Point(6, 386)
+        Me.Label1353.Name = "Label1353"
+        Me.Label1353.Size = New System.Drawing.Size(110, 18)
+        Me.Label1353.TabIndex = 259
+        Me.Label1353.Text = "Speed And Agility"
+        '
+        'Label1283
+        '
+        Me.Label1283.Location = New System.Drawing.Point(6, 412)
+        Me.Label1283.Name = "Label1283"
+        Me.Label1283.Size = New System.Drawing.Size(110, 18)
+        Me.Label1283.TabIndex = 260
+        Me.Label1283.Text = "Free Kick"
+        '
+        'Label1370
+        '
+        Me.Label1370.Location = New System.Drawing.Point(6, 438)
+        Me.Label1370.Name = "Label1370"
+        Me.Label1370.Size = New System.Drawing.Size(110, 18)
+        Me.Label1370.TabIndex = 261
+        Me.Label1370.Text = "Corner Kick"
+        '
+        'Label1371
+        '
+        Me.Label1371.Location = New System.Drawing.Point(262, 22)
+        Me.Label1371.Name = "Label1371"
+        Me.Label1371.Size = New System.Drawing.Size(110, 18)
+        Me.Label1371.TabIndex = 262
+        Me.Label1371.Text = "Penalties"
         '
         'GroupControl_Combinated_Ablity_GK
         '
@@ -3141,22 +3464,23 @@ Partial Class Players_2014_Form
         Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.TextBox_One_On_One_GK)
         Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.TextBox_Handling_High_Balls_GK)
         Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.TextBox_Marauding_GK)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label76)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label77)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label78)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label79)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label80)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label81)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label82)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label83)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label89)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label90)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label91)
-        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label92)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1372)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1373)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1374)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1359)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1358)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1355)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1356)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1357)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1399)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1400)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1401)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1402)
+        Me.GroupControl_Combinated_Ablity_GK.Controls.Add(Me.Label1403)
         Me.GroupControl_Combinated_Ablity_GK.Location = New System.Drawing.Point(338, 90)
         Me.GroupControl_Combinated_Ablity_GK.Name = "GroupControl_Combinated_Ablity_GK"
         Me.GroupControl_Combinated_Ablity_GK.Size = New System.Drawing.Size(258, 366)
-        Me.GroupControl_Combinated_Ablity_GK.TabIndex = 227
+        Me.GroupControl_Combinated_Ablity_GK.TabIndex = 263
         Me.GroupControl_Combinated_Ablity_GK.Text = "Combined Abilities (GK)"
         Me.GroupControl_Combinated_Ablity_GK.Visible = False
         '
@@ -3165,7 +3489,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Penalties_GK.Location = New System.Drawing.Point(120, 20)
         Me.TextBox_Penalties_GK.Name = "TextBox_Penalties_GK"
         Me.TextBox_Penalties_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Penalties_GK.TabIndex = 228
+        Me.TextBox_Penalties_GK.TabIndex = 264
         Me.TextBox_Penalties_GK.ReadOnly = True
         '
         'TextBox_Corner_Kick_GK
@@ -3173,7 +3497,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Corner_Kick_GK.Location = New System.Drawing.Point(120, 46)
         Me.TextBox_Corner_Kick_GK.Name = "TextBox_Corner_Kick_GK"
         Me.TextBox_Corner_Kick_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Corner_Kick_GK.TabIndex = 229
+        Me.TextBox_Corner_Kick_GK.TabIndex = 265
         Me.TextBox_Corner_Kick_GK.ReadOnly = True
         '
         'TextBox_Free_Kick_GK
@@ -3181,7 +3505,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Free_Kick_GK.Location = New System.Drawing.Point(120, 72)
         Me.TextBox_Free_Kick_GK.Name = "TextBox_Free_Kick_GK"
         Me.TextBox_Free_Kick_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Free_Kick_GK.TabIndex = 230
+        Me.TextBox_Free_Kick_GK.TabIndex = 266
         Me.TextBox_Free_Kick_GK.ReadOnly = True
         '
         'TextBox_Speed_And_Agility_GK
@@ -3189,7 +3513,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Speed_And_Agility_GK.Location = New System.Drawing.Point(120, 98)
         Me.TextBox_Speed_And_Agility_GK.Name = "TextBox_Speed_And_Agility_GK"
         Me.TextBox_Speed_And_Agility_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Speed_And_Agility_GK.TabIndex = 231
+        Me.TextBox_Speed_And_Agility_GK.TabIndex = 267
         Me.TextBox_Speed_And_Agility_GK.ReadOnly = True
         '
         'TextBox_Long_Ball_Accuracy_GK
@@ -3197,7 +3521,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Long_Ball_Accuracy_GK.Location = New System.Drawing.Point(120, 124)
         Me.TextBox_Long_Ball_Accuracy_GK.Name = "TextBox_Long_Ball_Accuracy_GK"
         Me.TextBox_Long_Ball_Accuracy_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Long_Ball_Accuracy_GK.TabIndex = 232
+        Me.TextBox_Long_Ball_Accuracy_GK.TabIndex = 268
         Me.TextBox_Long_Ball_Accuracy_GK.ReadOnly = True
         '
         'TextBox_Strength_In_The_Air_GK
@@ -3205,7 +3529,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Strength_In_The_Air_GK.Location = New System.Drawing.Point(120, 150)
         Me.TextBox_Strength_In_The_Air_GK.Name = "TextBox_Strength_In_The_Air_GK"
         Me.TextBox_Strength_In_The_Air_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Strength_In_The_Air_GK.TabIndex = 233
+        Me.TextBox_Strength_In_The_Air_GK.TabIndex = 269
         Me.TextBox_Strength_In_The_Air_GK.ReadOnly = True
         '
         'TextBox_Covering_GK
@@ -3213,7 +3537,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Covering_GK.Location = New System.Drawing.Point(120, 176)
         Me.TextBox_Covering_GK.Name = "TextBox_Covering_GK"
         Me.TextBox_Covering_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Covering_GK.TabIndex = 234
+        Me.TextBox_Covering_GK.TabIndex = 270
         Me.TextBox_Covering_GK.ReadOnly = True
         '
         'TextBox_Physical_Strength_GK
@@ -3221,7 +3545,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Physical_Strength_GK.Location = New System.Drawing.Point(120, 202)
         Me.TextBox_Physical_Strength_GK.Name = "TextBox_Physical_Strength_GK"
         Me.TextBox_Physical_Strength_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Physical_Strength_GK.TabIndex = 235
+        Me.TextBox_Physical_Strength_GK.TabIndex = 271
         Me.TextBox_Physical_Strength_GK.ReadOnly = True
         '
         'TextBox_Consistency_GK
@@ -3229,7 +3553,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Consistency_GK.Location = New System.Drawing.Point(120, 228)
         Me.TextBox_Consistency_GK.Name = "TextBox_Consistency_GK"
         Me.TextBox_Consistency_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Consistency_GK.TabIndex = 236
+        Me.TextBox_Consistency_GK.TabIndex = 272
         Me.TextBox_Consistency_GK.ReadOnly = True
         '
         'TextBox_Outfield_Skills_GK
@@ -3237,7 +3561,7 @@ Partial Class Players_2014_Form
         Me.TextBox_Outfield_Skills_GK.Location = New System.Drawing.Point(120, 254)
         Me.TextBox_Outfield_Skills_GK.Name = "TextBox_Outfield_Skills_GK"
         Me.TextBox_Outfield_Skills_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Outfield_Skills_GK.TabIndex = 237
+        Me.TextBox_Outfield_Skills_GK.TabIndex = 273
         Me.TextBox_Outfield_Skills_GK.ReadOnly = True
         '
         'TextBox_One_On_One_GK
@@ -3245,7 +3569,7 @@ Partial Class Players_2014_Form
         Me.TextBox_One_On_One_GK.Location = New System.Drawing.Point(120, 280)
         Me.TextBox_One_On_One_GK.Name = "TextBox_One_On_One_GK"
         Me.TextBox_One_On_One_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_One_On_One_GK.TabIndex = 238
+        Me.TextBox_One_On_One_GK.TabIndex = 274
         Me.TextBox_One_On_One_GK.ReadOnly = True
         '
         'TextBox_Handling_High_Balls_GK
@@ -3253,126 +3577,129 @@ Partial Class Players_2014_Form
         Me.TextBox_Handling_High_Balls_GK.Location = New System.Drawing.Point(120, 306)
         Me.TextBox_Handling_High_Balls_GK.Name = "TextBox_Handling_High_Balls_GK"
         Me.TextBox_Handling_High_Balls_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Handling_High_Balls_GK.TabIndex = 239
+        Me.TextBox_Handling_High_Balls_GK.TabIndex = 275
         Me.TextBox_Handling_High_Balls_GK.ReadOnly = True
         '
         'TextBox_Marauding_GK
         '
-        Me.TextBox_Marauding_GK.Location = New System.Drawing.Point(6, 332)
+        Me.TextBox_Marauding_GK.Location = New System.Drawing.Point(120, 332)
         Me.TextBox_Marauding_GK.Name = "TextBox_Marauding_GK"
         Me.TextBox_Marauding_GK.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Marauding_GK.TabIndex = 240
+        Me.TextBox_Marauding_GK.TabIndex = 276
         Me.TextBox_Marauding_GK.ReadOnly = True
         '
-        'Label76
+        'Label1372
         '
-        Me.Label76.Location = New System.Drawing.Point(6, 22)
-        Me.Label76.Name = "Label76"
-        Me.Label76.Size = New System.Drawing.Size(110, 18)
-        Me.Label76.TabIndex = 241
-        Me.Label76.Text = "Penalties GK"
+        Me.Label1372.Location = New System.Drawing.Point(6, 22)
+        Me.Label1372.Name = "Label1372"
+        Me.Label1372.Size = New System.Drawing.Size(110, 18)
+        Me.Label1372.TabIndex = 277
+        Me.Label1372.Text = "Penalties GK"
         '
-        'Label77
+        'Label1373
         '
-        Me.Label77.Location = New System.Drawing.Point(6, 48)
-        Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(110, 18)
-        Me.Label77.TabIndex = 242
-        Me.Label77.Text = "Corner Kick GK"
+        Me.Label1373.Location = New System.Drawing.Point(6, 48)
+        Me.Label1373.Name = "Label1373"
+        Me.Label1373.Size = New System.Drawing.Size(110, 18)
+        Me.Label1373.TabIndex = 278
+        Me.Label1373.Text = "Corner Kick GK"
         '
-        'Label78
+        'Label1374
         '
-        Me.Label78.Location = New System.Drawing.Point(6, 74)
-        Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(110, 18)
-        Me.Label78.TabIndex = 243
-        Me.Label78.Text = "Free Kick GK"
+        Me.Label1374.Location = New System.Drawing.Point(6, 74)
+        Me.Label1374.Name = "Label1374"
+        Me.Label1374.Size = New System.Drawing.Size(110, 18)
+        Me.Label1374.TabIndex = 279
+        Me.Label1374.Text = "Free Kick GK"
         '
-        'Label79
+        'Label1359
         '
-        Me.Label79.Location = New System.Drawing.Point(6, 100)
-        Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(110, 18)
-        Me.Label79.TabIndex = 244
-        Me.Label79.Text = "Speed And Agility GK"
+        Me.Label1359.Location = New System.Drawing.Point(6, 100)
+        Me.Label1359.Name = "Label1359"
+        Me.Label1359.Size = New System.Drawing.Size(110, 18)
+        Me.Label1359.TabIndex = 280
+        Me.Label1359.Text = "Speed And Agility GK"
         '
-        'Label80
+        'Label1358
         '
-        Me.Label80.Location = New System.Drawing.Point(6, 126)
-        Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(110, 18)
-        Me.Label80.TabIndex = 245
-        Me.Label80.Text = "Long Ball Accuracy GK"
+        Me.Label1358.Location = New System.Drawing.Point(6, 126)
+        Me.Label1358.Name = "Label1358"
+        Me.Label1358.Size = New System.Drawing.Size(110, 18)
+        Me.Label1358.TabIndex = 281
+        Me.Label1358.Text = "Long Ball Accuracy GK"
         '
-        'Label81
+        'Label1355
         '
-        Me.Label81.Location = New System.Drawing.Point(6, 152)
-        Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(110, 18)
-        Me.Label81.TabIndex = 246
-        Me.Label81.Text = "Strength In The Air GK"
+        Me.Label1355.Location = New System.Drawing.Point(6, 152)
+        Me.Label1355.Name = "Label1355"
+        Me.Label1355.Size = New System.Drawing.Size(110, 18)
+        Me.Label1355.TabIndex = 282
+        Me.Label1355.Text = "Strength In The Air GK"
         '
-        'Label82
+        'Label1356
         '
-        Me.Label82.Location = New System.Drawing.Point(6, 178)
-        Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(110, 18)
-        Me.Label82.TabIndex = 247
-        Me.Label82.Text = "Covering GK"
+        Me.Label1356.Location = New System.Drawing.Point(6, 178)
+        Me.Label1356.Name = "Label1356"
+        Me.Label1356.Size = New System.Drawing.Size(110, 18)
+        Me.Label1356.TabIndex = 283
+        Me.Label1356.Text = "Covering GK"
         '
-        'Label83
+        'Label1357
         '
-        Me.Label83.Location = New System.Drawing.Point(6, 204)
-        Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(110, 18)
-        Me.Label83.TabIndex = 248
-        Me.Label83.Text = "Physical Strength GK"
+        Me.Label1357.Location = New System.Drawing.Point(6, 204)
+        Me.Label1357.Name = "Label1357"
+        Me.Label1357.Size = New System.Drawing.Size(110, 18)
+        Me.Label1357.TabIndex = 284
+        Me.Label1357.Text = "Physical Strength GK"
         '
-        'Label89
+        'Label1399
         '
-        Me.Label89.Location = New System.Drawing.Point(6, 230)
-        Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(110, 18)
-        Me.Label89.TabIndex = 249
-        Me.Label89.Text = "Consistency GK"
+        Me.Label1399.Location = New System.Drawing.Point(6, 230)
+        Me.Label1399.Name = "Label1399"
+        Me.Label1399.Size = New System.Drawing.Size(110, 18)
+        Me.Label1399.TabIndex = 285
+        Me.Label1399.Text = "Consistency GK"
         '
-        'Label90
+        'Label1400
         '
-        Me.Label90.Location = New System.Drawing.Point(6, 256)
-        Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(110, 18)
-        Me.Label90.TabIndex = 250
-        Me.Label90.Text = "Outfield Skills GK"
+        Me.Label1400.Location = New System.Drawing.Point(6, 256)
+        Me.Label1400.Name = "Label1400"
+        Me.Label1400.Size = New System.Drawing.Size(110, 18)
+        Me.Label1400.TabIndex = 286
+        Me.Label1400.Text = "Outfield Skills GK"
         '
-        'Label91
+        'Label1401
         '
-        Me.Label91.Location = New System.Drawing.Point(6, 282)
-        Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(110, 18)
-        Me.Label91.TabIndex = 251
-        Me.Label91.Text = "One On One GK"
+        Me.Label1401.Location = New System.Drawing.Point(6, 282)
+        Me.Label1401.Name = "Label1401"
+        Me.Label1401.Size = New System.Drawing.Size(110, 18)
+        Me.Label1401.TabIndex = 287
+        Me.Label1401.Text = "One On One GK"
         '
-        'Label92
+        'Label1402
         '
-        Me.Label92.Location = New System.Drawing.Point(6, 308)
-        Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(110, 18)
-        Me.Label92.TabIndex = 252
-        Me.Label92.Text = "Handling High Balls GK"
+        Me.Label1402.Location = New System.Drawing.Point(6, 308)
+        Me.Label1402.Name = "Label1402"
+        Me.Label1402.Size = New System.Drawing.Size(110, 18)
+        Me.Label1402.TabIndex = 288
+        Me.Label1402.Text = "Handling High Balls GK"
+        '
+        'Label1403
+        '
+        Me.Label1403.Location = New System.Drawing.Point(6, 334)
+        Me.Label1403.Name = "Label1403"
+        Me.Label1403.Size = New System.Drawing.Size(110, 18)
+        Me.Label1403.TabIndex = 289
+        Me.Label1403.Text = "Marauding GK"
         '
         'GroupControl9
         '
         Me.GroupControl9.Controls.Add(Me.ComboBox_Playing_Styles)
-        Me.GroupControl9.Controls.Add(Me.Label75)
-        Me.GroupControl9.Controls.Add(Me.Label56)
-        Me.GroupControl9.Controls.Add(Me.Label61)
-        Me.GroupControl9.Controls.Add(Me.Label65)
-        Me.GroupControl9.Controls.Add(Me.Label66)
-        Me.GroupControl9.Controls.Add(Me.Label67)
+        Me.GroupControl9.Controls.Add(Me.Label1404)
         Me.GroupControl9.Location = New System.Drawing.Point(338, 6)
         Me.GroupControl9.Name = "GroupControl9"
         Me.GroupControl9.Size = New System.Drawing.Size(288, 55)
-        Me.GroupControl9.TabIndex = 253
+        Me.GroupControl9.TabIndex = 290
         Me.GroupControl9.Text = "Playing Style"
         '
         'ComboBox_Playing_Styles
@@ -3380,57 +3707,17 @@ Partial Class Players_2014_Form
         Me.ComboBox_Playing_Styles.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Playing_Styles.Name = "ComboBox_Playing_Styles"
         Me.ComboBox_Playing_Styles.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Playing_Styles.TabIndex = 254
+        Me.ComboBox_Playing_Styles.TabIndex = 291
         Me.ComboBox_Playing_Styles.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Playing_Styles.Items.AddRange(New Object() {"None", "Goal Poacher", "Dummy Runner", "Fox In The Box", "Prolific Winger", "Classic n°10", "Hole Player", "Box-To-Box", "Anchor Man", "The Destroyer", "Extra Frontman", "Offensive Full-Back", "Defensive Full-Back", "Target Man", "Creative Playmaker", "The Instigator", "Solid Player", "Offensive Goalkeeper", "Defensive Goalkeeper"})
         '
-        'Label75
+        'Label1404
         '
-        Me.Label75.Location = New System.Drawing.Point(6, 22)
-        Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(120, 18)
-        Me.Label75.TabIndex = 255
-        Me.Label75.Text = "Playing Styles"
-        '
-        'Label56
-        '
-        Me.Label56.Location = New System.Drawing.Point(6, 47)
-        Me.Label56.Name = "Label56"
-        Me.Label56.Size = New System.Drawing.Size(120, 18)
-        Me.Label56.TabIndex = 256
-        Me.Label56.Text = ""
-        '
-        'Label61
-        '
-        Me.Label61.Location = New System.Drawing.Point(6, 47)
-        Me.Label61.Name = "Label61"
-        Me.Label61.Size = New System.Drawing.Size(120, 18)
-        Me.Label61.TabIndex = 257
-        Me.Label61.Text = ""
-        '
-        'Label65
-        '
-        Me.Label65.Location = New System.Drawing.Point(6, 47)
-        Me.Label65.Name = "Label65"
-        Me.Label65.Size = New System.Drawing.Size(120, 18)
-        Me.Label65.TabIndex = 258
-        Me.Label65.Text = ""
-        '
-        'Label66
-        '
-        Me.Label66.Location = New System.Drawing.Point(6, 47)
-        Me.Label66.Name = "Label66"
-        Me.Label66.Size = New System.Drawing.Size(120, 18)
-        Me.Label66.TabIndex = 259
-        Me.Label66.Text = ""
-        '
-        'Label67
-        '
-        Me.Label67.Location = New System.Drawing.Point(6, 47)
-        Me.Label67.Name = "Label67"
-        Me.Label67.Size = New System.Drawing.Size(120, 18)
-        Me.Label67.TabIndex = 260
-        Me.Label67.Text = ""
+        Me.Label1404.Location = New System.Drawing.Point(6, 22)
+        Me.Label1404.Name = "Label1404"
+        Me.Label1404.Size = New System.Drawing.Size(120, 18)
+        Me.Label1404.TabIndex = 292
+        Me.Label1404.Text = "Playing Styles"
         '
         'GroupControl1
         '
@@ -3444,7 +3731,7 @@ Partial Class Players_2014_Form
         Me.GroupControl1.Location = New System.Drawing.Point(760, 6)
         Me.GroupControl1.Name = "GroupControl1"
         Me.GroupControl1.Size = New System.Drawing.Size(164, 210)
-        Me.GroupControl1.TabIndex = 261
+        Me.GroupControl1.TabIndex = 293
         Me.GroupControl1.Text = "COM Playing Styles"
         '
         'CheckEdit_Trickster
@@ -3452,7 +3739,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Trickster.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_Trickster.Name = "CheckEdit_Trickster"
         Me.CheckEdit_Trickster.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Trickster.TabIndex = 262
+        Me.CheckEdit_Trickster.TabIndex = 294
         Me.CheckEdit_Trickster.Text = "Trickster"
         '
         'CheckEdit_Mazing_Run
@@ -3460,7 +3747,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Mazing_Run.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Mazing_Run.Name = "CheckEdit_Mazing_Run"
         Me.CheckEdit_Mazing_Run.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Mazing_Run.TabIndex = 263
+        Me.CheckEdit_Mazing_Run.TabIndex = 295
         Me.CheckEdit_Mazing_Run.Text = "Mazing Run"
         '
         'CheckEdit_Speeding_Bullet
@@ -3468,7 +3755,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Speeding_Bullet.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_Speeding_Bullet.Name = "CheckEdit_Speeding_Bullet"
         Me.CheckEdit_Speeding_Bullet.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Speeding_Bullet.TabIndex = 264
+        Me.CheckEdit_Speeding_Bullet.TabIndex = 296
         Me.CheckEdit_Speeding_Bullet.Text = "Speeding Bullet"
         '
         'CheckEdit_Incisive_Run
@@ -3476,7 +3763,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Incisive_Run.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Incisive_Run.Name = "CheckEdit_Incisive_Run"
         Me.CheckEdit_Incisive_Run.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Incisive_Run.TabIndex = 265
+        Me.CheckEdit_Incisive_Run.TabIndex = 297
         Me.CheckEdit_Incisive_Run.Text = "Incisive Run"
         '
         'CheckEdit_Long_Ball_Expert
@@ -3484,7 +3771,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Long_Ball_Expert.Location = New System.Drawing.Point(6, 124)
         Me.CheckEdit_Long_Ball_Expert.Name = "CheckEdit_Long_Ball_Expert"
         Me.CheckEdit_Long_Ball_Expert.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Long_Ball_Expert.TabIndex = 266
+        Me.CheckEdit_Long_Ball_Expert.TabIndex = 298
         Me.CheckEdit_Long_Ball_Expert.Text = "Long Ball Expert"
         '
         'CheckEdit_Early_Cross
@@ -3492,7 +3779,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Early_Cross.Location = New System.Drawing.Point(6, 150)
         Me.CheckEdit_Early_Cross.Name = "CheckEdit_Early_Cross"
         Me.CheckEdit_Early_Cross.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Early_Cross.TabIndex = 267
+        Me.CheckEdit_Early_Cross.TabIndex = 299
         Me.CheckEdit_Early_Cross.Text = "Early Cross"
         '
         'CheckEdit_Long_Ranger
@@ -3500,7 +3787,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Long_Ranger.Location = New System.Drawing.Point(6, 176)
         Me.CheckEdit_Long_Ranger.Name = "CheckEdit_Long_Ranger"
         Me.CheckEdit_Long_Ranger.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Long_Ranger.TabIndex = 268
+        Me.CheckEdit_Long_Ranger.TabIndex = 300
         Me.CheckEdit_Long_Ranger.Text = "Long Ranger"
         '
         'GroupControl5
@@ -3512,7 +3799,7 @@ Partial Class Players_2014_Form
         Me.GroupControl5.Location = New System.Drawing.Point(932, 6)
         Me.GroupControl5.Name = "GroupControl5"
         Me.GroupControl5.Size = New System.Drawing.Size(164, 132)
-        Me.GroupControl5.TabIndex = 269
+        Me.GroupControl5.TabIndex = 301
         Me.GroupControl5.Text = "Player Skills"
         '
         'CheckEdit_Pinpoint_Crossing
@@ -3520,7 +3807,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Pinpoint_Crossing.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_Pinpoint_Crossing.Name = "CheckEdit_Pinpoint_Crossing"
         Me.CheckEdit_Pinpoint_Crossing.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Pinpoint_Crossing.TabIndex = 270
+        Me.CheckEdit_Pinpoint_Crossing.TabIndex = 302
         Me.CheckEdit_Pinpoint_Crossing.Text = "Pinpoint Crossing"
         '
         'CheckEdit_Captaincy
@@ -3528,7 +3815,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Captaincy.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Captaincy.Name = "CheckEdit_Captaincy"
         Me.CheckEdit_Captaincy.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Captaincy.TabIndex = 271
+        Me.CheckEdit_Captaincy.TabIndex = 303
         Me.CheckEdit_Captaincy.Text = "Captaincy"
         '
         'CheckEdit_Flip_Flap
@@ -3536,7 +3823,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Flip_Flap.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_Flip_Flap.Name = "CheckEdit_Flip_Flap"
         Me.CheckEdit_Flip_Flap.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Flip_Flap.TabIndex = 272
+        Me.CheckEdit_Flip_Flap.TabIndex = 304
         Me.CheckEdit_Flip_Flap.Text = "Flip Flap"
         '
         'CheckEdit_Marseille_Turn
@@ -3544,7 +3831,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Marseille_Turn.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Marseille_Turn.Name = "CheckEdit_Marseille_Turn"
         Me.CheckEdit_Marseille_Turn.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Marseille_Turn.TabIndex = 273
+        Me.CheckEdit_Marseille_Turn.TabIndex = 305
         Me.CheckEdit_Marseille_Turn.Text = "Marseille Turn"
         '
         'GroupControl13
@@ -3556,7 +3843,7 @@ Partial Class Players_2014_Form
         Me.GroupControl13.Location = New System.Drawing.Point(760, 224)
         Me.GroupControl13.Name = "GroupControl13"
         Me.GroupControl13.Size = New System.Drawing.Size(164, 132)
-        Me.GroupControl13.TabIndex = 274
+        Me.GroupControl13.TabIndex = 306
         Me.GroupControl13.Text = "Player Skills"
         '
         'CheckEdit_Long_Range_Drive
@@ -3564,7 +3851,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Long_Range_Drive.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_Long_Range_Drive.Name = "CheckEdit_Long_Range_Drive"
         Me.CheckEdit_Long_Range_Drive.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Long_Range_Drive.TabIndex = 275
+        Me.CheckEdit_Long_Range_Drive.TabIndex = 307
         Me.CheckEdit_Long_Range_Drive.Text = "Long Range Drive"
         '
         'CheckEdit_Low_Punt_Trajectory
@@ -3572,7 +3859,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Low_Punt_Trajectory.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Low_Punt_Trajectory.Name = "CheckEdit_Low_Punt_Trajectory"
         Me.CheckEdit_Low_Punt_Trajectory.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Low_Punt_Trajectory.TabIndex = 276
+        Me.CheckEdit_Low_Punt_Trajectory.TabIndex = 308
         Me.CheckEdit_Low_Punt_Trajectory.Text = "Low Punt Trajectory"
         '
         'CheckEdit_Long_Throw
@@ -3580,7 +3867,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Long_Throw.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_Long_Throw.Name = "CheckEdit_Long_Throw"
         Me.CheckEdit_Long_Throw.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Long_Throw.TabIndex = 277
+        Me.CheckEdit_Long_Throw.TabIndex = 309
         Me.CheckEdit_Long_Throw.Text = "Long Throw"
         '
         'CheckEdit_Outside_Curler
@@ -3588,7 +3875,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Outside_Curler.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Outside_Curler.Name = "CheckEdit_Outside_Curler"
         Me.CheckEdit_Outside_Curler.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Outside_Curler.TabIndex = 278
+        Me.CheckEdit_Outside_Curler.TabIndex = 310
         Me.CheckEdit_Outside_Curler.Text = "Outside Curler"
         '
         'GroupControl14
@@ -3600,7 +3887,7 @@ Partial Class Players_2014_Form
         Me.GroupControl14.Location = New System.Drawing.Point(932, 224)
         Me.GroupControl14.Name = "GroupControl14"
         Me.GroupControl14.Size = New System.Drawing.Size(164, 132)
-        Me.GroupControl14.TabIndex = 279
+        Me.GroupControl14.TabIndex = 311
         Me.GroupControl14.Text = "Player Skills"
         '
         'CheckEdit_One_Touch_Pass
@@ -3608,7 +3895,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_One_Touch_Pass.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_One_Touch_Pass.Name = "CheckEdit_One_Touch_Pass"
         Me.CheckEdit_One_Touch_Pass.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_One_Touch_Pass.TabIndex = 280
+        Me.CheckEdit_One_Touch_Pass.TabIndex = 312
         Me.CheckEdit_One_Touch_Pass.Text = "One Touch Pass"
         '
         'CheckEdit_Super_Sub
@@ -3616,7 +3903,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Super_Sub.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Super_Sub.Name = "CheckEdit_Super_Sub"
         Me.CheckEdit_Super_Sub.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Super_Sub.TabIndex = 281
+        Me.CheckEdit_Super_Sub.TabIndex = 313
         Me.CheckEdit_Super_Sub.Text = "Super Sub"
         '
         'CheckEdit_Scissors_Feint
@@ -3624,7 +3911,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Scissors_Feint.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_Scissors_Feint.Name = "CheckEdit_Scissors_Feint"
         Me.CheckEdit_Scissors_Feint.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Scissors_Feint.TabIndex = 282
+        Me.CheckEdit_Scissors_Feint.TabIndex = 314
         Me.CheckEdit_Scissors_Feint.Text = "Scissors Feint"
         '
         'CheckEdit_Track_Back
@@ -3632,7 +3919,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Track_Back.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Track_Back.Name = "CheckEdit_Track_Back"
         Me.CheckEdit_Track_Back.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Track_Back.TabIndex = 283
+        Me.CheckEdit_Track_Back.TabIndex = 315
         Me.CheckEdit_Track_Back.Text = "Track Back"
         '
         'GroupControl15
@@ -3644,7 +3931,7 @@ Partial Class Players_2014_Form
         Me.GroupControl15.Location = New System.Drawing.Point(760, 364)
         Me.GroupControl15.Name = "GroupControl15"
         Me.GroupControl15.Size = New System.Drawing.Size(164, 132)
-        Me.GroupControl15.TabIndex = 284
+        Me.GroupControl15.TabIndex = 316
         Me.GroupControl15.Text = "Player Skills"
         '
         'CheckEdit_Precise_Touch
@@ -3652,7 +3939,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Precise_Touch.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_Precise_Touch.Name = "CheckEdit_Precise_Touch"
         Me.CheckEdit_Precise_Touch.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Precise_Touch.TabIndex = 285
+        Me.CheckEdit_Precise_Touch.TabIndex = 317
         Me.CheckEdit_Precise_Touch.Text = "Precise Touch"
         '
         'CheckEdit_Acrobatic_Finishing
@@ -3660,7 +3947,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Acrobatic_Finishing.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Acrobatic_Finishing.Name = "CheckEdit_Acrobatic_Finishing"
         Me.CheckEdit_Acrobatic_Finishing.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Acrobatic_Finishing.TabIndex = 286
+        Me.CheckEdit_Acrobatic_Finishing.TabIndex = 318
         Me.CheckEdit_Acrobatic_Finishing.Text = "Acrobatic Finishing"
         '
         'CheckEdit_GK_Long_Throw
@@ -3668,7 +3955,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_GK_Long_Throw.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_GK_Long_Throw.Name = "CheckEdit_GK_Long_Throw"
         Me.CheckEdit_GK_Long_Throw.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_GK_Long_Throw.TabIndex = 287
+        Me.CheckEdit_GK_Long_Throw.TabIndex = 319
         Me.CheckEdit_GK_Long_Throw.Text = "GK Long Throw"
         '
         'CheckEdit_Weighted_Pass
@@ -3676,7 +3963,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Weighted_Pass.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Weighted_Pass.Name = "CheckEdit_Weighted_Pass"
         Me.CheckEdit_Weighted_Pass.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Weighted_Pass.TabIndex = 288
+        Me.CheckEdit_Weighted_Pass.TabIndex = 320
         Me.CheckEdit_Weighted_Pass.Text = "Weighted Pass"
         '
         'GroupControl16
@@ -3688,7 +3975,7 @@ Partial Class Players_2014_Form
         Me.GroupControl16.Location = New System.Drawing.Point(932, 364)
         Me.GroupControl16.Name = "GroupControl16"
         Me.GroupControl16.Size = New System.Drawing.Size(164, 132)
-        Me.GroupControl16.TabIndex = 289
+        Me.GroupControl16.TabIndex = 321
         Me.GroupControl16.Text = "Player Skills"
         '
         'CheckEdit_First_Time_Shot
@@ -3696,7 +3983,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_First_Time_Shot.Location = New System.Drawing.Point(6, 20)
         Me.CheckEdit_First_Time_Shot.Name = "CheckEdit_First_Time_Shot"
         Me.CheckEdit_First_Time_Shot.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_First_Time_Shot.TabIndex = 290
+        Me.CheckEdit_First_Time_Shot.TabIndex = 322
         Me.CheckEdit_First_Time_Shot.Text = "First Time Shot"
         '
         'CheckEdit_Man_Marking
@@ -3704,7 +3991,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Man_Marking.Location = New System.Drawing.Point(6, 46)
         Me.CheckEdit_Man_Marking.Name = "CheckEdit_Man_Marking"
         Me.CheckEdit_Man_Marking.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Man_Marking.TabIndex = 291
+        Me.CheckEdit_Man_Marking.TabIndex = 323
         Me.CheckEdit_Man_Marking.Text = "Man Marking"
         '
         'CheckEdit_Knuckle_Shot
@@ -3712,7 +3999,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Knuckle_Shot.Location = New System.Drawing.Point(6, 72)
         Me.CheckEdit_Knuckle_Shot.Name = "CheckEdit_Knuckle_Shot"
         Me.CheckEdit_Knuckle_Shot.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Knuckle_Shot.TabIndex = 292
+        Me.CheckEdit_Knuckle_Shot.TabIndex = 324
         Me.CheckEdit_Knuckle_Shot.Text = "Knuckle Shot"
         '
         'CheckEdit_Sombrero
@@ -3720,7 +4007,7 @@ Partial Class Players_2014_Form
         Me.CheckEdit_Sombrero.Location = New System.Drawing.Point(6, 98)
         Me.CheckEdit_Sombrero.Name = "CheckEdit_Sombrero"
         Me.CheckEdit_Sombrero.Size = New System.Drawing.Size(150, 20)
-        Me.CheckEdit_Sombrero.TabIndex = 293
+        Me.CheckEdit_Sombrero.TabIndex = 325
         Me.CheckEdit_Sombrero.Text = "Sombrero"
         '
         'GroupControl21
@@ -3729,7 +4016,7 @@ Partial Class Players_2014_Form
         Me.GroupControl21.Location = New System.Drawing.Point(1104, 364)
         Me.GroupControl21.Name = "GroupControl21"
         Me.GroupControl21.Size = New System.Drawing.Size(134, 54)
-        Me.GroupControl21.TabIndex = 294
+        Me.GroupControl21.TabIndex = 326
         Me.GroupControl21.Text = "Skill Cards"
         '
         'Label_Remind_Cards
@@ -3737,7 +4024,7 @@ Partial Class Players_2014_Form
         Me.Label_Remind_Cards.Location = New System.Drawing.Point(6, 20)
         Me.Label_Remind_Cards.Name = "Label_Remind_Cards"
         Me.Label_Remind_Cards.Size = New System.Drawing.Size(120, 20)
-        Me.Label_Remind_Cards.TabIndex = 295
+        Me.Label_Remind_Cards.TabIndex = 327
         Me.Label_Remind_Cards.Text = "0/16"
         '
         'TabPage6
@@ -3753,7 +4040,7 @@ Partial Class Players_2014_Form
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
         Me.TabPage6.Size = New System.Drawing.Size(1254, 1135)
-        Me.TabPage6.TabIndex = 296
+        Me.TabPage6.TabIndex = 328
         Me.TabPage6.AutoScroll = True
         Me.TabPage6.Text = "Appearance"
         Me.TabPage6.UseVisualStyleBackColor = True
@@ -3762,11 +4049,11 @@ Partial Class Players_2014_Form
         '
         Me.GroupControl3.Controls.Add(Me.ComboBox_Accessories_Mode)
         Me.GroupControl3.Controls.Add(Me.BtnSave_Appearance)
-        Me.GroupControl3.Controls.Add(Me.Label95)
+        Me.GroupControl3.Controls.Add(Me.Label1405)
         Me.GroupControl3.Location = New System.Drawing.Point(6, 6)
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(288, 84)
-        Me.GroupControl3.TabIndex = 297
+        Me.GroupControl3.TabIndex = 329
         Me.GroupControl3.Text = "Appearance"
         '
         'ComboBox_Accessories_Mode
@@ -3774,7 +4061,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Accessories_Mode.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Accessories_Mode.Name = "ComboBox_Accessories_Mode"
         Me.ComboBox_Accessories_Mode.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Accessories_Mode.TabIndex = 298
+        Me.ComboBox_Accessories_Mode.TabIndex = 330
         Me.ComboBox_Accessories_Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Accessories_Mode.Items.AddRange(New Object() {"Default", "Custom"})
         '
@@ -3783,30 +4070,28 @@ Partial Class Players_2014_Form
         Me.BtnSave_Appearance.Location = New System.Drawing.Point(6, 47)
         Me.BtnSave_Appearance.Name = "BtnSave_Appearance"
         Me.BtnSave_Appearance.Size = New System.Drawing.Size(90, 23)
-        Me.BtnSave_Appearance.TabIndex = 299
+        Me.BtnSave_Appearance.TabIndex = 331
         Me.BtnSave_Appearance.Text = "Save"
         Me.BtnSave_Appearance.UseVisualStyleBackColor = True
         '
-        'Label95
+        'Label1405
         '
-        Me.Label95.Location = New System.Drawing.Point(6, 22)
-        Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(120, 18)
-        Me.Label95.TabIndex = 300
-        Me.Label95.Text = "Accessories Mode"
+        Me.Label1405.Location = New System.Drawing.Point(6, 22)
+        Me.Label1405.Name = "Label1405"
+        Me.Label1405.Size = New System.Drawing.Size(120, 18)
+        Me.Label1405.TabIndex = 332
+        Me.Label1405.Text = "Accessories Mode"
         '
         'GroupControl_Boots
         '
         Me.GroupControl_Boots.Controls.Add(Me.ToolStrip3)
         Me.GroupControl_Boots.Controls.Add(Me.ComboBox_Boots_Player)
         Me.GroupControl_Boots.Controls.Add(Me.PictureBoxBoots)
-        Me.GroupControl_Boots.Controls.Add(Me.Label1310)
-        Me.GroupControl_Boots.Controls.Add(Me.Label1309)
-        Me.GroupControl_Boots.Controls.Add(Me.Label1288)
+        Me.GroupControl_Boots.Controls.Add(Me.Label1406)
         Me.GroupControl_Boots.Location = New System.Drawing.Point(302, 6)
         Me.GroupControl_Boots.Name = "GroupControl_Boots"
         Me.GroupControl_Boots.Size = New System.Drawing.Size(288, 150)
-        Me.GroupControl_Boots.TabIndex = 301
+        Me.GroupControl_Boots.TabIndex = 333
         Me.GroupControl_Boots.Text = "Boots"
         '
         'ToolStrip3
@@ -3814,7 +4099,7 @@ Partial Class Players_2014_Form
         Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Show_Boots, Me.ToolStripSeparator14, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripLabel2})
         Me.ToolStrip3.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip3.Name = "ToolStrip3"
-        Me.ToolStrip3.TabIndex = 302
+        Me.ToolStrip3.TabIndex = 334
         '
         'ToolStripButton_Show_Boots
         '
@@ -3849,39 +4134,23 @@ Partial Class Players_2014_Form
         Me.ComboBox_Boots_Player.Location = New System.Drawing.Point(130, 45)
         Me.ComboBox_Boots_Player.Name = "ComboBox_Boots_Player"
         Me.ComboBox_Boots_Player.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Boots_Player.TabIndex = 303
+        Me.ComboBox_Boots_Player.TabIndex = 335
         '
         'PictureBoxBoots
         '
         Me.PictureBoxBoots.Location = New System.Drawing.Point(6, 72)
         Me.PictureBoxBoots.Name = "PictureBoxBoots"
         Me.PictureBoxBoots.Size = New System.Drawing.Size(128, 64)
-        Me.PictureBoxBoots.TabIndex = 304
+        Me.PictureBoxBoots.TabIndex = 336
         Me.PictureBoxBoots.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
-        'Label1310
+        'Label1406
         '
-        Me.Label1310.Location = New System.Drawing.Point(6, 47)
-        Me.Label1310.Name = "Label1310"
-        Me.Label1310.Size = New System.Drawing.Size(120, 18)
-        Me.Label1310.TabIndex = 305
-        Me.Label1310.Text = "Boots Player"
-        '
-        'Label1309
-        '
-        Me.Label1309.Location = New System.Drawing.Point(6, 142)
-        Me.Label1309.Name = "Label1309"
-        Me.Label1309.Size = New System.Drawing.Size(120, 18)
-        Me.Label1309.TabIndex = 306
-        Me.Label1309.Text = ""
-        '
-        'Label1288
-        '
-        Me.Label1288.Location = New System.Drawing.Point(6, 142)
-        Me.Label1288.Name = "Label1288"
-        Me.Label1288.Size = New System.Drawing.Size(120, 18)
-        Me.Label1288.TabIndex = 307
-        Me.Label1288.Text = ""
+        Me.Label1406.Location = New System.Drawing.Point(6, 47)
+        Me.Label1406.Name = "Label1406"
+        Me.Label1406.Size = New System.Drawing.Size(120, 18)
+        Me.Label1406.TabIndex = 337
+        Me.Label1406.Text = "Boots Player"
         '
         'GroupControl_Accessories
         '
@@ -3896,17 +4165,15 @@ Partial Class Players_2014_Form
         Me.GroupControl_Accessories.Controls.Add(Me.ComboBox_Spectacles)
         Me.GroupControl_Accessories.Controls.Add(Me.ComboBox_Spectacles_Colour)
         Me.GroupControl_Accessories.Controls.Add(Me.TextBox_Spectacles_Colour)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label93)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label84)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label86)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label85)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label87)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label88)
-        Me.GroupControl_Accessories.Controls.Add(Me.Label94)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label1407)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label1360)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label1289)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label550)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label549)
         Me.GroupControl_Accessories.Location = New System.Drawing.Point(598, 6)
         Me.GroupControl_Accessories.Name = "GroupControl_Accessories"
-        Me.GroupControl_Accessories.Size = New System.Drawing.Size(288, 319)
-        Me.GroupControl_Accessories.TabIndex = 308
+        Me.GroupControl_Accessories.Size = New System.Drawing.Size(422, 241)
+        Me.GroupControl_Accessories.TabIndex = 338
         Me.GroupControl_Accessories.Text = "Accessories"
         '
         'ComboBox_Wristband
@@ -3914,7 +4181,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Wristband.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Wristband.Name = "ComboBox_Wristband"
         Me.ComboBox_Wristband.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Wristband.TabIndex = 309
+        Me.ComboBox_Wristband.TabIndex = 339
         Me.ComboBox_Wristband.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Wristband.Items.AddRange(New Object() {"OFF", "Right", "Left", "Both"})
         '
@@ -3923,140 +4190,124 @@ Partial Class Players_2014_Form
         Me.ComboBox_CWBR.Location = New System.Drawing.Point(130, 47)
         Me.ComboBox_CWBR.Name = "ComboBox_CWBR"
         Me.ComboBox_CWBR.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_CWBR.TabIndex = 310
+        Me.ComboBox_CWBR.TabIndex = 340
         Me.ComboBox_CWBR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_CWBR.Items.AddRange(New Object() {"White", "Black", "Red", "Blue", "Yellow", "Green", "Purple", "Cyan"})
         '
         'TextBoxCWBR
         '
-        Me.TextBoxCWBR.Location = New System.Drawing.Point(6, 74)
+        Me.TextBoxCWBR.Location = New System.Drawing.Point(284, 47)
         Me.TextBoxCWBR.Name = "TextBoxCWBR"
         Me.TextBoxCWBR.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxCWBR.TabIndex = 311
+        Me.TextBoxCWBR.TabIndex = 341
         Me.TextBoxCWBR.ReadOnly = True
         '
         'ComboBox_CWBL
         '
-        Me.ComboBox_CWBL.Location = New System.Drawing.Point(130, 100)
+        Me.ComboBox_CWBL.Location = New System.Drawing.Point(130, 74)
         Me.ComboBox_CWBL.Name = "ComboBox_CWBL"
         Me.ComboBox_CWBL.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_CWBL.TabIndex = 312
+        Me.ComboBox_CWBL.TabIndex = 342
         Me.ComboBox_CWBL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_CWBL.Items.AddRange(New Object() {"White", "Black", "Red", "Blue", "Yellow", "Green", "Purple", "Cyan"})
         '
         'TextBoxCWBL
         '
-        Me.TextBoxCWBL.Location = New System.Drawing.Point(6, 127)
+        Me.TextBoxCWBL.Location = New System.Drawing.Point(284, 74)
         Me.TextBoxCWBL.Name = "TextBoxCWBL"
         Me.TextBoxCWBL.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxCWBL.TabIndex = 313
+        Me.TextBoxCWBL.TabIndex = 343
         Me.TextBoxCWBL.ReadOnly = True
         '
         'CheckBox_Gloves
         '
-        Me.CheckBox_Gloves.Location = New System.Drawing.Point(6, 153)
+        Me.CheckBox_Gloves.Location = New System.Drawing.Point(6, 101)
         Me.CheckBox_Gloves.Name = "CheckBox_Gloves"
         Me.CheckBox_Gloves.Size = New System.Drawing.Size(140, 20)
-        Me.CheckBox_Gloves.TabIndex = 314
+        Me.CheckBox_Gloves.TabIndex = 344
         Me.CheckBox_Gloves.Text = "OFF"
         '
         'CheckBox_Undershorts
         '
-        Me.CheckBox_Undershorts.Location = New System.Drawing.Point(6, 179)
+        Me.CheckBox_Undershorts.Location = New System.Drawing.Point(6, 127)
         Me.CheckBox_Undershorts.Name = "CheckBox_Undershorts"
         Me.CheckBox_Undershorts.Size = New System.Drawing.Size(140, 20)
-        Me.CheckBox_Undershorts.TabIndex = 315
+        Me.CheckBox_Undershorts.TabIndex = 345
         Me.CheckBox_Undershorts.Text = "OFF"
         '
         'CheckBox_Tape
         '
-        Me.CheckBox_Tape.Location = New System.Drawing.Point(6, 205)
+        Me.CheckBox_Tape.Location = New System.Drawing.Point(6, 153)
         Me.CheckBox_Tape.Name = "CheckBox_Tape"
         Me.CheckBox_Tape.Size = New System.Drawing.Size(140, 20)
-        Me.CheckBox_Tape.TabIndex = 316
+        Me.CheckBox_Tape.TabIndex = 346
         Me.CheckBox_Tape.Text = "OFF"
         '
         'ComboBox_Spectacles
         '
-        Me.ComboBox_Spectacles.Location = New System.Drawing.Point(130, 231)
+        Me.ComboBox_Spectacles.Location = New System.Drawing.Point(130, 179)
         Me.ComboBox_Spectacles.Name = "ComboBox_Spectacles"
         Me.ComboBox_Spectacles.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Spectacles.TabIndex = 317
+        Me.ComboBox_Spectacles.TabIndex = 347
         Me.ComboBox_Spectacles.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Spectacles.Items.AddRange(New Object() {"Off", "Spectacles 1", "Spectacles 2", "Spectacles 3", "Spectacles 4", "Spectacles 5", "Spectacles 6", "Spectacles 7"})
         '
         'ComboBox_Spectacles_Colour
         '
-        Me.ComboBox_Spectacles_Colour.Location = New System.Drawing.Point(130, 258)
+        Me.ComboBox_Spectacles_Colour.Location = New System.Drawing.Point(130, 206)
         Me.ComboBox_Spectacles_Colour.Name = "ComboBox_Spectacles_Colour"
         Me.ComboBox_Spectacles_Colour.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Spectacles_Colour.TabIndex = 318
+        Me.ComboBox_Spectacles_Colour.TabIndex = 348
         Me.ComboBox_Spectacles_Colour.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Spectacles_Colour.Items.AddRange(New Object() {"White", "Black", "Red", "Blue", "Yellow", "Green", "Purple", "Cyan"})
         '
         'TextBox_Spectacles_Colour
         '
-        Me.TextBox_Spectacles_Colour.Location = New System.Drawing.Point(6, 285)
+        Me.TextBox_Spectacles_Colour.Location = New System.Drawing.Point(284, 206)
         Me.TextBox_Spectacles_Colour.Name = "TextBox_Spectacles_Colour"
         Me.TextBox_Spectacles_Colour.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Spectacles_Colour.TabIndex = 319
+        Me.TextBox_Spectacles_Colour.TabIndex = 349
         Me.TextBox_Spectacles_Colour.ReadOnly = True
         '
-        'Label93
+        'Label1407
         '
-        Me.Label93.Location = New System.Drawing.Point(6, 22)
-        Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(120, 18)
-        Me.Label93.TabIndex = 320
-        Me.Label93.Text = "Wristband"
+        Me.Label1407.Location = New System.Drawing.Point(6, 22)
+        Me.Label1407.Name = "Label1407"
+        Me.Label1407.Size = New System.Drawing.Size(120, 18)
+        Me.Label1407.TabIndex = 350
+        Me.Label1407.Text = "Wristband"
         '
-        'Label84
+        'Label1360
         '
-        Me.Label84.Location = New System.Drawing.Point(6, 49)
-        Me.Label84.Name = "Label84"
-        Me.Label84.Size = New System.Drawing.Size(120, 18)
-        Me.Label84.TabIndex = 321
-        Me.Label84.Text = "Right Colour"
+        Me.Label1360.Location = New System.Drawing.Point(6, 49)
+        Me.Label1360.Name = "Label1360"
+        Me.Label1360.Size = New System.Drawing.Size(120, 18)
+        Me.Label1360.TabIndex = 351
+        Me.Label1360.Text = "Right Colour"
         '
-        'Label86
+        'Label1289
         '
-        Me.Label86.Location = New System.Drawing.Point(6, 102)
-        Me.Label86.Name = "Label86"
-        Me.Label86.Size = New System.Drawing.Size(120, 18)
-        Me.Label86.TabIndex = 322
-        Me.Label86.Text = "Left Colour"
+        Me.Label1289.Location = New System.Drawing.Point(6, 76)
+        Me.Label1289.Name = "Label1289"
+        Me.Label1289.Size = New System.Drawing.Size(120, 18)
+        Me.Label1289.TabIndex = 352
+        Me.Label1289.Text = "Left Colour"
         '
-        'Label85
+        'Label550
         '
-        Me.Label85.Location = New System.Drawing.Point(6, 233)
-        Me.Label85.Name = "Label85"
-        Me.Label85.Size = New System.Drawing.Size(120, 18)
-        Me.Label85.TabIndex = 323
-        Me.Label85.Text = "Spectacles"
+        Me.Label550.Location = New System.Drawing.Point(6, 181)
+        Me.Label550.Name = "Label550"
+        Me.Label550.Size = New System.Drawing.Size(120, 18)
+        Me.Label550.TabIndex = 353
+        Me.Label550.Text = "Spectacles"
         '
-        'Label87
+        'Label549
         '
-        Me.Label87.Location = New System.Drawing.Point(6, 260)
-        Me.Label87.Name = "Label87"
-        Me.Label87.Size = New System.Drawing.Size(120, 18)
-        Me.Label87.TabIndex = 324
-        Me.Label87.Text = "Spectacles Colour"
-        '
-        'Label88
-        '
-        Me.Label88.Location = New System.Drawing.Point(6, 311)
-        Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(120, 18)
-        Me.Label88.TabIndex = 325
-        Me.Label88.Text = ""
-        '
-        'Label94
-        '
-        Me.Label94.Location = New System.Drawing.Point(6, 311)
-        Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(120, 18)
-        Me.Label94.TabIndex = 326
-        Me.Label94.Text = ""
+        Me.Label549.Location = New System.Drawing.Point(6, 208)
+        Me.Label549.Name = "Label549"
+        Me.Label549.Size = New System.Drawing.Size(120, 18)
+        Me.Label549.TabIndex = 354
+        Me.Label549.Text = "Spectacles Colour"
         '
         'GroupControl_Strip_Style
         '
@@ -4065,14 +4316,14 @@ Partial Class Players_2014_Form
         Me.GroupControl_Strip_Style.Controls.Add(Me.ComboBox_Shirttail)
         Me.GroupControl_Strip_Style.Controls.Add(Me.ComboBox_Long_Sleeved_Inners)
         Me.GroupControl_Strip_Style.Controls.Add(Me.CheckBox_Strip_Fit)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1287)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1286)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label410)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label424)
-        Me.GroupControl_Strip_Style.Location = New System.Drawing.Point(894, 6)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label498)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label406)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1417)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1273)
+        Me.GroupControl_Strip_Style.Location = New System.Drawing.Point(6, 255)
         Me.GroupControl_Strip_Style.Name = "GroupControl_Strip_Style"
         Me.GroupControl_Strip_Style.Size = New System.Drawing.Size(288, 162)
-        Me.GroupControl_Strip_Style.TabIndex = 327
+        Me.GroupControl_Strip_Style.TabIndex = 355
         Me.GroupControl_Strip_Style.Text = "Strip Style"
         '
         'ComboBox_Sleeves
@@ -4080,7 +4331,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Sleeves.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Sleeves.Name = "ComboBox_Sleeves"
         Me.ComboBox_Sleeves.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Sleeves.TabIndex = 328
+        Me.ComboBox_Sleeves.TabIndex = 356
         Me.ComboBox_Sleeves.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Sleeves.Items.AddRange(New Object() {"Default", "Short", "Long", "Long (2)"})
         '
@@ -4089,7 +4340,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Sock_Length.Location = New System.Drawing.Point(130, 47)
         Me.ComboBox_Sock_Length.Name = "ComboBox_Sock_Length"
         Me.ComboBox_Sock_Length.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Sock_Length.TabIndex = 329
+        Me.ComboBox_Sock_Length.TabIndex = 357
         Me.ComboBox_Sock_Length.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Sock_Length.Items.AddRange(New Object() {"Default", "Long", "Short", "Short (2)"})
         '
@@ -4098,7 +4349,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Shirttail.Location = New System.Drawing.Point(130, 74)
         Me.ComboBox_Shirttail.Name = "ComboBox_Shirttail"
         Me.ComboBox_Shirttail.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Shirttail.TabIndex = 330
+        Me.ComboBox_Shirttail.TabIndex = 358
         Me.ComboBox_Shirttail.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Shirttail.Items.AddRange(New Object() {"Tucked", "Untucked"})
         '
@@ -4107,7 +4358,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Long_Sleeved_Inners.Location = New System.Drawing.Point(130, 101)
         Me.ComboBox_Long_Sleeved_Inners.Name = "ComboBox_Long_Sleeved_Inners"
         Me.ComboBox_Long_Sleeved_Inners.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Long_Sleeved_Inners.TabIndex = 331
+        Me.ComboBox_Long_Sleeved_Inners.TabIndex = 359
         Me.ComboBox_Long_Sleeved_Inners.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Long_Sleeved_Inners.Items.AddRange(New Object() {"Off", "On", "On (2)", "On (3)"})
         '
@@ -4116,40 +4367,40 @@ Partial Class Players_2014_Form
         Me.CheckBox_Strip_Fit.Location = New System.Drawing.Point(6, 128)
         Me.CheckBox_Strip_Fit.Name = "CheckBox_Strip_Fit"
         Me.CheckBox_Strip_Fit.Size = New System.Drawing.Size(140, 20)
-        Me.CheckBox_Strip_Fit.TabIndex = 332
+        Me.CheckBox_Strip_Fit.TabIndex = 360
         Me.CheckBox_Strip_Fit.Text = "Baggy"
         '
-        'Label1287
+        'Label498
         '
-        Me.Label1287.Location = New System.Drawing.Point(6, 22)
-        Me.Label1287.Name = "Label1287"
-        Me.Label1287.Size = New System.Drawing.Size(120, 18)
-        Me.Label1287.TabIndex = 333
-        Me.Label1287.Text = "Sleeves"
+        Me.Label498.Location = New System.Drawing.Point(6, 22)
+        Me.Label498.Name = "Label498"
+        Me.Label498.Size = New System.Drawing.Size(120, 18)
+        Me.Label498.TabIndex = 361
+        Me.Label498.Text = "Sleeves"
         '
-        'Label1286
+        'Label406
         '
-        Me.Label1286.Location = New System.Drawing.Point(6, 49)
-        Me.Label1286.Name = "Label1286"
-        Me.Label1286.Size = New System.Drawing.Size(120, 18)
-        Me.Label1286.TabIndex = 334
-        Me.Label1286.Text = "Sock Length"
+        Me.Label406.Location = New System.Drawing.Point(6, 49)
+        Me.Label406.Name = "Label406"
+        Me.Label406.Size = New System.Drawing.Size(120, 18)
+        Me.Label406.TabIndex = 362
+        Me.Label406.Text = "Sock Length"
         '
-        'Label410
+        'Label1417
         '
-        Me.Label410.Location = New System.Drawing.Point(6, 76)
-        Me.Label410.Name = "Label410"
-        Me.Label410.Size = New System.Drawing.Size(120, 18)
-        Me.Label410.TabIndex = 335
-        Me.Label410.Text = "Shirttail"
+        Me.Label1417.Location = New System.Drawing.Point(6, 76)
+        Me.Label1417.Name = "Label1417"
+        Me.Label1417.Size = New System.Drawing.Size(120, 18)
+        Me.Label1417.TabIndex = 363
+        Me.Label1417.Text = "Shirttail"
         '
-        'Label424
+        'Label1273
         '
-        Me.Label424.Location = New System.Drawing.Point(6, 103)
-        Me.Label424.Name = "Label424"
-        Me.Label424.Size = New System.Drawing.Size(120, 18)
-        Me.Label424.TabIndex = 336
-        Me.Label424.Text = "Long Sleeved Inners"
+        Me.Label1273.Location = New System.Drawing.Point(6, 103)
+        Me.Label1273.Name = "Label1273"
+        Me.Label1273.Size = New System.Drawing.Size(120, 18)
+        Me.Label1273.TabIndex = 364
+        Me.Label1273.Text = "Long Sleeved Inners"
         '
         'GroupBox91
         '
@@ -4159,15 +4410,15 @@ Partial Class Players_2014_Form
         Me.GroupBox91.Controls.Add(Me.TextBoxBinFace)
         Me.GroupBox91.Controls.Add(Me.TextBoxBinHair)
         Me.GroupBox91.Controls.Add(Me.ButtonFacesRelink)
-        Me.GroupBox91.Controls.Add(Me.Label1289)
-        Me.GroupBox91.Controls.Add(Me.Label550)
-        Me.GroupBox91.Controls.Add(Me.Label549)
-        Me.GroupBox91.Controls.Add(Me.Label498)
-        Me.GroupBox91.Controls.Add(Me.Label406)
-        Me.GroupBox91.Location = New System.Drawing.Point(6, 333)
+        Me.GroupBox91.Controls.Add(Me.Label64)
+        Me.GroupBox91.Controls.Add(Me.Label1310)
+        Me.GroupBox91.Controls.Add(Me.Label1309)
+        Me.GroupBox91.Controls.Add(Me.Label1288)
+        Me.GroupBox91.Controls.Add(Me.Label1287)
+        Me.GroupBox91.Location = New System.Drawing.Point(302, 255)
         Me.GroupBox91.Name = "GroupBox91"
         Me.GroupBox91.Size = New System.Drawing.Size(288, 190)
-        Me.GroupBox91.TabIndex = 337
+        Me.GroupBox91.TabIndex = 365
         Me.GroupBox91.Text = "Face / Hair"
         '
         'ComboBox_Face_Mode
@@ -4175,7 +4426,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Face_Mode.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Face_Mode.Name = "ComboBox_Face_Mode"
         Me.ComboBox_Face_Mode.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Face_Mode.TabIndex = 338
+        Me.ComboBox_Face_Mode.TabIndex = 366
         Me.ComboBox_Face_Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Face_Mode.Items.AddRange(New Object() {"Default", "Build"})
         '
@@ -4184,7 +4435,7 @@ Partial Class Players_2014_Form
         Me.ComboBoxHairMode.Location = New System.Drawing.Point(130, 47)
         Me.ComboBoxHairMode.Name = "ComboBoxHairMode"
         Me.ComboBoxHairMode.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBoxHairMode.TabIndex = 339
+        Me.ComboBoxHairMode.TabIndex = 367
         Me.ComboBoxHairMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxHairMode.Items.AddRange(New Object() {"Hue", "Bin", "Free"})
         '
@@ -4193,79 +4444,79 @@ Partial Class Players_2014_Form
         Me.ComboBoxScanFaceFile.Location = New System.Drawing.Point(130, 74)
         Me.ComboBoxScanFaceFile.Name = "ComboBoxScanFaceFile"
         Me.ComboBoxScanFaceFile.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBoxScanFaceFile.TabIndex = 340
+        Me.ComboBoxScanFaceFile.TabIndex = 368
         '
         'TextBoxBinFace
         '
         Me.TextBoxBinFace.Location = New System.Drawing.Point(130, 101)
         Me.TextBoxBinFace.Name = "TextBoxBinFace"
         Me.TextBoxBinFace.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxBinFace.TabIndex = 341
+        Me.TextBoxBinFace.TabIndex = 369
         '
         'TextBoxBinHair
         '
         Me.TextBoxBinHair.Location = New System.Drawing.Point(130, 127)
         Me.TextBoxBinHair.Name = "TextBoxBinHair"
         Me.TextBoxBinHair.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxBinHair.TabIndex = 342
+        Me.TextBoxBinHair.TabIndex = 370
         '
         'ButtonFacesRelink
         '
         Me.ButtonFacesRelink.Location = New System.Drawing.Point(6, 153)
         Me.ButtonFacesRelink.Name = "ButtonFacesRelink"
         Me.ButtonFacesRelink.Size = New System.Drawing.Size(90, 23)
-        Me.ButtonFacesRelink.TabIndex = 343
+        Me.ButtonFacesRelink.TabIndex = 371
         Me.ButtonFacesRelink.Text = "Relink"
         Me.ButtonFacesRelink.UseVisualStyleBackColor = True
         '
-        'Label1289
+        'Label64
         '
-        Me.Label1289.Location = New System.Drawing.Point(6, 22)
-        Me.Label1289.Name = "Label1289"
-        Me.Label1289.Size = New System.Drawing.Size(120, 18)
-        Me.Label1289.TabIndex = 344
-        Me.Label1289.Text = "Face Mode"
+        Me.Label64.Location = New System.Drawing.Point(6, 22)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(120, 18)
+        Me.Label64.TabIndex = 372
+        Me.Label64.Text = "Face Mode"
         '
-        'Label550
+        'Label1310
         '
-        Me.Label550.Location = New System.Drawing.Point(6, 49)
-        Me.Label550.Name = "Label550"
-        Me.Label550.Size = New System.Drawing.Size(120, 18)
-        Me.Label550.TabIndex = 345
-        Me.Label550.Text = "Hair Mode"
+        Me.Label1310.Location = New System.Drawing.Point(6, 49)
+        Me.Label1310.Name = "Label1310"
+        Me.Label1310.Size = New System.Drawing.Size(120, 18)
+        Me.Label1310.TabIndex = 373
+        Me.Label1310.Text = "Hair Mode"
         '
-        'Label549
+        'Label1309
         '
-        Me.Label549.Location = New System.Drawing.Point(6, 76)
-        Me.Label549.Name = "Label549"
-        Me.Label549.Size = New System.Drawing.Size(120, 18)
-        Me.Label549.TabIndex = 346
-        Me.Label549.Text = "Face Scan"
+        Me.Label1309.Location = New System.Drawing.Point(6, 76)
+        Me.Label1309.Name = "Label1309"
+        Me.Label1309.Size = New System.Drawing.Size(120, 18)
+        Me.Label1309.TabIndex = 374
+        Me.Label1309.Text = "Face Scan"
         '
-        'Label498
+        'Label1288
         '
-        Me.Label498.Location = New System.Drawing.Point(6, 103)
-        Me.Label498.Name = "Label498"
-        Me.Label498.Size = New System.Drawing.Size(120, 18)
-        Me.Label498.TabIndex = 347
-        Me.Label498.Text = "Face Bin"
+        Me.Label1288.Location = New System.Drawing.Point(6, 103)
+        Me.Label1288.Name = "Label1288"
+        Me.Label1288.Size = New System.Drawing.Size(120, 18)
+        Me.Label1288.TabIndex = 375
+        Me.Label1288.Text = "Face Bin"
         '
-        'Label406
+        'Label1287
         '
-        Me.Label406.Location = New System.Drawing.Point(6, 129)
-        Me.Label406.Name = "Label406"
-        Me.Label406.Size = New System.Drawing.Size(120, 18)
-        Me.Label406.TabIndex = 348
-        Me.Label406.Text = "Hair Bin"
+        Me.Label1287.Location = New System.Drawing.Point(6, 129)
+        Me.Label1287.Name = "Label1287"
+        Me.Label1287.Size = New System.Drawing.Size(120, 18)
+        Me.Label1287.TabIndex = 376
+        Me.Label1287.Text = "Hair Bin"
         '
         'GroupBox206
         '
         Me.GroupBox206.Controls.Add(Me.ToolStrip2)
         Me.GroupBox206.Controls.Add(Me.PictureBox_Face_Preview)
-        Me.GroupBox206.Location = New System.Drawing.Point(302, 333)
+        Me.GroupBox206.Location = New System.Drawing.Point(598, 255)
         Me.GroupBox206.Name = "GroupBox206"
         Me.GroupBox206.Size = New System.Drawing.Size(142, 187)
-        Me.GroupBox206.TabIndex = 349
+        Me.GroupBox206.TabIndex = 377
         Me.GroupBox206.Text = "Face"
         '
         'ToolStrip2
@@ -4273,7 +4524,7 @@ Partial Class Players_2014_Form
         Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Show_Face_Texture, Me.ToolStripButton_Show_Hair_Texture, Me.ToolStripSeparator12, Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripSeparator13})
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip2.Name = "ToolStrip2"
-        Me.ToolStrip2.TabIndex = 350
+        Me.ToolStrip2.TabIndex = 378
         '
         'ToolStripButton_Show_Face_Texture
         '
@@ -4314,16 +4565,16 @@ Partial Class Players_2014_Form
         Me.PictureBox_Face_Preview.Location = New System.Drawing.Point(6, 45)
         Me.PictureBox_Face_Preview.Name = "PictureBox_Face_Preview"
         Me.PictureBox_Face_Preview.Size = New System.Drawing.Size(128, 128)
-        Me.PictureBox_Face_Preview.TabIndex = 351
+        Me.PictureBox_Face_Preview.TabIndex = 379
         Me.PictureBox_Face_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.PictureBox_Hairs_Preview)
-        Me.GroupBox2.Location = New System.Drawing.Point(452, 333)
+        Me.GroupBox2.Location = New System.Drawing.Point(748, 255)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(142, 162)
-        Me.GroupBox2.TabIndex = 352
+        Me.GroupBox2.TabIndex = 380
         Me.GroupBox2.Text = "Hair"
         '
         'PictureBox_Hairs_Preview
@@ -4331,17 +4582,17 @@ Partial Class Players_2014_Form
         Me.PictureBox_Hairs_Preview.Location = New System.Drawing.Point(6, 20)
         Me.PictureBox_Hairs_Preview.Name = "PictureBox_Hairs_Preview"
         Me.PictureBox_Hairs_Preview.Size = New System.Drawing.Size(128, 128)
-        Me.PictureBox_Hairs_Preview.TabIndex = 353
+        Me.PictureBox_Hairs_Preview.TabIndex = 381
         Me.PictureBox_Hairs_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'TabControl14
         '
         Me.TabControl14.Controls.Add(Me.TabPage69)
         Me.TabControl14.Controls.Add(Me.TabPage77)
-        Me.TabControl14.Location = New System.Drawing.Point(6, 531)
+        Me.TabControl14.Location = New System.Drawing.Point(6, 453)
         Me.TabControl14.Name = "TabControl14"
-        Me.TabControl14.Size = New System.Drawing.Size(1146, 596)
-        Me.TabControl14.TabIndex = 354
+        Me.TabControl14.Size = New System.Drawing.Size(1180, 543)
+        Me.TabControl14.TabIndex = 382
         '
         'TabPage69
         '
@@ -4357,16 +4608,15 @@ Partial Class Players_2014_Form
         Me.TabPage69.Controls.Add(Me.NUD_Eye_Brightness)
         Me.TabPage69.Controls.Add(Me.NUD_Iris_Color)
         Me.TabPage69.Controls.Add(Me.TextBox_Iris_Color)
-        Me.TabPage69.Controls.Add(Me.Label413)
-        Me.TabPage69.Controls.Add(Me.Label411)
-        Me.TabPage69.Controls.Add(Me.Label412)
-        Me.TabPage69.Controls.Add(Me.Label408)
-        Me.TabPage69.Controls.Add(Me.Label355)
-        Me.TabPage69.Controls.Add(Me.Label1274)
+        Me.TabPage69.Controls.Add(Me.Label1286)
+        Me.TabPage69.Controls.Add(Me.Label410)
+        Me.TabPage69.Controls.Add(Me.Label424)
+        Me.TabPage69.Controls.Add(Me.Label59)
+        Me.TabPage69.Controls.Add(Me.Label60)
         Me.TabPage69.Location = New System.Drawing.Point(4, 22)
         Me.TabPage69.Name = "TabPage69"
-        Me.TabPage69.Size = New System.Drawing.Size(1134, 566)
-        Me.TabPage69.TabIndex = 355
+        Me.TabPage69.Size = New System.Drawing.Size(1168, 513)
+        Me.TabPage69.TabIndex = 383
         Me.TabPage69.AutoScroll = True
         Me.TabPage69.Text = "Face / Body"
         Me.TabPage69.UseVisualStyleBackColor = True
@@ -4386,31 +4636,23 @@ Partial Class Players_2014_Form
         Me.GroupBox97.Controls.Add(Me.NUDHeadL)
         Me.GroupBox97.Controls.Add(Me.NUDHeadW)
         Me.GroupBox97.Controls.Add(Me.NUDHeadD)
-        Me.GroupBox97.Controls.Add(Me.Label15)
-        Me.GroupBox97.Controls.Add(Me.Label16)
-        Me.GroupBox97.Controls.Add(Me.Label17)
-        Me.GroupBox97.Controls.Add(Me.Label18)
-        Me.GroupBox97.Controls.Add(Me.Label13)
-        Me.GroupBox97.Controls.Add(Me.Label12)
-        Me.GroupBox97.Controls.Add(Me.Label11)
-        Me.GroupBox97.Controls.Add(Me.Label10)
-        Me.GroupBox97.Controls.Add(Me.Label6)
-        Me.GroupBox97.Controls.Add(Me.Label414)
-        Me.GroupBox97.Controls.Add(Me.Label415)
-        Me.GroupBox97.Controls.Add(Me.Label416)
-        Me.GroupBox97.Controls.Add(Me.Label417)
-        Me.GroupBox97.Controls.Add(Me.Label418)
-        Me.GroupBox97.Controls.Add(Me.Label419)
-        Me.GroupBox97.Controls.Add(Me.Label420)
-        Me.GroupBox97.Controls.Add(Me.Label421)
-        Me.GroupBox97.Controls.Add(Me.Label422)
-        Me.GroupBox97.Controls.Add(Me.Label423)
-        Me.GroupBox97.Controls.Add(Me.Label1375)
-        Me.GroupBox97.Controls.Add(Me.Label1354)
-        Me.GroupBox97.Location = New System.Drawing.Point(202, 6)
+        Me.GroupBox97.Controls.Add(Me.Label58)
+        Me.GroupBox97.Controls.Add(Me.Label62)
+        Me.GroupBox97.Controls.Add(Me.Label57)
+        Me.GroupBox97.Controls.Add(Me.Label63)
+        Me.GroupBox97.Controls.Add(Me.Label27)
+        Me.GroupBox97.Controls.Add(Me.Label40)
+        Me.GroupBox97.Controls.Add(Me.Label28)
+        Me.GroupBox97.Controls.Add(Me.Label39)
+        Me.GroupBox97.Controls.Add(Me.Label9)
+        Me.GroupBox97.Controls.Add(Me.Label3)
+        Me.GroupBox97.Controls.Add(Me.Label41)
+        Me.GroupBox97.Controls.Add(Me.Label25)
+        Me.GroupBox97.Controls.Add(Me.Label54)
+        Me.GroupBox97.Location = New System.Drawing.Point(336, 6)
         Me.GroupBox97.Name = "GroupBox97"
         Me.GroupBox97.Size = New System.Drawing.Size(198, 366)
-        Me.GroupBox97.TabIndex = 356
+        Me.GroupBox97.TabIndex = 384
         Me.GroupBox97.Text = "Body"
         '
         'NUDNeckL
@@ -4418,7 +4660,7 @@ Partial Class Players_2014_Form
         Me.NUDNeckL.Location = New System.Drawing.Point(130, 20)
         Me.NUDNeckL.Name = "NUDNeckL"
         Me.NUDNeckL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDNeckL.TabIndex = 357
+        Me.NUDNeckL.TabIndex = 385
         Me.NUDNeckL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDNeckL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4427,7 +4669,7 @@ Partial Class Players_2014_Form
         Me.NUDNeckW.Location = New System.Drawing.Point(130, 46)
         Me.NUDNeckW.Name = "NUDNeckW"
         Me.NUDNeckW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDNeckW.TabIndex = 358
+        Me.NUDNeckW.TabIndex = 386
         Me.NUDNeckW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDNeckW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4436,7 +4678,7 @@ Partial Class Players_2014_Form
         Me.NUDShoulderH.Location = New System.Drawing.Point(130, 72)
         Me.NUDShoulderH.Name = "NUDShoulderH"
         Me.NUDShoulderH.Size = New System.Drawing.Size(60, 20)
-        Me.NUDShoulderH.TabIndex = 359
+        Me.NUDShoulderH.TabIndex = 387
         Me.NUDShoulderH.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDShoulderH.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4445,7 +4687,7 @@ Partial Class Players_2014_Form
         Me.NUDShoulderW.Location = New System.Drawing.Point(130, 98)
         Me.NUDShoulderW.Name = "NUDShoulderW"
         Me.NUDShoulderW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDShoulderW.TabIndex = 360
+        Me.NUDShoulderW.TabIndex = 388
         Me.NUDShoulderW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDShoulderW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4454,7 +4696,7 @@ Partial Class Players_2014_Form
         Me.NUDChest.Location = New System.Drawing.Point(130, 124)
         Me.NUDChest.Name = "NUDChest"
         Me.NUDChest.Size = New System.Drawing.Size(60, 20)
-        Me.NUDChest.TabIndex = 361
+        Me.NUDChest.TabIndex = 389
         Me.NUDChest.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDChest.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4463,7 +4705,7 @@ Partial Class Players_2014_Form
         Me.NUDWaist.Location = New System.Drawing.Point(130, 150)
         Me.NUDWaist.Name = "NUDWaist"
         Me.NUDWaist.Size = New System.Drawing.Size(60, 20)
-        Me.NUDWaist.TabIndex = 362
+        Me.NUDWaist.TabIndex = 390
         Me.NUDWaist.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDWaist.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4472,7 +4714,7 @@ Partial Class Players_2014_Form
         Me.NUDArm.Location = New System.Drawing.Point(130, 176)
         Me.NUDArm.Name = "NUDArm"
         Me.NUDArm.Size = New System.Drawing.Size(60, 20)
-        Me.NUDArm.TabIndex = 363
+        Me.NUDArm.TabIndex = 391
         Me.NUDArm.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDArm.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4481,7 +4723,7 @@ Partial Class Players_2014_Form
         Me.NUDLegC.Location = New System.Drawing.Point(130, 202)
         Me.NUDLegC.Name = "NUDLegC"
         Me.NUDLegC.Size = New System.Drawing.Size(60, 20)
-        Me.NUDLegC.TabIndex = 364
+        Me.NUDLegC.TabIndex = 392
         Me.NUDLegC.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDLegC.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4490,7 +4732,7 @@ Partial Class Players_2014_Form
         Me.NUDCalf.Location = New System.Drawing.Point(130, 228)
         Me.NUDCalf.Name = "NUDCalf"
         Me.NUDCalf.Size = New System.Drawing.Size(60, 20)
-        Me.NUDCalf.TabIndex = 365
+        Me.NUDCalf.TabIndex = 393
         Me.NUDCalf.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDCalf.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4499,7 +4741,7 @@ Partial Class Players_2014_Form
         Me.NUDLegL.Location = New System.Drawing.Point(130, 254)
         Me.NUDLegL.Name = "NUDLegL"
         Me.NUDLegL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDLegL.TabIndex = 366
+        Me.NUDLegL.TabIndex = 394
         Me.NUDLegL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDLegL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4508,7 +4750,7 @@ Partial Class Players_2014_Form
         Me.NUDHeadL.Location = New System.Drawing.Point(130, 280)
         Me.NUDHeadL.Name = "NUDHeadL"
         Me.NUDHeadL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadL.TabIndex = 367
+        Me.NUDHeadL.TabIndex = 395
         Me.NUDHeadL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4517,7 +4759,7 @@ Partial Class Players_2014_Form
         Me.NUDHeadW.Location = New System.Drawing.Point(130, 306)
         Me.NUDHeadW.Name = "NUDHeadW"
         Me.NUDHeadW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadW.TabIndex = 368
+        Me.NUDHeadW.TabIndex = 396
         Me.NUDHeadW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4526,458 +4768,422 @@ Partial Class Players_2014_Form
         Me.NUDHeadD.Location = New System.Drawing.Point(130, 332)
         Me.NUDHeadD.Name = "NUDHeadD"
         Me.NUDHeadD.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadD.TabIndex = 369
+        Me.NUDHeadD.TabIndex = 397
         Me.NUDHeadD.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadD.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label15
+        'Label58
         '
-        Me.Label15.Location = New System.Drawing.Point(6, 22)
-        Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(120, 18)
-        Me.Label15.TabIndex = 370
-        Me.Label15.Text = "Neck Length"
+        Me.Label58.Location = New System.Drawing.Point(6, 22)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(120, 18)
+        Me.Label58.TabIndex = 398
+        Me.Label58.Text = "Neck Length"
         '
-        'Label16
+        'Label62
         '
-        Me.Label16.Location = New System.Drawing.Point(6, 48)
-        Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(120, 18)
-        Me.Label16.TabIndex = 371
-        Me.Label16.Text = "Neck Width"
+        Me.Label62.Location = New System.Drawing.Point(6, 48)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(120, 18)
+        Me.Label62.TabIndex = 399
+        Me.Label62.Text = "Neck Width"
         '
-        'Label17
+        'Label57
         '
-        Me.Label17.Location = New System.Drawing.Point(6, 74)
-        Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(120, 18)
-        Me.Label17.TabIndex = 372
-        Me.Label17.Text = "Shoulder Height"
+        Me.Label57.Location = New System.Drawing.Point(6, 74)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(120, 18)
+        Me.Label57.TabIndex = 400
+        Me.Label57.Text = "Shoulder Height"
         '
-        'Label18
+        'Label63
         '
-        Me.Label18.Location = New System.Drawing.Point(6, 100)
-        Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(120, 18)
-        Me.Label18.TabIndex = 373
-        Me.Label18.Text = "Shoulder Width"
+        Me.Label63.Location = New System.Drawing.Point(6, 100)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(120, 18)
+        Me.Label63.TabIndex = 401
+        Me.Label63.Text = "Shoulder Width"
         '
-        'Label13
+        'Label27
         '
-        Me.Label13.Location = New System.Drawing.Point(6, 126)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(120, 18)
-        Me.Label13.TabIndex = 374
-        Me.Label13.Text = "Chest"
+        Me.Label27.Location = New System.Drawing.Point(6, 126)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(120, 18)
+        Me.Label27.TabIndex = 402
+        Me.Label27.Text = "Chest"
         '
-        'Label12
+        'Label40
         '
-        Me.Label12.Location = New System.Drawing.Point(6, 152)
-        Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(120, 18)
-        Me.Label12.TabIndex = 375
-        Me.Label12.Text = "Waist"
+        Me.Label40.Location = New System.Drawing.Point(6, 152)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(120, 18)
+        Me.Label40.TabIndex = 403
+        Me.Label40.Text = "Waist"
         '
-        'Label11
+        'Label28
         '
-        Me.Label11.Location = New System.Drawing.Point(6, 178)
-        Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(120, 18)
-        Me.Label11.TabIndex = 376
-        Me.Label11.Text = "Arm"
+        Me.Label28.Location = New System.Drawing.Point(6, 178)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(120, 18)
+        Me.Label28.TabIndex = 404
+        Me.Label28.Text = "Arm"
         '
-        'Label10
+        'Label39
         '
-        Me.Label10.Location = New System.Drawing.Point(6, 204)
-        Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(120, 18)
-        Me.Label10.TabIndex = 377
-        Me.Label10.Text = "Thigh"
+        Me.Label39.Location = New System.Drawing.Point(6, 204)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(120, 18)
+        Me.Label39.TabIndex = 405
+        Me.Label39.Text = "Thigh"
         '
-        'Label6
+        'Label9
         '
-        Me.Label6.Location = New System.Drawing.Point(6, 230)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(120, 18)
-        Me.Label6.TabIndex = 378
-        Me.Label6.Text = "Calf"
+        Me.Label9.Location = New System.Drawing.Point(6, 230)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(120, 18)
+        Me.Label9.TabIndex = 406
+        Me.Label9.Text = "Calf"
         '
-        'Label414
+        'Label3
         '
-        Me.Label414.Location = New System.Drawing.Point(6, 256)
-        Me.Label414.Name = "Label414"
-        Me.Label414.Size = New System.Drawing.Size(120, 18)
-        Me.Label414.TabIndex = 379
-        Me.Label414.Text = "Leg Length"
+        Me.Label3.Location = New System.Drawing.Point(6, 256)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(120, 18)
+        Me.Label3.TabIndex = 407
+        Me.Label3.Text = "Leg Length"
         '
-        'Label415
+        'Label41
         '
-        Me.Label415.Location = New System.Drawing.Point(6, 282)
-        Me.Label415.Name = "Label415"
-        Me.Label415.Size = New System.Drawing.Size(120, 18)
-        Me.Label415.TabIndex = 380
-        Me.Label415.Text = "Head Length"
+        Me.Label41.Location = New System.Drawing.Point(6, 282)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(120, 18)
+        Me.Label41.TabIndex = 408
+        Me.Label41.Text = "Head Length"
         '
-        'Label416
+        'Label25
         '
-        Me.Label416.Location = New System.Drawing.Point(6, 308)
-        Me.Label416.Name = "Label416"
-        Me.Label416.Size = New System.Drawing.Size(120, 18)
-        Me.Label416.TabIndex = 381
-        Me.Label416.Text = "Head Width"
+        Me.Label25.Location = New System.Drawing.Point(6, 308)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(120, 18)
+        Me.Label25.TabIndex = 409
+        Me.Label25.Text = "Head Width"
         '
-        'Label417
+        'Label54
         '
-        Me.Label417.Location = New System.Drawing.Point(6, 334)
-        Me.Label417.Name = "Label417"
-        Me.Label417.Size = New System.Drawing.Size(120, 18)
-        Me.Label417.TabIndex = 382
-        Me.Label417.Text = "Head Depth"
-        '
-        'Label418
-        '
-        Me.Label418.Location = New System.Drawing.Point(6, 358)
-        Me.Label418.Name = "Label418"
-        Me.Label418.Size = New System.Drawing.Size(120, 18)
-        Me.Label418.TabIndex = 383
-        Me.Label418.Text = ""
-        '
-        'Label419
-        '
-        Me.Label419.Location = New System.Drawing.Point(6, 358)
-        Me.Label419.Name = "Label419"
-        Me.Label419.Size = New System.Drawing.Size(120, 18)
-        Me.Label419.TabIndex = 384
-        Me.Label419.Text = ""
-        '
-        'Label420
-        '
-        Me.Label420.Location = New System.Drawing.Point(6, 358)
-        Me.Label420.Name = "Label420"
-        Me.Label420.Size = New System.Drawing.Size(120, 18)
-        Me.Label420.TabIndex = 385
-        Me.Label420.Text = ""
-        '
-        'Label421
-        '
-        Me.Label421.Location = New System.Drawing.Point(6, 358)
-        Me.Label421.Name = "Label421"
-        Me.Label421.Size = New System.Drawing.Size(120, 18)
-        Me.Label421.TabIndex = 386
-        Me.Label421.Text = ""
-        '
-        'Label422
-        '
-        Me.Label422.Location = New System.Drawing.Point(6, 358)
-        Me.Label422.Name = "Label422"
-        Me.Label422.Size = New System.Drawing.Size(120, 18)
-        Me.Label422.TabIndex = 387
-        Me.Label422.Text = ""
-        '
-        'Label423
-        '
-        Me.Label423.Location = New System.Drawing.Point(6, 358)
-        Me.Label423.Name = "Label423"
-        Me.Label423.Size = New System.Drawing.Size(120, 18)
-        Me.Label423.TabIndex = 388
-        Me.Label423.Text = ""
-        '
-        'Label1375
-        '
-        Me.Label1375.Location = New System.Drawing.Point(6, 358)
-        Me.Label1375.Name = "Label1375"
-        Me.Label1375.Size = New System.Drawing.Size(120, 18)
-        Me.Label1375.TabIndex = 389
-        Me.Label1375.Text = ""
-        '
-        'Label1354
-        '
-        Me.Label1354.Location = New System.Drawing.Point(6, 358)
-        Me.Label1354.Name = "Label1354"
-        Me.Label1354.Size = New System.Drawing.Size(120, 18)
-        Me.Label1354.TabIndex = 390
-        Me.Label1354.Text = ""
+        Me.Label54.Location = New System.Drawing.Point(6, 334)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(120, 18)
+        Me.Label54.TabIndex = 410
+        Me.Label54.Text = "Head Depth"
         '
         'GroupBox193
         '
+        Me.GroupBox193.Controls.Add(Me.NumericUpDown1)
         Me.GroupBox193.Controls.Add(Me.NumericUpDown146)
-        Me.GroupBox193.Controls.Add(Me.Label1376)
         Me.GroupBox193.Controls.Add(Me.NumericUpDown147)
-        Me.GroupBox193.Controls.Add(Me.Label1377)
         Me.GroupBox193.Controls.Add(Me.NumericUpDown148)
-        Me.GroupBox193.Controls.Add(Me.Label1396)
-        Me.GroupBox193.Location = New System.Drawing.Point(408, 6)
+        Me.GroupBox193.Controls.Add(Me.Label53)
+        Me.GroupBox193.Controls.Add(Me.Label52)
+        Me.GroupBox193.Controls.Add(Me.Label51)
+        Me.GroupBox193.Controls.Add(Me.Label50)
+        Me.GroupBox193.Location = New System.Drawing.Point(542, 6)
         Me.GroupBox193.Name = "GroupBox193"
-        Me.GroupBox193.Size = New System.Drawing.Size(198, 106)
-        Me.GroupBox193.TabIndex = 391
-        Me.GroupBox193.Text = "Face"
+        Me.GroupBox193.Size = New System.Drawing.Size(198, 132)
+        Me.GroupBox193.TabIndex = 411
+        Me.GroupBox193.Text = "Jaw"
+        '
+        'NumericUpDown1
+        '
+        Me.NumericUpDown1.Location = New System.Drawing.Point(130, 20)
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
+        Me.NumericUpDown1.TabIndex = 412
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         '
         'NumericUpDown146
         '
-        Me.NumericUpDown146.Location = New System.Drawing.Point(130, 20)
+        Me.NumericUpDown146.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown146.Name = "NumericUpDown146"
         Me.NumericUpDown146.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown146.TabIndex = 392
+        Me.NumericUpDown146.TabIndex = 413
         Me.NumericUpDown146.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown146.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1376
-        '
-        Me.Label1376.Location = New System.Drawing.Point(6, 22)
-        Me.Label1376.Name = "Label1376"
-        Me.Label1376.Size = New System.Drawing.Size(120, 18)
-        Me.Label1376.TabIndex = 393
-        Me.Label1376.Text = "Numeric Up Down 146"
-        '
         'NumericUpDown147
         '
-        Me.NumericUpDown147.Location = New System.Drawing.Point(130, 46)
+        Me.NumericUpDown147.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown147.Name = "NumericUpDown147"
         Me.NumericUpDown147.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown147.TabIndex = 394
+        Me.NumericUpDown147.TabIndex = 414
         Me.NumericUpDown147.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown147.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1377
-        '
-        Me.Label1377.Location = New System.Drawing.Point(6, 48)
-        Me.Label1377.Name = "Label1377"
-        Me.Label1377.Size = New System.Drawing.Size(120, 18)
-        Me.Label1377.TabIndex = 395
-        Me.Label1377.Text = "Numeric Up Down 147"
-        '
         'NumericUpDown148
         '
-        Me.NumericUpDown148.Location = New System.Drawing.Point(130, 72)
+        Me.NumericUpDown148.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown148.Name = "NumericUpDown148"
         Me.NumericUpDown148.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown148.TabIndex = 396
+        Me.NumericUpDown148.TabIndex = 415
         Me.NumericUpDown148.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown148.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1396
+        'Label53
         '
-        Me.Label1396.Location = New System.Drawing.Point(6, 74)
-        Me.Label1396.Name = "Label1396"
-        Me.Label1396.Size = New System.Drawing.Size(120, 18)
-        Me.Label1396.TabIndex = 397
-        Me.Label1396.Text = "Numeric Up Down 148"
+        Me.Label53.Location = New System.Drawing.Point(6, 22)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(120, 18)
+        Me.Label53.TabIndex = 416
+        Me.Label53.Text = "Jaw Neck Line"
+        '
+        'Label52
+        '
+        Me.Label52.Location = New System.Drawing.Point(6, 48)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(120, 18)
+        Me.Label52.TabIndex = 417
+        Me.Label52.Text = "Jaw Depth"
+        '
+        'Label51
+        '
+        Me.Label51.Location = New System.Drawing.Point(6, 74)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(120, 18)
+        Me.Label51.TabIndex = 418
+        Me.Label51.Text = "Jaw Width"
+        '
+        'Label50
+        '
+        Me.Label50.Location = New System.Drawing.Point(6, 100)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(120, 18)
+        Me.Label50.TabIndex = 419
+        Me.Label50.Text = "Jaw Lenght"
         '
         'GroupBox200
         '
         Me.GroupBox200.Controls.Add(Me.NumericUpDown160)
-        Me.GroupBox200.Controls.Add(Me.Label1397)
         Me.GroupBox200.Controls.Add(Me.NumericUpDown161)
-        Me.GroupBox200.Controls.Add(Me.Label1398)
         Me.GroupBox200.Controls.Add(Me.NumericUpDown162)
-        Me.GroupBox200.Controls.Add(Me.Label1362)
-        Me.GroupBox200.Location = New System.Drawing.Point(614, 6)
+        Me.GroupBox200.Controls.Add(Me.Label49)
+        Me.GroupBox200.Controls.Add(Me.Label48)
+        Me.GroupBox200.Controls.Add(Me.Label47)
+        Me.GroupBox200.Location = New System.Drawing.Point(748, 6)
         Me.GroupBox200.Name = "GroupBox200"
         Me.GroupBox200.Size = New System.Drawing.Size(198, 106)
-        Me.GroupBox200.TabIndex = 398
-        Me.GroupBox200.Text = "Face"
+        Me.GroupBox200.TabIndex = 420
+        Me.GroupBox200.Text = "Ears"
         '
         'NumericUpDown160
         '
         Me.NumericUpDown160.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown160.Name = "NumericUpDown160"
         Me.NumericUpDown160.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown160.TabIndex = 399
+        Me.NumericUpDown160.TabIndex = 421
         Me.NumericUpDown160.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown160.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1397
-        '
-        Me.Label1397.Location = New System.Drawing.Point(6, 22)
-        Me.Label1397.Name = "Label1397"
-        Me.Label1397.Size = New System.Drawing.Size(120, 18)
-        Me.Label1397.TabIndex = 400
-        Me.Label1397.Text = "Numeric Up Down 160"
         '
         'NumericUpDown161
         '
         Me.NumericUpDown161.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown161.Name = "NumericUpDown161"
         Me.NumericUpDown161.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown161.TabIndex = 401
+        Me.NumericUpDown161.TabIndex = 422
         Me.NumericUpDown161.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown161.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1398
-        '
-        Me.Label1398.Location = New System.Drawing.Point(6, 48)
-        Me.Label1398.Name = "Label1398"
-        Me.Label1398.Size = New System.Drawing.Size(120, 18)
-        Me.Label1398.TabIndex = 402
-        Me.Label1398.Text = "Numeric Up Down 161"
         '
         'NumericUpDown162
         '
         Me.NumericUpDown162.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown162.Name = "NumericUpDown162"
         Me.NumericUpDown162.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown162.TabIndex = 403
+        Me.NumericUpDown162.TabIndex = 423
         Me.NumericUpDown162.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown162.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1362
+        'Label49
         '
-        Me.Label1362.Location = New System.Drawing.Point(6, 74)
-        Me.Label1362.Name = "Label1362"
-        Me.Label1362.Size = New System.Drawing.Size(120, 18)
-        Me.Label1362.TabIndex = 404
-        Me.Label1362.Text = "Numeric Up Down 162"
+        Me.Label49.Location = New System.Drawing.Point(6, 22)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(120, 18)
+        Me.Label49.TabIndex = 424
+        Me.Label49.Text = "Ears Size Width"
+        '
+        'Label48
+        '
+        Me.Label48.Location = New System.Drawing.Point(6, 48)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(120, 18)
+        Me.Label48.TabIndex = 425
+        Me.Label48.Text = "Ears Size Lenght"
+        '
+        'Label47
+        '
+        Me.Label47.Location = New System.Drawing.Point(6, 74)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(120, 18)
+        Me.Label47.TabIndex = 426
+        Me.Label47.Text = "Ear Shape"
         '
         'GroupBox100
         '
         Me.GroupBox100.Controls.Add(Me.NumericUpDown133)
-        Me.GroupBox100.Controls.Add(Me.Label1363)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown134)
-        Me.GroupBox100.Controls.Add(Me.Label1364)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown135)
-        Me.GroupBox100.Controls.Add(Me.Label1365)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown136)
-        Me.GroupBox100.Controls.Add(Me.Label1366)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown137)
-        Me.GroupBox100.Controls.Add(Me.Label1367)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown138)
-        Me.GroupBox100.Controls.Add(Me.Label1368)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown139)
-        Me.GroupBox100.Controls.Add(Me.Label1369)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown140)
-        Me.GroupBox100.Location = New System.Drawing.Point(820, 6)
+        Me.GroupBox100.Controls.Add(Me.Label46)
+        Me.GroupBox100.Controls.Add(Me.Label45)
+        Me.GroupBox100.Controls.Add(Me.Label44)
+        Me.GroupBox100.Controls.Add(Me.Label68)
+        Me.GroupBox100.Controls.Add(Me.Label69)
+        Me.GroupBox100.Controls.Add(Me.Label70)
+        Me.GroupBox100.Controls.Add(Me.Label71)
+        Me.GroupBox100.Controls.Add(Me.Label72)
+        Me.GroupBox100.Location = New System.Drawing.Point(954, 6)
         Me.GroupBox100.Name = "GroupBox100"
         Me.GroupBox100.Size = New System.Drawing.Size(198, 236)
-        Me.GroupBox100.TabIndex = 405
-        Me.GroupBox100.Text = "Face"
+        Me.GroupBox100.TabIndex = 427
+        Me.GroupBox100.Text = "Facial Shape"
         '
         'NumericUpDown133
         '
         Me.NumericUpDown133.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown133.Name = "NumericUpDown133"
         Me.NumericUpDown133.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown133.TabIndex = 406
+        Me.NumericUpDown133.TabIndex = 428
         Me.NumericUpDown133.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown133.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1363
-        '
-        Me.Label1363.Location = New System.Drawing.Point(6, 22)
-        Me.Label1363.Name = "Label1363"
-        Me.Label1363.Size = New System.Drawing.Size(120, 18)
-        Me.Label1363.TabIndex = 407
-        Me.Label1363.Text = "Numeric Up Down 133"
         '
         'NumericUpDown134
         '
         Me.NumericUpDown134.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown134.Name = "NumericUpDown134"
         Me.NumericUpDown134.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown134.TabIndex = 408
+        Me.NumericUpDown134.TabIndex = 429
         Me.NumericUpDown134.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown134.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1364
-        '
-        Me.Label1364.Location = New System.Drawing.Point(6, 48)
-        Me.Label1364.Name = "Label1364"
-        Me.Label1364.Size = New System.Drawing.Size(120, 18)
-        Me.Label1364.TabIndex = 409
-        Me.Label1364.Text = "Numeric Up Down 134"
         '
         'NumericUpDown135
         '
         Me.NumericUpDown135.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown135.Name = "NumericUpDown135"
         Me.NumericUpDown135.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown135.TabIndex = 410
+        Me.NumericUpDown135.TabIndex = 430
         Me.NumericUpDown135.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown135.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1365
-        '
-        Me.Label1365.Location = New System.Drawing.Point(6, 74)
-        Me.Label1365.Name = "Label1365"
-        Me.Label1365.Size = New System.Drawing.Size(120, 18)
-        Me.Label1365.TabIndex = 411
-        Me.Label1365.Text = "Numeric Up Down 135"
         '
         'NumericUpDown136
         '
         Me.NumericUpDown136.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown136.Name = "NumericUpDown136"
         Me.NumericUpDown136.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown136.TabIndex = 412
+        Me.NumericUpDown136.TabIndex = 431
         Me.NumericUpDown136.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown136.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1366
-        '
-        Me.Label1366.Location = New System.Drawing.Point(6, 100)
-        Me.Label1366.Name = "Label1366"
-        Me.Label1366.Size = New System.Drawing.Size(120, 18)
-        Me.Label1366.TabIndex = 413
-        Me.Label1366.Text = "Numeric Up Down 136"
         '
         'NumericUpDown137
         '
         Me.NumericUpDown137.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown137.Name = "NumericUpDown137"
         Me.NumericUpDown137.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown137.TabIndex = 414
+        Me.NumericUpDown137.TabIndex = 432
         Me.NumericUpDown137.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown137.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1367
-        '
-        Me.Label1367.Location = New System.Drawing.Point(6, 126)
-        Me.Label1367.Name = "Label1367"
-        Me.Label1367.Size = New System.Drawing.Size(120, 18)
-        Me.Label1367.TabIndex = 415
-        Me.Label1367.Text = "Numeric Up Down 137"
         '
         'NumericUpDown138
         '
         Me.NumericUpDown138.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown138.Name = "NumericUpDown138"
         Me.NumericUpDown138.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown138.TabIndex = 416
+        Me.NumericUpDown138.TabIndex = 433
         Me.NumericUpDown138.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown138.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1368
-        '
-        Me.Label1368.Location = New System.Drawing.Point(6, 152)
-        Me.Label1368.Name = "Label1368"
-        Me.Label1368.Size = New System.Drawing.Size(120, 18)
-        Me.Label1368.TabIndex = 417
-        Me.Label1368.Text = "Numeric Up Down 138"
         '
         'NumericUpDown139
         '
         Me.NumericUpDown139.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown139.Name = "NumericUpDown139"
         Me.NumericUpDown139.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown139.TabIndex = 418
+        Me.NumericUpDown139.TabIndex = 434
         Me.NumericUpDown139.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown139.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1369
-        '
-        Me.Label1369.Location = New System.Drawing.Point(6, 178)
-        Me.Label1369.Name = "Label1369"
-        Me.Label1369.Size = New System.Drawing.Size(120, 18)
-        Me.Label1369.TabIndex = 419
-        Me.Label1369.Text = "Numeric Up Down 139"
-        '
         'NumericUpDown140
         '
-        Me.NumericUpDown140.Location = New System.Drawing.Point(6, 202)
+        Me.NumericUpDown140.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown140.Name = "NumericUpDown140"
         Me.NumericUpDown140.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown140.TabIndex = 420
+        Me.NumericUpDown140.TabIndex = 435
         Me.NumericUpDown140.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown140.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        '
+        'Label46
+        '
+        Me.Label46.Location = New System.Drawing.Point(6, 22)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(120, 18)
+        Me.Label46.TabIndex = 436
+        Me.Label46.Text = "Forehead"
+        '
+        'Label45
+        '
+        Me.Label45.Location = New System.Drawing.Point(6, 48)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(120, 18)
+        Me.Label45.TabIndex = 437
+        Me.Label45.Text = "Face Position"
+        '
+        'Label44
+        '
+        Me.Label44.Location = New System.Drawing.Point(6, 74)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(120, 18)
+        Me.Label44.TabIndex = 438
+        Me.Label44.Text = "Face Size"
+        '
+        'Label68
+        '
+        Me.Label68.Location = New System.Drawing.Point(6, 100)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(120, 18)
+        Me.Label68.TabIndex = 439
+        Me.Label68.Text = "Cheek Size"
+        '
+        'Label69
+        '
+        Me.Label69.Location = New System.Drawing.Point(6, 126)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(120, 18)
+        Me.Label69.TabIndex = 440
+        Me.Label69.Text = "Cheekbone Size"
+        '
+        'Label70
+        '
+        Me.Label70.Location = New System.Drawing.Point(6, 152)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(120, 18)
+        Me.Label70.TabIndex = 441
+        Me.Label70.Text = "Jaw Width Width"
+        '
+        'Label71
+        '
+        Me.Label71.Location = New System.Drawing.Point(6, 178)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(120, 18)
+        Me.Label71.TabIndex = 442
+        Me.Label71.Text = "Jaw Width Height"
+        '
+        'Label72
+        '
+        Me.Label72.Location = New System.Drawing.Point(6, 204)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(120, 18)
+        Me.Label72.TabIndex = 443
+        Me.Label72.Text = "Facial Build"
         '
         'GroupBox181
         '
@@ -4985,14 +5191,12 @@ Partial Class Players_2014_Form
         Me.GroupBox181.Controls.Add(Me.PictureBox_Edit_Beard)
         Me.GroupBox181.Controls.Add(Me.ComboBox42)
         Me.GroupBox181.Controls.Add(Me.PictureBox_Beard_Color)
-        Me.GroupBox181.Controls.Add(Me.Label1313)
-        Me.GroupBox181.Controls.Add(Me.Label1312)
-        Me.GroupBox181.Controls.Add(Me.Label1311)
-        Me.GroupBox181.Controls.Add(Me.Label1413)
-        Me.GroupBox181.Location = New System.Drawing.Point(202, 380)
+        Me.GroupBox181.Controls.Add(Me.Label73)
+        Me.GroupBox181.Controls.Add(Me.Label74)
+        Me.GroupBox181.Location = New System.Drawing.Point(336, 380)
         Me.GroupBox181.Name = "GroupBox181"
-        Me.GroupBox181.Size = New System.Drawing.Size(288, 178)
-        Me.GroupBox181.TabIndex = 421
+        Me.GroupBox181.Size = New System.Drawing.Size(356, 125)
+        Me.GroupBox181.TabIndex = 444
         Me.GroupBox181.Text = "Beard"
         '
         'ComboBox_Beard_Type
@@ -5000,174 +5204,150 @@ Partial Class Players_2014_Form
         Me.ComboBox_Beard_Type.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Beard_Type.Name = "ComboBox_Beard_Type"
         Me.ComboBox_Beard_Type.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Beard_Type.TabIndex = 422
+        Me.ComboBox_Beard_Type.TabIndex = 445
         Me.ComboBox_Beard_Type.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Beard_Type.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29"})
         '
         'PictureBox_Edit_Beard
         '
-        Me.PictureBox_Edit_Beard.Location = New System.Drawing.Point(6, 47)
+        Me.PictureBox_Edit_Beard.Location = New System.Drawing.Point(284, 20)
         Me.PictureBox_Edit_Beard.Name = "PictureBox_Edit_Beard"
         Me.PictureBox_Edit_Beard.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox_Edit_Beard.TabIndex = 423
+        Me.PictureBox_Edit_Beard.TabIndex = 446
         Me.PictureBox_Edit_Beard.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'ComboBox42
         '
-        Me.ComboBox42.Location = New System.Drawing.Point(130, 117)
+        Me.ComboBox42.Location = New System.Drawing.Point(130, 90)
         Me.ComboBox42.Name = "ComboBox42"
         Me.ComboBox42.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox42.TabIndex = 424
+        Me.ComboBox42.TabIndex = 447
         '
         'PictureBox_Beard_Color
         '
-        Me.PictureBox_Beard_Color.Location = New System.Drawing.Point(6, 144)
+        Me.PictureBox_Beard_Color.Location = New System.Drawing.Point(284, 90)
         Me.PictureBox_Beard_Color.Name = "PictureBox_Beard_Color"
         Me.PictureBox_Beard_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Beard_Color.TabIndex = 425
+        Me.PictureBox_Beard_Color.TabIndex = 448
         Me.PictureBox_Beard_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Beard_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
-        'Label1313
+        'Label73
         '
-        Me.Label1313.Location = New System.Drawing.Point(6, 22)
-        Me.Label1313.Name = "Label1313"
-        Me.Label1313.Size = New System.Drawing.Size(120, 18)
-        Me.Label1313.TabIndex = 426
-        Me.Label1313.Text = "Beard Type"
+        Me.Label73.Location = New System.Drawing.Point(6, 22)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(120, 18)
+        Me.Label73.TabIndex = 449
+        Me.Label73.Text = "Beard Type"
         '
-        'Label1312
+        'Label74
         '
-        Me.Label1312.Location = New System.Drawing.Point(6, 119)
-        Me.Label1312.Name = "Label1312"
-        Me.Label1312.Size = New System.Drawing.Size(120, 18)
-        Me.Label1312.TabIndex = 427
-        Me.Label1312.Text = "Beard Colour"
-        '
-        'Label1311
-        '
-        Me.Label1311.Location = New System.Drawing.Point(6, 170)
-        Me.Label1311.Name = "Label1311"
-        Me.Label1311.Size = New System.Drawing.Size(120, 18)
-        Me.Label1311.TabIndex = 428
-        Me.Label1311.Text = ""
-        '
-        'Label1413
-        '
-        Me.Label1413.Location = New System.Drawing.Point(6, 170)
-        Me.Label1413.Name = "Label1413"
-        Me.Label1413.Size = New System.Drawing.Size(120, 18)
-        Me.Label1413.TabIndex = 429
-        Me.Label1413.Text = ""
+        Me.Label74.Location = New System.Drawing.Point(6, 92)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(120, 18)
+        Me.Label74.TabIndex = 450
+        Me.Label74.Text = "Beard Colour"
         '
         'NUD_Skin_Color
         '
         Me.NUD_Skin_Color.Location = New System.Drawing.Point(130, 6)
         Me.NUD_Skin_Color.Name = "NUD_Skin_Color"
         Me.NUD_Skin_Color.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Skin_Color.TabIndex = 430
+        Me.NUD_Skin_Color.TabIndex = 451
         Me.NUD_Skin_Color.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Skin_Color.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         '
         'TextBoxSkinColor
         '
-        Me.TextBoxSkinColor.Location = New System.Drawing.Point(6, 32)
+        Me.TextBoxSkinColor.Location = New System.Drawing.Point(194, 6)
         Me.TextBoxSkinColor.Name = "TextBoxSkinColor"
         Me.TextBoxSkinColor.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxSkinColor.TabIndex = 431
+        Me.TextBoxSkinColor.TabIndex = 452
         Me.TextBoxSkinColor.ReadOnly = True
         '
         'NUD_Skin_Type
         '
-        Me.NUD_Skin_Type.Location = New System.Drawing.Point(130, 58)
+        Me.NUD_Skin_Type.Location = New System.Drawing.Point(130, 32)
         Me.NUD_Skin_Type.Name = "NUD_Skin_Type"
         Me.NUD_Skin_Type.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Skin_Type.TabIndex = 432
+        Me.NUD_Skin_Type.TabIndex = 453
         Me.NUD_Skin_Type.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Skin_Type.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NUD_Wrinkles
         '
-        Me.NUD_Wrinkles.Location = New System.Drawing.Point(130, 84)
+        Me.NUD_Wrinkles.Location = New System.Drawing.Point(130, 58)
         Me.NUD_Wrinkles.Name = "NUD_Wrinkles"
         Me.NUD_Wrinkles.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Wrinkles.TabIndex = 433
+        Me.NUD_Wrinkles.TabIndex = 454
         Me.NUD_Wrinkles.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Wrinkles.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NUD_Eye_Brightness
         '
-        Me.NUD_Eye_Brightness.Location = New System.Drawing.Point(130, 110)
+        Me.NUD_Eye_Brightness.Location = New System.Drawing.Point(130, 84)
         Me.NUD_Eye_Brightness.Name = "NUD_Eye_Brightness"
         Me.NUD_Eye_Brightness.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Eye_Brightness.TabIndex = 434
+        Me.NUD_Eye_Brightness.TabIndex = 455
         Me.NUD_Eye_Brightness.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Eye_Brightness.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NUD_Iris_Color
         '
-        Me.NUD_Iris_Color.Location = New System.Drawing.Point(130, 136)
+        Me.NUD_Iris_Color.Location = New System.Drawing.Point(130, 110)
         Me.NUD_Iris_Color.Name = "NUD_Iris_Color"
         Me.NUD_Iris_Color.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Iris_Color.TabIndex = 435
+        Me.NUD_Iris_Color.TabIndex = 456
         Me.NUD_Iris_Color.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Iris_Color.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'TextBox_Iris_Color
         '
-        Me.TextBox_Iris_Color.Location = New System.Drawing.Point(6, 162)
+        Me.TextBox_Iris_Color.Location = New System.Drawing.Point(194, 110)
         Me.TextBox_Iris_Color.Name = "TextBox_Iris_Color"
         Me.TextBox_Iris_Color.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Iris_Color.TabIndex = 436
+        Me.TextBox_Iris_Color.TabIndex = 457
         Me.TextBox_Iris_Color.ReadOnly = True
         '
-        'Label413
+        'Label1286
         '
-        Me.Label413.Location = New System.Drawing.Point(6, 8)
-        Me.Label413.Name = "Label413"
-        Me.Label413.Size = New System.Drawing.Size(120, 18)
-        Me.Label413.TabIndex = 437
-        Me.Label413.Text = "Skin Color"
+        Me.Label1286.Location = New System.Drawing.Point(6, 8)
+        Me.Label1286.Name = "Label1286"
+        Me.Label1286.Size = New System.Drawing.Size(120, 18)
+        Me.Label1286.TabIndex = 458
+        Me.Label1286.Text = "Skin Color"
         '
-        'Label411
+        'Label410
         '
-        Me.Label411.Location = New System.Drawing.Point(6, 60)
-        Me.Label411.Name = "Label411"
-        Me.Label411.Size = New System.Drawing.Size(120, 18)
-        Me.Label411.TabIndex = 438
-        Me.Label411.Text = "Skin Type"
+        Me.Label410.Location = New System.Drawing.Point(6, 34)
+        Me.Label410.Name = "Label410"
+        Me.Label410.Size = New System.Drawing.Size(120, 18)
+        Me.Label410.TabIndex = 459
+        Me.Label410.Text = "Skin Type"
         '
-        'Label412
+        'Label424
         '
-        Me.Label412.Location = New System.Drawing.Point(6, 86)
-        Me.Label412.Name = "Label412"
-        Me.Label412.Size = New System.Drawing.Size(120, 18)
-        Me.Label412.TabIndex = 439
-        Me.Label412.Text = "Wrinkles"
+        Me.Label424.Location = New System.Drawing.Point(6, 60)
+        Me.Label424.Name = "Label424"
+        Me.Label424.Size = New System.Drawing.Size(120, 18)
+        Me.Label424.TabIndex = 460
+        Me.Label424.Text = "Wrinkles"
         '
-        'Label408
+        'Label59
         '
-        Me.Label408.Location = New System.Drawing.Point(6, 112)
-        Me.Label408.Name = "Label408"
-        Me.Label408.Size = New System.Drawing.Size(120, 18)
-        Me.Label408.TabIndex = 440
-        Me.Label408.Text = "Eye Brightness"
+        Me.Label59.Location = New System.Drawing.Point(6, 86)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(120, 18)
+        Me.Label59.TabIndex = 461
+        Me.Label59.Text = "Eye Brightness"
         '
-        'Label355
+        'Label60
         '
-        Me.Label355.Location = New System.Drawing.Point(6, 138)
-        Me.Label355.Name = "Label355"
-        Me.Label355.Size = New System.Drawing.Size(120, 18)
-        Me.Label355.TabIndex = 441
-        Me.Label355.Text = "Iris Color"
-        '
-        'Label1274
-        '
-        Me.Label1274.Location = New System.Drawing.Point(6, 188)
-        Me.Label1274.Name = "Label1274"
-        Me.Label1274.Size = New System.Drawing.Size(120, 18)
-        Me.Label1274.TabIndex = 442
-        Me.Label1274.Text = ""
+        Me.Label60.Location = New System.Drawing.Point(6, 112)
+        Me.Label60.Name = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(120, 18)
+        Me.Label60.TabIndex = 462
+        Me.Label60.Text = "Iris Color"
         '
         'TabPage77
         '
@@ -5178,8 +5358,8 @@ Partial Class Players_2014_Form
         Me.TabPage77.Controls.Add(Me.GroupBox190)
         Me.TabPage77.Location = New System.Drawing.Point(4, 22)
         Me.TabPage77.Name = "TabPage77"
-        Me.TabPage77.Size = New System.Drawing.Size(1134, 566)
-        Me.TabPage77.TabIndex = 443
+        Me.TabPage77.Size = New System.Drawing.Size(1168, 513)
+        Me.TabPage77.TabIndex = 463
         Me.TabPage77.AutoScroll = True
         Me.TabPage77.Text = "Face Details"
         Me.TabPage77.UseVisualStyleBackColor = True
@@ -5187,412 +5367,323 @@ Partial Class Players_2014_Form
         'GroupBox213
         '
         Me.GroupBox213.Controls.Add(Me.NumericUpDown177)
-        Me.GroupBox213.Controls.Add(Me.Label1414)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown178)
-        Me.GroupBox213.Controls.Add(Me.Label1415)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown179)
-        Me.GroupBox213.Controls.Add(Me.Label1416)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown180)
-        Me.GroupBox213.Controls.Add(Me.Label1408)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown172)
-        Me.GroupBox213.Controls.Add(Me.Label1409)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown173)
-        Me.GroupBox213.Controls.Add(Me.Label1410)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown174)
-        Me.GroupBox213.Controls.Add(Me.Label1411)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown175)
-        Me.GroupBox213.Controls.Add(Me.Label1412)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown176)
-        Me.GroupBox213.Controls.Add(Me.Label1395)
+        Me.GroupBox213.Controls.Add(Me.Label75)
+        Me.GroupBox213.Controls.Add(Me.Label56)
+        Me.GroupBox213.Controls.Add(Me.Label61)
+        Me.GroupBox213.Controls.Add(Me.Label65)
+        Me.GroupBox213.Controls.Add(Me.Label66)
+        Me.GroupBox213.Controls.Add(Me.Label67)
+        Me.GroupBox213.Controls.Add(Me.Label76)
+        Me.GroupBox213.Controls.Add(Me.Label77)
+        Me.GroupBox213.Controls.Add(Me.Label78)
         Me.GroupBox213.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox213.Name = "GroupBox213"
         Me.GroupBox213.Size = New System.Drawing.Size(198, 262)
-        Me.GroupBox213.TabIndex = 444
-        Me.GroupBox213.Text = "Eyes"
+        Me.GroupBox213.TabIndex = 464
+        Me.GroupBox213.Text = "Nose"
         '
         'NumericUpDown177
         '
         Me.NumericUpDown177.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown177.Name = "NumericUpDown177"
         Me.NumericUpDown177.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown177.TabIndex = 445
+        Me.NumericUpDown177.TabIndex = 465
         Me.NumericUpDown177.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown177.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1414
-        '
-        Me.Label1414.Location = New System.Drawing.Point(6, 22)
-        Me.Label1414.Name = "Label1414"
-        Me.Label1414.Size = New System.Drawing.Size(120, 18)
-        Me.Label1414.TabIndex = 446
-        Me.Label1414.Text = "Numeric Up Down 177"
         '
         'NumericUpDown178
         '
         Me.NumericUpDown178.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown178.Name = "NumericUpDown178"
         Me.NumericUpDown178.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown178.TabIndex = 447
+        Me.NumericUpDown178.TabIndex = 466
         Me.NumericUpDown178.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown178.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1415
-        '
-        Me.Label1415.Location = New System.Drawing.Point(6, 48)
-        Me.Label1415.Name = "Label1415"
-        Me.Label1415.Size = New System.Drawing.Size(120, 18)
-        Me.Label1415.TabIndex = 448
-        Me.Label1415.Text = "Numeric Up Down 178"
         '
         'NumericUpDown179
         '
         Me.NumericUpDown179.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown179.Name = "NumericUpDown179"
         Me.NumericUpDown179.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown179.TabIndex = 449
+        Me.NumericUpDown179.TabIndex = 467
         Me.NumericUpDown179.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown179.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1416
-        '
-        Me.Label1416.Location = New System.Drawing.Point(6, 74)
-        Me.Label1416.Name = "Label1416"
-        Me.Label1416.Size = New System.Drawing.Size(120, 18)
-        Me.Label1416.TabIndex = 450
-        Me.Label1416.Text = "Numeric Up Down 179"
         '
         'NumericUpDown180
         '
         Me.NumericUpDown180.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown180.Name = "NumericUpDown180"
         Me.NumericUpDown180.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown180.TabIndex = 451
+        Me.NumericUpDown180.TabIndex = 468
         Me.NumericUpDown180.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown180.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1408
-        '
-        Me.Label1408.Location = New System.Drawing.Point(6, 100)
-        Me.Label1408.Name = "Label1408"
-        Me.Label1408.Size = New System.Drawing.Size(120, 18)
-        Me.Label1408.TabIndex = 452
-        Me.Label1408.Text = "Numeric Up Down 180"
         '
         'NumericUpDown172
         '
         Me.NumericUpDown172.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown172.Name = "NumericUpDown172"
         Me.NumericUpDown172.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown172.TabIndex = 453
+        Me.NumericUpDown172.TabIndex = 469
         Me.NumericUpDown172.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown172.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1409
-        '
-        Me.Label1409.Location = New System.Drawing.Point(6, 126)
-        Me.Label1409.Name = "Label1409"
-        Me.Label1409.Size = New System.Drawing.Size(120, 18)
-        Me.Label1409.TabIndex = 454
-        Me.Label1409.Text = "Numeric Up Down 172"
         '
         'NumericUpDown173
         '
         Me.NumericUpDown173.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown173.Name = "NumericUpDown173"
         Me.NumericUpDown173.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown173.TabIndex = 455
+        Me.NumericUpDown173.TabIndex = 470
         Me.NumericUpDown173.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown173.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1410
-        '
-        Me.Label1410.Location = New System.Drawing.Point(6, 152)
-        Me.Label1410.Name = "Label1410"
-        Me.Label1410.Size = New System.Drawing.Size(120, 18)
-        Me.Label1410.TabIndex = 456
-        Me.Label1410.Text = "Numeric Up Down 173"
         '
         'NumericUpDown174
         '
         Me.NumericUpDown174.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown174.Name = "NumericUpDown174"
         Me.NumericUpDown174.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown174.TabIndex = 457
+        Me.NumericUpDown174.TabIndex = 471
         Me.NumericUpDown174.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown174.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1411
-        '
-        Me.Label1411.Location = New System.Drawing.Point(6, 178)
-        Me.Label1411.Name = "Label1411"
-        Me.Label1411.Size = New System.Drawing.Size(120, 18)
-        Me.Label1411.TabIndex = 458
-        Me.Label1411.Text = "Numeric Up Down 174"
         '
         'NumericUpDown175
         '
         Me.NumericUpDown175.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown175.Name = "NumericUpDown175"
         Me.NumericUpDown175.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown175.TabIndex = 459
+        Me.NumericUpDown175.TabIndex = 472
         Me.NumericUpDown175.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown175.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1412
-        '
-        Me.Label1412.Location = New System.Drawing.Point(6, 204)
-        Me.Label1412.Name = "Label1412"
-        Me.Label1412.Size = New System.Drawing.Size(120, 18)
-        Me.Label1412.TabIndex = 460
-        Me.Label1412.Text = "Numeric Up Down 175"
         '
         'NumericUpDown176
         '
         Me.NumericUpDown176.Location = New System.Drawing.Point(130, 228)
         Me.NumericUpDown176.Name = "NumericUpDown176"
         Me.NumericUpDown176.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown176.TabIndex = 461
+        Me.NumericUpDown176.TabIndex = 473
         Me.NumericUpDown176.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown176.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1395
+        'Label75
         '
-        Me.Label1395.Location = New System.Drawing.Point(6, 230)
-        Me.Label1395.Name = "Label1395"
-        Me.Label1395.Size = New System.Drawing.Size(120, 18)
-        Me.Label1395.TabIndex = 462
-        Me.Label1395.Text = "Numeric Up Down 176"
+        Me.Label75.Location = New System.Drawing.Point(6, 22)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(120, 18)
+        Me.Label75.TabIndex = 474
+        Me.Label75.Text = "Nostril Size"
+        '
+        'Label56
+        '
+        Me.Label56.Location = New System.Drawing.Point(6, 48)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(120, 18)
+        Me.Label56.TabIndex = 475
+        Me.Label56.Text = "Nostril Shape Thickness"
+        '
+        'Label61
+        '
+        Me.Label61.Location = New System.Drawing.Point(6, 74)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(120, 18)
+        Me.Label61.TabIndex = 476
+        Me.Label61.Text = "Nostril Shape Angle"
+        '
+        'Label65
+        '
+        Me.Label65.Location = New System.Drawing.Point(6, 100)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(120, 18)
+        Me.Label65.TabIndex = 477
+        Me.Label65.Text = "Nose Angle"
+        '
+        'Label66
+        '
+        Me.Label66.Location = New System.Drawing.Point(6, 126)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(120, 18)
+        Me.Label66.TabIndex = 478
+        Me.Label66.Text = "Nasal Bridge"
+        '
+        'Label67
+        '
+        Me.Label67.Location = New System.Drawing.Point(6, 152)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(120, 18)
+        Me.Label67.TabIndex = 479
+        Me.Label67.Text = "Nasal Bridge Width Width"
+        '
+        'Label76
+        '
+        Me.Label76.Location = New System.Drawing.Point(6, 178)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(120, 18)
+        Me.Label76.TabIndex = 480
+        Me.Label76.Text = "Nasal Bridge Width Lenght"
+        '
+        'Label77
+        '
+        Me.Label77.Location = New System.Drawing.Point(6, 204)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(120, 18)
+        Me.Label77.TabIndex = 481
+        Me.Label77.Text = "Nose Depth Size2"
+        '
+        'Label78
+        '
+        Me.Label78.Location = New System.Drawing.Point(6, 230)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(120, 18)
+        Me.Label78.TabIndex = 482
+        Me.Label78.Text = "Nose Depth Size1"
         '
         'GroupBox191
         '
         Me.GroupBox191.Controls.Add(Me.NumericUpDown159)
-        Me.GroupBox191.Controls.Add(Me.Label1378)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown149)
-        Me.GroupBox191.Controls.Add(Me.Label1379)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown150)
-        Me.GroupBox191.Controls.Add(Me.Label1387)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown151)
-        Me.GroupBox191.Controls.Add(Me.Label1388)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown152)
-        Me.GroupBox191.Controls.Add(Me.Label1389)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown153)
-        Me.GroupBox191.Controls.Add(Me.Label1390)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown154)
-        Me.GroupBox191.Controls.Add(Me.Label1391)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown155)
-        Me.GroupBox191.Controls.Add(Me.Label1392)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown156)
-        Me.GroupBox191.Controls.Add(Me.Label1393)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown157)
-        Me.GroupBox191.Controls.Add(Me.Label1394)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown158)
-        Me.GroupBox191.Controls.Add(Me.Label1361)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown132)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown109)
-        Me.GroupBox191.Controls.Add(Me.Label1282)
-        Me.GroupBox191.Controls.Add(Me.Label1353)
-        Me.GroupBox191.Controls.Add(Me.Label1283)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown110)
-        Me.GroupBox191.Controls.Add(Me.Label1370)
+        Me.GroupBox191.Controls.Add(Me.Label79)
+        Me.GroupBox191.Controls.Add(Me.Label80)
+        Me.GroupBox191.Controls.Add(Me.Label81)
+        Me.GroupBox191.Controls.Add(Me.Label82)
+        Me.GroupBox191.Controls.Add(Me.Label83)
+        Me.GroupBox191.Controls.Add(Me.Label89)
+        Me.GroupBox191.Controls.Add(Me.Label90)
+        Me.GroupBox191.Controls.Add(Me.Label91)
+        Me.GroupBox191.Controls.Add(Me.Label92)
+        Me.GroupBox191.Controls.Add(Me.Label93)
+        Me.GroupBox191.Controls.Add(Me.Label84)
+        Me.GroupBox191.Controls.Add(Me.Label86)
+        Me.GroupBox191.Controls.Add(Me.Label85)
+        Me.GroupBox191.Controls.Add(Me.Label87)
         Me.GroupBox191.Location = New System.Drawing.Point(212, 6)
         Me.GroupBox191.Name = "GroupBox191"
         Me.GroupBox191.Size = New System.Drawing.Size(198, 392)
-        Me.GroupBox191.TabIndex = 463
-        Me.GroupBox191.Text = "Nose / Mouth"
+        Me.GroupBox191.TabIndex = 483
+        Me.GroupBox191.Text = "Eyes"
         '
         'NumericUpDown159
         '
         Me.NumericUpDown159.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown159.Name = "NumericUpDown159"
         Me.NumericUpDown159.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown159.TabIndex = 464
+        Me.NumericUpDown159.TabIndex = 484
         Me.NumericUpDown159.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown159.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1378
-        '
-        Me.Label1378.Location = New System.Drawing.Point(6, 22)
-        Me.Label1378.Name = "Label1378"
-        Me.Label1378.Size = New System.Drawing.Size(120, 18)
-        Me.Label1378.TabIndex = 465
-        Me.Label1378.Text = "Numeric Up Down 159"
         '
         'NumericUpDown149
         '
         Me.NumericUpDown149.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown149.Name = "NumericUpDown149"
         Me.NumericUpDown149.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown149.TabIndex = 466
+        Me.NumericUpDown149.TabIndex = 485
         Me.NumericUpDown149.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown149.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1379
-        '
-        Me.Label1379.Location = New System.Drawing.Point(6, 48)
-        Me.Label1379.Name = "Label1379"
-        Me.Label1379.Size = New System.Drawing.Size(120, 18)
-        Me.Label1379.TabIndex = 467
-        Me.Label1379.Text = "Numeric Up Down 149"
         '
         'NumericUpDown150
         '
         Me.NumericUpDown150.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown150.Name = "NumericUpDown150"
         Me.NumericUpDown150.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown150.TabIndex = 468
+        Me.NumericUpDown150.TabIndex = 486
         Me.NumericUpDown150.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown150.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1387
-        '
-        Me.Label1387.Location = New System.Drawing.Point(6, 74)
-        Me.Label1387.Name = "Label1387"
-        Me.Label1387.Size = New System.Drawing.Size(120, 18)
-        Me.Label1387.TabIndex = 469
-        Me.Label1387.Text = "Numeric Up Down 150"
         '
         'NumericUpDown151
         '
         Me.NumericUpDown151.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown151.Name = "NumericUpDown151"
         Me.NumericUpDown151.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown151.TabIndex = 470
+        Me.NumericUpDown151.TabIndex = 487
         Me.NumericUpDown151.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown151.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1388
-        '
-        Me.Label1388.Location = New System.Drawing.Point(6, 100)
-        Me.Label1388.Name = "Label1388"
-        Me.Label1388.Size = New System.Drawing.Size(120, 18)
-        Me.Label1388.TabIndex = 471
-        Me.Label1388.Text = "Numeric Up Down 151"
         '
         'NumericUpDown152
         '
         Me.NumericUpDown152.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown152.Name = "NumericUpDown152"
         Me.NumericUpDown152.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown152.TabIndex = 472
+        Me.NumericUpDown152.TabIndex = 488
         Me.NumericUpDown152.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown152.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1389
-        '
-        Me.Label1389.Location = New System.Drawing.Point(6, 126)
-        Me.Label1389.Name = "Label1389"
-        Me.Label1389.Size = New System.Drawing.Size(120, 18)
-        Me.Label1389.TabIndex = 473
-        Me.Label1389.Text = "Numeric Up Down 152"
         '
         'NumericUpDown153
         '
         Me.NumericUpDown153.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown153.Name = "NumericUpDown153"
         Me.NumericUpDown153.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown153.TabIndex = 474
+        Me.NumericUpDown153.TabIndex = 489
         Me.NumericUpDown153.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown153.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1390
-        '
-        Me.Label1390.Location = New System.Drawing.Point(6, 152)
-        Me.Label1390.Name = "Label1390"
-        Me.Label1390.Size = New System.Drawing.Size(120, 18)
-        Me.Label1390.TabIndex = 475
-        Me.Label1390.Text = "Numeric Up Down 153"
         '
         'NumericUpDown154
         '
         Me.NumericUpDown154.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown154.Name = "NumericUpDown154"
         Me.NumericUpDown154.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown154.TabIndex = 476
+        Me.NumericUpDown154.TabIndex = 490
         Me.NumericUpDown154.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown154.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1391
-        '
-        Me.Label1391.Location = New System.Drawing.Point(6, 178)
-        Me.Label1391.Name = "Label1391"
-        Me.Label1391.Size = New System.Drawing.Size(120, 18)
-        Me.Label1391.TabIndex = 477
-        Me.Label1391.Text = "Numeric Up Down 154"
         '
         'NumericUpDown155
         '
         Me.NumericUpDown155.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown155.Name = "NumericUpDown155"
         Me.NumericUpDown155.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown155.TabIndex = 478
+        Me.NumericUpDown155.TabIndex = 491
         Me.NumericUpDown155.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown155.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1392
-        '
-        Me.Label1392.Location = New System.Drawing.Point(6, 204)
-        Me.Label1392.Name = "Label1392"
-        Me.Label1392.Size = New System.Drawing.Size(120, 18)
-        Me.Label1392.TabIndex = 479
-        Me.Label1392.Text = "Numeric Up Down 155"
         '
         'NumericUpDown156
         '
         Me.NumericUpDown156.Location = New System.Drawing.Point(130, 228)
         Me.NumericUpDown156.Name = "NumericUpDown156"
         Me.NumericUpDown156.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown156.TabIndex = 480
+        Me.NumericUpDown156.TabIndex = 492
         Me.NumericUpDown156.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown156.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1393
-        '
-        Me.Label1393.Location = New System.Drawing.Point(6, 230)
-        Me.Label1393.Name = "Label1393"
-        Me.Label1393.Size = New System.Drawing.Size(120, 18)
-        Me.Label1393.TabIndex = 481
-        Me.Label1393.Text = "Numeric Up Down 156"
         '
         'NumericUpDown157
         '
         Me.NumericUpDown157.Location = New System.Drawing.Point(130, 254)
         Me.NumericUpDown157.Name = "NumericUpDown157"
         Me.NumericUpDown157.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown157.TabIndex = 482
+        Me.NumericUpDown157.TabIndex = 493
         Me.NumericUpDown157.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown157.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1394
-        '
-        Me.Label1394.Location = New System.Drawing.Point(6, 256)
-        Me.Label1394.Name = "Label1394"
-        Me.Label1394.Size = New System.Drawing.Size(120, 18)
-        Me.Label1394.TabIndex = 483
-        Me.Label1394.Text = "Numeric Up Down 157"
         '
         'NumericUpDown158
         '
         Me.NumericUpDown158.Location = New System.Drawing.Point(130, 280)
         Me.NumericUpDown158.Name = "NumericUpDown158"
         Me.NumericUpDown158.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown158.TabIndex = 484
+        Me.NumericUpDown158.TabIndex = 494
         Me.NumericUpDown158.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown158.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1361
-        '
-        Me.Label1361.Location = New System.Drawing.Point(6, 282)
-        Me.Label1361.Name = "Label1361"
-        Me.Label1361.Size = New System.Drawing.Size(120, 18)
-        Me.Label1361.TabIndex = 485
-        Me.Label1361.Text = "Numeric Up Down 158"
         '
         'NumericUpDown132
         '
         Me.NumericUpDown132.Location = New System.Drawing.Point(130, 306)
         Me.NumericUpDown132.Name = "NumericUpDown132"
         Me.NumericUpDown132.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown132.TabIndex = 486
+        Me.NumericUpDown132.TabIndex = 495
         Me.NumericUpDown132.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown132.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5601,435 +5692,371 @@ Partial Class Players_2014_Form
         Me.NumericUpDown109.Location = New System.Drawing.Point(130, 332)
         Me.NumericUpDown109.Name = "NumericUpDown109"
         Me.NumericUpDown109.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown109.TabIndex = 487
+        Me.NumericUpDown109.TabIndex = 496
         Me.NumericUpDown109.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown109.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1282
-        '
-        Me.Label1282.Location = New System.Drawing.Point(6, 308)
-        Me.Label1282.Name = "Label1282"
-        Me.Label1282.Size = New System.Drawing.Size(120, 18)
-        Me.Label1282.TabIndex = 488
-        Me.Label1282.Text = "Numeric Up Down 132"
-        '
-        'Label1353
-        '
-        Me.Label1353.Location = New System.Drawing.Point(6, 334)
-        Me.Label1353.Name = "Label1353"
-        Me.Label1353.Size = New System.Drawing.Size(120, 18)
-        Me.Label1353.TabIndex = 489
-        Me.Label1353.Text = "Numeric Up Down 109"
-        '
-        'Label1283
-        '
-        Me.Label1283.Location = New System.Drawing.Point(6, 360)
-        Me.Label1283.Name = "Label1283"
-        Me.Label1283.Size = New System.Drawing.Size(120, 18)
-        Me.Label1283.TabIndex = 490
-        Me.Label1283.Text = "Numeric Up Down 110"
         '
         'NumericUpDown110
         '
         Me.NumericUpDown110.Location = New System.Drawing.Point(130, 358)
         Me.NumericUpDown110.Name = "NumericUpDown110"
         Me.NumericUpDown110.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown110.TabIndex = 491
+        Me.NumericUpDown110.TabIndex = 497
         Me.NumericUpDown110.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown110.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1370
+        'Label79
         '
-        Me.Label1370.Location = New System.Drawing.Point(6, 384)
-        Me.Label1370.Name = "Label1370"
-        Me.Label1370.Size = New System.Drawing.Size(120, 18)
-        Me.Label1370.TabIndex = 492
-        Me.Label1370.Text = ""
+        Me.Label79.Location = New System.Drawing.Point(6, 22)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(120, 18)
+        Me.Label79.TabIndex = 498
+        Me.Label79.Text = "Eyes Pupil Position Horizontal"
+        '
+        'Label80
+        '
+        Me.Label80.Location = New System.Drawing.Point(6, 48)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(120, 18)
+        Me.Label80.TabIndex = 499
+        Me.Label80.Text = "Eyes Pupil Position Vertical"
+        '
+        'Label81
+        '
+        Me.Label81.Location = New System.Drawing.Point(6, 74)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(120, 18)
+        Me.Label81.TabIndex = 500
+        Me.Label81.Text = "Eyes Pupil Size"
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(6, 100)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(120, 18)
+        Me.Label82.TabIndex = 501
+        Me.Label82.Text = "Eyes Depth"
+        '
+        'Label83
+        '
+        Me.Label83.Location = New System.Drawing.Point(6, 126)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(120, 18)
+        Me.Label83.TabIndex = 502
+        Me.Label83.Text = "Eye Corner"
+        '
+        'Label89
+        '
+        Me.Label89.Location = New System.Drawing.Point(6, 152)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(120, 18)
+        Me.Label89.TabIndex = 503
+        Me.Label89.Text = "Eye Position Distance"
+        '
+        'Label90
+        '
+        Me.Label90.Location = New System.Drawing.Point(6, 178)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(120, 18)
+        Me.Label90.TabIndex = 504
+        Me.Label90.Text = "Eye Position Height"
+        '
+        'Label91
+        '
+        Me.Label91.Location = New System.Drawing.Point(6, 204)
+        Me.Label91.Name = "Label91"
+        Me.Label91.Size = New System.Drawing.Size(120, 18)
+        Me.Label91.TabIndex = 505
+        Me.Label91.Text = "Eye Width"
+        '
+        'Label92
+        '
+        Me.Label92.Location = New System.Drawing.Point(6, 230)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(120, 18)
+        Me.Label92.TabIndex = 506
+        Me.Label92.Text = "Eye Size Lower"
+        '
+        'Label93
+        '
+        Me.Label93.Location = New System.Drawing.Point(6, 256)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(120, 18)
+        Me.Label93.TabIndex = 507
+        Me.Label93.Text = "Eye Size Upper"
+        '
+        'Label84
+        '
+        Me.Label84.Location = New System.Drawing.Point(6, 282)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(120, 18)
+        Me.Label84.TabIndex = 508
+        Me.Label84.Text = "Eye Shape"
+        '
+        'Label86
+        '
+        Me.Label86.Location = New System.Drawing.Point(6, 308)
+        Me.Label86.Name = "Label86"
+        Me.Label86.Size = New System.Drawing.Size(120, 18)
+        Me.Label86.TabIndex = 509
+        Me.Label86.Text = "Inner Eye Corner"
+        '
+        'Label85
+        '
+        Me.Label85.Location = New System.Drawing.Point(6, 334)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Size = New System.Drawing.Size(120, 18)
+        Me.Label85.TabIndex = 510
+        Me.Label85.Text = "Bottom Eyelid"
+        '
+        'Label87
+        '
+        Me.Label87.Location = New System.Drawing.Point(6, 360)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(120, 18)
+        Me.Label87.TabIndex = 511
+        Me.Label87.Text = "Eyes"
         '
         'GroupBox110
         '
         Me.GroupBox110.Controls.Add(Me.PictureBox_Eyebrow_Color)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown141)
-        Me.GroupBox110.Controls.Add(Me.Label1371)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown142)
-        Me.GroupBox110.Controls.Add(Me.Label1372)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown143)
-        Me.GroupBox110.Controls.Add(Me.Label1373)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown144)
-        Me.GroupBox110.Controls.Add(Me.Label1374)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown145)
-        Me.GroupBox110.Controls.Add(Me.Label1359)
-        Me.GroupBox110.Controls.Add(Me.Label1358)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown130)
-        Me.GroupBox110.Controls.Add(Me.Label1355)
-        Me.GroupBox110.Controls.Add(Me.Label1356)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown127)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown128)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown129)
-        Me.GroupBox110.Controls.Add(Me.Label1357)
-        Me.GroupBox110.Controls.Add(Me.Label1399)
+        Me.GroupBox110.Controls.Add(Me.Label88)
+        Me.GroupBox110.Controls.Add(Me.Label94)
+        Me.GroupBox110.Controls.Add(Me.Label95)
         Me.GroupBox110.Location = New System.Drawing.Point(418, 6)
         Me.GroupBox110.Name = "GroupBox110"
-        Me.GroupBox110.Size = New System.Drawing.Size(198, 288)
-        Me.GroupBox110.TabIndex = 493
+        Me.GroupBox110.Size = New System.Drawing.Size(198, 262)
+        Me.GroupBox110.TabIndex = 512
         Me.GroupBox110.Text = "Eyebrows"
         '
         'PictureBox_Eyebrow_Color
         '
-        Me.PictureBox_Eyebrow_Color.Location = New System.Drawing.Point(6, 20)
+        Me.PictureBox_Eyebrow_Color.Location = New System.Drawing.Point(70, 124)
         Me.PictureBox_Eyebrow_Color.Name = "PictureBox_Eyebrow_Color"
         Me.PictureBox_Eyebrow_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Eyebrow_Color.TabIndex = 494
+        Me.PictureBox_Eyebrow_Color.TabIndex = 513
         Me.PictureBox_Eyebrow_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Eyebrow_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'NumericUpDown141
         '
-        Me.NumericUpDown141.Location = New System.Drawing.Point(130, 46)
+        Me.NumericUpDown141.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown141.Name = "NumericUpDown141"
         Me.NumericUpDown141.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown141.TabIndex = 495
+        Me.NumericUpDown141.TabIndex = 514
         Me.NumericUpDown141.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown141.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1371
-        '
-        Me.Label1371.Location = New System.Drawing.Point(6, 48)
-        Me.Label1371.Name = "Label1371"
-        Me.Label1371.Size = New System.Drawing.Size(120, 18)
-        Me.Label1371.TabIndex = 496
-        Me.Label1371.Text = "Numeric Up Down 141"
-        '
         'NumericUpDown142
         '
-        Me.NumericUpDown142.Location = New System.Drawing.Point(130, 72)
+        Me.NumericUpDown142.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown142.Name = "NumericUpDown142"
         Me.NumericUpDown142.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown142.TabIndex = 497
+        Me.NumericUpDown142.TabIndex = 515
         Me.NumericUpDown142.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown142.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1372
-        '
-        Me.Label1372.Location = New System.Drawing.Point(6, 74)
-        Me.Label1372.Name = "Label1372"
-        Me.Label1372.Size = New System.Drawing.Size(120, 18)
-        Me.Label1372.TabIndex = 498
-        Me.Label1372.Text = "Numeric Up Down 142"
-        '
         'NumericUpDown143
         '
-        Me.NumericUpDown143.Location = New System.Drawing.Point(130, 98)
+        Me.NumericUpDown143.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown143.Name = "NumericUpDown143"
         Me.NumericUpDown143.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown143.TabIndex = 499
+        Me.NumericUpDown143.TabIndex = 516
         Me.NumericUpDown143.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown143.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1373
-        '
-        Me.Label1373.Location = New System.Drawing.Point(6, 100)
-        Me.Label1373.Name = "Label1373"
-        Me.Label1373.Size = New System.Drawing.Size(120, 18)
-        Me.Label1373.TabIndex = 500
-        Me.Label1373.Text = "Numeric Up Down 143"
-        '
         'NumericUpDown144
         '
-        Me.NumericUpDown144.Location = New System.Drawing.Point(130, 124)
+        Me.NumericUpDown144.Location = New System.Drawing.Point(6, 98)
         Me.NumericUpDown144.Name = "NumericUpDown144"
         Me.NumericUpDown144.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown144.TabIndex = 501
+        Me.NumericUpDown144.TabIndex = 517
         Me.NumericUpDown144.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown144.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1374
-        '
-        Me.Label1374.Location = New System.Drawing.Point(6, 126)
-        Me.Label1374.Name = "Label1374"
-        Me.Label1374.Size = New System.Drawing.Size(120, 18)
-        Me.Label1374.TabIndex = 502
-        Me.Label1374.Text = "Numeric Up Down 144"
-        '
         'NumericUpDown145
         '
-        Me.NumericUpDown145.Location = New System.Drawing.Point(130, 150)
+        Me.NumericUpDown145.Location = New System.Drawing.Point(6, 124)
         Me.NumericUpDown145.Name = "NumericUpDown145"
         Me.NumericUpDown145.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown145.TabIndex = 503
+        Me.NumericUpDown145.TabIndex = 518
         Me.NumericUpDown145.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown145.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1359
-        '
-        Me.Label1359.Location = New System.Drawing.Point(6, 152)
-        Me.Label1359.Name = "Label1359"
-        Me.Label1359.Size = New System.Drawing.Size(120, 18)
-        Me.Label1359.TabIndex = 504
-        Me.Label1359.Text = "Numeric Up Down 145"
-        '
-        'Label1358
-        '
-        Me.Label1358.Location = New System.Drawing.Point(6, 178)
-        Me.Label1358.Name = "Label1358"
-        Me.Label1358.Size = New System.Drawing.Size(120, 18)
-        Me.Label1358.TabIndex = 505
-        Me.Label1358.Text = "Numeric Up Down 130"
-        '
         'NumericUpDown130
         '
-        Me.NumericUpDown130.Location = New System.Drawing.Point(130, 176)
+        Me.NumericUpDown130.Location = New System.Drawing.Point(6, 150)
         Me.NumericUpDown130.Name = "NumericUpDown130"
         Me.NumericUpDown130.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown130.TabIndex = 506
+        Me.NumericUpDown130.TabIndex = 519
         Me.NumericUpDown130.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown130.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1355
-        '
-        Me.Label1355.Location = New System.Drawing.Point(6, 204)
-        Me.Label1355.Name = "Label1355"
-        Me.Label1355.Size = New System.Drawing.Size(120, 18)
-        Me.Label1355.TabIndex = 507
-        Me.Label1355.Text = "Numeric Up Down 127"
-        '
-        'Label1356
-        '
-        Me.Label1356.Location = New System.Drawing.Point(6, 230)
-        Me.Label1356.Name = "Label1356"
-        Me.Label1356.Size = New System.Drawing.Size(120, 18)
-        Me.Label1356.TabIndex = 508
-        Me.Label1356.Text = "Numeric Up Down 128"
-        '
         'NumericUpDown127
         '
-        Me.NumericUpDown127.Location = New System.Drawing.Point(130, 202)
+        Me.NumericUpDown127.Location = New System.Drawing.Point(6, 176)
         Me.NumericUpDown127.Name = "NumericUpDown127"
         Me.NumericUpDown127.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown127.TabIndex = 509
+        Me.NumericUpDown127.TabIndex = 520
         Me.NumericUpDown127.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown127.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NumericUpDown128
         '
-        Me.NumericUpDown128.Location = New System.Drawing.Point(130, 228)
+        Me.NumericUpDown128.Location = New System.Drawing.Point(6, 202)
         Me.NumericUpDown128.Name = "NumericUpDown128"
         Me.NumericUpDown128.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown128.TabIndex = 510
+        Me.NumericUpDown128.TabIndex = 521
         Me.NumericUpDown128.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown128.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NumericUpDown129
         '
-        Me.NumericUpDown129.Location = New System.Drawing.Point(130, 254)
+        Me.NumericUpDown129.Location = New System.Drawing.Point(6, 228)
         Me.NumericUpDown129.Name = "NumericUpDown129"
         Me.NumericUpDown129.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown129.TabIndex = 511
+        Me.NumericUpDown129.TabIndex = 522
         Me.NumericUpDown129.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown129.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1357
+        'Label88
         '
-        Me.Label1357.Location = New System.Drawing.Point(6, 256)
-        Me.Label1357.Name = "Label1357"
-        Me.Label1357.Size = New System.Drawing.Size(120, 18)
-        Me.Label1357.TabIndex = 512
-        Me.Label1357.Text = "Numeric Up Down 129"
+        Me.Label88.Location = New System.Drawing.Point(6, 22)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(120, 18)
+        Me.Label88.TabIndex = 523
+        Me.Label88.Text = "Brows Depth Forehead"
         '
-        'Label1399
+        'Label94
         '
-        Me.Label1399.Location = New System.Drawing.Point(6, 280)
-        Me.Label1399.Name = "Label1399"
-        Me.Label1399.Size = New System.Drawing.Size(120, 18)
-        Me.Label1399.TabIndex = 513
-        Me.Label1399.Text = ""
+        Me.Label94.Location = New System.Drawing.Point(6, 48)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(120, 18)
+        Me.Label94.TabIndex = 524
+        Me.Label94.Text = "Brow Lenght"
+        '
+        'Label95
+        '
+        Me.Label95.Location = New System.Drawing.Point(6, 74)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(120, 18)
+        Me.Label95.TabIndex = 525
+        Me.Label95.Text = "Eyebrow Spacing"
         '
         'GroupBox192
         '
         Me.GroupBox192.Controls.Add(Me.NumericUpDown163)
-        Me.GroupBox192.Controls.Add(Me.Label1400)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown164)
-        Me.GroupBox192.Controls.Add(Me.Label1401)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown165)
-        Me.GroupBox192.Controls.Add(Me.Label1402)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown166)
-        Me.GroupBox192.Controls.Add(Me.Label1403)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown167)
-        Me.GroupBox192.Controls.Add(Me.Label1404)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown168)
-        Me.GroupBox192.Controls.Add(Me.Label1405)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown169)
-        Me.GroupBox192.Controls.Add(Me.Label1406)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown170)
-        Me.GroupBox192.Controls.Add(Me.Label1407)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown171)
-        Me.GroupBox192.Controls.Add(Me.Label1360)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown131)
         Me.GroupBox192.Location = New System.Drawing.Point(624, 6)
         Me.GroupBox192.Name = "GroupBox192"
-        Me.GroupBox192.Size = New System.Drawing.Size(198, 288)
-        Me.GroupBox192.TabIndex = 514
-        Me.GroupBox192.Text = "Jaw / Ears"
+        Me.GroupBox192.Size = New System.Drawing.Size(74, 288)
+        Me.GroupBox192.TabIndex = 526
+        Me.GroupBox192.Text = "Mouth"
         '
         'NumericUpDown163
         '
-        Me.NumericUpDown163.Location = New System.Drawing.Point(130, 20)
+        Me.NumericUpDown163.Location = New System.Drawing.Point(6, 20)
         Me.NumericUpDown163.Name = "NumericUpDown163"
         Me.NumericUpDown163.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown163.TabIndex = 515
+        Me.NumericUpDown163.TabIndex = 527
         Me.NumericUpDown163.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown163.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1400
-        '
-        Me.Label1400.Location = New System.Drawing.Point(6, 22)
-        Me.Label1400.Name = "Label1400"
-        Me.Label1400.Size = New System.Drawing.Size(120, 18)
-        Me.Label1400.TabIndex = 516
-        Me.Label1400.Text = "Numeric Up Down 163"
-        '
         'NumericUpDown164
         '
-        Me.NumericUpDown164.Location = New System.Drawing.Point(130, 46)
+        Me.NumericUpDown164.Location = New System.Drawing.Point(6, 46)
         Me.NumericUpDown164.Name = "NumericUpDown164"
         Me.NumericUpDown164.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown164.TabIndex = 517
+        Me.NumericUpDown164.TabIndex = 528
         Me.NumericUpDown164.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown164.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1401
-        '
-        Me.Label1401.Location = New System.Drawing.Point(6, 48)
-        Me.Label1401.Name = "Label1401"
-        Me.Label1401.Size = New System.Drawing.Size(120, 18)
-        Me.Label1401.TabIndex = 518
-        Me.Label1401.Text = "Numeric Up Down 164"
-        '
         'NumericUpDown165
         '
-        Me.NumericUpDown165.Location = New System.Drawing.Point(130, 72)
+        Me.NumericUpDown165.Location = New System.Drawing.Point(6, 72)
         Me.NumericUpDown165.Name = "NumericUpDown165"
         Me.NumericUpDown165.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown165.TabIndex = 519
+        Me.NumericUpDown165.TabIndex = 529
         Me.NumericUpDown165.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown165.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1402
-        '
-        Me.Label1402.Location = New System.Drawing.Point(6, 74)
-        Me.Label1402.Name = "Label1402"
-        Me.Label1402.Size = New System.Drawing.Size(120, 18)
-        Me.Label1402.TabIndex = 520
-        Me.Label1402.Text = "Numeric Up Down 165"
-        '
         'NumericUpDown166
         '
-        Me.NumericUpDown166.Location = New System.Drawing.Point(130, 98)
+        Me.NumericUpDown166.Location = New System.Drawing.Point(6, 98)
         Me.NumericUpDown166.Name = "NumericUpDown166"
         Me.NumericUpDown166.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown166.TabIndex = 521
+        Me.NumericUpDown166.TabIndex = 530
         Me.NumericUpDown166.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown166.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1403
-        '
-        Me.Label1403.Location = New System.Drawing.Point(6, 100)
-        Me.Label1403.Name = "Label1403"
-        Me.Label1403.Size = New System.Drawing.Size(120, 18)
-        Me.Label1403.TabIndex = 522
-        Me.Label1403.Text = "Numeric Up Down 166"
-        '
         'NumericUpDown167
         '
-        Me.NumericUpDown167.Location = New System.Drawing.Point(130, 124)
+        Me.NumericUpDown167.Location = New System.Drawing.Point(6, 124)
         Me.NumericUpDown167.Name = "NumericUpDown167"
         Me.NumericUpDown167.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown167.TabIndex = 523
+        Me.NumericUpDown167.TabIndex = 531
         Me.NumericUpDown167.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown167.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1404
-        '
-        Me.Label1404.Location = New System.Drawing.Point(6, 126)
-        Me.Label1404.Name = "Label1404"
-        Me.Label1404.Size = New System.Drawing.Size(120, 18)
-        Me.Label1404.TabIndex = 524
-        Me.Label1404.Text = "Numeric Up Down 167"
-        '
         'NumericUpDown168
         '
-        Me.NumericUpDown168.Location = New System.Drawing.Point(130, 150)
+        Me.NumericUpDown168.Location = New System.Drawing.Point(6, 150)
         Me.NumericUpDown168.Name = "NumericUpDown168"
         Me.NumericUpDown168.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown168.TabIndex = 525
+        Me.NumericUpDown168.TabIndex = 532
         Me.NumericUpDown168.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown168.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1405
-        '
-        Me.Label1405.Location = New System.Drawing.Point(6, 152)
-        Me.Label1405.Name = "Label1405"
-        Me.Label1405.Size = New System.Drawing.Size(120, 18)
-        Me.Label1405.TabIndex = 526
-        Me.Label1405.Text = "Numeric Up Down 168"
-        '
         'NumericUpDown169
         '
-        Me.NumericUpDown169.Location = New System.Drawing.Point(130, 176)
+        Me.NumericUpDown169.Location = New System.Drawing.Point(6, 176)
         Me.NumericUpDown169.Name = "NumericUpDown169"
         Me.NumericUpDown169.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown169.TabIndex = 527
+        Me.NumericUpDown169.TabIndex = 533
         Me.NumericUpDown169.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown169.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1406
-        '
-        Me.Label1406.Location = New System.Drawing.Point(6, 178)
-        Me.Label1406.Name = "Label1406"
-        Me.Label1406.Size = New System.Drawing.Size(120, 18)
-        Me.Label1406.TabIndex = 528
-        Me.Label1406.Text = "Numeric Up Down 169"
-        '
         'NumericUpDown170
         '
-        Me.NumericUpDown170.Location = New System.Drawing.Point(130, 202)
+        Me.NumericUpDown170.Location = New System.Drawing.Point(6, 202)
         Me.NumericUpDown170.Name = "NumericUpDown170"
         Me.NumericUpDown170.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown170.TabIndex = 529
+        Me.NumericUpDown170.TabIndex = 534
         Me.NumericUpDown170.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown170.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label1407
-        '
-        Me.Label1407.Location = New System.Drawing.Point(6, 204)
-        Me.Label1407.Name = "Label1407"
-        Me.Label1407.Size = New System.Drawing.Size(120, 18)
-        Me.Label1407.TabIndex = 530
-        Me.Label1407.Text = "Numeric Up Down 170"
-        '
         'NumericUpDown171
         '
-        Me.NumericUpDown171.Location = New System.Drawing.Point(130, 228)
+        Me.NumericUpDown171.Location = New System.Drawing.Point(6, 228)
         Me.NumericUpDown171.Name = "NumericUpDown171"
         Me.NumericUpDown171.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown171.TabIndex = 531
+        Me.NumericUpDown171.TabIndex = 535
         Me.NumericUpDown171.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown171.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label1360
-        '
-        Me.Label1360.Location = New System.Drawing.Point(6, 230)
-        Me.Label1360.Name = "Label1360"
-        Me.Label1360.Size = New System.Drawing.Size(120, 18)
-        Me.Label1360.TabIndex = 532
-        Me.Label1360.Text = "Numeric Up Down 171"
         '
         'NumericUpDown131
         '
         Me.NumericUpDown131.Location = New System.Drawing.Point(6, 254)
         Me.NumericUpDown131.Name = "NumericUpDown131"
         Me.NumericUpDown131.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown131.TabIndex = 533
+        Me.NumericUpDown131.TabIndex = 536
         Me.NumericUpDown131.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown131.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -6039,13 +6066,10 @@ Partial Class Players_2014_Form
         Me.GroupBox190.Controls.Add(Me.ComboBox38)
         Me.GroupBox190.Controls.Add(Me.PictureBox_Hair_Color)
         Me.GroupBox190.Controls.Add(Me.PictureBox_Acc_Hair_Color)
-        Me.GroupBox190.Controls.Add(Me.Label1417)
-        Me.GroupBox190.Controls.Add(Me.Label1273)
-        Me.GroupBox190.Controls.Add(Me.Label64)
-        Me.GroupBox190.Location = New System.Drawing.Point(830, 6)
+        Me.GroupBox190.Location = New System.Drawing.Point(706, 6)
         Me.GroupBox190.Name = "GroupBox190"
-        Me.GroupBox190.Size = New System.Drawing.Size(288, 177)
-        Me.GroupBox190.TabIndex = 534
+        Me.GroupBox190.Size = New System.Drawing.Size(252, 125)
+        Me.GroupBox190.TabIndex = 537
         Me.GroupBox190.Text = "Hair"
         '
         'PictureBox_Edit_Hairs
@@ -6053,57 +6077,33 @@ Partial Class Players_2014_Form
         Me.PictureBox_Edit_Hairs.Location = New System.Drawing.Point(6, 20)
         Me.PictureBox_Edit_Hairs.Name = "PictureBox_Edit_Hairs"
         Me.PictureBox_Edit_Hairs.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox_Edit_Hairs.TabIndex = 535
+        Me.PictureBox_Edit_Hairs.TabIndex = 538
         Me.PictureBox_Edit_Hairs.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'ComboBox38
         '
-        Me.ComboBox38.Location = New System.Drawing.Point(130, 90)
+        Me.ComboBox38.Location = New System.Drawing.Point(6, 90)
         Me.ComboBox38.Name = "ComboBox38"
         Me.ComboBox38.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox38.TabIndex = 536
+        Me.ComboBox38.TabIndex = 539
         '
         'PictureBox_Hair_Color
         '
-        Me.PictureBox_Hair_Color.Location = New System.Drawing.Point(6, 117)
+        Me.PictureBox_Hair_Color.Location = New System.Drawing.Point(160, 90)
         Me.PictureBox_Hair_Color.Name = "PictureBox_Hair_Color"
         Me.PictureBox_Hair_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Hair_Color.TabIndex = 537
+        Me.PictureBox_Hair_Color.TabIndex = 540
         Me.PictureBox_Hair_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Hair_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'PictureBox_Acc_Hair_Color
         '
-        Me.PictureBox_Acc_Hair_Color.Location = New System.Drawing.Point(6, 143)
+        Me.PictureBox_Acc_Hair_Color.Location = New System.Drawing.Point(204, 90)
         Me.PictureBox_Acc_Hair_Color.Name = "PictureBox_Acc_Hair_Color"
         Me.PictureBox_Acc_Hair_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Acc_Hair_Color.TabIndex = 538
+        Me.PictureBox_Acc_Hair_Color.TabIndex = 541
         Me.PictureBox_Acc_Hair_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Acc_Hair_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'Label1417
-        '
-        Me.Label1417.Location = New System.Drawing.Point(6, 92)
-        Me.Label1417.Name = "Label1417"
-        Me.Label1417.Size = New System.Drawing.Size(120, 18)
-        Me.Label1417.TabIndex = 539
-        Me.Label1417.Text = "Hair Colour"
-        '
-        'Label1273
-        '
-        Me.Label1273.Location = New System.Drawing.Point(6, 169)
-        Me.Label1273.Name = "Label1273"
-        Me.Label1273.Size = New System.Drawing.Size(120, 18)
-        Me.Label1273.TabIndex = 540
-        Me.Label1273.Text = ""
-        '
-        'Label64
-        '
-        Me.Label64.Location = New System.Drawing.Point(6, 169)
-        Me.Label64.Name = "Label64"
-        Me.Label64.Size = New System.Drawing.Size(120, 18)
-        Me.Label64.TabIndex = 541
-        Me.Label64.Text = ""
         '
         'ToolTip1
         '

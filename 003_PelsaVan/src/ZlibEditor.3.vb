@@ -53,7 +53,7 @@ Partial Public Class ZlibEditor
         Select Case type_file_Niveau_0
             Case "Packed Multi Files"
                 'Décompression du fichier
-                Dim _zZlib As New Zlib 'Needs to add reference to Zlib.net Library.
+                Dim _zZlib As New PESLib.Misc.Zlib 'Needs to add reference to Zlib.net Library.
                 Unz_SubFile_Niveau_0 = _zZlib.DeCompress(SubFile_Niveau_0)
 
                 ListView1.Items.Clear()
@@ -1052,7 +1052,7 @@ Partial Public Class ZlibEditor
 
                 Next
             Case "Packed File"
-                Dim _zZlib As New Zlib 'Needs to add reference to Zlib.net Library.
+                Dim _zZlib As New PESLib.Misc.Zlib 'Needs to add reference to Zlib.net Library.
                 Unz_SubFile_Niveau_0 = _zZlib.DeCompress(SubFile_Niveau_0)
 
                 ListView1.Items.Clear()

@@ -113,7 +113,7 @@ Partial Public Class ZlibEditor
                 Case "Packed Multi Files"
                     DecompressToolStripMenuItem.Enabled = True
                     If Not FileTmp.Length = 0 Then
-                        Unz_SubFile_Niveau_1 = New Zlib().DeCompress(FileTmp)
+                        Unz_SubFile_Niveau_1 = New PESLib.Misc.Zlib().DeCompress(FileTmp)
                     End If
                     Info_subfile()
 
@@ -124,14 +124,14 @@ Partial Public Class ZlibEditor
                 Case "Packed File"
                     DecompressToolStripMenuItem.Enabled = True
                     If Not FileTmp.Length = 0 Then
-                        Unz_SubFile_Niveau_1 = New Zlib().DeCompress(FileTmp)
+                        Unz_SubFile_Niveau_1 = New PESLib.Misc.Zlib().DeCompress(FileTmp)
                     End If
                     Info_subfile()
 
                 Case "Zlib High Compressed File"
                     DecompressToolStripMenuItem.Enabled = True
                     If Not FileTmp.Length = 0 Then
-                        Unz_SubFile_Niveau_1 = New Zlib().DeCompress(FileTmp)
+                        Unz_SubFile_Niveau_1 = New PESLib.Misc.Zlib().DeCompress(FileTmp)
                     End If
                     Info_subfile()
 

@@ -65,7 +65,7 @@ Partial Public Class ZlibEditor
                     ' multi files and high-compressed files, it reads the subfile count from the
                     ' first four bytes of this buffer.
                     If FileTmp.Length <> 0 Then
-                        Dim zilb As New Zlib
+                        Dim zilb As New PESLib.Misc.Zlib
                         Unz_SubFile_Niveau_2 = zilb.DeCompress(FileTmp)
                     End If
                     Info_subfile2()
@@ -77,7 +77,7 @@ Partial Public Class ZlibEditor
                 Case "Packed File"
                     Me.DecompressToolStripMenuItem.Enabled = True
                     If FileTmp.Length <> 0 Then
-                        Dim zilb As New Zlib
+                        Dim zilb As New PESLib.Misc.Zlib
                         Unz_SubFile_Niveau_2 = zilb.DeCompress(FileTmp)
                     End If
                     Info_subfile2()
@@ -85,7 +85,7 @@ Partial Public Class ZlibEditor
                 Case "Zlib High Compressed File"
                     Me.DecompressToolStripMenuItem.Enabled = True
                     If FileTmp.Length <> 0 Then
-                        Dim zilb As New Zlib
+                        Dim zilb As New PESLib.Misc.Zlib
                         Unz_SubFile_Niveau_2 = zilb.DeCompress(FileTmp)
                     End If
                     Info_subfile2()
@@ -296,7 +296,7 @@ Partial Public Class ZlibEditor
             mZlib.BeforeDecompress(saveFileDialog1.FileName)
 
             Dim imageNotCompressed As Byte() = IO.File.ReadAllBytes(saveFileDialog1.FileName)
-            Dim Zlib As New Zlib
+            Dim Zlib As New PESLib.Misc.Zlib
             Dim imageDecompressed As Byte() = Zlib.DeCompress(imageNotCompressed)
             IO.File.WriteAllBytes(saveFileDialog1.FileName, imageDecompressed)
         End If
@@ -318,7 +318,7 @@ Partial Public Class ZlibEditor
             mZlib.BeforeDecompress(saveFileDialog1.FileName)
 
             Dim imageNotCompressed As Byte() = IO.File.ReadAllBytes(saveFileDialog1.FileName)
-            Dim Zlib As New Zlib
+            Dim Zlib As New PESLib.Misc.Zlib
             Dim imageDecompressed As Byte() = Zlib.DeCompress(imageNotCompressed)
             IO.File.WriteAllBytes(saveFileDialog1.FileName, imageDecompressed)
         End If
@@ -340,7 +340,7 @@ Partial Public Class ZlibEditor
             mZlib.BeforeDecompress(saveFileDialog1.FileName)
 
             Dim imageNotCompressed As Byte() = IO.File.ReadAllBytes(saveFileDialog1.FileName)
-            Dim Zlib As New Zlib
+            Dim Zlib As New PESLib.Misc.Zlib
             Dim imageDecompressed As Byte() = Zlib.DeCompress(imageNotCompressed)
             IO.File.WriteAllBytes(saveFileDialog1.FileName, imageDecompressed)
         End If
