@@ -180,7 +180,7 @@ Partial Public Class Editeur
     End Sub
 
     Private Sub IMGExplorerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IMGExplorerToolStripMenuItem.Click
-        IMG_Explorer.Show()
+        PES_Explorer_2014_Form.Show()
     End Sub
 
     Private Sub ZlibEditorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZlibEditorToolStripMenuItem.Click

@@ -283,7 +283,7 @@ Partial Public Class Editeur
     End Sub
 
     Private Sub ButtonFacesRelink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFacesRelink.Click
-        FaceRelink.Show()
+        Face_List_2013.Show()
     End Sub
 
 End Class

@@ -35,7 +35,7 @@ Partial Public Class Editeur
         Dim dv As New DataView(TableNationalite)
         dv.Sort = "ID"
         Dim Index As Integer
-        FaceRelink.GroupControl1.Text = table.Rows(SI).Item("Nom").ToString
+        Face_List_2013.GroupControl1.Text = table.Rows(SI).Item("Nom").ToString
         TextBoxIndex.Text = table.Rows(SI).Item("Index").ToString
         TextBoxID.Text = table.Rows(SI).Item("PlayerID").ToString
         TextBox227.Text = table.Rows(SI).Item("First_ID")

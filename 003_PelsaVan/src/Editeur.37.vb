@@ -257,7 +257,7 @@ Partial Public Class Editeur
         Index_Team = ListTeam.SelectedIndex
 
         ' This label always shows Teamname1, whatever Language_OF is set to.
-        ChantsRelink.Label1.Text = DtTeam.Rows(Index_Team).Item("Teamname1")
+        Chants_Relink_DB.GroupControl1.Text = DtTeam.Rows(Index_Team).Item("Teamname1")
 
         If DtTeam.Rows(Index_Team).Item("ActivChant") = False Then
             RadioButtonDefaultChant.Checked = True

@@ -51,7 +51,7 @@ Partial Public Class Editeur
             Case 2 'Boots Name'
                 ComboBox_Boots_Nationality.Items.Clear()
 
-                Dim Lecture_Boots_cfg = New StreamReader(Parametres_Generaux.Path_Boots_cfg, Text.Encoding.Default)
+                Dim Lecture_Boots_cfg = New StreamReader(Parametres_Generaux.Path_Boots_cfg, System.Text.Encoding.Default)
                 For IDPlayer = 0 To TableBoots.Rows.Count - 1
                     ComboBox_Boots_Nationality.Items.Add(TableBoots.Rows(IDPlayer).Item("Nom"))
                 Next

@@ -513,7 +513,7 @@ Partial Public Class Editeur
         ' Relinking works only from the default-chant list; RadioButtonDefaultChant_CheckedChanged
         ' also disables this button in pattern mode.
         If RadioButtonDefaultChant.Checked Then
-            ChantsRelink.Show()
+            Chants_Relink_DB.Show()
         Else
             MessageBox.Show("You have to check Default Chants before relink !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If

@@ -284,6 +284,9 @@ Partial Public Class Main_2014_Form
         Select Case Load_Result
             Case Test_Platform
 
+                ' Offsets are found right after the load, as in ChargerOF1: every read below uses them.
+                Find_OF_Offsets_PC()
+
                 ' The wait form stays up for the whole read sequence and is closed after
                 ' initialisation.
                 SplashScreenManager1.ShowWaitForm()

@@ -204,7 +204,7 @@ Partial Public Class Main_2014_Form
 
     Private Sub ToolStripComboBox_Choose_Game_Version_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox_Choose_Game_Version.SelectedIndexChanged
         Game_Version_OF2014 = ToolStripComboBox_Choose_Game_Version.SelectedItem
-        ToolStripSplitButton_DLC_Version.Text = Game_Version_OF2014
+        ToolStripSplitButton_Game_Version.Text = Game_Version_OF2014
         MessageBox.Show("Game Version changed to " & Game_Version_OF2014 & vbCrLf & "Don't forget to save your OF to apply the change !", "Version changed", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 

@@ -1,4 +1,5 @@
 Imports System.Runtime.InteropServices
+Imports Kernel32.Profile
 Imports PelsaVan.Parametres_Generaux
 Imports PelsaVan.PES2014Lib.PESPlayer
 Partial Module ModuleBase
@@ -262,89 +263,6 @@ Partial Module ModuleBase
     Public Declare Function GetPrivateProfileSectionNames Lib "kernel32.dll" Alias "GetPrivateProfileSectionNamesA" (ByVal lpszReturnBuffer As IntPtr, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Public Declare Function WritePrivateProfileSection Lib "kernel32.dll" Alias "WritePrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpString As String, ByVal lpFileName As String) As Long
     Public Declare Function GetPrivateProfileInt Lib "Kernel32" Alias "GetPrivateProfileIntA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal nDefault As Long, ByVal lpFileName As String) As Long
-    ''' <summary>
-    ''' The INI reading and writing of the Windows API (kernel32's GetPrivateProfileString and
-    ''' WritePrivateProfileString), done here in managed code so that it also runs where there is
-    ''' no kernel32. Sections and keys are matched without regard to case. lpReturnedString gets
-    ''' the value (or lpDefault when the file, section or key is missing), cut to nSize - 1
-    ''' characters; the return value is its length.
-    ''' </summary>
-    Public Function GetPrivateProfileString(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByRef lpReturnedString As String, ByVal nSize As Short, ByVal lpFileName As String) As Integer
-        Dim Value As String = lpDefault
-        If System.IO.File.Exists(lpFileName) Then
-            Dim Section As String = ""
-            For Each Line As String In System.IO.File.ReadAllLines(lpFileName, System.Text.Encoding.Default)
-                Dim Trimmed As String = Line.Trim
-                If Trimmed.StartsWith("[") AndAlso Trimmed.EndsWith("]") Then
-                    Section = Trimmed.Substring(1, Trimmed.Length - 2).Trim
-                ElseIf Trimmed.IndexOf("="c) > 0 AndAlso String.Equals(Section, lpApplicationName, StringComparison.OrdinalIgnoreCase) _
-                    AndAlso String.Equals(Trimmed.Substring(0, Trimmed.IndexOf("="c)).Trim, lpKeyName, StringComparison.OrdinalIgnoreCase) Then
-                    Value = Trimmed.Substring(Trimmed.IndexOf("="c) + 1).Trim
-                    Exit For
-                End If
-            Next
-        End If
-        If Value.Length > nSize - 1 Then Value = Value.Substring(0, nSize - 1)
-        lpReturnedString = Value
-        Return Value.Length
-    End Function
-
-    Public Function GetPrivateProfileString2(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByRef lpReturnedString As String, ByVal nSize As Short, ByVal lpFileName As String) As Integer
-        Return GetPrivateProfileString(lpApplicationName, lpKeyName, lpDefault, lpReturnedString, nSize, lpFileName)
-    End Function
-
-    ''' <summary>
-    ''' Sets lpKeyName=lpString in section lpApplicationName, adding the section or the key where
-    ''' they are missing and creating the file. A Nothing key name deletes the whole section, a
-    ''' Nothing value deletes the key. Returns nonzero on success.
-    ''' </summary>
-    Public Function WritePrivateProfileString(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lplFileName As String) As Long
-        Dim Lines As New List(Of String)
-        If System.IO.File.Exists(lplFileName) Then Lines.AddRange(System.IO.File.ReadAllLines(lplFileName, System.Text.Encoding.Default))
-        Dim Section_Start As Integer = -1
-        Dim Section_End As Integer = Lines.Count
-        For i As Integer = 0 To Lines.Count - 1
-            Dim Trimmed As String = Lines(i).Trim
-            If Trimmed.StartsWith("[") AndAlso Trimmed.EndsWith("]") Then
-                If Section_Start >= 0 Then
-                    Section_End = i
-                    Exit For
-                End If
-                If String.Equals(Trimmed.Substring(1, Trimmed.Length - 2).Trim, lpApplicationName, StringComparison.OrdinalIgnoreCase) Then Section_Start = i
-            End If
-        Next
-        If lpKeyName Is Nothing Then
-            If Section_Start >= 0 Then Lines.RemoveRange(Section_Start, Section_End - Section_Start)
-        ElseIf Section_Start < 0 Then
-            If lpString IsNot Nothing Then
-                Lines.Add("[" & lpApplicationName & "]")
-                Lines.Add(lpKeyName & "=" & lpString)
-            End If
-        Else
-            Dim Key_Line As Integer = -1
-            For i As Integer = Section_Start + 1 To Section_End - 1
-                Dim Trimmed As String = Lines(i).Trim
-                If Trimmed.IndexOf("="c) > 0 AndAlso String.Equals(Trimmed.Substring(0, Trimmed.IndexOf("="c)).Trim, lpKeyName, StringComparison.OrdinalIgnoreCase) Then
-                    Key_Line = i
-                    Exit For
-                End If
-            Next
-            If lpString Is Nothing Then
-                If Key_Line >= 0 Then Lines.RemoveAt(Key_Line)
-            ElseIf Key_Line >= 0 Then
-                Lines(Key_Line) = lpKeyName & "=" & lpString
-            Else
-                ' After the section's last key, before any blank lines that end it.
-                Dim Insert_At As Integer = Section_End
-                While Insert_At > Section_Start + 1 AndAlso Lines(Insert_At - 1).Trim = ""
-                    Insert_At -= 1
-                End While
-                Lines.Insert(Insert_At, lpKeyName & "=" & lpString)
-            End If
-        End If
-        System.IO.File.WriteAllLines(lplFileName, Lines.ToArray, System.Text.Encoding.Default)
-        Return 1
-    End Function
 
     ''' <summary>
     ''' Sets the shared OF_Folder to the folder part of filename. FileInfo does not require the file

@@ -769,7 +769,7 @@ Partial Class Options
         Me.CheckBox_backup_un4.AutoSize = True
         Me.CheckBox_backup_un4.Location = New System.Drawing.Point(10, 86)
         Me.CheckBox_backup_un4.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un4.Text = "unnamed_4"
+        Me.CheckBox_backup_un4.Text = "Players DB"
         Me.CheckBox_backup_un4.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un4.Name = "CheckBox_backup_un4"
         '
@@ -787,7 +787,7 @@ Partial Class Options
         Me.CheckBox_backup_un10.AutoSize = True
         Me.CheckBox_backup_un10.Location = New System.Drawing.Point(10, 174)
         Me.CheckBox_backup_un10.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un10.Text = "unnamed_10"
+        Me.CheckBox_backup_un10.Text = "Formations DB"
         Me.CheckBox_backup_un10.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un10.Name = "CheckBox_backup_un10"
         '
@@ -805,7 +805,7 @@ Partial Class Options
         Me.CheckBox_backup_un11.AutoSize = True
         Me.CheckBox_backup_un11.Location = New System.Drawing.Point(10, 196)
         Me.CheckBox_backup_un11.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un11.Text = "unnamed_11"
+        Me.CheckBox_backup_un11.Text = "Teams data DB"
         Me.CheckBox_backup_un11.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un11.Name = "CheckBox_backup_un11"
         '
@@ -1073,7 +1073,7 @@ Partial Class Options
         'PictureBox_Teams_Data_DB
         '
         Me.PictureBox_Teams_Data_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Data_DB.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Teams_Data_DB.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Teams_Data_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Data_DB.TabStop = False
         Me.PictureBox_Teams_Data_DB.Name = "PictureBox_Teams_Data_DB"
@@ -1096,7 +1096,7 @@ Partial Class Options
         '
         'BtnLoadStadiumsMap
         '
-        Me.BtnLoadStadiumsMap.Location = New System.Drawing.Point(260, 101)
+        Me.BtnLoadStadiumsMap.Location = New System.Drawing.Point(490, 101)
         Me.BtnLoadStadiumsMap.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoadStadiumsMap.Text = "Load"
         Me.BtnLoadStadiumsMap.UseVisualStyleBackColor = True
@@ -1104,7 +1104,7 @@ Partial Class Options
         '
         'BtnLoadBallsMap
         '
-        Me.BtnLoadBallsMap.Location = New System.Drawing.Point(260, 74)
+        Me.BtnLoadBallsMap.Location = New System.Drawing.Point(490, 74)
         Me.BtnLoadBallsMap.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoadBallsMap.Text = "Load"
         Me.BtnLoadBallsMap.UseVisualStyleBackColor = True
@@ -1112,7 +1112,7 @@ Partial Class Options
         '
         'BtnLoadBootsMap
         '
-        Me.BtnLoadBootsMap.Location = New System.Drawing.Point(260, 47)
+        Me.BtnLoadBootsMap.Location = New System.Drawing.Point(490, 47)
         Me.BtnLoadBootsMap.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoadBootsMap.Text = "Load"
         Me.BtnLoadBootsMap.UseVisualStyleBackColor = True
@@ -1120,7 +1120,7 @@ Partial Class Options
         '
         'BtnLoadFacesMap
         '
-        Me.BtnLoadFacesMap.Location = New System.Drawing.Point(260, 20)
+        Me.BtnLoadFacesMap.Location = New System.Drawing.Point(490, 20)
         Me.BtnLoadFacesMap.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoadFacesMap.Text = "Load"
         Me.BtnLoadFacesMap.UseVisualStyleBackColor = True
@@ -1129,7 +1129,7 @@ Partial Class Options
         'PictureBoxStadiumsMap
         '
         Me.PictureBoxStadiumsMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBoxStadiumsMap.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBoxStadiumsMap.Location = New System.Drawing.Point(556, 101)
         Me.PictureBoxStadiumsMap.Size = New System.Drawing.Size(24, 24)
         Me.PictureBoxStadiumsMap.TabStop = False
         Me.PictureBoxStadiumsMap.Name = "PictureBoxStadiumsMap"
@@ -1145,7 +1145,7 @@ Partial Class Options
         'PictureBoxBallsMap
         '
         Me.PictureBoxBallsMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBoxBallsMap.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBoxBallsMap.Location = New System.Drawing.Point(556, 74)
         Me.PictureBoxBallsMap.Size = New System.Drawing.Size(24, 24)
         Me.PictureBoxBallsMap.TabStop = False
         Me.PictureBoxBallsMap.Name = "PictureBoxBallsMap"
@@ -1161,7 +1161,7 @@ Partial Class Options
         'PictureBoxBootsMap
         '
         Me.PictureBoxBootsMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBoxBootsMap.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBoxBootsMap.Location = New System.Drawing.Point(556, 47)
         Me.PictureBoxBootsMap.Size = New System.Drawing.Size(24, 24)
         Me.PictureBoxBootsMap.TabStop = False
         Me.PictureBoxBootsMap.Name = "PictureBoxBootsMap"
@@ -1169,7 +1169,7 @@ Partial Class Options
         'PictureBoxFacesMap
         '
         Me.PictureBoxFacesMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBoxFacesMap.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBoxFacesMap.Location = New System.Drawing.Point(556, 20)
         Me.PictureBoxFacesMap.Size = New System.Drawing.Size(24, 24)
         Me.PictureBoxFacesMap.TabStop = False
         Me.PictureBoxFacesMap.Name = "PictureBoxFacesMap"
@@ -1192,7 +1192,7 @@ Partial Class Options
         '
         'Button_Open_Teams_Data_DB
         '
-        Me.Button_Open_Teams_Data_DB.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Teams_Data_DB.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Teams_Data_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Data_DB.Text = "..."
         Me.Button_Open_Teams_Data_DB.UseVisualStyleBackColor = True
@@ -1205,7 +1205,7 @@ Partial Class Options
         '
         'BtnLoadUniMap
         '
-        Me.BtnLoadUniMap.Location = New System.Drawing.Point(260, 128)
+        Me.BtnLoadUniMap.Location = New System.Drawing.Point(490, 128)
         Me.BtnLoadUniMap.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoadUniMap.Text = "Load"
         Me.BtnLoadUniMap.UseVisualStyleBackColor = True
@@ -1214,7 +1214,7 @@ Partial Class Options
         'PictureBox_UniMap
         '
         Me.PictureBox_UniMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_UniMap.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_UniMap.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_UniMap.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_UniMap.TabStop = False
         Me.PictureBox_UniMap.Name = "PictureBox_UniMap"
@@ -1315,7 +1315,7 @@ Partial Class Options
         '
         Me.BtnSaveLanguage.Location = New System.Drawing.Point(8, 364)
         Me.BtnSaveLanguage.Size = New System.Drawing.Size(120, 26)
-        Me.BtnSaveLanguage.Text = "Use this language"
+        Me.BtnSaveLanguage.Text = "Save"
         Me.BtnSaveLanguage.UseVisualStyleBackColor = True
         Me.BtnSaveLanguage.Name = "BtnSaveLanguage"
         '
@@ -1401,7 +1401,7 @@ Partial Class Options
         '
         'Button_Open_Leagues_DB
         '
-        Me.Button_Open_Leagues_DB.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_Leagues_DB.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_Leagues_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Leagues_DB.Text = "..."
         Me.Button_Open_Leagues_DB.UseVisualStyleBackColor = True
@@ -1410,7 +1410,7 @@ Partial Class Options
         'PictureBox_Leagues_DB
         '
         Me.PictureBox_Leagues_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Leagues_DB.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_Leagues_DB.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_Leagues_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Leagues_DB.TabStop = False
         Me.PictureBox_Leagues_DB.Name = "PictureBox_Leagues_DB"
@@ -1814,14 +1814,14 @@ Partial Class Options
         'PictureBox_Boots_DB
         '
         Me.PictureBox_Boots_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Boots_DB.Location = New System.Drawing.Point(326, 317)
+        Me.PictureBox_Boots_DB.Location = New System.Drawing.Point(556, 317)
         Me.PictureBox_Boots_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Boots_DB.TabStop = False
         Me.PictureBox_Boots_DB.Name = "PictureBox_Boots_DB"
         '
         'Button_Open_Boots_DB
         '
-        Me.Button_Open_Boots_DB.Location = New System.Drawing.Point(260, 317)
+        Me.Button_Open_Boots_DB.Location = New System.Drawing.Point(490, 317)
         Me.Button_Open_Boots_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Boots_DB.Text = "..."
         Me.Button_Open_Boots_DB.UseVisualStyleBackColor = True
@@ -1838,14 +1838,14 @@ Partial Class Options
         'PictureBox_Balls_DB
         '
         Me.PictureBox_Balls_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Balls_DB.Location = New System.Drawing.Point(326, 344)
+        Me.PictureBox_Balls_DB.Location = New System.Drawing.Point(556, 344)
         Me.PictureBox_Balls_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Balls_DB.TabStop = False
         Me.PictureBox_Balls_DB.Name = "PictureBox_Balls_DB"
         '
         'Button_Open_Balls_DB
         '
-        Me.Button_Open_Balls_DB.Location = New System.Drawing.Point(260, 344)
+        Me.Button_Open_Balls_DB.Location = New System.Drawing.Point(490, 344)
         Me.Button_Open_Balls_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Balls_DB.Text = "..."
         Me.Button_Open_Balls_DB.UseVisualStyleBackColor = True
@@ -1868,7 +1868,7 @@ Partial Class Options
         '
         'BtnLoad_Nb_Players_Data
         '
-        Me.BtnLoad_Nb_Players_Data.Location = New System.Drawing.Point(260, 425)
+        Me.BtnLoad_Nb_Players_Data.Location = New System.Drawing.Point(490, 425)
         Me.BtnLoad_Nb_Players_Data.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_Data.Text = "Load"
         Me.BtnLoad_Nb_Players_Data.UseVisualStyleBackColor = True
@@ -1885,7 +1885,7 @@ Partial Class Options
         'PictureBox_Nb_Players_Data
         '
         Me.PictureBox_Nb_Players_Data.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nb_Players_Data.Location = New System.Drawing.Point(326, 425)
+        Me.PictureBox_Nb_Players_Data.Location = New System.Drawing.Point(556, 425)
         Me.PictureBox_Nb_Players_Data.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nb_Players_Data.TabStop = False
         Me.PictureBox_Nb_Players_Data.Name = "PictureBox_Nb_Players_Data"
@@ -1900,7 +1900,7 @@ Partial Class Options
         '
         'BtnLoad_Locked_Players_Data
         '
-        Me.BtnLoad_Locked_Players_Data.Location = New System.Drawing.Point(260, 398)
+        Me.BtnLoad_Locked_Players_Data.Location = New System.Drawing.Point(490, 398)
         Me.BtnLoad_Locked_Players_Data.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Locked_Players_Data.Text = "Load"
         Me.BtnLoad_Locked_Players_Data.UseVisualStyleBackColor = True
@@ -1908,7 +1908,7 @@ Partial Class Options
         '
         'Button_Open_Players_DB
         '
-        Me.Button_Open_Players_DB.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Players_DB.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Players_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Players_DB.Text = "..."
         Me.Button_Open_Players_DB.UseVisualStyleBackColor = True
@@ -1924,7 +1924,7 @@ Partial Class Options
         '
         'Button_Open_Formations_DB
         '
-        Me.Button_Open_Formations_DB.Location = New System.Drawing.Point(260, 101)
+        Me.Button_Open_Formations_DB.Location = New System.Drawing.Point(490, 101)
         Me.Button_Open_Formations_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Formations_DB.Text = "..."
         Me.Button_Open_Formations_DB.UseVisualStyleBackColor = True
@@ -1933,7 +1933,7 @@ Partial Class Options
         'PictureBox_Locked_Players_Data
         '
         Me.PictureBox_Locked_Players_Data.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Locked_Players_Data.Location = New System.Drawing.Point(326, 398)
+        Me.PictureBox_Locked_Players_Data.Location = New System.Drawing.Point(556, 398)
         Me.PictureBox_Locked_Players_Data.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Locked_Players_Data.TabStop = False
         Me.PictureBox_Locked_Players_Data.Name = "PictureBox_Locked_Players_Data"
@@ -1941,7 +1941,7 @@ Partial Class Options
         'PictureBox_Players_DB
         '
         Me.PictureBox_Players_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Players_DB.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Players_DB.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Players_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Players_DB.TabStop = False
         Me.PictureBox_Players_DB.Name = "PictureBox_Players_DB"
@@ -1949,7 +1949,7 @@ Partial Class Options
         'PictureBox_Formations_DB
         '
         Me.PictureBox_Formations_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Formations_DB.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBox_Formations_DB.Location = New System.Drawing.Point(556, 101)
         Me.PictureBox_Formations_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Formations_DB.TabStop = False
         Me.PictureBox_Formations_DB.Name = "PictureBox_Formations_DB"
@@ -2082,7 +2082,7 @@ Partial Class Options
         Me.CheckBox_backup_un1.AutoSize = True
         Me.CheckBox_backup_un1.Location = New System.Drawing.Point(10, 64)
         Me.CheckBox_backup_un1.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un1.Text = "unnamed_1"
+        Me.CheckBox_backup_un1.Text = "Balls DB"
         Me.CheckBox_backup_un1.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un1.Name = "CheckBox_backup_un1"
         '
@@ -2091,7 +2091,7 @@ Partial Class Options
         Me.CheckBox_backup_un6.AutoSize = True
         Me.CheckBox_backup_un6.Location = New System.Drawing.Point(10, 108)
         Me.CheckBox_backup_un6.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un6.Text = "unnamed_6"
+        Me.CheckBox_backup_un6.Text = "Numbers of players data"
         Me.CheckBox_backup_un6.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un6.Name = "CheckBox_backup_un6"
         '
@@ -2100,7 +2100,7 @@ Partial Class Options
         Me.CheckBox_backup_un7.AutoSize = True
         Me.CheckBox_backup_un7.Location = New System.Drawing.Point(10, 130)
         Me.CheckBox_backup_un7.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un7.Text = "unnamed_7"
+        Me.CheckBox_backup_un7.Text = "Locked players data"
         Me.CheckBox_backup_un7.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un7.Name = "CheckBox_backup_un7"
         '
@@ -2109,7 +2109,7 @@ Partial Class Options
         Me.CheckBox_backup_un9.AutoSize = True
         Me.CheckBox_backup_un9.Location = New System.Drawing.Point(10, 152)
         Me.CheckBox_backup_un9.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un9.Text = "unnamed_9"
+        Me.CheckBox_backup_un9.Text = "Boots DB"
         Me.CheckBox_backup_un9.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un9.Name = "CheckBox_backup_un9"
         '
@@ -2122,7 +2122,7 @@ Partial Class Options
         '
         'Button_Open_Kits_DB
         '
-        Me.Button_Open_Kits_DB.Location = New System.Drawing.Point(260, 128)
+        Me.Button_Open_Kits_DB.Location = New System.Drawing.Point(490, 128)
         Me.Button_Open_Kits_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Kits_DB.Text = "..."
         Me.Button_Open_Kits_DB.UseVisualStyleBackColor = True
@@ -2139,7 +2139,7 @@ Partial Class Options
         'PictureBox_Kits_DB
         '
         Me.PictureBox_Kits_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Kits_DB.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_Kits_DB.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_Kits_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Kits_DB.TabStop = False
         Me.PictureBox_Kits_DB.Name = "PictureBox_Kits_DB"
@@ -2149,7 +2149,7 @@ Partial Class Options
         Me.CheckBox_backup_un13.AutoSize = True
         Me.CheckBox_backup_un13.Location = New System.Drawing.Point(10, 240)
         Me.CheckBox_backup_un13.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un13.Text = "unnamed_13"
+        Me.CheckBox_backup_un13.Text = "Kits DB"
         Me.CheckBox_backup_un13.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un13.Name = "CheckBox_backup_un13"
         '
@@ -2158,7 +2158,7 @@ Partial Class Options
         Me.CheckBox_backup_un12.AutoSize = True
         Me.CheckBox_backup_un12.Location = New System.Drawing.Point(10, 218)
         Me.CheckBox_backup_un12.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox_backup_un12.Text = "unnamed_12"
+        Me.CheckBox_backup_un12.Text = "Leagues DB"
         Me.CheckBox_backup_un12.UseVisualStyleBackColor = True
         Me.CheckBox_backup_un12.Name = "CheckBox_backup_un12"
         '
@@ -2170,7 +2170,7 @@ Partial Class Options
         'PictureBox_dt0f
         '
         Me.PictureBox_dt0f.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_dt0f.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_dt0f.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_dt0f.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_dt0f.TabStop = False
         Me.PictureBox_dt0f.Name = "PictureBox_dt0f"
@@ -2185,7 +2185,7 @@ Partial Class Options
         '
         'Button_Open_DLC_dt0f_Folder
         '
-        Me.Button_Open_DLC_dt0f_Folder.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_DLC_dt0f_Folder.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_DLC_dt0f_Folder.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_DLC_dt0f_Folder.Text = "..."
         Me.Button_Open_DLC_dt0f_Folder.UseVisualStyleBackColor = True
@@ -2232,14 +2232,14 @@ Partial Class Options
         'PictureBox_Teams_Locations_DB
         '
         Me.PictureBox_Teams_Locations_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Locations_DB.Location = New System.Drawing.Point(326, 236)
+        Me.PictureBox_Teams_Locations_DB.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Teams_Locations_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Locations_DB.TabStop = False
         Me.PictureBox_Teams_Locations_DB.Name = "PictureBox_Teams_Locations_DB"
         '
         'Button_Open_Teams_Locations_DB
         '
-        Me.Button_Open_Teams_Locations_DB.Location = New System.Drawing.Point(260, 236)
+        Me.Button_Open_Teams_Locations_DB.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Teams_Locations_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Locations_DB.Text = "..."
         Me.Button_Open_Teams_Locations_DB.UseVisualStyleBackColor = True
@@ -2250,7 +2250,7 @@ Partial Class Options
         Me.CheckBox3.AutoSize = True
         Me.CheckBox3.Location = New System.Drawing.Point(10, 262)
         Me.CheckBox3.Size = New System.Drawing.Size(80, 17)
-        Me.CheckBox3.Text = "Kitserver folder"
+        Me.CheckBox3.Text = "Teams locations DB"
         Me.CheckBox3.UseVisualStyleBackColor = True
         Me.CheckBox3.Name = "CheckBox3"
         '
@@ -2672,7 +2672,7 @@ Partial Class Options
         '
         'Button_Open_Chants_DB
         '
-        Me.Button_Open_Chants_DB.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Chants_DB.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Chants_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Chants_DB.Text = "..."
         Me.Button_Open_Chants_DB.UseVisualStyleBackColor = True
@@ -2681,7 +2681,7 @@ Partial Class Options
         'PictureBox_Chants
         '
         Me.PictureBox_Chants.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Chants.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Chants.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Chants.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Chants.TabStop = False
         Me.PictureBox_Chants.Name = "PictureBox_Chants"
@@ -2719,14 +2719,14 @@ Partial Class Options
         'PictureBox7
         '
         Me.PictureBox7.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox7.Location = New System.Drawing.Point(326, 452)
+        Me.PictureBox7.Location = New System.Drawing.Point(556, 452)
         Me.PictureBox7.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox7.TabStop = False
         Me.PictureBox7.Name = "PictureBox7"
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(260, 452)
+        Me.Button1.Location = New System.Drawing.Point(490, 452)
         Me.Button1.Size = New System.Drawing.Size(60, 23)
         Me.Button1.Text = "..."
         Me.Button1.UseVisualStyleBackColor = True
@@ -2750,14 +2750,14 @@ Partial Class Options
         'PictureBox_Nationalities_DB
         '
         Me.PictureBox_Nationalities_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_DB.Location = New System.Drawing.Point(326, 263)
+        Me.PictureBox_Nationalities_DB.Location = New System.Drawing.Point(556, 263)
         Me.PictureBox_Nationalities_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_DB.TabStop = False
         Me.PictureBox_Nationalities_DB.Name = "PictureBox_Nationalities_DB"
         '
         'Button_Open_Nationalities_DB
         '
-        Me.Button_Open_Nationalities_DB.Location = New System.Drawing.Point(260, 263)
+        Me.Button_Open_Nationalities_DB.Location = New System.Drawing.Point(490, 263)
         Me.Button_Open_Nationalities_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_DB.Text = "..."
         Me.Button_Open_Nationalities_DB.UseVisualStyleBackColor = True
@@ -2781,14 +2781,14 @@ Partial Class Options
         'PictureBox_Nationalities_Groups_DB
         '
         Me.PictureBox_Nationalities_Groups_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_Groups_DB.Location = New System.Drawing.Point(326, 290)
+        Me.PictureBox_Nationalities_Groups_DB.Location = New System.Drawing.Point(556, 290)
         Me.PictureBox_Nationalities_Groups_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_Groups_DB.TabStop = False
         Me.PictureBox_Nationalities_Groups_DB.Name = "PictureBox_Nationalities_Groups_DB"
         '
         'Button_Open_Nationalities_Groups_DB
         '
-        Me.Button_Open_Nationalities_Groups_DB.Location = New System.Drawing.Point(260, 290)
+        Me.Button_Open_Nationalities_Groups_DB.Location = New System.Drawing.Point(490, 290)
         Me.Button_Open_Nationalities_Groups_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_Groups_DB.Text = "..."
         Me.Button_Open_Nationalities_Groups_DB.UseVisualStyleBackColor = True
@@ -2805,14 +2805,14 @@ Partial Class Options
         'PictureBox_TeamsNames_DB
         '
         Me.PictureBox_TeamsNames_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_TeamsNames_DB.Location = New System.Drawing.Point(326, 209)
+        Me.PictureBox_TeamsNames_DB.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox_TeamsNames_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_TeamsNames_DB.TabStop = False
         Me.PictureBox_TeamsNames_DB.Name = "PictureBox_TeamsNames_DB"
         '
         'Button_Open_TeamsNames_DB
         '
-        Me.Button_Open_TeamsNames_DB.Location = New System.Drawing.Point(260, 209)
+        Me.Button_Open_TeamsNames_DB.Location = New System.Drawing.Point(490, 209)
         Me.Button_Open_TeamsNames_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_TeamsNames_DB.Text = "..."
         Me.Button_Open_TeamsNames_DB.UseVisualStyleBackColor = True
@@ -2836,14 +2836,14 @@ Partial Class Options
         'PictureBox_Rosters_DB
         '
         Me.PictureBox_Rosters_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Rosters_DB.Location = New System.Drawing.Point(326, 182)
+        Me.PictureBox_Rosters_DB.Location = New System.Drawing.Point(556, 182)
         Me.PictureBox_Rosters_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Rosters_DB.TabStop = False
         Me.PictureBox_Rosters_DB.Name = "PictureBox_Rosters_DB"
         '
         'Button_Open_Rosters_DB
         '
-        Me.Button_Open_Rosters_DB.Location = New System.Drawing.Point(260, 182)
+        Me.Button_Open_Rosters_DB.Location = New System.Drawing.Point(490, 182)
         Me.Button_Open_Rosters_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Rosters_DB.Text = "..."
         Me.Button_Open_Rosters_DB.UseVisualStyleBackColor = True
@@ -2897,7 +2897,7 @@ Partial Class Options
         '
         'Button_Open_Flags_128
         '
-        Me.Button_Open_Flags_128.Location = New System.Drawing.Point(260, 371)
+        Me.Button_Open_Flags_128.Location = New System.Drawing.Point(490, 371)
         Me.Button_Open_Flags_128.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Flags_128.Text = "..."
         Me.Button_Open_Flags_128.UseVisualStyleBackColor = True
@@ -2914,7 +2914,7 @@ Partial Class Options
         'PictureBox_Flags_128
         '
         Me.PictureBox_Flags_128.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Flags_128.Location = New System.Drawing.Point(326, 371)
+        Me.PictureBox_Flags_128.Location = New System.Drawing.Point(556, 371)
         Me.PictureBox_Flags_128.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Flags_128.TabStop = False
         Me.PictureBox_Flags_128.Name = "PictureBox_Flags_128"
@@ -2937,14 +2937,14 @@ Partial Class Options
         'PictureBox5
         '
         Me.PictureBox5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox5.Location = New System.Drawing.Point(326, 236)
+        Me.PictureBox5.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox5.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox5.TabStop = False
         Me.PictureBox5.Name = "PictureBox5"
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(260, 236)
+        Me.Button5.Location = New System.Drawing.Point(490, 236)
         Me.Button5.Size = New System.Drawing.Size(60, 23)
         Me.Button5.Text = "..."
         Me.Button5.UseVisualStyleBackColor = True
@@ -3004,14 +3004,14 @@ Partial Class Options
         'PictureBox_Rosters_CLB_DB
         '
         Me.PictureBox_Rosters_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Rosters_CLB_DB.Location = New System.Drawing.Point(326, 155)
+        Me.PictureBox_Rosters_CLB_DB.Location = New System.Drawing.Point(556, 155)
         Me.PictureBox_Rosters_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Rosters_CLB_DB.TabStop = False
         Me.PictureBox_Rosters_CLB_DB.Name = "PictureBox_Rosters_CLB_DB"
         '
         'Button_Open_Rosters_CLB_DB
         '
-        Me.Button_Open_Rosters_CLB_DB.Location = New System.Drawing.Point(260, 155)
+        Me.Button_Open_Rosters_CLB_DB.Location = New System.Drawing.Point(490, 155)
         Me.Button_Open_Rosters_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Rosters_CLB_DB.Text = "..."
         Me.Button_Open_Rosters_CLB_DB.UseVisualStyleBackColor = True
@@ -3035,14 +3035,14 @@ Partial Class Options
         'PictureBox_TeamsNames_CLB_DB
         '
         Me.PictureBox_TeamsNames_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_TeamsNames_CLB_DB.Location = New System.Drawing.Point(326, 182)
+        Me.PictureBox_TeamsNames_CLB_DB.Location = New System.Drawing.Point(556, 182)
         Me.PictureBox_TeamsNames_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_TeamsNames_CLB_DB.TabStop = False
         Me.PictureBox_TeamsNames_CLB_DB.Name = "PictureBox_TeamsNames_CLB_DB"
         '
         'Button_Open_TeamsNames_CLB_DB
         '
-        Me.Button_Open_TeamsNames_CLB_DB.Location = New System.Drawing.Point(260, 182)
+        Me.Button_Open_TeamsNames_CLB_DB.Location = New System.Drawing.Point(490, 182)
         Me.Button_Open_TeamsNames_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_TeamsNames_CLB_DB.Text = "..."
         Me.Button_Open_TeamsNames_CLB_DB.UseVisualStyleBackColor = True
@@ -3064,7 +3064,7 @@ Partial Class Options
         '
         'Button_Open_Kits_CLB_DB
         '
-        Me.Button_Open_Kits_CLB_DB.Location = New System.Drawing.Point(260, 128)
+        Me.Button_Open_Kits_CLB_DB.Location = New System.Drawing.Point(490, 128)
         Me.Button_Open_Kits_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Kits_CLB_DB.Text = "..."
         Me.Button_Open_Kits_CLB_DB.UseVisualStyleBackColor = True
@@ -3081,7 +3081,7 @@ Partial Class Options
         'PictureBox_Kits_CLB_DB
         '
         Me.PictureBox_Kits_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Kits_CLB_DB.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_Kits_CLB_DB.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_Kits_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Kits_CLB_DB.TabStop = False
         Me.PictureBox_Kits_CLB_DB.Name = "PictureBox_Kits_CLB_DB"
@@ -3097,7 +3097,7 @@ Partial Class Options
         'PictureBox_Teams_Data_CLB_DB
         '
         Me.PictureBox_Teams_Data_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Data_CLB_DB.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Teams_Data_CLB_DB.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Teams_Data_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Data_CLB_DB.TabStop = False
         Me.PictureBox_Teams_Data_CLB_DB.Name = "PictureBox_Teams_Data_CLB_DB"
@@ -3111,7 +3111,7 @@ Partial Class Options
         '
         'Button_Open_Teams_Data_CLB_DB
         '
-        Me.Button_Open_Teams_Data_CLB_DB.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Teams_Data_CLB_DB.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Teams_Data_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Data_CLB_DB.Text = "..."
         Me.Button_Open_Teams_Data_CLB_DB.UseVisualStyleBackColor = True
@@ -3126,7 +3126,7 @@ Partial Class Options
         '
         'Button_Open_Leagues_CLB_DB
         '
-        Me.Button_Open_Leagues_CLB_DB.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_Leagues_CLB_DB.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_Leagues_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Leagues_CLB_DB.Text = "..."
         Me.Button_Open_Leagues_CLB_DB.UseVisualStyleBackColor = True
@@ -3143,7 +3143,7 @@ Partial Class Options
         'PictureBox_Leagues_CLB_DB
         '
         Me.PictureBox_Leagues_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Leagues_CLB_DB.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_Leagues_CLB_DB.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_Leagues_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Leagues_CLB_DB.TabStop = False
         Me.PictureBox_Leagues_CLB_DB.Name = "PictureBox_Leagues_CLB_DB"
@@ -3165,7 +3165,7 @@ Partial Class Options
         'PictureBox_Players_CLB_DB
         '
         Me.PictureBox_Players_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Players_CLB_DB.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Players_CLB_DB.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Players_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Players_CLB_DB.TabStop = False
         Me.PictureBox_Players_CLB_DB.Name = "PictureBox_Players_CLB_DB"
@@ -3187,7 +3187,7 @@ Partial Class Options
         '
         'BtnLoad_Nb_Players_CLB_Data
         '
-        Me.BtnLoad_Nb_Players_CLB_Data.Location = New System.Drawing.Point(260, 209)
+        Me.BtnLoad_Nb_Players_CLB_Data.Location = New System.Drawing.Point(490, 209)
         Me.BtnLoad_Nb_Players_CLB_Data.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_CLB_Data.Text = "Load"
         Me.BtnLoad_Nb_Players_CLB_Data.UseVisualStyleBackColor = True
@@ -3204,7 +3204,7 @@ Partial Class Options
         'PictureBox6
         '
         Me.PictureBox6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox6.Location = New System.Drawing.Point(326, 209)
+        Me.PictureBox6.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox6.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox6.TabStop = False
         Me.PictureBox6.Name = "PictureBox6"
@@ -3212,7 +3212,7 @@ Partial Class Options
         'PictureBox_Formations_CLB_DB
         '
         Me.PictureBox_Formations_CLB_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Formations_CLB_DB.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBox_Formations_CLB_DB.Location = New System.Drawing.Point(556, 101)
         Me.PictureBox_Formations_CLB_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Formations_CLB_DB.TabStop = False
         Me.PictureBox_Formations_CLB_DB.Name = "PictureBox_Formations_CLB_DB"
@@ -3227,7 +3227,7 @@ Partial Class Options
         '
         'Button_Open_Players_CLB_DB
         '
-        Me.Button_Open_Players_CLB_DB.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Players_CLB_DB.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Players_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Players_CLB_DB.Text = "..."
         Me.Button_Open_Players_CLB_DB.UseVisualStyleBackColor = True
@@ -3235,7 +3235,7 @@ Partial Class Options
         '
         'Button_Open_Formations_CLB_DB
         '
-        Me.Button_Open_Formations_CLB_DB.Location = New System.Drawing.Point(260, 101)
+        Me.Button_Open_Formations_CLB_DB.Location = New System.Drawing.Point(490, 101)
         Me.Button_Open_Formations_CLB_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Formations_CLB_DB.Text = "..."
         Me.Button_Open_Formations_CLB_DB.UseVisualStyleBackColor = True
@@ -3306,7 +3306,7 @@ Partial Class Options
         'PictureBox_Rosters_CLB_DB_DLC
         '
         Me.PictureBox_Rosters_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Rosters_CLB_DB_DLC.Location = New System.Drawing.Point(326, 155)
+        Me.PictureBox_Rosters_CLB_DB_DLC.Location = New System.Drawing.Point(556, 155)
         Me.PictureBox_Rosters_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Rosters_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Rosters_CLB_DB_DLC.Name = "PictureBox_Rosters_CLB_DB_DLC"
@@ -3321,7 +3321,7 @@ Partial Class Options
         '
         'Button_Open_Rosters_CLB_DB_DLC
         '
-        Me.Button_Open_Rosters_CLB_DB_DLC.Location = New System.Drawing.Point(260, 155)
+        Me.Button_Open_Rosters_CLB_DB_DLC.Location = New System.Drawing.Point(490, 155)
         Me.Button_Open_Rosters_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Rosters_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Rosters_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3330,14 +3330,14 @@ Partial Class Options
         'PictureBox8
         '
         Me.PictureBox8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox8.Location = New System.Drawing.Point(326, 479)
+        Me.PictureBox8.Location = New System.Drawing.Point(556, 479)
         Me.PictureBox8.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox8.TabStop = False
         Me.PictureBox8.Name = "PictureBox8"
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(260, 479)
+        Me.Button6.Location = New System.Drawing.Point(490, 479)
         Me.Button6.Size = New System.Drawing.Size(60, 23)
         Me.Button6.Text = "..."
         Me.Button6.UseVisualStyleBackColor = True
@@ -3361,14 +3361,14 @@ Partial Class Options
         'PictureBox_TeamsNames_CLB_DB_DLC
         '
         Me.PictureBox_TeamsNames_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_TeamsNames_CLB_DB_DLC.Location = New System.Drawing.Point(326, 182)
+        Me.PictureBox_TeamsNames_CLB_DB_DLC.Location = New System.Drawing.Point(556, 182)
         Me.PictureBox_TeamsNames_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_TeamsNames_CLB_DB_DLC.TabStop = False
         Me.PictureBox_TeamsNames_CLB_DB_DLC.Name = "PictureBox_TeamsNames_CLB_DB_DLC"
         '
         'Button_Open_TeamsNames_CLB_DB_DLC
         '
-        Me.Button_Open_TeamsNames_CLB_DB_DLC.Location = New System.Drawing.Point(260, 182)
+        Me.Button_Open_TeamsNames_CLB_DB_DLC.Location = New System.Drawing.Point(490, 182)
         Me.Button_Open_TeamsNames_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_TeamsNames_CLB_DB_DLC.Text = "..."
         Me.Button_Open_TeamsNames_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3390,7 +3390,7 @@ Partial Class Options
         '
         'Button_Open_Kits_CLB_DB_DLC
         '
-        Me.Button_Open_Kits_CLB_DB_DLC.Location = New System.Drawing.Point(260, 128)
+        Me.Button_Open_Kits_CLB_DB_DLC.Location = New System.Drawing.Point(490, 128)
         Me.Button_Open_Kits_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Kits_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Kits_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3407,7 +3407,7 @@ Partial Class Options
         'PictureBox_Kits_CLB_DB_DLC
         '
         Me.PictureBox_Kits_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Kits_CLB_DB_DLC.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_Kits_CLB_DB_DLC.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_Kits_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Kits_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Kits_CLB_DB_DLC.Name = "PictureBox_Kits_CLB_DB_DLC"
@@ -3423,7 +3423,7 @@ Partial Class Options
         'PictureBox_Teams_Data_CLB_DB_DLC
         '
         Me.PictureBox_Teams_Data_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Data_CLB_DB_DLC.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Teams_Data_CLB_DB_DLC.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Teams_Data_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Data_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Teams_Data_CLB_DB_DLC.Name = "PictureBox_Teams_Data_CLB_DB_DLC"
@@ -3437,7 +3437,7 @@ Partial Class Options
         '
         'Button_Open_Teams_Data_CLB_DB_DLC
         '
-        Me.Button_Open_Teams_Data_CLB_DB_DLC.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Teams_Data_CLB_DB_DLC.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Teams_Data_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Data_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Teams_Data_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3452,7 +3452,7 @@ Partial Class Options
         '
         'Button_Open_Leagues_CLB_DB_DLC
         '
-        Me.Button_Open_Leagues_CLB_DB_DLC.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_Leagues_CLB_DB_DLC.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_Leagues_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Leagues_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Leagues_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3469,7 +3469,7 @@ Partial Class Options
         'PictureBox_Leagues_CLB_DB_DLC
         '
         Me.PictureBox_Leagues_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Leagues_CLB_DB_DLC.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_Leagues_CLB_DB_DLC.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_Leagues_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Leagues_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Leagues_CLB_DB_DLC.Name = "PictureBox_Leagues_CLB_DB_DLC"
@@ -3491,7 +3491,7 @@ Partial Class Options
         'PictureBox_Players_CLB_DB_DLC
         '
         Me.PictureBox_Players_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Players_CLB_DB_DLC.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Players_CLB_DB_DLC.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Players_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Players_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Players_CLB_DB_DLC.Name = "PictureBox_Players_CLB_DB_DLC"
@@ -3513,7 +3513,7 @@ Partial Class Options
         '
         'BtnLoad_Nb_Players_CLB_Data_DLC
         '
-        Me.BtnLoad_Nb_Players_CLB_Data_DLC.Location = New System.Drawing.Point(260, 209)
+        Me.BtnLoad_Nb_Players_CLB_Data_DLC.Location = New System.Drawing.Point(490, 209)
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.Text = "Load"
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.UseVisualStyleBackColor = True
@@ -3530,7 +3530,7 @@ Partial Class Options
         'PictureBox9
         '
         Me.PictureBox9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox9.Location = New System.Drawing.Point(326, 209)
+        Me.PictureBox9.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox9.TabStop = False
         Me.PictureBox9.Name = "PictureBox9"
@@ -3538,7 +3538,7 @@ Partial Class Options
         'PictureBox_Formations_CLB_DB_DLC
         '
         Me.PictureBox_Formations_CLB_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Formations_CLB_DB_DLC.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBox_Formations_CLB_DB_DLC.Location = New System.Drawing.Point(556, 101)
         Me.PictureBox_Formations_CLB_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Formations_CLB_DB_DLC.TabStop = False
         Me.PictureBox_Formations_CLB_DB_DLC.Name = "PictureBox_Formations_CLB_DB_DLC"
@@ -3553,7 +3553,7 @@ Partial Class Options
         '
         'Button_Open_Players_CLB_DB_DLC
         '
-        Me.Button_Open_Players_CLB_DB_DLC.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Players_CLB_DB_DLC.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Players_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Players_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Players_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3561,7 +3561,7 @@ Partial Class Options
         '
         'Button_Open_Formations_CLB_DB_DLC
         '
-        Me.Button_Open_Formations_CLB_DB_DLC.Location = New System.Drawing.Point(260, 101)
+        Me.Button_Open_Formations_CLB_DB_DLC.Location = New System.Drawing.Point(490, 101)
         Me.Button_Open_Formations_CLB_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Formations_CLB_DB_DLC.Text = "..."
         Me.Button_Open_Formations_CLB_DB_DLC.UseVisualStyleBackColor = True
@@ -3576,7 +3576,7 @@ Partial Class Options
         '
         'Button_Open_Flags_128_DLC
         '
-        Me.Button_Open_Flags_128_DLC.Location = New System.Drawing.Point(260, 371)
+        Me.Button_Open_Flags_128_DLC.Location = New System.Drawing.Point(490, 371)
         Me.Button_Open_Flags_128_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Flags_128_DLC.Text = "..."
         Me.Button_Open_Flags_128_DLC.UseVisualStyleBackColor = True
@@ -3593,7 +3593,7 @@ Partial Class Options
         'PictureBox_Flags_128_DLC
         '
         Me.PictureBox_Flags_128_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Flags_128_DLC.Location = New System.Drawing.Point(326, 371)
+        Me.PictureBox_Flags_128_DLC.Location = New System.Drawing.Point(556, 371)
         Me.PictureBox_Flags_128_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Flags_128_DLC.TabStop = False
         Me.PictureBox_Flags_128_DLC.Name = "PictureBox_Flags_128_DLC"
@@ -3609,14 +3609,14 @@ Partial Class Options
         'PictureBox_Rosters_DB_DLC
         '
         Me.PictureBox_Rosters_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Rosters_DB_DLC.Location = New System.Drawing.Point(326, 182)
+        Me.PictureBox_Rosters_DB_DLC.Location = New System.Drawing.Point(556, 182)
         Me.PictureBox_Rosters_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Rosters_DB_DLC.TabStop = False
         Me.PictureBox_Rosters_DB_DLC.Name = "PictureBox_Rosters_DB_DLC"
         '
         'Button_Open_Rosters_DB_DLC
         '
-        Me.Button_Open_Rosters_DB_DLC.Location = New System.Drawing.Point(260, 182)
+        Me.Button_Open_Rosters_DB_DLC.Location = New System.Drawing.Point(490, 182)
         Me.Button_Open_Rosters_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Rosters_DB_DLC.Text = "..."
         Me.Button_Open_Rosters_DB_DLC.UseVisualStyleBackColor = True
@@ -3640,14 +3640,14 @@ Partial Class Options
         'PictureBox_TeamsNames_DB_DLC
         '
         Me.PictureBox_TeamsNames_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_TeamsNames_DB_DLC.Location = New System.Drawing.Point(326, 209)
+        Me.PictureBox_TeamsNames_DB_DLC.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox_TeamsNames_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_TeamsNames_DB_DLC.TabStop = False
         Me.PictureBox_TeamsNames_DB_DLC.Name = "PictureBox_TeamsNames_DB_DLC"
         '
         'Button_Open_TeamsNames_DB_DLC
         '
-        Me.Button_Open_TeamsNames_DB_DLC.Location = New System.Drawing.Point(260, 209)
+        Me.Button_Open_TeamsNames_DB_DLC.Location = New System.Drawing.Point(490, 209)
         Me.Button_Open_TeamsNames_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_TeamsNames_DB_DLC.Text = "..."
         Me.Button_Open_TeamsNames_DB_DLC.UseVisualStyleBackColor = True
@@ -3678,14 +3678,14 @@ Partial Class Options
         'PictureBox_Nationalities_Groups_DB_DLC
         '
         Me.PictureBox_Nationalities_Groups_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(326, 290)
+        Me.PictureBox_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(556, 290)
         Me.PictureBox_Nationalities_Groups_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_Groups_DB_DLC.TabStop = False
         Me.PictureBox_Nationalities_Groups_DB_DLC.Name = "PictureBox_Nationalities_Groups_DB_DLC"
         '
         'Button_Open_Nationalities_Groups_DB_DLC
         '
-        Me.Button_Open_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(260, 290)
+        Me.Button_Open_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(490, 290)
         Me.Button_Open_Nationalities_Groups_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_Groups_DB_DLC.Text = "..."
         Me.Button_Open_Nationalities_Groups_DB_DLC.UseVisualStyleBackColor = True
@@ -3709,14 +3709,14 @@ Partial Class Options
         'PictureBox_Nationalities_DB_DLC
         '
         Me.PictureBox_Nationalities_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_DB_DLC.Location = New System.Drawing.Point(326, 263)
+        Me.PictureBox_Nationalities_DB_DLC.Location = New System.Drawing.Point(556, 263)
         Me.PictureBox_Nationalities_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_DB_DLC.TabStop = False
         Me.PictureBox_Nationalities_DB_DLC.Name = "PictureBox_Nationalities_DB_DLC"
         '
         'Button_Open_Nationalities_DB_DLC
         '
-        Me.Button_Open_Nationalities_DB_DLC.Location = New System.Drawing.Point(260, 263)
+        Me.Button_Open_Nationalities_DB_DLC.Location = New System.Drawing.Point(490, 263)
         Me.Button_Open_Nationalities_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_DB_DLC.Text = "..."
         Me.Button_Open_Nationalities_DB_DLC.UseVisualStyleBackColor = True
@@ -3740,14 +3740,14 @@ Partial Class Options
         'PictureBox_Locked_Players_DB_DLC
         '
         Me.PictureBox_Locked_Players_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Locked_Players_DB_DLC.Location = New System.Drawing.Point(326, 398)
+        Me.PictureBox_Locked_Players_DB_DLC.Location = New System.Drawing.Point(556, 398)
         Me.PictureBox_Locked_Players_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Locked_Players_DB_DLC.TabStop = False
         Me.PictureBox_Locked_Players_DB_DLC.Name = "PictureBox_Locked_Players_DB_DLC"
         '
         'Button_Open_Locked_Players_DB_DLC
         '
-        Me.Button_Open_Locked_Players_DB_DLC.Location = New System.Drawing.Point(260, 398)
+        Me.Button_Open_Locked_Players_DB_DLC.Location = New System.Drawing.Point(490, 398)
         Me.Button_Open_Locked_Players_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Locked_Players_DB_DLC.Text = "..."
         Me.Button_Open_Locked_Players_DB_DLC.UseVisualStyleBackColor = True
@@ -3771,14 +3771,14 @@ Partial Class Options
         'PictureBox_Teams_Locations_DB_DLC
         '
         Me.PictureBox_Teams_Locations_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Locations_DB_DLC.Location = New System.Drawing.Point(326, 236)
+        Me.PictureBox_Teams_Locations_DB_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Teams_Locations_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Locations_DB_DLC.TabStop = False
         Me.PictureBox_Teams_Locations_DB_DLC.Name = "PictureBox_Teams_Locations_DB_DLC"
         '
         'Button_Open_Teams_Locations_DB_DLC
         '
-        Me.Button_Open_Teams_Locations_DB_DLC.Location = New System.Drawing.Point(260, 236)
+        Me.Button_Open_Teams_Locations_DB_DLC.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Teams_Locations_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Locations_DB_DLC.Text = "..."
         Me.Button_Open_Teams_Locations_DB_DLC.UseVisualStyleBackColor = True
@@ -3793,7 +3793,7 @@ Partial Class Options
         '
         'Button_Open_Kits_DB_DLC
         '
-        Me.Button_Open_Kits_DB_DLC.Location = New System.Drawing.Point(260, 128)
+        Me.Button_Open_Kits_DB_DLC.Location = New System.Drawing.Point(490, 128)
         Me.Button_Open_Kits_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Kits_DB_DLC.Text = "..."
         Me.Button_Open_Kits_DB_DLC.UseVisualStyleBackColor = True
@@ -3810,7 +3810,7 @@ Partial Class Options
         'PictureBox_Kits_DB_DLC
         '
         Me.PictureBox_Kits_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Kits_DB_DLC.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_Kits_DB_DLC.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_Kits_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Kits_DB_DLC.TabStop = False
         Me.PictureBox_Kits_DB_DLC.Name = "PictureBox_Kits_DB_DLC"
@@ -3853,7 +3853,7 @@ Partial Class Options
         'PictureBox_Locked_Players_Data_DLC
         '
         Me.PictureBox_Locked_Players_Data_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Locked_Players_Data_DLC.Location = New System.Drawing.Point(326, 425)
+        Me.PictureBox_Locked_Players_Data_DLC.Location = New System.Drawing.Point(556, 425)
         Me.PictureBox_Locked_Players_Data_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Locked_Players_Data_DLC.TabStop = False
         Me.PictureBox_Locked_Players_Data_DLC.Name = "PictureBox_Locked_Players_Data_DLC"
@@ -3861,7 +3861,7 @@ Partial Class Options
         'PictureBox_Players_DB_DLC
         '
         Me.PictureBox_Players_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Players_DB_DLC.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Players_DB_DLC.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Players_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Players_DB_DLC.TabStop = False
         Me.PictureBox_Players_DB_DLC.Name = "PictureBox_Players_DB_DLC"
@@ -3877,14 +3877,14 @@ Partial Class Options
         'PictureBox_Boots_DB_DLC
         '
         Me.PictureBox_Boots_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Boots_DB_DLC.Location = New System.Drawing.Point(326, 317)
+        Me.PictureBox_Boots_DB_DLC.Location = New System.Drawing.Point(556, 317)
         Me.PictureBox_Boots_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Boots_DB_DLC.TabStop = False
         Me.PictureBox_Boots_DB_DLC.Name = "PictureBox_Boots_DB_DLC"
         '
         'Button_Open_Boots_DB_DLC
         '
-        Me.Button_Open_Boots_DB_DLC.Location = New System.Drawing.Point(260, 317)
+        Me.Button_Open_Boots_DB_DLC.Location = New System.Drawing.Point(490, 317)
         Me.Button_Open_Boots_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Boots_DB_DLC.Text = "..."
         Me.Button_Open_Boots_DB_DLC.UseVisualStyleBackColor = True
@@ -3901,14 +3901,14 @@ Partial Class Options
         'PictureBox_Balls_DB_DLC
         '
         Me.PictureBox_Balls_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Balls_DB_DLC.Location = New System.Drawing.Point(326, 344)
+        Me.PictureBox_Balls_DB_DLC.Location = New System.Drawing.Point(556, 344)
         Me.PictureBox_Balls_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Balls_DB_DLC.TabStop = False
         Me.PictureBox_Balls_DB_DLC.Name = "PictureBox_Balls_DB_DLC"
         '
         'Button_Open_Balls_DB_DLC
         '
-        Me.Button_Open_Balls_DB_DLC.Location = New System.Drawing.Point(260, 344)
+        Me.Button_Open_Balls_DB_DLC.Location = New System.Drawing.Point(490, 344)
         Me.Button_Open_Balls_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Balls_DB_DLC.Text = "..."
         Me.Button_Open_Balls_DB_DLC.UseVisualStyleBackColor = True
@@ -3931,7 +3931,7 @@ Partial Class Options
         '
         'BtnLoad_Nb_Players_Data_DLC
         '
-        Me.BtnLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(260, 452)
+        Me.BtnLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(490, 452)
         Me.BtnLoad_Nb_Players_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_Data_DLC.Text = "Load"
         Me.BtnLoad_Nb_Players_Data_DLC.UseVisualStyleBackColor = True
@@ -3948,7 +3948,7 @@ Partial Class Options
         'PictureBox_Nb_Players_Data_DLC
         '
         Me.PictureBox_Nb_Players_Data_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nb_Players_Data_DLC.Location = New System.Drawing.Point(326, 452)
+        Me.PictureBox_Nb_Players_Data_DLC.Location = New System.Drawing.Point(556, 452)
         Me.PictureBox_Nb_Players_Data_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nb_Players_Data_DLC.TabStop = False
         Me.PictureBox_Nb_Players_Data_DLC.Name = "PictureBox_Nb_Players_Data_DLC"
@@ -3956,7 +3956,7 @@ Partial Class Options
         'PictureBox_Formations_DB_DLC
         '
         Me.PictureBox_Formations_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Formations_DB_DLC.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBox_Formations_DB_DLC.Location = New System.Drawing.Point(556, 101)
         Me.PictureBox_Formations_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Formations_DB_DLC.TabStop = False
         Me.PictureBox_Formations_DB_DLC.Name = "PictureBox_Formations_DB_DLC"
@@ -3979,7 +3979,7 @@ Partial Class Options
         '
         'BtnLoad_Locked_Players_Data_DLC
         '
-        Me.BtnLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(260, 425)
+        Me.BtnLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(490, 425)
         Me.BtnLoad_Locked_Players_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Locked_Players_Data_DLC.Text = "Load"
         Me.BtnLoad_Locked_Players_Data_DLC.UseVisualStyleBackColor = True
@@ -3988,14 +3988,14 @@ Partial Class Options
         'PictureBox_Teams_Data_DB_DLC
         '
         Me.PictureBox_Teams_Data_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Teams_Data_DB_DLC.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Teams_Data_DB_DLC.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Teams_Data_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Data_DB_DLC.TabStop = False
         Me.PictureBox_Teams_Data_DB_DLC.Name = "PictureBox_Teams_Data_DB_DLC"
         '
         'Button_Open_Players_DB_DLC
         '
-        Me.Button_Open_Players_DB_DLC.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Players_DB_DLC.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Players_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Players_DB_DLC.Text = "..."
         Me.Button_Open_Players_DB_DLC.UseVisualStyleBackColor = True
@@ -4011,7 +4011,7 @@ Partial Class Options
         '
         'Button_Open_Formations_DB_DLC
         '
-        Me.Button_Open_Formations_DB_DLC.Location = New System.Drawing.Point(260, 101)
+        Me.Button_Open_Formations_DB_DLC.Location = New System.Drawing.Point(490, 101)
         Me.Button_Open_Formations_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Formations_DB_DLC.Text = "..."
         Me.Button_Open_Formations_DB_DLC.UseVisualStyleBackColor = True
@@ -4026,7 +4026,7 @@ Partial Class Options
         '
         'Button_Open_Teams_Data_DB_DLC
         '
-        Me.Button_Open_Teams_Data_DB_DLC.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Teams_Data_DB_DLC.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Teams_Data_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Data_DB_DLC.Text = "..."
         Me.Button_Open_Teams_Data_DB_DLC.UseVisualStyleBackColor = True
@@ -4041,7 +4041,7 @@ Partial Class Options
         '
         'Button_Open_Leagues_DB_DLC
         '
-        Me.Button_Open_Leagues_DB_DLC.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_Leagues_DB_DLC.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_Leagues_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Leagues_DB_DLC.Text = "..."
         Me.Button_Open_Leagues_DB_DLC.UseVisualStyleBackColor = True
@@ -4058,7 +4058,7 @@ Partial Class Options
         'PictureBox_Leagues_DB_DLC
         '
         Me.PictureBox_Leagues_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Leagues_DB_DLC.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_Leagues_DB_DLC.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_Leagues_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Leagues_DB_DLC.TabStop = False
         Me.PictureBox_Leagues_DB_DLC.Name = "PictureBox_Leagues_DB_DLC"
@@ -4097,14 +4097,14 @@ Partial Class Options
         'PictureBox_CL_Kits_DB
         '
         Me.PictureBox_CL_Kits_DB.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_CL_Kits_DB.Location = New System.Drawing.Point(326, 155)
+        Me.PictureBox_CL_Kits_DB.Location = New System.Drawing.Point(556, 155)
         Me.PictureBox_CL_Kits_DB.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_CL_Kits_DB.TabStop = False
         Me.PictureBox_CL_Kits_DB.Name = "PictureBox_CL_Kits_DB"
         '
         'Button_Open_CL_Kits_DB
         '
-        Me.Button_Open_CL_Kits_DB.Location = New System.Drawing.Point(260, 155)
+        Me.Button_Open_CL_Kits_DB.Location = New System.Drawing.Point(490, 155)
         Me.Button_Open_CL_Kits_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_CL_Kits_DB.Text = "..."
         Me.Button_Open_CL_Kits_DB.UseVisualStyleBackColor = True
@@ -4128,14 +4128,14 @@ Partial Class Options
         'PictureBox_CL_Kits_DB_DLC
         '
         Me.PictureBox_CL_Kits_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_CL_Kits_DB_DLC.Location = New System.Drawing.Point(326, 155)
+        Me.PictureBox_CL_Kits_DB_DLC.Location = New System.Drawing.Point(556, 155)
         Me.PictureBox_CL_Kits_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_CL_Kits_DB_DLC.TabStop = False
         Me.PictureBox_CL_Kits_DB_DLC.Name = "PictureBox_CL_Kits_DB_DLC"
         '
         'Button_Open_CL_Kits_DB_DLC
         '
-        Me.Button_Open_CL_Kits_DB_DLC.Location = New System.Drawing.Point(260, 155)
+        Me.Button_Open_CL_Kits_DB_DLC.Location = New System.Drawing.Point(490, 155)
         Me.Button_Open_CL_Kits_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_CL_Kits_DB_DLC.Text = "..."
         Me.Button_Open_CL_Kits_DB_DLC.UseVisualStyleBackColor = True
@@ -4150,7 +4150,7 @@ Partial Class Options
         '
         'Button_Open_Chants_DB_DLC
         '
-        Me.Button_Open_Chants_DB_DLC.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Chants_DB_DLC.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Chants_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Chants_DB_DLC.Text = "..."
         Me.Button_Open_Chants_DB_DLC.UseVisualStyleBackColor = True
@@ -4167,7 +4167,7 @@ Partial Class Options
         'PictureBox_Chants_DB_DLC
         '
         Me.PictureBox_Chants_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Chants_DB_DLC.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Chants_DB_DLC.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Chants_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Chants_DB_DLC.TabStop = False
         Me.PictureBox_Chants_DB_DLC.Name = "PictureBox_Chants_DB_DLC"
@@ -4199,14 +4199,14 @@ Partial Class Options
         'PictureBox_Boots_Preview_DLC
         '
         Me.PictureBox_Boots_Preview_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Boots_Preview_DLC.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Boots_Preview_DLC.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Boots_Preview_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Boots_Preview_DLC.TabStop = False
         Me.PictureBox_Boots_Preview_DLC.Name = "PictureBox_Boots_Preview_DLC"
         '
         'Button_Open_Boots_Preview_DLC
         '
-        Me.Button_Open_Boots_Preview_DLC.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Boots_Preview_DLC.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Boots_Preview_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Boots_Preview_DLC.Text = "..."
         Me.Button_Open_Boots_Preview_DLC.UseVisualStyleBackColor = True
@@ -4238,14 +4238,14 @@ Partial Class Options
         'PictureBox_Boots_Preview
         '
         Me.PictureBox_Boots_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Boots_Preview.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Boots_Preview.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Boots_Preview.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Boots_Preview.TabStop = False
         Me.PictureBox_Boots_Preview.Name = "PictureBox_Boots_Preview"
         '
         'Button_Open_Boots_Preview
         '
-        Me.Button_Open_Boots_Preview.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Boots_Preview.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Boots_Preview.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Boots_Preview.Text = "..."
         Me.Button_Open_Boots_Preview.UseVisualStyleBackColor = True
@@ -4294,7 +4294,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_ENG_DB
         '
-        Me.Button_Open_Callnames_ENG_DB.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Callnames_ENG_DB.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Callnames_ENG_DB.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_ENG_DB.Text = "..."
         Me.Button_Open_Callnames_ENG_DB.UseVisualStyleBackColor = True
@@ -4303,7 +4303,7 @@ Partial Class Options
         'PictureBox_Callnames_ENG
         '
         Me.PictureBox_Callnames_ENG.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_ENG.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Callnames_ENG.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Callnames_ENG.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_ENG.TabStop = False
         Me.PictureBox_Callnames_ENG.Name = "PictureBox_Callnames_ENG"
@@ -4387,7 +4387,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_ENG_DB_DLC
         '
-        Me.Button_Open_Callnames_ENG_DB_DLC.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Callnames_ENG_DB_DLC.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Callnames_ENG_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_ENG_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_ENG_DB_DLC.UseVisualStyleBackColor = True
@@ -4396,7 +4396,7 @@ Partial Class Options
         'PictureBox_Callnames_ENG_DLC
         '
         Me.PictureBox_Callnames_ENG_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_ENG_DLC.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Callnames_ENG_DLC.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Callnames_ENG_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_ENG_DLC.TabStop = False
         Me.PictureBox_Callnames_ENG_DLC.Name = "PictureBox_Callnames_ENG_DLC"
@@ -4418,7 +4418,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_BRA_DB_DLC
         '
-        Me.Button_Open_Callnames_BRA_DB_DLC.Location = New System.Drawing.Point(260, 47)
+        Me.Button_Open_Callnames_BRA_DB_DLC.Location = New System.Drawing.Point(490, 47)
         Me.Button_Open_Callnames_BRA_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_BRA_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_BRA_DB_DLC.UseVisualStyleBackColor = True
@@ -4427,7 +4427,7 @@ Partial Class Options
         'PictureBox_Callnames_BRA_DLC
         '
         Me.PictureBox_Callnames_BRA_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_BRA_DLC.Location = New System.Drawing.Point(326, 47)
+        Me.PictureBox_Callnames_BRA_DLC.Location = New System.Drawing.Point(556, 47)
         Me.PictureBox_Callnames_BRA_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_BRA_DLC.TabStop = False
         Me.PictureBox_Callnames_BRA_DLC.Name = "PictureBox_Callnames_BRA_DLC"
@@ -4449,7 +4449,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_JAP_DB_DLC
         '
-        Me.Button_Open_Callnames_JAP_DB_DLC.Location = New System.Drawing.Point(260, 182)
+        Me.Button_Open_Callnames_JAP_DB_DLC.Location = New System.Drawing.Point(490, 182)
         Me.Button_Open_Callnames_JAP_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_JAP_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_JAP_DB_DLC.UseVisualStyleBackColor = True
@@ -4458,7 +4458,7 @@ Partial Class Options
         'PictureBox_Callnames_JAP_DLC
         '
         Me.PictureBox_Callnames_JAP_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_JAP_DLC.Location = New System.Drawing.Point(326, 182)
+        Me.PictureBox_Callnames_JAP_DLC.Location = New System.Drawing.Point(556, 182)
         Me.PictureBox_Callnames_JAP_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_JAP_DLC.TabStop = False
         Me.PictureBox_Callnames_JAP_DLC.Name = "PictureBox_Callnames_JAP_DLC"
@@ -4480,7 +4480,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_MEX_DB_DLC
         '
-        Me.Button_Open_Callnames_MEX_DB_DLC.Location = New System.Drawing.Point(260, 209)
+        Me.Button_Open_Callnames_MEX_DB_DLC.Location = New System.Drawing.Point(490, 209)
         Me.Button_Open_Callnames_MEX_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_MEX_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_MEX_DB_DLC.UseVisualStyleBackColor = True
@@ -4489,7 +4489,7 @@ Partial Class Options
         'PictureBox_Callnames_MEX_DLC
         '
         Me.PictureBox_Callnames_MEX_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_MEX_DLC.Location = New System.Drawing.Point(326, 209)
+        Me.PictureBox_Callnames_MEX_DLC.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox_Callnames_MEX_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_MEX_DLC.TabStop = False
         Me.PictureBox_Callnames_MEX_DLC.Name = "PictureBox_Callnames_MEX_DLC"
@@ -4511,7 +4511,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_GRE_DB_DLC
         '
-        Me.Button_Open_Callnames_GRE_DB_DLC.Location = New System.Drawing.Point(260, 128)
+        Me.Button_Open_Callnames_GRE_DB_DLC.Location = New System.Drawing.Point(490, 128)
         Me.Button_Open_Callnames_GRE_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_GRE_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_GRE_DB_DLC.UseVisualStyleBackColor = True
@@ -4520,7 +4520,7 @@ Partial Class Options
         'PictureBox_Callnames_GRE_DLC
         '
         Me.PictureBox_Callnames_GRE_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_GRE_DLC.Location = New System.Drawing.Point(326, 128)
+        Me.PictureBox_Callnames_GRE_DLC.Location = New System.Drawing.Point(556, 128)
         Me.PictureBox_Callnames_GRE_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_GRE_DLC.TabStop = False
         Me.PictureBox_Callnames_GRE_DLC.Name = "PictureBox_Callnames_GRE_DLC"
@@ -4542,7 +4542,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_ITA_DB_DLC
         '
-        Me.Button_Open_Callnames_ITA_DB_DLC.Location = New System.Drawing.Point(260, 155)
+        Me.Button_Open_Callnames_ITA_DB_DLC.Location = New System.Drawing.Point(490, 155)
         Me.Button_Open_Callnames_ITA_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_ITA_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_ITA_DB_DLC.UseVisualStyleBackColor = True
@@ -4551,7 +4551,7 @@ Partial Class Options
         'PictureBox_Callnames_ITA_DLC
         '
         Me.PictureBox_Callnames_ITA_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_ITA_DLC.Location = New System.Drawing.Point(326, 155)
+        Me.PictureBox_Callnames_ITA_DLC.Location = New System.Drawing.Point(556, 155)
         Me.PictureBox_Callnames_ITA_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_ITA_DLC.TabStop = False
         Me.PictureBox_Callnames_ITA_DLC.Name = "PictureBox_Callnames_ITA_DLC"
@@ -4573,7 +4573,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_FRE_DB_DLC
         '
-        Me.Button_Open_Callnames_FRE_DB_DLC.Location = New System.Drawing.Point(260, 74)
+        Me.Button_Open_Callnames_FRE_DB_DLC.Location = New System.Drawing.Point(490, 74)
         Me.Button_Open_Callnames_FRE_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_FRE_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_FRE_DB_DLC.UseVisualStyleBackColor = True
@@ -4582,7 +4582,7 @@ Partial Class Options
         'PictureBox_Callnames_FRE_DLC
         '
         Me.PictureBox_Callnames_FRE_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_FRE_DLC.Location = New System.Drawing.Point(326, 74)
+        Me.PictureBox_Callnames_FRE_DLC.Location = New System.Drawing.Point(556, 74)
         Me.PictureBox_Callnames_FRE_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_FRE_DLC.TabStop = False
         Me.PictureBox_Callnames_FRE_DLC.Name = "PictureBox_Callnames_FRE_DLC"
@@ -4604,7 +4604,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_GER_DB_DLC
         '
-        Me.Button_Open_Callnames_GER_DB_DLC.Location = New System.Drawing.Point(260, 101)
+        Me.Button_Open_Callnames_GER_DB_DLC.Location = New System.Drawing.Point(490, 101)
         Me.Button_Open_Callnames_GER_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_GER_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_GER_DB_DLC.UseVisualStyleBackColor = True
@@ -4613,7 +4613,7 @@ Partial Class Options
         'PictureBox_Callnames_GER_DLC
         '
         Me.PictureBox_Callnames_GER_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_GER_DLC.Location = New System.Drawing.Point(326, 101)
+        Me.PictureBox_Callnames_GER_DLC.Location = New System.Drawing.Point(556, 101)
         Me.PictureBox_Callnames_GER_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_GER_DLC.TabStop = False
         Me.PictureBox_Callnames_GER_DLC.Name = "PictureBox_Callnames_GER_DLC"
@@ -4635,7 +4635,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_POR_DB_DLC
         '
-        Me.Button_Open_Callnames_POR_DB_DLC.Location = New System.Drawing.Point(260, 236)
+        Me.Button_Open_Callnames_POR_DB_DLC.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Callnames_POR_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_POR_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_POR_DB_DLC.UseVisualStyleBackColor = True
@@ -4644,7 +4644,7 @@ Partial Class Options
         'PictureBox_Callnames_POR_DLC
         '
         Me.PictureBox_Callnames_POR_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_POR_DLC.Location = New System.Drawing.Point(326, 236)
+        Me.PictureBox_Callnames_POR_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Callnames_POR_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_POR_DLC.TabStop = False
         Me.PictureBox_Callnames_POR_DLC.Name = "PictureBox_Callnames_POR_DLC"
@@ -4666,7 +4666,7 @@ Partial Class Options
         '
         'Button_Open_Callnames_SPA_DB_DLC
         '
-        Me.Button_Open_Callnames_SPA_DB_DLC.Location = New System.Drawing.Point(260, 263)
+        Me.Button_Open_Callnames_SPA_DB_DLC.Location = New System.Drawing.Point(490, 263)
         Me.Button_Open_Callnames_SPA_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Callnames_SPA_DB_DLC.Text = "..."
         Me.Button_Open_Callnames_SPA_DB_DLC.UseVisualStyleBackColor = True
@@ -4675,7 +4675,7 @@ Partial Class Options
         'PictureBox_Callnames_SPA_DLC
         '
         Me.PictureBox_Callnames_SPA_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Callnames_SPA_DLC.Location = New System.Drawing.Point(326, 263)
+        Me.PictureBox_Callnames_SPA_DLC.Location = New System.Drawing.Point(556, 263)
         Me.PictureBox_Callnames_SPA_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Callnames_SPA_DLC.TabStop = False
         Me.PictureBox_Callnames_SPA_DLC.Name = "PictureBox_Callnames_SPA_DLC"
@@ -4761,14 +4761,14 @@ Partial Class Options
         'PictureBox_Banners_Preview
         '
         Me.PictureBox_Banners_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Banners_Preview.Location = New System.Drawing.Point(326, 20)
+        Me.PictureBox_Banners_Preview.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox_Banners_Preview.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Banners_Preview.TabStop = False
         Me.PictureBox_Banners_Preview.Name = "PictureBox_Banners_Preview"
         '
         'Button_Open_Banners_Preview
         '
-        Me.Button_Open_Banners_Preview.Location = New System.Drawing.Point(260, 20)
+        Me.Button_Open_Banners_Preview.Location = New System.Drawing.Point(490, 20)
         Me.Button_Open_Banners_Preview.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Banners_Preview.Text = "..."
         Me.Button_Open_Banners_Preview.UseVisualStyleBackColor = True

@@ -20,7 +20,7 @@ Partial Public Class PES2013_Import_OF2_Form
     Private Sub CheckBoxWBR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxWBR.CheckedChanged
         ' The index is read once, before the branch, so the preview reflects the selection at the
         ' moment the box is ticked.
-        Dim z As Integer = ComboBoxCFBL.SelectedIndex
+        Dim z As Integer = ComboBoxCWBR.SelectedIndex
         If CheckBoxWBR.Checked = True Then
             CheckBoxWBR.Font = New Font("Arial", 9, FontStyle.Bold)
             ComboBoxCWBR.Enabled = True

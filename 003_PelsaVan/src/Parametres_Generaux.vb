@@ -827,7 +827,7 @@ Module Parametres_Generaux
                     '' Returns Check_Updates 
                     Check_Updates = LireINI4("General", "Check_Updates", File_PEES_INI)
 
-                    '' Returns Serveur_URL (the update server; the address above stays when PEES.ini names none)
+                    '' Returns Serveur_URL, the update server (its default stays when PEES.ini names none)
                     Dim Update_Server As String = LireINI4("General", "Serveur_URL", File_PEES_INI)
                     If Update_Server <> "" Then Serveur_URL = Update_Server
 

@@ -1023,7 +1023,7 @@ Partial Class Players_2014_Form
         Me.TabPage3.Controls.Add(Me.GroupControl7)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(1254, 1135)
+        Me.TabPage3.Size = New System.Drawing.Size(1254, 1358)
         Me.TabPage3.TabIndex = 4
         Me.TabPage3.AutoScroll = True
         Me.TabPage3.Text = "Basic Settings"
@@ -1483,7 +1483,7 @@ Partial Class Players_2014_Form
         Me.Label739.Name = "Label739"
         Me.Label739.Size = New System.Drawing.Size(120, 18)
         Me.Label739.TabIndex = 54
-        Me.Label739.Text = "Growth Type"
+        Me.Label739.Text = "Growth Type (ID)"
         '
         'Label37
         '
@@ -1742,9 +1742,9 @@ Partial Class Players_2014_Form
         Me.GroupControl6.Controls.Add(Me.Label18)
         Me.GroupControl6.Controls.Add(Me.Label13)
         Me.GroupControl6.Controls.Add(Me.Label12)
-        Me.GroupControl6.Location = New System.Drawing.Point(6, 669)
+        Me.GroupControl6.Location = New System.Drawing.Point(856, 488)
         Me.GroupControl6.Name = "GroupControl6"
-        Me.GroupControl6.Size = New System.Drawing.Size(570, 458)
+        Me.GroupControl6.Size = New System.Drawing.Size(356, 488)
         Me.GroupControl6.TabIndex = 77
         Me.GroupControl6.Text = "Positions"
         '
@@ -1983,7 +1983,7 @@ Partial Class Players_2014_Form
         '
         'ComboBox_CF
         '
-        Me.ComboBox_CF.Location = New System.Drawing.Point(484, 20)
+        Me.ComboBox_CF.Location = New System.Drawing.Point(130, 450)
         Me.ComboBox_CF.Name = "ComboBox_CF"
         Me.ComboBox_CF.Size = New System.Drawing.Size(50, 21)
         Me.ComboBox_CF.TabIndex = 104
@@ -1992,7 +1992,7 @@ Partial Class Players_2014_Form
         '
         'PictureBox_CF
         '
-        Me.PictureBox_CF.Location = New System.Drawing.Point(538, 20)
+        Me.PictureBox_CF.Location = New System.Drawing.Point(184, 450)
         Me.PictureBox_CF.Name = "PictureBox_CF"
         Me.PictureBox_CF.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_CF.TabIndex = 105
@@ -2105,7 +2105,7 @@ Partial Class Players_2014_Form
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(360, 22)
+        Me.Label12.Location = New System.Drawing.Point(6, 452)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(120, 18)
         Me.Label12.TabIndex = 119
@@ -2139,7 +2139,7 @@ Partial Class Players_2014_Form
         Me.GroupBox1.Controls.Add(Me.Label421)
         Me.GroupBox1.Controls.Add(Me.Label422)
         Me.GroupBox1.Controls.Add(Me.Label423)
-        Me.GroupBox1.Location = New System.Drawing.Point(584, 669)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 984)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(268, 366)
         Me.GroupBox1.TabIndex = 120
@@ -2367,7 +2367,7 @@ Partial Class Players_2014_Form
         Me.GroupControl7.Controls.Add(Me.Label1396)
         Me.GroupControl7.Controls.Add(Me.Label1397)
         Me.GroupControl7.Controls.Add(Me.Label1398)
-        Me.GroupControl7.Location = New System.Drawing.Point(860, 669)
+        Me.GroupControl7.Location = New System.Drawing.Point(282, 984)
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(198, 184)
         Me.GroupControl7.TabIndex = 147
@@ -2490,7 +2490,7 @@ Partial Class Players_2014_Form
         Me.TabPage4.Controls.Add(Me.GroupControl21)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(1254, 1135)
+        Me.TabPage4.Size = New System.Drawing.Size(1254, 1358)
         Me.TabPage4.TabIndex = 160
         Me.TabPage4.AutoScroll = True
         Me.TabPage4.Text = "Abilities / Skills"
@@ -3157,7 +3157,7 @@ Partial Class Players_2014_Form
         Me.GroupControl_Combinated_Ablity_Player.Controls.Add(Me.Label1371)
         Me.GroupControl_Combinated_Ablity_Player.Location = New System.Drawing.Point(338, 90)
         Me.GroupControl_Combinated_Ablity_Player.Name = "GroupControl_Combinated_Ablity_Player"
-        Me.GroupControl_Combinated_Ablity_Player.Size = New System.Drawing.Size(514, 470)
+        Me.GroupControl_Combinated_Ablity_Player.Size = New System.Drawing.Size(258, 496)
         Me.GroupControl_Combinated_Ablity_Player.TabIndex = 226
         Me.GroupControl_Combinated_Ablity_Player.Text = "Combined Abilities"
         '
@@ -3299,7 +3299,7 @@ Partial Class Players_2014_Form
         '
         'TextBox_Penalties
         '
-        Me.TextBox_Penalties.Location = New System.Drawing.Point(376, 20)
+        Me.TextBox_Penalties.Location = New System.Drawing.Point(120, 462)
         Me.TextBox_Penalties.Name = "TextBox_Penalties"
         Me.TextBox_Penalties.Size = New System.Drawing.Size(130, 20)
         Me.TextBox_Penalties.TabIndex = 244
@@ -3443,7 +3443,7 @@ Partial Class Players_2014_Form
         '
         'Label1371
         '
-        Me.Label1371.Location = New System.Drawing.Point(262, 22)
+        Me.Label1371.Location = New System.Drawing.Point(6, 464)
         Me.Label1371.Name = "Label1371"
         Me.Label1371.Size = New System.Drawing.Size(110, 18)
         Me.Label1371.TabIndex = 262
@@ -4039,7 +4039,7 @@ Partial Class Players_2014_Form
         Me.TabPage6.Controls.Add(Me.TabControl14)
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
-        Me.TabPage6.Size = New System.Drawing.Size(1254, 1135)
+        Me.TabPage6.Size = New System.Drawing.Size(1254, 1358)
         Me.TabPage6.TabIndex = 328
         Me.TabPage6.AutoScroll = True
         Me.TabPage6.Text = "Appearance"
@@ -4090,7 +4090,7 @@ Partial Class Players_2014_Form
         Me.GroupControl_Boots.Controls.Add(Me.Label1406)
         Me.GroupControl_Boots.Location = New System.Drawing.Point(302, 6)
         Me.GroupControl_Boots.Name = "GroupControl_Boots"
-        Me.GroupControl_Boots.Size = New System.Drawing.Size(288, 150)
+        Me.GroupControl_Boots.Size = New System.Drawing.Size(308, 150)
         Me.GroupControl_Boots.TabIndex = 333
         Me.GroupControl_Boots.Text = "Boots"
         '
@@ -4170,7 +4170,10 @@ Partial Class Players_2014_Form
         Me.GroupControl_Accessories.Controls.Add(Me.Label1289)
         Me.GroupControl_Accessories.Controls.Add(Me.Label550)
         Me.GroupControl_Accessories.Controls.Add(Me.Label549)
-        Me.GroupControl_Accessories.Location = New System.Drawing.Point(598, 6)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label498)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label406)
+        Me.GroupControl_Accessories.Controls.Add(Me.Label1417)
+        Me.GroupControl_Accessories.Location = New System.Drawing.Point(618, 6)
         Me.GroupControl_Accessories.Name = "GroupControl_Accessories"
         Me.GroupControl_Accessories.Size = New System.Drawing.Size(422, 241)
         Me.GroupControl_Accessories.TabIndex = 338
@@ -4221,7 +4224,7 @@ Partial Class Players_2014_Form
         '
         'CheckBox_Gloves
         '
-        Me.CheckBox_Gloves.Location = New System.Drawing.Point(6, 101)
+        Me.CheckBox_Gloves.Location = New System.Drawing.Point(130, 101)
         Me.CheckBox_Gloves.Name = "CheckBox_Gloves"
         Me.CheckBox_Gloves.Size = New System.Drawing.Size(140, 20)
         Me.CheckBox_Gloves.TabIndex = 344
@@ -4229,7 +4232,7 @@ Partial Class Players_2014_Form
         '
         'CheckBox_Undershorts
         '
-        Me.CheckBox_Undershorts.Location = New System.Drawing.Point(6, 127)
+        Me.CheckBox_Undershorts.Location = New System.Drawing.Point(130, 127)
         Me.CheckBox_Undershorts.Name = "CheckBox_Undershorts"
         Me.CheckBox_Undershorts.Size = New System.Drawing.Size(140, 20)
         Me.CheckBox_Undershorts.TabIndex = 345
@@ -4237,7 +4240,7 @@ Partial Class Players_2014_Form
         '
         'CheckBox_Tape
         '
-        Me.CheckBox_Tape.Location = New System.Drawing.Point(6, 153)
+        Me.CheckBox_Tape.Location = New System.Drawing.Point(130, 153)
         Me.CheckBox_Tape.Name = "CheckBox_Tape"
         Me.CheckBox_Tape.Size = New System.Drawing.Size(140, 20)
         Me.CheckBox_Tape.TabIndex = 346
@@ -4295,19 +4298,43 @@ Partial Class Players_2014_Form
         '
         'Label550
         '
-        Me.Label550.Location = New System.Drawing.Point(6, 181)
+        Me.Label550.Location = New System.Drawing.Point(6, 103)
         Me.Label550.Name = "Label550"
         Me.Label550.Size = New System.Drawing.Size(120, 18)
         Me.Label550.TabIndex = 353
-        Me.Label550.Text = "Spectacles"
+        Me.Label550.Text = "Gloves"
         '
         'Label549
         '
-        Me.Label549.Location = New System.Drawing.Point(6, 208)
+        Me.Label549.Location = New System.Drawing.Point(6, 129)
         Me.Label549.Name = "Label549"
         Me.Label549.Size = New System.Drawing.Size(120, 18)
         Me.Label549.TabIndex = 354
-        Me.Label549.Text = "Spectacles Colour"
+        Me.Label549.Text = "Undershorts"
+        '
+        'Label498
+        '
+        Me.Label498.Location = New System.Drawing.Point(6, 155)
+        Me.Label498.Name = "Label498"
+        Me.Label498.Size = New System.Drawing.Size(120, 18)
+        Me.Label498.TabIndex = 355
+        Me.Label498.Text = "Tape"
+        '
+        'Label406
+        '
+        Me.Label406.Location = New System.Drawing.Point(6, 181)
+        Me.Label406.Name = "Label406"
+        Me.Label406.Size = New System.Drawing.Size(120, 18)
+        Me.Label406.TabIndex = 356
+        Me.Label406.Text = "Spectacles"
+        '
+        'Label1417
+        '
+        Me.Label1417.Location = New System.Drawing.Point(6, 208)
+        Me.Label1417.Name = "Label1417"
+        Me.Label1417.Size = New System.Drawing.Size(120, 18)
+        Me.Label1417.TabIndex = 357
+        Me.Label1417.Text = "Spectacles Colour"
         '
         'GroupControl_Strip_Style
         '
@@ -4316,14 +4343,15 @@ Partial Class Players_2014_Form
         Me.GroupControl_Strip_Style.Controls.Add(Me.ComboBox_Shirttail)
         Me.GroupControl_Strip_Style.Controls.Add(Me.ComboBox_Long_Sleeved_Inners)
         Me.GroupControl_Strip_Style.Controls.Add(Me.CheckBox_Strip_Fit)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label498)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label406)
-        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1417)
         Me.GroupControl_Strip_Style.Controls.Add(Me.Label1273)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label64)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1310)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1309)
+        Me.GroupControl_Strip_Style.Controls.Add(Me.Label1288)
         Me.GroupControl_Strip_Style.Location = New System.Drawing.Point(6, 255)
         Me.GroupControl_Strip_Style.Name = "GroupControl_Strip_Style"
         Me.GroupControl_Strip_Style.Size = New System.Drawing.Size(288, 162)
-        Me.GroupControl_Strip_Style.TabIndex = 355
+        Me.GroupControl_Strip_Style.TabIndex = 358
         Me.GroupControl_Strip_Style.Text = "Strip Style"
         '
         'ComboBox_Sleeves
@@ -4331,7 +4359,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Sleeves.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Sleeves.Name = "ComboBox_Sleeves"
         Me.ComboBox_Sleeves.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Sleeves.TabIndex = 356
+        Me.ComboBox_Sleeves.TabIndex = 359
         Me.ComboBox_Sleeves.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Sleeves.Items.AddRange(New Object() {"Default", "Short", "Long", "Long (2)"})
         '
@@ -4340,7 +4368,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Sock_Length.Location = New System.Drawing.Point(130, 47)
         Me.ComboBox_Sock_Length.Name = "ComboBox_Sock_Length"
         Me.ComboBox_Sock_Length.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Sock_Length.TabIndex = 357
+        Me.ComboBox_Sock_Length.TabIndex = 360
         Me.ComboBox_Sock_Length.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Sock_Length.Items.AddRange(New Object() {"Default", "Long", "Short", "Short (2)"})
         '
@@ -4349,7 +4377,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Shirttail.Location = New System.Drawing.Point(130, 74)
         Me.ComboBox_Shirttail.Name = "ComboBox_Shirttail"
         Me.ComboBox_Shirttail.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Shirttail.TabIndex = 358
+        Me.ComboBox_Shirttail.TabIndex = 361
         Me.ComboBox_Shirttail.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Shirttail.Items.AddRange(New Object() {"Tucked", "Untucked"})
         '
@@ -4358,49 +4386,57 @@ Partial Class Players_2014_Form
         Me.ComboBox_Long_Sleeved_Inners.Location = New System.Drawing.Point(130, 101)
         Me.ComboBox_Long_Sleeved_Inners.Name = "ComboBox_Long_Sleeved_Inners"
         Me.ComboBox_Long_Sleeved_Inners.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Long_Sleeved_Inners.TabIndex = 359
+        Me.ComboBox_Long_Sleeved_Inners.TabIndex = 362
         Me.ComboBox_Long_Sleeved_Inners.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Long_Sleeved_Inners.Items.AddRange(New Object() {"Off", "On", "On (2)", "On (3)"})
         '
         'CheckBox_Strip_Fit
         '
-        Me.CheckBox_Strip_Fit.Location = New System.Drawing.Point(6, 128)
+        Me.CheckBox_Strip_Fit.Location = New System.Drawing.Point(130, 128)
         Me.CheckBox_Strip_Fit.Name = "CheckBox_Strip_Fit"
         Me.CheckBox_Strip_Fit.Size = New System.Drawing.Size(140, 20)
-        Me.CheckBox_Strip_Fit.TabIndex = 360
+        Me.CheckBox_Strip_Fit.TabIndex = 363
         Me.CheckBox_Strip_Fit.Text = "Baggy"
-        '
-        'Label498
-        '
-        Me.Label498.Location = New System.Drawing.Point(6, 22)
-        Me.Label498.Name = "Label498"
-        Me.Label498.Size = New System.Drawing.Size(120, 18)
-        Me.Label498.TabIndex = 361
-        Me.Label498.Text = "Sleeves"
-        '
-        'Label406
-        '
-        Me.Label406.Location = New System.Drawing.Point(6, 49)
-        Me.Label406.Name = "Label406"
-        Me.Label406.Size = New System.Drawing.Size(120, 18)
-        Me.Label406.TabIndex = 362
-        Me.Label406.Text = "Sock Length"
-        '
-        'Label1417
-        '
-        Me.Label1417.Location = New System.Drawing.Point(6, 76)
-        Me.Label1417.Name = "Label1417"
-        Me.Label1417.Size = New System.Drawing.Size(120, 18)
-        Me.Label1417.TabIndex = 363
-        Me.Label1417.Text = "Shirttail"
         '
         'Label1273
         '
-        Me.Label1273.Location = New System.Drawing.Point(6, 103)
+        Me.Label1273.Location = New System.Drawing.Point(6, 22)
         Me.Label1273.Name = "Label1273"
         Me.Label1273.Size = New System.Drawing.Size(120, 18)
         Me.Label1273.TabIndex = 364
-        Me.Label1273.Text = "Long Sleeved Inners"
+        Me.Label1273.Text = "Sleeves"
+        '
+        'Label64
+        '
+        Me.Label64.Location = New System.Drawing.Point(6, 49)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(120, 18)
+        Me.Label64.TabIndex = 365
+        Me.Label64.Text = "Sock Length"
+        '
+        'Label1310
+        '
+        Me.Label1310.Location = New System.Drawing.Point(6, 76)
+        Me.Label1310.Name = "Label1310"
+        Me.Label1310.Size = New System.Drawing.Size(120, 18)
+        Me.Label1310.TabIndex = 366
+        Me.Label1310.Text = "Shirttail"
+        '
+        'Label1309
+        '
+        Me.Label1309.Location = New System.Drawing.Point(6, 103)
+        Me.Label1309.Name = "Label1309"
+        Me.Label1309.Size = New System.Drawing.Size(120, 18)
+        Me.Label1309.TabIndex = 367
+        Me.Label1309.Text = "Long Sleeved Inners"
+        '
+        'Label1288
+        '
+        Me.Label1288.Location = New System.Drawing.Point(6, 130)
+        Me.Label1288.Name = "Label1288"
+        Me.Label1288.Size = New System.Drawing.Size(120, 18)
+        Me.Label1288.TabIndex = 368
+        Me.Label1288.Text = "Strip Fit"
         '
         'GroupBox91
         '
@@ -4410,15 +4446,15 @@ Partial Class Players_2014_Form
         Me.GroupBox91.Controls.Add(Me.TextBoxBinFace)
         Me.GroupBox91.Controls.Add(Me.TextBoxBinHair)
         Me.GroupBox91.Controls.Add(Me.ButtonFacesRelink)
-        Me.GroupBox91.Controls.Add(Me.Label64)
-        Me.GroupBox91.Controls.Add(Me.Label1310)
-        Me.GroupBox91.Controls.Add(Me.Label1309)
-        Me.GroupBox91.Controls.Add(Me.Label1288)
         Me.GroupBox91.Controls.Add(Me.Label1287)
+        Me.GroupBox91.Controls.Add(Me.Label1286)
+        Me.GroupBox91.Controls.Add(Me.Label410)
+        Me.GroupBox91.Controls.Add(Me.Label424)
+        Me.GroupBox91.Controls.Add(Me.Label59)
         Me.GroupBox91.Location = New System.Drawing.Point(302, 255)
         Me.GroupBox91.Name = "GroupBox91"
         Me.GroupBox91.Size = New System.Drawing.Size(288, 190)
-        Me.GroupBox91.TabIndex = 365
+        Me.GroupBox91.TabIndex = 369
         Me.GroupBox91.Text = "Face / Hair"
         '
         'ComboBox_Face_Mode
@@ -4426,7 +4462,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Face_Mode.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Face_Mode.Name = "ComboBox_Face_Mode"
         Me.ComboBox_Face_Mode.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Face_Mode.TabIndex = 366
+        Me.ComboBox_Face_Mode.TabIndex = 370
         Me.ComboBox_Face_Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Face_Mode.Items.AddRange(New Object() {"Default", "Build"})
         '
@@ -4435,7 +4471,7 @@ Partial Class Players_2014_Form
         Me.ComboBoxHairMode.Location = New System.Drawing.Point(130, 47)
         Me.ComboBoxHairMode.Name = "ComboBoxHairMode"
         Me.ComboBoxHairMode.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBoxHairMode.TabIndex = 367
+        Me.ComboBoxHairMode.TabIndex = 371
         Me.ComboBoxHairMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxHairMode.Items.AddRange(New Object() {"Hue", "Bin", "Free"})
         '
@@ -4444,70 +4480,70 @@ Partial Class Players_2014_Form
         Me.ComboBoxScanFaceFile.Location = New System.Drawing.Point(130, 74)
         Me.ComboBoxScanFaceFile.Name = "ComboBoxScanFaceFile"
         Me.ComboBoxScanFaceFile.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBoxScanFaceFile.TabIndex = 368
+        Me.ComboBoxScanFaceFile.TabIndex = 372
         '
         'TextBoxBinFace
         '
         Me.TextBoxBinFace.Location = New System.Drawing.Point(130, 101)
         Me.TextBoxBinFace.Name = "TextBoxBinFace"
         Me.TextBoxBinFace.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxBinFace.TabIndex = 369
+        Me.TextBoxBinFace.TabIndex = 373
         '
         'TextBoxBinHair
         '
         Me.TextBoxBinHair.Location = New System.Drawing.Point(130, 127)
         Me.TextBoxBinHair.Name = "TextBoxBinHair"
         Me.TextBoxBinHair.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxBinHair.TabIndex = 370
+        Me.TextBoxBinHair.TabIndex = 374
         '
         'ButtonFacesRelink
         '
         Me.ButtonFacesRelink.Location = New System.Drawing.Point(6, 153)
         Me.ButtonFacesRelink.Name = "ButtonFacesRelink"
         Me.ButtonFacesRelink.Size = New System.Drawing.Size(90, 23)
-        Me.ButtonFacesRelink.TabIndex = 371
+        Me.ButtonFacesRelink.TabIndex = 375
         Me.ButtonFacesRelink.Text = "Relink"
         Me.ButtonFacesRelink.UseVisualStyleBackColor = True
         '
-        'Label64
-        '
-        Me.Label64.Location = New System.Drawing.Point(6, 22)
-        Me.Label64.Name = "Label64"
-        Me.Label64.Size = New System.Drawing.Size(120, 18)
-        Me.Label64.TabIndex = 372
-        Me.Label64.Text = "Face Mode"
-        '
-        'Label1310
-        '
-        Me.Label1310.Location = New System.Drawing.Point(6, 49)
-        Me.Label1310.Name = "Label1310"
-        Me.Label1310.Size = New System.Drawing.Size(120, 18)
-        Me.Label1310.TabIndex = 373
-        Me.Label1310.Text = "Hair Mode"
-        '
-        'Label1309
-        '
-        Me.Label1309.Location = New System.Drawing.Point(6, 76)
-        Me.Label1309.Name = "Label1309"
-        Me.Label1309.Size = New System.Drawing.Size(120, 18)
-        Me.Label1309.TabIndex = 374
-        Me.Label1309.Text = "Face Scan"
-        '
-        'Label1288
-        '
-        Me.Label1288.Location = New System.Drawing.Point(6, 103)
-        Me.Label1288.Name = "Label1288"
-        Me.Label1288.Size = New System.Drawing.Size(120, 18)
-        Me.Label1288.TabIndex = 375
-        Me.Label1288.Text = "Face Bin"
-        '
         'Label1287
         '
-        Me.Label1287.Location = New System.Drawing.Point(6, 129)
+        Me.Label1287.Location = New System.Drawing.Point(6, 22)
         Me.Label1287.Name = "Label1287"
         Me.Label1287.Size = New System.Drawing.Size(120, 18)
         Me.Label1287.TabIndex = 376
-        Me.Label1287.Text = "Hair Bin"
+        Me.Label1287.Text = "Face Mode"
+        '
+        'Label1286
+        '
+        Me.Label1286.Location = New System.Drawing.Point(6, 49)
+        Me.Label1286.Name = "Label1286"
+        Me.Label1286.Size = New System.Drawing.Size(120, 18)
+        Me.Label1286.TabIndex = 377
+        Me.Label1286.Text = "Hair Mode"
+        '
+        'Label410
+        '
+        Me.Label410.Location = New System.Drawing.Point(6, 76)
+        Me.Label410.Name = "Label410"
+        Me.Label410.Size = New System.Drawing.Size(120, 18)
+        Me.Label410.TabIndex = 378
+        Me.Label410.Text = "Face Scan"
+        '
+        'Label424
+        '
+        Me.Label424.Location = New System.Drawing.Point(6, 103)
+        Me.Label424.Name = "Label424"
+        Me.Label424.Size = New System.Drawing.Size(120, 18)
+        Me.Label424.TabIndex = 379
+        Me.Label424.Text = "Face Bin"
+        '
+        'Label59
+        '
+        Me.Label59.Location = New System.Drawing.Point(6, 129)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(120, 18)
+        Me.Label59.TabIndex = 380
+        Me.Label59.Text = "Hair Bin"
         '
         'GroupBox206
         '
@@ -4515,8 +4551,8 @@ Partial Class Players_2014_Form
         Me.GroupBox206.Controls.Add(Me.PictureBox_Face_Preview)
         Me.GroupBox206.Location = New System.Drawing.Point(598, 255)
         Me.GroupBox206.Name = "GroupBox206"
-        Me.GroupBox206.Size = New System.Drawing.Size(142, 187)
-        Me.GroupBox206.TabIndex = 377
+        Me.GroupBox206.Size = New System.Drawing.Size(308, 187)
+        Me.GroupBox206.TabIndex = 381
         Me.GroupBox206.Text = "Face"
         '
         'ToolStrip2
@@ -4524,7 +4560,7 @@ Partial Class Players_2014_Form
         Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Show_Face_Texture, Me.ToolStripButton_Show_Hair_Texture, Me.ToolStripSeparator12, Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripSeparator13})
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip2.Name = "ToolStrip2"
-        Me.ToolStrip2.TabIndex = 378
+        Me.ToolStrip2.TabIndex = 382
         '
         'ToolStripButton_Show_Face_Texture
         '
@@ -4565,16 +4601,16 @@ Partial Class Players_2014_Form
         Me.PictureBox_Face_Preview.Location = New System.Drawing.Point(6, 45)
         Me.PictureBox_Face_Preview.Name = "PictureBox_Face_Preview"
         Me.PictureBox_Face_Preview.Size = New System.Drawing.Size(128, 128)
-        Me.PictureBox_Face_Preview.TabIndex = 379
+        Me.PictureBox_Face_Preview.TabIndex = 383
         Me.PictureBox_Face_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.PictureBox_Hairs_Preview)
-        Me.GroupBox2.Location = New System.Drawing.Point(748, 255)
+        Me.GroupBox2.Location = New System.Drawing.Point(914, 255)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(142, 162)
-        Me.GroupBox2.TabIndex = 380
+        Me.GroupBox2.TabIndex = 384
         Me.GroupBox2.Text = "Hair"
         '
         'PictureBox_Hairs_Preview
@@ -4582,7 +4618,7 @@ Partial Class Players_2014_Form
         Me.PictureBox_Hairs_Preview.Location = New System.Drawing.Point(6, 20)
         Me.PictureBox_Hairs_Preview.Name = "PictureBox_Hairs_Preview"
         Me.PictureBox_Hairs_Preview.Size = New System.Drawing.Size(128, 128)
-        Me.PictureBox_Hairs_Preview.TabIndex = 381
+        Me.PictureBox_Hairs_Preview.TabIndex = 385
         Me.PictureBox_Hairs_Preview.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'TabControl14
@@ -4592,7 +4628,7 @@ Partial Class Players_2014_Form
         Me.TabControl14.Location = New System.Drawing.Point(6, 453)
         Me.TabControl14.Name = "TabControl14"
         Me.TabControl14.Size = New System.Drawing.Size(1180, 543)
-        Me.TabControl14.TabIndex = 382
+        Me.TabControl14.TabIndex = 386
         '
         'TabPage69
         '
@@ -4608,15 +4644,15 @@ Partial Class Players_2014_Form
         Me.TabPage69.Controls.Add(Me.NUD_Eye_Brightness)
         Me.TabPage69.Controls.Add(Me.NUD_Iris_Color)
         Me.TabPage69.Controls.Add(Me.TextBox_Iris_Color)
-        Me.TabPage69.Controls.Add(Me.Label1286)
-        Me.TabPage69.Controls.Add(Me.Label410)
-        Me.TabPage69.Controls.Add(Me.Label424)
-        Me.TabPage69.Controls.Add(Me.Label59)
         Me.TabPage69.Controls.Add(Me.Label60)
+        Me.TabPage69.Controls.Add(Me.Label58)
+        Me.TabPage69.Controls.Add(Me.Label62)
+        Me.TabPage69.Controls.Add(Me.Label57)
+        Me.TabPage69.Controls.Add(Me.Label63)
         Me.TabPage69.Location = New System.Drawing.Point(4, 22)
         Me.TabPage69.Name = "TabPage69"
         Me.TabPage69.Size = New System.Drawing.Size(1168, 513)
-        Me.TabPage69.TabIndex = 383
+        Me.TabPage69.TabIndex = 387
         Me.TabPage69.AutoScroll = True
         Me.TabPage69.Text = "Face / Body"
         Me.TabPage69.UseVisualStyleBackColor = True
@@ -4636,10 +4672,6 @@ Partial Class Players_2014_Form
         Me.GroupBox97.Controls.Add(Me.NUDHeadL)
         Me.GroupBox97.Controls.Add(Me.NUDHeadW)
         Me.GroupBox97.Controls.Add(Me.NUDHeadD)
-        Me.GroupBox97.Controls.Add(Me.Label58)
-        Me.GroupBox97.Controls.Add(Me.Label62)
-        Me.GroupBox97.Controls.Add(Me.Label57)
-        Me.GroupBox97.Controls.Add(Me.Label63)
         Me.GroupBox97.Controls.Add(Me.Label27)
         Me.GroupBox97.Controls.Add(Me.Label40)
         Me.GroupBox97.Controls.Add(Me.Label28)
@@ -4649,10 +4681,14 @@ Partial Class Players_2014_Form
         Me.GroupBox97.Controls.Add(Me.Label41)
         Me.GroupBox97.Controls.Add(Me.Label25)
         Me.GroupBox97.Controls.Add(Me.Label54)
+        Me.GroupBox97.Controls.Add(Me.Label53)
+        Me.GroupBox97.Controls.Add(Me.Label52)
+        Me.GroupBox97.Controls.Add(Me.Label51)
+        Me.GroupBox97.Controls.Add(Me.Label50)
         Me.GroupBox97.Location = New System.Drawing.Point(336, 6)
         Me.GroupBox97.Name = "GroupBox97"
         Me.GroupBox97.Size = New System.Drawing.Size(198, 366)
-        Me.GroupBox97.TabIndex = 384
+        Me.GroupBox97.TabIndex = 388
         Me.GroupBox97.Text = "Body"
         '
         'NUDNeckL
@@ -4660,7 +4696,7 @@ Partial Class Players_2014_Form
         Me.NUDNeckL.Location = New System.Drawing.Point(130, 20)
         Me.NUDNeckL.Name = "NUDNeckL"
         Me.NUDNeckL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDNeckL.TabIndex = 385
+        Me.NUDNeckL.TabIndex = 389
         Me.NUDNeckL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDNeckL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4669,7 +4705,7 @@ Partial Class Players_2014_Form
         Me.NUDNeckW.Location = New System.Drawing.Point(130, 46)
         Me.NUDNeckW.Name = "NUDNeckW"
         Me.NUDNeckW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDNeckW.TabIndex = 386
+        Me.NUDNeckW.TabIndex = 390
         Me.NUDNeckW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDNeckW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4678,7 +4714,7 @@ Partial Class Players_2014_Form
         Me.NUDShoulderH.Location = New System.Drawing.Point(130, 72)
         Me.NUDShoulderH.Name = "NUDShoulderH"
         Me.NUDShoulderH.Size = New System.Drawing.Size(60, 20)
-        Me.NUDShoulderH.TabIndex = 387
+        Me.NUDShoulderH.TabIndex = 391
         Me.NUDShoulderH.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDShoulderH.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4687,7 +4723,7 @@ Partial Class Players_2014_Form
         Me.NUDShoulderW.Location = New System.Drawing.Point(130, 98)
         Me.NUDShoulderW.Name = "NUDShoulderW"
         Me.NUDShoulderW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDShoulderW.TabIndex = 388
+        Me.NUDShoulderW.TabIndex = 392
         Me.NUDShoulderW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDShoulderW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4696,7 +4732,7 @@ Partial Class Players_2014_Form
         Me.NUDChest.Location = New System.Drawing.Point(130, 124)
         Me.NUDChest.Name = "NUDChest"
         Me.NUDChest.Size = New System.Drawing.Size(60, 20)
-        Me.NUDChest.TabIndex = 389
+        Me.NUDChest.TabIndex = 393
         Me.NUDChest.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDChest.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4705,7 +4741,7 @@ Partial Class Players_2014_Form
         Me.NUDWaist.Location = New System.Drawing.Point(130, 150)
         Me.NUDWaist.Name = "NUDWaist"
         Me.NUDWaist.Size = New System.Drawing.Size(60, 20)
-        Me.NUDWaist.TabIndex = 390
+        Me.NUDWaist.TabIndex = 394
         Me.NUDWaist.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDWaist.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4714,7 +4750,7 @@ Partial Class Players_2014_Form
         Me.NUDArm.Location = New System.Drawing.Point(130, 176)
         Me.NUDArm.Name = "NUDArm"
         Me.NUDArm.Size = New System.Drawing.Size(60, 20)
-        Me.NUDArm.TabIndex = 391
+        Me.NUDArm.TabIndex = 395
         Me.NUDArm.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDArm.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4723,7 +4759,7 @@ Partial Class Players_2014_Form
         Me.NUDLegC.Location = New System.Drawing.Point(130, 202)
         Me.NUDLegC.Name = "NUDLegC"
         Me.NUDLegC.Size = New System.Drawing.Size(60, 20)
-        Me.NUDLegC.TabIndex = 392
+        Me.NUDLegC.TabIndex = 396
         Me.NUDLegC.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDLegC.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4732,7 +4768,7 @@ Partial Class Players_2014_Form
         Me.NUDCalf.Location = New System.Drawing.Point(130, 228)
         Me.NUDCalf.Name = "NUDCalf"
         Me.NUDCalf.Size = New System.Drawing.Size(60, 20)
-        Me.NUDCalf.TabIndex = 393
+        Me.NUDCalf.TabIndex = 397
         Me.NUDCalf.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDCalf.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4741,7 +4777,7 @@ Partial Class Players_2014_Form
         Me.NUDLegL.Location = New System.Drawing.Point(130, 254)
         Me.NUDLegL.Name = "NUDLegL"
         Me.NUDLegL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDLegL.TabIndex = 394
+        Me.NUDLegL.TabIndex = 398
         Me.NUDLegL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDLegL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4750,7 +4786,7 @@ Partial Class Players_2014_Form
         Me.NUDHeadL.Location = New System.Drawing.Point(130, 280)
         Me.NUDHeadL.Name = "NUDHeadL"
         Me.NUDHeadL.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadL.TabIndex = 395
+        Me.NUDHeadL.TabIndex = 399
         Me.NUDHeadL.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadL.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4759,7 +4795,7 @@ Partial Class Players_2014_Form
         Me.NUDHeadW.Location = New System.Drawing.Point(130, 306)
         Me.NUDHeadW.Name = "NUDHeadW"
         Me.NUDHeadW.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadW.TabIndex = 396
+        Me.NUDHeadW.TabIndex = 400
         Me.NUDHeadW.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadW.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4768,113 +4804,113 @@ Partial Class Players_2014_Form
         Me.NUDHeadD.Location = New System.Drawing.Point(130, 332)
         Me.NUDHeadD.Name = "NUDHeadD"
         Me.NUDHeadD.Size = New System.Drawing.Size(60, 20)
-        Me.NUDHeadD.TabIndex = 397
+        Me.NUDHeadD.TabIndex = 401
         Me.NUDHeadD.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NUDHeadD.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label58
-        '
-        Me.Label58.Location = New System.Drawing.Point(6, 22)
-        Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(120, 18)
-        Me.Label58.TabIndex = 398
-        Me.Label58.Text = "Neck Length"
-        '
-        'Label62
-        '
-        Me.Label62.Location = New System.Drawing.Point(6, 48)
-        Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(120, 18)
-        Me.Label62.TabIndex = 399
-        Me.Label62.Text = "Neck Width"
-        '
-        'Label57
-        '
-        Me.Label57.Location = New System.Drawing.Point(6, 74)
-        Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(120, 18)
-        Me.Label57.TabIndex = 400
-        Me.Label57.Text = "Shoulder Height"
-        '
-        'Label63
-        '
-        Me.Label63.Location = New System.Drawing.Point(6, 100)
-        Me.Label63.Name = "Label63"
-        Me.Label63.Size = New System.Drawing.Size(120, 18)
-        Me.Label63.TabIndex = 401
-        Me.Label63.Text = "Shoulder Width"
-        '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(6, 126)
+        Me.Label27.Location = New System.Drawing.Point(6, 22)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(120, 18)
         Me.Label27.TabIndex = 402
-        Me.Label27.Text = "Chest"
+        Me.Label27.Text = "Neck Length"
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(6, 152)
+        Me.Label40.Location = New System.Drawing.Point(6, 48)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(120, 18)
         Me.Label40.TabIndex = 403
-        Me.Label40.Text = "Waist"
+        Me.Label40.Text = "Neck Width"
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(6, 178)
+        Me.Label28.Location = New System.Drawing.Point(6, 74)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(120, 18)
         Me.Label28.TabIndex = 404
-        Me.Label28.Text = "Arm"
+        Me.Label28.Text = "Shoulder Height"
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(6, 204)
+        Me.Label39.Location = New System.Drawing.Point(6, 100)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(120, 18)
         Me.Label39.TabIndex = 405
-        Me.Label39.Text = "Thigh"
+        Me.Label39.Text = "Shoulder Width"
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(6, 230)
+        Me.Label9.Location = New System.Drawing.Point(6, 126)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(120, 18)
         Me.Label9.TabIndex = 406
-        Me.Label9.Text = "Calf"
+        Me.Label9.Text = "Chest"
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(6, 256)
+        Me.Label3.Location = New System.Drawing.Point(6, 152)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(120, 18)
         Me.Label3.TabIndex = 407
-        Me.Label3.Text = "Leg Length"
+        Me.Label3.Text = "Waist"
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(6, 282)
+        Me.Label41.Location = New System.Drawing.Point(6, 178)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(120, 18)
         Me.Label41.TabIndex = 408
-        Me.Label41.Text = "Head Length"
+        Me.Label41.Text = "Arm"
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(6, 308)
+        Me.Label25.Location = New System.Drawing.Point(6, 204)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(120, 18)
         Me.Label25.TabIndex = 409
-        Me.Label25.Text = "Head Width"
+        Me.Label25.Text = "Thigh"
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(6, 334)
+        Me.Label54.Location = New System.Drawing.Point(6, 230)
         Me.Label54.Name = "Label54"
         Me.Label54.Size = New System.Drawing.Size(120, 18)
         Me.Label54.TabIndex = 410
-        Me.Label54.Text = "Head Depth"
+        Me.Label54.Text = "Calf"
+        '
+        'Label53
+        '
+        Me.Label53.Location = New System.Drawing.Point(6, 256)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(120, 18)
+        Me.Label53.TabIndex = 411
+        Me.Label53.Text = "Leg Length"
+        '
+        'Label52
+        '
+        Me.Label52.Location = New System.Drawing.Point(6, 282)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(120, 18)
+        Me.Label52.TabIndex = 412
+        Me.Label52.Text = "Head Length"
+        '
+        'Label51
+        '
+        Me.Label51.Location = New System.Drawing.Point(6, 308)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(120, 18)
+        Me.Label51.TabIndex = 413
+        Me.Label51.Text = "Head Width"
+        '
+        'Label50
+        '
+        Me.Label50.Location = New System.Drawing.Point(6, 334)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(120, 18)
+        Me.Label50.TabIndex = 414
+        Me.Label50.Text = "Head Depth"
         '
         'GroupBox193
         '
@@ -4882,14 +4918,14 @@ Partial Class Players_2014_Form
         Me.GroupBox193.Controls.Add(Me.NumericUpDown146)
         Me.GroupBox193.Controls.Add(Me.NumericUpDown147)
         Me.GroupBox193.Controls.Add(Me.NumericUpDown148)
-        Me.GroupBox193.Controls.Add(Me.Label53)
-        Me.GroupBox193.Controls.Add(Me.Label52)
-        Me.GroupBox193.Controls.Add(Me.Label51)
-        Me.GroupBox193.Controls.Add(Me.Label50)
+        Me.GroupBox193.Controls.Add(Me.Label49)
+        Me.GroupBox193.Controls.Add(Me.Label48)
+        Me.GroupBox193.Controls.Add(Me.Label47)
+        Me.GroupBox193.Controls.Add(Me.Label46)
         Me.GroupBox193.Location = New System.Drawing.Point(542, 6)
         Me.GroupBox193.Name = "GroupBox193"
         Me.GroupBox193.Size = New System.Drawing.Size(198, 132)
-        Me.GroupBox193.TabIndex = 411
+        Me.GroupBox193.TabIndex = 415
         Me.GroupBox193.Text = "Jaw"
         '
         'NumericUpDown1
@@ -4897,7 +4933,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown1.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown1.TabIndex = 412
+        Me.NumericUpDown1.TabIndex = 416
         Me.NumericUpDown1.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         '
@@ -4906,7 +4942,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown146.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown146.Name = "NumericUpDown146"
         Me.NumericUpDown146.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown146.TabIndex = 413
+        Me.NumericUpDown146.TabIndex = 417
         Me.NumericUpDown146.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown146.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4915,7 +4951,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown147.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown147.Name = "NumericUpDown147"
         Me.NumericUpDown147.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown147.TabIndex = 414
+        Me.NumericUpDown147.TabIndex = 418
         Me.NumericUpDown147.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown147.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4924,54 +4960,54 @@ Partial Class Players_2014_Form
         Me.NumericUpDown148.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown148.Name = "NumericUpDown148"
         Me.NumericUpDown148.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown148.TabIndex = 415
+        Me.NumericUpDown148.TabIndex = 419
         Me.NumericUpDown148.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown148.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label53
+        'Label49
         '
-        Me.Label53.Location = New System.Drawing.Point(6, 22)
-        Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(120, 18)
-        Me.Label53.TabIndex = 416
-        Me.Label53.Text = "Jaw Neck Line"
+        Me.Label49.Location = New System.Drawing.Point(6, 22)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(120, 18)
+        Me.Label49.TabIndex = 420
+        Me.Label49.Text = "Jaw Neck Line"
         '
-        'Label52
+        'Label48
         '
-        Me.Label52.Location = New System.Drawing.Point(6, 48)
-        Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(120, 18)
-        Me.Label52.TabIndex = 417
-        Me.Label52.Text = "Jaw Depth"
+        Me.Label48.Location = New System.Drawing.Point(6, 48)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(120, 18)
+        Me.Label48.TabIndex = 421
+        Me.Label48.Text = "Jaw Depth"
         '
-        'Label51
+        'Label47
         '
-        Me.Label51.Location = New System.Drawing.Point(6, 74)
-        Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(120, 18)
-        Me.Label51.TabIndex = 418
-        Me.Label51.Text = "Jaw Width"
+        Me.Label47.Location = New System.Drawing.Point(6, 74)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(120, 18)
+        Me.Label47.TabIndex = 422
+        Me.Label47.Text = "Jaw Width"
         '
-        'Label50
+        'Label46
         '
-        Me.Label50.Location = New System.Drawing.Point(6, 100)
-        Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(120, 18)
-        Me.Label50.TabIndex = 419
-        Me.Label50.Text = "Jaw Lenght"
+        Me.Label46.Location = New System.Drawing.Point(6, 100)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(120, 18)
+        Me.Label46.TabIndex = 423
+        Me.Label46.Text = "Jaw Lenght"
         '
         'GroupBox200
         '
         Me.GroupBox200.Controls.Add(Me.NumericUpDown160)
         Me.GroupBox200.Controls.Add(Me.NumericUpDown161)
         Me.GroupBox200.Controls.Add(Me.NumericUpDown162)
-        Me.GroupBox200.Controls.Add(Me.Label49)
-        Me.GroupBox200.Controls.Add(Me.Label48)
-        Me.GroupBox200.Controls.Add(Me.Label47)
+        Me.GroupBox200.Controls.Add(Me.Label45)
+        Me.GroupBox200.Controls.Add(Me.Label44)
+        Me.GroupBox200.Controls.Add(Me.Label68)
         Me.GroupBox200.Location = New System.Drawing.Point(748, 6)
         Me.GroupBox200.Name = "GroupBox200"
         Me.GroupBox200.Size = New System.Drawing.Size(198, 106)
-        Me.GroupBox200.TabIndex = 420
+        Me.GroupBox200.TabIndex = 424
         Me.GroupBox200.Text = "Ears"
         '
         'NumericUpDown160
@@ -4979,7 +5015,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown160.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown160.Name = "NumericUpDown160"
         Me.NumericUpDown160.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown160.TabIndex = 421
+        Me.NumericUpDown160.TabIndex = 425
         Me.NumericUpDown160.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown160.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4988,7 +5024,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown161.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown161.Name = "NumericUpDown161"
         Me.NumericUpDown161.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown161.TabIndex = 422
+        Me.NumericUpDown161.TabIndex = 426
         Me.NumericUpDown161.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown161.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -4997,33 +5033,33 @@ Partial Class Players_2014_Form
         Me.NumericUpDown162.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown162.Name = "NumericUpDown162"
         Me.NumericUpDown162.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown162.TabIndex = 423
+        Me.NumericUpDown162.TabIndex = 427
         Me.NumericUpDown162.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown162.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label49
+        'Label45
         '
-        Me.Label49.Location = New System.Drawing.Point(6, 22)
-        Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(120, 18)
-        Me.Label49.TabIndex = 424
-        Me.Label49.Text = "Ears Size Width"
+        Me.Label45.Location = New System.Drawing.Point(6, 22)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(120, 18)
+        Me.Label45.TabIndex = 428
+        Me.Label45.Text = "Ears Size Width"
         '
-        'Label48
+        'Label44
         '
-        Me.Label48.Location = New System.Drawing.Point(6, 48)
-        Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(120, 18)
-        Me.Label48.TabIndex = 425
-        Me.Label48.Text = "Ears Size Lenght"
+        Me.Label44.Location = New System.Drawing.Point(6, 48)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(120, 18)
+        Me.Label44.TabIndex = 429
+        Me.Label44.Text = "Ears Size Lenght"
         '
-        'Label47
+        'Label68
         '
-        Me.Label47.Location = New System.Drawing.Point(6, 74)
-        Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(120, 18)
-        Me.Label47.TabIndex = 426
-        Me.Label47.Text = "Ear Shape"
+        Me.Label68.Location = New System.Drawing.Point(6, 74)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(120, 18)
+        Me.Label68.TabIndex = 430
+        Me.Label68.Text = "Ear Shape"
         '
         'GroupBox100
         '
@@ -5035,18 +5071,18 @@ Partial Class Players_2014_Form
         Me.GroupBox100.Controls.Add(Me.NumericUpDown138)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown139)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown140)
-        Me.GroupBox100.Controls.Add(Me.Label46)
-        Me.GroupBox100.Controls.Add(Me.Label45)
-        Me.GroupBox100.Controls.Add(Me.Label44)
-        Me.GroupBox100.Controls.Add(Me.Label68)
         Me.GroupBox100.Controls.Add(Me.Label69)
         Me.GroupBox100.Controls.Add(Me.Label70)
         Me.GroupBox100.Controls.Add(Me.Label71)
         Me.GroupBox100.Controls.Add(Me.Label72)
+        Me.GroupBox100.Controls.Add(Me.Label73)
+        Me.GroupBox100.Controls.Add(Me.Label74)
+        Me.GroupBox100.Controls.Add(Me.Label75)
+        Me.GroupBox100.Controls.Add(Me.Label56)
         Me.GroupBox100.Location = New System.Drawing.Point(954, 6)
         Me.GroupBox100.Name = "GroupBox100"
         Me.GroupBox100.Size = New System.Drawing.Size(198, 236)
-        Me.GroupBox100.TabIndex = 427
+        Me.GroupBox100.TabIndex = 431
         Me.GroupBox100.Text = "Facial Shape"
         '
         'NumericUpDown133
@@ -5054,7 +5090,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown133.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown133.Name = "NumericUpDown133"
         Me.NumericUpDown133.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown133.TabIndex = 428
+        Me.NumericUpDown133.TabIndex = 432
         Me.NumericUpDown133.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown133.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5063,7 +5099,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown134.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown134.Name = "NumericUpDown134"
         Me.NumericUpDown134.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown134.TabIndex = 429
+        Me.NumericUpDown134.TabIndex = 433
         Me.NumericUpDown134.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown134.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5072,7 +5108,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown135.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown135.Name = "NumericUpDown135"
         Me.NumericUpDown135.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown135.TabIndex = 430
+        Me.NumericUpDown135.TabIndex = 434
         Me.NumericUpDown135.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown135.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5081,7 +5117,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown136.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown136.Name = "NumericUpDown136"
         Me.NumericUpDown136.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown136.TabIndex = 431
+        Me.NumericUpDown136.TabIndex = 435
         Me.NumericUpDown136.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown136.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5090,7 +5126,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown137.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown137.Name = "NumericUpDown137"
         Me.NumericUpDown137.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown137.TabIndex = 432
+        Me.NumericUpDown137.TabIndex = 436
         Me.NumericUpDown137.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown137.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5099,7 +5135,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown138.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown138.Name = "NumericUpDown138"
         Me.NumericUpDown138.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown138.TabIndex = 433
+        Me.NumericUpDown138.TabIndex = 437
         Me.NumericUpDown138.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown138.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5108,7 +5144,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown139.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown139.Name = "NumericUpDown139"
         Me.NumericUpDown139.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown139.TabIndex = 434
+        Me.NumericUpDown139.TabIndex = 438
         Me.NumericUpDown139.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown139.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5117,73 +5153,73 @@ Partial Class Players_2014_Form
         Me.NumericUpDown140.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown140.Name = "NumericUpDown140"
         Me.NumericUpDown140.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown140.TabIndex = 435
+        Me.NumericUpDown140.TabIndex = 439
         Me.NumericUpDown140.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown140.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label46
-        '
-        Me.Label46.Location = New System.Drawing.Point(6, 22)
-        Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(120, 18)
-        Me.Label46.TabIndex = 436
-        Me.Label46.Text = "Forehead"
-        '
-        'Label45
-        '
-        Me.Label45.Location = New System.Drawing.Point(6, 48)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(120, 18)
-        Me.Label45.TabIndex = 437
-        Me.Label45.Text = "Face Position"
-        '
-        'Label44
-        '
-        Me.Label44.Location = New System.Drawing.Point(6, 74)
-        Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(120, 18)
-        Me.Label44.TabIndex = 438
-        Me.Label44.Text = "Face Size"
-        '
-        'Label68
-        '
-        Me.Label68.Location = New System.Drawing.Point(6, 100)
-        Me.Label68.Name = "Label68"
-        Me.Label68.Size = New System.Drawing.Size(120, 18)
-        Me.Label68.TabIndex = 439
-        Me.Label68.Text = "Cheek Size"
-        '
         'Label69
         '
-        Me.Label69.Location = New System.Drawing.Point(6, 126)
+        Me.Label69.Location = New System.Drawing.Point(6, 22)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(120, 18)
         Me.Label69.TabIndex = 440
-        Me.Label69.Text = "Cheekbone Size"
+        Me.Label69.Text = "Forehead"
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(6, 152)
+        Me.Label70.Location = New System.Drawing.Point(6, 48)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(120, 18)
         Me.Label70.TabIndex = 441
-        Me.Label70.Text = "Jaw Width Width"
+        Me.Label70.Text = "Face Position"
         '
         'Label71
         '
-        Me.Label71.Location = New System.Drawing.Point(6, 178)
+        Me.Label71.Location = New System.Drawing.Point(6, 74)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(120, 18)
         Me.Label71.TabIndex = 442
-        Me.Label71.Text = "Jaw Width Height"
+        Me.Label71.Text = "Face Size"
         '
         'Label72
         '
-        Me.Label72.Location = New System.Drawing.Point(6, 204)
+        Me.Label72.Location = New System.Drawing.Point(6, 100)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(120, 18)
         Me.Label72.TabIndex = 443
-        Me.Label72.Text = "Facial Build"
+        Me.Label72.Text = "Cheek Size"
+        '
+        'Label73
+        '
+        Me.Label73.Location = New System.Drawing.Point(6, 126)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(120, 18)
+        Me.Label73.TabIndex = 444
+        Me.Label73.Text = "Cheekbone Size"
+        '
+        'Label74
+        '
+        Me.Label74.Location = New System.Drawing.Point(6, 152)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(120, 18)
+        Me.Label74.TabIndex = 445
+        Me.Label74.Text = "Jaw Width Width"
+        '
+        'Label75
+        '
+        Me.Label75.Location = New System.Drawing.Point(6, 178)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(120, 18)
+        Me.Label75.TabIndex = 446
+        Me.Label75.Text = "Jaw Width Height"
+        '
+        'Label56
+        '
+        Me.Label56.Location = New System.Drawing.Point(6, 204)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(120, 18)
+        Me.Label56.TabIndex = 447
+        Me.Label56.Text = "Facial Build"
         '
         'GroupBox181
         '
@@ -5191,12 +5227,12 @@ Partial Class Players_2014_Form
         Me.GroupBox181.Controls.Add(Me.PictureBox_Edit_Beard)
         Me.GroupBox181.Controls.Add(Me.ComboBox42)
         Me.GroupBox181.Controls.Add(Me.PictureBox_Beard_Color)
-        Me.GroupBox181.Controls.Add(Me.Label73)
-        Me.GroupBox181.Controls.Add(Me.Label74)
+        Me.GroupBox181.Controls.Add(Me.Label61)
+        Me.GroupBox181.Controls.Add(Me.Label65)
         Me.GroupBox181.Location = New System.Drawing.Point(336, 380)
         Me.GroupBox181.Name = "GroupBox181"
         Me.GroupBox181.Size = New System.Drawing.Size(356, 125)
-        Me.GroupBox181.TabIndex = 444
+        Me.GroupBox181.TabIndex = 448
         Me.GroupBox181.Text = "Beard"
         '
         'ComboBox_Beard_Type
@@ -5204,7 +5240,7 @@ Partial Class Players_2014_Form
         Me.ComboBox_Beard_Type.Location = New System.Drawing.Point(130, 20)
         Me.ComboBox_Beard_Type.Name = "ComboBox_Beard_Type"
         Me.ComboBox_Beard_Type.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox_Beard_Type.TabIndex = 445
+        Me.ComboBox_Beard_Type.TabIndex = 449
         Me.ComboBox_Beard_Type.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Beard_Type.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29"})
         '
@@ -5213,7 +5249,7 @@ Partial Class Players_2014_Form
         Me.PictureBox_Edit_Beard.Location = New System.Drawing.Point(284, 20)
         Me.PictureBox_Edit_Beard.Name = "PictureBox_Edit_Beard"
         Me.PictureBox_Edit_Beard.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox_Edit_Beard.TabIndex = 446
+        Me.PictureBox_Edit_Beard.TabIndex = 450
         Me.PictureBox_Edit_Beard.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         '
         'ComboBox42
@@ -5221,39 +5257,39 @@ Partial Class Players_2014_Form
         Me.ComboBox42.Location = New System.Drawing.Point(130, 90)
         Me.ComboBox42.Name = "ComboBox42"
         Me.ComboBox42.Size = New System.Drawing.Size(150, 21)
-        Me.ComboBox42.TabIndex = 447
+        Me.ComboBox42.TabIndex = 451
         '
         'PictureBox_Beard_Color
         '
         Me.PictureBox_Beard_Color.Location = New System.Drawing.Point(284, 90)
         Me.PictureBox_Beard_Color.Name = "PictureBox_Beard_Color"
         Me.PictureBox_Beard_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Beard_Color.TabIndex = 448
+        Me.PictureBox_Beard_Color.TabIndex = 452
         Me.PictureBox_Beard_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Beard_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
-        'Label73
+        'Label61
         '
-        Me.Label73.Location = New System.Drawing.Point(6, 22)
-        Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(120, 18)
-        Me.Label73.TabIndex = 449
-        Me.Label73.Text = "Beard Type"
+        Me.Label61.Location = New System.Drawing.Point(6, 22)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(120, 18)
+        Me.Label61.TabIndex = 453
+        Me.Label61.Text = "Beard Type"
         '
-        'Label74
+        'Label65
         '
-        Me.Label74.Location = New System.Drawing.Point(6, 92)
-        Me.Label74.Name = "Label74"
-        Me.Label74.Size = New System.Drawing.Size(120, 18)
-        Me.Label74.TabIndex = 450
-        Me.Label74.Text = "Beard Colour"
+        Me.Label65.Location = New System.Drawing.Point(6, 92)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(120, 18)
+        Me.Label65.TabIndex = 454
+        Me.Label65.Text = "Beard Colour"
         '
         'NUD_Skin_Color
         '
         Me.NUD_Skin_Color.Location = New System.Drawing.Point(130, 6)
         Me.NUD_Skin_Color.Name = "NUD_Skin_Color"
         Me.NUD_Skin_Color.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Skin_Color.TabIndex = 451
+        Me.NUD_Skin_Color.TabIndex = 455
         Me.NUD_Skin_Color.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Skin_Color.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         '
@@ -5262,7 +5298,7 @@ Partial Class Players_2014_Form
         Me.TextBoxSkinColor.Location = New System.Drawing.Point(194, 6)
         Me.TextBoxSkinColor.Name = "TextBoxSkinColor"
         Me.TextBoxSkinColor.Size = New System.Drawing.Size(130, 20)
-        Me.TextBoxSkinColor.TabIndex = 452
+        Me.TextBoxSkinColor.TabIndex = 456
         Me.TextBoxSkinColor.ReadOnly = True
         '
         'NUD_Skin_Type
@@ -5270,7 +5306,7 @@ Partial Class Players_2014_Form
         Me.NUD_Skin_Type.Location = New System.Drawing.Point(130, 32)
         Me.NUD_Skin_Type.Name = "NUD_Skin_Type"
         Me.NUD_Skin_Type.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Skin_Type.TabIndex = 453
+        Me.NUD_Skin_Type.TabIndex = 457
         Me.NUD_Skin_Type.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Skin_Type.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5279,7 +5315,7 @@ Partial Class Players_2014_Form
         Me.NUD_Wrinkles.Location = New System.Drawing.Point(130, 58)
         Me.NUD_Wrinkles.Name = "NUD_Wrinkles"
         Me.NUD_Wrinkles.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Wrinkles.TabIndex = 454
+        Me.NUD_Wrinkles.TabIndex = 458
         Me.NUD_Wrinkles.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Wrinkles.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5288,7 +5324,7 @@ Partial Class Players_2014_Form
         Me.NUD_Eye_Brightness.Location = New System.Drawing.Point(130, 84)
         Me.NUD_Eye_Brightness.Name = "NUD_Eye_Brightness"
         Me.NUD_Eye_Brightness.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Eye_Brightness.TabIndex = 455
+        Me.NUD_Eye_Brightness.TabIndex = 459
         Me.NUD_Eye_Brightness.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Eye_Brightness.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5297,7 +5333,7 @@ Partial Class Players_2014_Form
         Me.NUD_Iris_Color.Location = New System.Drawing.Point(130, 110)
         Me.NUD_Iris_Color.Name = "NUD_Iris_Color"
         Me.NUD_Iris_Color.Size = New System.Drawing.Size(60, 20)
-        Me.NUD_Iris_Color.TabIndex = 456
+        Me.NUD_Iris_Color.TabIndex = 460
         Me.NUD_Iris_Color.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.NUD_Iris_Color.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5306,48 +5342,48 @@ Partial Class Players_2014_Form
         Me.TextBox_Iris_Color.Location = New System.Drawing.Point(194, 110)
         Me.TextBox_Iris_Color.Name = "TextBox_Iris_Color"
         Me.TextBox_Iris_Color.Size = New System.Drawing.Size(130, 20)
-        Me.TextBox_Iris_Color.TabIndex = 457
+        Me.TextBox_Iris_Color.TabIndex = 461
         Me.TextBox_Iris_Color.ReadOnly = True
-        '
-        'Label1286
-        '
-        Me.Label1286.Location = New System.Drawing.Point(6, 8)
-        Me.Label1286.Name = "Label1286"
-        Me.Label1286.Size = New System.Drawing.Size(120, 18)
-        Me.Label1286.TabIndex = 458
-        Me.Label1286.Text = "Skin Color"
-        '
-        'Label410
-        '
-        Me.Label410.Location = New System.Drawing.Point(6, 34)
-        Me.Label410.Name = "Label410"
-        Me.Label410.Size = New System.Drawing.Size(120, 18)
-        Me.Label410.TabIndex = 459
-        Me.Label410.Text = "Skin Type"
-        '
-        'Label424
-        '
-        Me.Label424.Location = New System.Drawing.Point(6, 60)
-        Me.Label424.Name = "Label424"
-        Me.Label424.Size = New System.Drawing.Size(120, 18)
-        Me.Label424.TabIndex = 460
-        Me.Label424.Text = "Wrinkles"
-        '
-        'Label59
-        '
-        Me.Label59.Location = New System.Drawing.Point(6, 86)
-        Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(120, 18)
-        Me.Label59.TabIndex = 461
-        Me.Label59.Text = "Eye Brightness"
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(6, 112)
+        Me.Label60.Location = New System.Drawing.Point(6, 8)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(120, 18)
         Me.Label60.TabIndex = 462
-        Me.Label60.Text = "Iris Color"
+        Me.Label60.Text = "Skin Color"
+        '
+        'Label58
+        '
+        Me.Label58.Location = New System.Drawing.Point(6, 34)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(120, 18)
+        Me.Label58.TabIndex = 463
+        Me.Label58.Text = "Skin Type"
+        '
+        'Label62
+        '
+        Me.Label62.Location = New System.Drawing.Point(6, 60)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(120, 18)
+        Me.Label62.TabIndex = 464
+        Me.Label62.Text = "Wrinkles"
+        '
+        'Label57
+        '
+        Me.Label57.Location = New System.Drawing.Point(6, 86)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(120, 18)
+        Me.Label57.TabIndex = 465
+        Me.Label57.Text = "Eye Brightness"
+        '
+        'Label63
+        '
+        Me.Label63.Location = New System.Drawing.Point(6, 112)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(120, 18)
+        Me.Label63.TabIndex = 466
+        Me.Label63.Text = "Iris Color"
         '
         'TabPage77
         '
@@ -5359,7 +5395,7 @@ Partial Class Players_2014_Form
         Me.TabPage77.Location = New System.Drawing.Point(4, 22)
         Me.TabPage77.Name = "TabPage77"
         Me.TabPage77.Size = New System.Drawing.Size(1168, 513)
-        Me.TabPage77.TabIndex = 463
+        Me.TabPage77.TabIndex = 467
         Me.TabPage77.AutoScroll = True
         Me.TabPage77.Text = "Face Details"
         Me.TabPage77.UseVisualStyleBackColor = True
@@ -5375,19 +5411,19 @@ Partial Class Players_2014_Form
         Me.GroupBox213.Controls.Add(Me.NumericUpDown174)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown175)
         Me.GroupBox213.Controls.Add(Me.NumericUpDown176)
-        Me.GroupBox213.Controls.Add(Me.Label75)
-        Me.GroupBox213.Controls.Add(Me.Label56)
-        Me.GroupBox213.Controls.Add(Me.Label61)
-        Me.GroupBox213.Controls.Add(Me.Label65)
         Me.GroupBox213.Controls.Add(Me.Label66)
         Me.GroupBox213.Controls.Add(Me.Label67)
         Me.GroupBox213.Controls.Add(Me.Label76)
         Me.GroupBox213.Controls.Add(Me.Label77)
         Me.GroupBox213.Controls.Add(Me.Label78)
+        Me.GroupBox213.Controls.Add(Me.Label79)
+        Me.GroupBox213.Controls.Add(Me.Label80)
+        Me.GroupBox213.Controls.Add(Me.Label81)
+        Me.GroupBox213.Controls.Add(Me.Label82)
         Me.GroupBox213.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox213.Name = "GroupBox213"
         Me.GroupBox213.Size = New System.Drawing.Size(198, 262)
-        Me.GroupBox213.TabIndex = 464
+        Me.GroupBox213.TabIndex = 468
         Me.GroupBox213.Text = "Nose"
         '
         'NumericUpDown177
@@ -5395,7 +5431,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown177.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown177.Name = "NumericUpDown177"
         Me.NumericUpDown177.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown177.TabIndex = 465
+        Me.NumericUpDown177.TabIndex = 469
         Me.NumericUpDown177.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown177.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5404,7 +5440,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown178.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown178.Name = "NumericUpDown178"
         Me.NumericUpDown178.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown178.TabIndex = 466
+        Me.NumericUpDown178.TabIndex = 470
         Me.NumericUpDown178.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown178.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5413,7 +5449,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown179.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown179.Name = "NumericUpDown179"
         Me.NumericUpDown179.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown179.TabIndex = 467
+        Me.NumericUpDown179.TabIndex = 471
         Me.NumericUpDown179.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown179.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5422,7 +5458,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown180.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown180.Name = "NumericUpDown180"
         Me.NumericUpDown180.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown180.TabIndex = 468
+        Me.NumericUpDown180.TabIndex = 472
         Me.NumericUpDown180.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown180.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5431,7 +5467,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown172.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown172.Name = "NumericUpDown172"
         Me.NumericUpDown172.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown172.TabIndex = 469
+        Me.NumericUpDown172.TabIndex = 473
         Me.NumericUpDown172.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown172.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5440,7 +5476,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown173.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown173.Name = "NumericUpDown173"
         Me.NumericUpDown173.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown173.TabIndex = 470
+        Me.NumericUpDown173.TabIndex = 474
         Me.NumericUpDown173.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown173.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5449,7 +5485,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown174.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown174.Name = "NumericUpDown174"
         Me.NumericUpDown174.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown174.TabIndex = 471
+        Me.NumericUpDown174.TabIndex = 475
         Me.NumericUpDown174.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown174.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5458,7 +5494,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown175.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown175.Name = "NumericUpDown175"
         Me.NumericUpDown175.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown175.TabIndex = 472
+        Me.NumericUpDown175.TabIndex = 476
         Me.NumericUpDown175.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown175.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5467,81 +5503,81 @@ Partial Class Players_2014_Form
         Me.NumericUpDown176.Location = New System.Drawing.Point(130, 228)
         Me.NumericUpDown176.Name = "NumericUpDown176"
         Me.NumericUpDown176.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown176.TabIndex = 473
+        Me.NumericUpDown176.TabIndex = 477
         Me.NumericUpDown176.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown176.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label75
-        '
-        Me.Label75.Location = New System.Drawing.Point(6, 22)
-        Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(120, 18)
-        Me.Label75.TabIndex = 474
-        Me.Label75.Text = "Nostril Size"
-        '
-        'Label56
-        '
-        Me.Label56.Location = New System.Drawing.Point(6, 48)
-        Me.Label56.Name = "Label56"
-        Me.Label56.Size = New System.Drawing.Size(120, 18)
-        Me.Label56.TabIndex = 475
-        Me.Label56.Text = "Nostril Shape Thickness"
-        '
-        'Label61
-        '
-        Me.Label61.Location = New System.Drawing.Point(6, 74)
-        Me.Label61.Name = "Label61"
-        Me.Label61.Size = New System.Drawing.Size(120, 18)
-        Me.Label61.TabIndex = 476
-        Me.Label61.Text = "Nostril Shape Angle"
-        '
-        'Label65
-        '
-        Me.Label65.Location = New System.Drawing.Point(6, 100)
-        Me.Label65.Name = "Label65"
-        Me.Label65.Size = New System.Drawing.Size(120, 18)
-        Me.Label65.TabIndex = 477
-        Me.Label65.Text = "Nose Angle"
-        '
         'Label66
         '
-        Me.Label66.Location = New System.Drawing.Point(6, 126)
+        Me.Label66.Location = New System.Drawing.Point(6, 22)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(120, 18)
         Me.Label66.TabIndex = 478
-        Me.Label66.Text = "Nasal Bridge"
+        Me.Label66.Text = "Nostril Size"
         '
         'Label67
         '
-        Me.Label67.Location = New System.Drawing.Point(6, 152)
+        Me.Label67.Location = New System.Drawing.Point(6, 48)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(120, 18)
         Me.Label67.TabIndex = 479
-        Me.Label67.Text = "Nasal Bridge Width Width"
+        Me.Label67.Text = "Nostril Shape Thickness"
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(6, 178)
+        Me.Label76.Location = New System.Drawing.Point(6, 74)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(120, 18)
         Me.Label76.TabIndex = 480
-        Me.Label76.Text = "Nasal Bridge Width Lenght"
+        Me.Label76.Text = "Nostril Shape Angle"
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(6, 204)
+        Me.Label77.Location = New System.Drawing.Point(6, 100)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(120, 18)
         Me.Label77.TabIndex = 481
-        Me.Label77.Text = "Nose Depth Size2"
+        Me.Label77.Text = "Nose Angle"
         '
         'Label78
         '
-        Me.Label78.Location = New System.Drawing.Point(6, 230)
+        Me.Label78.Location = New System.Drawing.Point(6, 126)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(120, 18)
         Me.Label78.TabIndex = 482
-        Me.Label78.Text = "Nose Depth Size1"
+        Me.Label78.Text = "Nasal Bridge"
+        '
+        'Label79
+        '
+        Me.Label79.Location = New System.Drawing.Point(6, 152)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(120, 18)
+        Me.Label79.TabIndex = 483
+        Me.Label79.Text = "Nasal Bridge Width Width"
+        '
+        'Label80
+        '
+        Me.Label80.Location = New System.Drawing.Point(6, 178)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(120, 18)
+        Me.Label80.TabIndex = 484
+        Me.Label80.Text = "Nasal Bridge Width Lenght"
+        '
+        'Label81
+        '
+        Me.Label81.Location = New System.Drawing.Point(6, 204)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(120, 18)
+        Me.Label81.TabIndex = 485
+        Me.Label81.Text = "Nose Depth Size2"
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(6, 230)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(120, 18)
+        Me.Label82.TabIndex = 486
+        Me.Label82.Text = "Nose Depth Size1"
         '
         'GroupBox191
         '
@@ -5559,10 +5595,6 @@ Partial Class Players_2014_Form
         Me.GroupBox191.Controls.Add(Me.NumericUpDown132)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown109)
         Me.GroupBox191.Controls.Add(Me.NumericUpDown110)
-        Me.GroupBox191.Controls.Add(Me.Label79)
-        Me.GroupBox191.Controls.Add(Me.Label80)
-        Me.GroupBox191.Controls.Add(Me.Label81)
-        Me.GroupBox191.Controls.Add(Me.Label82)
         Me.GroupBox191.Controls.Add(Me.Label83)
         Me.GroupBox191.Controls.Add(Me.Label89)
         Me.GroupBox191.Controls.Add(Me.Label90)
@@ -5573,10 +5605,13 @@ Partial Class Players_2014_Form
         Me.GroupBox191.Controls.Add(Me.Label86)
         Me.GroupBox191.Controls.Add(Me.Label85)
         Me.GroupBox191.Controls.Add(Me.Label87)
+        Me.GroupBox191.Controls.Add(Me.Label88)
+        Me.GroupBox191.Controls.Add(Me.Label94)
+        Me.GroupBox191.Controls.Add(Me.Label95)
         Me.GroupBox191.Location = New System.Drawing.Point(212, 6)
         Me.GroupBox191.Name = "GroupBox191"
         Me.GroupBox191.Size = New System.Drawing.Size(198, 392)
-        Me.GroupBox191.TabIndex = 483
+        Me.GroupBox191.TabIndex = 487
         Me.GroupBox191.Text = "Eyes"
         '
         'NumericUpDown159
@@ -5584,7 +5619,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown159.Location = New System.Drawing.Point(130, 20)
         Me.NumericUpDown159.Name = "NumericUpDown159"
         Me.NumericUpDown159.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown159.TabIndex = 484
+        Me.NumericUpDown159.TabIndex = 488
         Me.NumericUpDown159.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown159.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5593,7 +5628,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown149.Location = New System.Drawing.Point(130, 46)
         Me.NumericUpDown149.Name = "NumericUpDown149"
         Me.NumericUpDown149.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown149.TabIndex = 485
+        Me.NumericUpDown149.TabIndex = 489
         Me.NumericUpDown149.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown149.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5602,7 +5637,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown150.Location = New System.Drawing.Point(130, 72)
         Me.NumericUpDown150.Name = "NumericUpDown150"
         Me.NumericUpDown150.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown150.TabIndex = 486
+        Me.NumericUpDown150.TabIndex = 490
         Me.NumericUpDown150.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown150.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5611,7 +5646,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown151.Location = New System.Drawing.Point(130, 98)
         Me.NumericUpDown151.Name = "NumericUpDown151"
         Me.NumericUpDown151.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown151.TabIndex = 487
+        Me.NumericUpDown151.TabIndex = 491
         Me.NumericUpDown151.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown151.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5620,7 +5655,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown152.Location = New System.Drawing.Point(130, 124)
         Me.NumericUpDown152.Name = "NumericUpDown152"
         Me.NumericUpDown152.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown152.TabIndex = 488
+        Me.NumericUpDown152.TabIndex = 492
         Me.NumericUpDown152.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown152.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5629,7 +5664,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown153.Location = New System.Drawing.Point(130, 150)
         Me.NumericUpDown153.Name = "NumericUpDown153"
         Me.NumericUpDown153.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown153.TabIndex = 489
+        Me.NumericUpDown153.TabIndex = 493
         Me.NumericUpDown153.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown153.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5638,7 +5673,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown154.Location = New System.Drawing.Point(130, 176)
         Me.NumericUpDown154.Name = "NumericUpDown154"
         Me.NumericUpDown154.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown154.TabIndex = 490
+        Me.NumericUpDown154.TabIndex = 494
         Me.NumericUpDown154.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown154.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5647,7 +5682,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown155.Location = New System.Drawing.Point(130, 202)
         Me.NumericUpDown155.Name = "NumericUpDown155"
         Me.NumericUpDown155.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown155.TabIndex = 491
+        Me.NumericUpDown155.TabIndex = 495
         Me.NumericUpDown155.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown155.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5656,7 +5691,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown156.Location = New System.Drawing.Point(130, 228)
         Me.NumericUpDown156.Name = "NumericUpDown156"
         Me.NumericUpDown156.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown156.TabIndex = 492
+        Me.NumericUpDown156.TabIndex = 496
         Me.NumericUpDown156.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown156.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5665,7 +5700,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown157.Location = New System.Drawing.Point(130, 254)
         Me.NumericUpDown157.Name = "NumericUpDown157"
         Me.NumericUpDown157.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown157.TabIndex = 493
+        Me.NumericUpDown157.TabIndex = 497
         Me.NumericUpDown157.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown157.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5674,7 +5709,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown158.Location = New System.Drawing.Point(130, 280)
         Me.NumericUpDown158.Name = "NumericUpDown158"
         Me.NumericUpDown158.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown158.TabIndex = 494
+        Me.NumericUpDown158.TabIndex = 498
         Me.NumericUpDown158.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown158.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5683,7 +5718,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown132.Location = New System.Drawing.Point(130, 306)
         Me.NumericUpDown132.Name = "NumericUpDown132"
         Me.NumericUpDown132.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown132.TabIndex = 495
+        Me.NumericUpDown132.TabIndex = 499
         Me.NumericUpDown132.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown132.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5692,130 +5727,122 @@ Partial Class Players_2014_Form
         Me.NumericUpDown109.Location = New System.Drawing.Point(130, 332)
         Me.NumericUpDown109.Name = "NumericUpDown109"
         Me.NumericUpDown109.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown109.TabIndex = 496
+        Me.NumericUpDown109.TabIndex = 500
         Me.NumericUpDown109.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown109.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NumericUpDown110
         '
-        Me.NumericUpDown110.Location = New System.Drawing.Point(130, 358)
+        Me.NumericUpDown110.Location = New System.Drawing.Point(6, 358)
         Me.NumericUpDown110.Name = "NumericUpDown110"
         Me.NumericUpDown110.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown110.TabIndex = 497
+        Me.NumericUpDown110.TabIndex = 501
         Me.NumericUpDown110.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown110.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
-        'Label79
-        '
-        Me.Label79.Location = New System.Drawing.Point(6, 22)
-        Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(120, 18)
-        Me.Label79.TabIndex = 498
-        Me.Label79.Text = "Eyes Pupil Position Horizontal"
-        '
-        'Label80
-        '
-        Me.Label80.Location = New System.Drawing.Point(6, 48)
-        Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(120, 18)
-        Me.Label80.TabIndex = 499
-        Me.Label80.Text = "Eyes Pupil Position Vertical"
-        '
-        'Label81
-        '
-        Me.Label81.Location = New System.Drawing.Point(6, 74)
-        Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(120, 18)
-        Me.Label81.TabIndex = 500
-        Me.Label81.Text = "Eyes Pupil Size"
-        '
-        'Label82
-        '
-        Me.Label82.Location = New System.Drawing.Point(6, 100)
-        Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(120, 18)
-        Me.Label82.TabIndex = 501
-        Me.Label82.Text = "Eyes Depth"
-        '
         'Label83
         '
-        Me.Label83.Location = New System.Drawing.Point(6, 126)
+        Me.Label83.Location = New System.Drawing.Point(6, 22)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(120, 18)
         Me.Label83.TabIndex = 502
-        Me.Label83.Text = "Eye Corner"
+        Me.Label83.Text = "Eyes Pupil Position Horizontal"
         '
         'Label89
         '
-        Me.Label89.Location = New System.Drawing.Point(6, 152)
+        Me.Label89.Location = New System.Drawing.Point(6, 48)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(120, 18)
         Me.Label89.TabIndex = 503
-        Me.Label89.Text = "Eye Position Distance"
+        Me.Label89.Text = "Eyes Pupil Position Vertical"
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(6, 178)
+        Me.Label90.Location = New System.Drawing.Point(6, 74)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(120, 18)
         Me.Label90.TabIndex = 504
-        Me.Label90.Text = "Eye Position Height"
+        Me.Label90.Text = "Eyes Pupil Size"
         '
         'Label91
         '
-        Me.Label91.Location = New System.Drawing.Point(6, 204)
+        Me.Label91.Location = New System.Drawing.Point(6, 100)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(120, 18)
         Me.Label91.TabIndex = 505
-        Me.Label91.Text = "Eye Width"
+        Me.Label91.Text = "Eyes Depth"
         '
         'Label92
         '
-        Me.Label92.Location = New System.Drawing.Point(6, 230)
+        Me.Label92.Location = New System.Drawing.Point(6, 126)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(120, 18)
         Me.Label92.TabIndex = 506
-        Me.Label92.Text = "Eye Size Lower"
+        Me.Label92.Text = "Eye Corner"
         '
         'Label93
         '
-        Me.Label93.Location = New System.Drawing.Point(6, 256)
+        Me.Label93.Location = New System.Drawing.Point(6, 152)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(120, 18)
         Me.Label93.TabIndex = 507
-        Me.Label93.Text = "Eye Size Upper"
+        Me.Label93.Text = "Eye Position Distance"
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(6, 282)
+        Me.Label84.Location = New System.Drawing.Point(6, 178)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(120, 18)
         Me.Label84.TabIndex = 508
-        Me.Label84.Text = "Eye Shape"
+        Me.Label84.Text = "Eye Position Height"
         '
         'Label86
         '
-        Me.Label86.Location = New System.Drawing.Point(6, 308)
+        Me.Label86.Location = New System.Drawing.Point(6, 204)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(120, 18)
         Me.Label86.TabIndex = 509
-        Me.Label86.Text = "Inner Eye Corner"
+        Me.Label86.Text = "Eye Width"
         '
         'Label85
         '
-        Me.Label85.Location = New System.Drawing.Point(6, 334)
+        Me.Label85.Location = New System.Drawing.Point(6, 230)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(120, 18)
         Me.Label85.TabIndex = 510
-        Me.Label85.Text = "Bottom Eyelid"
+        Me.Label85.Text = "Eye Size Lower"
         '
         'Label87
         '
-        Me.Label87.Location = New System.Drawing.Point(6, 360)
+        Me.Label87.Location = New System.Drawing.Point(6, 256)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(120, 18)
         Me.Label87.TabIndex = 511
-        Me.Label87.Text = "Eyes"
+        Me.Label87.Text = "Eye Size Upper"
+        '
+        'Label88
+        '
+        Me.Label88.Location = New System.Drawing.Point(6, 282)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(120, 18)
+        Me.Label88.TabIndex = 512
+        Me.Label88.Text = "Eye Shape"
+        '
+        'Label94
+        '
+        Me.Label94.Location = New System.Drawing.Point(6, 308)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(120, 18)
+        Me.Label94.TabIndex = 513
+        Me.Label94.Text = "Inner Eye Corner"
+        '
+        'Label95
+        '
+        Me.Label95.Location = New System.Drawing.Point(6, 334)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(120, 18)
+        Me.Label95.TabIndex = 514
+        Me.Label95.Text = "Bottom Eyelid"
         '
         'GroupBox110
         '
@@ -5829,13 +5856,10 @@ Partial Class Players_2014_Form
         Me.GroupBox110.Controls.Add(Me.NumericUpDown127)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown128)
         Me.GroupBox110.Controls.Add(Me.NumericUpDown129)
-        Me.GroupBox110.Controls.Add(Me.Label88)
-        Me.GroupBox110.Controls.Add(Me.Label94)
-        Me.GroupBox110.Controls.Add(Me.Label95)
         Me.GroupBox110.Location = New System.Drawing.Point(418, 6)
         Me.GroupBox110.Name = "GroupBox110"
-        Me.GroupBox110.Size = New System.Drawing.Size(198, 262)
-        Me.GroupBox110.TabIndex = 512
+        Me.GroupBox110.Size = New System.Drawing.Size(118, 262)
+        Me.GroupBox110.TabIndex = 515
         Me.GroupBox110.Text = "Eyebrows"
         '
         'PictureBox_Eyebrow_Color
@@ -5843,34 +5867,34 @@ Partial Class Players_2014_Form
         Me.PictureBox_Eyebrow_Color.Location = New System.Drawing.Point(70, 124)
         Me.PictureBox_Eyebrow_Color.Name = "PictureBox_Eyebrow_Color"
         Me.PictureBox_Eyebrow_Color.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox_Eyebrow_Color.TabIndex = 513
+        Me.PictureBox_Eyebrow_Color.TabIndex = 516
         Me.PictureBox_Eyebrow_Color.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox_Eyebrow_Color.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'NumericUpDown141
         '
-        Me.NumericUpDown141.Location = New System.Drawing.Point(130, 20)
+        Me.NumericUpDown141.Location = New System.Drawing.Point(6, 20)
         Me.NumericUpDown141.Name = "NumericUpDown141"
         Me.NumericUpDown141.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown141.TabIndex = 514
+        Me.NumericUpDown141.TabIndex = 517
         Me.NumericUpDown141.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown141.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NumericUpDown142
         '
-        Me.NumericUpDown142.Location = New System.Drawing.Point(130, 46)
+        Me.NumericUpDown142.Location = New System.Drawing.Point(6, 46)
         Me.NumericUpDown142.Name = "NumericUpDown142"
         Me.NumericUpDown142.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown142.TabIndex = 515
+        Me.NumericUpDown142.TabIndex = 518
         Me.NumericUpDown142.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown142.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
         'NumericUpDown143
         '
-        Me.NumericUpDown143.Location = New System.Drawing.Point(130, 72)
+        Me.NumericUpDown143.Location = New System.Drawing.Point(6, 72)
         Me.NumericUpDown143.Name = "NumericUpDown143"
         Me.NumericUpDown143.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown143.TabIndex = 516
+        Me.NumericUpDown143.TabIndex = 519
         Me.NumericUpDown143.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown143.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5879,7 +5903,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown144.Location = New System.Drawing.Point(6, 98)
         Me.NumericUpDown144.Name = "NumericUpDown144"
         Me.NumericUpDown144.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown144.TabIndex = 517
+        Me.NumericUpDown144.TabIndex = 520
         Me.NumericUpDown144.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown144.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5888,7 +5912,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown145.Location = New System.Drawing.Point(6, 124)
         Me.NumericUpDown145.Name = "NumericUpDown145"
         Me.NumericUpDown145.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown145.TabIndex = 518
+        Me.NumericUpDown145.TabIndex = 521
         Me.NumericUpDown145.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown145.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5897,7 +5921,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown130.Location = New System.Drawing.Point(6, 150)
         Me.NumericUpDown130.Name = "NumericUpDown130"
         Me.NumericUpDown130.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown130.TabIndex = 519
+        Me.NumericUpDown130.TabIndex = 522
         Me.NumericUpDown130.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown130.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5906,7 +5930,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown127.Location = New System.Drawing.Point(6, 176)
         Me.NumericUpDown127.Name = "NumericUpDown127"
         Me.NumericUpDown127.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown127.TabIndex = 520
+        Me.NumericUpDown127.TabIndex = 523
         Me.NumericUpDown127.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown127.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5915,7 +5939,7 @@ Partial Class Players_2014_Form
         Me.NumericUpDown128.Location = New System.Drawing.Point(6, 202)
         Me.NumericUpDown128.Name = "NumericUpDown128"
         Me.NumericUpDown128.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown128.TabIndex = 521
+        Me.NumericUpDown128.TabIndex = 524
         Me.NumericUpDown128.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown128.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         '
@@ -5924,33 +5948,9 @@ Partial Class Players_2014_Form
         Me.NumericUpDown129.Location = New System.Drawing.Point(6, 228)
         Me.NumericUpDown129.Name = "NumericUpDown129"
         Me.NumericUpDown129.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown129.TabIndex = 522
+        Me.NumericUpDown129.TabIndex = 525
         Me.NumericUpDown129.Minimum = New Decimal(New Integer() {128, 0, 0, -2147483648})
         Me.NumericUpDown129.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-        '
-        'Label88
-        '
-        Me.Label88.Location = New System.Drawing.Point(6, 22)
-        Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(120, 18)
-        Me.Label88.TabIndex = 523
-        Me.Label88.Text = "Brows Depth Forehead"
-        '
-        'Label94
-        '
-        Me.Label94.Location = New System.Drawing.Point(6, 48)
-        Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(120, 18)
-        Me.Label94.TabIndex = 524
-        Me.Label94.Text = "Brow Lenght"
-        '
-        'Label95
-        '
-        Me.Label95.Location = New System.Drawing.Point(6, 74)
-        Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(120, 18)
-        Me.Label95.TabIndex = 525
-        Me.Label95.Text = "Eyebrow Spacing"
         '
         'GroupBox192
         '
@@ -5964,7 +5964,7 @@ Partial Class Players_2014_Form
         Me.GroupBox192.Controls.Add(Me.NumericUpDown170)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown171)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown131)
-        Me.GroupBox192.Location = New System.Drawing.Point(624, 6)
+        Me.GroupBox192.Location = New System.Drawing.Point(544, 6)
         Me.GroupBox192.Name = "GroupBox192"
         Me.GroupBox192.Size = New System.Drawing.Size(74, 288)
         Me.GroupBox192.TabIndex = 526
@@ -6066,7 +6066,7 @@ Partial Class Players_2014_Form
         Me.GroupBox190.Controls.Add(Me.ComboBox38)
         Me.GroupBox190.Controls.Add(Me.PictureBox_Hair_Color)
         Me.GroupBox190.Controls.Add(Me.PictureBox_Acc_Hair_Color)
-        Me.GroupBox190.Location = New System.Drawing.Point(706, 6)
+        Me.GroupBox190.Location = New System.Drawing.Point(626, 6)
         Me.GroupBox190.Name = "GroupBox190"
         Me.GroupBox190.Size = New System.Drawing.Size(252, 125)
         Me.GroupBox190.TabIndex = 537

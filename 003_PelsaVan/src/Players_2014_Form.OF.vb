@@ -161,7 +161,9 @@ Partial Public Class Players_2014_Form
             pl14.PlayerName.Name = Player_Row("Name").ToString
             pl14.PlayerName.ShirtName = Player_Row("Shirt_Name").ToString
             pl14.PlayerName.Commentary = Player_Row("Commentary")
-            pl14.PlayerName.Edited = Player_Row("Edited")
+            ' The edited flag spans two bytes that also carry other bits, so it is written only when
+            ' it changed.
+            If pl14.PlayerName.Edited <> CBool(Player_Row("Edited")) Then pl14.PlayerName.Edited = Player_Row("Edited")
 
             pl14.BasicSettings.Nationality = Player_Row("Nationality")
             pl14.BasicSettings.Age = Player_Row("Age")
@@ -299,7 +301,9 @@ Partial Public Class Players_2014_Form
                 pl_a14.Face.Eye_Brightness = Player_Row("Eyes_Color1")
                 pl_a14.Face.Iris_Colour = Player_Row("Eyes_Color2")
 
-                pl_a14.Accessories.Boots = Player_Row("Boots")
+                ' The boots setter also sets the two top bits of the word, so it is written only
+                ' when the boots changed.
+                If pl_a14.Accessories.Boots <> CInt(Player_Row("Boots")) Then pl_a14.Accessories.Boots = Player_Row("Boots")
                 pl_a14.Accessories.Wristband = Player_Row("Wristband").ToString
                 pl_a14.Accessories.Wristband_Right_Colour = Player_Row("CWBR")
                 pl_a14.Accessories.Wristband_Left_Colour = Player_Row("CWBL")

@@ -16,7 +16,7 @@ Partial Public Class Teams_2014_Form
     ''' <summary>
     ''' Writes each kit row's team settings into its kit record, then copies every record into
     ''' the kits block of src. Records are packed one after another, so record j starts at
-    ''' Data_Kits_Lenght_2013 * j. For example, j = 3 starts at 3 * Data_Kits_Lenght_2013. Every
+    ''' Data_Kits_Lenght_2014 * j. For example, j = 3 starts at 3 * Data_Kits_Lenght_2014. Every
     ''' column read below must hold a value, because CInt or CBool on DBNull throws
     ''' InvalidCastException. src is only written after the loop, so a throw part way leaves src
     ''' unchanged.
@@ -144,14 +144,14 @@ Partial Public Class Teams_2014_Form
                 Parametres_2014.kits14.PlAway_Short_Sleeve_Badge_Right_Pos = CInt(Main_Form.Table_Teams_2014.Rows(z).Item("PlAway_Short_Sleeve_Badge_Right_Pos"))
             End If
 
-            'save it in 2013 for file save
-            Buffer.BlockCopy(Parametres_2013.kits_OF2013(j), 0, Parametres_2013.Kits_Data_OF2013, Parametres_2013.Data_Kits_Lenght_2013 * j, Parametres_2013.Data_Kits_Lenght_2013)
+            'save it in the kits section for file save
+            Buffer.BlockCopy(Parametres_2014.kits_OF2014(j), 0, Parametres_2014.Kits_Data_OF2014, Parametres_2014.Data_Kits_Lenght_2014 * j, Parametres_2014.Data_Kits_Lenght_2014)
         Next
 
         ' This must run after the loop so that every record is in place. The whole
-        ' Kits_Data_OF2013 array is copied, so slots with no matching kit row go back into src
+        ' Kits_Data_OF2014 array is copied, so slots with no matching kit row go back into src
         ' with whatever bytes the array already holds.
-        Buffer.BlockCopy(Parametres_2013.Kits_Data_OF2013, 0, src, Parametres_2013.Offset_OF_Kits_2013, Parametres_2013.Kits_Data_OF2013.Length)
+        Buffer.BlockCopy(Parametres_2014.Kits_Data_OF2014, 0, src, Parametres_2014.Offset_OF_Kits_2014, Parametres_2014.Kits_Data_OF2014.Length)
         MyLog.Write("Save Kits in OF")
     End Sub
 #End Region
