@@ -1232,6 +1232,7 @@ Partial Class Options
         Me.PictureBox2.Location = New System.Drawing.Point(500, 20)
         Me.PictureBox2.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox2.TabStop = False
+        Me.PictureBox2.Visible = False
         Me.PictureBox2.Name = "PictureBox2"
         '
         'PictureBox3
@@ -1239,6 +1240,7 @@ Partial Class Options
         Me.PictureBox3.Location = New System.Drawing.Point(528, 20)
         Me.PictureBox3.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox3.TabStop = False
+        Me.PictureBox3.Visible = False
         Me.PictureBox3.Name = "PictureBox3"
         '
         'PictureBox4
@@ -1246,6 +1248,7 @@ Partial Class Options
         Me.PictureBox4.Location = New System.Drawing.Point(556, 20)
         Me.PictureBox4.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox4.TabStop = False
+        Me.PictureBox4.Visible = False
         Me.PictureBox4.Name = "PictureBox4"
         '
         'CheckBoxMapUni
@@ -1689,7 +1692,7 @@ Partial Class Options
         Me.GroupBox13.Controls.Add(Me.PictureBox7)
         Me.GroupBox13.Controls.Add(Me.Button1)
         Me.GroupBox13.Location = New System.Drawing.Point(6, 6)
-        Me.GroupBox13.Size = New System.Drawing.Size(590, 485)
+        Me.GroupBox13.Size = New System.Drawing.Size(590, 458)
         Me.GroupBox13.Text = "Database"
         Me.GroupBox13.Name = "GroupBox13"
         '
@@ -2585,7 +2588,7 @@ Partial Class Options
         Me.GroupBox1.Controls.Add(Me.Button6)
         Me.GroupBox1.Controls.Add(Me.ShapeContainer2)
         Me.GroupBox1.Location = New System.Drawing.Point(6, 6)
-        Me.GroupBox1.Size = New System.Drawing.Size(590, 512)
+        Me.GroupBox1.Size = New System.Drawing.Size(590, 350)
         Me.GroupBox1.Text = "Database (DLC)"
         Me.GroupBox1.Name = "GroupBox1"
         '
@@ -2706,6 +2709,7 @@ Partial Class Options
         Me.CheckBox5.Location = New System.Drawing.Point(8, 455)
         Me.CheckBox5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox5.UseVisualStyleBackColor = True
+        Me.CheckBox5.Visible = False
         Me.CheckBox5.Name = "CheckBox5"
         '
         'Label8
@@ -2714,6 +2718,7 @@ Partial Class Options
         Me.Label8.Location = New System.Drawing.Point(28, 456)
         Me.Label8.Size = New System.Drawing.Size(60, 13)
         Me.Label8.Text = ""
+        Me.Label8.Visible = False
         Me.Label8.Name = "Label8"
         '
         'PictureBox7
@@ -2722,6 +2727,7 @@ Partial Class Options
         Me.PictureBox7.Location = New System.Drawing.Point(556, 452)
         Me.PictureBox7.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox7.TabStop = False
+        Me.PictureBox7.Visible = False
         Me.PictureBox7.Name = "PictureBox7"
         '
         'Button1
@@ -2730,6 +2736,7 @@ Partial Class Options
         Me.Button1.Size = New System.Drawing.Size(60, 23)
         Me.Button1.Text = "..."
         Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.Visible = False
         Me.Button1.Name = "Button1"
         '
         'CheckBox_AutoLoad_Nationalities_DB
@@ -2921,33 +2928,37 @@ Partial Class Options
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(8, 239)
+        Me.CheckBox1.Location = New System.Drawing.Point(8, 212)
         Me.CheckBox1.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.Name = "CheckBox1"
         '
         'Label40
         '
         Me.Label40.AutoSize = True
-        Me.Label40.Location = New System.Drawing.Point(28, 240)
+        Me.Label40.Location = New System.Drawing.Point(28, 213)
         Me.Label40.Size = New System.Drawing.Size(60, 13)
         Me.Label40.Text = ""
+        Me.Label40.Visible = False
         Me.Label40.Name = "Label40"
         '
         'PictureBox5
         '
         Me.PictureBox5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox5.Location = New System.Drawing.Point(556, 236)
+        Me.PictureBox5.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox5.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox5.TabStop = False
+        Me.PictureBox5.Visible = False
         Me.PictureBox5.Name = "PictureBox5"
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(490, 236)
+        Me.Button5.Location = New System.Drawing.Point(490, 209)
         Me.Button5.Size = New System.Drawing.Size(60, 23)
         Me.Button5.Text = "..."
         Me.Button5.UseVisualStyleBackColor = True
+        Me.Button5.Visible = False
         Me.Button5.Name = "Button5"
         '
         'GroupBox6
@@ -2988,8 +2999,8 @@ Partial Class Options
         Me.GroupBox6.Controls.Add(Me.Label40)
         Me.GroupBox6.Controls.Add(Me.PictureBox5)
         Me.GroupBox6.Controls.Add(Me.Button5)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 497)
-        Me.GroupBox6.Size = New System.Drawing.Size(590, 269)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 470)
+        Me.GroupBox6.Size = New System.Drawing.Size(590, 215)
         Me.GroupBox6.Text = "CLB"
         Me.GroupBox6.Name = "GroupBox6"
         '
@@ -3183,6 +3194,7 @@ Partial Class Options
         Me.CheckBox4.Location = New System.Drawing.Point(8, 212)
         Me.CheckBox4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox4.UseVisualStyleBackColor = True
+        Me.CheckBox4.Visible = False
         Me.CheckBox4.Name = "CheckBox4"
         '
         'BtnLoad_Nb_Players_CLB_Data
@@ -3191,6 +3203,7 @@ Partial Class Options
         Me.BtnLoad_Nb_Players_CLB_Data.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_CLB_Data.Text = "Load"
         Me.BtnLoad_Nb_Players_CLB_Data.UseVisualStyleBackColor = True
+        Me.BtnLoad_Nb_Players_CLB_Data.Visible = False
         Me.BtnLoad_Nb_Players_CLB_Data.Name = "BtnLoad_Nb_Players_CLB_Data"
         '
         'Label47
@@ -3199,6 +3212,7 @@ Partial Class Options
         Me.Label47.Location = New System.Drawing.Point(28, 213)
         Me.Label47.Size = New System.Drawing.Size(60, 13)
         Me.Label47.Text = "Numbers of players CLB data"
+        Me.Label47.Visible = False
         Me.Label47.Name = "Label47"
         '
         'PictureBox6
@@ -3207,6 +3221,7 @@ Partial Class Options
         Me.PictureBox6.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox6.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox6.TabStop = False
+        Me.PictureBox6.Visible = False
         Me.PictureBox6.Name = "PictureBox6"
         '
         'PictureBox_Formations_CLB_DB
@@ -3275,8 +3290,8 @@ Partial Class Options
         Me.GroupBox9.Controls.Add(Me.Label56)
         Me.GroupBox9.Controls.Add(Me.PictureBox9)
         Me.GroupBox9.Controls.Add(Me.BtnLoad_Nb_Players_CLB_Data_DLC)
-        Me.GroupBox9.Location = New System.Drawing.Point(6, 524)
-        Me.GroupBox9.Size = New System.Drawing.Size(590, 242)
+        Me.GroupBox9.Location = New System.Drawing.Point(6, 362)
+        Me.GroupBox9.Size = New System.Drawing.Size(590, 215)
         Me.GroupBox9.Text = "CLB (DLC)"
         Me.GroupBox9.Name = "GroupBox9"
         '
@@ -3291,16 +3306,18 @@ Partial Class Options
         'Label49
         '
         Me.Label49.AutoSize = True
-        Me.Label49.Location = New System.Drawing.Point(28, 483)
+        Me.Label49.Location = New System.Drawing.Point(28, 348)
         Me.Label49.Size = New System.Drawing.Size(60, 13)
         Me.Label49.Text = ""
+        Me.Label49.Visible = False
         Me.Label49.Name = "Label49"
         '
         'CheckBox6
         '
-        Me.CheckBox6.Location = New System.Drawing.Point(8, 482)
+        Me.CheckBox6.Location = New System.Drawing.Point(8, 347)
         Me.CheckBox6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox6.UseVisualStyleBackColor = True
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.Name = "CheckBox6"
         '
         'PictureBox_Rosters_CLB_DB_DLC
@@ -3330,17 +3347,19 @@ Partial Class Options
         'PictureBox8
         '
         Me.PictureBox8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox8.Location = New System.Drawing.Point(556, 479)
+        Me.PictureBox8.Location = New System.Drawing.Point(556, 344)
         Me.PictureBox8.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox8.TabStop = False
+        Me.PictureBox8.Visible = False
         Me.PictureBox8.Name = "PictureBox8"
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(490, 479)
+        Me.Button6.Location = New System.Drawing.Point(490, 344)
         Me.Button6.Size = New System.Drawing.Size(60, 23)
         Me.Button6.Text = "..."
         Me.Button6.UseVisualStyleBackColor = True
+        Me.Button6.Visible = False
         Me.Button6.Name = "Button6"
         '
         'CheckBox_AutoLoad_Extra_DLC_Rosters_CLB_DB
@@ -3509,6 +3528,7 @@ Partial Class Options
         Me.CheckBox7.Location = New System.Drawing.Point(8, 212)
         Me.CheckBox7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox7.UseVisualStyleBackColor = True
+        Me.CheckBox7.Visible = False
         Me.CheckBox7.Name = "CheckBox7"
         '
         'BtnLoad_Nb_Players_CLB_Data_DLC
@@ -3517,6 +3537,7 @@ Partial Class Options
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.Text = "Load"
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.UseVisualStyleBackColor = True
+        Me.BtnLoad_Nb_Players_CLB_Data_DLC.Visible = False
         Me.BtnLoad_Nb_Players_CLB_Data_DLC.Name = "BtnLoad_Nb_Players_CLB_Data_DLC"
         '
         'Label56
@@ -3525,6 +3546,7 @@ Partial Class Options
         Me.Label56.Location = New System.Drawing.Point(28, 213)
         Me.Label56.Size = New System.Drawing.Size(60, 13)
         Me.Label56.Text = "Numbers of players CLB data (DLC)"
+        Me.Label56.Visible = False
         Me.Label56.Name = "Label56"
         '
         'PictureBox9
@@ -3533,6 +3555,7 @@ Partial Class Options
         Me.PictureBox9.Location = New System.Drawing.Point(556, 209)
         Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox9.TabStop = False
+        Me.PictureBox9.Visible = False
         Me.PictureBox9.Name = "PictureBox9"
         '
         'PictureBox_Formations_CLB_DB_DLC
@@ -3569,14 +3592,14 @@ Partial Class Options
         '
         'CheckBox_AutoLoad_Extra_DLC_Flags_128
         '
-        Me.CheckBox_AutoLoad_Extra_DLC_Flags_128.Location = New System.Drawing.Point(8, 374)
+        Me.CheckBox_AutoLoad_Extra_DLC_Flags_128.Location = New System.Drawing.Point(8, 293)
         Me.CheckBox_AutoLoad_Extra_DLC_Flags_128.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Flags_128.UseVisualStyleBackColor = True
         Me.CheckBox_AutoLoad_Extra_DLC_Flags_128.Name = "CheckBox_AutoLoad_Extra_DLC_Flags_128"
         '
         'Button_Open_Flags_128_DLC
         '
-        Me.Button_Open_Flags_128_DLC.Location = New System.Drawing.Point(490, 371)
+        Me.Button_Open_Flags_128_DLC.Location = New System.Drawing.Point(490, 290)
         Me.Button_Open_Flags_128_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Flags_128_DLC.Text = "..."
         Me.Button_Open_Flags_128_DLC.UseVisualStyleBackColor = True
@@ -3585,7 +3608,7 @@ Partial Class Options
         'Label58
         '
         Me.Label58.AutoSize = True
-        Me.Label58.Location = New System.Drawing.Point(28, 375)
+        Me.Label58.Location = New System.Drawing.Point(28, 294)
         Me.Label58.Size = New System.Drawing.Size(60, 13)
         Me.Label58.Text = "Flags 128 (DLC)"
         Me.Label58.Name = "Label58"
@@ -3593,7 +3616,7 @@ Partial Class Options
         'PictureBox_Flags_128_DLC
         '
         Me.PictureBox_Flags_128_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Flags_128_DLC.Location = New System.Drawing.Point(556, 371)
+        Me.PictureBox_Flags_128_DLC.Location = New System.Drawing.Point(556, 290)
         Me.PictureBox_Flags_128_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Flags_128_DLC.TabStop = False
         Me.PictureBox_Flags_128_DLC.Name = "PictureBox_Flags_128_DLC"
@@ -3662,69 +3685,77 @@ Partial Class Options
         '
         'CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB
         '
-        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.Location = New System.Drawing.Point(8, 293)
+        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.Location = New System.Drawing.Point(8, 239)
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.UseVisualStyleBackColor = True
+        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.Visible = False
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB.Name = "CheckBox_AutoLoad_Extra_DLC_Nationalities_Groups_DB"
         '
         'Label61
         '
         Me.Label61.AutoSize = True
-        Me.Label61.Location = New System.Drawing.Point(28, 294)
+        Me.Label61.Location = New System.Drawing.Point(28, 240)
         Me.Label61.Size = New System.Drawing.Size(60, 13)
         Me.Label61.Text = "Nationalities Groups DB (DLC)"
+        Me.Label61.Visible = False
         Me.Label61.Name = "Label61"
         '
         'PictureBox_Nationalities_Groups_DB_DLC
         '
         Me.PictureBox_Nationalities_Groups_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(556, 290)
+        Me.PictureBox_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Nationalities_Groups_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_Groups_DB_DLC.TabStop = False
+        Me.PictureBox_Nationalities_Groups_DB_DLC.Visible = False
         Me.PictureBox_Nationalities_Groups_DB_DLC.Name = "PictureBox_Nationalities_Groups_DB_DLC"
         '
         'Button_Open_Nationalities_Groups_DB_DLC
         '
-        Me.Button_Open_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(490, 290)
+        Me.Button_Open_Nationalities_Groups_DB_DLC.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Nationalities_Groups_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_Groups_DB_DLC.Text = "..."
         Me.Button_Open_Nationalities_Groups_DB_DLC.UseVisualStyleBackColor = True
+        Me.Button_Open_Nationalities_Groups_DB_DLC.Visible = False
         Me.Button_Open_Nationalities_Groups_DB_DLC.Name = "Button_Open_Nationalities_Groups_DB_DLC"
         '
         'CheckBox_AutoLoad_Extra_DLC_Nationalities_DB
         '
-        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.Location = New System.Drawing.Point(8, 266)
+        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.Location = New System.Drawing.Point(8, 239)
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.UseVisualStyleBackColor = True
+        Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.Visible = False
         Me.CheckBox_AutoLoad_Extra_DLC_Nationalities_DB.Name = "CheckBox_AutoLoad_Extra_DLC_Nationalities_DB"
         '
         'Label62
         '
         Me.Label62.AutoSize = True
-        Me.Label62.Location = New System.Drawing.Point(28, 267)
+        Me.Label62.Location = New System.Drawing.Point(28, 240)
         Me.Label62.Size = New System.Drawing.Size(60, 13)
         Me.Label62.Text = "Nationalities DB (DLC)"
+        Me.Label62.Visible = False
         Me.Label62.Name = "Label62"
         '
         'PictureBox_Nationalities_DB_DLC
         '
         Me.PictureBox_Nationalities_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nationalities_DB_DLC.Location = New System.Drawing.Point(556, 263)
+        Me.PictureBox_Nationalities_DB_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Nationalities_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nationalities_DB_DLC.TabStop = False
+        Me.PictureBox_Nationalities_DB_DLC.Visible = False
         Me.PictureBox_Nationalities_DB_DLC.Name = "PictureBox_Nationalities_DB_DLC"
         '
         'Button_Open_Nationalities_DB_DLC
         '
-        Me.Button_Open_Nationalities_DB_DLC.Location = New System.Drawing.Point(490, 263)
+        Me.Button_Open_Nationalities_DB_DLC.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Nationalities_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Nationalities_DB_DLC.Text = "..."
         Me.Button_Open_Nationalities_DB_DLC.UseVisualStyleBackColor = True
+        Me.Button_Open_Nationalities_DB_DLC.Visible = False
         Me.Button_Open_Nationalities_DB_DLC.Name = "Button_Open_Nationalities_DB_DLC"
         '
         'CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB
         '
-        Me.CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Location = New System.Drawing.Point(8, 401)
+        Me.CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Location = New System.Drawing.Point(8, 320)
         Me.CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.UseVisualStyleBackColor = True
         Me.CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Name = "CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB"
@@ -3732,7 +3763,7 @@ Partial Class Options
         'Label63
         '
         Me.Label63.AutoSize = True
-        Me.Label63.Location = New System.Drawing.Point(28, 402)
+        Me.Label63.Location = New System.Drawing.Point(28, 321)
         Me.Label63.Size = New System.Drawing.Size(60, 13)
         Me.Label63.Text = "Locked Players DB (DLC)"
         Me.Label63.Name = "Label63"
@@ -3740,14 +3771,14 @@ Partial Class Options
         'PictureBox_Locked_Players_DB_DLC
         '
         Me.PictureBox_Locked_Players_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Locked_Players_DB_DLC.Location = New System.Drawing.Point(556, 398)
+        Me.PictureBox_Locked_Players_DB_DLC.Location = New System.Drawing.Point(556, 317)
         Me.PictureBox_Locked_Players_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Locked_Players_DB_DLC.TabStop = False
         Me.PictureBox_Locked_Players_DB_DLC.Name = "PictureBox_Locked_Players_DB_DLC"
         '
         'Button_Open_Locked_Players_DB_DLC
         '
-        Me.Button_Open_Locked_Players_DB_DLC.Location = New System.Drawing.Point(490, 398)
+        Me.Button_Open_Locked_Players_DB_DLC.Location = New System.Drawing.Point(490, 317)
         Me.Button_Open_Locked_Players_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Locked_Players_DB_DLC.Text = "..."
         Me.Button_Open_Locked_Players_DB_DLC.UseVisualStyleBackColor = True
@@ -3758,6 +3789,7 @@ Partial Class Options
         Me.CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB.Location = New System.Drawing.Point(8, 239)
         Me.CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB.UseVisualStyleBackColor = True
+        Me.CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB.Visible = False
         Me.CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB.Name = "CheckBox_AutoLoad_Extra_DLC_Teams_Locations_DB"
         '
         'Label64
@@ -3766,6 +3798,7 @@ Partial Class Options
         Me.Label64.Location = New System.Drawing.Point(28, 240)
         Me.Label64.Size = New System.Drawing.Size(60, 13)
         Me.Label64.Text = "Teams Locations DB (DLC)"
+        Me.Label64.Visible = False
         Me.Label64.Name = "Label64"
         '
         'PictureBox_Teams_Locations_DB_DLC
@@ -3774,6 +3807,7 @@ Partial Class Options
         Me.PictureBox_Teams_Locations_DB_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Teams_Locations_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Teams_Locations_DB_DLC.TabStop = False
+        Me.PictureBox_Teams_Locations_DB_DLC.Visible = False
         Me.PictureBox_Teams_Locations_DB_DLC.Name = "PictureBox_Teams_Locations_DB_DLC"
         '
         'Button_Open_Teams_Locations_DB_DLC
@@ -3782,6 +3816,7 @@ Partial Class Options
         Me.Button_Open_Teams_Locations_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Teams_Locations_DB_DLC.Text = "..."
         Me.Button_Open_Teams_Locations_DB_DLC.UseVisualStyleBackColor = True
+        Me.Button_Open_Teams_Locations_DB_DLC.Visible = False
         Me.Button_Open_Teams_Locations_DB_DLC.Name = "Button_Open_Teams_Locations_DB_DLC"
         '
         'CheckBox_AutoLoad_Extra_DLC_Kits_DB
@@ -3817,7 +3852,7 @@ Partial Class Options
         '
         'CheckBox_AutoLoad_Extra_DLC_Balls_DB
         '
-        Me.CheckBox_AutoLoad_Extra_DLC_Balls_DB.Location = New System.Drawing.Point(8, 347)
+        Me.CheckBox_AutoLoad_Extra_DLC_Balls_DB.Location = New System.Drawing.Point(8, 266)
         Me.CheckBox_AutoLoad_Extra_DLC_Balls_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Balls_DB.UseVisualStyleBackColor = True
         Me.CheckBox_AutoLoad_Extra_DLC_Balls_DB.Name = "CheckBox_AutoLoad_Extra_DLC_Balls_DB"
@@ -3838,24 +3873,26 @@ Partial Class Options
         '
         'CheckBox_AutoLoad_Extra_DLC_Boots_DB
         '
-        Me.CheckBox_AutoLoad_Extra_DLC_Boots_DB.Location = New System.Drawing.Point(8, 320)
+        Me.CheckBox_AutoLoad_Extra_DLC_Boots_DB.Location = New System.Drawing.Point(8, 239)
         Me.CheckBox_AutoLoad_Extra_DLC_Boots_DB.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_AutoLoad_Extra_DLC_Boots_DB.UseVisualStyleBackColor = True
         Me.CheckBox_AutoLoad_Extra_DLC_Boots_DB.Name = "CheckBox_AutoLoad_Extra_DLC_Boots_DB"
         '
         'CheckBoxAutoLoad_Locked_Players_Data_DLC
         '
-        Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(8, 428)
+        Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(8, 347)
         Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.Size = New System.Drawing.Size(15, 14)
         Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.UseVisualStyleBackColor = True
+        Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.Visible = False
         Me.CheckBoxAutoLoad_Locked_Players_Data_DLC.Name = "CheckBoxAutoLoad_Locked_Players_Data_DLC"
         '
         'PictureBox_Locked_Players_Data_DLC
         '
         Me.PictureBox_Locked_Players_Data_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Locked_Players_Data_DLC.Location = New System.Drawing.Point(556, 425)
+        Me.PictureBox_Locked_Players_Data_DLC.Location = New System.Drawing.Point(556, 344)
         Me.PictureBox_Locked_Players_Data_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Locked_Players_Data_DLC.TabStop = False
+        Me.PictureBox_Locked_Players_Data_DLC.Visible = False
         Me.PictureBox_Locked_Players_Data_DLC.Name = "PictureBox_Locked_Players_Data_DLC"
         '
         'PictureBox_Players_DB_DLC
@@ -3877,14 +3914,14 @@ Partial Class Options
         'PictureBox_Boots_DB_DLC
         '
         Me.PictureBox_Boots_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Boots_DB_DLC.Location = New System.Drawing.Point(556, 317)
+        Me.PictureBox_Boots_DB_DLC.Location = New System.Drawing.Point(556, 236)
         Me.PictureBox_Boots_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Boots_DB_DLC.TabStop = False
         Me.PictureBox_Boots_DB_DLC.Name = "PictureBox_Boots_DB_DLC"
         '
         'Button_Open_Boots_DB_DLC
         '
-        Me.Button_Open_Boots_DB_DLC.Location = New System.Drawing.Point(490, 317)
+        Me.Button_Open_Boots_DB_DLC.Location = New System.Drawing.Point(490, 236)
         Me.Button_Open_Boots_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Boots_DB_DLC.Text = "..."
         Me.Button_Open_Boots_DB_DLC.UseVisualStyleBackColor = True
@@ -3893,7 +3930,7 @@ Partial Class Options
         'Label67
         '
         Me.Label67.AutoSize = True
-        Me.Label67.Location = New System.Drawing.Point(28, 348)
+        Me.Label67.Location = New System.Drawing.Point(28, 267)
         Me.Label67.Size = New System.Drawing.Size(60, 13)
         Me.Label67.Text = "Balls DB (DLC)"
         Me.Label67.Name = "Label67"
@@ -3901,14 +3938,14 @@ Partial Class Options
         'PictureBox_Balls_DB_DLC
         '
         Me.PictureBox_Balls_DB_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Balls_DB_DLC.Location = New System.Drawing.Point(556, 344)
+        Me.PictureBox_Balls_DB_DLC.Location = New System.Drawing.Point(556, 263)
         Me.PictureBox_Balls_DB_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Balls_DB_DLC.TabStop = False
         Me.PictureBox_Balls_DB_DLC.Name = "PictureBox_Balls_DB_DLC"
         '
         'Button_Open_Balls_DB_DLC
         '
-        Me.Button_Open_Balls_DB_DLC.Location = New System.Drawing.Point(490, 344)
+        Me.Button_Open_Balls_DB_DLC.Location = New System.Drawing.Point(490, 263)
         Me.Button_Open_Balls_DB_DLC.Size = New System.Drawing.Size(60, 23)
         Me.Button_Open_Balls_DB_DLC.Text = "..."
         Me.Button_Open_Balls_DB_DLC.UseVisualStyleBackColor = True
@@ -3917,30 +3954,33 @@ Partial Class Options
         'Label68
         '
         Me.Label68.AutoSize = True
-        Me.Label68.Location = New System.Drawing.Point(28, 456)
+        Me.Label68.Location = New System.Drawing.Point(28, 348)
         Me.Label68.Size = New System.Drawing.Size(60, 13)
         Me.Label68.Text = "Numbers of players data (DLC)"
+        Me.Label68.Visible = False
         Me.Label68.Name = "Label68"
         '
         'CheckBoxAutoLoad_Nb_Players_Data_DLC
         '
-        Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(8, 455)
+        Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(8, 347)
         Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.Size = New System.Drawing.Size(15, 14)
         Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.UseVisualStyleBackColor = True
+        Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.Visible = False
         Me.CheckBoxAutoLoad_Nb_Players_Data_DLC.Name = "CheckBoxAutoLoad_Nb_Players_Data_DLC"
         '
         'BtnLoad_Nb_Players_Data_DLC
         '
-        Me.BtnLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(490, 452)
+        Me.BtnLoad_Nb_Players_Data_DLC.Location = New System.Drawing.Point(490, 344)
         Me.BtnLoad_Nb_Players_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Nb_Players_Data_DLC.Text = "Load"
         Me.BtnLoad_Nb_Players_Data_DLC.UseVisualStyleBackColor = True
+        Me.BtnLoad_Nb_Players_Data_DLC.Visible = False
         Me.BtnLoad_Nb_Players_Data_DLC.Name = "BtnLoad_Nb_Players_Data_DLC"
         '
         'Label69
         '
         Me.Label69.AutoSize = True
-        Me.Label69.Location = New System.Drawing.Point(28, 321)
+        Me.Label69.Location = New System.Drawing.Point(28, 240)
         Me.Label69.Size = New System.Drawing.Size(60, 13)
         Me.Label69.Text = "Boots DB (DLC)"
         Me.Label69.Name = "Label69"
@@ -3948,9 +3988,10 @@ Partial Class Options
         'PictureBox_Nb_Players_Data_DLC
         '
         Me.PictureBox_Nb_Players_Data_DLC.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.PictureBox_Nb_Players_Data_DLC.Location = New System.Drawing.Point(556, 452)
+        Me.PictureBox_Nb_Players_Data_DLC.Location = New System.Drawing.Point(556, 344)
         Me.PictureBox_Nb_Players_Data_DLC.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox_Nb_Players_Data_DLC.TabStop = False
+        Me.PictureBox_Nb_Players_Data_DLC.Visible = False
         Me.PictureBox_Nb_Players_Data_DLC.Name = "PictureBox_Nb_Players_Data_DLC"
         '
         'PictureBox_Formations_DB_DLC
@@ -3972,17 +4013,19 @@ Partial Class Options
         'Label71
         '
         Me.Label71.AutoSize = True
-        Me.Label71.Location = New System.Drawing.Point(28, 429)
+        Me.Label71.Location = New System.Drawing.Point(28, 348)
         Me.Label71.Size = New System.Drawing.Size(60, 13)
         Me.Label71.Text = "Locked Players Data (DLC)"
+        Me.Label71.Visible = False
         Me.Label71.Name = "Label71"
         '
         'BtnLoad_Locked_Players_Data_DLC
         '
-        Me.BtnLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(490, 425)
+        Me.BtnLoad_Locked_Players_Data_DLC.Location = New System.Drawing.Point(490, 344)
         Me.BtnLoad_Locked_Players_Data_DLC.Size = New System.Drawing.Size(60, 23)
         Me.BtnLoad_Locked_Players_Data_DLC.Text = "Load"
         Me.BtnLoad_Locked_Players_Data_DLC.UseVisualStyleBackColor = True
+        Me.BtnLoad_Locked_Players_Data_DLC.Visible = False
         Me.BtnLoad_Locked_Players_Data_DLC.Name = "BtnLoad_Locked_Players_Data_DLC"
         '
         'PictureBox_Teams_Data_DB_DLC
@@ -4066,7 +4109,7 @@ Partial Class Options
         'ShapeContainer2
         '
         Me.ShapeContainer2.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.LineShape2})
-        Me.ShapeContainer2.Location = New System.Drawing.Point(3, 514)
+        Me.ShapeContainer2.Location = New System.Drawing.Point(3, 352)
         Me.ShapeContainer2.Size = New System.Drawing.Size(584, 4)
         Me.ShapeContainer2.TabStop = False
         Me.ShapeContainer2.Name = "ShapeContainer2"

@@ -3484,7 +3484,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ColorDialog1
         '
-        Me.ColorDialog1.Name = "ColorDialog1"
         '
         'GroupControl2
         '
@@ -4122,7 +4121,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ImageList_Nationalities
         '
-        Me.ImageList_Nationalities.Name = "ImageList_Nationalities"
         Me.ImageList_Nationalities.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Nationalities.ImageSize = New System.Drawing.Size(16, 16)
         '
@@ -4310,7 +4308,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Name = "OpenFileDialog1"
         Me.OpenFileDialog1.FileName = ""
         '
         'Label9
@@ -4511,7 +4508,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ImageList_Save
         '
-        Me.ImageList_Save.Name = "ImageList_Save"
         Me.ImageList_Save.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Save.ImageSize = New System.Drawing.Size(16, 16)
         '
@@ -4765,7 +4761,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ImageList_Countries
         '
-        Me.ImageList_Countries.Name = "ImageList_Countries"
         Me.ImageList_Countries.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Countries.ImageSize = New System.Drawing.Size(16, 16)
         '
@@ -5205,7 +5200,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ToolTip1
         '
-        Me.ToolTip1.Name = "ToolTip1"
         Me.ToolTip1.SetToolTip(Me.TextBox_GK_Rating, "GK")
         Me.ToolTip1.SetToolTip(Me.TextBox_SW_Rating, "SW")
         Me.ToolTip1.SetToolTip(Me.TextBox_CB_Rating, "CB")
@@ -5227,7 +5221,6 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ImageListSub_Tab
         '
-        Me.ImageListSub_Tab.Name = "ImageListSub_Tab"
         Me.ImageListSub_Tab.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageListSub_Tab.ImageSize = New System.Drawing.Size(16, 16)
         '

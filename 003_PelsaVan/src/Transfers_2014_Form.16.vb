@@ -142,11 +142,11 @@ Partial Public Class Transfers_2014_Form
                         TextBox165.Enabled = True
 
                         ' A linked slot is 1-based and is moved into the game's range. Below
-                        ' NB_Faces it starts at First_Face_Slot_2013, otherwise at
+                        ' NB_Faces_2013 it starts at First_Face_Slot_2013, otherwise at
                         ' First_ExtraFace_Slot_2013. For example, FaceSlot 5 with a first slot of
                         ' 100 gives 104. An unlinked slot is shown as stored.
                         If Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("LinkingFace") = True Then
-                            If CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) < NB_Faces Then
+                            If CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) < NB_Faces_2013 Then
                                 FaceSlot_WE = CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) + First_Face_Slot_2013 - 1
                             Else
                                 FaceSlot_WE = CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) + First_ExtraFace_Slot_2013 - 1
@@ -157,8 +157,8 @@ Partial Public Class Transfers_2014_Form
 
                         If Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("LinkingHair") = True Then
                             ' The hair base is chosen by comparing FaceSlot, not HairSlot, with
-                            ' NB_Faces, so hair moves to the extra range whenever the face does.
-                            If CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) < NB_Faces Then
+                            ' NB_Faces_2013, so hair moves to the extra range whenever the face does.
+                            If CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("FaceSlot")) < NB_Faces_2013 Then
                                 HairSlot_WE = CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("HairSlot")) + First_Hair_Slot_2013 - 1
                             Else
                                 HairSlot_WE = CInt(Main_Form.Table_Players_2013_OF2.Rows(Index_Player)("HairSlot")) + First_ExtraHair_Slot_2013 - 1

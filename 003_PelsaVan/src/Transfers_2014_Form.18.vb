@@ -248,7 +248,7 @@ Partial Public Class Transfers_2014_Form
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("Nom") = ""
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("IDJoueur") = 0
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("Index") = 0
-                                Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("N°") = ""
+                                Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("N°") = 255
 
                             End If
 
@@ -328,7 +328,7 @@ Partial Public Class Transfers_2014_Form
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("Nom") = ""
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("IDJoueur") = 0
                                 Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("Index") = 0
-                                Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("N°") = ""
+                                Main_Form.TableFormationTmp2_2014.Rows(TeamDragIndex).Item("N°") = 255
 
                             End If
                         End If
