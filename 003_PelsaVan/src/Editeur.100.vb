@@ -169,7 +169,7 @@ Partial Public Class Editeur
 
         Load_Teams_DB_Datas_2013()
 
-        Parametres_Generaux.Teams_Form.Lire_DB_Teams_Manager_2013()
+        Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
 
         ' Banners are parsed after the team DB is read, because they are written into DtTeam rows.
         Load_DB_Teams_Banners()
@@ -333,7 +333,7 @@ Partial Public Class Editeur
 
             'Lire banners
 
-            PictureBoxBanner.BackgroundImage = Image.FromStream(Lire_Image_Kits2(Banners_Subfile))
+            PictureBoxBanner.BackgroundImage = Image.FromStream(Decode_Image(Banners_Subfile))
 
 
         End If

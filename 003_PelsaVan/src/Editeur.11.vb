@@ -18,7 +18,7 @@ Partial Public Class Editeur
     Friend WithEvents ChangeGameOFVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Chargement du formulaire"
-    Private Sub Editeur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Editeur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Registered before any loading step so the handler is already in place if one of the
         ' steps below fails.
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MyHandler

@@ -349,7 +349,7 @@ Partial Class Editeur
                     If AutoLoad_Teams_Data_DB Then
                         If ExistFile(Path_Teams_Data_DB_2013) Then
                             Teams_DB_Datas_2013.Load_Teams_DB_Datas_2013()
-                            Teams_Form.Lire_DB_Teams_Manager_2013()
+                            Teams_DB_Datas_2013.Lire_DB_Teams_Manager_2013()
                             Load_DB_Teams_Banners()
                             CheckBox140.Checked = True
                             CheckBox141.Checked = True

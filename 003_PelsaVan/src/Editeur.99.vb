@@ -78,7 +78,7 @@ Partial Public Class Editeur
 
             System.Buffer.BlockCopy(Number_bin_Unz, Away_Face_Offset, Number_Subfile, 0, Home_Face_Length)
 
-            PictureBoxNumbers.BackgroundImage = Image.FromStream(Lire_Image_Kits2(Number_Subfile))
+            PictureBoxNumbers.BackgroundImage = Image.FromStream(Decode_Image(Number_Subfile))
 
 
         End If

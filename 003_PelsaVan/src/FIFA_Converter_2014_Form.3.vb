@@ -15,7 +15,7 @@ Partial Public Class FIFA_Converter_2014_Form
 #End Region
 
 #Region "Operations sur Joueurs"
-    Private Sub ComboPosEnreg_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboPosEnreg_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboPosEnreg.SelectedIndexChanged
         ' The match is on the displayed text, not the index. A code with no case here leaves the
         ' previous picture in place. The file is read as Ressources\Positions\Position_<code>.png
         ' under the start-up folder. If it is absent, Image.FromFile throws FileNotFoundException,
@@ -51,7 +51,7 @@ Partial Public Class FIFA_Converter_2014_Form
 
     End Sub
 
-    Private Sub ToolStripTextRecherche_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ToolStripTextRecherche_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextRecherche.KeyUp
         ' The surname search runs only when index 0 is selected in the mode combo.
         Select Case ToolStripComboBox_Search_Mode.SelectedIndex
             Case 0
@@ -99,7 +99,7 @@ Partial Public Class FIFA_Converter_2014_Form
     End Sub
 
     'Valeurs des compétences
-    Private Sub NUD_Attacking_Prowess_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Attacking_Prowess_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Attacking_Prowess.ValueChanged
         ' The decimal control value falls into bands: 0 to 39 is stored as 40, 40 to 74 is kept on
         ' white, then GreenYellow up to 79, Yellow up to 89, Orange up to 94 and Red up to 99. For
         ' example, 25 stores 40 on white, 77 stores 77 on GreenYellow and 92 stores 92 on Orange.
@@ -130,7 +130,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Ball_Control_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Ball_Control_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Ball_Control.ValueChanged
         ' Same bands and colours as Attacking_Prowess: 10 stores 40 on white, 85 stores 85 on
         ' Yellow.
         Select Case Me.NUD_Ball_Control.Value
@@ -156,7 +156,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Dribbling_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Dribbling_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Dribbling.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Dribbling.Value
@@ -182,7 +182,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Low_Pass_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Low_Pass_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Low_Pass.ValueChanged
         ' Same bands as Attacking_Prowess: 96 stores 96 on Red, 60 stores 60 on white.
         Select Case Me.NUD_Low_Pass.Value
             Case 0 To 39
@@ -207,7 +207,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Lofted_Pass_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Lofted_Pass_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Lofted_Pass.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Lofted_Pass.Value
@@ -233,7 +233,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Finishing_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Finishing_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Finishing.ValueChanged
         ' Same bands as Attacking_Prowess: 75 is the first value shown GreenYellow, and 74 stays
         ' white.
         Select Case Me.NUD_Finishing.Value
@@ -259,7 +259,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Place_Kicking_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Place_Kicking_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Place_Kicking.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Place_Kicking.Value
@@ -285,7 +285,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Controlled_Spin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Controlled_Spin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Controlled_Spin.ValueChanged
         ' Same bands as Attacking_Prowess: 90 is the first value shown Orange, and 89 stays
         ' Yellow.
         Select Case Me.NUD_Controlled_Spin.Value
@@ -311,7 +311,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Header_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Header_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Header.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Header.Value
@@ -337,7 +337,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Defensive_Prowess_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Defensive_Prowess_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Defensive_Prowess.ValueChanged
         ' Same bands as Attacking_Prowess: 39 stores 40, and 40 stores 40 as well, both on white.
         Select Case Me.NUD_Defensive_Prowess.Value
             Case 0 To 39
@@ -362,7 +362,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Ball_Winning_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Ball_Winning_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Ball_Winning.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Ball_Winning.Value
@@ -388,7 +388,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Kicking_Power_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Kicking_Power_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Kicking_Power.ValueChanged
         ' Same bands as Attacking_Prowess: 95 is the first value shown Red.
         Select Case Me.NUD_Kicking_Power.Value
             Case 0 To 39
@@ -413,7 +413,7 @@ Partial Public Class FIFA_Converter_2014_Form
         Me.Afficher_Radar()
     End Sub
 
-    Private Sub NUD_Speed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NUD_Speed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Speed.ValueChanged
         ' Same bands as Attacking_Prowess. Anything below 40 is stored as 40, and a value over 99
         ' changes nothing.
         Select Case Me.NUD_Speed.Value

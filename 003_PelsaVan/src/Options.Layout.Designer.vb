@@ -1139,7 +1139,7 @@ Partial Class Options
         Me.Label12.AutoSize = True
         Me.Label12.Location = New System.Drawing.Point(28, 105)
         Me.Label12.Size = New System.Drawing.Size(60, 13)
-        Me.Label12.Text = "StadiumsMap"
+        Me.Label12.Text = "Stadiums map"
         Me.Label12.Name = "Label12"
         '
         'PictureBoxBallsMap
@@ -1155,7 +1155,7 @@ Partial Class Options
         Me.Label13.AutoSize = True
         Me.Label13.Location = New System.Drawing.Point(28, 78)
         Me.Label13.Size = New System.Drawing.Size(60, 13)
-        Me.Label13.Text = "BallsMap"
+        Me.Label13.Text = "Balls map"
         Me.Label13.Name = "Label13"
         '
         'PictureBoxBootsMap
@@ -1179,7 +1179,7 @@ Partial Class Options
         Me.Label14.AutoSize = True
         Me.Label14.Location = New System.Drawing.Point(28, 51)
         Me.Label14.Size = New System.Drawing.Size(60, 13)
-        Me.Label14.Text = "BootsMap"
+        Me.Label14.Text = "Boots map"
         Me.Label14.Name = "Label14"
         '
         'Label15
@@ -1187,7 +1187,7 @@ Partial Class Options
         Me.Label15.AutoSize = True
         Me.Label15.Location = New System.Drawing.Point(28, 24)
         Me.Label15.Size = New System.Drawing.Size(60, 13)
-        Me.Label15.Text = "FacesMap"
+        Me.Label15.Text = "Faces map"
         Me.Label15.Name = "Label15"
         '
         'Button_Open_Teams_Data_DB
@@ -1224,7 +1224,7 @@ Partial Class Options
         Me.Label19.AutoSize = True
         Me.Label19.Location = New System.Drawing.Point(28, 132)
         Me.Label19.Size = New System.Drawing.Size(60, 13)
-        Me.Label19.Text = "UniMap"
+        Me.Label19.Text = "Uni map"
         Me.Label19.Name = "Label19"
         '
         'PictureBox2

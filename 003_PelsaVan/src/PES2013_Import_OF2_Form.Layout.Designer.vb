@@ -771,7 +771,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPoids
         '
-        Me.NUDPoids.Location = New System.Drawing.Point(124, 234)
+        Me.NUDPoids.Location = New System.Drawing.Point(144, 234)
         Me.NUDPoids.Name = "NUDPoids"
         Me.NUDPoids.Size = New System.Drawing.Size(55, 20)
         Me.NUDPoids.TabIndex = 0
@@ -780,7 +780,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDAge
         '
-        Me.NUDAge.Location = New System.Drawing.Point(124, 208)
+        Me.NUDAge.Location = New System.Drawing.Point(144, 208)
         Me.NUDAge.Name = "NUDAge"
         Me.NUDAge.Size = New System.Drawing.Size(55, 20)
         Me.NUDAge.TabIndex = 1
@@ -789,7 +789,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDSpacing
         '
-        Me.NUDSpacing.Location = New System.Drawing.Point(366, 128)
+        Me.NUDSpacing.Location = New System.Drawing.Point(406, 128)
         Me.NUDSpacing.Name = "NUDSpacing"
         Me.NUDSpacing.Size = New System.Drawing.Size(55, 20)
         Me.NUDSpacing.TabIndex = 2
@@ -800,13 +800,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label55.Location = New System.Drawing.Point(8, 260)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(110, 20)
+        Me.Label55.Size = New System.Drawing.Size(130, 20)
         Me.Label55.TabIndex = 3
         Me.Label55.Text = "Stronger foot"
         '
         'TextProgres
         '
-        Me.TextProgres.Location = New System.Drawing.Point(124, 287)
+        Me.TextProgres.Location = New System.Drawing.Point(144, 287)
         Me.TextProgres.Name = "TextProgres"
         Me.TextProgres.Size = New System.Drawing.Size(75, 20)
         Me.TextProgres.TabIndex = 4
@@ -814,7 +814,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ComboPiedFort
         '
-        Me.ComboPiedFort.Location = New System.Drawing.Point(124, 260)
+        Me.ComboPiedFort.Location = New System.Drawing.Point(144, 260)
         Me.ComboPiedFort.Name = "ComboPiedFort"
         Me.ComboPiedFort.Size = New System.Drawing.Size(75, 21)
         Me.ComboPiedFort.TabIndex = 5
@@ -824,15 +824,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label42.Location = New System.Drawing.Point(8, 234)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(110, 20)
+        Me.Label42.Size = New System.Drawing.Size(130, 20)
         Me.Label42.TabIndex = 6
         Me.Label42.Text = "Weight"
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(185, 208)
+        Me.Label36.Location = New System.Drawing.Point(205, 208)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(110, 20)
+        Me.Label36.Size = New System.Drawing.Size(130, 20)
         Me.Label36.TabIndex = 7
         Me.Label36.Text = "Height"
         '
@@ -840,21 +840,21 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label35.Location = New System.Drawing.Point(8, 208)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(110, 20)
+        Me.Label35.Size = New System.Drawing.Size(130, 20)
         Me.Label35.TabIndex = 8
         Me.Label35.Text = "Age"
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(205, 24)
+        Me.Label8.Location = New System.Drawing.Point(225, 24)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(110, 20)
+        Me.Label8.Size = New System.Drawing.Size(130, 20)
         Me.Label8.TabIndex = 9
         Me.Label8.Text = "Player type"
         '
         'TextNomDos
         '
-        Me.TextNomDos.Location = New System.Drawing.Point(124, 128)
+        Me.TextNomDos.Location = New System.Drawing.Point(144, 128)
         Me.TextNomDos.Name = "TextNomDos"
         Me.TextNomDos.Size = New System.Drawing.Size(120, 20)
         Me.TextNomDos.TabIndex = 10
@@ -863,7 +863,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label7.Location = New System.Drawing.Point(8, 181)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(110, 20)
+        Me.Label7.Size = New System.Drawing.Size(130, 20)
         Me.Label7.TabIndex = 11
         Me.Label7.Text = "Nationality"
         '
@@ -871,21 +871,21 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label5.Location = New System.Drawing.Point(8, 154)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(110, 20)
+        Me.Label5.Size = New System.Drawing.Size(130, 20)
         Me.Label5.TabIndex = 12
         Me.Label5.Text = "Callname"
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(250, 128)
+        Me.Label4.Location = New System.Drawing.Point(270, 128)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(110, 20)
+        Me.Label4.Size = New System.Drawing.Size(130, 20)
         Me.Label4.TabIndex = 13
         Me.Label4.Text = "Letter spacing"
         '
         'TextNom
         '
-        Me.TextNom.Location = New System.Drawing.Point(124, 76)
+        Me.TextNom.Location = New System.Drawing.Point(144, 76)
         Me.TextNom.Name = "TextNom"
         Me.TextNom.Size = New System.Drawing.Size(250, 20)
         Me.TextNom.TabIndex = 14
@@ -894,7 +894,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label2.Location = New System.Drawing.Point(8, 128)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(110, 20)
+        Me.Label2.Size = New System.Drawing.Size(130, 20)
         Me.Label2.TabIndex = 15
         Me.Label2.Text = "Shirt name"
         '
@@ -902,7 +902,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1.Location = New System.Drawing.Point(8, 76)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(110, 20)
+        Me.Label1.Size = New System.Drawing.Size(130, 20)
         Me.Label1.TabIndex = 16
         Me.Label1.Text = "Name"
         '
@@ -916,7 +916,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPrecisionTir
         '
-        Me.NUDPrecisionTir.Location = New System.Drawing.Point(124, 102)
+        Me.NUDPrecisionTir.Location = New System.Drawing.Point(144, 102)
         Me.NUDPrecisionTir.Name = "NUDPrecisionTir"
         Me.NUDPrecisionTir.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrecisionTir.TabIndex = 0
@@ -925,7 +925,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDVtPasseLongue
         '
-        Me.NUDVtPasseLongue.Location = New System.Drawing.Point(301, 76)
+        Me.NUDVtPasseLongue.Location = New System.Drawing.Point(341, 76)
         Me.NUDVtPasseLongue.Name = "NUDVtPasseLongue"
         Me.NUDVtPasseLongue.Size = New System.Drawing.Size(55, 20)
         Me.NUDVtPasseLongue.TabIndex = 1
@@ -934,7 +934,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDJeuEquipe
         '
-        Me.NUDJeuEquipe.Location = New System.Drawing.Point(124, 50)
+        Me.NUDJeuEquipe.Location = New System.Drawing.Point(144, 50)
         Me.NUDJeuEquipe.Name = "NUDJeuEquipe"
         Me.NUDJeuEquipe.Size = New System.Drawing.Size(55, 20)
         Me.NUDJeuEquipe.TabIndex = 0
@@ -943,7 +943,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDTechniqueGardien
         '
-        Me.NUDTechniqueGardien.Location = New System.Drawing.Point(124, 154)
+        Me.NUDTechniqueGardien.Location = New System.Drawing.Point(144, 154)
         Me.NUDTechniqueGardien.Name = "NUDTechniqueGardien"
         Me.NUDTechniqueGardien.Size = New System.Drawing.Size(55, 20)
         Me.NUDTechniqueGardien.TabIndex = 2
@@ -952,7 +952,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDMental
         '
-        Me.NUDMental.Location = New System.Drawing.Point(124, 24)
+        Me.NUDMental.Location = New System.Drawing.Point(144, 24)
         Me.NUDMental.Name = "NUDMental"
         Me.NUDMental.Size = New System.Drawing.Size(55, 20)
         Me.NUDMental.TabIndex = 1
@@ -961,7 +961,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUD_Attack_Resistance
         '
-        Me.NUD_Attack_Resistance.Location = New System.Drawing.Point(124, 76)
+        Me.NUD_Attack_Resistance.Location = New System.Drawing.Point(144, 76)
         Me.NUD_Attack_Resistance.Name = "NUD_Attack_Resistance"
         Me.NUD_Attack_Resistance.Size = New System.Drawing.Size(55, 20)
         Me.NUD_Attack_Resistance.TabIndex = 0
@@ -970,7 +970,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDTechnique
         '
-        Me.NUDTechnique.Location = New System.Drawing.Point(301, 128)
+        Me.NUDTechnique.Location = New System.Drawing.Point(341, 128)
         Me.NUDTechnique.Name = "NUDTechnique"
         Me.NUDTechnique.Size = New System.Drawing.Size(55, 20)
         Me.NUDTechnique.TabIndex = 3
@@ -979,7 +979,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDetente
         '
-        Me.NUDDetente.Location = New System.Drawing.Point(124, 102)
+        Me.NUDDetente.Location = New System.Drawing.Point(144, 102)
         Me.NUDDetente.Name = "NUDDetente"
         Me.NUDDetente.Size = New System.Drawing.Size(55, 20)
         Me.NUDDetente.TabIndex = 0
@@ -988,7 +988,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDTete
         '
-        Me.NUDTete.Location = New System.Drawing.Point(124, 24)
+        Me.NUDTete.Location = New System.Drawing.Point(144, 24)
         Me.NUDTete.Name = "NUDTete"
         Me.NUDTete.Size = New System.Drawing.Size(55, 20)
         Me.NUDTete.TabIndex = 4
@@ -997,7 +997,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDEffet
         '
-        Me.NUDEffet.Location = New System.Drawing.Point(124, 128)
+        Me.NUDEffet.Location = New System.Drawing.Point(144, 128)
         Me.NUDEffet.Name = "NUDEffet"
         Me.NUDEffet.Size = New System.Drawing.Size(55, 20)
         Me.NUDEffet.TabIndex = 5
@@ -1006,7 +1006,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPrecisionCF
         '
-        Me.NUDPrecisionCF.Location = New System.Drawing.Point(301, 102)
+        Me.NUDPrecisionCF.Location = New System.Drawing.Point(341, 102)
         Me.NUDPrecisionCF.Name = "NUDPrecisionCF"
         Me.NUDPrecisionCF.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrecisionCF.TabIndex = 6
@@ -1015,7 +1015,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPuissanceTir
         '
-        Me.NUDPuissanceTir.Location = New System.Drawing.Point(124, 76)
+        Me.NUDPuissanceTir.Location = New System.Drawing.Point(144, 76)
         Me.NUDPuissanceTir.Name = "NUDPuissanceTir"
         Me.NUDPuissanceTir.Size = New System.Drawing.Size(55, 20)
         Me.NUDPuissanceTir.TabIndex = 1
@@ -1024,7 +1024,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDAttaque
         '
-        Me.NUDAttaque.Location = New System.Drawing.Point(124, 24)
+        Me.NUDAttaque.Location = New System.Drawing.Point(144, 24)
         Me.NUDAttaque.Name = "NUDAttaque"
         Me.NUDAttaque.Size = New System.Drawing.Size(55, 20)
         Me.NUDAttaque.TabIndex = 1
@@ -1033,7 +1033,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPrPasseLongue
         '
-        Me.NUDPrPasseLongue.Location = New System.Drawing.Point(124, 76)
+        Me.NUDPrPasseLongue.Location = New System.Drawing.Point(144, 76)
         Me.NUDPrPasseLongue.Name = "NUDPrPasseLongue"
         Me.NUDPrPasseLongue.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrPasseLongue.TabIndex = 7
@@ -1042,7 +1042,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDVtPasseCourte
         '
-        Me.NUDVtPasseCourte.Location = New System.Drawing.Point(301, 50)
+        Me.NUDVtPasseCourte.Location = New System.Drawing.Point(341, 50)
         Me.NUDVtPasseCourte.Name = "NUDVtPasseCourte"
         Me.NUDVtPasseCourte.Size = New System.Drawing.Size(55, 20)
         Me.NUDVtPasseCourte.TabIndex = 8
@@ -1051,7 +1051,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPrPasseCourte
         '
-        Me.NUDPrPasseCourte.Location = New System.Drawing.Point(124, 50)
+        Me.NUDPrPasseCourte.Location = New System.Drawing.Point(144, 50)
         Me.NUDPrPasseCourte.Name = "NUDPrPasseCourte"
         Me.NUDPrPasseCourte.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrPasseCourte.TabIndex = 9
@@ -1060,7 +1060,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDVtDribble
         '
-        Me.NUDVtDribble.Location = New System.Drawing.Point(124, 76)
+        Me.NUDVtDribble.Location = New System.Drawing.Point(144, 76)
         Me.NUDVtDribble.Name = "NUDVtDribble"
         Me.NUDVtDribble.Size = New System.Drawing.Size(55, 20)
         Me.NUDVtDribble.TabIndex = 0
@@ -1069,7 +1069,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDPrDribble
         '
-        Me.NUDPrDribble.Location = New System.Drawing.Point(301, 24)
+        Me.NUDPrDribble.Location = New System.Drawing.Point(341, 24)
         Me.NUDPrDribble.Name = "NUDPrDribble"
         Me.NUDPrDribble.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrDribble.TabIndex = 10
@@ -1078,7 +1078,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDAgilite
         '
-        Me.NUDAgilite.Location = New System.Drawing.Point(124, 50)
+        Me.NUDAgilite.Location = New System.Drawing.Point(144, 50)
         Me.NUDAgilite.Name = "NUDAgilite"
         Me.NUDAgilite.Size = New System.Drawing.Size(55, 20)
         Me.NUDAgilite.TabIndex = 1
@@ -1087,7 +1087,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDReaction
         '
-        Me.NUDReaction.Location = New System.Drawing.Point(124, 24)
+        Me.NUDReaction.Location = New System.Drawing.Point(144, 24)
         Me.NUDReaction.Name = "NUDReaction"
         Me.NUDReaction.Size = New System.Drawing.Size(55, 20)
         Me.NUDReaction.TabIndex = 2
@@ -1096,7 +1096,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUD_Defence_Resistance
         '
-        Me.NUD_Defence_Resistance.Location = New System.Drawing.Point(124, 102)
+        Me.NUD_Defence_Resistance.Location = New System.Drawing.Point(144, 102)
         Me.NUD_Defence_Resistance.Name = "NUD_Defence_Resistance"
         Me.NUD_Defence_Resistance.Size = New System.Drawing.Size(55, 20)
         Me.NUD_Defence_Resistance.TabIndex = 2
@@ -1105,7 +1105,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDVitesseMaximum
         '
-        Me.NUDVitesseMaximum.Location = New System.Drawing.Point(124, 102)
+        Me.NUDVitesseMaximum.Location = New System.Drawing.Point(144, 102)
         Me.NUDVitesseMaximum.Name = "NUDVitesseMaximum"
         Me.NUDVitesseMaximum.Size = New System.Drawing.Size(55, 20)
         Me.NUDVitesseMaximum.TabIndex = 3
@@ -1114,7 +1114,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDConditionPhysique
         '
-        Me.NUDConditionPhysique.Location = New System.Drawing.Point(124, 50)
+        Me.NUDConditionPhysique.Location = New System.Drawing.Point(144, 50)
         Me.NUDConditionPhysique.Name = "NUDConditionPhysique"
         Me.NUDConditionPhysique.Size = New System.Drawing.Size(55, 20)
         Me.NUDConditionPhysique.TabIndex = 2
@@ -1123,7 +1123,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDEquilibre
         '
-        Me.NUDEquilibre.Location = New System.Drawing.Point(124, 24)
+        Me.NUDEquilibre.Location = New System.Drawing.Point(144, 24)
         Me.NUDEquilibre.Name = "NUDEquilibre"
         Me.NUDEquilibre.Size = New System.Drawing.Size(55, 20)
         Me.NUDEquilibre.TabIndex = 3
@@ -1132,7 +1132,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDefense
         '
-        Me.NUDDefense.Location = New System.Drawing.Point(124, 50)
+        Me.NUDDefense.Location = New System.Drawing.Point(144, 50)
         Me.NUDDefense.Name = "NUDDefense"
         Me.NUDDefense.Size = New System.Drawing.Size(55, 20)
         Me.NUDDefense.TabIndex = 3
@@ -1143,7 +1143,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label37.Location = New System.Drawing.Point(8, 24)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(110, 20)
+        Me.Label37.Size = New System.Drawing.Size(130, 20)
         Me.Label37.TabIndex = 4
         Me.Label37.Text = "Attack"
         '
@@ -1151,7 +1151,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label38.Location = New System.Drawing.Point(8, 50)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(110, 20)
+        Me.Label38.Size = New System.Drawing.Size(130, 20)
         Me.Label38.TabIndex = 5
         Me.Label38.Text = "Defence"
         '
@@ -1159,7 +1159,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label32.Location = New System.Drawing.Point(8, 24)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(110, 20)
+        Me.Label32.Size = New System.Drawing.Size(130, 20)
         Me.Label32.TabIndex = 4
         Me.Label32.Text = "Responsiveness"
         '
@@ -1167,7 +1167,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label33.Location = New System.Drawing.Point(8, 50)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(110, 20)
+        Me.Label33.Size = New System.Drawing.Size(130, 20)
         Me.Label33.TabIndex = 5
         Me.Label33.Text = "Explosive power"
         '
@@ -1175,7 +1175,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label34.Location = New System.Drawing.Point(8, 76)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(110, 20)
+        Me.Label34.Size = New System.Drawing.Size(130, 20)
         Me.Label34.TabIndex = 6
         Me.Label34.Text = "Dribble speed"
         '
@@ -1183,7 +1183,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label29.Location = New System.Drawing.Point(8, 102)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(110, 20)
+        Me.Label29.Size = New System.Drawing.Size(130, 20)
         Me.Label29.TabIndex = 7
         Me.Label29.Text = "Top speed"
         '
@@ -1191,7 +1191,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label30.Location = New System.Drawing.Point(8, 102)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(110, 20)
+        Me.Label30.Size = New System.Drawing.Size(130, 20)
         Me.Label30.TabIndex = 6
         Me.Label30.Text = "Defence resistance"
         '
@@ -1199,7 +1199,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label31.Location = New System.Drawing.Point(8, 24)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(110, 20)
+        Me.Label31.Size = New System.Drawing.Size(130, 20)
         Me.Label31.TabIndex = 4
         Me.Label31.Text = "Body balance"
         '
@@ -1207,7 +1207,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label19.Location = New System.Drawing.Point(8, 50)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(110, 20)
+        Me.Label19.Size = New System.Drawing.Size(130, 20)
         Me.Label19.TabIndex = 5
         Me.Label19.Text = "Stamina"
         '
@@ -1215,7 +1215,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label20.Location = New System.Drawing.Point(8, 76)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(110, 20)
+        Me.Label20.Size = New System.Drawing.Size(130, 20)
         Me.Label20.TabIndex = 6
         Me.Label20.Text = "Kicking power"
         '
@@ -1223,7 +1223,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label21.Location = New System.Drawing.Point(8, 102)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(110, 20)
+        Me.Label21.Size = New System.Drawing.Size(130, 20)
         Me.Label21.TabIndex = 7
         Me.Label21.Text = "Jump"
         '
@@ -1231,7 +1231,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label22.Location = New System.Drawing.Point(8, 24)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(110, 20)
+        Me.Label22.Size = New System.Drawing.Size(130, 20)
         Me.Label22.TabIndex = 2
         Me.Label22.Text = "Mentality"
         '
@@ -1239,7 +1239,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label23.Location = New System.Drawing.Point(8, 50)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(110, 20)
+        Me.Label23.Size = New System.Drawing.Size(130, 20)
         Me.Label23.TabIndex = 3
         Me.Label23.Text = "Teamwork"
         '
@@ -1247,7 +1247,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label24.Location = New System.Drawing.Point(8, 76)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(110, 20)
+        Me.Label24.Size = New System.Drawing.Size(130, 20)
         Me.Label24.TabIndex = 7
         Me.Label24.Text = "Attack resistance"
         '
@@ -1255,15 +1255,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label26.Location = New System.Drawing.Point(8, 24)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(110, 20)
+        Me.Label26.Size = New System.Drawing.Size(130, 20)
         Me.Label26.TabIndex = 11
         Me.Label26.Text = "Header accuracy"
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(185, 24)
+        Me.Label14.Location = New System.Drawing.Point(205, 24)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(110, 20)
+        Me.Label14.Size = New System.Drawing.Size(130, 20)
         Me.Label14.TabIndex = 12
         Me.Label14.Text = "Dribble accuracy"
         '
@@ -1271,15 +1271,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label15.Location = New System.Drawing.Point(8, 50)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(110, 20)
+        Me.Label15.Size = New System.Drawing.Size(130, 20)
         Me.Label15.TabIndex = 13
         Me.Label15.Text = "Short pass accuracy"
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(185, 50)
+        Me.Label16.Location = New System.Drawing.Point(205, 50)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(110, 20)
+        Me.Label16.Size = New System.Drawing.Size(130, 20)
         Me.Label16.TabIndex = 14
         Me.Label16.Text = "Short pass speed"
         '
@@ -1287,15 +1287,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label17.Location = New System.Drawing.Point(8, 76)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(110, 20)
+        Me.Label17.Size = New System.Drawing.Size(130, 20)
         Me.Label17.TabIndex = 15
         Me.Label17.Text = "Long pass accuracy"
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(185, 76)
+        Me.Label18.Location = New System.Drawing.Point(205, 76)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(110, 20)
+        Me.Label18.Size = New System.Drawing.Size(130, 20)
         Me.Label18.TabIndex = 16
         Me.Label18.Text = "Long pass speed"
         '
@@ -1303,15 +1303,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label13.Location = New System.Drawing.Point(8, 102)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(110, 20)
+        Me.Label13.Size = New System.Drawing.Size(130, 20)
         Me.Label13.TabIndex = 17
         Me.Label13.Text = "Shot accuracy"
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(185, 102)
+        Me.Label12.Location = New System.Drawing.Point(205, 102)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(110, 20)
+        Me.Label12.Size = New System.Drawing.Size(130, 20)
         Me.Label12.TabIndex = 18
         Me.Label12.Text = "Place kicking"
         '
@@ -1319,15 +1319,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label11.Location = New System.Drawing.Point(8, 128)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(110, 20)
+        Me.Label11.Size = New System.Drawing.Size(130, 20)
         Me.Label11.TabIndex = 19
         Me.Label11.Text = "Swerve"
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(185, 128)
+        Me.Label10.Location = New System.Drawing.Point(205, 128)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(110, 20)
+        Me.Label10.Size = New System.Drawing.Size(130, 20)
         Me.Label10.TabIndex = 20
         Me.Label10.Text = "Ball control"
         '
@@ -1335,7 +1335,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label6.Location = New System.Drawing.Point(8, 154)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(110, 20)
+        Me.Label6.Size = New System.Drawing.Size(130, 20)
         Me.Label6.TabIndex = 21
         Me.Label6.Text = "Goalkeeping skills"
         '
@@ -1345,7 +1345,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabControl14.Controls.Add(Me.TabPage77)
         Me.TabControl14.Location = New System.Drawing.Point(6, 6)
         Me.TabControl14.Name = "TabControl14"
-        Me.TabControl14.Size = New System.Drawing.Size(1126, 383)
+        Me.TabControl14.Size = New System.Drawing.Size(1246, 383)
         Me.TabControl14.TabIndex = 0
         '
         'TabPage69
@@ -1357,7 +1357,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage69.Controls.Add(Me.GroupBox181)
         Me.TabPage69.Location = New System.Drawing.Point(4, 22)
         Me.TabPage69.Name = "TabPage69"
-        Me.TabPage69.Size = New System.Drawing.Size(1118, 357)
+        Me.TabPage69.Size = New System.Drawing.Size(1238, 357)
+        Me.TabPage69.Text = "Body and head"
         Me.TabPage69.UseVisualStyleBackColor = True
         '
         'GroupBox97
@@ -1384,20 +1385,21 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox97.Controls.Add(Me.NUDLegL)
         Me.GroupBox97.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox97.Name = "GroupBox97"
-        Me.GroupBox97.Size = New System.Drawing.Size(370, 154)
+        Me.GroupBox97.Size = New System.Drawing.Size(410, 154)
         Me.GroupBox97.TabIndex = 0
+        Me.GroupBox97.Text = "Body"
         '
         'Label414
         '
-        Me.Label414.Location = New System.Drawing.Point(185, 124)
+        Me.Label414.Location = New System.Drawing.Point(205, 124)
         Me.Label414.Name = "Label414"
-        Me.Label414.Size = New System.Drawing.Size(110, 20)
+        Me.Label414.Size = New System.Drawing.Size(130, 20)
         Me.Label414.TabIndex = 0
         Me.Label414.Text = "Leg length"
         '
         'NUDLegL
         '
-        Me.NUDLegL.Location = New System.Drawing.Point(301, 124)
+        Me.NUDLegL.Location = New System.Drawing.Point(341, 124)
         Me.NUDLegL.Name = "NUDLegL"
         Me.NUDLegL.Size = New System.Drawing.Size(55, 20)
         Me.NUDLegL.TabIndex = 1
@@ -1408,13 +1410,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label415.Location = New System.Drawing.Point(8, 124)
         Me.Label415.Name = "Label415"
-        Me.Label415.Size = New System.Drawing.Size(110, 20)
+        Me.Label415.Size = New System.Drawing.Size(130, 20)
         Me.Label415.TabIndex = 2
         Me.Label415.Text = "Calf"
         '
         'NUDCalf
         '
-        Me.NUDCalf.Location = New System.Drawing.Point(124, 124)
+        Me.NUDCalf.Location = New System.Drawing.Point(144, 124)
         Me.NUDCalf.Name = "NUDCalf"
         Me.NUDCalf.Size = New System.Drawing.Size(55, 20)
         Me.NUDCalf.TabIndex = 3
@@ -1423,15 +1425,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label416
         '
-        Me.Label416.Location = New System.Drawing.Point(185, 98)
+        Me.Label416.Location = New System.Drawing.Point(205, 98)
         Me.Label416.Name = "Label416"
-        Me.Label416.Size = New System.Drawing.Size(110, 20)
+        Me.Label416.Size = New System.Drawing.Size(130, 20)
         Me.Label416.TabIndex = 4
         Me.Label416.Text = "Leg circumference"
         '
         'NUDLegC
         '
-        Me.NUDLegC.Location = New System.Drawing.Point(301, 98)
+        Me.NUDLegC.Location = New System.Drawing.Point(341, 98)
         Me.NUDLegC.Name = "NUDLegC"
         Me.NUDLegC.Size = New System.Drawing.Size(55, 20)
         Me.NUDLegC.TabIndex = 5
@@ -1442,13 +1444,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label417.Location = New System.Drawing.Point(8, 98)
         Me.Label417.Name = "Label417"
-        Me.Label417.Size = New System.Drawing.Size(110, 20)
+        Me.Label417.Size = New System.Drawing.Size(130, 20)
         Me.Label417.TabIndex = 6
         Me.Label417.Text = "Arm"
         '
         'NUDArm
         '
-        Me.NUDArm.Location = New System.Drawing.Point(124, 98)
+        Me.NUDArm.Location = New System.Drawing.Point(144, 98)
         Me.NUDArm.Name = "NUDArm"
         Me.NUDArm.Size = New System.Drawing.Size(55, 20)
         Me.NUDArm.TabIndex = 7
@@ -1457,15 +1459,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label418
         '
-        Me.Label418.Location = New System.Drawing.Point(185, 72)
+        Me.Label418.Location = New System.Drawing.Point(205, 72)
         Me.Label418.Name = "Label418"
-        Me.Label418.Size = New System.Drawing.Size(110, 20)
+        Me.Label418.Size = New System.Drawing.Size(130, 20)
         Me.Label418.TabIndex = 8
         Me.Label418.Text = "Waist"
         '
         'NUDWaist
         '
-        Me.NUDWaist.Location = New System.Drawing.Point(301, 72)
+        Me.NUDWaist.Location = New System.Drawing.Point(341, 72)
         Me.NUDWaist.Name = "NUDWaist"
         Me.NUDWaist.Size = New System.Drawing.Size(55, 20)
         Me.NUDWaist.TabIndex = 9
@@ -1476,13 +1478,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label419.Location = New System.Drawing.Point(8, 72)
         Me.Label419.Name = "Label419"
-        Me.Label419.Size = New System.Drawing.Size(110, 20)
+        Me.Label419.Size = New System.Drawing.Size(130, 20)
         Me.Label419.TabIndex = 10
         Me.Label419.Text = "Chest"
         '
         'NUDChest
         '
-        Me.NUDChest.Location = New System.Drawing.Point(124, 72)
+        Me.NUDChest.Location = New System.Drawing.Point(144, 72)
         Me.NUDChest.Name = "NUDChest"
         Me.NUDChest.Size = New System.Drawing.Size(55, 20)
         Me.NUDChest.TabIndex = 11
@@ -1491,15 +1493,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label420
         '
-        Me.Label420.Location = New System.Drawing.Point(185, 46)
+        Me.Label420.Location = New System.Drawing.Point(205, 46)
         Me.Label420.Name = "Label420"
-        Me.Label420.Size = New System.Drawing.Size(110, 20)
+        Me.Label420.Size = New System.Drawing.Size(130, 20)
         Me.Label420.TabIndex = 12
         Me.Label420.Text = "Shoulder width"
         '
         'NUDShoulderW
         '
-        Me.NUDShoulderW.Location = New System.Drawing.Point(301, 46)
+        Me.NUDShoulderW.Location = New System.Drawing.Point(341, 46)
         Me.NUDShoulderW.Name = "NUDShoulderW"
         Me.NUDShoulderW.Size = New System.Drawing.Size(55, 20)
         Me.NUDShoulderW.TabIndex = 13
@@ -1510,13 +1512,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label421.Location = New System.Drawing.Point(8, 46)
         Me.Label421.Name = "Label421"
-        Me.Label421.Size = New System.Drawing.Size(110, 20)
+        Me.Label421.Size = New System.Drawing.Size(130, 20)
         Me.Label421.TabIndex = 14
         Me.Label421.Text = "Shoulder height"
         '
         'NUDShoulderH
         '
-        Me.NUDShoulderH.Location = New System.Drawing.Point(124, 46)
+        Me.NUDShoulderH.Location = New System.Drawing.Point(144, 46)
         Me.NUDShoulderH.Name = "NUDShoulderH"
         Me.NUDShoulderH.Size = New System.Drawing.Size(55, 20)
         Me.NUDShoulderH.TabIndex = 15
@@ -1525,15 +1527,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label422
         '
-        Me.Label422.Location = New System.Drawing.Point(185, 20)
+        Me.Label422.Location = New System.Drawing.Point(205, 20)
         Me.Label422.Name = "Label422"
-        Me.Label422.Size = New System.Drawing.Size(110, 20)
+        Me.Label422.Size = New System.Drawing.Size(130, 20)
         Me.Label422.TabIndex = 16
         Me.Label422.Text = "Neck width"
         '
         'NUDNeckW
         '
-        Me.NUDNeckW.Location = New System.Drawing.Point(301, 20)
+        Me.NUDNeckW.Location = New System.Drawing.Point(341, 20)
         Me.NUDNeckW.Name = "NUDNeckW"
         Me.NUDNeckW.Size = New System.Drawing.Size(55, 20)
         Me.NUDNeckW.TabIndex = 17
@@ -1544,13 +1546,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label423.Location = New System.Drawing.Point(8, 20)
         Me.Label423.Name = "Label423"
-        Me.Label423.Size = New System.Drawing.Size(110, 20)
+        Me.Label423.Size = New System.Drawing.Size(130, 20)
         Me.Label423.TabIndex = 18
         Me.Label423.Text = "Neck length"
         '
         'NUDNeckL
         '
-        Me.NUDNeckL.Location = New System.Drawing.Point(124, 20)
+        Me.NUDNeckL.Location = New System.Drawing.Point(144, 20)
         Me.NUDNeckL.Name = "NUDNeckL"
         Me.NUDNeckL.Size = New System.Drawing.Size(55, 20)
         Me.NUDNeckL.TabIndex = 19
@@ -1567,20 +1569,21 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox193.Controls.Add(Me.NumericUpDown146)
         Me.GroupBox193.Location = New System.Drawing.Point(6, 166)
         Me.GroupBox193.Name = "GroupBox193"
-        Me.GroupBox193.Size = New System.Drawing.Size(547, 50)
+        Me.GroupBox193.Size = New System.Drawing.Size(607, 50)
         Me.GroupBox193.TabIndex = 1
+        Me.GroupBox193.Text = "Jaw"
         '
         'Label1375
         '
-        Me.Label1375.Location = New System.Drawing.Point(362, 20)
+        Me.Label1375.Location = New System.Drawing.Point(402, 20)
         Me.Label1375.Name = "Label1375"
-        Me.Label1375.Size = New System.Drawing.Size(110, 20)
+        Me.Label1375.Size = New System.Drawing.Size(130, 20)
         Me.Label1375.TabIndex = 0
         Me.Label1375.Text = "Jaw depth"
         '
         'NumericUpDown146
         '
-        Me.NumericUpDown146.Location = New System.Drawing.Point(478, 20)
+        Me.NumericUpDown146.Location = New System.Drawing.Point(538, 20)
         Me.NumericUpDown146.Name = "NumericUpDown146"
         Me.NumericUpDown146.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown146.TabIndex = 1
@@ -1589,15 +1592,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1376
         '
-        Me.Label1376.Location = New System.Drawing.Point(185, 20)
+        Me.Label1376.Location = New System.Drawing.Point(205, 20)
         Me.Label1376.Name = "Label1376"
-        Me.Label1376.Size = New System.Drawing.Size(110, 20)
+        Me.Label1376.Size = New System.Drawing.Size(130, 20)
         Me.Label1376.TabIndex = 2
         Me.Label1376.Text = "Jaw width"
         '
         'NumericUpDown147
         '
-        Me.NumericUpDown147.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown147.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown147.Name = "NumericUpDown147"
         Me.NumericUpDown147.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown147.TabIndex = 3
@@ -1608,13 +1611,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1377.Location = New System.Drawing.Point(8, 20)
         Me.Label1377.Name = "Label1377"
-        Me.Label1377.Size = New System.Drawing.Size(110, 20)
+        Me.Label1377.Size = New System.Drawing.Size(130, 20)
         Me.Label1377.TabIndex = 4
         Me.Label1377.Text = "Jaw length"
         '
         'NumericUpDown148
         '
-        Me.NumericUpDown148.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown148.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown148.Name = "NumericUpDown148"
         Me.NumericUpDown148.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown148.TabIndex = 5
@@ -1629,22 +1632,23 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox200.Controls.Add(Me.NumericUpDown161)
         Me.GroupBox200.Controls.Add(Me.Label1396)
         Me.GroupBox200.Controls.Add(Me.NumericUpDown160)
-        Me.GroupBox200.Location = New System.Drawing.Point(559, 166)
+        Me.GroupBox200.Location = New System.Drawing.Point(619, 166)
         Me.GroupBox200.Name = "GroupBox200"
-        Me.GroupBox200.Size = New System.Drawing.Size(547, 50)
+        Me.GroupBox200.Size = New System.Drawing.Size(607, 50)
         Me.GroupBox200.TabIndex = 2
+        Me.GroupBox200.Text = "Ears"
         '
         'Label1396
         '
-        Me.Label1396.Location = New System.Drawing.Point(362, 20)
+        Me.Label1396.Location = New System.Drawing.Point(402, 20)
         Me.Label1396.Name = "Label1396"
-        Me.Label1396.Size = New System.Drawing.Size(110, 20)
+        Me.Label1396.Size = New System.Drawing.Size(130, 20)
         Me.Label1396.TabIndex = 0
         Me.Label1396.Text = "Ear width"
         '
         'NumericUpDown160
         '
-        Me.NumericUpDown160.Location = New System.Drawing.Point(478, 20)
+        Me.NumericUpDown160.Location = New System.Drawing.Point(538, 20)
         Me.NumericUpDown160.Name = "NumericUpDown160"
         Me.NumericUpDown160.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown160.TabIndex = 1
@@ -1653,15 +1657,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1397
         '
-        Me.Label1397.Location = New System.Drawing.Point(185, 20)
+        Me.Label1397.Location = New System.Drawing.Point(205, 20)
         Me.Label1397.Name = "Label1397"
-        Me.Label1397.Size = New System.Drawing.Size(110, 20)
+        Me.Label1397.Size = New System.Drawing.Size(130, 20)
         Me.Label1397.TabIndex = 2
         Me.Label1397.Text = "Ear length"
         '
         'NumericUpDown161
         '
-        Me.NumericUpDown161.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown161.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown161.Name = "NumericUpDown161"
         Me.NumericUpDown161.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown161.TabIndex = 3
@@ -1672,13 +1676,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1398.Location = New System.Drawing.Point(8, 20)
         Me.Label1398.Name = "Label1398"
-        Me.Label1398.Size = New System.Drawing.Size(110, 20)
+        Me.Label1398.Size = New System.Drawing.Size(130, 20)
         Me.Label1398.TabIndex = 4
         Me.Label1398.Text = "Ear shape"
         '
         'NumericUpDown162
         '
-        Me.NumericUpDown162.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown162.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown162.Name = "NumericUpDown162"
         Me.NumericUpDown162.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown162.TabIndex = 5
@@ -1707,22 +1711,23 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox100.Controls.Add(Me.NumericUpDown126)
         Me.GroupBox100.Controls.Add(Me.Label9)
         Me.GroupBox100.Controls.Add(Me.NumericUpDown1)
-        Me.GroupBox100.Location = New System.Drawing.Point(382, 6)
+        Me.GroupBox100.Location = New System.Drawing.Point(422, 6)
         Me.GroupBox100.Name = "GroupBox100"
-        Me.GroupBox100.Size = New System.Drawing.Size(370, 154)
+        Me.GroupBox100.Size = New System.Drawing.Size(410, 154)
         Me.GroupBox100.TabIndex = 3
+        Me.GroupBox100.Text = "Face"
         '
         'Label1362
         '
-        Me.Label1362.Location = New System.Drawing.Point(185, 98)
+        Me.Label1362.Location = New System.Drawing.Point(205, 98)
         Me.Label1362.Name = "Label1362"
-        Me.Label1362.Size = New System.Drawing.Size(110, 20)
+        Me.Label1362.Size = New System.Drawing.Size(130, 20)
         Me.Label1362.TabIndex = 0
         Me.Label1362.Text = "Forehead"
         '
         'NumericUpDown133
         '
-        Me.NumericUpDown133.Location = New System.Drawing.Point(301, 98)
+        Me.NumericUpDown133.Location = New System.Drawing.Point(341, 98)
         Me.NumericUpDown133.Name = "NumericUpDown133"
         Me.NumericUpDown133.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown133.TabIndex = 1
@@ -1733,13 +1738,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1363.Location = New System.Drawing.Point(8, 98)
         Me.Label1363.Name = "Label1363"
-        Me.Label1363.Size = New System.Drawing.Size(110, 20)
+        Me.Label1363.Size = New System.Drawing.Size(130, 20)
         Me.Label1363.TabIndex = 2
         Me.Label1363.Text = "Face position"
         '
         'NumericUpDown134
         '
-        Me.NumericUpDown134.Location = New System.Drawing.Point(124, 98)
+        Me.NumericUpDown134.Location = New System.Drawing.Point(144, 98)
         Me.NumericUpDown134.Name = "NumericUpDown134"
         Me.NumericUpDown134.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown134.TabIndex = 3
@@ -1748,15 +1753,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1364
         '
-        Me.Label1364.Location = New System.Drawing.Point(185, 72)
+        Me.Label1364.Location = New System.Drawing.Point(205, 72)
         Me.Label1364.Name = "Label1364"
-        Me.Label1364.Size = New System.Drawing.Size(110, 20)
+        Me.Label1364.Size = New System.Drawing.Size(130, 20)
         Me.Label1364.TabIndex = 4
         Me.Label1364.Text = "Face size"
         '
         'NumericUpDown135
         '
-        Me.NumericUpDown135.Location = New System.Drawing.Point(301, 72)
+        Me.NumericUpDown135.Location = New System.Drawing.Point(341, 72)
         Me.NumericUpDown135.Name = "NumericUpDown135"
         Me.NumericUpDown135.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown135.TabIndex = 5
@@ -1767,13 +1772,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1365.Location = New System.Drawing.Point(8, 72)
         Me.Label1365.Name = "Label1365"
-        Me.Label1365.Size = New System.Drawing.Size(110, 20)
+        Me.Label1365.Size = New System.Drawing.Size(130, 20)
         Me.Label1365.TabIndex = 6
         Me.Label1365.Text = "Cheek size"
         '
         'NumericUpDown136
         '
-        Me.NumericUpDown136.Location = New System.Drawing.Point(124, 72)
+        Me.NumericUpDown136.Location = New System.Drawing.Point(144, 72)
         Me.NumericUpDown136.Name = "NumericUpDown136"
         Me.NumericUpDown136.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown136.TabIndex = 7
@@ -1782,15 +1787,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1366
         '
-        Me.Label1366.Location = New System.Drawing.Point(185, 46)
+        Me.Label1366.Location = New System.Drawing.Point(205, 46)
         Me.Label1366.Name = "Label1366"
-        Me.Label1366.Size = New System.Drawing.Size(110, 20)
+        Me.Label1366.Size = New System.Drawing.Size(130, 20)
         Me.Label1366.TabIndex = 8
         Me.Label1366.Text = "Cheekbone size"
         '
         'NumericUpDown137
         '
-        Me.NumericUpDown137.Location = New System.Drawing.Point(301, 46)
+        Me.NumericUpDown137.Location = New System.Drawing.Point(341, 46)
         Me.NumericUpDown137.Name = "NumericUpDown137"
         Me.NumericUpDown137.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown137.TabIndex = 9
@@ -1801,13 +1806,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1367.Location = New System.Drawing.Point(8, 46)
         Me.Label1367.Name = "Label1367"
-        Me.Label1367.Size = New System.Drawing.Size(110, 20)
+        Me.Label1367.Size = New System.Drawing.Size(130, 20)
         Me.Label1367.TabIndex = 10
         Me.Label1367.Text = "Jaw width"
         '
         'NumericUpDown138
         '
-        Me.NumericUpDown138.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown138.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown138.Name = "NumericUpDown138"
         Me.NumericUpDown138.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown138.TabIndex = 11
@@ -1816,15 +1821,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1368
         '
-        Me.Label1368.Location = New System.Drawing.Point(185, 20)
+        Me.Label1368.Location = New System.Drawing.Point(205, 20)
         Me.Label1368.Name = "Label1368"
-        Me.Label1368.Size = New System.Drawing.Size(110, 20)
+        Me.Label1368.Size = New System.Drawing.Size(130, 20)
         Me.Label1368.TabIndex = 12
         Me.Label1368.Text = "Jaw height"
         '
         'NumericUpDown139
         '
-        Me.NumericUpDown139.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown139.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown139.Name = "NumericUpDown139"
         Me.NumericUpDown139.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown139.TabIndex = 13
@@ -1835,13 +1840,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1369.Location = New System.Drawing.Point(8, 20)
         Me.Label1369.Name = "Label1369"
-        Me.Label1369.Size = New System.Drawing.Size(110, 20)
+        Me.Label1369.Size = New System.Drawing.Size(130, 20)
         Me.Label1369.TabIndex = 14
         Me.Label1369.Text = "Facial build"
         '
         'NumericUpDown140
         '
-        Me.NumericUpDown140.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown140.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown140.Name = "NumericUpDown140"
         Me.NumericUpDown140.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown140.TabIndex = 15
@@ -1852,13 +1857,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label413.Location = New System.Drawing.Point(8, 124)
         Me.Label413.Name = "Label413"
-        Me.Label413.Size = New System.Drawing.Size(110, 20)
+        Me.Label413.Size = New System.Drawing.Size(130, 20)
         Me.Label413.TabIndex = 16
         Me.Label413.Text = "Wrinkles"
         '
         'NumericUpDown126
         '
-        Me.NumericUpDown126.Location = New System.Drawing.Point(124, 124)
+        Me.NumericUpDown126.Location = New System.Drawing.Point(144, 124)
         Me.NumericUpDown126.Name = "NumericUpDown126"
         Me.NumericUpDown126.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown126.TabIndex = 17
@@ -1869,21 +1874,21 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label411.Location = New System.Drawing.Point(8, 20)
         Me.Label411.Name = "Label411"
-        Me.Label411.Size = New System.Drawing.Size(110, 20)
+        Me.Label411.Size = New System.Drawing.Size(130, 20)
         Me.Label411.TabIndex = 0
         Me.Label411.Text = "Head length"
         '
         'Label1354
         '
-        Me.Label1354.Location = New System.Drawing.Point(185, 20)
+        Me.Label1354.Location = New System.Drawing.Point(205, 20)
         Me.Label1354.Name = "Label1354"
-        Me.Label1354.Size = New System.Drawing.Size(110, 20)
+        Me.Label1354.Size = New System.Drawing.Size(130, 20)
         Me.Label1354.TabIndex = 1
         Me.Label1354.Text = "Head width"
         '
         'NUDHeadL
         '
-        Me.NUDHeadL.Location = New System.Drawing.Point(124, 20)
+        Me.NUDHeadL.Location = New System.Drawing.Point(144, 20)
         Me.NUDHeadL.Name = "NUDHeadL"
         Me.NUDHeadL.Size = New System.Drawing.Size(55, 20)
         Me.NUDHeadL.TabIndex = 2
@@ -1892,7 +1897,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDHeadW
         '
-        Me.NUDHeadW.Location = New System.Drawing.Point(301, 20)
+        Me.NUDHeadW.Location = New System.Drawing.Point(341, 20)
         Me.NUDHeadW.Name = "NUDHeadW"
         Me.NUDHeadW.Size = New System.Drawing.Size(55, 20)
         Me.NUDHeadW.TabIndex = 3
@@ -1901,7 +1906,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBoxSkinColor
         '
-        Me.TextBoxSkinColor.Location = New System.Drawing.Point(185, 46)
+        Me.TextBoxSkinColor.Location = New System.Drawing.Point(205, 46)
         Me.TextBoxSkinColor.Name = "TextBoxSkinColor"
         Me.TextBoxSkinColor.Size = New System.Drawing.Size(30, 20)
         Me.TextBoxSkinColor.TabIndex = 4
@@ -1909,7 +1914,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDHeadD
         '
-        Me.NUDHeadD.Location = New System.Drawing.Point(478, 20)
+        Me.NUDHeadD.Location = New System.Drawing.Point(538, 20)
         Me.NUDHeadD.Name = "NUDHeadD"
         Me.NUDHeadD.Size = New System.Drawing.Size(55, 20)
         Me.NUDHeadD.TabIndex = 5
@@ -1918,7 +1923,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDSkinTexture
         '
-        Me.NUDSkinTexture.Location = New System.Drawing.Point(337, 46)
+        Me.NUDSkinTexture.Location = New System.Drawing.Point(377, 46)
         Me.NUDSkinTexture.Name = "NUDSkinTexture"
         Me.NUDSkinTexture.Size = New System.Drawing.Size(55, 20)
         Me.NUDSkinTexture.TabIndex = 6
@@ -1927,15 +1932,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label412
         '
-        Me.Label412.Location = New System.Drawing.Point(362, 20)
+        Me.Label412.Location = New System.Drawing.Point(402, 20)
         Me.Label412.Name = "Label412"
-        Me.Label412.Size = New System.Drawing.Size(110, 20)
+        Me.Label412.Size = New System.Drawing.Size(130, 20)
         Me.Label412.TabIndex = 7
         Me.Label412.Text = "Head depth"
         '
         'NUDSkinColor
         '
-        Me.NUDSkinColor.Location = New System.Drawing.Point(124, 46)
+        Me.NUDSkinColor.Location = New System.Drawing.Point(144, 46)
         Me.NUDSkinColor.Name = "NUDSkinColor"
         Me.NUDSkinColor.Size = New System.Drawing.Size(55, 20)
         Me.NUDSkinColor.TabIndex = 8
@@ -1946,15 +1951,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label408.Location = New System.Drawing.Point(8, 46)
         Me.Label408.Name = "Label408"
-        Me.Label408.Size = New System.Drawing.Size(110, 20)
+        Me.Label408.Size = New System.Drawing.Size(130, 20)
         Me.Label408.TabIndex = 9
         Me.Label408.Text = "Skin colour"
         '
         'Label355
         '
-        Me.Label355.Location = New System.Drawing.Point(221, 46)
+        Me.Label355.Location = New System.Drawing.Point(241, 46)
         Me.Label355.Name = "Label355"
-        Me.Label355.Size = New System.Drawing.Size(110, 20)
+        Me.Label355.Size = New System.Drawing.Size(130, 20)
         Me.Label355.TabIndex = 10
         Me.Label355.Text = "Skin texture"
         '
@@ -1979,12 +1984,13 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox181.Controls.Add(Me.PictureBox_Beard_Color)
         Me.GroupBox181.Location = New System.Drawing.Point(6, 222)
         Me.GroupBox181.Name = "GroupBox181"
-        Me.GroupBox181.Size = New System.Drawing.Size(547, 103)
+        Me.GroupBox181.Size = New System.Drawing.Size(607, 103)
         Me.GroupBox181.TabIndex = 4
+        Me.GroupBox181.Text = "Head, skin and beard"
         '
         'ComboBox42
         '
-        Me.ComboBox42.Location = New System.Drawing.Point(301, 72)
+        Me.ComboBox42.Location = New System.Drawing.Point(341, 72)
         Me.ComboBox42.Name = "ComboBox42"
         Me.ComboBox42.Size = New System.Drawing.Size(55, 21)
         Me.ComboBox42.TabIndex = 11
@@ -1992,7 +1998,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'PictureBox_Beard_Color
         '
-        Me.PictureBox_Beard_Color.Location = New System.Drawing.Point(478, 72)
+        Me.PictureBox_Beard_Color.Location = New System.Drawing.Point(538, 72)
         Me.PictureBox_Beard_Color.Name = "PictureBox_Beard_Color"
         Me.PictureBox_Beard_Color.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox_Beard_Color.TabIndex = 12
@@ -2000,23 +2006,23 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1313
         '
-        Me.Label1313.Location = New System.Drawing.Point(362, 72)
+        Me.Label1313.Location = New System.Drawing.Point(402, 72)
         Me.Label1313.Name = "Label1313"
-        Me.Label1313.Size = New System.Drawing.Size(110, 20)
+        Me.Label1313.Size = New System.Drawing.Size(130, 20)
         Me.Label1313.TabIndex = 13
         Me.Label1313.Text = "Beard colour"
         '
         'Label1312
         '
-        Me.Label1312.Location = New System.Drawing.Point(185, 72)
+        Me.Label1312.Location = New System.Drawing.Point(205, 72)
         Me.Label1312.Name = "Label1312"
-        Me.Label1312.Size = New System.Drawing.Size(110, 20)
+        Me.Label1312.Size = New System.Drawing.Size(130, 20)
         Me.Label1312.TabIndex = 14
         Me.Label1312.Text = "Beard darkness"
         '
         'ComboBox_Beard_Type
         '
-        Me.ComboBox_Beard_Type.Location = New System.Drawing.Point(124, 72)
+        Me.ComboBox_Beard_Type.Location = New System.Drawing.Point(144, 72)
         Me.ComboBox_Beard_Type.Name = "ComboBox_Beard_Type"
         Me.ComboBox_Beard_Type.Size = New System.Drawing.Size(55, 21)
         Me.ComboBox_Beard_Type.TabIndex = 15
@@ -2026,7 +2032,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1311.Location = New System.Drawing.Point(8, 72)
         Me.Label1311.Name = "Label1311"
-        Me.Label1311.Size = New System.Drawing.Size(110, 20)
+        Me.Label1311.Size = New System.Drawing.Size(130, 20)
         Me.Label1311.TabIndex = 16
         Me.Label1311.Text = "Beard type"
         '
@@ -2038,7 +2044,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage77.Controls.Add(Me.GroupBox192)
         Me.TabPage77.Location = New System.Drawing.Point(4, 22)
         Me.TabPage77.Name = "TabPage77"
-        Me.TabPage77.Size = New System.Drawing.Size(1118, 357)
+        Me.TabPage77.Size = New System.Drawing.Size(1238, 357)
+        Me.TabPage77.Text = "Face details"
         Me.TabPage77.UseVisualStyleBackColor = True
         '
         'GroupBox213
@@ -2063,20 +2070,21 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox213.Controls.Add(Me.NumericUpDown177)
         Me.GroupBox213.Location = New System.Drawing.Point(6, 193)
         Me.GroupBox213.Name = "GroupBox213"
-        Me.GroupBox213.Size = New System.Drawing.Size(547, 102)
+        Me.GroupBox213.Size = New System.Drawing.Size(607, 102)
         Me.GroupBox213.TabIndex = 0
+        Me.GroupBox213.Text = "Nose"
         '
         'Label1413
         '
-        Me.Label1413.Location = New System.Drawing.Point(362, 72)
+        Me.Label1413.Location = New System.Drawing.Point(402, 72)
         Me.Label1413.Name = "Label1413"
-        Me.Label1413.Size = New System.Drawing.Size(110, 20)
+        Me.Label1413.Size = New System.Drawing.Size(130, 20)
         Me.Label1413.TabIndex = 0
         Me.Label1413.Text = "Nostril size"
         '
         'NumericUpDown177
         '
-        Me.NumericUpDown177.Location = New System.Drawing.Point(478, 72)
+        Me.NumericUpDown177.Location = New System.Drawing.Point(538, 72)
         Me.NumericUpDown177.Name = "NumericUpDown177"
         Me.NumericUpDown177.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown177.TabIndex = 1
@@ -2085,15 +2093,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1414
         '
-        Me.Label1414.Location = New System.Drawing.Point(185, 72)
+        Me.Label1414.Location = New System.Drawing.Point(205, 72)
         Me.Label1414.Name = "Label1414"
-        Me.Label1414.Size = New System.Drawing.Size(110, 20)
+        Me.Label1414.Size = New System.Drawing.Size(130, 20)
         Me.Label1414.TabIndex = 2
         Me.Label1414.Text = "Nostril thickness"
         '
         'NumericUpDown178
         '
-        Me.NumericUpDown178.Location = New System.Drawing.Point(301, 72)
+        Me.NumericUpDown178.Location = New System.Drawing.Point(341, 72)
         Me.NumericUpDown178.Name = "NumericUpDown178"
         Me.NumericUpDown178.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown178.TabIndex = 3
@@ -2104,13 +2112,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1415.Location = New System.Drawing.Point(8, 72)
         Me.Label1415.Name = "Label1415"
-        Me.Label1415.Size = New System.Drawing.Size(110, 20)
+        Me.Label1415.Size = New System.Drawing.Size(130, 20)
         Me.Label1415.TabIndex = 4
         Me.Label1415.Text = "Nostril angle"
         '
         'NumericUpDown179
         '
-        Me.NumericUpDown179.Location = New System.Drawing.Point(124, 72)
+        Me.NumericUpDown179.Location = New System.Drawing.Point(144, 72)
         Me.NumericUpDown179.Name = "NumericUpDown179"
         Me.NumericUpDown179.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown179.TabIndex = 5
@@ -2119,15 +2127,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1416
         '
-        Me.Label1416.Location = New System.Drawing.Point(362, 46)
+        Me.Label1416.Location = New System.Drawing.Point(402, 46)
         Me.Label1416.Name = "Label1416"
-        Me.Label1416.Size = New System.Drawing.Size(110, 20)
+        Me.Label1416.Size = New System.Drawing.Size(130, 20)
         Me.Label1416.TabIndex = 6
         Me.Label1416.Text = "Nose angle"
         '
         'NumericUpDown180
         '
-        Me.NumericUpDown180.Location = New System.Drawing.Point(478, 46)
+        Me.NumericUpDown180.Location = New System.Drawing.Point(538, 46)
         Me.NumericUpDown180.Name = "NumericUpDown180"
         Me.NumericUpDown180.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown180.TabIndex = 7
@@ -2136,15 +2144,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1408
         '
-        Me.Label1408.Location = New System.Drawing.Point(185, 46)
+        Me.Label1408.Location = New System.Drawing.Point(205, 46)
         Me.Label1408.Name = "Label1408"
-        Me.Label1408.Size = New System.Drawing.Size(110, 20)
+        Me.Label1408.Size = New System.Drawing.Size(130, 20)
         Me.Label1408.TabIndex = 8
         Me.Label1408.Text = "Nasal bridge"
         '
         'NumericUpDown172
         '
-        Me.NumericUpDown172.Location = New System.Drawing.Point(301, 46)
+        Me.NumericUpDown172.Location = New System.Drawing.Point(341, 46)
         Me.NumericUpDown172.Name = "NumericUpDown172"
         Me.NumericUpDown172.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown172.TabIndex = 9
@@ -2155,13 +2163,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1409.Location = New System.Drawing.Point(8, 46)
         Me.Label1409.Name = "Label1409"
-        Me.Label1409.Size = New System.Drawing.Size(110, 20)
+        Me.Label1409.Size = New System.Drawing.Size(130, 20)
         Me.Label1409.TabIndex = 10
         Me.Label1409.Text = "Bridge width"
         '
         'NumericUpDown173
         '
-        Me.NumericUpDown173.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown173.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown173.Name = "NumericUpDown173"
         Me.NumericUpDown173.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown173.TabIndex = 11
@@ -2170,15 +2178,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1410
         '
-        Me.Label1410.Location = New System.Drawing.Point(362, 20)
+        Me.Label1410.Location = New System.Drawing.Point(402, 20)
         Me.Label1410.Name = "Label1410"
-        Me.Label1410.Size = New System.Drawing.Size(110, 20)
+        Me.Label1410.Size = New System.Drawing.Size(130, 20)
         Me.Label1410.TabIndex = 12
         Me.Label1410.Text = "Bridge length"
         '
         'NumericUpDown174
         '
-        Me.NumericUpDown174.Location = New System.Drawing.Point(478, 20)
+        Me.NumericUpDown174.Location = New System.Drawing.Point(538, 20)
         Me.NumericUpDown174.Name = "NumericUpDown174"
         Me.NumericUpDown174.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown174.TabIndex = 13
@@ -2187,15 +2195,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1411
         '
-        Me.Label1411.Location = New System.Drawing.Point(185, 20)
+        Me.Label1411.Location = New System.Drawing.Point(205, 20)
         Me.Label1411.Name = "Label1411"
-        Me.Label1411.Size = New System.Drawing.Size(110, 20)
+        Me.Label1411.Size = New System.Drawing.Size(130, 20)
         Me.Label1411.TabIndex = 14
         Me.Label1411.Text = "Nose depth 2"
         '
         'NumericUpDown175
         '
-        Me.NumericUpDown175.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown175.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown175.Name = "NumericUpDown175"
         Me.NumericUpDown175.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown175.TabIndex = 15
@@ -2206,13 +2214,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1412.Location = New System.Drawing.Point(8, 20)
         Me.Label1412.Name = "Label1412"
-        Me.Label1412.Size = New System.Drawing.Size(110, 20)
+        Me.Label1412.Size = New System.Drawing.Size(130, 20)
         Me.Label1412.TabIndex = 16
         Me.Label1412.Text = "Nose depth 1"
         '
         'NumericUpDown176
         '
-        Me.NumericUpDown176.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown176.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown176.Name = "NumericUpDown176"
         Me.NumericUpDown176.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown176.TabIndex = 17
@@ -2256,20 +2264,21 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox191.Controls.Add(Me.TextBox285)
         Me.GroupBox191.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox191.Name = "GroupBox191"
-        Me.GroupBox191.Size = New System.Drawing.Size(547, 181)
+        Me.GroupBox191.Size = New System.Drawing.Size(607, 181)
         Me.GroupBox191.TabIndex = 1
+        Me.GroupBox191.Text = "Eyes"
         '
         'Label1395
         '
-        Me.Label1395.Location = New System.Drawing.Point(362, 98)
+        Me.Label1395.Location = New System.Drawing.Point(402, 98)
         Me.Label1395.Name = "Label1395"
-        Me.Label1395.Size = New System.Drawing.Size(110, 20)
+        Me.Label1395.Size = New System.Drawing.Size(130, 20)
         Me.Label1395.TabIndex = 0
         Me.Label1395.Text = "Pupil horizontal"
         '
         'NumericUpDown159
         '
-        Me.NumericUpDown159.Location = New System.Drawing.Point(478, 98)
+        Me.NumericUpDown159.Location = New System.Drawing.Point(538, 98)
         Me.NumericUpDown159.Name = "NumericUpDown159"
         Me.NumericUpDown159.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown159.TabIndex = 1
@@ -2278,15 +2287,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1378
         '
-        Me.Label1378.Location = New System.Drawing.Point(185, 98)
+        Me.Label1378.Location = New System.Drawing.Point(205, 98)
         Me.Label1378.Name = "Label1378"
-        Me.Label1378.Size = New System.Drawing.Size(110, 20)
+        Me.Label1378.Size = New System.Drawing.Size(130, 20)
         Me.Label1378.TabIndex = 2
         Me.Label1378.Text = "Pupil vertical"
         '
         'NumericUpDown149
         '
-        Me.NumericUpDown149.Location = New System.Drawing.Point(301, 98)
+        Me.NumericUpDown149.Location = New System.Drawing.Point(341, 98)
         Me.NumericUpDown149.Name = "NumericUpDown149"
         Me.NumericUpDown149.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown149.TabIndex = 3
@@ -2297,13 +2306,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1379.Location = New System.Drawing.Point(8, 98)
         Me.Label1379.Name = "Label1379"
-        Me.Label1379.Size = New System.Drawing.Size(110, 20)
+        Me.Label1379.Size = New System.Drawing.Size(130, 20)
         Me.Label1379.TabIndex = 4
         Me.Label1379.Text = "Pupil size"
         '
         'NumericUpDown150
         '
-        Me.NumericUpDown150.Location = New System.Drawing.Point(124, 98)
+        Me.NumericUpDown150.Location = New System.Drawing.Point(144, 98)
         Me.NumericUpDown150.Name = "NumericUpDown150"
         Me.NumericUpDown150.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown150.TabIndex = 5
@@ -2312,15 +2321,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1387
         '
-        Me.Label1387.Location = New System.Drawing.Point(362, 72)
+        Me.Label1387.Location = New System.Drawing.Point(402, 72)
         Me.Label1387.Name = "Label1387"
-        Me.Label1387.Size = New System.Drawing.Size(110, 20)
+        Me.Label1387.Size = New System.Drawing.Size(130, 20)
         Me.Label1387.TabIndex = 6
         Me.Label1387.Text = "Eyes depth"
         '
         'NumericUpDown151
         '
-        Me.NumericUpDown151.Location = New System.Drawing.Point(478, 72)
+        Me.NumericUpDown151.Location = New System.Drawing.Point(538, 72)
         Me.NumericUpDown151.Name = "NumericUpDown151"
         Me.NumericUpDown151.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown151.TabIndex = 7
@@ -2329,15 +2338,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1388
         '
-        Me.Label1388.Location = New System.Drawing.Point(185, 72)
+        Me.Label1388.Location = New System.Drawing.Point(205, 72)
         Me.Label1388.Name = "Label1388"
-        Me.Label1388.Size = New System.Drawing.Size(110, 20)
+        Me.Label1388.Size = New System.Drawing.Size(130, 20)
         Me.Label1388.TabIndex = 8
         Me.Label1388.Text = "Eye corner"
         '
         'NumericUpDown152
         '
-        Me.NumericUpDown152.Location = New System.Drawing.Point(301, 72)
+        Me.NumericUpDown152.Location = New System.Drawing.Point(341, 72)
         Me.NumericUpDown152.Name = "NumericUpDown152"
         Me.NumericUpDown152.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown152.TabIndex = 9
@@ -2346,15 +2355,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1389
         '
-        Me.Label1389.Location = New System.Drawing.Point(362, 46)
+        Me.Label1389.Location = New System.Drawing.Point(402, 46)
         Me.Label1389.Name = "Label1389"
-        Me.Label1389.Size = New System.Drawing.Size(110, 20)
+        Me.Label1389.Size = New System.Drawing.Size(130, 20)
         Me.Label1389.TabIndex = 10
         Me.Label1389.Text = "Eye distance"
         '
         'NumericUpDown153
         '
-        Me.NumericUpDown153.Location = New System.Drawing.Point(478, 46)
+        Me.NumericUpDown153.Location = New System.Drawing.Point(538, 46)
         Me.NumericUpDown153.Name = "NumericUpDown153"
         Me.NumericUpDown153.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown153.TabIndex = 11
@@ -2363,15 +2372,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1390
         '
-        Me.Label1390.Location = New System.Drawing.Point(185, 46)
+        Me.Label1390.Location = New System.Drawing.Point(205, 46)
         Me.Label1390.Name = "Label1390"
-        Me.Label1390.Size = New System.Drawing.Size(110, 20)
+        Me.Label1390.Size = New System.Drawing.Size(130, 20)
         Me.Label1390.TabIndex = 12
         Me.Label1390.Text = "Eye height"
         '
         'NumericUpDown154
         '
-        Me.NumericUpDown154.Location = New System.Drawing.Point(301, 46)
+        Me.NumericUpDown154.Location = New System.Drawing.Point(341, 46)
         Me.NumericUpDown154.Name = "NumericUpDown154"
         Me.NumericUpDown154.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown154.TabIndex = 13
@@ -2382,13 +2391,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1391.Location = New System.Drawing.Point(8, 46)
         Me.Label1391.Name = "Label1391"
-        Me.Label1391.Size = New System.Drawing.Size(110, 20)
+        Me.Label1391.Size = New System.Drawing.Size(130, 20)
         Me.Label1391.TabIndex = 14
         Me.Label1391.Text = "Eye width"
         '
         'NumericUpDown155
         '
-        Me.NumericUpDown155.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown155.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown155.Name = "NumericUpDown155"
         Me.NumericUpDown155.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown155.TabIndex = 15
@@ -2397,15 +2406,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1392
         '
-        Me.Label1392.Location = New System.Drawing.Point(362, 20)
+        Me.Label1392.Location = New System.Drawing.Point(402, 20)
         Me.Label1392.Name = "Label1392"
-        Me.Label1392.Size = New System.Drawing.Size(110, 20)
+        Me.Label1392.Size = New System.Drawing.Size(130, 20)
         Me.Label1392.TabIndex = 16
         Me.Label1392.Text = "Eye size lower"
         '
         'NumericUpDown156
         '
-        Me.NumericUpDown156.Location = New System.Drawing.Point(478, 20)
+        Me.NumericUpDown156.Location = New System.Drawing.Point(538, 20)
         Me.NumericUpDown156.Name = "NumericUpDown156"
         Me.NumericUpDown156.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown156.TabIndex = 17
@@ -2414,15 +2423,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1393
         '
-        Me.Label1393.Location = New System.Drawing.Point(185, 20)
+        Me.Label1393.Location = New System.Drawing.Point(205, 20)
         Me.Label1393.Name = "Label1393"
-        Me.Label1393.Size = New System.Drawing.Size(110, 20)
+        Me.Label1393.Size = New System.Drawing.Size(130, 20)
         Me.Label1393.TabIndex = 18
         Me.Label1393.Text = "Eye size upper"
         '
         'NumericUpDown157
         '
-        Me.NumericUpDown157.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown157.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown157.Name = "NumericUpDown157"
         Me.NumericUpDown157.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown157.TabIndex = 19
@@ -2433,13 +2442,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1394.Location = New System.Drawing.Point(8, 20)
         Me.Label1394.Name = "Label1394"
-        Me.Label1394.Size = New System.Drawing.Size(110, 20)
+        Me.Label1394.Size = New System.Drawing.Size(130, 20)
         Me.Label1394.TabIndex = 20
         Me.Label1394.Text = "Eye shape"
         '
         'NumericUpDown158
         '
-        Me.NumericUpDown158.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown158.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown158.Name = "NumericUpDown158"
         Me.NumericUpDown158.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown158.TabIndex = 21
@@ -2450,13 +2459,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1361.Location = New System.Drawing.Point(8, 72)
         Me.Label1361.Name = "Label1361"
-        Me.Label1361.Size = New System.Drawing.Size(110, 20)
+        Me.Label1361.Size = New System.Drawing.Size(130, 20)
         Me.Label1361.TabIndex = 22
         Me.Label1361.Text = "Inner eye corner"
         '
         'NumericUpDown132
         '
-        Me.NumericUpDown132.Location = New System.Drawing.Point(124, 72)
+        Me.NumericUpDown132.Location = New System.Drawing.Point(144, 72)
         Me.NumericUpDown132.Name = "NumericUpDown132"
         Me.NumericUpDown132.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown132.TabIndex = 23
@@ -2465,7 +2474,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBox285
         '
-        Me.TextBox285.Location = New System.Drawing.Point(185, 151)
+        Me.TextBox285.Location = New System.Drawing.Point(205, 151)
         Me.TextBox285.Name = "TextBox285"
         Me.TextBox285.Size = New System.Drawing.Size(30, 20)
         Me.TextBox285.TabIndex = 24
@@ -2473,15 +2482,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1274
         '
-        Me.Label1274.Location = New System.Drawing.Point(362, 124)
+        Me.Label1274.Location = New System.Drawing.Point(402, 124)
         Me.Label1274.Name = "Label1274"
-        Me.Label1274.Size = New System.Drawing.Size(110, 20)
+        Me.Label1274.Size = New System.Drawing.Size(130, 20)
         Me.Label1274.TabIndex = 25
         Me.Label1274.Text = "Eye brightness"
         '
         'ComboBox40
         '
-        Me.ComboBox40.Location = New System.Drawing.Point(478, 124)
+        Me.ComboBox40.Location = New System.Drawing.Point(538, 124)
         Me.ComboBox40.Name = "ComboBox40"
         Me.ComboBox40.Size = New System.Drawing.Size(55, 21)
         Me.ComboBox40.TabIndex = 26
@@ -2489,7 +2498,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NumericUpDown_EyesColor2
         '
-        Me.NumericUpDown_EyesColor2.Location = New System.Drawing.Point(124, 151)
+        Me.NumericUpDown_EyesColor2.Location = New System.Drawing.Point(144, 151)
         Me.NumericUpDown_EyesColor2.Name = "NumericUpDown_EyesColor2"
         Me.NumericUpDown_EyesColor2.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown_EyesColor2.TabIndex = 27
@@ -2498,16 +2507,16 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NumericUpDown109
         '
-        Me.NumericUpDown109.Location = New System.Drawing.Point(301, 124)
+        Me.NumericUpDown109.Location = New System.Drawing.Point(341, 124)
         Me.NumericUpDown109.Name = "NumericUpDown109"
         Me.NumericUpDown109.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown109.TabIndex = 28
         '
         'Label1282
         '
-        Me.Label1282.Location = New System.Drawing.Point(185, 124)
+        Me.Label1282.Location = New System.Drawing.Point(205, 124)
         Me.Label1282.Name = "Label1282"
-        Me.Label1282.Size = New System.Drawing.Size(110, 20)
+        Me.Label1282.Size = New System.Drawing.Size(130, 20)
         Me.Label1282.TabIndex = 29
         Me.Label1282.Text = "Bottom eyelid"
         '
@@ -2515,7 +2524,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1353.Location = New System.Drawing.Point(8, 151)
         Me.Label1353.Name = "Label1353"
-        Me.Label1353.Size = New System.Drawing.Size(110, 20)
+        Me.Label1353.Size = New System.Drawing.Size(130, 20)
         Me.Label1353.TabIndex = 30
         Me.Label1353.Text = "Eye colour"
         '
@@ -2523,13 +2532,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1283.Location = New System.Drawing.Point(8, 124)
         Me.Label1283.Name = "Label1283"
-        Me.Label1283.Size = New System.Drawing.Size(110, 20)
+        Me.Label1283.Size = New System.Drawing.Size(130, 20)
         Me.Label1283.TabIndex = 31
         Me.Label1283.Text = "Eyes"
         '
         'NumericUpDown110
         '
-        Me.NumericUpDown110.Location = New System.Drawing.Point(124, 124)
+        Me.NumericUpDown110.Location = New System.Drawing.Point(144, 124)
         Me.NumericUpDown110.Name = "NumericUpDown110"
         Me.NumericUpDown110.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown110.TabIndex = 32
@@ -2556,22 +2565,23 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox110.Controls.Add(Me.NumericUpDown130)
         Me.GroupBox110.Controls.Add(Me.Label1359)
         Me.GroupBox110.Controls.Add(Me.PictureBox_Eyebrow_Color)
-        Me.GroupBox110.Location = New System.Drawing.Point(559, 6)
+        Me.GroupBox110.Location = New System.Drawing.Point(619, 6)
         Me.GroupBox110.Name = "GroupBox110"
-        Me.GroupBox110.Size = New System.Drawing.Size(370, 154)
+        Me.GroupBox110.Size = New System.Drawing.Size(410, 154)
         Me.GroupBox110.TabIndex = 2
+        Me.GroupBox110.Text = "Eyebrows"
         '
         'Label1370
         '
-        Me.Label1370.Location = New System.Drawing.Point(185, 98)
+        Me.Label1370.Location = New System.Drawing.Point(205, 98)
         Me.Label1370.Name = "Label1370"
-        Me.Label1370.Size = New System.Drawing.Size(110, 20)
+        Me.Label1370.Size = New System.Drawing.Size(130, 20)
         Me.Label1370.TabIndex = 0
         Me.Label1370.Text = "Brows depth"
         '
         'NumericUpDown141
         '
-        Me.NumericUpDown141.Location = New System.Drawing.Point(301, 98)
+        Me.NumericUpDown141.Location = New System.Drawing.Point(341, 98)
         Me.NumericUpDown141.Name = "NumericUpDown141"
         Me.NumericUpDown141.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown141.TabIndex = 1
@@ -2582,13 +2592,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1371.Location = New System.Drawing.Point(8, 98)
         Me.Label1371.Name = "Label1371"
-        Me.Label1371.Size = New System.Drawing.Size(110, 20)
+        Me.Label1371.Size = New System.Drawing.Size(130, 20)
         Me.Label1371.TabIndex = 2
         Me.Label1371.Text = "Brow length"
         '
         'NumericUpDown142
         '
-        Me.NumericUpDown142.Location = New System.Drawing.Point(124, 98)
+        Me.NumericUpDown142.Location = New System.Drawing.Point(144, 98)
         Me.NumericUpDown142.Name = "NumericUpDown142"
         Me.NumericUpDown142.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown142.TabIndex = 3
@@ -2597,15 +2607,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1372
         '
-        Me.Label1372.Location = New System.Drawing.Point(185, 72)
+        Me.Label1372.Location = New System.Drawing.Point(205, 72)
         Me.Label1372.Name = "Label1372"
-        Me.Label1372.Size = New System.Drawing.Size(110, 20)
+        Me.Label1372.Size = New System.Drawing.Size(130, 20)
         Me.Label1372.TabIndex = 4
         Me.Label1372.Text = "Eyebrow spacing"
         '
         'NumericUpDown143
         '
-        Me.NumericUpDown143.Location = New System.Drawing.Point(301, 72)
+        Me.NumericUpDown143.Location = New System.Drawing.Point(341, 72)
         Me.NumericUpDown143.Name = "NumericUpDown143"
         Me.NumericUpDown143.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown143.TabIndex = 5
@@ -2616,13 +2626,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1373.Location = New System.Drawing.Point(8, 72)
         Me.Label1373.Name = "Label1373"
-        Me.Label1373.Size = New System.Drawing.Size(110, 20)
+        Me.Label1373.Size = New System.Drawing.Size(130, 20)
         Me.Label1373.TabIndex = 6
         Me.Label1373.Text = "Brows height"
         '
         'NumericUpDown144
         '
-        Me.NumericUpDown144.Location = New System.Drawing.Point(124, 72)
+        Me.NumericUpDown144.Location = New System.Drawing.Point(144, 72)
         Me.NumericUpDown144.Name = "NumericUpDown144"
         Me.NumericUpDown144.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown144.TabIndex = 7
@@ -2631,15 +2641,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1374
         '
-        Me.Label1374.Location = New System.Drawing.Point(185, 46)
+        Me.Label1374.Location = New System.Drawing.Point(205, 46)
         Me.Label1374.Name = "Label1374"
-        Me.Label1374.Size = New System.Drawing.Size(110, 20)
+        Me.Label1374.Size = New System.Drawing.Size(130, 20)
         Me.Label1374.TabIndex = 8
         Me.Label1374.Text = "Brows angle"
         '
         'NumericUpDown145
         '
-        Me.NumericUpDown145.Location = New System.Drawing.Point(301, 46)
+        Me.NumericUpDown145.Location = New System.Drawing.Point(341, 46)
         Me.NumericUpDown145.Name = "NumericUpDown145"
         Me.NumericUpDown145.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown145.TabIndex = 9
@@ -2648,7 +2658,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'PictureBox_Eyebrow_Color
         '
-        Me.PictureBox_Eyebrow_Color.Location = New System.Drawing.Point(301, 124)
+        Me.PictureBox_Eyebrow_Color.Location = New System.Drawing.Point(341, 124)
         Me.PictureBox_Eyebrow_Color.Name = "PictureBox_Eyebrow_Color"
         Me.PictureBox_Eyebrow_Color.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox_Eyebrow_Color.TabIndex = 10
@@ -2656,9 +2666,9 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1359
         '
-        Me.Label1359.Location = New System.Drawing.Point(185, 124)
+        Me.Label1359.Location = New System.Drawing.Point(205, 124)
         Me.Label1359.Name = "Label1359"
-        Me.Label1359.Size = New System.Drawing.Size(110, 20)
+        Me.Label1359.Size = New System.Drawing.Size(130, 20)
         Me.Label1359.TabIndex = 11
         Me.Label1359.Text = "Eyebrow colour"
         '
@@ -2666,13 +2676,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1358.Location = New System.Drawing.Point(8, 124)
         Me.Label1358.Name = "Label1358"
-        Me.Label1358.Size = New System.Drawing.Size(110, 20)
+        Me.Label1358.Size = New System.Drawing.Size(130, 20)
         Me.Label1358.TabIndex = 12
         Me.Label1358.Text = "Brows darkness"
         '
         'NumericUpDown130
         '
-        Me.NumericUpDown130.Location = New System.Drawing.Point(124, 124)
+        Me.NumericUpDown130.Location = New System.Drawing.Point(144, 124)
         Me.NumericUpDown130.Name = "NumericUpDown130"
         Me.NumericUpDown130.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown130.TabIndex = 13
@@ -2683,21 +2693,21 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1355.Location = New System.Drawing.Point(8, 20)
         Me.Label1355.Name = "Label1355"
-        Me.Label1355.Size = New System.Drawing.Size(110, 20)
+        Me.Label1355.Size = New System.Drawing.Size(130, 20)
         Me.Label1355.TabIndex = 14
         Me.Label1355.Text = "Eyebrow shape"
         '
         'Label1356
         '
-        Me.Label1356.Location = New System.Drawing.Point(185, 20)
+        Me.Label1356.Location = New System.Drawing.Point(205, 20)
         Me.Label1356.Name = "Label1356"
-        Me.Label1356.Size = New System.Drawing.Size(110, 20)
+        Me.Label1356.Size = New System.Drawing.Size(130, 20)
         Me.Label1356.TabIndex = 15
         Me.Label1356.Text = "Eyebrow thickness"
         '
         'NumericUpDown127
         '
-        Me.NumericUpDown127.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown127.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown127.Name = "NumericUpDown127"
         Me.NumericUpDown127.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown127.TabIndex = 16
@@ -2706,7 +2716,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NumericUpDown128
         '
-        Me.NumericUpDown128.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown128.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown128.Name = "NumericUpDown128"
         Me.NumericUpDown128.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown128.TabIndex = 17
@@ -2715,7 +2725,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NumericUpDown129
         '
-        Me.NumericUpDown129.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown129.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown129.Name = "NumericUpDown129"
         Me.NumericUpDown129.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown129.TabIndex = 18
@@ -2726,7 +2736,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1357.Location = New System.Drawing.Point(8, 46)
         Me.Label1357.Name = "Label1357"
-        Me.Label1357.Size = New System.Drawing.Size(110, 20)
+        Me.Label1357.Size = New System.Drawing.Size(130, 20)
         Me.Label1357.TabIndex = 19
         Me.Label1357.Text = "Eyebrow type"
         '
@@ -2752,22 +2762,23 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox192.Controls.Add(Me.NumericUpDown164)
         Me.GroupBox192.Controls.Add(Me.Label1399)
         Me.GroupBox192.Controls.Add(Me.NumericUpDown163)
-        Me.GroupBox192.Location = New System.Drawing.Point(559, 193)
+        Me.GroupBox192.Location = New System.Drawing.Point(619, 193)
         Me.GroupBox192.Name = "GroupBox192"
-        Me.GroupBox192.Size = New System.Drawing.Size(370, 154)
+        Me.GroupBox192.Size = New System.Drawing.Size(410, 154)
         Me.GroupBox192.TabIndex = 3
+        Me.GroupBox192.Text = "Mouth"
         '
         'Label1399
         '
-        Me.Label1399.Location = New System.Drawing.Point(185, 124)
+        Me.Label1399.Location = New System.Drawing.Point(205, 124)
         Me.Label1399.Name = "Label1399"
-        Me.Label1399.Size = New System.Drawing.Size(110, 20)
+        Me.Label1399.Size = New System.Drawing.Size(130, 20)
         Me.Label1399.TabIndex = 0
         Me.Label1399.Text = "Mouth shape"
         '
         'NumericUpDown163
         '
-        Me.NumericUpDown163.Location = New System.Drawing.Point(301, 124)
+        Me.NumericUpDown163.Location = New System.Drawing.Point(341, 124)
         Me.NumericUpDown163.Name = "NumericUpDown163"
         Me.NumericUpDown163.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown163.TabIndex = 1
@@ -2778,13 +2789,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1400.Location = New System.Drawing.Point(8, 124)
         Me.Label1400.Name = "Label1400"
-        Me.Label1400.Size = New System.Drawing.Size(110, 20)
+        Me.Label1400.Size = New System.Drawing.Size(130, 20)
         Me.Label1400.TabIndex = 2
         Me.Label1400.Text = "Lower lip shape"
         '
         'NumericUpDown164
         '
-        Me.NumericUpDown164.Location = New System.Drawing.Point(124, 124)
+        Me.NumericUpDown164.Location = New System.Drawing.Point(144, 124)
         Me.NumericUpDown164.Name = "NumericUpDown164"
         Me.NumericUpDown164.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown164.TabIndex = 3
@@ -2793,15 +2804,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1401
         '
-        Me.Label1401.Location = New System.Drawing.Point(185, 98)
+        Me.Label1401.Location = New System.Drawing.Point(205, 98)
         Me.Label1401.Name = "Label1401"
-        Me.Label1401.Size = New System.Drawing.Size(110, 20)
+        Me.Label1401.Size = New System.Drawing.Size(130, 20)
         Me.Label1401.TabIndex = 4
         Me.Label1401.Text = "Lower lip thickness"
         '
         'NumericUpDown165
         '
-        Me.NumericUpDown165.Location = New System.Drawing.Point(301, 98)
+        Me.NumericUpDown165.Location = New System.Drawing.Point(341, 98)
         Me.NumericUpDown165.Name = "NumericUpDown165"
         Me.NumericUpDown165.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown165.TabIndex = 5
@@ -2812,13 +2823,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1402.Location = New System.Drawing.Point(8, 98)
         Me.Label1402.Name = "Label1402"
-        Me.Label1402.Size = New System.Drawing.Size(110, 20)
+        Me.Label1402.Size = New System.Drawing.Size(130, 20)
         Me.Label1402.TabIndex = 6
         Me.Label1402.Text = "Upper lip shape"
         '
         'NumericUpDown166
         '
-        Me.NumericUpDown166.Location = New System.Drawing.Point(124, 98)
+        Me.NumericUpDown166.Location = New System.Drawing.Point(144, 98)
         Me.NumericUpDown166.Name = "NumericUpDown166"
         Me.NumericUpDown166.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown166.TabIndex = 7
@@ -2827,15 +2838,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1403
         '
-        Me.Label1403.Location = New System.Drawing.Point(185, 72)
+        Me.Label1403.Location = New System.Drawing.Point(205, 72)
         Me.Label1403.Name = "Label1403"
-        Me.Label1403.Size = New System.Drawing.Size(110, 20)
+        Me.Label1403.Size = New System.Drawing.Size(130, 20)
         Me.Label1403.TabIndex = 8
         Me.Label1403.Text = "Upper lip thickness"
         '
         'NumericUpDown167
         '
-        Me.NumericUpDown167.Location = New System.Drawing.Point(301, 72)
+        Me.NumericUpDown167.Location = New System.Drawing.Point(341, 72)
         Me.NumericUpDown167.Name = "NumericUpDown167"
         Me.NumericUpDown167.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown167.TabIndex = 9
@@ -2846,13 +2857,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1404.Location = New System.Drawing.Point(8, 72)
         Me.Label1404.Name = "Label1404"
-        Me.Label1404.Size = New System.Drawing.Size(110, 20)
+        Me.Label1404.Size = New System.Drawing.Size(130, 20)
         Me.Label1404.TabIndex = 10
         Me.Label1404.Text = "Mouth depth"
         '
         'NumericUpDown168
         '
-        Me.NumericUpDown168.Location = New System.Drawing.Point(301, 46)
+        Me.NumericUpDown168.Location = New System.Drawing.Point(341, 46)
         Me.NumericUpDown168.Name = "NumericUpDown168"
         Me.NumericUpDown168.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown168.TabIndex = 11
@@ -2861,15 +2872,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1405
         '
-        Me.Label1405.Location = New System.Drawing.Point(185, 46)
+        Me.Label1405.Location = New System.Drawing.Point(205, 46)
         Me.Label1405.Name = "Label1405"
-        Me.Label1405.Size = New System.Drawing.Size(110, 20)
+        Me.Label1405.Size = New System.Drawing.Size(130, 20)
         Me.Label1405.TabIndex = 12
         Me.Label1405.Text = "Lip protrusion"
         '
         'NumericUpDown169
         '
-        Me.NumericUpDown169.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown169.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown169.Name = "NumericUpDown169"
         Me.NumericUpDown169.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown169.TabIndex = 13
@@ -2880,13 +2891,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1406.Location = New System.Drawing.Point(8, 46)
         Me.Label1406.Name = "Label1406"
-        Me.Label1406.Size = New System.Drawing.Size(110, 20)
+        Me.Label1406.Size = New System.Drawing.Size(130, 20)
         Me.Label1406.TabIndex = 14
         Me.Label1406.Text = "Mouth position"
         '
         'NumericUpDown170
         '
-        Me.NumericUpDown170.Location = New System.Drawing.Point(301, 20)
+        Me.NumericUpDown170.Location = New System.Drawing.Point(341, 20)
         Me.NumericUpDown170.Name = "NumericUpDown170"
         Me.NumericUpDown170.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown170.TabIndex = 15
@@ -2895,15 +2906,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1407
         '
-        Me.Label1407.Location = New System.Drawing.Point(185, 20)
+        Me.Label1407.Location = New System.Drawing.Point(205, 20)
         Me.Label1407.Name = "Label1407"
-        Me.Label1407.Size = New System.Drawing.Size(110, 20)
+        Me.Label1407.Size = New System.Drawing.Size(130, 20)
         Me.Label1407.TabIndex = 16
         Me.Label1407.Text = "Mouth width"
         '
         'NumericUpDown171
         '
-        Me.NumericUpDown171.Location = New System.Drawing.Point(124, 72)
+        Me.NumericUpDown171.Location = New System.Drawing.Point(144, 72)
         Me.NumericUpDown171.Name = "NumericUpDown171"
         Me.NumericUpDown171.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown171.TabIndex = 17
@@ -2914,13 +2925,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1360.Location = New System.Drawing.Point(8, 20)
         Me.Label1360.Name = "Label1360"
-        Me.Label1360.Size = New System.Drawing.Size(110, 20)
+        Me.Label1360.Size = New System.Drawing.Size(130, 20)
         Me.Label1360.TabIndex = 18
         Me.Label1360.Text = "Mouth type"
         '
         'NumericUpDown131
         '
-        Me.NumericUpDown131.Location = New System.Drawing.Point(124, 20)
+        Me.NumericUpDown131.Location = New System.Drawing.Point(144, 20)
         Me.NumericUpDown131.Name = "NumericUpDown131"
         Me.NumericUpDown131.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown131.TabIndex = 19
@@ -2940,22 +2951,23 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox91.Controls.Add(Me.Label550)
         Me.GroupBox91.Controls.Add(Me.ComboBoxSpecialHair)
         Me.GroupBox91.Controls.Add(Me.ButtonFacesRelink)
-        Me.GroupBox91.Location = New System.Drawing.Point(1138, 6)
+        Me.GroupBox91.Location = New System.Drawing.Point(6, 395)
         Me.GroupBox91.Name = "GroupBox91"
-        Me.GroupBox91.Size = New System.Drawing.Size(298, 190)
+        Me.GroupBox91.Size = New System.Drawing.Size(318, 190)
         Me.GroupBox91.TabIndex = 1
+        Me.GroupBox91.Text = "Face and hair"
         '
         'Label1289
         '
         Me.Label1289.Location = New System.Drawing.Point(8, 101)
         Me.Label1289.Name = "Label1289"
-        Me.Label1289.Size = New System.Drawing.Size(110, 20)
+        Me.Label1289.Size = New System.Drawing.Size(130, 20)
         Me.Label1289.TabIndex = 0
         Me.Label1289.Text = "Hair mode"
         '
         'ComboBoxHairMode
         '
-        Me.ComboBoxHairMode.Location = New System.Drawing.Point(124, 101)
+        Me.ComboBoxHairMode.Location = New System.Drawing.Point(144, 101)
         Me.ComboBoxHairMode.Name = "ComboBoxHairMode"
         Me.ComboBoxHairMode.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxHairMode.TabIndex = 1
@@ -2963,14 +2975,14 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ComboBoxScanFaceFile
         '
-        Me.ComboBoxScanFaceFile.Location = New System.Drawing.Point(124, 74)
+        Me.ComboBoxScanFaceFile.Location = New System.Drawing.Point(144, 74)
         Me.ComboBoxScanFaceFile.Name = "ComboBoxScanFaceFile"
         Me.ComboBoxScanFaceFile.Size = New System.Drawing.Size(160, 21)
         Me.ComboBoxScanFaceFile.TabIndex = 2
         '
         'ComboBoxSpecialHair
         '
-        Me.ComboBoxSpecialHair.Location = New System.Drawing.Point(124, 128)
+        Me.ComboBoxSpecialHair.Location = New System.Drawing.Point(144, 128)
         Me.ComboBoxSpecialHair.Name = "ComboBoxSpecialHair"
         Me.ComboBoxSpecialHair.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxSpecialHair.TabIndex = 3
@@ -2979,13 +2991,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label550.Location = New System.Drawing.Point(8, 128)
         Me.Label550.Name = "Label550"
-        Me.Label550.Size = New System.Drawing.Size(110, 20)
+        Me.Label550.Size = New System.Drawing.Size(130, 20)
         Me.Label550.TabIndex = 4
         Me.Label550.Text = "Hair slot"
         '
         'ComboBoxSpecialFace
         '
-        Me.ComboBoxSpecialFace.Location = New System.Drawing.Point(124, 47)
+        Me.ComboBoxSpecialFace.Location = New System.Drawing.Point(144, 47)
         Me.ComboBoxSpecialFace.Name = "ComboBoxSpecialFace"
         Me.ComboBoxSpecialFace.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxSpecialFace.TabIndex = 5
@@ -3002,13 +3014,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label406.Location = New System.Drawing.Point(8, 20)
         Me.Label406.Name = "Label406"
-        Me.Label406.Size = New System.Drawing.Size(110, 20)
+        Me.Label406.Size = New System.Drawing.Size(130, 20)
         Me.Label406.TabIndex = 7
         Me.Label406.Text = "Face mode"
         '
         'ComboBoxFaceMode
         '
-        Me.ComboBoxFaceMode.Location = New System.Drawing.Point(124, 20)
+        Me.ComboBoxFaceMode.Location = New System.Drawing.Point(144, 20)
         Me.ComboBoxFaceMode.Name = "ComboBoxFaceMode"
         Me.ComboBoxFaceMode.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxFaceMode.TabIndex = 8
@@ -3018,7 +3030,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label401.Location = New System.Drawing.Point(8, 47)
         Me.Label401.Name = "Label401"
-        Me.Label401.Size = New System.Drawing.Size(110, 20)
+        Me.Label401.Size = New System.Drawing.Size(130, 20)
         Me.Label401.TabIndex = 9
         Me.Label401.Text = "Face slot"
         '
@@ -3026,7 +3038,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label402.Location = New System.Drawing.Point(8, 74)
         Me.Label402.Name = "Label402"
-        Me.Label402.Size = New System.Drawing.Size(110, 20)
+        Me.Label402.Size = New System.Drawing.Size(130, 20)
         Me.Label402.TabIndex = 10
         Me.Label402.Text = "Scanned face"
         '
@@ -3068,29 +3080,30 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox190.Controls.Add(Me.CheckBoxWBL)
         Me.GroupBox190.Controls.Add(Me.ComboBoxCWBL)
         Me.GroupBox190.Controls.Add(Me.TextBoxCWBL)
-        Me.GroupBox190.Location = New System.Drawing.Point(1442, 6)
+        Me.GroupBox190.Location = New System.Drawing.Point(330, 395)
         Me.GroupBox190.Name = "GroupBox190"
-        Me.GroupBox190.Size = New System.Drawing.Size(590, 292)
+        Me.GroupBox190.Size = New System.Drawing.Size(630, 292)
         Me.GroupBox190.TabIndex = 2
+        Me.GroupBox190.Text = "Hair colours, kit and accessories"
         '
         'ComboBox38
         '
-        Me.ComboBox38.Location = New System.Drawing.Point(332, 20)
+        Me.ComboBox38.Location = New System.Drawing.Point(372, 20)
         Me.ComboBox38.Name = "ComboBox38"
         Me.ComboBox38.Size = New System.Drawing.Size(55, 21)
         Me.ComboBox38.TabIndex = 0
         '
         'Label1417
         '
-        Me.Label1417.Location = New System.Drawing.Point(170, 20)
+        Me.Label1417.Location = New System.Drawing.Point(190, 20)
         Me.Label1417.Name = "Label1417"
-        Me.Label1417.Size = New System.Drawing.Size(110, 20)
+        Me.Label1417.Size = New System.Drawing.Size(130, 20)
         Me.Label1417.TabIndex = 1
         Me.Label1417.Text = "Accessory colour"
         '
         'PictureBox_Acc_Hair_Color
         '
-        Me.PictureBox_Acc_Hair_Color.Location = New System.Drawing.Point(286, 20)
+        Me.PictureBox_Acc_Hair_Color.Location = New System.Drawing.Point(326, 20)
         Me.PictureBox_Acc_Hair_Color.Name = "PictureBox_Acc_Hair_Color"
         Me.PictureBox_Acc_Hair_Color.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox_Acc_Hair_Color.TabIndex = 2
@@ -3100,13 +3113,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1273.Location = New System.Drawing.Point(8, 20)
         Me.Label1273.Name = "Label1273"
-        Me.Label1273.Size = New System.Drawing.Size(110, 20)
+        Me.Label1273.Size = New System.Drawing.Size(130, 20)
         Me.Label1273.TabIndex = 3
         Me.Label1273.Text = "Hair colour"
         '
         'PictureBox_Hair_Color
         '
-        Me.PictureBox_Hair_Color.Location = New System.Drawing.Point(124, 20)
+        Me.PictureBox_Hair_Color.Location = New System.Drawing.Point(144, 20)
         Me.PictureBox_Hair_Color.Name = "PictureBox_Hair_Color"
         Me.PictureBox_Hair_Color.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox_Hair_Color.TabIndex = 4
@@ -3114,9 +3127,9 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label64
         '
-        Me.Label64.Location = New System.Drawing.Point(260, 73)
+        Me.Label64.Location = New System.Drawing.Point(280, 73)
         Me.Label64.Name = "Label64"
-        Me.Label64.Size = New System.Drawing.Size(110, 20)
+        Me.Label64.Size = New System.Drawing.Size(130, 20)
         Me.Label64.TabIndex = 5
         Me.Label64.Text = "Sleeves"
         '
@@ -3124,15 +3137,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1310.Location = New System.Drawing.Point(8, 127)
         Me.Label1310.Name = "Label1310"
-        Me.Label1310.Size = New System.Drawing.Size(110, 20)
+        Me.Label1310.Size = New System.Drawing.Size(130, 20)
         Me.Label1310.TabIndex = 6
         Me.Label1310.Text = "Gloves"
         '
         'Label1309
         '
-        Me.Label1309.Location = New System.Drawing.Point(260, 100)
+        Me.Label1309.Location = New System.Drawing.Point(280, 100)
         Me.Label1309.Name = "Label1309"
-        Me.Label1309.Size = New System.Drawing.Size(110, 20)
+        Me.Label1309.Size = New System.Drawing.Size(130, 20)
         Me.Label1309.TabIndex = 7
         Me.Label1309.Text = "Boots"
         '
@@ -3140,13 +3153,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1288.Location = New System.Drawing.Point(8, 73)
         Me.Label1288.Name = "Label1288"
-        Me.Label1288.Size = New System.Drawing.Size(110, 20)
+        Me.Label1288.Size = New System.Drawing.Size(130, 20)
         Me.Label1288.TabIndex = 8
         Me.Label1288.Text = "Fit"
         '
         'CheckBox85
         '
-        Me.CheckBox85.Location = New System.Drawing.Point(124, 47)
+        Me.CheckBox85.Location = New System.Drawing.Point(144, 47)
         Me.CheckBox85.Name = "CheckBox85"
         Me.CheckBox85.Size = New System.Drawing.Size(130, 20)
         Me.CheckBox85.TabIndex = 9
@@ -3154,9 +3167,9 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label1287
         '
-        Me.Label1287.Location = New System.Drawing.Point(260, 47)
+        Me.Label1287.Location = New System.Drawing.Point(280, 47)
         Me.Label1287.Name = "Label1287"
-        Me.Label1287.Size = New System.Drawing.Size(110, 20)
+        Me.Label1287.Size = New System.Drawing.Size(130, 20)
         Me.Label1287.TabIndex = 10
         Me.Label1287.Text = "Shirt"
         '
@@ -3164,13 +3177,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1286.Location = New System.Drawing.Point(8, 47)
         Me.Label1286.Name = "Label1286"
-        Me.Label1286.Size = New System.Drawing.Size(110, 20)
+        Me.Label1286.Size = New System.Drawing.Size(130, 20)
         Me.Label1286.TabIndex = 11
         Me.Label1286.Text = "Long sleeved inners"
         '
         'CheckBox_tight_kit
         '
-        Me.CheckBox_tight_kit.Location = New System.Drawing.Point(124, 73)
+        Me.CheckBox_tight_kit.Location = New System.Drawing.Point(144, 73)
         Me.CheckBox_tight_kit.Name = "CheckBox_tight_kit"
         Me.CheckBox_tight_kit.Size = New System.Drawing.Size(130, 20)
         Me.CheckBox_tight_kit.TabIndex = 12
@@ -3178,7 +3191,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'CheckBox_Untucked
         '
-        Me.CheckBox_Untucked.Location = New System.Drawing.Point(376, 47)
+        Me.CheckBox_Untucked.Location = New System.Drawing.Point(416, 47)
         Me.CheckBox_Untucked.Name = "CheckBox_Untucked"
         Me.CheckBox_Untucked.Size = New System.Drawing.Size(130, 20)
         Me.CheckBox_Untucked.TabIndex = 13
@@ -3186,15 +3199,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label410
         '
-        Me.Label410.Location = New System.Drawing.Point(260, 127)
+        Me.Label410.Location = New System.Drawing.Point(280, 127)
         Me.Label410.Name = "Label410"
-        Me.Label410.Size = New System.Drawing.Size(110, 20)
+        Me.Label410.Size = New System.Drawing.Size(130, 20)
         Me.Label410.TabIndex = 14
         Me.Label410.Text = "Tape"
         '
         'ComboBoxUniSleeves
         '
-        Me.ComboBoxUniSleeves.Location = New System.Drawing.Point(376, 73)
+        Me.ComboBoxUniSleeves.Location = New System.Drawing.Point(416, 73)
         Me.ComboBoxUniSleeves.Name = "ComboBoxUniSleeves"
         Me.ComboBoxUniSleeves.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxUniSleeves.TabIndex = 15
@@ -3204,13 +3217,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label424.Location = New System.Drawing.Point(8, 100)
         Me.Label424.Name = "Label424"
-        Me.Label424.Size = New System.Drawing.Size(110, 20)
+        Me.Label424.Size = New System.Drawing.Size(130, 20)
         Me.Label424.TabIndex = 16
         Me.Label424.Text = "Socks"
         '
         'ComboBoxUniSocks
         '
-        Me.ComboBoxUniSocks.Location = New System.Drawing.Point(124, 100)
+        Me.ComboBoxUniSocks.Location = New System.Drawing.Point(144, 100)
         Me.ComboBoxUniSocks.Name = "ComboBoxUniSocks"
         Me.ComboBoxUniSocks.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxUniSocks.TabIndex = 17
@@ -3335,14 +3348,14 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ComboBox_Boots_Player
         '
-        Me.ComboBox_Boots_Player.Location = New System.Drawing.Point(376, 100)
+        Me.ComboBox_Boots_Player.Location = New System.Drawing.Point(416, 100)
         Me.ComboBox_Boots_Player.Name = "ComboBox_Boots_Player"
         Me.ComboBox_Boots_Player.Size = New System.Drawing.Size(200, 21)
         Me.ComboBox_Boots_Player.TabIndex = 32
         '
         'CheckBoxGloves
         '
-        Me.CheckBoxGloves.Location = New System.Drawing.Point(124, 127)
+        Me.CheckBoxGloves.Location = New System.Drawing.Point(144, 127)
         Me.CheckBoxGloves.Name = "CheckBoxGloves"
         Me.CheckBoxGloves.Size = New System.Drawing.Size(130, 20)
         Me.CheckBoxGloves.TabIndex = 33
@@ -3358,7 +3371,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'CheckBoxTape
         '
-        Me.CheckBoxTape.Location = New System.Drawing.Point(376, 127)
+        Me.CheckBoxTape.Location = New System.Drawing.Point(416, 127)
         Me.CheckBoxTape.Name = "CheckBoxTape"
         Me.CheckBoxTape.Size = New System.Drawing.Size(130, 20)
         Me.CheckBoxTape.TabIndex = 35
@@ -3366,7 +3379,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDCF
         '
-        Me.NUDCF.Location = New System.Drawing.Point(301, 24)
+        Me.NUDCF.Location = New System.Drawing.Point(341, 24)
         Me.NUDCF.Name = "NUDCF"
         Me.NUDCF.Size = New System.Drawing.Size(55, 20)
         Me.NUDCF.TabIndex = 0
@@ -3375,7 +3388,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDribble
         '
-        Me.NUDDribble.Location = New System.Drawing.Point(124, 24)
+        Me.NUDDribble.Location = New System.Drawing.Point(144, 24)
         Me.NUDDribble.Name = "NUDDribble"
         Me.NUDDribble.Size = New System.Drawing.Size(55, 20)
         Me.NUDDribble.TabIndex = 1
@@ -3384,7 +3397,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDTAB
         '
-        Me.NUDTAB.Location = New System.Drawing.Point(124, 50)
+        Me.NUDTAB.Location = New System.Drawing.Point(144, 50)
         Me.NUDTAB.Name = "NUDTAB"
         Me.NUDTAB.Size = New System.Drawing.Size(55, 20)
         Me.NUDTAB.TabIndex = 2
@@ -3393,7 +3406,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDeg
         '
-        Me.NUDDeg.Location = New System.Drawing.Point(301, 50)
+        Me.NUDDeg.Location = New System.Drawing.Point(341, 50)
         Me.NUDDeg.Name = "NUDDeg"
         Me.NUDDeg.Size = New System.Drawing.Size(55, 20)
         Me.NUDDeg.TabIndex = 3
@@ -3402,7 +3415,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDAB1
         '
-        Me.NUDDAB1.Location = New System.Drawing.Point(124, 76)
+        Me.NUDDAB1.Location = New System.Drawing.Point(144, 76)
         Me.NUDDAB1.Name = "NUDDAB1"
         Me.NUDDAB1.Size = New System.Drawing.Size(55, 20)
         Me.NUDDAB1.TabIndex = 4
@@ -3411,7 +3424,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUDDAB2
         '
-        Me.NUDDAB2.Location = New System.Drawing.Point(301, 76)
+        Me.NUDDAB2.Location = New System.Drawing.Point(341, 76)
         Me.NUDDAB2.Name = "NUDDAB2"
         Me.NUDDAB2.Size = New System.Drawing.Size(55, 20)
         Me.NUDDAB2.TabIndex = 5
@@ -3422,23 +3435,23 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label59.Location = New System.Drawing.Point(8, 50)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(110, 20)
+        Me.Label59.Size = New System.Drawing.Size(130, 20)
         Me.Label59.TabIndex = 6
         Me.Label59.Text = "Penalty"
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(185, 50)
+        Me.Label60.Location = New System.Drawing.Point(205, 50)
         Me.Label60.Name = "Label60"
-        Me.Label60.Size = New System.Drawing.Size(110, 20)
+        Me.Label60.Size = New System.Drawing.Size(130, 20)
         Me.Label60.TabIndex = 7
         Me.Label60.Text = "Drop kick"
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(185, 24)
+        Me.Label58.Location = New System.Drawing.Point(205, 24)
         Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(110, 20)
+        Me.Label58.Size = New System.Drawing.Size(130, 20)
         Me.Label58.TabIndex = 8
         Me.Label58.Text = "Free kick"
         '
@@ -3446,7 +3459,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label62.Location = New System.Drawing.Point(8, 76)
         Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(110, 20)
+        Me.Label62.Size = New System.Drawing.Size(130, 20)
         Me.Label62.TabIndex = 9
         Me.Label62.Text = "Goal celebration 1"
         '
@@ -3454,15 +3467,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label57.Location = New System.Drawing.Point(8, 24)
         Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(110, 20)
+        Me.Label57.Size = New System.Drawing.Size(130, 20)
         Me.Label57.TabIndex = 10
         Me.Label57.Text = "Dribble motion"
         '
         'Label63
         '
-        Me.Label63.Location = New System.Drawing.Point(185, 76)
+        Me.Label63.Location = New System.Drawing.Point(205, 76)
         Me.Label63.Name = "Label63"
-        Me.Label63.Size = New System.Drawing.Size(110, 20)
+        Me.Label63.Size = New System.Drawing.Size(130, 20)
         Me.Label63.TabIndex = 11
         Me.Label63.Text = "Goal celebration 2"
         '
@@ -3495,10 +3508,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl2.Controls.Add(Me.NUDVtDribble)
         Me.GroupControl2.Controls.Add(Me.Label29)
         Me.GroupControl2.Controls.Add(Me.NUDVitesseMaximum)
-        Me.GroupControl2.Location = New System.Drawing.Point(205, 6)
+        Me.GroupControl2.Location = New System.Drawing.Point(225, 6)
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(193, 132)
+        Me.GroupControl2.Size = New System.Drawing.Size(213, 132)
         Me.GroupControl2.TabIndex = 0
+        Me.GroupControl2.Text = "Speed"
         '
         'GroupControl3
         '
@@ -3510,10 +3524,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl3.Controls.Add(Me.NUDPuissanceTir)
         Me.GroupControl3.Controls.Add(Me.Label21)
         Me.GroupControl3.Controls.Add(Me.NUDDetente)
-        Me.GroupControl3.Location = New System.Drawing.Point(404, 6)
+        Me.GroupControl3.Location = New System.Drawing.Point(444, 6)
         Me.GroupControl3.Name = "GroupControl3"
-        Me.GroupControl3.Size = New System.Drawing.Size(193, 132)
+        Me.GroupControl3.Size = New System.Drawing.Size(213, 132)
         Me.GroupControl3.TabIndex = 1
+        Me.GroupControl3.Text = "Physical"
         '
         'GroupControl4
         '
@@ -3521,10 +3536,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl4.Controls.Add(Me.NUDMental)
         Me.GroupControl4.Controls.Add(Me.Label23)
         Me.GroupControl4.Controls.Add(Me.NUDJeuEquipe)
-        Me.GroupControl4.Location = New System.Drawing.Point(603, 6)
+        Me.GroupControl4.Location = New System.Drawing.Point(663, 6)
         Me.GroupControl4.Name = "GroupControl4"
-        Me.GroupControl4.Size = New System.Drawing.Size(193, 80)
+        Me.GroupControl4.Size = New System.Drawing.Size(213, 80)
         Me.GroupControl4.TabIndex = 2
+        Me.GroupControl4.Text = "Resistance"
         '
         'GroupControl5
         '
@@ -3552,8 +3568,9 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl5.Controls.Add(Me.NUDTechniqueGardien)
         Me.GroupControl5.Location = New System.Drawing.Point(6, 144)
         Me.GroupControl5.Name = "GroupControl5"
-        Me.GroupControl5.Size = New System.Drawing.Size(370, 184)
+        Me.GroupControl5.Size = New System.Drawing.Size(410, 184)
         Me.GroupControl5.TabIndex = 3
+        Me.GroupControl5.Text = "Technique"
         '
         'GroupControl1
         '
@@ -3567,8 +3584,9 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl1.Controls.Add(Me.NUD_Defence_Resistance)
         Me.GroupControl1.Location = New System.Drawing.Point(6, 6)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(193, 132)
+        Me.GroupControl1.Size = New System.Drawing.Size(213, 132)
         Me.GroupControl1.TabIndex = 4
+        Me.GroupControl1.Text = "Attack / Defence"
         '
         'CheckEdit_P01
         '
@@ -3759,13 +3777,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label27.Location = New System.Drawing.Point(8, 24)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(110, 20)
+        Me.Label27.Size = New System.Drawing.Size(130, 20)
         Me.Label27.TabIndex = 0
         Me.Label27.Text = "Weak foot accuracy"
         '
         'NUDPrecPiedFai
         '
-        Me.NUDPrecPiedFai.Location = New System.Drawing.Point(124, 24)
+        Me.NUDPrecPiedFai.Location = New System.Drawing.Point(144, 24)
         Me.NUDPrecPiedFai.Name = "NUDPrecPiedFai"
         Me.NUDPrecPiedFai.Size = New System.Drawing.Size(55, 20)
         Me.NUDPrecPiedFai.TabIndex = 1
@@ -3776,13 +3794,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label40.Location = New System.Drawing.Point(8, 50)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(110, 20)
+        Me.Label40.Size = New System.Drawing.Size(130, 20)
         Me.Label40.TabIndex = 2
         Me.Label40.Text = "Weak foot usage"
         '
         'NUDFrPiedFai
         '
-        Me.NUDFrPiedFai.Location = New System.Drawing.Point(124, 50)
+        Me.NUDFrPiedFai.Location = New System.Drawing.Point(144, 50)
         Me.NUDFrPiedFai.Name = "NUDFrPiedFai"
         Me.NUDFrPiedFai.Size = New System.Drawing.Size(55, 20)
         Me.NUDFrPiedFai.TabIndex = 3
@@ -3793,13 +3811,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label28.Location = New System.Drawing.Point(8, 76)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(110, 20)
+        Me.Label28.Size = New System.Drawing.Size(130, 20)
         Me.Label28.TabIndex = 4
         Me.Label28.Text = "Form"
         '
         'NUDEndu
         '
-        Me.NUDEndu.Location = New System.Drawing.Point(124, 76)
+        Me.NUDEndu.Location = New System.Drawing.Point(144, 76)
         Me.NUDEndu.Name = "NUDEndu"
         Me.NUDEndu.Size = New System.Drawing.Size(55, 20)
         Me.NUDEndu.TabIndex = 5
@@ -3808,7 +3826,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NumericUpDown_Injury
         '
-        Me.NumericUpDown_Injury.Location = New System.Drawing.Point(124, 102)
+        Me.NumericUpDown_Injury.Location = New System.Drawing.Point(144, 102)
         Me.NumericUpDown_Injury.Name = "NumericUpDown_Injury"
         Me.NumericUpDown_Injury.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown_Injury.TabIndex = 6
@@ -3819,7 +3837,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label39.Location = New System.Drawing.Point(8, 102)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(110, 20)
+        Me.Label39.Size = New System.Drawing.Size(130, 20)
         Me.Label39.TabIndex = 7
         Me.Label39.Text = "Injury"
         '
@@ -3872,8 +3890,9 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl6.Controls.Add(Me.Button_Calculate_Reputation)
         Me.GroupControl6.Location = New System.Drawing.Point(6, 6)
         Me.GroupControl6.Name = "GroupControl6"
-        Me.GroupControl6.Size = New System.Drawing.Size(454, 375)
+        Me.GroupControl6.Size = New System.Drawing.Size(475, 375)
         Me.GroupControl6.TabIndex = 0
+        Me.GroupControl6.Text = "Basic settings"
         '
         'PictureBox_GK
         '
@@ -4011,8 +4030,9 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl9.Controls.Add(Me.NUDDAB2)
         Me.GroupControl9.Location = New System.Drawing.Point(322, 404)
         Me.GroupControl9.Name = "GroupControl9"
-        Me.GroupControl9.Size = New System.Drawing.Size(370, 106)
+        Me.GroupControl9.Size = New System.Drawing.Size(410, 106)
         Me.GroupControl9.TabIndex = 1
+        Me.GroupControl9.Text = "Motions"
         '
         'GroupControl8
         '
@@ -4024,10 +4044,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl8.Controls.Add(Me.NUDEndu)
         Me.GroupControl8.Controls.Add(Me.Label39)
         Me.GroupControl8.Controls.Add(Me.NumericUpDown_Injury)
-        Me.GroupControl8.Location = New System.Drawing.Point(382, 144)
+        Me.GroupControl8.Location = New System.Drawing.Point(422, 144)
         Me.GroupControl8.Name = "GroupControl8"
-        Me.GroupControl8.Size = New System.Drawing.Size(193, 132)
+        Me.GroupControl8.Size = New System.Drawing.Size(213, 132)
         Me.GroupControl8.TabIndex = 5
+        Me.GroupControl8.Text = "Condition"
         '
         'GroupControl7
         '
@@ -4050,10 +4071,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl7.Controls.Add(Me.Label41)
         Me.GroupControl7.Controls.Add(Me.ComboCotePref)
         Me.GroupControl7.Controls.Add(Me.GroupControl10)
-        Me.GroupControl7.Location = New System.Drawing.Point(466, 6)
+        Me.GroupControl7.Location = New System.Drawing.Point(487, 6)
         Me.GroupControl7.Name = "GroupControl7"
         Me.GroupControl7.Size = New System.Drawing.Size(321, 392)
         Me.GroupControl7.TabIndex = 2
+        Me.GroupControl7.Text = "Positions"
         '
         'GroupControl11
         '
@@ -4080,6 +4102,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl11.Name = "GroupControl11"
         Me.GroupControl11.Size = New System.Drawing.Size(544, 210)
         Me.GroupControl11.TabIndex = 6
+        Me.GroupControl11.Text = "Player skills"
         '
         'GroupControl10
         '
@@ -4102,10 +4125,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl10.Name = "GroupControl10"
         Me.GroupControl10.Size = New System.Drawing.Size(198, 226)
         Me.GroupControl10.TabIndex = 3
+        Me.GroupControl10.Text = "Registered position"
         '
         'LinkLabel_Edit_Countries
         '
-        Me.LinkLabel_Edit_Countries.Location = New System.Drawing.Point(330, 181)
+        Me.LinkLabel_Edit_Countries.Location = New System.Drawing.Point(350, 181)
         Me.LinkLabel_Edit_Countries.Name = "LinkLabel_Edit_Countries"
         Me.LinkLabel_Edit_Countries.Size = New System.Drawing.Size(110, 20)
         Me.LinkLabel_Edit_Countries.TabIndex = 17
@@ -4113,7 +4137,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ImageComboBox_Nationality_Player
         '
-        Me.ImageComboBox_Nationality_Player.Location = New System.Drawing.Point(124, 181)
+        Me.ImageComboBox_Nationality_Player.Location = New System.Drawing.Point(144, 181)
         Me.ImageComboBox_Nationality_Player.Name = "ImageComboBox_Nationality_Player"
         Me.ImageComboBox_Nationality_Player.Size = New System.Drawing.Size(200, 21)
         Me.ImageComboBox_Nationality_Player.TabIndex = 18
@@ -4137,6 +4161,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl15.Name = "GroupControl15"
         Me.GroupControl15.Size = New System.Drawing.Size(192, 210)
         Me.GroupControl15.TabIndex = 7
+        Me.GroupControl15.Text = "Special skills (3)"
         '
         'GroupControl14
         '
@@ -4151,6 +4176,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl14.Name = "GroupControl14"
         Me.GroupControl14.Size = New System.Drawing.Size(192, 210)
         Me.GroupControl14.TabIndex = 8
+        Me.GroupControl14.Text = "Special skills (2)"
         '
         'GroupControl13
         '
@@ -4165,6 +4191,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl13.Name = "GroupControl13"
         Me.GroupControl13.Size = New System.Drawing.Size(192, 210)
         Me.GroupControl13.TabIndex = 9
+        Me.GroupControl13.Text = "Special skills (1)"
         '
         'GroupControl16
         '
@@ -4177,6 +4204,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl16.Name = "GroupControl16"
         Me.GroupControl16.Size = New System.Drawing.Size(192, 158)
         Me.GroupControl16.TabIndex = 10
+        Me.GroupControl16.Text = "Special skills (4)"
         '
         'CheckEdit_S10
         '
@@ -4312,15 +4340,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(185, 124)
+        Me.Label9.Location = New System.Drawing.Point(205, 124)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(110, 20)
+        Me.Label9.Size = New System.Drawing.Size(130, 20)
         Me.Label9.TabIndex = 18
         Me.Label9.Text = "Jaw neck line"
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(301, 124)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(341, 124)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDown1.TabIndex = 19
@@ -4336,6 +4364,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl19.Name = "GroupControl19"
         Me.GroupControl19.Size = New System.Drawing.Size(310, 184)
         Me.GroupControl19.TabIndex = 3
+        Me.GroupControl19.Text = "Teams"
         '
         'ToolStripSeparator7
         '
@@ -4348,7 +4377,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBox_ID_Hex
         '
-        Me.TextBox_ID_Hex.Location = New System.Drawing.Point(205, 50)
+        Me.TextBox_ID_Hex.Location = New System.Drawing.Point(225, 50)
         Me.TextBox_ID_Hex.Name = "TextBox_ID_Hex"
         Me.TextBox_ID_Hex.Size = New System.Drawing.Size(75, 20)
         Me.TextBox_ID_Hex.TabIndex = 19
@@ -4379,10 +4408,11 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox1.Controls.Add(Me.TextBox_RB_Rating)
         Me.GroupBox1.Controls.Add(Me.TextBox_SW_Rating)
         Me.GroupBox1.Controls.Add(Me.TextBox_GK_Rating)
-        Me.GroupBox1.Location = New System.Drawing.Point(698, 404)
+        Me.GroupBox1.Location = New System.Drawing.Point(738, 404)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(154, 232)
         Me.GroupBox1.TabIndex = 4
+        Me.GroupBox1.Text = "Position ratings"
         '
         'TextBox_SS_Rating
         '
@@ -4514,10 +4544,11 @@ Partial Class PES2013_Import_OF2_Form
         'GroupControl21
         '
         Me.GroupControl21.Controls.Add(Me.LabelControl1)
-        Me.GroupControl21.Location = New System.Drawing.Point(858, 404)
+        Me.GroupControl21.Location = New System.Drawing.Point(898, 404)
         Me.GroupControl21.Name = "GroupControl21"
         Me.GroupControl21.Size = New System.Drawing.Size(102, 74)
         Me.GroupControl21.TabIndex = 5
+        Me.GroupControl21.Text = "Overall"
         '
         'LabelControl1
         '
@@ -4627,7 +4658,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'RadioButton_Left_Foot
         '
-        Me.RadioButton_Left_Foot.Location = New System.Drawing.Point(271, 260)
+        Me.RadioButton_Left_Foot.Location = New System.Drawing.Point(291, 260)
         Me.RadioButton_Left_Foot.Name = "RadioButton_Left_Foot"
         Me.RadioButton_Left_Foot.Size = New System.Drawing.Size(60, 20)
         Me.RadioButton_Left_Foot.TabIndex = 20
@@ -4635,7 +4666,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'RadioButton_Right_Foot
         '
-        Me.RadioButton_Right_Foot.Location = New System.Drawing.Point(205, 260)
+        Me.RadioButton_Right_Foot.Location = New System.Drawing.Point(225, 260)
         Me.RadioButton_Right_Foot.Name = "RadioButton_Right_Foot"
         Me.RadioButton_Right_Foot.Size = New System.Drawing.Size(60, 20)
         Me.RadioButton_Right_Foot.TabIndex = 21
@@ -4715,7 +4746,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBox_Japanese_Name
         '
-        Me.TextBox_Japanese_Name.Location = New System.Drawing.Point(124, 102)
+        Me.TextBox_Japanese_Name.Location = New System.Drawing.Point(144, 102)
         Me.TextBox_Japanese_Name.Name = "TextBox_Japanese_Name"
         Me.TextBox_Japanese_Name.Size = New System.Drawing.Size(250, 20)
         Me.TextBox_Japanese_Name.TabIndex = 22
@@ -4724,7 +4755,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label3.Location = New System.Drawing.Point(8, 102)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(110, 20)
+        Me.Label3.Size = New System.Drawing.Size(130, 20)
         Me.Label3.TabIndex = 23
         Me.Label3.Text = "Japanese name"
         '
@@ -4750,7 +4781,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'PictureBox_Callnames
         '
-        Me.PictureBox_Callnames.Location = New System.Drawing.Point(330, 154)
+        Me.PictureBox_Callnames.Location = New System.Drawing.Point(350, 154)
         Me.PictureBox_Callnames.Name = "PictureBox_Callnames"
         Me.PictureBox_Callnames.Size = New System.Drawing.Size(30, 20)
         Me.PictureBox_Callnames.TabIndex = 24
@@ -4836,7 +4867,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabControl1.Controls.Add(Me.TabPage6)
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.Size = New System.Drawing.Size(2052, 672)
+        Me.TabControl1.Size = New System.Drawing.Size(1362, 723)
         Me.TabControl1.TabIndex = 0
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.ImageList = Me.ImageListSub_Tab
@@ -4851,7 +4882,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage3.Controls.Add(Me.GroupControl21)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(2044, 646)
+        Me.TabPage3.Size = New System.Drawing.Size(1354, 697)
+        Me.TabPage3.Text = "Player"
         Me.TabPage3.UseVisualStyleBackColor = True
         '
         'TabPage4
@@ -4869,7 +4901,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage4.Controls.Add(Me.GroupControl16)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(2044, 646)
+        Me.TabPage4.Size = New System.Drawing.Size(1354, 697)
+        Me.TabPage4.Text = "Abilities"
         Me.TabPage4.UseVisualStyleBackColor = True
         '
         'TabPage6
@@ -4879,7 +4912,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage6.Controls.Add(Me.GroupBox190)
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
-        Me.TabPage6.Size = New System.Drawing.Size(2044, 646)
+        Me.TabPage6.Size = New System.Drawing.Size(1354, 697)
+        Me.TabPage6.Text = "Appearance"
         Me.TabPage6.UseVisualStyleBackColor = True
         '
         'TabPage1
@@ -4889,7 +4923,8 @@ Partial Class PES2013_Import_OF2_Form
         Me.TabPage1.Controls.Add(Me.GroupControl18)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(2044, 646)
+        Me.TabPage1.Size = New System.Drawing.Size(1354, 697)
+        Me.TabPage1.Text = "Import teams"
         Me.TabPage1.UseVisualStyleBackColor = True
         '
         'GroupControl12
@@ -4900,6 +4935,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl12.Name = "GroupControl12"
         Me.GroupControl12.Size = New System.Drawing.Size(262, 481)
         Me.GroupControl12.TabIndex = 0
+        Me.GroupControl12.Text = "PES 2014 teams"
         '
         'ListBox_Teams_OF1_2013
         '
@@ -4925,6 +4961,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl17.Name = "GroupControl17"
         Me.GroupControl17.Size = New System.Drawing.Size(566, 425)
         Me.GroupControl17.TabIndex = 1
+        Me.GroupControl17.Text = "Teams import"
         '
         'GroupBox3
         '
@@ -4943,12 +4980,13 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox3.Controls.Add(Me.ShapeContainer1)
         Me.GroupBox3.Location = New System.Drawing.Point(8, 24)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(390, 170)
+        Me.GroupBox3.Size = New System.Drawing.Size(430, 170)
         Me.GroupBox3.TabIndex = 0
+        Me.GroupBox3.Text = "Teams"
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(124, 46)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(144, 46)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(65, 20)
         Me.NumericUpDown2.TabIndex = 1
@@ -4957,7 +4995,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUD_First_Index_OF2_2013
         '
-        Me.NUD_First_Index_OF2_2013.Location = New System.Drawing.Point(124, 98)
+        Me.NUD_First_Index_OF2_2013.Location = New System.Drawing.Point(144, 98)
         Me.NUD_First_Index_OF2_2013.Name = "NUD_First_Index_OF2_2013"
         Me.NUD_First_Index_OF2_2013.Size = New System.Drawing.Size(65, 20)
         Me.NUD_First_Index_OF2_2013.TabIndex = 2
@@ -4966,7 +5004,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUD_Last_Index_OF1_2013
         '
-        Me.NUD_Last_Index_OF1_2013.Location = New System.Drawing.Point(311, 72)
+        Me.NUD_Last_Index_OF1_2013.Location = New System.Drawing.Point(351, 72)
         Me.NUD_Last_Index_OF1_2013.Name = "NUD_Last_Index_OF1_2013"
         Me.NUD_Last_Index_OF1_2013.Size = New System.Drawing.Size(65, 20)
         Me.NUD_Last_Index_OF1_2013.TabIndex = 3
@@ -4975,7 +5013,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'NUD_First_Index_OF1_2013
         '
-        Me.NUD_First_Index_OF1_2013.Location = New System.Drawing.Point(124, 72)
+        Me.NUD_First_Index_OF1_2013.Location = New System.Drawing.Point(144, 72)
         Me.NUD_First_Index_OF1_2013.Name = "NUD_First_Index_OF1_2013"
         Me.NUD_First_Index_OF1_2013.Size = New System.Drawing.Size(65, 20)
         Me.NUD_First_Index_OF1_2013.TabIndex = 4
@@ -4986,7 +5024,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label25.Location = New System.Drawing.Point(8, 46)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(110, 20)
+        Me.Label25.Size = New System.Drawing.Size(130, 20)
         Me.Label25.TabIndex = 5
         Me.Label25.Text = "Number of teams"
         '
@@ -4994,15 +5032,15 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label44.Location = New System.Drawing.Point(8, 72)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(110, 20)
+        Me.Label44.Size = New System.Drawing.Size(130, 20)
         Me.Label44.TabIndex = 6
         Me.Label44.Text = "First index (OF1)"
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(195, 72)
+        Me.Label45.Location = New System.Drawing.Point(215, 72)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(110, 20)
+        Me.Label45.Size = New System.Drawing.Size(130, 20)
         Me.Label45.TabIndex = 7
         Me.Label45.Text = "Last index (OF1)"
         '
@@ -5010,7 +5048,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label46.Location = New System.Drawing.Point(8, 98)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(110, 20)
+        Me.Label46.Size = New System.Drawing.Size(130, 20)
         Me.Label46.TabIndex = 8
         Me.Label46.Text = "First index (OF2)"
         '
@@ -5018,7 +5056,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label47.Location = New System.Drawing.Point(8, 124)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(110, 20)
+        Me.Label47.Size = New System.Drawing.Size(130, 20)
         Me.Label47.TabIndex = 9
         Me.Label47.Text = "Selected team"
         '
@@ -5041,9 +5079,9 @@ Partial Class PES2013_Import_OF2_Form
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(124, 124)
+        Me.Label48.Location = New System.Drawing.Point(144, 124)
         Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(110, 20)
+        Me.Label48.Size = New System.Drawing.Size(130, 20)
         Me.Label48.TabIndex = 12
         Me.Label48.Text = "Several teams"
         '
@@ -5056,6 +5094,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(364, 50)
         Me.GroupBox4.TabIndex = 1
+        Me.GroupBox4.Text = "Mode"
         '
         'RadioButton_Update_Mode_OF2013
         '
@@ -5106,6 +5145,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(544, 128)
         Me.GroupBox5.TabIndex = 3
+        Me.GroupBox5.Text = "Team data"
         '
         'CheckBox_Import_Kits_OF2013
         '
@@ -5386,7 +5426,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ComboPosEnreg
         '
-        Me.ComboPosEnreg.Location = New System.Drawing.Point(124, 102)
+        Me.ComboPosEnreg.Location = New System.Drawing.Point(144, 102)
         Me.ComboPosEnreg.Name = "ComboPosEnreg"
         Me.ComboPosEnreg.Size = New System.Drawing.Size(75, 21)
         Me.ComboPosEnreg.TabIndex = 15
@@ -5396,13 +5436,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label43.Location = New System.Drawing.Point(8, 102)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(110, 20)
+        Me.Label43.Size = New System.Drawing.Size(130, 20)
         Me.Label43.TabIndex = 16
         Me.Label43.Text = "Registered position"
         '
         'ComboCotePref
         '
-        Me.ComboCotePref.Location = New System.Drawing.Point(124, 129)
+        Me.ComboCotePref.Location = New System.Drawing.Point(144, 129)
         Me.ComboCotePref.Name = "ComboCotePref"
         Me.ComboCotePref.Size = New System.Drawing.Size(75, 21)
         Me.ComboCotePref.TabIndex = 17
@@ -5412,7 +5452,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label41.Location = New System.Drawing.Point(8, 129)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(110, 20)
+        Me.Label41.Size = New System.Drawing.Size(130, 20)
         Me.Label41.TabIndex = 18
         Me.Label41.Text = "Favoured side"
         '
@@ -5428,7 +5468,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1113.Location = New System.Drawing.Point(8, 24)
         Me.Label1113.Name = "Label1113"
-        Me.Label1113.Size = New System.Drawing.Size(110, 20)
+        Me.Label1113.Size = New System.Drawing.Size(130, 20)
         Me.Label1113.TabIndex = 26
         Me.Label1113.Text = "Index"
         '
@@ -5436,55 +5476,55 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1112.Location = New System.Drawing.Point(8, 50)
         Me.Label1112.Name = "Label1112"
-        Me.Label1112.Size = New System.Drawing.Size(110, 20)
+        Me.Label1112.Size = New System.Drawing.Size(130, 20)
         Me.Label1112.TabIndex = 27
         Me.Label1112.Text = "ID"
         '
         'PictureBox33
         '
-        Me.PictureBox33.Location = New System.Drawing.Point(317, 314)
+        Me.PictureBox33.Location = New System.Drawing.Point(337, 314)
         Me.PictureBox33.Name = "PictureBox33"
         Me.PictureBox33.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox33.TabIndex = 28
         '
         'PictureBox32
         '
-        Me.PictureBox32.Location = New System.Drawing.Point(295, 314)
+        Me.PictureBox32.Location = New System.Drawing.Point(315, 314)
         Me.PictureBox32.Name = "PictureBox32"
         Me.PictureBox32.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox32.TabIndex = 29
         '
         'PictureBox31
         '
-        Me.PictureBox31.Location = New System.Drawing.Point(273, 314)
+        Me.PictureBox31.Location = New System.Drawing.Point(293, 314)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox31.TabIndex = 30
         '
         'PictureBox30
         '
-        Me.PictureBox30.Location = New System.Drawing.Point(251, 314)
+        Me.PictureBox30.Location = New System.Drawing.Point(271, 314)
         Me.PictureBox30.Name = "PictureBox30"
         Me.PictureBox30.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox30.TabIndex = 31
         '
         'PictureBox28
         '
-        Me.PictureBox28.Location = New System.Drawing.Point(229, 314)
+        Me.PictureBox28.Location = New System.Drawing.Point(249, 314)
         Me.PictureBox28.Name = "PictureBox28"
         Me.PictureBox28.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox28.TabIndex = 32
         '
         'PictureBox25
         '
-        Me.PictureBox25.Location = New System.Drawing.Point(207, 314)
+        Me.PictureBox25.Location = New System.Drawing.Point(227, 314)
         Me.PictureBox25.Name = "PictureBox25"
         Me.PictureBox25.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox25.TabIndex = 33
         '
         'PictureBox24
         '
-        Me.PictureBox24.Location = New System.Drawing.Point(185, 314)
+        Me.PictureBox24.Location = New System.Drawing.Point(205, 314)
         Me.PictureBox24.Name = "PictureBox24"
         Me.PictureBox24.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox24.TabIndex = 34
@@ -5493,13 +5533,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label1079.Location = New System.Drawing.Point(8, 314)
         Me.Label1079.Name = "Label1079"
-        Me.Label1079.Size = New System.Drawing.Size(110, 20)
+        Me.Label1079.Size = New System.Drawing.Size(130, 20)
         Me.Label1079.TabIndex = 35
         Me.Label1079.Text = "Reputation"
         '
         'NumericUpDownReputation
         '
-        Me.NumericUpDownReputation.Location = New System.Drawing.Point(124, 314)
+        Me.NumericUpDownReputation.Location = New System.Drawing.Point(144, 314)
         Me.NumericUpDownReputation.Name = "NumericUpDownReputation"
         Me.NumericUpDownReputation.Size = New System.Drawing.Size(55, 20)
         Me.NumericUpDownReputation.TabIndex = 36
@@ -5508,7 +5548,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBox_Real_Player_ID
         '
-        Me.TextBox_Real_Player_ID.Location = New System.Drawing.Point(286, 50)
+        Me.TextBox_Real_Player_ID.Location = New System.Drawing.Point(306, 50)
         Me.TextBox_Real_Player_ID.Name = "TextBox_Real_Player_ID"
         Me.TextBox_Real_Player_ID.Size = New System.Drawing.Size(75, 20)
         Me.TextBox_Real_Player_ID.TabIndex = 37
@@ -5516,14 +5556,14 @@ Partial Class PES2013_Import_OF2_Form
         '
         'ComboBoxGrowthType
         '
-        Me.ComboBoxGrowthType.Location = New System.Drawing.Point(205, 287)
+        Me.ComboBoxGrowthType.Location = New System.Drawing.Point(225, 287)
         Me.ComboBoxGrowthType.Name = "ComboBoxGrowthType"
         Me.ComboBoxGrowthType.Size = New System.Drawing.Size(160, 21)
         Me.ComboBoxGrowthType.TabIndex = 38
         '
         'ComboBoxCommentaire
         '
-        Me.ComboBoxCommentaire.Location = New System.Drawing.Point(124, 154)
+        Me.ComboBoxCommentaire.Location = New System.Drawing.Point(144, 154)
         Me.ComboBoxCommentaire.Name = "ComboBoxCommentaire"
         Me.ComboBoxCommentaire.Size = New System.Drawing.Size(200, 21)
         Me.ComboBoxCommentaire.TabIndex = 39
@@ -5531,7 +5571,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBoxIndex
         '
-        Me.TextBoxIndex.Location = New System.Drawing.Point(124, 24)
+        Me.TextBoxIndex.Location = New System.Drawing.Point(144, 24)
         Me.TextBoxIndex.Name = "TextBoxIndex"
         Me.TextBoxIndex.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxIndex.TabIndex = 40
@@ -5539,7 +5579,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBoxPlayerType
         '
-        Me.TextBoxPlayerType.Location = New System.Drawing.Point(321, 24)
+        Me.TextBoxPlayerType.Location = New System.Drawing.Point(361, 24)
         Me.TextBoxPlayerType.Name = "TextBoxPlayerType"
         Me.TextBoxPlayerType.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxPlayerType.TabIndex = 41
@@ -5547,7 +5587,7 @@ Partial Class PES2013_Import_OF2_Form
         '
         'TextBoxID
         '
-        Me.TextBoxID.Location = New System.Drawing.Point(124, 50)
+        Me.TextBoxID.Location = New System.Drawing.Point(144, 50)
         Me.TextBoxID.Name = "TextBoxID"
         Me.TextBoxID.Size = New System.Drawing.Size(75, 20)
         Me.TextBoxID.TabIndex = 42
@@ -5557,13 +5597,13 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.Label405.Location = New System.Drawing.Point(8, 287)
         Me.Label405.Name = "Label405"
-        Me.Label405.Size = New System.Drawing.Size(110, 20)
+        Me.Label405.Size = New System.Drawing.Size(130, 20)
         Me.Label405.TabIndex = 43
         Me.Label405.Text = "Growth type"
         '
         'NUDTaille
         '
-        Me.NUDTaille.Location = New System.Drawing.Point(301, 208)
+        Me.NUDTaille.Location = New System.Drawing.Point(341, 208)
         Me.NUDTaille.Name = "NUDTaille"
         Me.NUDTaille.Size = New System.Drawing.Size(55, 20)
         Me.NUDTaille.TabIndex = 44
@@ -5627,6 +5667,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupControl18.Name = "GroupControl18"
         Me.GroupControl18.Size = New System.Drawing.Size(390, 378)
         Me.GroupControl18.TabIndex = 2
+        Me.GroupControl18.Text = "Players import"
         '
         'GroupBox6
         '
@@ -5638,6 +5679,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(368, 76)
         Me.GroupBox6.TabIndex = 0
+        Me.GroupBox6.Text = "Options"
         '
         'CheckBox_Check_National_OF2013
         '
@@ -5683,6 +5725,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(368, 102)
         Me.GroupBox7.TabIndex = 1
+        Me.GroupBox7.Text = "Existing players: compare"
         '
         'CheckBox_Existing_Players_Position_2013
         '
@@ -5747,6 +5790,7 @@ Partial Class PES2013_Import_OF2_Form
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(368, 154)
         Me.GroupBox8.TabIndex = 2
+        Me.GroupBox8.Text = "Player data"
         '
         'CheckBox_Import_Physique_OF2013
         '
@@ -5828,8 +5872,10 @@ Partial Class PES2013_Import_OF2_Form
         'PES2013_Import_OF2_Form
         '
         Me.Text = "PES 2013 OF2 Import"
-        Me.ClientSize = New System.Drawing.Size(2052, 719)
+        Me.ClientSize = New System.Drawing.Size(1362, 770)
         Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.StatusStrip1)
         Me.Name = "PES2013_Import_OF2_Form"
         CType(Me.NUDTaille, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDownReputation, System.ComponentModel.ISupportInitialize).EndInit()

@@ -223,7 +223,7 @@ Partial Public Class PES_DB_2014_Form
         '
         'ToolStripTextRecherche
         '
-        Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
+        Me.ToolStripTextRecherche.Size = New System.Drawing.Size(120, 25)
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         '
         'ToolStripButtonCaseSensitive
@@ -238,7 +238,7 @@ Partial Public Class PES_DB_2014_Form
         'ToolStripComboBox_Players
         '
         Me.ToolStripComboBox_Players.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripComboBox_Players.Size = New System.Drawing.Size(110, 25)
+        Me.ToolStripComboBox_Players.Size = New System.Drawing.Size(95, 25)
         Me.ToolStripComboBox_Players.Items.AddRange(New Object() {"All", "PES2008 1.0", "PES2008 1.1", "PES2008 1.2", "PES2009 1.0", "PES2009 1.1", "PES2009 1.2", "PES2009 1.3", "PES2009 1.4", "PES2010 1.0", "PES2010 1.1", "PES2010 1.2", "PES2010 1.3", "PES2010 1.4", "PES2010 1.5", "PES2010 1.6", "PES2010 1.7", "PES2011 0.00", "PES2011 1.00", "PES2011 2.00", "PES2011 7.00", "PES2012 0.00", "PES2012 1.00", "PES2012 2.00", "PES2012 3.00", "PES2012 4.00", "PES2013 0.00", "PES2013 2.00", "PES2013 3.00", "PES2013 4.00", "PES2013 5.00", "PES2013 6.00", "PES2014 0.00", "PES2014 2.00"})
         Me.ToolStripComboBox_Players.Name = "ToolStripComboBox_Players"
         '
@@ -604,7 +604,7 @@ Partial Public Class PES_DB_2014_Form
         'ToolStripCombo_Selec_Players_Filters
         '
         Me.ToolStripCombo_Selec_Players_Filters.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripCombo_Selec_Players_Filters.Size = New System.Drawing.Size(170, 25)
+        Me.ToolStripCombo_Selec_Players_Filters.Size = New System.Drawing.Size(140, 25)
         Me.ToolStripCombo_Selec_Players_Filters.Items.AddRange(New Object() {"Sort by ID", "Sort by Name", "Nationality, by ID", "Nationality, by Name", "Fakes, by ID", "Fakes, by Name", "Fakes of a nationality, by ID", "Fakes of a nationality, by Name"})
         Me.ToolStripCombo_Selec_Players_Filters.Name = "ToolStripCombo_Selec_Players_Filters"
         '
@@ -612,7 +612,7 @@ Partial Public Class PES_DB_2014_Form
         '
         Me.ToolStripComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripComboBox2.Enabled = False
-        Me.ToolStripComboBox2.Size = New System.Drawing.Size(140, 25)
+        Me.ToolStripComboBox2.Size = New System.Drawing.Size(110, 25)
         Me.ToolStripComboBox2.Name = "ToolStripComboBox2"
         '
         'ColumnHeader1

@@ -161,7 +161,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P3_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P3_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P3.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(2).Focused = True
         Me.ListViewForm.Items(2).Selected = True
@@ -221,7 +221,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P4_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P4_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P4.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(3).Focused = True
         Me.ListViewForm.Items(3).Selected = True
@@ -281,7 +281,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P5_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P5_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P5.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(4).Focused = True
         Me.ListViewForm.Items(4).Selected = True
@@ -342,7 +342,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P6_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P6_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P6.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(5).Focused = True
         Me.ListViewForm.Items(5).Selected = True
@@ -403,7 +403,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P7_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P7_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P7.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(6).Focused = True
         Me.ListViewForm.Items(6).Selected = True
@@ -465,7 +465,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P8_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P8_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P8.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(7).Focused = True
         Me.ListViewForm.Items(7).Selected = True
@@ -527,7 +527,7 @@ Partial Public Class Teams_2014_Form
 
     End Sub
 
-    Private Sub LabelControl_P9_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P9_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P9.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(8).Focused = True
         Me.ListViewForm.Items(8).Selected = True

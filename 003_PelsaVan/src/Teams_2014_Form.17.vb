@@ -34,7 +34,7 @@ Partial Public Class Teams_2014_Form
     ''' <summary>
     ''' Throws if the list holds fewer than ten items.
     ''' </summary>
-    Private Sub LabelControl_P10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P10.Click
         ListViewForm.Focus()
         ListViewForm.Items(9).Focused = True
         ListViewForm.Items(9).Selected = True
@@ -85,7 +85,7 @@ Partial Public Class Teams_2014_Form
         End Select
     End Sub
 
-    Private Sub LabelControl_P11_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelControl_P11_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabelControl_P11.Click
         ListViewForm.Focus()
         ListViewForm.Items(10).Focused = True
         ListViewForm.Items(10).Selected = True

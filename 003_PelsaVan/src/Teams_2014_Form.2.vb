@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public Class Teams_2014_Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub Teams_2014_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Teams_2014_Form_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         'Initialisation
         Teams_Form = Me
@@ -290,6 +290,6 @@ Partial Public Class Teams_2014_Form
     End Sub
 
     Private Sub LinkLabel_Edit_Countries_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Edit_Countries.LinkClicked
-
+        Main_Form.CheckMdiChildren(New Countries_2014_Form())
     End Sub
 End Class

@@ -31,7 +31,7 @@ Partial Public Class Teams_2014_Form
 
         Stream_dt0c.Close()
 
-        Number_bin_Unz = (New Zlib).DeCompress(FileTmp)
+        Number_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(FileTmp)
 
         Dim NumImages As Integer = BitConverter.ToUInt32(Number_bin_Unz, 0)
         Dim i As Integer = 0
@@ -87,7 +87,7 @@ Partial Public Class Teams_2014_Form
 
         Stream_dt0f.Close()
 
-        Kits_bin_Unz = (New Zlib).DeCompress(FileTmp)
+        Kits_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(FileTmp)
 
         Dim NumImages As Integer = BitConverter.ToUInt32(Kits_bin_Unz, 0)
 
@@ -144,7 +144,7 @@ Partial Public Class Teams_2014_Form
 
         Stream_dt0f.Close()
 
-        Font_bin_Unz = (New Zlib).DeCompress(FileTmp)
+        Font_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(FileTmp)
 
         Dim NumImages As Integer = BitConverter.ToUInt32(Font_bin_Unz, 0)
         Dim i As Integer = 0
@@ -186,7 +186,7 @@ Partial Public Class Teams_2014_Form
 
         Stream_dt0f.Close()
 
-        Number_bin_Unz = (New Zlib).DeCompress(FileTmp)
+        Number_bin_Unz = (New PESLib.Misc.Zlib).DeCompress(FileTmp)
 
         Dim NumImages As Integer = BitConverter.ToUInt32(Number_bin_Unz, 0)
         Dim i As Integer = 0

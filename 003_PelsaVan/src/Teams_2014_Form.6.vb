@@ -230,10 +230,10 @@ Partial Public Class Teams_2014_Form
 
                         Case "Unknown"
 
-                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index).Item("Teamname_Unknown") = "" Then
+                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index).Item("TeamName_Unk") = "" Then
                                 ToolStripListTeam.Items.Add("unnamed_team_ " & index)
                             Else
-                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index).Item("Teamname_Unknown"))
+                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index).Item("TeamName_Unk"))
                             End If
 
                         Case "Arabic"
@@ -418,10 +418,10 @@ Partial Public Class Teams_2014_Form
 
                         Case "Unknown"
 
-                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_server).Item("Teamname_Unknown") = "" Then
+                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_server).Item("TeamName_Unk") = "" Then
                                 ToolStripListTeam.Items.Add("unnamed_team_ " & index_server)
                             Else
-                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_server).Item("Teamname_Unknown"))
+                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_server).Item("TeamName_Unk"))
                             End If
 
                         Case "Arabic"
@@ -617,10 +617,10 @@ Partial Public Class Teams_2014_Form
 
                         Case "Unknown"
 
-                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_of).Item("Teamname_Unknown") = "" Then
+                            If Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_of).Item("TeamName_Unk") = "" Then
                                 ToolStripListTeam.Items.Add("unnamed_team_ " & index_of)
                             Else
-                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_of).Item("Teamname_Unknown"))
+                                ToolStripListTeam.Items.Add(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(index_of).Item("TeamName_Unk"))
                             End If
 
                         Case "Arabic"

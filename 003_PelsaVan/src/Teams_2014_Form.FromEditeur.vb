@@ -1907,7 +1907,7 @@ Partial Public Class Teams_2014_Form
             ' the copy in memory.
             Stream_dt0c.Close()
 
-            Kits_bin_Unz = New Zlib().DeCompress(FileTmp)
+            Kits_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
             Decompressed_Length = BitConverter.ToUInt32(Kits_bin_Unz, 0)
             If Home = False Then
@@ -1976,7 +1976,7 @@ Partial Public Class Teams_2014_Form
             Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
             Stream_dt0c.Close()
 
-            Font_bin_Unz = New Zlib().DeCompress(FileTmp)
+            Font_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
             Decompressed_Length = BitConverter.ToUInt32(Font_bin_Unz, 0)
 
