@@ -31,13 +31,13 @@ Module PES2012_OF2
             ' Détection de la version de la DLC
             '
 
-            Version_DLC_OF_2012 = Get_DLC_Version_OF2012(src)
+            Version_DLC_OF_2012 = Get_DLC_Version_OF2012(src_OF2012)
 
             '
             ' Détection de la version du jeu
             '
 
-            Version_Game_OF_2012 = Get_Game_Version_OF2012(src)
+            Version_Game_OF_2012 = Get_Game_Version_OF2012(src_OF2012)
 
 
             ' Chargement des nationalités
@@ -81,6 +81,24 @@ Module PES2012_OF2
 
     End Sub
 
+
+    ''' <summary>
+    ''' Reads a 2012 option file into src_OF2012. Every 2012 offset assumes the exact length
+    ''' OF_Lenght_2012, so a file of any other size is refused and src_OF2012 keeps its bytes.
+    ''' </summary>
+    Public Function Load_OF2012(ByVal filename As String) As Boolean
+        Try
+            Dim File_Data As Byte() = File.ReadAllBytes(filename)
+            If File_Data.Length <> OF_Lenght_2012 Then
+                Return False
+            End If
+            src_OF2012 = File_Data
+            Return True
+        Catch ex As Exception
+            MyLog.Write("[PES 2012] Option File not loaded : " & ex.Message, cLog.LEVEL._ERROR)
+            Return False
+        End Try
+    End Function
 
     ''' <summary>
     ''' Decodes NB_Max_Players_OF_2012 player records. Each record is Data_Players_Lenght_2012 bytes
