@@ -723,23 +723,23 @@ Partial Public Class Editeur
         LireChants()
         LireKits()
 
-        Lire_Stadiums_DB()
+        Parametres_Generaux.Main_Form.Lire_Stadiums_DB()
         Lire_Callnames_DB()
         Lire_DB_Version()
         Lire_Nationalite_DB()
         Lire_Boots_DB()
         Lire_Balls_DB()
         Lire_Nb_Players_DB()
-        Lire_Formations_DB()
+        Parametres_Generaux.Teams_Form.Lire_Formations_DB()
 
         ' Players are read before roster numbers, and both before team names and kits, in this
         ' fixed order.
         Read_data_players_DB()
-        Lire_Rosters_Numbers_DB()
+        Parametres_Generaux.Players_Form.Lire_Rosters_Numbers_DB()
 
-        Lire_Teamname_DB()
+        Parametres_Generaux.Teams_Form.Lire_Teamname_DB()
 
-        Lire_Kits_DB()
+        Parametres_Generaux.Teams_Form.Lire_Kits_DB()
 
         ' The Stream_dtXX streams are closed only after every reader above has run.
         Stream_dt03.Close()

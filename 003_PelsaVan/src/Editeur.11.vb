@@ -114,10 +114,10 @@ Partial Public Class Editeur
 #End Region
 
     ''' <summary>
-    ''' DoWork runs on a pool thread, so anything in auto_check_update that touches controls has to
+    ''' DoWork runs on a pool thread, so anything in New_Check_For_Update that touches controls has to
     ''' be marshalled to the UI thread.
     ''' </summary>
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
-        auto_check_update()
+        Parametres_Generaux.Main_Form.New_Check_For_Update()
     End Sub
 End Class

@@ -354,7 +354,7 @@ Partial Class Editeur
                             CheckBox140.Checked = True
                             CheckBox141.Checked = True
                             If ExistFile(Path_Banners_Preview_File) Then
-                                Load_Banners_Preview(Path_Banners_Preview_File)
+                                LoadUnnamed_2306(Path_Banners_Preview_File)
                                 CheckBox142.Checked = True
                                 Expand_Banners.CheckBox2.Checked = False
                             Else
@@ -432,8 +432,8 @@ Partial Class Editeur
         Lire_Leagues_DB(src)
         Afficher_Leagues_DB()
 
-        Read_data_players_OF()
-        Lire_Teamname_OF()
+        Parametres_Generaux.Players_Form.Read_data_players_OF()
+        Parametres_Generaux.Teams_Form.Lire_Teamname_OF()
         Lire_Formations_OF()
         Lire_Rosters_Numbers_OF()
 

@@ -396,13 +396,13 @@ Partial Public Class Editeur
     ''' any earlier step leaves the file on disk untouched.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Save_Rosters_Numbers_OF()
-        Save_Players_OF()
-        Save_Teamname_OF()
-        Save_kits_OF()
-        Save_Formations_OF()
-        Save_Stadiums_OF(src)
-        Save_Leagues_OF(src)
+        Parametres_Generaux.Players_Form.Save_Rosters_Numbers_OF()
+        Parametres_Generaux.Players_Form.Save_Players_OF()
+        Parametres_Generaux.Teams_Form.Save_Teamname_OF()
+        Parametres_Generaux.Teams_Form.Save_kits_OF()
+        Parametres_Generaux.Teams_Form.Save_Formations_OF()
+        Stadiums_2014_Form.Save_Stadiums_OF()
+        Parametres_Generaux.Leagues_Form.Save_Leagues_OF()
         ' Append is False, so the whole file is replaced by src.
         My.Computer.FileSystem.WriteAllBytes(Path_OF, src, False)
         make_crc(Path_OF)

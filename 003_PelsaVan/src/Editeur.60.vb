@@ -353,7 +353,7 @@ Partial Public Class Editeur
     ''' every outfield zone image from the panels' current X positions, so any drag made since the
     ''' formation was drawn is taken into account.
     ''' </summary>
-    Private Sub PanelGK_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelGK_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelGK.Click
         ListViewForm.Focus()
         ' This assumes ListViewForm has at least one item. Items(0) throws on an empty list.
         ListViewForm.Items(0).Focused = True

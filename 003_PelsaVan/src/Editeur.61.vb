@@ -31,7 +31,7 @@ Partial Public Class Editeur
     ''' outfield marker with its zone icon. P2 is left out of the zone pass so that its selection
     ''' icon is not overwritten.
     ''' </summary>
-    Private Sub PanelP2_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP2_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelP2.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(1).Focused = True
         Me.ListViewForm.Items(1).Selected = True
@@ -195,7 +195,7 @@ Partial Public Class Editeur
     ''' icon and redraws the zone icon of every other outfield marker from its current X. A marker
     ''' whose zone changed through a drag gets its new icon only here.
     ''' </summary>
-    Private Sub PanelP3_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP3_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelP3.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(2).Focused = True
         Me.ListViewForm.Items(2).Selected = True
@@ -336,7 +336,7 @@ Partial Public Class Editeur
     ''' This selects P4 through list item 3. It redraws zone icons for every outfield marker except
     ''' P4.
     ''' </summary>
-    Private Sub PanelP4_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP4_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelP4.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(3).Focused = True
         Me.ListViewForm.Items(3).Selected = True
@@ -475,7 +475,7 @@ Partial Public Class Editeur
     ''' This selects P5 through list item 4. It redraws zone icons for every outfield marker except
     ''' P5.
     ''' </summary>
-    Private Sub PanelP5_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP5_Click(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelP5.Click
         Me.ListViewForm.Focus()
         Me.ListViewForm.Items(4).Focused = True
         Me.ListViewForm.Items(4).Selected = True

@@ -10,7 +10,7 @@ Partial Public Class Editeur
     ''' outfield markers are recoloured by their X zone. The goalkeeper is always reset to the GK
     ''' image.
     ''' </summary>
-    Private Sub PanelP6_Click(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PanelP6_Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PanelP6.Click
 
 
         ' The list gets focus before the item is marked, so the selection is visible. Items is
@@ -160,7 +160,7 @@ Partial Public Class Editeur
     ''' <summary>
     ''' Same as PanelP6_Click for the seventh list item and PanelP7.
     ''' </summary>
-    Private Sub PanelP7_Click(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PanelP7_Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PanelP7.Click
 
 
         ' Index 6 requires at least seven items in the list.
@@ -298,7 +298,7 @@ Partial Public Class Editeur
     ''' Same as PanelP6_Click for the eighth list item and PanelP8. The list needs at least eight
     ''' items.
     ''' </summary>
-    Private Sub PanelP8_Click(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PanelP8_Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PanelP8.Click
 
 
         ListViewForm.Focus()
@@ -432,7 +432,7 @@ Partial Public Class Editeur
     ''' Same as PanelP6_Click for the ninth list item and PanelP9. The list needs at least nine
     ''' items.
     ''' </summary>
-    Private Sub PanelP9_Click(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PanelP9_Click(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PanelP9.Click
 
 
         ListViewForm.Focus()

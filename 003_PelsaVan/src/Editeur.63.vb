@@ -22,7 +22,7 @@ Partial Public Class Editeur
     ''' with the circle image and puts GK back to its own image. Each other outfield marker is then
     ''' recoloured by its X position.
     ''' </summary>
-    Private Sub PanelP10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP10_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelP10.Click
 
         ListViewForm.Focus()
         ListViewForm.Items(9).Focused = True
@@ -167,7 +167,7 @@ Partial Public Class Editeur
     ''' <summary>
     ''' This mirrors PanelP10_Click for P11 and list row 10, recolouring P2–P10 instead.
     ''' </summary>
-    Private Sub PanelP11_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanelP11_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelP11.Click
 
         ListViewForm.Focus()
         ListViewForm.Items(10).Focused = True

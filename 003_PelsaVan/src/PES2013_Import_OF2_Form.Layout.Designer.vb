@@ -4710,9 +4710,9 @@ Partial Class PES2013_Import_OF2_Form
         '
         Me.LineShape1.Name = "LineShape1"
         Me.LineShape1.X1 = 8
-        Me.LineShape1.X2 = 400
-        Me.LineShape1.Y1 = 42
-        Me.LineShape1.Y2 = 42
+        Me.LineShape1.X2 = 360
+        Me.LineShape1.Y1 = 43
+        Me.LineShape1.Y2 = 43
         '
         'PanelControl3
         '

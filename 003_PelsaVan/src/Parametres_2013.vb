@@ -1241,7 +1241,7 @@ Module Parametres_2013
     ''' </summary>
     Public Sub LireBoots_2013()
 
-        Main_Form.TableBoots.Clear()
+        Main_Form.Table_Boots_2013.Clear()
         Dim ligne As String
         Dim objReader As New System.IO.StreamReader(Path_Boots_2013_cfg, System.Text.Encoding.Default)
         Dim idx As Integer
@@ -1314,7 +1314,7 @@ Module Parametres_2013
         Main_Form.Table_Callnames_2013.Clear()
         Dim ligne As String
         Dim path As String = ""
-        Select Case Callnames_Country
+        Select Case country
             Case "Brasilian" : path = Path_Callnames_Brasilian_2013_cfg
             Case "English" : path = Path_Callnames_English_2013_cfg
             Case "French" : path = Path_Callnames_French_2013_cfg
