@@ -232,7 +232,7 @@ Partial Public Class Editeur
 
         For i = 1 To NB_Max_Teams_OF_2011 - 1
             Select Case nbFile2306
-                Case NB_Banners_Base
+                Case NB_Banners_Base_2013
                     ' Items are added for each i in an unbroken range from 1, so combo index k
                     ' stands for slot k + 1. Slot numbers past the matched ranges add no item.
                     Select Case i
@@ -245,14 +245,14 @@ Partial Public Class Editeur
                         Case 18 To 31
                             Me.ComboBox29.Items.Add("Slot " & i & " - White")
                             BannerRelink.ComboBoxSlot.Items.Add("Slot " & i & " - White")
-                        Case 32 To NB_Banners_Base
+                        Case 32 To NB_Banners_Base_2013
                             Me.ComboBox29.Items.Add("Do Not Use")
                             BannerRelink.ComboBoxSlot.Items.Add("Do Not Use")
 
                     End Select
 
                 ' The selector is nbFile2306 itself, so this case matches every count other than
-                ' NB_Banners_Base and acts as the default.
+                ' NB_Banners_Base_2013 and acts as the default.
                 Case nbFile2306
                     Select Case i
                         Case 1 To 3
@@ -268,13 +268,13 @@ Partial Public Class Editeur
                             Me.ComboBox29.Items.Add("Slot " & i & " - White")
                             BannerRelink.ComboBoxSlot.Items.Add("Slot " & i & " - White")
 
-                        Case 32 To NB_Banners_Base
+                        Case 32 To NB_Banners_Base_2013
                             Me.ComboBox29.Items.Add("Do Not Use")
                             BannerRelink.ComboBoxSlot.Items.Add("Do Not Use")
 
                         ' Slots past the base count only exist in the loaded file and are listed
                         ' without a Black or White label.
-                        Case NB_Banners_Base + 1 To nbFile2306
+                        Case NB_Banners_Base_2013 + 1 To nbFile2306
                             Me.ComboBox29.Items.Add("Slot " & i)
                             BannerRelink.ComboBoxSlot.Items.Add("Slot " & i)
                     End Select

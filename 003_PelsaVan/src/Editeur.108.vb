@@ -33,7 +33,7 @@ Partial Public Class Editeur
         file.WriteLine("# " & My.Application.Info.Title.ToString)
         file.WriteLine("# " & My.Application.Info.Version.ToString)
         file.WriteLine("# " & DateTime.Now)
-        file.WriteLine("# Version OF : " & Version_DLC_OF)
+        file.WriteLine("# Version OF : " & Version_DLC_OF_2013)
         file.WriteLine(" ")
         file.WriteLine("# ***************************************")
         file.WriteLine(" ")
@@ -363,7 +363,7 @@ Partial Public Class Editeur
         file.WriteLine("# " & My.Application.Info.Title.ToString)
         file.WriteLine("# " & My.Application.Info.Version.ToString)
         file.WriteLine("# " & DateTime.Now)
-        file.WriteLine("# Version OF : " & Version_DLC_OF)
+        file.WriteLine("# Version OF : " & Version_DLC_OF_2013)
         file.WriteLine(" ")
         file.WriteLine("# *******************************************************")
         file.WriteLine(LSet("ID", 10) & LSet("Player Name", 20) & " => " & vbTab & LSet("ID", 10) & "Duplicate Player Name")
@@ -526,7 +526,7 @@ Partial Public Class Editeur
         file.WriteLine("# " & My.Application.Info.Title.ToString)
         file.WriteLine("# " & My.Application.Info.Version.ToString)
         file.WriteLine("# " & DateTime.Now)
-        file.WriteLine("# Version OF : " & Version_DLC_OF)
+        file.WriteLine("# Version OF : " & Version_DLC_OF_2013)
         file.WriteLine(" ")
         file.WriteLine("# ***************************************************")
         file.WriteLine(LSet("ID", 10) & "Fake Player Name")
@@ -691,9 +691,9 @@ Partial Public Class Editeur
         ' the database load below still goes ahead.
         If My.Computer.FileSystem.FileExists(Path_PES_EXE) Then
             Dim myFileVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Path_PES_EXE)
-            Version_Game_OF = myFileVersionInfo.FileVersion
+            Version_Game_OF_2013 = myFileVersionInfo.FileVersion
         Else
-            Version_Game_OF = "None"
+            Version_Game_OF_2013 = "None"
         End If
 
         DB_Load_TMP = True
@@ -703,7 +703,7 @@ Partial Public Class Editeur
         PictureBoxPES.Image = My.Resources.pes2011
         Label826.Text = "DB"
 
-        TextBoxPESVersion.Text = Version_Game_OF
+        TextBoxPESVersion.Text = Version_Game_OF_2013
 
         ' The Path_dtXX paths are set before the Read_dtXX calls that follow.
         Path_dt03 = Path_PES & "\img\" & "dt03.img"
@@ -718,8 +718,8 @@ Partial Public Class Editeur
         Read_dt07()
         Read_dt0c()
 
-        Lire_Header_Locked_Players()
-        Lire_Header_Leagues_Table()
+        Add_Players_Manager_2013.Load_Locked_Players_Data()
+        Parametres_Generaux.Leagues_Form.Lire_Leagues_Data_DB()
         LireChants()
         LireKits()
 

@@ -245,7 +245,7 @@ Partial Public Class Editeur
         Next
         '***************************************************************************************Modif PROEVO 2012
 
-        Buffer.BlockCopy(Kits_Data_2011, 0, Un13_Unz, Offset_DB_13_Kits, Kits_Data_2011.Length)
+        Buffer.BlockCopy(Kits_Data_2011, 0, Un13_Unz, Offset_DB_04_Kits_2013, Kits_Data_2011.Length)
         Dim bytes() As Byte = New PESLib.Misc.Zlib().Compress(Un13_Unz)
 
         Dim TailleNvFichier As Integer
@@ -268,7 +268,7 @@ Partial Public Class Editeur
     ''' fitted to that slot's size.
     ''' </summary>
     Private Sub Save_Formations_10()
-        Buffer.BlockCopy(Formations_Data_2011, 0, Un10_Unz, Offset_DB_10_Formations, Formations_Data_2011.Length)
+        Buffer.BlockCopy(Formations_Data_2011, 0, Un10_Unz, Offset_DB_04_Formations_2013, Formations_Data_2011.Length)
         Dim bytes() As Byte = New PESLib.Misc.Zlib().Compress(Un10_Unz)
         Dim TailleNvFichier As Integer
         Dim OffsetTeams As Integer = table_dt04.Rows(10).Item("Offset")
@@ -285,7 +285,7 @@ Partial Public Class Editeur
     ''' compressed and written elsewhere.
     ''' </summary>
     Public Sub Save_Rosters_Numbers_DB()
-        Buffer.BlockCopy(Rosters_Numbers_Data_2011, 0, Un04_dt04_Unz, Offset_DB_04_Rosters_Numbers, Rosters_Numbers_Data_2011.Length)
+        Buffer.BlockCopy(Rosters_Numbers_Data_2011, 0, Un04_dt04_Unz, Offset_DB_04_Rosters_Numbers_2013, Rosters_Numbers_Data_2011.Length)
     End Sub
 #End Region
 
@@ -297,17 +297,17 @@ Partial Public Class Editeur
     Public Sub Save_Stadiums_DB()
         Dim Version As FileVersionInfo = FileVersionInfo.GetVersionInfo(Path_PES_EXE)
         Stream_exe = New FileStream(Path_PES_EXE, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-        ' Only these exact version strings match. Any other version leaves Offset_Stadiums_DB at
+        ' Only these exact version strings match. Any other version leaves Offset_Stadiums_DB_2013 at
         ' whatever value it already held.
         Select Case Version.FileVersion
             Case "1.0.0.0"
-                Offset_Stadiums_DB = 16929760
+                Offset_Stadiums_DB_2013 = 16929760
             Case "1.1.0.0"
-                Offset_Stadiums_DB = 19129664
+                Offset_Stadiums_DB_2013 = 19129664
             Case "1.2.0.0"
-                Offset_Stadiums_DB = 19137888
+                Offset_Stadiums_DB_2013 = 19137888
             Case "1.3.0.0"
-                Offset_Stadiums_DB = 19154312
+                Offset_Stadiums_DB_2013 = 19154312
         End Select
         For lnStadiums As Integer = 0 To 23
             Stadium10DB.StadiumDataDB = stadiums_OF2012(lnStadiums)
@@ -316,7 +316,7 @@ Partial Public Class Editeur
             Stadium10DB.Seats = DtStadiums.Rows(lnStadiums)("Seats")
             ' Stadium n is written at the base plus 236 * n, so stadium 3 lands 708 bytes past the
             ' base.
-            Stream_exe.Seek(Offset_Stadiums_DB + (236 * lnStadiums), SeekOrigin.Begin)
+            Stream_exe.Seek(Offset_Stadiums_DB_2013 + (236 * lnStadiums), SeekOrigin.Begin)
             ' The write uses stadiums_OF2012, so edits only land if Stadium10DB writes into that
             ' same array.
             Stream_exe.Write(stadiums_OF2012(lnStadiums), 0, 236)

@@ -75,7 +75,7 @@ Partial Public Class Editeur
             ChargerOF1(Parametres_Generaux.Path_OF)
         End If
         ' Set whether or not an option file was opened.
-        TextBoxPESVersion.Text = Parametres_Generaux.Version_Game_OF
+        TextBoxPESVersion.Text = Parametres_2013.Version_Game_OF_2013
         Select Case Parametres_Generaux.Check_Updates
             Case True
                 BackgroundWorker2.RunWorkerAsync()

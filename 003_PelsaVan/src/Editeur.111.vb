@@ -46,16 +46,16 @@ Partial Public Class Editeur
             Index04_Sections_Taille(i) = BitConverter.ToUInt32(Un04_dt04_Unz, &HC + i * 12)
         Next
 
-        Offset_DB_04_Players = Index04_Sections_Pos(0)
+        Offset_DB_04_Players_2013 = Index04_Sections_Pos(0)
         ' An upper bound of size - 1 gives an array of exactly the section size.
         ReDim Players_Data_2011(Index04_Sections_Taille(0) - 1)
-        Buffer.BlockCopy(Un04_dt04_Unz, Offset_DB_04_Players, Players_Data_2011, 0, Index04_Sections_Taille(0))
-        Offset_DB_04_Rosters_Numbers = Index04_Sections_Pos(1)
+        Buffer.BlockCopy(Un04_dt04_Unz, Offset_DB_04_Players_2013, Players_Data_2011, 0, Index04_Sections_Taille(0))
+        Offset_DB_04_Rosters_Numbers_2013 = Index04_Sections_Pos(1)
         ' The rosters start 4 bytes into section 1 and the numbers 128 bytes after that. For
         ' example, if the section is at 0x1000, the rosters are at 0x1004 and the numbers at
         ' 0x1084.
-        Offset_DB_04_Rosters = Index04_Sections_Pos(1) + 4
-        Offset_DB_04_Numbers = Offset_DB_04_Rosters + 128
+        Offset_DB_04_Rosters_2013 = Index04_Sections_Pos(1) + 4
+        Offset_DB_04_Numbers_2013 = Offset_DB_04_Rosters_2013 + 128
         ReDim Rosters_Numbers_Data_2011(Index04_Sections_Taille(1) - 1)
         ' Section 1 is only copied and located here. Its contents are not parsed by this method.
         Buffer.BlockCopy(Un04_dt04_Unz, Index04_Sections_Pos(1), Rosters_Numbers_Data_2011, 0, Index04_Sections_Taille(1))

@@ -47,7 +47,7 @@ Partial Public Class Editeur
         objfile.WriteLine("# " + My.Application.Info.Title.ToString())
         objfile.WriteLine("# " + My.Application.Info.Version.ToString())
         objfile.WriteLine("# " & Date.Now)
-        objfile.WriteLine("# Version OF1 : " + Parametres_Generaux.Version_DLC_OF)
+        objfile.WriteLine("# Version OF1 : " + Parametres_2013.Version_DLC_OF_2013)
         objfile.WriteLine("# Version OF2 : " + Parametres_Generaux.Version_OF2)
 
         objfile.WriteLine(" ")

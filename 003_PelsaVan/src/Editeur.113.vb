@@ -149,7 +149,7 @@ Partial Public Class Editeur
         writer.WriteLine("# " & My.Application.Info.Title.ToString)
         writer.WriteLine("# " & My.Application.Info.Version.ToString)
         writer.WriteLine("# " & CStr(DateTime.Now))
-        writer.WriteLine("# Version OF1 : " & Parametres_Generaux.Version_DLC_OF)
+        writer.WriteLine("# Version OF1 : " & Parametres_2013.Version_DLC_OF_2013)
         writer.WriteLine("# Version OF2 : " & Parametres_Generaux.Version_OF2)
         writer.WriteLine(" ")
         writer.WriteLine("# *******************")

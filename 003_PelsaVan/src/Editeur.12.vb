@@ -514,9 +514,9 @@ Partial Public Class Editeur
 
         Dim sr As StreamReader = New StreamReader(Application.StartupPath & "\cfg\Callnames.cfg", System.Text.Encoding.Default)
 
-        ' Drops the first line, so the table holds NB_Callnames - 1 entries and combo index i
+        ' Drops the first line, so the table holds NB_Callnames_2013 - 1 entries and combo index i
         ' matches table row i.
-        For i = 0 To NB_Callnames - 1
+        For i = 0 To NB_Callnames_2013 - 1
 
             ligne = sr.ReadLine
 
@@ -540,7 +540,7 @@ Partial Public Class Editeur
         Next
 
         ' This entry goes into this combo only, not BAL_Editor's, so "No callname" sits at index
-        ' NB_Callnames - 1 here.
+        ' NB_Callnames_2013 - 1 here.
         ComboBoxCommentaire.Items.Add("No callname")
 
         sr.Close()

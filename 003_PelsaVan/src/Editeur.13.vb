@@ -89,7 +89,7 @@ Partial Class Editeur
 
         DtLeagues.Clear()
 
-        For Lg As Integer = 0 To NB_Leagues_OF - 1
+        For Lg As Integer = 0 To NB_Leagues_OF_2011 - 1
             ReDim ligues_OF2012(Lg)(Data_Leagues_Lenght_2011 - 1)
             ' League Lg starts at Offset_Leagues_OF_2011 + Lg * Data_Leagues_Lenght_2011, so
             ' league 2 starts two records past the base. A new array is allocated per league, so
@@ -117,9 +117,9 @@ Partial Class Editeur
 
     Sub Afficher_Leagues_DB()
         ListLigues.Items.Clear()
-        For Z As Integer = 0 To NB_Leagues_OF - 1
+        For Z As Integer = 0 To NB_Leagues_OF_2011 - 1
             ' Row Z must line up with item Z of ListLigues2, which supplies the default name.
-            ' ListLigues2 needs at least NB_Leagues_OF items.
+            ' ListLigues2 needs at least NB_Leagues_OF_2011 items.
             If DtLeagues.Rows(Z)("Activation") = False Then
                 ListLigues.Items.Add("<" & ListLigues2.Items(Z) & " (Default Name)>")
             Else
@@ -406,7 +406,7 @@ Partial Class Editeur
         TrouverPathOF(filename)
 
         ' Version detection and all readers below run on src only after the size check has passed.
-        Version_DLC_OF = Get_DLC_Version_OF2011(src)
+        Version_DLC_OF_2013 = Get_DLC_Version_OF2011(src)
 
         Path_OF = filename
 
@@ -418,9 +418,9 @@ Partial Class Editeur
         PictureBoxPES.Image = My.Resources.Resources.pes2011
         Label826.Text = "DLC"
 
-        Version_Game_OF = Get_Game_Version_OF2011(src)
-        TextBoxPESVersion.Text = Version_Game_OF
-        TextBoxOFVersion.Text = Version_DLC_OF
+        Version_Game_OF_2013 = Get_Game_Version_OF2011(src)
+        TextBoxPESVersion.Text = Version_Game_OF_2013
+        TextBoxOFVersion.Text = Version_DLC_OF_2013
 
         ' Each Afficher/AfficherNom call reads the table its Lire call just filled, so each pair
         ' must stay in this order.

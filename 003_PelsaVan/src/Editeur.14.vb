@@ -180,10 +180,10 @@ Partial Public Class Editeur
     Public Sub Lire_Rosters_Numbers_OF()
 
         For Equipe As Integer = 0 To NB_Max_Teams_OF_2011 - 1
-            ' Teams 310 up to NB_Teams_OF - 1 take their data from the slot twelve places earlier.
-            ' Teams below 310, and teams from NB_Teams_OF up to the maximum, use their own slot.
-            ' If NB_Teams_OF is 310 or less, this branch never runs.
-            If Equipe >= 310 AndAlso Equipe <= NB_Teams_OF - 1 Then
+            ' Teams 310 up to NB_Teams_OF_2010 - 1 take their data from the slot twelve places earlier.
+            ' Teams below 310, and teams from NB_Teams_OF_2010 up to the maximum, use their own slot.
+            ' If NB_Teams_OF_2010 is 310 or less, this branch never runs.
+            If Equipe >= 310 AndAlso Equipe <= NB_Teams_OF_2010 - 1 Then
                 ReDim rosters_numbers_OF2012(Equipe)(0 To Data_Rosters_Numbers_Lenght_2011 - 1)
                 ' The shifted slot is Equipe - 12, so team 310 reads slot 298 and team 311 reads
                 ' slot 299. The offset is Data_Rosters_Numbers_Lenght_2011 * 298 for team 310.
@@ -231,7 +231,7 @@ Partial Public Class Editeur
 
     ''' <summary>
     ''' Reads each team's formation record and stores its team ID in DtTeam. It uses the same shift
-    ''' rule as the squad lists, so teams 310 up to NB_Teams_OF - 1 read from the slot twelve places
+    ''' rule as the squad lists, so teams 310 up to NB_Teams_OF_2010 - 1 read from the slot twelve places
     ''' earlier.
     ''' </summary>
     Public Sub Lire_Formations_OF()
@@ -244,7 +244,7 @@ Partial Public Class Editeur
         For Equipe As Integer = 0 To NB_Max_Teams_OF_2011 - 1
             ' This range check must match the one in Lire_Rosters_Numbers_OF. Otherwise a team's
             ' formation and its squad come from different slots.
-            If Equipe >= 310 AndAlso Equipe <= NB_Teams_OF - 1 Then
+            If Equipe >= 310 AndAlso Equipe <= NB_Teams_OF_2010 - 1 Then
                 ReDim formation_OF2012(Equipe)(0 To Data_Formations_Lenght_2011 - 1)
                 ' Team 320 reads formation slot 308, at Data_Formations_Lenght_2011 * 308.
                 Buffer.BlockCopy(Formations_Data_2011, Data_Formations_Lenght_2011 * (Equipe - 12), formation_OF2012(Equipe), 0, Data_Formations_Lenght_2011)

@@ -23,35 +23,35 @@ Partial Public Class Editeur
         ToolStripProgressBar1.Value = 0
         ' Without this Clear, a second load would add every player again beside the old rows.
         TableJoueurs_OF2.Clear()
-        Offset_DB_04_Players = 416 '416
-        Offset_DB_04_Rosters_Numbers = 1795616
+        Offset_OF_Players_2010 = 416 '416
+        Offset_OF_Rosters_Numbers_2010 = 1795616
         ' Rosters start 4 bytes after the numbers block: 1795616 + 4 = 1795620, and numbers follow
         ' 128 bytes later at 1795748.
-        Offset_DB_04_Rosters = Offset_DB_04_Rosters_Numbers + 4
-        Offset_DB_04_Numbers = Offset_DB_04_Rosters + 128 '128
+        Offset_OF_Rosters_2010 = Offset_OF_Rosters_Numbers_2010 + 4
+        Offset_OF_Numbers_2010 = Offset_OF_Rosters_2010 + 128 '128
         ' Record i sits at file offset 416 + 220 * i. BlockCopy throws if src_OF2010 is shorter
         ' than 416 + 220 * NB_Max_Players_OF_2010 bytes, and ReDim without Preserve always starts
         ' from a new zeroed array.
-        ReDim Players_Data_OF2(220 * NB_Max_Players_OF_2010 - 1) : System.Buffer.BlockCopy(src_OF2010, Offset_DB_04_Players, Players_Data_OF2, 0, 220 * NB_Max_Players_OF_2010)
+        ReDim Players_Data_OF2010(220 * NB_Max_Players_OF_2010 - 1) : System.Buffer.BlockCopy(src_OF2010, Offset_OF_Players_2010, Players_Data_OF2010, 0, 220 * NB_Max_Players_OF_2010)
         ' This block covers bytes 1795616 to 1861215, so the file must be at least 1861216 bytes
         ' long or BlockCopy throws.
-        ReDim Rosters_Numbers_Data_OF2010(65600 - 1) : System.Buffer.BlockCopy(src_OF2010, Offset_DB_04_Rosters_Numbers, Rosters_Numbers_Data_OF2010, 0, 65600)
+        ReDim Rosters_Numbers_Data_OF2010(65600 - 1) : System.Buffer.BlockCopy(src_OF2010, Offset_OF_Rosters_Numbers_2010, Rosters_Numbers_Data_OF2010, 0, 65600)
 
         For i = 0 To NB_Max_Players_OF_2010 - 1
             ' PerformStep adds Step to Value and stops at Maximum, which here equals the slot
             ' count.
             ToolStripProgressBar1.Maximum = NB_Max_Players_OF_2010
 
-            ' Each slot gets its own new 220-byte array with indices 0 to 219, so players_OF2 must
+            ' Each slot gets its own new 220-byte array with indices 0 to 219, so players_OF2010 must
             ' already have at least NB_Max_Players_OF_2010 entries.
-            ReDim players_OF2(i)(219)
+            ReDim players_OF2010(i)(219)
             ' This takes one record, for example slot 2 covers bytes 440 to 659 of
-            ' Players_Data_OF2.
-            System.Buffer.BlockCopy(Players_Data_OF2, 220 * i, players_OF2(i), 0, 220)
+            ' Players_Data_OF2010.
+            System.Buffer.BlockCopy(Players_Data_OF2010, 220 * i, players_OF2010(i), 0, 220)
 
             ' Every property read below comes from the record assigned here, so this line must
             ' stay ahead of the row fills.
-            pl10.playerData = players_OF2(i)
+            pl10.playerData = players_OF2010(i)
 
             row = TableJoueurs_OF2.NewRow()
 

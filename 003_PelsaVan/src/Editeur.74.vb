@@ -188,17 +188,17 @@ Partial Public Class Editeur
     Public Sub Lire_Kits_OF2010()
         ' The kit block sits at a fixed offset: 400 kits of 388 bytes each, 400 * 388 = 155200
         ' bytes.
-        Offset_DB_13_Kits = 1861216
+        Offset_OF_Kits_2010 = 1861216
         ' ReDim with upper bound 155199 gives exactly 155200 bytes.
-        ReDim Kits_Data_OF2(155199)
+        ReDim Kits_Data_OF2010(155199)
         ' Kits dat
-        Buffer.BlockCopy(src_OF2010, Offset_DB_13_Kits, Kits_Data_OF2, 0, Kits_Data_OF2.Length)
+        Buffer.BlockCopy(src_OF2010, Offset_OF_Kits_2010, Kits_Data_OF2010, 0, Kits_Data_OF2010.Length)
         ' Kits
         For f As Integer = 0 To 399
             ' Kit f is written to row f, so dtTeam_OF2 needs at least 400 rows here.
-            kits_OF2(f) = New Byte(387) {}
-            Buffer.BlockCopy(Kits_Data_OF2, 388 * f, kits_OF2(f), 0, 388)
-            kits10.KitsData = kits_OF2(f)
+            kits_OF2010(f) = New Byte(387) {}
+            Buffer.BlockCopy(Kits_Data_OF2010, 388 * f, kits_OF2010(f), 0, 388)
+            kits10.KitsData = kits_OF2010(f)
             dtTeam_OF2.Rows(f)("GKHomeLoc") = kits10.GKHomeLocation
             dtTeam_OF2.Rows(f)("GKAwayLoc") = kits10.GKAwayLocation
             dtTeam_OF2.Rows(f)("PlHomeLoc") = kits10.PlHomeLocation

@@ -246,17 +246,17 @@ Partial Public Class Editeur
                 Dim IndexOF1 As Integer = TableFormationTmpOF1.Rows(a)("Index")
                 Dim ID As Integer = TableFormationTmpOF1.Rows(a)("IDJoueur")
 
-                players_OF2(IndexOF2) = New Byte(219) {}
+                players_OF2010(IndexOF2) = New Byte(219) {}
 
-                ' The source record is cached in players_OF2 before the copy into
+                ' The source record is cached in players_OF2010 before the copy into
                 ' Players_Data_2011 reads from that cache, so this line must stay ahead of the
                 ' next one.
-                Buffer.BlockCopy(Players_Data_OF2, 220 * IndexOF2, players_OF2(IndexOF2), 0, 220)
+                Buffer.BlockCopy(Players_Data_OF2010, 220 * IndexOF2, players_OF2010(IndexOF2), 0, 220)
 
                 ' Only bytes 4 to 219 of the source record are copied, so the target keeps its own
                 ' first 4 bytes. With IndexOF2 = 3 and IndexOF1 = 10, source bytes 660..879 are
                 ' cached and bytes 664..879 land at 2204..2419 in Players_Data_2011.
-                Buffer.BlockCopy(players_OF2(IndexOF2), 4, Players_Data_2011, 4 + (220 * IndexOF1), 216)
+                Buffer.BlockCopy(players_OF2010(IndexOF2), 4, Players_Data_2011, 4 + (220 * IndexOF1), 216)
 
                 ' Called only after the bytes are written, so it reads the imported data for the
                 ' target slot.
@@ -281,14 +281,14 @@ Partial Public Class Editeur
 
             ' This replaces the cached formation for the source team before the copy reads from
             ' it, the same order used for the players.
-            formation_OF2(IDTeamOF2) = New Byte(1895) {}
+            formation_OF2010(IDTeamOF2) = New Byte(1895) {}
 
-            Buffer.BlockCopy(Formations_Data_OF2, 1896 * IDTeamOF2, formation_OF2(IDTeamOF2), 0, 1896)
+            Buffer.BlockCopy(Formations_Data_OF2010, 1896 * IDTeamOF2, formation_OF2010(IDTeamOF2), 0, 1896)
 
             ' Formation records are 1896 bytes. The first 2 bytes of the target record are kept
             ' and the other 1894 are overwritten, so the target's formation starts at 2 + 1896 *
             ' IDTeamOF1.
-            Buffer.BlockCopy(formation_OF2(IDTeamOF2), 2, Formations_Data_2011, 2 + (1896 * IDTeamOF1), 1894)
+            Buffer.BlockCopy(formation_OF2010(IDTeamOF2), 2, Formations_Data_2011, 2 + (1896 * IDTeamOF1), 1894)
 
             numbers_OF2(IDTeamOF2) = New Byte(31) {}
 

@@ -136,9 +136,9 @@ Partial Public Class Editeur
 
     Private Sub Button_Load_Balls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Load_Balls.Click
 
-        OpenFileDialog4.Title = "Open unnamed" & Balls_DB_Filename & " file from " & DataBase_IMG_Name & " or unnamed" & Extra_DLC_Balls_DB_Filename & " from " & Extra_DLC_IMG_Name
-        OpenFileDialog4.FileName = "unnamed" & Extra_DLC_Balls_DB_Filename
-        OpenFileDialog4.Filter = "(" & Extra_DLC_Balls_DB_Filename_Search & ")|" & Extra_DLC_Balls_DB_Filename_Search & "|(" & Balls_DB_Filename_Search & ")|" & Balls_DB_Filename_Search & "|All files (*.*)|*.*"
+        OpenFileDialog4.Title = "Open unnamed" & Balls_DB_Filename_2013 & " file from " & DataBase_IMG_Name & " or unnamed" & Extra_DLC_Balls_DB_Filename_2013 & " from " & Extra_DLC_IMG_Name
+        OpenFileDialog4.FileName = "unnamed" & Extra_DLC_Balls_DB_Filename_2013
+        OpenFileDialog4.Filter = "(" & Extra_DLC_Balls_DB_Filename_Search_2013 & ")|" & Extra_DLC_Balls_DB_Filename_Search_2013 & "|(" & Balls_DB_Filename_Search_2013 & ")|" & Balls_DB_Filename_Search_2013 & "|All files (*.*)|*.*"
         If OpenFileDialog4.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         ' The path must be set before the checkbox is ticked, because its CheckedChanged handler
@@ -154,9 +154,9 @@ Partial Public Class Editeur
 
     Private Sub Button_Load_Extra_DLC_Balls_Preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Load_Extra_DLC_Balls_Preview.Click
 
-        OpenFileDialog1.Title = "Open unnamed" & Extra_DLC_Balls_Preview_Filename & " file from " & Extra_DLC_IMG_Name
-        OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Balls_Preview_Filename
-        OpenFileDialog1.Filter = "(" & Extra_DLC_Balls_Preview_Filename_Search & ")|" & Extra_DLC_Balls_Preview_Filename_Search & "|All files (*.*)|*.*"
+        OpenFileDialog1.Title = "Open unnamed" & Extra_DLC_Balls_Preview_Filename_2013 & " file from " & Extra_DLC_IMG_Name
+        OpenFileDialog1.FileName = "unnamed" & Extra_DLC_Balls_Preview_Filename_2013
+        OpenFileDialog1.Filter = "(" & Extra_DLC_Balls_Preview_Filename_Search_2013 & ")|" & Extra_DLC_Balls_Preview_Filename_Search_2013 & "|All files (*.*)|*.*"
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         Path_Extra_DLC_Balls_Preview_File = OpenFileDialog1.FileName
@@ -208,10 +208,10 @@ Partial Public Class Editeur
                     ' The preview blocks are indexed the same way, so extra balls restart at block
                     ' 0.
                     Select Case Index
-                        Case 0 To NB_Balls_Base - 1
+                        Case 0 To NB_Balls_DB_2013 - 1
                             PictureBoxBalls.BackgroundImage = Image.FromStream(Decode_Image(Block_Extra_DLC_Balls_Preview(Index)))
                         Case Else
-                            PictureBoxBalls.BackgroundImage = Image.FromStream(Decode_Image(Block_Extra_DLC_Balls_Preview(Index - NB_Balls_Base)))
+                            PictureBoxBalls.BackgroundImage = Image.FromStream(Decode_Image(Block_Extra_DLC_Balls_Preview(Index - NB_Balls_DB_2013)))
                     End Select
 
                 End If
@@ -222,22 +222,22 @@ Partial Public Class Editeur
 
             End If
 
-            ' Rows below NB_Balls_Base are base balls, the rest are extra DLC balls counted from
-            ' their own first slot. With NB_Balls_Base = 10, row 12 maps to slot
-            ' First_ExtraBall_Slot + 2 and is shown as number 3.
+            ' Rows below NB_Balls_DB_2013 are base balls, the rest are extra DLC balls counted from
+            ' their own first slot. With NB_Balls_DB_2013 = 10, row 12 maps to slot
+            ' First_ExtraBall_Slot_2013 + 2 and is shown as number 3.
             Select Case Index
-                Case 0 To NB_Balls_Base - 1
-                    TextBox321.Text = First_Ball_Slot + Index
-                    TextBox320.Text = Balls_IMG
-                    TextBox317.Text = Slot_Balls_Preview
-                    TextBox319.Text = Balls_Preview_IMG
+                Case 0 To NB_Balls_DB_2013 - 1
+                    TextBox321.Text = First_Ball_Slot_2013 + Index
+                    TextBox320.Text = Balls_IMG_2013
+                    TextBox317.Text = Slot_Balls_Preview_2013
+                    TextBox319.Text = Balls_Preview_IMG_2013
                     TextBox318.Text = Index + 1
                 Case Else
-                    TextBox321.Text = First_ExtraBall_Slot + Index - NB_Balls_Base
-                    TextBox320.Text = Extra_DLC_Balls_IMG
-                    TextBox317.Text = Slot_Balls_Preview
-                    TextBox319.Text = Balls_Preview_IMG
-                    TextBox318.Text = Index - NB_Balls_Base + 1
+                    TextBox321.Text = First_ExtraBall_Slot_2013 + Index - NB_Balls_DB_2013
+                    TextBox320.Text = Extra_DLC_Balls_IMG_2013
+                    TextBox317.Text = Slot_Balls_Preview_2013
+                    TextBox319.Text = Balls_Preview_IMG_2013
+                    TextBox318.Text = Index - NB_Balls_DB_2013 + 1
             End Select
 
             Select Case DB_Load_TMP
@@ -246,8 +246,8 @@ Partial Public Class Editeur
                 Case True
 
                     ' The dt0c table is indexed by game slot, not by list row, hence the
-                    ' First_Ball_Slot offset.
-                    Lire_Balls_Data_DB(Index + First_Ball_Slot)
+                    ' First_Ball_Slot_2013 offset.
+                    Lire_Balls_Data_DB(Index + First_Ball_Slot_2013)
 
             End Select
 
@@ -476,11 +476,11 @@ Partial Public Class Editeur
 
         Dim IndexTmp As Integer = Index
 
-        If IndexTmp >= 0 AndAlso IndexTmp <= NB_Balls_Base - 1 Then
+        If IndexTmp >= 0 AndAlso IndexTmp <= NB_Balls_DB_2013 - 1 Then
 
             ' Same pattern rule as for boots: "*7.bin" also matches "17.bin", and the last match
             ' found is the image left displayed.
-            For Each foundFile1 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Balls_IMG, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr((First_Ball_Slot + Index)) + ".bin")
+            For Each foundFile1 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Balls_IMG_2013, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr((First_Ball_Slot_2013 + Index)) + ".bin")
 
                 Balls_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile1))
 
@@ -508,7 +508,7 @@ Partial Public Class Editeur
 
         Else
 
-            For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Extra_DLC_IMG_Name, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr(((First_ExtraBall_Slot + Index) - NB_Balls_Base)) + ".bin")
+            For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img + Extra_DLC_IMG_Name, FileIO.SearchOption.SearchTopLevelOnly, "*" + CStr(((First_ExtraBall_Slot_2013 + Index) - NB_Balls_DB_2013)) + ".bin")
 
                 Balls_bin_Unz = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(foundFile2))
 

@@ -286,8 +286,8 @@ Partial Public Class Editeur
         ComboBox_kit_loc.Text = "N/A"
         If RdioBtnKitGKHome.Checked = True Then
             ' Same rule as for the standard locations, counted from the extra slot bases.
-            TextBoxFont.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Fonts_GKHome)
-            TextBoxNumbers.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Numbers_GKHome)
+            TextBoxFont.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Fonts_GKHome_2013)
+            TextBoxNumbers.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Numbers_GKHome_2013)
         End If
         If RdioBtnKitGKAway.Checked = True Then
             TextBoxFont.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Fonts_GKAway)
@@ -298,8 +298,8 @@ Partial Public Class Editeur
             TextBoxNumbers.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Numbers_PlHome)
         End If
         If RdioBtnKitAway.Checked = True Then
-            TextBoxFont.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Fonts_PlAway)
-            TextBoxNumbers.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Numbers_PlAway)
+            TextBoxFont.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Fonts_PlAway_2013)
+            TextBoxNumbers.Text = CStr(ComboBox_dt0f_LOC.SelectedIndex * 4 + ExtraSlots_First_Numbers_PlAway_2013)
         End If
     End Sub
 
@@ -360,8 +360,8 @@ Partial Public Class Editeur
                     End Select
                 Case 1
                     ComboBox_kit_loc.Text = "N/A"
-                    TextBoxFont.Text = CStr(CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + ExtraSlots_First_Fonts_GKHome)
-                    TextBoxNumbers.Text = CStr(CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + ExtraSlots_First_Numbers_GKHome)
+                    TextBoxFont.Text = CStr(CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + ExtraSlots_First_Fonts_GKHome_2013)
+                    TextBoxNumbers.Text = CStr(CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc")) * 4 + ExtraSlots_First_Numbers_GKHome_2013)
                     ' Set last, so the handler's own font and number values are the ones that
                     ' remain. GKHomeLoc must be below NB_Extrakits here.
                     ComboBox_dt0f_LOC.SelectedIndex = CInt(DtTeam.Rows(Index_Kit).Item("GKHomeLoc"))

@@ -67,8 +67,8 @@ Partial Public Class Editeur
                     End If
                 Case 1
                     ComboBox_kit_loc.Text = "N/A"
-                    TextBoxFont.Text = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + ExtraSlots_First_Fonts_PlAway
-                    TextBoxNumbers.Text = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + ExtraSlots_First_Numbers_PlAway
+                    TextBoxFont.Text = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + ExtraSlots_First_Fonts_PlAway_2013
+                    TextBoxNumbers.Text = CInt(DtTeam.Rows(index)("PlAwayLoc")) * 4 + ExtraSlots_First_Numbers_PlAway_2013
                     ' Font and number slots here come from the ExtraSlots bases, not the regular
                     ' ones.
                     ComboBox_dt0f_LOC.SelectedIndex = DtTeam.Rows(index)("PlAwayLoc")

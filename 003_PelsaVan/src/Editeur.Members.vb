@@ -22,6 +22,11 @@ Partial Public Class Editeur
     Dim rowShowBoots As DataRow
 
     ''' <summary>
+    ''' Player list of the faces manager (ListBox3): list position to row of table ("Index").
+    ''' </summary>
+    Dim vueFaceList_OF2 As DataView
+
+    ''' <summary>
     ''' Alpha of each palette entry of the last 8-bit image ConvertirImageEnPNG converted, one byte
     ''' per entry: the data of the PNG tRNS chunk TransparenceAlphaPNG adds.
     ''' </summary>
@@ -212,12 +217,12 @@ Partial Public Class Editeur
     ''' <summary>
     ''' Writes every row of TableJoueurs_OF2 back into its player record (the inverse of
     ''' Read_data_players_OF2010, with its arrays and offset) and the record into src_OF2010 at
-    ''' Offset_DB_04_Players + 220 * Index.
+    ''' Offset_OF_Players_2010 + 220 * Index.
     ''' </summary>
     Private Sub Save_Players_OF2010()
         For Each Player_Row As DataRow In TableJoueurs_OF2.Rows
             Dim i As Integer = CInt(Player_Row("Index"))
-            pl10.playerData = players_OF2(i)
+            pl10.playerData = players_OF2010(i)
             pl10.PlayedID = Player_Row("PlayerID")
             pl10.PlayerName = Player_Row("Nom")
             pl10.ShirtName = Player_Row("NomDos")
@@ -437,13 +442,21 @@ Partial Public Class Editeur
             pl10.DropKickStyle = Player_Row("Degagement")
             pl10.GoalCelebration1 = Player_Row("Danseapresbut1")
             pl10.GoalCelebration2 = Player_Row("Danseapresbut2")
-            Buffer.BlockCopy(players_OF2(i), 0, src_OF2010, Offset_DB_04_Players + 220 * i, 220)
+            Buffer.BlockCopy(players_OF2010(i), 0, src_OF2010, Offset_OF_Players_2010 + 220 * i, 220)
         Next
     End Sub
 
 #End Region
 
 #Region "Teams, banners, option"
+
+    ''' <summary>
+    ''' Version of the database just read: the version word of the players section (Un04_dt04_Unz),
+    ''' read as ModuleBase's Get_Version_File reads a file's version.
+    ''' </summary>
+    Private Sub Lire_DB_Version()
+        DB_Version = Get_Version_File(Un04_dt04_Unz)
+    End Sub
 
     ''' <summary>
     ''' Shows the manager entry of the selected team (the Table_Teams_Manager_2013 rows with its

@@ -257,12 +257,12 @@ Private Sub Save_Players_04()
     Next
 
     'Nous reconstituons la base complète d'origine :
-    Buffer.BlockCopy(Players_Data_2011, 0, Un04_dt04_Unz, Offset_DB_04_Players, Players_Data_2011.Length)
+    Buffer.BlockCopy(Players_Data_2011, 0, Un04_dt04_Unz, Offset_DB_04_Players_2013, Players_Data_2011.Length)
 
     'Nous le recompressons donc pour récupérer la taille du fichier compressé :
     Dim compressor As PESLib.Misc.Zlib = New PESLib.Misc.Zlib()
     ' The whole decompressed section, with the player block already placed at
-    ' Offset_DB_04_Players, is compressed as one piece, so the other data in this section is
+    ' Offset_DB_04_Players_2013, is compressed as one piece, so the other data in this section is
     ' rewritten too.
     Dim playerdb() As Byte = compressor.Compress(Un04_dt04_Unz)
     ' Row 4 of table_dt04 gives the start and length of the compressed slot this section occupies

@@ -233,8 +233,8 @@ Partial Module ModuleBase
     ''' The connection and command are created when the module initialises, and every caller in this
     ''' module shares them.
     ''' </summary>
-    Private connectionXLS As New System.Data.OleDb.OleDbConnection
-    Private commandXLS As New System.Data.OleDb.OleDbCommand
+    Private connectionXLS As System.Data.OleDb.OleDbConnection
+    Private commandXLS As System.Data.OleDb.OleDbCommand
 
     ''' <summary>
     ''' No CharSet is given, so the file name is marshalled as ANSI. The call returns the number of

@@ -564,8 +564,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl6.Controls.Add(Me.GroupBox_Banners)
         Me.GroupControl6.Controls.Add(Me.PanelControl_Teams_Manager)
         Me.GroupControl6.Name = "GroupControl6"
-        Me.GroupControl6.Location = New System.Drawing.Point(6, 494)
-        Me.GroupControl6.Size = New System.Drawing.Size(1246, 210)
+        Me.GroupControl6.Location = New System.Drawing.Point(6, 500)
+        Me.GroupControl6.Size = New System.Drawing.Size(1246, 205)
         Me.GroupControl6.Text = "Team Database"
         '
         'GroupBox_Banners
@@ -790,15 +790,15 @@ Partial Class Teams_2014_Form
         Me.GroupControl5.Controls.Add(Me.TextBox_Stadium_ID)
         Me.GroupControl5.Controls.Add(Me.Label19)
         Me.GroupControl5.Name = "GroupControl5"
-        Me.GroupControl5.Location = New System.Drawing.Point(6, 362)
+        Me.GroupControl5.Location = New System.Drawing.Point(6, 384)
         Me.GroupControl5.Size = New System.Drawing.Size(540, 110)
         Me.GroupControl5.Text = "Stadium"
         '
         'TextBox_Team_Stadium_Name
         '
         Me.TextBox_Team_Stadium_Name.Name = "TextBox_Team_Stadium_Name"
-        Me.TextBox_Team_Stadium_Name.Location = New System.Drawing.Point(1160, 28)
-        Me.TextBox_Team_Stadium_Name.Size = New System.Drawing.Size(412, 24)
+        Me.TextBox_Team_Stadium_Name.Location = New System.Drawing.Point(632, 28)
+        Me.TextBox_Team_Stadium_Name.Size = New System.Drawing.Size(148, 24)
         '
         'Label3
         '
@@ -811,7 +811,7 @@ Partial Class Teams_2014_Form
         '
         Me.LinkLabel_Edit_Stadiums.Name = "LinkLabel_Edit_Stadiums"
         Me.LinkLabel_Edit_Stadiums.Location = New System.Drawing.Point(8, 56)
-        Me.LinkLabel_Edit_Stadiums.Size = New System.Drawing.Size(516, 24)
+        Me.LinkLabel_Edit_Stadiums.Size = New System.Drawing.Size(252, 24)
         Me.LinkLabel_Edit_Stadiums.Text = "Edit stadiums"
         '
         'ComboBox_Stadiums
@@ -819,7 +819,7 @@ Partial Class Teams_2014_Form
         Me.ComboBox_Stadiums.Name = "ComboBox_Stadiums"
         Me.ComboBox_Stadiums.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Stadiums.Location = New System.Drawing.Point(112, 28)
-        Me.ComboBox_Stadiums.Size = New System.Drawing.Size(412, 24)
+        Me.ComboBox_Stadiums.Size = New System.Drawing.Size(148, 24)
         '
         'GroupControl3
         '
@@ -861,14 +861,14 @@ Partial Class Teams_2014_Form
         Me.TextBox_Order.Name = "TextBox_Order"
         Me.TextBox_Order.ReadOnly = True
         Me.TextBox_Order.Location = New System.Drawing.Point(112, 196)
-        Me.TextBox_Order.Size = New System.Drawing.Size(148, 24)
+        Me.TextBox_Order.Size = New System.Drawing.Size(123, 24)
         '
         'TextBox_ID_Hexa
         '
         Me.TextBox_ID_Hexa.Name = "TextBox_ID_Hexa"
         Me.TextBox_ID_Hexa.ReadOnly = True
         Me.TextBox_ID_Hexa.Location = New System.Drawing.Point(112, 112)
-        Me.TextBox_ID_Hexa.Size = New System.Drawing.Size(148, 24)
+        Me.TextBox_ID_Hexa.Size = New System.Drawing.Size(123, 24)
         '
         'LabelControl5
         '
@@ -903,7 +903,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxPlAwayColor.Name = "PictureBoxPlAwayColor"
         Me.PictureBoxPlAwayColor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxPlAwayColor.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxPlAwayColor.Location = New System.Drawing.Point(372, 224)
+        Me.PictureBoxPlAwayColor.Location = New System.Drawing.Point(347, 224)
         Me.PictureBoxPlAwayColor.Size = New System.Drawing.Size(40, 24)
         '
         'Panel1
@@ -951,7 +951,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxPlHomeColor.Name = "PictureBoxPlHomeColor"
         Me.PictureBoxPlHomeColor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxPlHomeColor.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxPlHomeColor.Location = New System.Drawing.Point(372, 196)
+        Me.PictureBoxPlHomeColor.Location = New System.Drawing.Point(347, 196)
         Me.PictureBoxPlHomeColor.Size = New System.Drawing.Size(40, 24)
         '
         'TextBoxIDTeam
@@ -959,13 +959,13 @@ Partial Class Teams_2014_Form
         Me.TextBoxIDTeam.Name = "TextBoxIDTeam"
         Me.TextBoxIDTeam.ReadOnly = True
         Me.TextBoxIDTeam.Location = New System.Drawing.Point(112, 56)
-        Me.TextBoxIDTeam.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxIDTeam.Size = New System.Drawing.Size(123, 24)
         '
         'CheckBox_Edit_Team_ID
         '
         Me.CheckBox_Edit_Team_ID.Name = "CheckBox_Edit_Team_ID"
         Me.CheckBox_Edit_Team_ID.Location = New System.Drawing.Point(8, 84)
-        Me.CheckBox_Edit_Team_ID.Size = New System.Drawing.Size(252, 24)
+        Me.CheckBox_Edit_Team_ID.Size = New System.Drawing.Size(227, 24)
         Me.CheckBox_Edit_Team_ID.Text = "Edit ID"
         '
         'PictureBoxGKHomeColor
@@ -973,7 +973,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxGKHomeColor.Name = "PictureBoxGKHomeColor"
         Me.PictureBoxGKHomeColor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxGKHomeColor.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxGKHomeColor.Location = New System.Drawing.Point(372, 168)
+        Me.PictureBoxGKHomeColor.Location = New System.Drawing.Point(347, 168)
         Me.PictureBoxGKHomeColor.Size = New System.Drawing.Size(40, 24)
         '
         'Label835
@@ -988,14 +988,14 @@ Partial Class Teams_2014_Form
         Me.TextBoxIndexTeam.Name = "TextBoxIndexTeam"
         Me.TextBoxIndexTeam.ReadOnly = True
         Me.TextBoxIndexTeam.Location = New System.Drawing.Point(112, 28)
-        Me.TextBoxIndexTeam.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxIndexTeam.Size = New System.Drawing.Size(123, 24)
         '
         'PictureBoxFanColor3
         '
         Me.PictureBoxFanColor3.Name = "PictureBoxFanColor3"
         Me.PictureBoxFanColor3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxFanColor3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxFanColor3.Location = New System.Drawing.Point(372, 140)
+        Me.PictureBoxFanColor3.Location = New System.Drawing.Point(347, 140)
         Me.PictureBoxFanColor3.Size = New System.Drawing.Size(40, 24)
         '
         'PictureBoxFanColor2
@@ -1003,7 +1003,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxFanColor2.Name = "PictureBoxFanColor2"
         Me.PictureBoxFanColor2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxFanColor2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxFanColor2.Location = New System.Drawing.Point(372, 112)
+        Me.PictureBoxFanColor2.Location = New System.Drawing.Point(347, 112)
         Me.PictureBoxFanColor2.Size = New System.Drawing.Size(40, 24)
         '
         'Label1277
@@ -1018,15 +1018,15 @@ Partial Class Teams_2014_Form
         Me.PictureBoxFanColor1.Name = "PictureBoxFanColor1"
         Me.PictureBoxFanColor1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxFanColor1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxFanColor1.Location = New System.Drawing.Point(372, 84)
+        Me.PictureBoxFanColor1.Location = New System.Drawing.Point(347, 84)
         Me.PictureBoxFanColor1.Size = New System.Drawing.Size(40, 24)
         '
         'ComboBox_Team_Emblem
         '
         Me.ComboBox_Team_Emblem.Name = "ComboBox_Team_Emblem"
         Me.ComboBox_Team_Emblem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox_Team_Emblem.Location = New System.Drawing.Point(372, 56)
-        Me.ComboBox_Team_Emblem.Size = New System.Drawing.Size(148, 24)
+        Me.ComboBox_Team_Emblem.Location = New System.Drawing.Point(347, 56)
+        Me.ComboBox_Team_Emblem.Size = New System.Drawing.Size(123, 24)
         '
         'Label1276
         '
@@ -1040,7 +1040,7 @@ Partial Class Teams_2014_Form
         Me.TextBoxIDForm.Name = "TextBoxIDForm"
         Me.TextBoxIDForm.ReadOnly = True
         Me.TextBoxIDForm.Location = New System.Drawing.Point(112, 252)
-        Me.TextBoxIDForm.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxIDForm.Size = New System.Drawing.Size(123, 24)
         '
         'Label1275
         '
@@ -1053,15 +1053,15 @@ Partial Class Teams_2014_Form
         '
         Me.TextBoxID22.Name = "TextBoxID22"
         Me.TextBoxID22.ReadOnly = True
-        Me.TextBoxID22.Location = New System.Drawing.Point(372, 28)
-        Me.TextBoxID22.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxID22.Location = New System.Drawing.Point(347, 28)
+        Me.TextBoxID22.Size = New System.Drawing.Size(123, 24)
         '
         'TextBoxIDKits
         '
         Me.TextBoxIDKits.Name = "TextBoxIDKits"
         Me.TextBoxIDKits.ReadOnly = True
         Me.TextBoxIDKits.Location = New System.Drawing.Point(112, 224)
-        Me.TextBoxIDKits.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxIDKits.Size = New System.Drawing.Size(123, 24)
         '
         'GroupControl2
         '
@@ -1115,7 +1115,7 @@ Partial Class Teams_2014_Form
         Me.GroupControl2.Controls.Add(Me.TextBox_Shorthand)
         Me.GroupControl2.Name = "GroupControl2"
         Me.GroupControl2.Location = New System.Drawing.Point(6, 6)
-        Me.GroupControl2.Size = New System.Drawing.Size(540, 350)
+        Me.GroupControl2.Size = New System.Drawing.Size(540, 372)
         Me.GroupControl2.Text = "Team Names"
         '
         'Label2
@@ -1128,7 +1128,7 @@ Partial Class Teams_2014_Form
         'LabelControl3
         '
         Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Location = New System.Drawing.Point(528, 31)
+        Me.LabelControl3.Location = New System.Drawing.Point(268, 311)
         Me.LabelControl3.Size = New System.Drawing.Size(100, 18)
         Me.LabelControl3.Text = "Rename all"
         '
@@ -1142,7 +1142,7 @@ Partial Class Teams_2014_Form
         'TextBox_ARA
         '
         Me.TextBox_ARA.Name = "TextBox_ARA"
-        Me.TextBox_ARA.Location = New System.Drawing.Point(372, 252)
+        Me.TextBox_ARA.Location = New System.Drawing.Point(372, 224)
         Me.TextBox_ARA.Size = New System.Drawing.Size(148, 24)
         '
         'Label1306
@@ -1161,7 +1161,7 @@ Partial Class Teams_2014_Form
         'TextBox_UNK
         '
         Me.TextBox_UNK.Name = "TextBox_UNK"
-        Me.TextBox_UNK.Location = New System.Drawing.Point(372, 224)
+        Me.TextBox_UNK.Location = New System.Drawing.Point(372, 196)
         Me.TextBox_UNK.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_CHI
@@ -1173,7 +1173,7 @@ Partial Class Teams_2014_Form
         'TextBox_Global_Rename
         '
         Me.TextBox_Global_Rename.Name = "TextBox_Global_Rename"
-        Me.TextBox_Global_Rename.Location = New System.Drawing.Point(632, 28)
+        Me.TextBox_Global_Rename.Location = New System.Drawing.Point(372, 308)
         Me.TextBox_Global_Rename.Size = New System.Drawing.Size(148, 24)
         '
         'Label1307
@@ -1193,7 +1193,7 @@ Partial Class Teams_2014_Form
         'TextBox_TUR
         '
         Me.TextBox_TUR.Name = "TextBox_TUR"
-        Me.TextBox_TUR.Location = New System.Drawing.Point(372, 196)
+        Me.TextBox_TUR.Location = New System.Drawing.Point(372, 168)
         Me.TextBox_TUR.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_ITA
@@ -1219,13 +1219,13 @@ Partial Class Teams_2014_Form
         'TextBox_BRA
         '
         Me.TextBox_BRA.Name = "TextBox_BRA"
-        Me.TextBox_BRA.Location = New System.Drawing.Point(372, 168)
+        Me.TextBox_BRA.Location = New System.Drawing.Point(372, 140)
         Me.TextBox_BRA.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_Abrev
         '
         Me.TextBox_Abrev.Name = "TextBox_Abrev"
-        Me.TextBox_Abrev.Location = New System.Drawing.Point(372, 280)
+        Me.TextBox_Abrev.Location = New System.Drawing.Point(372, 252)
         Me.TextBox_Abrev.Size = New System.Drawing.Size(148, 24)
         '
         'Label1031
@@ -1252,7 +1252,7 @@ Partial Class Teams_2014_Form
         'TextBox_DUT
         '
         Me.TextBox_DUT.Name = "TextBox_DUT"
-        Me.TextBox_DUT.Location = New System.Drawing.Point(372, 140)
+        Me.TextBox_DUT.Location = New System.Drawing.Point(372, 112)
         Me.TextBox_DUT.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_KOR
@@ -1289,7 +1289,7 @@ Partial Class Teams_2014_Form
         'TextBox_SWE
         '
         Me.TextBox_SWE.Name = "TextBox_SWE"
-        Me.TextBox_SWE.Location = New System.Drawing.Point(372, 112)
+        Me.TextBox_SWE.Location = New System.Drawing.Point(372, 84)
         Me.TextBox_SWE.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_FRE
@@ -1301,75 +1301,75 @@ Partial Class Teams_2014_Form
         'Label1069
         '
         Me.Label1069.Name = "Label1069"
-        Me.Label1069.Location = New System.Drawing.Point(268, 31)
+        Me.Label1069.Location = New System.Drawing.Point(8, 339)
         Me.Label1069.Size = New System.Drawing.Size(100, 18)
         Me.Label1069.Text = "Mexican"
         '
         'Label1272
         '
         Me.Label1272.Name = "Label1272"
-        Me.Label1272.Location = New System.Drawing.Point(268, 59)
+        Me.Label1272.Location = New System.Drawing.Point(268, 31)
         Me.Label1272.Size = New System.Drawing.Size(100, 18)
         Me.Label1272.Text = "Russian"
         '
         'TextBox_GRE
         '
         Me.TextBox_GRE.Name = "TextBox_GRE"
-        Me.TextBox_GRE.Location = New System.Drawing.Point(372, 84)
+        Me.TextBox_GRE.Location = New System.Drawing.Point(372, 56)
         Me.TextBox_GRE.Size = New System.Drawing.Size(148, 24)
         '
         'Label1032
         '
         Me.Label1032.Name = "Label1032"
-        Me.Label1032.Location = New System.Drawing.Point(268, 87)
+        Me.Label1032.Location = New System.Drawing.Point(268, 59)
         Me.Label1032.Size = New System.Drawing.Size(100, 18)
         Me.Label1032.Text = "Greek"
         '
         'Label1070
         '
         Me.Label1070.Name = "Label1070"
-        Me.Label1070.Location = New System.Drawing.Point(268, 115)
+        Me.Label1070.Location = New System.Drawing.Point(268, 87)
         Me.Label1070.Size = New System.Drawing.Size(100, 18)
         Me.Label1070.Text = "Swedish"
         '
         'Label1075
         '
         Me.Label1075.Name = "Label1075"
-        Me.Label1075.Location = New System.Drawing.Point(268, 143)
+        Me.Label1075.Location = New System.Drawing.Point(268, 115)
         Me.Label1075.Size = New System.Drawing.Size(100, 18)
         Me.Label1075.Text = "Dutch"
         '
         'TextBox_RUS
         '
         Me.TextBox_RUS.Name = "TextBox_RUS"
-        Me.TextBox_RUS.Location = New System.Drawing.Point(372, 56)
+        Me.TextBox_RUS.Location = New System.Drawing.Point(372, 28)
         Me.TextBox_RUS.Size = New System.Drawing.Size(148, 24)
         '
         'Label897
         '
         Me.Label897.Name = "Label897"
-        Me.Label897.Location = New System.Drawing.Point(268, 171)
+        Me.Label897.Location = New System.Drawing.Point(268, 143)
         Me.Label897.Size = New System.Drawing.Size(100, 18)
         Me.Label897.Text = "Brazilian"
         '
         'Label1071
         '
         Me.Label1071.Name = "Label1071"
-        Me.Label1071.Location = New System.Drawing.Point(268, 199)
+        Me.Label1071.Location = New System.Drawing.Point(268, 171)
         Me.Label1071.Size = New System.Drawing.Size(100, 18)
         Me.Label1071.Text = "Turkish"
         '
         'Label1036
         '
         Me.Label1036.Name = "Label1036"
-        Me.Label1036.Location = New System.Drawing.Point(268, 227)
+        Me.Label1036.Location = New System.Drawing.Point(268, 199)
         Me.Label1036.Size = New System.Drawing.Size(100, 18)
         Me.Label1036.Text = "Unknown"
         '
         'TextBox_MEX
         '
         Me.TextBox_MEX.Name = "TextBox_MEX"
-        Me.TextBox_MEX.Location = New System.Drawing.Point(372, 28)
+        Me.TextBox_MEX.Location = New System.Drawing.Point(112, 336)
         Me.TextBox_MEX.Size = New System.Drawing.Size(148, 24)
         '
         'TextBox_JAP
@@ -1381,7 +1381,7 @@ Partial Class Teams_2014_Form
         'Label1074
         '
         Me.Label1074.Name = "Label1074"
-        Me.Label1074.Location = New System.Drawing.Point(268, 255)
+        Me.Label1074.Location = New System.Drawing.Point(268, 227)
         Me.Label1074.Size = New System.Drawing.Size(100, 18)
         Me.Label1074.Text = "Arabic"
         '
@@ -1400,21 +1400,21 @@ Partial Class Teams_2014_Form
         'Label1077
         '
         Me.Label1077.Name = "Label1077"
-        Me.Label1077.Location = New System.Drawing.Point(268, 283)
+        Me.Label1077.Location = New System.Drawing.Point(268, 255)
         Me.Label1077.Size = New System.Drawing.Size(100, 18)
         Me.Label1077.Text = "Abbreviation"
         '
         'BtnSave_Basic_Infos
         '
         Me.BtnSave_Basic_Infos.Name = "BtnSave_Basic_Infos"
-        Me.BtnSave_Basic_Infos.Location = New System.Drawing.Point(6, 710)
+        Me.BtnSave_Basic_Infos.Location = New System.Drawing.Point(6, 712)
         Me.BtnSave_Basic_Infos.Size = New System.Drawing.Size(120, 30)
         Me.BtnSave_Basic_Infos.Text = "Save"
         '
         'LabelIndex
         '
         Me.LabelIndex.Name = "LabelIndex"
-        Me.LabelIndex.Location = New System.Drawing.Point(132, 716)
+        Me.LabelIndex.Location = New System.Drawing.Point(132, 718)
         Me.LabelIndex.Size = New System.Drawing.Size(200, 20)
         Me.LabelIndex.Text = ""
         '
@@ -1444,8 +1444,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl_Tactical_Assistance.Controls.Add(Me.Label11)
         Me.GroupControl_Tactical_Assistance.Controls.Add(Me.ComboBox_Tactical_Assistance_Change_Combination_Play)
         Me.GroupControl_Tactical_Assistance.Name = "GroupControl_Tactical_Assistance"
-        Me.GroupControl_Tactical_Assistance.Location = New System.Drawing.Point(312, 572)
-        Me.GroupControl_Tactical_Assistance.Size = New System.Drawing.Size(420, 122)
+        Me.GroupControl_Tactical_Assistance.Location = New System.Drawing.Point(312, 532)
+        Me.GroupControl_Tactical_Assistance.Size = New System.Drawing.Size(420, 150)
         Me.GroupControl_Tactical_Assistance.Text = "Tactical Assistance"
         '
         'ComboBox_Tactical_Assistance_Change_Preset_Tactics
@@ -1509,7 +1509,7 @@ Partial Class Teams_2014_Form
         Me.GroupBox108.Controls.Add(Me.ComboBox_Player_Role)
         Me.GroupBox108.Name = "GroupBox108"
         Me.GroupBox108.Location = New System.Drawing.Point(6, 392)
-        Me.GroupBox108.Size = New System.Drawing.Size(300, 140)
+        Me.GroupBox108.Size = New System.Drawing.Size(300, 145)
         Me.GroupBox108.Text = "Player"
         '
         'ComboBox_Change_Preset_Tactics
@@ -1544,7 +1544,7 @@ Partial Class Teams_2014_Form
         Me.GroupControl_Preset_Tactics.Controls.Add(Me.LabelControl_Preset_Tactics)
         Me.GroupControl_Preset_Tactics.Name = "GroupControl_Preset_Tactics"
         Me.GroupControl_Preset_Tactics.Location = New System.Drawing.Point(738, 6)
-        Me.GroupControl_Preset_Tactics.Size = New System.Drawing.Size(514, 200)
+        Me.GroupControl_Preset_Tactics.Size = New System.Drawing.Size(514, 232)
         Me.GroupControl_Preset_Tactics.Text = "Preset Tactics"
         '
         'ComboBox_Strategy
@@ -1578,8 +1578,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl14.Controls.Add(Me.ComboBoxFKL)
         Me.GroupControl14.Controls.Add(Me.Label466)
         Me.GroupControl14.Name = "GroupControl14"
-        Me.GroupControl14.Location = New System.Drawing.Point(738, 212)
-        Me.GroupControl14.Size = New System.Drawing.Size(514, 170)
+        Me.GroupControl14.Location = New System.Drawing.Point(738, 244)
+        Me.GroupControl14.Size = New System.Drawing.Size(514, 180)
         Me.GroupControl14.Text = "Set Pieces and Captain"
         '
         'Label664
@@ -1600,15 +1600,15 @@ Partial Class Teams_2014_Form
         '
         Me.ComboBoxJoueurMontant3.Name = "ComboBoxJoueurMontant3"
         Me.ComboBoxJoueurMontant3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxJoueurMontant3.Location = New System.Drawing.Point(610, 140)
-        Me.ComboBoxJoueurMontant3.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxJoueurMontant3.Location = New System.Drawing.Point(362, 140)
+        Me.ComboBoxJoueurMontant3.Size = New System.Drawing.Size(138, 24)
         '
         'ComboBoxPEN
         '
         Me.ComboBoxPEN.Name = "ComboBoxPEN"
         Me.ComboBoxPEN.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxPEN.Location = New System.Drawing.Point(610, 28)
-        Me.ComboBoxPEN.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxPEN.Location = New System.Drawing.Point(362, 28)
+        Me.ComboBoxPEN.Size = New System.Drawing.Size(138, 24)
         '
         'Label357
         '
@@ -1622,14 +1622,14 @@ Partial Class Teams_2014_Form
         Me.ComboBoxCKR.Name = "ComboBoxCKR"
         Me.ComboBoxCKR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCKR.Location = New System.Drawing.Point(112, 140)
-        Me.ComboBoxCKR.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxCKR.Size = New System.Drawing.Size(138, 24)
         '
         'ComboBoxJoueurMontant2
         '
         Me.ComboBoxJoueurMontant2.Name = "ComboBoxJoueurMontant2"
         Me.ComboBoxJoueurMontant2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxJoueurMontant2.Location = New System.Drawing.Point(610, 112)
-        Me.ComboBoxJoueurMontant2.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxJoueurMontant2.Location = New System.Drawing.Point(362, 112)
+        Me.ComboBoxJoueurMontant2.Size = New System.Drawing.Size(138, 24)
         '
         'Label463
         '
@@ -1650,26 +1650,26 @@ Partial Class Teams_2014_Form
         Me.ComboBoxCKL.Name = "ComboBoxCKL"
         Me.ComboBoxCKL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxCKL.Location = New System.Drawing.Point(112, 112)
-        Me.ComboBoxCKL.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxCKL.Size = New System.Drawing.Size(138, 24)
         '
         'ComboBoxJoueurMontant1
         '
         Me.ComboBoxJoueurMontant1.Name = "ComboBoxJoueurMontant1"
         Me.ComboBoxJoueurMontant1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxJoueurMontant1.Location = New System.Drawing.Point(610, 84)
-        Me.ComboBoxJoueurMontant1.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxJoueurMontant1.Location = New System.Drawing.Point(362, 84)
+        Me.ComboBoxJoueurMontant1.Size = New System.Drawing.Size(138, 24)
         '
         'Label464
         '
         Me.Label464.Name = "Label464"
-        Me.Label464.Location = New System.Drawing.Point(506, 31)
+        Me.Label464.Location = New System.Drawing.Point(258, 31)
         Me.Label464.Size = New System.Drawing.Size(100, 18)
         Me.Label464.Text = "Penalty"
         '
         'Label468
         '
         Me.Label468.Name = "Label468"
-        Me.Label468.Location = New System.Drawing.Point(506, 59)
+        Me.Label468.Location = New System.Drawing.Point(258, 59)
         Me.Label468.Size = New System.Drawing.Size(100, 18)
         Me.Label468.Text = "Captain"
         '
@@ -1678,26 +1678,26 @@ Partial Class Teams_2014_Form
         Me.ComboBoxFK2.Name = "ComboBoxFK2"
         Me.ComboBoxFK2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxFK2.Location = New System.Drawing.Point(112, 84)
-        Me.ComboBoxFK2.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxFK2.Size = New System.Drawing.Size(138, 24)
         '
         'ComboBoxCap
         '
         Me.ComboBoxCap.Name = "ComboBoxCap"
         Me.ComboBoxCap.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxCap.Location = New System.Drawing.Point(610, 56)
-        Me.ComboBoxCap.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxCap.Location = New System.Drawing.Point(362, 56)
+        Me.ComboBoxCap.Size = New System.Drawing.Size(138, 24)
         '
         'Label465
         '
         Me.Label465.Name = "Label465"
-        Me.Label465.Location = New System.Drawing.Point(506, 87)
+        Me.Label465.Location = New System.Drawing.Point(258, 87)
         Me.Label465.Size = New System.Drawing.Size(100, 18)
         Me.Label465.Text = "Attacker 1"
         '
         'Label467
         '
         Me.Label467.Name = "Label467"
-        Me.Label467.Location = New System.Drawing.Point(506, 115)
+        Me.Label467.Location = New System.Drawing.Point(258, 115)
         Me.Label467.Size = New System.Drawing.Size(100, 18)
         Me.Label467.Text = "Attacker 2"
         '
@@ -1706,19 +1706,19 @@ Partial Class Teams_2014_Form
         Me.ComboBoxFKS.Name = "ComboBoxFKS"
         Me.ComboBoxFKS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxFKS.Location = New System.Drawing.Point(112, 56)
-        Me.ComboBoxFKS.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxFKS.Size = New System.Drawing.Size(138, 24)
         '
         'ComboBoxFKL
         '
         Me.ComboBoxFKL.Name = "ComboBoxFKL"
         Me.ComboBoxFKL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxFKL.Location = New System.Drawing.Point(112, 28)
-        Me.ComboBoxFKL.Size = New System.Drawing.Size(386, 24)
+        Me.ComboBoxFKL.Size = New System.Drawing.Size(138, 24)
         '
         'Label466
         '
         Me.Label466.Name = "Label466"
-        Me.Label466.Location = New System.Drawing.Point(506, 143)
+        Me.Label466.Location = New System.Drawing.Point(258, 143)
         Me.Label466.Size = New System.Drawing.Size(100, 18)
         Me.Label466.Text = "Attacker 3"
         '
@@ -1746,14 +1746,14 @@ Partial Class Teams_2014_Form
         Me.GroupControl1.Controls.Add(Me.TrackBar_Defensive_Compactness)
         Me.GroupControl1.Controls.Add(Me.TrackBar_Shifting_To_Attack)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Location = New System.Drawing.Point(738, 388)
-        Me.GroupControl1.Size = New System.Drawing.Size(514, 240)
+        Me.GroupControl1.Location = New System.Drawing.Point(738, 430)
+        Me.GroupControl1.Size = New System.Drawing.Size(514, 270)
         Me.GroupControl1.Text = "Team Style"
         '
         'Label_Shifting_To_Attack_Value
         '
         Me.Label_Shifting_To_Attack_Value.Name = "Label_Shifting_To_Attack_Value"
-        Me.Label_Shifting_To_Attack_Value.Location = New System.Drawing.Point(960, 32)
+        Me.Label_Shifting_To_Attack_Value.Location = New System.Drawing.Point(462, 236)
         Me.Label_Shifting_To_Attack_Value.Size = New System.Drawing.Size(36, 18)
         Me.Label_Shifting_To_Attack_Value.Text = ""
         '
@@ -1844,7 +1844,7 @@ Partial Class Teams_2014_Form
         'Label469
         '
         Me.Label469.Name = "Label469"
-        Me.Label469.Location = New System.Drawing.Point(506, 31)
+        Me.Label469.Location = New System.Drawing.Point(8, 235)
         Me.Label469.Size = New System.Drawing.Size(100, 18)
         Me.Label469.Text = "Shifting to attack"
         '
@@ -1901,7 +1901,7 @@ Partial Class Teams_2014_Form
         Me.TrackBar_Shifting_To_Attack.Name = "TrackBar_Shifting_To_Attack"
         Me.TrackBar_Shifting_To_Attack.Maximum = 10
         Me.TrackBar_Shifting_To_Attack.AutoSize = False
-        Me.TrackBar_Shifting_To_Attack.Location = New System.Drawing.Point(610, 28)
+        Me.TrackBar_Shifting_To_Attack.Location = New System.Drawing.Point(112, 232)
         Me.TrackBar_Shifting_To_Attack.Size = New System.Drawing.Size(346, 30)
         '
         'PanelFormation
@@ -2181,7 +2181,7 @@ Partial Class Teams_2014_Form
         Me.ListViewForm.ContextMenuStrip = Me.ContextMenuStrip_Edit_Player
         Me.ListViewForm.Name = "ListViewForm"
         Me.ListViewForm.Location = New System.Drawing.Point(312, 6)
-        Me.ListViewForm.Size = New System.Drawing.Size(420, 560)
+        Me.ListViewForm.Size = New System.Drawing.Size(420, 520)
         '
         'Column_Nationality
         '
@@ -2206,7 +2206,7 @@ Partial Class Teams_2014_Form
         'BtnSave_Formation
         '
         Me.BtnSave_Formation.Name = "BtnSave_Formation"
-        Me.BtnSave_Formation.Location = New System.Drawing.Point(6, 572)
+        Me.BtnSave_Formation.Location = New System.Drawing.Point(6, 620)
         Me.BtnSave_Formation.Size = New System.Drawing.Size(120, 30)
         Me.BtnSave_Formation.Text = "Save"
         '
@@ -2231,7 +2231,7 @@ Partial Class Teams_2014_Form
         Me.GroupControl13.Controls.Add(Me.PictureBox_Collar)
         Me.GroupControl13.Name = "GroupControl13"
         Me.GroupControl13.Location = New System.Drawing.Point(6, 398)
-        Me.GroupControl13.Size = New System.Drawing.Size(330, 90)
+        Me.GroupControl13.Size = New System.Drawing.Size(330, 130)
         Me.GroupControl13.Text = "Collar"
         '
         'Label903
@@ -2253,7 +2253,7 @@ Partial Class Teams_2014_Form
         Me.PictureBox_Collar.Name = "PictureBox_Collar"
         Me.PictureBox_Collar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBox_Collar.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBox_Collar.Location = New System.Drawing.Point(322, 28)
+        Me.PictureBox_Collar.Location = New System.Drawing.Point(8, 56)
         Me.PictureBox_Collar.Size = New System.Drawing.Size(64, 64)
         '
         'GroupControl12
@@ -2267,8 +2267,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl12.Controls.Add(Me.NumericUpDown186)
         Me.GroupControl12.Controls.Add(Me.NumericUpDown185)
         Me.GroupControl12.Name = "GroupControl12"
-        Me.GroupControl12.Location = New System.Drawing.Point(342, 368)
-        Me.GroupControl12.Size = New System.Drawing.Size(440, 200)
+        Me.GroupControl12.Location = New System.Drawing.Point(342, 388)
+        Me.GroupControl12.Size = New System.Drawing.Size(440, 240)
         Me.GroupControl12.Text = "Sleeve Badges"
         '
         'Label1035
@@ -2305,7 +2305,7 @@ Partial Class Teams_2014_Form
         Me.PictureBox41.Name = "PictureBox41"
         Me.PictureBox41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBox41.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBox41.Location = New System.Drawing.Point(432, 28)
+        Me.PictureBox41.Location = New System.Drawing.Point(8, 168)
         Me.PictureBox41.Size = New System.Drawing.Size(64, 64)
         '
         'NumericUpDown184
@@ -2350,8 +2350,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl11.Controls.Add(Me.Label1292)
         Me.GroupControl11.Controls.Add(Me.NumericUpDown117)
         Me.GroupControl11.Name = "GroupControl11"
-        Me.GroupControl11.Location = New System.Drawing.Point(788, 228)
-        Me.GroupControl11.Size = New System.Drawing.Size(464, 340)
+        Me.GroupControl11.Location = New System.Drawing.Point(788, 278)
+        Me.GroupControl11.Size = New System.Drawing.Size(464, 250)
         Me.GroupControl11.Text = "Numbers"
         '
         'PictureBoxNumbers
@@ -2359,7 +2359,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxNumbers.Name = "PictureBoxNumbers"
         Me.PictureBoxNumbers.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxNumbers.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxNumbers.Location = New System.Drawing.Point(268, 28)
+        Me.PictureBoxNumbers.Location = New System.Drawing.Point(238, 140)
         Me.PictureBoxNumbers.Size = New System.Drawing.Size(64, 64)
         '
         'Label872
@@ -2381,7 +2381,7 @@ Partial Class Teams_2014_Form
         Me.TextBoxNumbers.Name = "TextBoxNumbers"
         Me.TextBoxNumbers.ReadOnly = True
         Me.TextBoxNumbers.Location = New System.Drawing.Point(112, 28)
-        Me.TextBoxNumbers.Size = New System.Drawing.Size(148, 24)
+        Me.TextBoxNumbers.Size = New System.Drawing.Size(118, 24)
         '
         'Label1147
         '
@@ -2401,23 +2401,23 @@ Partial Class Teams_2014_Form
         '
         Me.NumericUpDown113.Name = "NumericUpDown113"
         Me.NumericUpDown113.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.NumericUpDown113.Location = New System.Drawing.Point(112, 252)
-        Me.NumericUpDown113.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown113.Location = New System.Drawing.Point(342, 56)
+        Me.NumericUpDown113.Size = New System.Drawing.Size(118, 24)
         '
         'ComboBox_Short_Num_Pos
         '
         Me.ComboBox_Short_Num_Pos.Name = "ComboBox_Short_Num_Pos"
         Me.ComboBox_Short_Num_Pos.Items.AddRange(New Object() {"None", "Right", "Left"})
         Me.ComboBox_Short_Num_Pos.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox_Short_Num_Pos.Location = New System.Drawing.Point(112, 224)
-        Me.ComboBox_Short_Num_Pos.Size = New System.Drawing.Size(148, 24)
+        Me.ComboBox_Short_Num_Pos.Location = New System.Drawing.Point(342, 28)
+        Me.ComboBox_Short_Num_Pos.Size = New System.Drawing.Size(118, 24)
         '
         'NumericUpDown120
         '
         Me.NumericUpDown120.Name = "NumericUpDown120"
         Me.NumericUpDown120.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NumericUpDown120.Location = New System.Drawing.Point(112, 196)
-        Me.NumericUpDown120.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown120.Size = New System.Drawing.Size(118, 24)
         '
         'ComboBox_Front_Num_Pos
         '
@@ -2425,14 +2425,14 @@ Partial Class Teams_2014_Form
         Me.ComboBox_Front_Num_Pos.Items.AddRange(New Object() {"None", "Centre", "Left"})
         Me.ComboBox_Front_Num_Pos.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox_Front_Num_Pos.Location = New System.Drawing.Point(112, 56)
-        Me.ComboBox_Front_Num_Pos.Size = New System.Drawing.Size(148, 24)
+        Me.ComboBox_Front_Num_Pos.Size = New System.Drawing.Size(118, 24)
         '
         'NumericUpDown116
         '
         Me.NumericUpDown116.Name = "NumericUpDown116"
         Me.NumericUpDown116.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NumericUpDown116.Location = New System.Drawing.Point(112, 84)
-        Me.NumericUpDown116.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown116.Size = New System.Drawing.Size(118, 24)
         '
         'Label868
         '
@@ -2446,28 +2446,28 @@ Partial Class Teams_2014_Form
         Me.NumericUpDown119.Name = "NumericUpDown119"
         Me.NumericUpDown119.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NumericUpDown119.Location = New System.Drawing.Point(112, 168)
-        Me.NumericUpDown119.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown119.Size = New System.Drawing.Size(118, 24)
         '
         'NumericUpDown118
         '
         Me.NumericUpDown118.Name = "NumericUpDown118"
         Me.NumericUpDown118.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NumericUpDown118.Location = New System.Drawing.Point(112, 140)
-        Me.NumericUpDown118.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown118.Size = New System.Drawing.Size(118, 24)
         '
         'NumericUpDown112
         '
         Me.NumericUpDown112.Name = "NumericUpDown112"
         Me.NumericUpDown112.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.NumericUpDown112.Location = New System.Drawing.Point(112, 308)
-        Me.NumericUpDown112.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown112.Location = New System.Drawing.Point(342, 112)
+        Me.NumericUpDown112.Size = New System.Drawing.Size(118, 24)
         '
         'NumericUpDown111
         '
         Me.NumericUpDown111.Name = "NumericUpDown111"
         Me.NumericUpDown111.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.NumericUpDown111.Location = New System.Drawing.Point(112, 280)
-        Me.NumericUpDown111.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown111.Location = New System.Drawing.Point(342, 84)
+        Me.NumericUpDown111.Size = New System.Drawing.Size(118, 24)
         '
         'Label1292
         '
@@ -2481,7 +2481,7 @@ Partial Class Teams_2014_Form
         Me.NumericUpDown117.Name = "NumericUpDown117"
         Me.NumericUpDown117.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.NumericUpDown117.Location = New System.Drawing.Point(112, 112)
-        Me.NumericUpDown117.Size = New System.Drawing.Size(148, 24)
+        Me.NumericUpDown117.Size = New System.Drawing.Size(118, 24)
         '
         'GroupControl10
         '
@@ -2594,7 +2594,7 @@ Partial Class Teams_2014_Form
         Me.GroupControl9.Controls.Add(Me.Label861)
         Me.GroupControl9.Name = "GroupControl9"
         Me.GroupControl9.Location = New System.Drawing.Point(788, 32)
-        Me.GroupControl9.Size = New System.Drawing.Size(464, 190)
+        Me.GroupControl9.Size = New System.Drawing.Size(464, 240)
         Me.GroupControl9.Text = "Name"
         '
         'Label837
@@ -2616,7 +2616,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxFont.Name = "PictureBoxFont"
         Me.PictureBoxFont.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxFont.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxFont.Location = New System.Drawing.Point(456, 28)
+        Me.PictureBoxFont.Location = New System.Drawing.Point(8, 168)
         Me.PictureBoxFont.Size = New System.Drawing.Size(64, 64)
         '
         'ComboBox_NameShape
@@ -2687,7 +2687,7 @@ Partial Class Teams_2014_Form
         Me.GroupControl8.Controls.Add(Me.CheckBox_Kit_Flag)
         Me.GroupControl8.Name = "GroupControl8"
         Me.GroupControl8.Location = New System.Drawing.Point(342, 32)
-        Me.GroupControl8.Size = New System.Drawing.Size(440, 330)
+        Me.GroupControl8.Size = New System.Drawing.Size(440, 350)
         Me.GroupControl8.Text = "Kit Settings"
         '
         'Panel12
@@ -2766,7 +2766,7 @@ Partial Class Teams_2014_Form
         Me.PictureBoxSocksColor.Name = "PictureBoxSocksColor"
         Me.PictureBoxSocksColor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBoxSocksColor.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PictureBoxSocksColor.Location = New System.Drawing.Point(536, 28)
+        Me.PictureBoxSocksColor.Location = New System.Drawing.Point(112, 316)
         Me.PictureBoxSocksColor.Size = New System.Drawing.Size(40, 24)
         '
         'Label919
@@ -2809,7 +2809,7 @@ Partial Class Teams_2014_Form
         'Label923
         '
         Me.Label923.Name = "Label923"
-        Me.Label923.Location = New System.Drawing.Point(432, 31)
+        Me.Label923.Location = New System.Drawing.Point(8, 319)
         Me.Label923.Size = New System.Drawing.Size(100, 18)
         Me.Label923.Text = "Socks"
         '
@@ -2929,7 +2929,7 @@ Partial Class Teams_2014_Form
         'ButtonSaveKits
         '
         Me.ButtonSaveKits.Name = "ButtonSaveKits"
-        Me.ButtonSaveKits.Location = New System.Drawing.Point(6, 574)
+        Me.ButtonSaveKits.Location = New System.Drawing.Point(6, 640)
         Me.ButtonSaveKits.Size = New System.Drawing.Size(120, 30)
         Me.ButtonSaveKits.Text = "Save"
         '
@@ -3021,8 +3021,8 @@ Partial Class Teams_2014_Form
         Me.GroupControl15.Controls.Add(Me.TrackBar_Attack_Defence_Level)
         Me.GroupControl15.Controls.Add(Me.Label9)
         Me.GroupControl15.Name = "GroupControl15"
-        Me.GroupControl15.Location = New System.Drawing.Point(738, 634)
-        Me.GroupControl15.Size = New System.Drawing.Size(514, 60)
+        Me.GroupControl15.Location = New System.Drawing.Point(6, 543)
+        Me.GroupControl15.Size = New System.Drawing.Size(300, 70)
         Me.GroupControl15.Text = "Attack / Defence Level"
         '
         'Label14
@@ -3049,14 +3049,14 @@ Partial Class Teams_2014_Form
         'Label_Attack_Defence_Level_Value
         '
         Me.Label_Attack_Defence_Level_Value.Name = "Label_Attack_Defence_Level_Value"
-        Me.Label_Attack_Defence_Level_Value.Location = New System.Drawing.Point(960, 32)
+        Me.Label_Attack_Defence_Level_Value.Location = New System.Drawing.Point(248, 32)
         Me.Label_Attack_Defence_Level_Value.Size = New System.Drawing.Size(36, 18)
         Me.Label_Attack_Defence_Level_Value.Text = ""
         '
         'Label11
         '
         Me.Label11.Name = "Label11"
-        Me.Label11.Location = New System.Drawing.Point(412, 31)
+        Me.Label11.Location = New System.Drawing.Point(8, 115)
         Me.Label11.Size = New System.Drawing.Size(100, 18)
         Me.Label11.Text = "Combination play"
         '
@@ -3065,13 +3065,13 @@ Partial Class Teams_2014_Form
         Me.TrackBar_Attack_Defence_Level.Name = "TrackBar_Attack_Defence_Level"
         Me.TrackBar_Attack_Defence_Level.Maximum = 10
         Me.TrackBar_Attack_Defence_Level.AutoSize = False
-        Me.TrackBar_Attack_Defence_Level.Location = New System.Drawing.Point(610, 28)
-        Me.TrackBar_Attack_Defence_Level.Size = New System.Drawing.Size(346, 30)
+        Me.TrackBar_Attack_Defence_Level.Location = New System.Drawing.Point(112, 28)
+        Me.TrackBar_Attack_Defence_Level.Size = New System.Drawing.Size(132, 30)
         '
         'Label9
         '
         Me.Label9.Name = "Label9"
-        Me.Label9.Location = New System.Drawing.Point(506, 31)
+        Me.Label9.Location = New System.Drawing.Point(8, 31)
         Me.Label9.Size = New System.Drawing.Size(100, 18)
         Me.Label9.Text = "Attack / defence"
         '
@@ -3080,27 +3080,27 @@ Partial Class Teams_2014_Form
         Me.ComboBox_Tactical_Assistance_Change_Combination_Play.Name = "ComboBox_Tactical_Assistance_Change_Combination_Play"
         Me.ComboBox_Tactical_Assistance_Change_Combination_Play.Items.AddRange(New Object() {"Off", "On"})
         Me.ComboBox_Tactical_Assistance_Change_Combination_Play.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox_Tactical_Assistance_Change_Combination_Play.Location = New System.Drawing.Point(516, 28)
+        Me.ComboBox_Tactical_Assistance_Change_Combination_Play.Location = New System.Drawing.Point(112, 112)
         Me.ComboBox_Tactical_Assistance_Change_Combination_Play.Size = New System.Drawing.Size(292, 24)
         '
         'Label15
         '
         Me.Label15.Name = "Label15"
-        Me.Label15.Location = New System.Drawing.Point(268, 31)
+        Me.Label15.Location = New System.Drawing.Point(243, 31)
         Me.Label15.Size = New System.Drawing.Size(100, 18)
         Me.Label15.Text = "ID 3"
         '
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(528, 59)
+        Me.Label17.Location = New System.Drawing.Point(268, 339)
         Me.Label17.Size = New System.Drawing.Size(100, 18)
         Me.Label17.Text = "Team name"
         '
         'Label16
         '
         Me.Label16.Name = "Label16"
-        Me.Label16.Location = New System.Drawing.Point(268, 59)
+        Me.Label16.Location = New System.Drawing.Point(243, 59)
         Me.Label16.Size = New System.Drawing.Size(100, 18)
         Me.Label16.Text = "Emblem"
         '
@@ -3109,14 +3109,14 @@ Partial Class Teams_2014_Form
         Me.TextBox_Real_ID.Name = "TextBox_Real_ID"
         Me.TextBox_Real_ID.ReadOnly = True
         Me.TextBox_Real_ID.Location = New System.Drawing.Point(112, 140)
-        Me.TextBox_Real_ID.Size = New System.Drawing.Size(148, 24)
+        Me.TextBox_Real_ID.Size = New System.Drawing.Size(123, 24)
         '
         'TextBox_Team_Type
         '
         Me.TextBox_Team_Type.Name = "TextBox_Team_Type"
         Me.TextBox_Team_Type.ReadOnly = True
         Me.TextBox_Team_Type.Location = New System.Drawing.Point(112, 168)
-        Me.TextBox_Team_Type.Size = New System.Drawing.Size(148, 24)
+        Me.TextBox_Team_Type.Size = New System.Drawing.Size(123, 24)
         '
         'GroupControl16
         '
@@ -3144,7 +3144,7 @@ Partial Class Teams_2014_Form
         '
         Me.TextBox_Team_Name.Name = "TextBox_Team_Name"
         Me.TextBox_Team_Name.ReadOnly = True
-        Me.TextBox_Team_Name.Location = New System.Drawing.Point(632, 56)
+        Me.TextBox_Team_Name.Location = New System.Drawing.Point(372, 336)
         Me.TextBox_Team_Name.Size = New System.Drawing.Size(148, 24)
         '
         'ToolStrip_Main_Team
@@ -3202,9 +3202,6 @@ Partial Class Teams_2014_Form
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(150, 23)
         Me.ToolStripComboBox1.Items.AddRange(New Object() {"All Teams", "Europe", "Africa", "North America", "South America", "Asia / Oceania", "Classic Teams", "English Premier League", "French Ligue 1", "Italian Serie A", "Dutch Eredivisie", "Portugues Liga Zon Sagres", "Spanish Liga BBVA", "Others Europe Clubs", "Others German", "Brasilian League", "PES League", "WE League", "Master League", "Training Teams", "Copa Libertadores", "System Teams", "Extra Teams"})
         '
-        'ToolTip1
-        '
-        '
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
@@ -3229,9 +3226,6 @@ Partial Class Teams_2014_Form
         '
         Me.ToolStripStatusLabel_Number_Players.Name = "ToolStripStatusLabel_Number_Players"
         Me.ToolStripStatusLabel_Number_Players.Text = "Players: 0"
-        '
-        'ColorDialog1
-        '
         '
         'ToolStripDropDownButton1
         '
@@ -3412,41 +3406,41 @@ Partial Class Teams_2014_Form
         'Label10
         '
         Me.Label10.Name = "Label10"
-        Me.Label10.Location = New System.Drawing.Point(268, 311)
+        Me.Label10.Location = New System.Drawing.Point(268, 283)
         Me.Label10.Size = New System.Drawing.Size(100, 18)
         Me.Label10.Text = "Shorthand"
         '
         'TextBox_Shorthand
         '
         Me.TextBox_Shorthand.Name = "TextBox_Shorthand"
-        Me.TextBox_Shorthand.Location = New System.Drawing.Point(372, 308)
+        Me.TextBox_Shorthand.Location = New System.Drawing.Point(372, 280)
         Me.TextBox_Shorthand.Size = New System.Drawing.Size(148, 24)
         '
         'Label18
         '
         Me.Label18.Name = "Label18"
-        Me.Label18.Location = New System.Drawing.Point(532, 31)
+        Me.Label18.Location = New System.Drawing.Point(268, 31)
         Me.Label18.Size = New System.Drawing.Size(100, 18)
         Me.Label18.Text = "Stadium ID"
         '
         'Button_Edit_Stadium_ID
         '
         Me.Button_Edit_Stadium_ID.Name = "Button_Edit_Stadium_ID"
-        Me.Button_Edit_Stadium_ID.Location = New System.Drawing.Point(532, 56)
-        Me.Button_Edit_Stadium_ID.Size = New System.Drawing.Size(516, 24)
+        Me.Button_Edit_Stadium_ID.Location = New System.Drawing.Point(268, 56)
+        Me.Button_Edit_Stadium_ID.Size = New System.Drawing.Size(252, 24)
         Me.Button_Edit_Stadium_ID.Text = "Edit"
         '
         'TextBox_Stadium_ID
         '
         Me.TextBox_Stadium_ID.Name = "TextBox_Stadium_ID"
         Me.TextBox_Stadium_ID.ReadOnly = True
-        Me.TextBox_Stadium_ID.Location = New System.Drawing.Point(636, 28)
-        Me.TextBox_Stadium_ID.Size = New System.Drawing.Size(412, 24)
+        Me.TextBox_Stadium_ID.Location = New System.Drawing.Point(372, 28)
+        Me.TextBox_Stadium_ID.Size = New System.Drawing.Size(148, 24)
         '
         'Label19
         '
         Me.Label19.Name = "Label19"
-        Me.Label19.Location = New System.Drawing.Point(1056, 31)
+        Me.Label19.Location = New System.Drawing.Point(528, 31)
         Me.Label19.Size = New System.Drawing.Size(100, 18)
         Me.Label19.Text = "Home ground"
         '

@@ -157,9 +157,6 @@ Partial Public Class Teams_2014_Form
         team14.ID3 = CInt(Team_Row("ID3"))
         team14.ActivChant = CBool(Team_Row("ActivChant"))
         team14.Country = CInt(Team_Row("Country"))
-        ' Licensed rewrites the whole flag byte that Edited shares, so it goes first.
-        team14.Licensed = CBool(Team_Row("Licensed"))
-        team14.Edited = CBool(Team_Row("Edited"))
         team14.Color1 = CInt(Team_Row("Color1"))
         team14.Color2 = CInt(Team_Row("Color2"))
         team14.Color3 = CInt(Team_Row("Color3"))
