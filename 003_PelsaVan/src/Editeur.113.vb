@@ -70,7 +70,7 @@ Partial Public Class Editeur
     End Sub
     Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
         Face_List_2013.Update_Faces_List()
-        FaceRelink.LoadFaceCV06()
+        LoadFaceCV06()
         findFacein_dt0c()
     End Sub
     Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button80.Click

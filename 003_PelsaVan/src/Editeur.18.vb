@@ -1,3 +1,4 @@
+Imports checksum.Checksum
 Imports PESLib.Player
 Imports PESLib.Teamname
 Imports PESLib.Rosters

@@ -1,3 +1,4 @@
+Imports checksum.Checksum
 Imports System.Math
 Imports System.IO
 Imports PESLib.Club10

@@ -501,6 +501,27 @@ Partial Public Class Editeur
 #Region "Images"
 
     ''' <summary>
+    ''' Lists the faces the database holds for findFacein_dt0c: one row of tableFaceCV06 per face
+    ''' subfile of dt0c (First_Face_Slot to First_Face_Slot + NB_Faces - 1, as read by Read_dt0c)
+    ''' that is not empty, with its slot and its subfile name.
+    ''' </summary>
+    Private Sub LoadFaceCV06()
+        tableFaceCV06 = New DataTable
+        tableFaceCV06.Columns.Add("FaceSlot", Type.GetType("System.String"))
+        tableFaceCV06.Columns.Add("FaceName", Type.GetType("System.String"))
+
+        Dim Last_Slot As Integer = Math.Min(First_Face_Slot + NB_Faces, table_dt0c.Rows.Count) - 1
+        For Slot As Integer = First_Face_Slot To Last_Slot
+            If CLng(table_dt0c.Rows(Slot)("Taille")) > 0 Then
+                Dim Face_Row As DataRow = tableFaceCV06.NewRow()
+                Face_Row("FaceSlot") = CStr(Slot)
+                Face_Row("FaceName") = "unnamed_" & Slot
+                tableFaceCV06.Rows.Add(Face_Row)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Adds the alpha of the palette (tRNSpng) to an 8-bit PNG written by ConvertBMP: a tRNS chunk
     ''' (length, type, data, CRC-32 of type and data, big-endian) goes in before the first IDAT
     ''' chunk, after PLTE, where the PNG format places it. A file with no palette or with a tRNS

@@ -230,8 +230,8 @@ Partial Module ModuleBase
 
     Private readerRequete As System.Data.OleDb.OleDbDataReader
     ''' <summary>
-    ''' The connection and command are created when the module initialises, and every caller in this
-    ''' module shares them.
+    ''' The connection and command are not created: nothing uses them, and creating them fails
+    ''' where there is no OLE DB (Mono).
     ''' </summary>
     Private connectionXLS As System.Data.OleDb.OleDbConnection
     Private commandXLS As System.Data.OleDb.OleDbCommand
