@@ -2361,6 +2361,8 @@ Partial Class Countries_2014_Form
         '
         Me.ImageListSub_Tab.ImageStream = CType(resources.GetObject("ImageListSub_Tab.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageListSub_Tab.TransparentColor = System.Drawing.Color.Transparent
+        ' The .resx with the images is missing: blank placeholders for the keys named below.
+        Me.ImageListSub_Tab.Images.AddStrip(New System.Drawing.Bitmap(16 * 27, 16))
         Me.ImageListSub_Tab.Images.SetKeyName(0, "Info.png")
         Me.ImageListSub_Tab.Images.SetKeyName(1, "Skills.png")
         Me.ImageListSub_Tab.Images.SetKeyName(2, "Accept.png")

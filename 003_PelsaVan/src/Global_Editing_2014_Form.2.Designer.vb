@@ -428,6 +428,8 @@ Partial Class Global_Editing_2014_Form
         '
         Me.ImageList_Nationalities.ImageStream = CType(resources.GetObject("ImageList_Nationalities.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList_Nationalities.TransparentColor = System.Drawing.Color.Transparent
+        ' The .resx with the images is missing: blank placeholders for the keys named below.
+        Me.ImageList_Nationalities.Images.AddStrip(New System.Drawing.Bitmap(16 * 252, 16))
         Me.ImageList_Nationalities.Images.SetKeyName(0, "ax.png")
         Me.ImageList_Nationalities.Images.SetKeyName(1, "al.png")
         Me.ImageList_Nationalities.Images.SetKeyName(2, "ad.png")
@@ -685,6 +687,8 @@ Partial Class Global_Editing_2014_Form
         '
         Me.ImageListSub_Tab.ImageStream = CType(resources.GetObject("ImageListSub_Tab.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageListSub_Tab.TransparentColor = System.Drawing.Color.Transparent
+        ' The .resx with the images is missing: blank placeholders for the keys named below.
+        Me.ImageListSub_Tab.Images.AddStrip(New System.Drawing.Bitmap(16 * 26, 16))
         Me.ImageListSub_Tab.Images.SetKeyName(0, "Info.png")
         Me.ImageListSub_Tab.Images.SetKeyName(1, "Skills.png")
         Me.ImageListSub_Tab.Images.SetKeyName(2, "Accept.png")

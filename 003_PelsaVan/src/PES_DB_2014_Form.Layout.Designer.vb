@@ -223,6 +223,7 @@ Partial Public Class PES_DB_2014_Form
         '
         'ToolStripTextRecherche
         '
+        Me.ToolStripTextRecherche.AutoSize = False
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(120, 25)
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         '

@@ -42,8 +42,8 @@ Partial Public Class Teams_2014_Form
 
     ''' <summary>
     ''' Fills a Table_Teams_2014 row from the record team14 holds. The kit, chant and banner columns
-    ''' the record does not carry start at zero (False, empty text), so the kit and formation
-    ''' readers and the savers find a value in every cell.
+    ''' the record does not carry start at zero (False, empty text, colour "0"), so the kit and
+    ''' formation readers and the savers find a value in every cell.
     ''' </summary>
     Private Sub Team_Row_From_Record(ByVal Team_Row As DataRow)
         Dim team14 As PES2014Lib.Team14 = Parametres_2014.team14
@@ -99,7 +99,7 @@ Partial Public Class Teams_2014_Form
                 If Column.DataType Is GetType(Boolean) Then
                     Team_Row(Column) = False
                 ElseIf Column.DataType Is GetType(String) Then
-                    Team_Row(Column) = ""
+                    Team_Row(Column) = If(Column.ColumnName.EndsWith("Color"), "0", "")
                 Else
                     Team_Row(Column) = 0
                 End If

@@ -1,0 +1,75 @@
+Imports System.Reflection
+
+''' <summary>
+''' The PES 2013 import: the 2013 player record, loading a 2013 option file as the main window
+''' does, and the FIFA converter's ability bands and position ratings.
+''' </summary>
+<Collection("Main window")>
+Public Class PES2013ImportTests
+
+    ''' <summary>
+    ''' Player13 adds the 2013 members to Player144's record, many of them in bytes that Player144's
+    ''' fields share: each must write only its own bits.
+    ''' </summary>
+    <Fact>
+    Public Sub The_2013_player_fields_write_only_their_own_bits()
+        Dim All = GetType(PES2013Lib.Player13).GetProperties().Where(Function(p) p.CanRead AndAlso p.GetIndexParameters().Length = 0).ToList()
+        For Each p In GetType(PES2013Lib.Player13).GetProperties(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            Dim pl As New PES2013Lib.Player13 With {.playerData = Enumerable.Repeat(CByte(&HA5), 228).ToArray()}
+            ' Defence is Player144's Defensive_Prowess under its 2013 name.
+            Dim Others = All.Where(Function(o) o.Name <> p.Name AndAlso Not (p.Name = "Defence" AndAlso o.Name = "Defensive_Prowess")).ToList()
+            Dim Before = Others.Select(Function(o) o.GetValue(pl)).ToList()
+            Dim Value As Object = If(p.PropertyType Is GetType(Boolean), CObj(Not CBool(p.GetValue(pl))), If(p.PropertyType Is GetType(String), CObj("Both"), CObj(3)))
+            p.SetValue(pl, Value)
+            Assert.Equal(Value, p.GetValue(pl))
+            Assert.Equal(Before, Others.Select(Function(o) o.GetValue(pl)).ToList())
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' File > Open OF2 > PES 2013: a file of OF_Lenght_2013 bytes loads and its first player (at
+    ''' Offset_OF_Players_2013) shows in Table_Players_2013; a file of another size is refused and
+    ''' leaves the loaded one in place.
+    ''' </summary>
+    <Fact>
+    Public Sub A_2013_option_file_loads_its_players_and_a_wrong_size_is_refused()
+        Dim Player As New PES2013Lib.Player13 With {.playerData = New Byte(Parametres_2013.Data_Players_Lenght_2013 - 1) {}}
+        Player.PlayedID = 7
+        Player.PlayerName = "Test Player"
+        Dim OF2 = New Byte(Parametres_2013.OF_Lenght_2013 - 1) {}
+        Buffer.BlockCopy(Player.playerData, 0, OF2, Parametres_2013.Offset_OF_Players_2013, Player.playerData.Length)
+        Dim Good = Path.GetTempFileName(), Short_File = Path.GetTempFileName()
+        File.WriteAllBytes(Good, OF2)
+        File.WriteAllBytes(Short_File, New Byte(99) {})
+
+        Parametres_Generaux.Main_Form.Charger_OF2013(Good)
+
+        Dim Row = Parametres_Generaux.Main_Form.Table_Players_2013.Rows(0)
+        Assert.Equal(7, CInt(Row("PlayerID")))
+        Assert.Equal("Test Player", Row("Nom"))
+        Assert.Equal(Good, Parametres_2013.Path_OF2013)
+        Dim Loaded = ModuleBase.src_OF2013
+        Assert.False(Load_Option_File.Load_OF2013(Short_File))
+        Assert.Same(Loaded, ModuleBase.src_OF2013)
+    End Sub
+
+    ''' <summary>
+    ''' FIFA converter: an ability under 40 counts as 40, and the registered position's rating is
+    ''' the overall.
+    ''' </summary>
+    <Fact>
+    Public Sub FIFA_abilities_below_40_count_as_40_and_the_registered_position_gives_the_overall()
+        Using Form As New FIFA_Converter_2014_Form()
+            Form.ComboPosEnreg.Text = "CF"
+            Form.NUD_Attacking_Prowess.Value = 90
+            Form.NUD_Finishing.Value = 92
+            Form.NUD_Ball_Control.Value = 85
+            Assert.Equal("75", Form.TextBox_CF_Rating.Text)
+            Assert.Equal("75", Form.TextBox_PES_Overall_Rating.Text)
+
+            Form.NUD_Attacking_Prowess.Value = 10
+            Assert.Equal("59", Form.TextBox_CF_Rating.Text)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,81 @@
+Imports PES2014Lib
+
+''' <summary>
+''' The players of a PES 2014 option file: read and linked to their teams as ChargerOF1 does, and
+''' written back by the main window's Save.
+''' </summary>
+<Collection("Main window")>
+Public Class PlayersTests
+
+    ' Absolute offsets in a file whose PNG length (L2 at 384) is 72770.
+    Const Players_At As Integer = 73238, Rosters_At As Integer = 4160158
+    Const Player_ID As Integer = 1234, Slot As Integer = 5, Number As Byte = 17, Team_ID As Integer = 100, Order_Base As Integer = 42
+
+    ''' <summary>
+    ''' A plain option file with two players (the second with ID Player_ID, its bytes other than the
+    ''' names filled), one team (Team_ID, its name record blank) and its roster: Player_ID in Slot, shirt Number.
+    ''' </summary>
+    Private Shared Function Small_OF() As Byte()
+        Dim P(4727349) As Byte
+        Dim C As Integer = 388 + 72770
+        BitConverter.GetBytes(72770).CopyTo(P, 384)
+        BitConverter.GetBytes(CUShort(2)).CopyTo(P, C + 56)
+        BitConverter.GetBytes(CUShort(1)).CopyTo(P, C + 60)
+        Dim Record(107) As Byte
+        Call New Random(14).NextBytes(Record)
+        Array.Clear(Record, &H2E, 108 - &H2E)
+        Dim Pl As New Player2014.Player(Record, "PC")
+        Pl.PlayerName.PlayerID = Player_ID
+        Pl.PlayerName.Name = "Test Player"
+        Pl.PlayerName.ShirtName = "PLAYER"
+        Record.CopyTo(P, Players_At + 108)
+        BitConverter.GetBytes(CUShort(Team_ID)).CopyTo(P, Rosters_At)
+        BitConverter.GetBytes(Player_ID).CopyTo(P, Rosters_At + 4 + 4 * Slot)
+        P(Rosters_At + 4 + 128 + Slot) = Number
+        Return P
+    End Function
+
+    ''' <summary>
+    ''' Opening: the player in a team's roster gets the team's Order_Base and his shirt number.
+    ''' Saving with no edit leaves the players and rosters sections as they were; an edited age
+    ''' lands in the player's record.
+    ''' </summary>
+    <Fact>
+    Public Sub Players_are_linked_to_their_team_and_saved_back_in_place()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        ModuleBase.src = Small_OF()
+        Dim Original = CType(ModuleBase.src.Clone(), Byte())
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_Generaux.Editing_Mode = "PC"
+
+        ' The team as Teams_2014_Form.Lire_Teamname_OF lists it: its ID and its place in the database.
+        Main.Table_Teams_2014.Clear()
+        Main.Table_Teams_2014.Rows.Add(Main.Table_Teams_2014.NewRow())
+        Main.Table_Teams_2014.Rows(0)("Index") = 0
+        Main.Table_Teams_2014.Rows(0)("ID") = Team_ID
+        Main.Table_Teams_2014.Rows(0)("Order_Base") = Order_Base
+
+        Using Players As New Players_2014_Form()
+            Main.Find_OF_Offsets_PC()
+            Players.Read_data_players_OF()
+            Players.Lire_Rosters_Numbers_OF()
+            Players.FindPlayerInTeamAndClub()
+
+            Dim Row = Main.Table_Players_2014.Rows(1)
+            Assert.Equal(Player_ID, CInt(Row("ID")))
+            Assert.Equal(Order_Base, CInt(Row("Team")))
+            Assert.Equal(CInt(Number), CInt(Row("NumeroClub")))
+
+            Players.Save_Rosters_Numbers_OF()
+            Players.Save_Players_OF()
+            Assert.Equal(Original, ModuleBase.src)
+
+            Row("Age") = 31
+            Players.Save_Players_OF()
+            Dim Saved(107) As Byte
+            Buffer.BlockCopy(ModuleBase.src, Players_At + 108, Saved, 0, 108)
+            Assert.Equal(31, New Player2014.Player(Saved, "PC").BasicSettings.Age)
+        End Using
+    End Sub
+
+End Class
