@@ -22,31 +22,31 @@ Partial Public Class FIFA_Converter_2014_Form
         ' and nothing here catches it.
         Select Case ComboPosEnreg.Text
             Case "GK"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_GK.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_GK.png"))
             Case "CB"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CB.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CB.png"))
             Case "LB"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LB.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LB.png"))
             Case "RB"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RB.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RB.png"))
             Case "DMF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_DMF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_DMF.png"))
             Case "CMF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CMF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CMF.png"))
             Case "LMF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LMF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LMF.png"))
             Case "RMF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RMF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RMF.png"))
             Case "AMF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_AMF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_AMF.png"))
             Case "LWF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LWF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LWF.png"))
             Case "RWF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RWF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RWF.png"))
             Case "SS"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_SS.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_SS.png"))
             Case "CF"
-                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CF.png")
+                PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CF.png"))
         End Select
 
     End Sub

@@ -260,48 +260,48 @@ Partial Public Class PES2013_Import_OF2_Form
             Case Is = "GK"
                 ' Image.FromFile throws if the file is missing under the startup folder. While the
                 ' image is in use, GDI+ keeps the file locked.
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_GK.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_GK.png"))
                 ' ComboCotePref is enabled only for the one-sided positions LB, RB, LMF, RMF, LWF
                 ' and RWF. Central positions and GK disable it.
                 Me.ComboCotePref.Enabled = False
             Case Is = "SW"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_SW.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_SW.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "CB"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CB.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CB.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "LB"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LB.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LB.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "RB"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RB.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RB.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "DMF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_DMF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_DMF.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "CMF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CMF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CMF.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "LMF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LMF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LMF.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "RMF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RMF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RMF.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "AMF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_AMF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_AMF.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "LWF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LWF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LWF.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "RWF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RWF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RWF.png"))
                 Me.ComboCotePref.Enabled = True
             Case Is = "SS"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_SS.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_SS.png"))
                 Me.ComboCotePref.Enabled = False
             Case Is = "CF"
-                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CF.png")
+                Me.PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CF.png"))
                 Me.ComboCotePref.Enabled = False
         End Select
 

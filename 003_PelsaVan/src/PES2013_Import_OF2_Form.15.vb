@@ -444,46 +444,46 @@ Partial Public Class PES2013_Import_OF2_Form
             Select Case ComboPosEnreg.Text
                 Case "GK"
                     'If position looking for is available for current shown player
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_GK.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_GK.png"))
                     ComboCotePref.Enabled = False
                 Case "SW"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_SW.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_SW.png"))
                     ComboCotePref.Enabled = False
                 Case "CB"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CB.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CB.png"))
                     ComboCotePref.Enabled = False
                 Case "LB"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LB.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LB.png"))
                     ComboCotePref.Enabled = True
                 Case "RB"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RB.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RB.png"))
                     ComboCotePref.Enabled = True
                 Case "DMF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_DMF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_DMF.png"))
                     ComboCotePref.Enabled = False
                 Case "CMF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CMF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CMF.png"))
                     ComboCotePref.Enabled = False
                 Case "LMF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LMF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LMF.png"))
                     ComboCotePref.Enabled = True
                 Case "RMF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RMF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RMF.png"))
                     ComboCotePref.Enabled = True
                 Case "AMF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_AMF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_AMF.png"))
                     ComboCotePref.Enabled = False
                 Case "LWF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LWF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_LWF.png"))
                     ComboCotePref.Enabled = True
                 Case "RWF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RWF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_RWF.png"))
                     ComboCotePref.Enabled = True
                 Case "SS"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_SS.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_SS.png"))
                     ComboCotePref.Enabled = False
                 Case "CF"
-                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CF.png")
+                    PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CF.png"))
                     ComboCotePref.Enabled = False
             End Select
             Call Afficher_Couleurs_Ratings()

@@ -223,7 +223,8 @@ Partial Public Class PES_DB_2014_Form
         '
         'ToolStripTextRecherche
         '
-        Me.ToolStripTextRecherche.AutoSize = False
+        ' Mono lays a ToolStripTextBox out at its hosted box's preferred width (0 when empty).
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(120, 25)
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         '

@@ -21,7 +21,9 @@ Partial Public Class Teams_2014_Form
 
         Dim Index_Add As Integer = Main_Form.Table_ID_Teams_2014.Rows.Count
         For i As Integer = 0 To Parametres_2014.NB_Teams_OF_2014 - 1
-            ReDim Parametres_2014.nations_OF2014(i)(Parametres_2014.Data_TeamNames_Lenght_2014 - 1)
+            ' A record of the option file is the start of the team record that Team14 reads (its
+            ' 2013 length): the bytes past it stay zero here and are not written back.
+            ReDim Parametres_2014.nations_OF2014(i)(Parametres_2013.Data_TeamNames_Lenght_2013 - 1)
             Buffer.BlockCopy(Parametres_2014.Teams_Data_OF2014, Parametres_2014.Data_TeamNames_Lenght_2014 * i, Parametres_2014.nations_OF2014(i), 0, Parametres_2014.Data_TeamNames_Lenght_2014)
             Parametres_2014.team14.teamData = Parametres_2014.nations_OF2014(i)
 

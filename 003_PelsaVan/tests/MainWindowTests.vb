@@ -19,7 +19,7 @@ Public Class MainWindowTests
         Buffer.BlockCopy(BitConverter.GetBytes(CShort(200)), 0, P, C + 20, 2)
         Buffer.BlockCopy(BitConverter.GetBytes(CShort(1)), 0, P, C + 56, 2)
         Buffer.BlockCopy(BitConverter.GetBytes(12345), 0, P, C + 80, 4)
-        Dim Name = Text.Encoding.UTF8.GetBytes("Test Player")
+        Dim Name = System.Text.Encoding.UTF8.GetBytes("Test Player")
         Buffer.BlockCopy(Name, 0, P, C + 80 + &H2E, Name.Length)
         Return P
     End Function
@@ -65,7 +65,7 @@ Public Class MainWindowTests
         ' Byte 0 is the mask seed (taken from the clock); the three MD5s after it are not.
         Assert.Equal(Expected.Skip(1).Take(48), Written.Skip(1).Take(48))
         Assert.Equal(ModuleBase.src, OptionsFileUtility.EditFile.decryptFile(Written))
-        Assert.Equal("Saved Player", Text.Encoding.UTF8.GetString(ModuleBase.src, 73238 + &H2E, 12))
+        Assert.Equal("Saved Player", System.Text.Encoding.UTF8.GetString(ModuleBase.src, 73238 + &H2E, 12))
         File.Delete(OF_Path)
     End Sub
 
@@ -94,7 +94,7 @@ Public Class MainWindowTests
 
         Dim Packed = Lib_Zlib.Compress(Data)
 
-        Assert.Equal("WESYS", Text.Encoding.ASCII.GetString(Packed, 3, 5))
+        Assert.Equal("WESYS", System.Text.Encoding.ASCII.GetString(Packed, 3, 5))
         Assert.Equal(Packed.Length - 16, BitConverter.ToInt32(Packed, 8))
         Assert.Equal(Data.Length, BitConverter.ToInt32(Packed, 12))
         Assert.Equal(Data, Lib_Zlib.DeCompress(Packed))

@@ -1,0 +1,168 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' The editors opened from the main toolbar (COUNTRIES, LEAGUES/CUPS, Global editing) and the
+''' readers they hold, run on the main window's tables as the program fills them.
+''' </summary>
+<Collection("Main window")>
+Public Class EditorsTests
+
+    <Fact>
+    Public Sub Capitalize_writes_upper_lower_or_title_case_and_keeps_any_other_mode()
+        Assert.Equal("JEAN DE LA FONTAINE", Capitalize("jean de LA fontaine", 0))
+        Assert.Equal("jean de la fontaine", Capitalize("jean de LA fontaine", 1))
+        Assert.Equal("Jean De La Fontaine", Capitalize("jean de LA fontaine", 2))
+        Assert.Equal("jean de LA fontaine", Capitalize("jean de LA fontaine", 3))
+    End Sub
+
+    ''' <summary>
+    ''' COUNTRIES: the form opens sorted by ID and shows the first country; File > Export > as .txt
+    ''' writes one line per country of Table_Nationalites_2014 in the output folder.
+    ''' </summary>
+    <Fact>
+    Public Sub Countries_open_sorted_by_ID_and_export_as_txt()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Main.Table_Nationalites_2014.Clear()
+        Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
+        Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
+        Parametres_Generaux.Output_Directory = Path.Combine(Path.GetTempPath(), "EditorsTests")
+        Directory.CreateDirectory(Parametres_Generaux.Output_Directory)
+
+        Using Form As New Countries_2014_Form()
+            Main.CheckMdiChildren(Form)
+            Assert.Equal(New Object() {"Atlantis", "Zembla"}, Form.ToolStripList_Countries.Items.Cast(Of Object)().ToArray())
+            Assert.Equal("3", Form.TextBoxIDTeam.Text)
+            Assert.Equal("ATL", Form.TextAbrev.Text)
+
+            Answer_Message("PEES Export")
+            Form.CountriesAstxtFileToolStripMenuItem.PerformClick()
+        End Using
+
+        Dim Lines = File.ReadAllLines(Path.Combine(Parametres_Generaux.Output_Directory, "PES2014_Countries.txt"))
+        Assert.Equal(New String() {"7;Zembla;Zembla.psd;Zembla_flag.psd", "3;Atlantis;Atlantis.psd;Atlantis_flag.psd"}, Lines.Skip(Lines.Length - 2).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Lire_Leagues_OF reads the 45 league records at Offset_Leagues_OF_2014 with the cfg names;
+    ''' Save_Leagues_OF writes an edited name back into its own record of src and nowhere else.
+    ''' </summary>
+    <Fact>
+    Public Sub Leagues_read_from_the_option_file_and_an_edited_name_saves_into_its_record()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim Size As Integer = Parametres_2014.Data_Leagues_Lenght_2014
+        Parametres_Generaux.Path_Leagues_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Leagues_OF.cfg")
+        Parametres_2014.Offset_Leagues_OF_2014 = 8
+        ModuleBase.src = Enumerable.Repeat(CByte(&H5A), 8 + 45 * Size + 8).ToArray()
+        Dim League As New PES2014Lib.Leagues14_DB With {.LeagueData = New Byte(Size - 1) {}}
+        League.ID = 33
+        League.League_Name = "Serie X"
+        Buffer.BlockCopy(League.LeagueData, 0, ModuleBase.src, 8 + 3 * Size, Size)
+        Dim Before = CType(ModuleBase.src.Clone(), Byte())
+
+        Using Form As New Leagues_2014_Form()
+            Form.Lire_Leagues_OF()
+            Assert.Equal(45, Main.Table_Leagues_2014.Rows.Count)
+            Assert.Equal(33, CInt(Main.Table_Leagues_2014.Rows(3)("ID")))
+            Assert.Equal("Serie X", Main.Table_Leagues_2014.Rows(3)("Nom"))
+            Assert.Equal("League 3", Main.Table_Leagues_2014.Rows(3)("Default_Name"))
+
+            Form.Save_Leagues_OF()
+            Assert.Equal(Before, ModuleBase.src)
+
+            Main.Table_Leagues_2014.Rows(3)("Nom") = "Serie Y"
+            Form.Save_Leagues_OF()
+            Form.Lire_Leagues_OF()
+        End Using
+
+        Assert.Equal("Serie Y", Main.Table_Leagues_2014.Rows(3)("Nom"))
+        Dim Changed = Enumerable.Range(0, Before.Length).Where(Function(i) Before(i) <> ModuleBase.src(i)).ToList()
+        Assert.All(Changed, Sub(i) Assert.InRange(i, 8 + 3 * Size + &H10, 8 + 3 * Size + &H10 + 6))
+    End Sub
+
+    ''' <summary>
+    ''' Global editing: the teams filter "French Ligue 1" keeps the teams of Order_Base 20 to 39 and
+    ''' the players of those teams within the age range.
+    ''' </summary>
+    <Fact>
+    Public Sub Global_editing_team_filter_lists_the_teams_and_players_of_its_range()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Main.Table_Teams_2014.Clear()
+        For Each Order_Base In {0, 25, 45}
+            Dim Team = Main.Table_Teams_2014.NewRow()
+            Team("Index") = Main.Table_Teams_2014.Rows.Count
+            Team("Order_Base") = Order_Base
+            Team("TeamName1") = "Team " & Order_Base
+            Main.Table_Teams_2014.Rows.Add(Team)
+        Next
+        Main.Table_Players_2014.Clear()
+        For Each Player In {({0, 25}), ({25, 25}), ({25, 60}), ({45, 25})}
+            Dim Row = Main.Table_Players_2014.NewRow()
+            Row("Index") = Main.Table_Players_2014.Rows.Count
+            Row("Team") = Player(0)
+            Row("Age") = Player(1)
+            Main.Table_Players_2014.Rows.Add(Row)
+        Next
+
+        Using Form As New Global_Editing_2014_Form()
+            Main.CheckMdiChildren(Form)
+            Assert.Equal(3, Form.ToolStripListTeam.Items.Count)
+
+            Form.ToolStripComboBox_Teams_Filter.SelectedIndex = 3
+            Assert.Equal("1 teams", Form.ToolStripStatusLabelNumberTeams.Text)
+            Assert.Equal(25, CInt(Form.vue_triee(0)("Order_Base")))
+            Assert.Same(Form.tableStats, Form.DataGridView10.DataSource)
+            Assert.Equal({1}, Form.tableStats.Cast(Of DataRowView)().Select(Function(r) CInt(r("Index"))).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Lire_Boots_DB cuts the boots DB file into 248-byte records, one Table_Boots_2014 row each, and
+    ''' reading again replaces the rows.
+    ''' </summary>
+    <Fact>
+    Public Sub Boots_DB_records_become_table_rows()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim Size As Integer = Parametres_2014.Data_Boots_Lenght_2014
+        Dim Data = New Byte(2 * Size - 1) {}
+        Buffer.BlockCopy(BitConverter.GetBytes(CShort(41)), 0, Data, Size, 2)
+        Buffer.BlockCopy(BitConverter.GetBytes(CShort(9)), 0, Data, Size + 2, 2)
+        Text.Encoding.UTF8.GetBytes("Red").CopyTo(Data, Size + 4)
+        Text.Encoding.UTF8.GetBytes("Leather").CopyTo(Data, Size + 76)
+        Text.Encoding.UTF8.GetBytes("Striker").CopyTo(Data, Size + 148)
+        Parametres_2014.Boots_dt04_Unz = Data
+
+        Using Form As New Boots_2014_Form()
+            Form.Lire_Boots_DB()
+            Form.Lire_Boots_DB()
+        End Using
+
+        Assert.Equal(2, Main.Table_Boots_2014.Rows.Count)
+        Dim Row = Main.Table_Boots_2014.Rows(1)
+        Assert.Equal({"2", "41", "Striker", "Leather", "Red", "9"}, {"Index", "ID", "Name", "Material", "Color", "Order"}.Select(Function(c) Row(c).ToString()).ToArray())
+    End Sub
+
+    Private Shared Function Country(Index As Integer, ID As Integer, Name As String, Abrev As String) As DataRow
+        Dim Row = Parametres_Generaux.Main_Form.Table_Nationalites_2014.NewRow()
+        Row("Index") = Index
+        Row("ID") = ID
+        Row("Name_English") = Name
+        Row("Name_Abrev") = Abrev
+        Row("Nationalite_PSD") = Name & ".psd"
+        Row("Flag_PSD") = Name & "_flag.psd"
+        Return Row
+    End Function
+
+    ''' <summary>Closes the message box of that title once it shows, as the user would.</summary>
+    Private Shared Sub Answer_Message(Title As String)
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = Title).ToList()
+                                        Box.Close()
+                                        Answer.Dispose()
+                                    Next
+                                End Sub
+        Answer.Start()
+    End Sub
+
+End Class

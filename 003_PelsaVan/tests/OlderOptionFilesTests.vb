@@ -1,0 +1,117 @@
+Imports System.Drawing
+Imports System.Drawing.Imaging
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' File > Open OF2 > PES 2009 to 2012: each loader fills its player table from a file of the
+''' exact size it checks, and refuses any other size. Editeur's PNG palette alpha.
+''' </summary>
+<Collection("Main window")>
+Public Class OlderOptionFilesTests
+
+    ''' <summary>
+    ''' A file of Length zero bytes with one player (ID, and the name at &amp;H2E) at Record.
+    ''' </summary>
+    Private Shared Function Player_File(Length As Integer, Record As Integer, Name As String, ID As Integer) As Byte()
+        Dim Data(Length - 1) As Byte
+        BitConverter.GetBytes(ID).CopyTo(Data, Record)
+        System.Text.Encoding.UTF8.GetBytes(Name).CopyTo(Data, Record + &H2E)
+        Return Data
+    End Function
+
+    Private Shared Function Saved(Data As Byte()) As String
+        Dim Path As String = IO.Path.GetTempFileName()
+        File.WriteAllBytes(Path, Data)
+        Return Path
+    End Function
+
+    <Fact>
+    Public Sub EachLoaderFillsRowNFromTheRecordAtItsOffset()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Charger_OF2009(Saved(Player_File(OF2009_Lenght, 288 + 216 * 5, "Name 2009", 9)))
+        Charger_OF2010(Saved(Player_File(OF2010_Lenght, 416 + 220 * 6, "Name 2010", 10)))
+        Charger_OF2011(Saved(Player_File(OF_Lenght_2011, Offset_OF_Players_2011 + 228 * 7, "Name 2011", 11)))
+
+        Assert.Equal("Name 2009", Main.Table_Players_2009.Rows(5)("Nom"))
+        Assert.Equal(6660, Main.Table_Players_2009.Rows.Count)
+        Assert.Equal("Name 2010", Main.Table_Players_2010.Rows(6)("Nom"))
+        Assert.Equal("Name 2011", Main.Table_Players_2011.Rows(7)("Nom"))
+    End Sub
+
+    ''' <summary>
+    ''' 2012: team slot 3 is team 100 (a club in the shipped team list), and its roster (slot 2)
+    ''' holds player 12345, shirt 9, in its first place.
+    ''' </summary>
+    <Fact>
+    Public Sub Loader2012LinksTheRosterPlayerToHisClub()
+        Path_ID_Teams_2012_cfg = MainWindowFixture.InFolder("cfg", "PES2012", "PES2012_Teams.cfg")
+        Path_Nationalities_2013_cfg = MainWindowFixture.InFolder("cfg", "PES2013", "PES2013_Nationalities.cfg")
+        Dim Data As Byte() = Player_File(OF_Lenght_2012, Offset_OF_Players_2012 + 228 * 8, "Name 2012", 12345)
+        BitConverter.GetBytes(CShort(100)).CopyTo(Data, Offset_OF_TeamsNames_2012 + 1460 * 3)
+        Dim Roster As Integer = Offset_OF_Rosters_Numbers_2012 + 164 * 2
+        BitConverter.GetBytes(CShort(100)).CopyTo(Data, Roster)
+        BitConverter.GetBytes(12345).CopyTo(Data, Roster + 4)
+        Data(Roster + 4 + 128) = 9
+
+        Charger_OF2_2012(Saved(Data))
+
+        Dim Player As DataRow = Parametres_Generaux.Main_Form.Table_Players_2012.Rows(8)
+        Assert.Equal("Name 2012", Player("Nom"))
+        Assert.Equal("3", Player("Team").ToString)
+        Assert.Equal("9", Player("NumeroClub").ToString)
+    End Sub
+
+    ''' <summary>
+    ''' One byte more than the size each loader checks: it says so and reads nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub AFileOfAnotherSizeLeavesTheTablesUntouched()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Main).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        For Each Job In {(Load:=CType(AddressOf Charger_OF2009, Action(Of String)), Table:=Main.Table_Players_2009, Length:=OF2009_Lenght, Record:=288),
+                         (Load:=CType(AddressOf Charger_OF2010, Action(Of String)), Table:=Main.Table_Players_2010, Length:=OF2010_Lenght, Record:=416),
+                         (Load:=CType(AddressOf Charger_OF2011, Action(Of String)), Table:=Main.Table_Players_2011, Length:=OF_Lenght_2011, Record:=Offset_OF_Players_2011),
+                         (Load:=CType(AddressOf Charger_OF2_2012, Action(Of String)), Table:=Main.Table_Players_2012, Length:=OF_Lenght_2012, Record:=Offset_OF_Players_2012)}
+            Dim Count As Integer = Job.Table.Rows.Count
+            Job.Load(Saved(Player_File(Job.Length + 1, Job.Record, "Wrong size", 77)))
+            Assert.Equal(Count, Job.Table.Rows.Count)
+            Assert.DoesNotContain(Job.Table.Rows.Cast(Of DataRow)(), Function(r) r("Nom").ToString = "Wrong size")
+        Next
+        Answer.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Editeur's TransparenceAlphaPNG puts the palette alpha (tRNSpng) into an 8-bit PNG as a tRNS
+    ''' chunk before IDAT; a decoder then gives the palette those alphas.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurAddsThePaletteAlphaToAn8BitPng()
+        Dim Path As String = IO.Path.GetTempFileName()
+        Using Picture As New Bitmap(4, 4, PixelFormat.Format8bppIndexed)
+            Picture.Save(Path, ImageFormat.Png)
+        End Using
+        Dim Alpha(255) As Byte
+        For i As Integer = 0 To 255
+            Alpha(i) = CByte(255 - i)
+        Next
+        Using Form As New Editeur()
+            GetType(Editeur).GetField("tRNSpng", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, Alpha)
+            GetType(Editeur).GetMethod("TransparenceAlphaPNG", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
+        End Using
+
+        Dim PNG As Byte() = File.ReadAllBytes(Path)
+        Dim Chunks As String = System.Text.Encoding.ASCII.GetString(PNG)
+        Assert.InRange(Chunks.IndexOf("tRNS"), Chunks.IndexOf("PLTE"), Chunks.IndexOf("IDAT"))
+        Using Stream As New MemoryStream(PNG), Decoded As Image = Image.FromStream(Stream)
+            Assert.Equal(CByte(255 - 7), Decoded.Palette.Entries(7).A)
+        End Using
+    End Sub
+
+End Class

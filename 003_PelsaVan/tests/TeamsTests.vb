@@ -1,0 +1,62 @@
+''' <summary>
+''' Teams screen on an option file: a team read from the option file shows when picked in the list,
+''' and its edited name goes back into the option file bytes when the file is saved.
+''' </summary>
+<Collection("Main window")>
+Public Class TeamsTests
+
+    <Fact>
+    Public Sub A_team_picked_in_the_list_shows_and_its_edited_name_is_saved_in_the_option_file()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim N As Integer = 2
+        Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(Parametres_2014.Data_DLC_Version_Checksum_Lenght_2014 - 1) {}
+        Parametres_2014.NB_Teams_OF_2014 = N
+        Parametres_2014.Offset_OF_TeamsNames_2014 = 0
+        ModuleBase.src = New Byte(Parametres_2014.NB_Max_Teams_OF_2014 * TL - 1) {}
+        For i As Integer = 0 To N - 1
+            Dim Record As Byte() = New Byte(TL - 1) {}
+            Parametres_2014.team14.teamData = Record
+            Parametres_2014.team14.IDTeam = 700 + i
+            Parametres_2014.team14.TeamName = "Team " & i
+            Buffer.BlockCopy(Record, 0, ModuleBase.src, i * TL, TL)
+        Next
+        If Main.Table_Players_2014.Rows.Count = 0 Then
+            Dim Player As DataRow = Main.Table_Players_2014.NewRow
+            Player("Index") = 0
+            Player("ID") = 1
+            Player("Name") = "Player"
+            Player("Registered_Position") = "GK"
+            Main.Table_Players_2014.Rows.Add(Player)
+        End If
+        Main.Table_ID_Teams_2014.Clear()
+        Main.Table_Formations_2014.Clear()
+        Main.Table_Rosters_2014.Clear()
+        Main.Table_Kits_2014.Clear()
+
+        Dim Teams As New Teams_2014_Form()
+        Teams.Lire_Teamname_OF()
+        Teams.Show()
+        Try
+            Assert.Equal(N, Teams.ToolStripListTeam.Items.Count)
+            Teams.ToolStripListTeam.SelectedIndex = 1
+            Assert.Equal("Team 1", Teams.TextBox_ENG.Text)
+            Assert.Equal("701", Teams.TextBoxIDTeam.Text)
+
+            Teams.TextBox_ENG.Text = "Renamed"
+            Teams.BtnSave_Basic_Infos.PerformClick()
+            Assert.Equal("Renamed", Teams.ToolStripListTeam.Text)
+            Teams.Save_Teamname_OF()
+
+            Dim Saved As Byte() = New Byte(TL - 1) {}
+            Buffer.BlockCopy(ModuleBase.src, TL, Saved, 0, TL)
+            Parametres_2014.team14.teamData = Saved
+            Assert.Equal("Renamed", Parametres_2014.team14.TeamName)
+            Assert.Equal(701, Parametres_2014.team14.IDTeam)
+        Finally
+            Teams.Close()
+        End Try
+    End Sub
+
+End Class
