@@ -355,21 +355,21 @@ Partial Public Class Players_2014_Form
         ' The match is on the exact position text. Text matching no case leaves the previous
         ' picture in place.
         Select Case ChaineTemp
-            ' Image.FromFile throws if the file is missing or is not a readable image, so every
+            ' The load throws if the file is missing or is not a readable image, so every
             ' listed position needs its png in that folder.
-            Case Is = "GK" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_GK.png")
-            Case Is = "CB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CB.png")
-            Case Is = "LB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LB.png")
-            Case Is = "RB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RB.png")
-            Case Is = "DMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_DMF.png")
-            Case Is = "CMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CMF.png")
-            Case Is = "LMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LMF.png")
-            Case Is = "RMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RMF.png")
-            Case Is = "AMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_AMF.png")
-            Case Is = "LWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_LWF.png")
-            Case Is = "RWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_RWF.png")
-            Case Is = "SS" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_SS.png")
-            Case Is = "CF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\Position_CF.png")
+            Case Is = "GK" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_GK.png"))
+            Case Is = "CB" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_CB.png"))
+            Case Is = "LB" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_LB.png"))
+            Case Is = "RB" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_RB.png"))
+            Case Is = "DMF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_DMF.png"))
+            Case Is = "CMF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_CMF.png"))
+            Case Is = "LMF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_LMF.png"))
+            Case Is = "RMF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_RMF.png"))
+            Case Is = "AMF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_AMF.png"))
+            Case Is = "LWF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_LWF.png"))
+            Case Is = "RWF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_RWF.png"))
+            Case Is = "SS" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_SS.png"))
+            Case Is = "CF" : PictureBox_Registered_Position.BackgroundImage = StreamToImage(IO.File.ReadAllBytes(Application.StartupPath + "\Ressources\Positions\Position_CF.png"))
         End Select
     End Sub
 

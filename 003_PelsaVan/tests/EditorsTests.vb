@@ -29,7 +29,8 @@ Public Class EditorsTests
         Directory.CreateDirectory(Parametres_Generaux.Output_Directory)
 
         Using Form As New Countries_2014_Form()
-            Main.CheckMdiChildren(Form)
+            ' CheckMdiChildren's Show, without the MDI parent: the main window is not shown here.
+            Form.Show()
             Assert.Equal(New Object() {"Atlantis", "Zembla"}, Form.ToolStripList_Countries.Items.Cast(Of Object)().ToArray())
             Assert.Equal("3", Form.TextBoxIDTeam.Text)
             Assert.Equal("ATL", Form.TextAbrev.Text)
@@ -52,7 +53,9 @@ Public Class EditorsTests
         Dim Size As Integer = Parametres_2014.Data_Leagues_Lenght_2014
         Parametres_Generaux.Path_Leagues_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Leagues_OF.cfg")
         Parametres_2014.Offset_Leagues_OF_2014 = 8
+        ' Bytes outside the 45 records are marked, to see that nothing is written there.
         ModuleBase.src = Enumerable.Repeat(CByte(&H5A), 8 + 45 * Size + 8).ToArray()
+        Array.Clear(ModuleBase.src, 8, 45 * Size)
         Dim League As New PES2014Lib.Leagues14_DB With {.LeagueData = New Byte(Size - 1) {}}
         League.ID = 33
         League.League_Name = "Serie X"
@@ -105,7 +108,7 @@ Public Class EditorsTests
         Next
 
         Using Form As New Global_Editing_2014_Form()
-            Main.CheckMdiChildren(Form)
+            Form.Show()
             Assert.Equal(3, Form.ToolStripListTeam.Items.Count)
 
             Form.ToolStripComboBox_Teams_Filter.SelectedIndex = 3
