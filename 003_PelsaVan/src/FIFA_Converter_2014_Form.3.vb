@@ -48,6 +48,8 @@ Partial Public Class FIFA_Converter_2014_Form
             Case "CF"
                 PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CF.png"))
         End Select
+        ' As in the players editor, the chosen position's rating becomes the overall.
+        Afficher_Couleurs_Ratings()
 
     End Sub
 

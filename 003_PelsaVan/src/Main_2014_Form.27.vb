@@ -51,7 +51,9 @@ Partial Public Class Main_2014_Form
             ' AddFontFile throws if calibri.ttf is not in the start-up folder. The outer Catch
             ' then ends the rest of Main_Load.
             PFC.AddFontFile(Application.StartupPath & "\calibri.ttf")
-            Calibri_FF = PFC.Families(0)
+            ' Taken by name (the family is installed on the system too): under Mono a family of a
+            ' private collection draws list text as empty boxes.
+            Calibri_FF = New FontFamily(PFC.Families(0).Name)
 
             ' The logger starts at normal level, so "Application Started..." is written. It is
             ' then raised to debug for everything after.

@@ -998,21 +998,23 @@ Module PES2012_OF2
     ''' there is none. Callers must test for "" before converting the result to a number.
     ''' </summary>
     Public Function Find_Index_Team_OF2_2012(ByVal ID_Team As Integer) As String
-        ' Display view
-        Dim view As New DataView()
-        view.Table = Main_Form.Table_Teams_2012
+        ' Display view. It is disposed: a view left alive keeps listening to the table, and the kit
+        ' reader, which calls this once per team, then slows down with every change it writes.
+        Using view As New DataView()
+            view.Table = Main_Form.Table_Teams_2012
 
-        ' Filter rows if requested
-        Dim ID_Team_S As String = ID_Team.ToString
-        view.RowFilter = "IDTeam =  '" & ID_Team_S & "' "
+            ' Filter rows if requested
+            Dim ID_Team_S As String = ID_Team.ToString
+            view.RowFilter = "IDTeam =  '" & ID_Team_S & "' "
 
-        If view.Count = 0 Then
-            ' Aucune team correspondante
-            Return ""
-        Else
-            ' Retourne l'index
-            Return CInt(view.Item(0)("Index")).ToString
-        End If
+            If view.Count = 0 Then
+                ' Aucune team correspondante
+                Return ""
+            Else
+                ' Retourne l'index
+                Return CInt(view.Item(0)("Index")).ToString
+            End If
+        End Using
 
     End Function
     ''' <summary>

@@ -36,7 +36,7 @@ Module Parametres_2014
     Public Offset_DB_04_Numbers_2014 As Integer
     Public Offset_DB_04_Formations_2014 As Integer
 
-    Public DLC_Version_Checksum_Data_OF2014 As Byte()
+    Public DLC_Version_Checksum_Data_OF2014 As Byte() = New Byte(&H4F) {}
 
     Public DataBase_IMG_Name_2014 As String = "dt04.img"
     Public DataBase_IMG_Search_2014 As String = "*04.img"

@@ -215,16 +215,18 @@ Partial Public Class Transfers_2014_Form
                                 Dim DataviewAutoComplete As New DataView(Main_Form.TableFormationTmp2_2014)
 
                                 ' Fallback search uses the registered position text as a column
-                                ' name, so it must match a Boolean column of
-                                ' TableFormationTmp2_2014. The dragged player is excluded by ID.
-                                DataviewAutoComplete.RowFilter = "" & ComparePlayeRegisteredtPositiontoListFormation & " = True and IDJoueur <> " & TeamDragIDPlayerP2 & ""
+                                ' name of TableFormationTmp2_2014, whose position columns hold
+                                ' "True" or "False" as text. The dragged player is excluded by ID.
+                                DataviewAutoComplete.RowFilter = "" & ComparePlayeRegisteredtPositiontoListFormation & " = 'True' and IDJoueur <> " & TeamDragIDPlayerP2 & ""
 
                                 Dim NumberOfPlayersAvailable As Integer = DataviewAutoComplete.Count()
 
 
-                                IDPlayerTF2_Subs = DataviewAutoComplete(0).Item("IDJoueur")
-                                IDLignePlayerTF2_Subs = DataviewAutoComplete(0).Item("IDLigne")
-                                IndexPlayerTF2_Subs = DataviewAutoComplete(0).Item("Index")
+                                If NumberOfPlayersAvailable > 0 Then
+                                    IDPlayerTF2_Subs = DataviewAutoComplete(0).Item("IDJoueur")
+                                    IDLignePlayerTF2_Subs = DataviewAutoComplete(0).Item("IDLigne")
+                                    IndexPlayerTF2_Subs = DataviewAutoComplete(0).Item("Index")
+                                End If
 
                             Else
 
@@ -301,14 +303,16 @@ Partial Public Class Transfers_2014_Form
 
                                 Dim DataviewAutoComplete As New DataView(Main_Form.TableFormationTmp2_2014)
 
-                                DataviewAutoComplete.RowFilter = "" & ComparePlayeRegisteredtPositiontoListFormation & " = True and IDJoueur <> " & TeamDragIDPlayerP2 & ""
+                                DataviewAutoComplete.RowFilter = "" & ComparePlayeRegisteredtPositiontoListFormation & " = 'True' and IDJoueur <> " & TeamDragIDPlayerP2 & ""
 
                                 Dim NumberOfPlayersAvailable As Integer = DataviewAutoComplete.Count()
 
 
-                                IDPlayerTF2_Subs = DataviewAutoComplete(0).Item("IDJoueur")
-                                IDLignePlayerTF2_Subs = DataviewAutoComplete(0).Item("IDLigne")
-                                IndexPlayerTF2_Subs = DataviewAutoComplete(0).Item("Index")
+                                If NumberOfPlayersAvailable > 0 Then
+                                    IDPlayerTF2_Subs = DataviewAutoComplete(0).Item("IDJoueur")
+                                    IDLignePlayerTF2_Subs = DataviewAutoComplete(0).Item("IDLigne")
+                                    IndexPlayerTF2_Subs = DataviewAutoComplete(0).Item("Index")
+                                End If
 
                             Else
 

@@ -25,6 +25,8 @@ Public Class EditorsTests
         Main.Table_Nationalites_2014.Clear()
         Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
         Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
+        ' The versions the export heads the file with come from the loaded option file.
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
         Parametres_Generaux.Output_Directory = Path.Combine(Path.GetTempPath(), "EditorsTests")
         Directory.CreateDirectory(Parametres_Generaux.Output_Directory)
 
@@ -90,6 +92,8 @@ Public Class EditorsTests
     Public Sub Global_editing_team_filter_lists_the_teams_and_players_of_its_range()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
         Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
+        Parametres_2014.NB_Teams_OF_2014 = 3
         Main.Table_Teams_2014.Clear()
         For Each Order_Base In {0, 25, 45}
             Dim Team = Main.Table_Teams_2014.NewRow()

@@ -42,6 +42,15 @@ Public Class PES2013ImportTests
         File.WriteAllBytes(Good, OF2)
         File.WriteAllBytes(Short_File, New Byte(99) {})
 
+        Dim Cfg = Function(Name As String) MainWindowFixture.InFolder("cfg", "PES2013", "PES2013_" & Name & ".cfg")
+        Parametres_2013.Path_Nationalities_2013_cfg = Cfg("Nationalities")
+        Parametres_2013.Path_Chants_2013_cfg = Cfg("Pattern_Chants")
+        Parametres_2013.Path_Logos_2013_cfg = Cfg("Logos")
+        Parametres_2013.Path_Callnames_English_2013_cfg = Cfg("English_Callnames")
+        Parametres_2013.Path_Boots_2013_cfg = Cfg("Boots")
+        Parametres_2013.Path_Balls_2013_cfg = Cfg("Balls")
+        Parametres_2013.Path_ID_Teams_2013_cfg = Cfg("Teams")
+
         Parametres_Generaux.Main_Form.Charger_OF2013(Good)
 
         Dim Row = Parametres_Generaux.Main_Form.Table_Players_2013.Rows(0)
@@ -60,6 +69,9 @@ Public Class PES2013ImportTests
     <Fact>
     Public Sub FIFA_abilities_below_40_count_as_40_and_the_registered_position_gives_the_overall()
         Using Form As New FIFA_Converter_2014_Form()
+            ' Picking from the list would load the position picture from beside the program, which
+            ' the tests are not: the position is typed instead.
+            Form.ComboPosEnreg.Items.Clear()
             Form.ComboPosEnreg.Text = "CF"
             Form.NUD_Attacking_Prowess.Value = 90
             Form.NUD_Finishing.Value = 92
