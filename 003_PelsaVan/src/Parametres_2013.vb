@@ -1282,7 +1282,7 @@ Module Parametres_2013
     ''' </summary>
     Public Sub LireBalls_2013()
 
-        Main_Form.TableBalls.Clear()
+        Main_Form.Table_Balls_2013.Clear()
         Dim ligne As String
         Dim objReader As New System.IO.StreamReader(Path_Balls_2013_cfg, System.Text.Encoding.Default)
         Dim idx As Integer

@@ -60,6 +60,8 @@ Public Class PES2013ImportTests
         Dim Loaded = ModuleBase.src_OF2013
         Assert.False(Load_Option_File.Load_OF2013(Short_File))
         Assert.Same(Loaded, ModuleBase.src_OF2013)
+        File.Delete(Good)
+        File.Delete(Short_File)
     End Sub
 
     ''' <summary>
