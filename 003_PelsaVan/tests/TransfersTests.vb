@@ -26,6 +26,10 @@ Public Class TransfersTests
         Main.Table_Players_2014.Clear()
         For Each P In {Tuple.Create(0, "", "GK"), Tuple.Create(11, "A1", "CB"), Tuple.Create(12, "A2", "CF"), Tuple.Create(21, "B1", "GK"), Tuple.Create(22, "B2", "CF")}
             Dim Row = Main.Table_Players_2014.NewRow()
+            ' Every value the player details show starts at zero.
+            For Each Column As DataColumn In Main.Table_Players_2014.Columns
+                Row(Column) = If(Column.DataType.IsValueType, Activator.CreateInstance(Column.DataType), CObj(""))
+            Next
             Row("Index") = Main.Table_Players_2014.Rows.Count
             Row("ID") = P.Item1
             Row("Name") = P.Item2
