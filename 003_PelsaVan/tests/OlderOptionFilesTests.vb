@@ -21,7 +21,7 @@ Public Class OlderOptionFilesTests
     End Function
 
     Private Shared Function Saved(Data As Byte()) As String
-        Dim Path As String = IO.Path.GetTempFileName()
+        Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFile.bin")
         File.WriteAllBytes(Path, Data)
         Return Path
     End Function
@@ -93,7 +93,7 @@ Public Class OlderOptionFilesTests
     ''' </summary>
     <Fact>
     Public Sub EditeurAddsThePaletteAlphaToAn8BitPng()
-        Dim Path As String = IO.Path.GetTempFileName()
+        Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFile.png")
         Using Picture As New Bitmap(4, 4, PixelFormat.Format8bppIndexed)
             Picture.Save(Path, ImageFormat.Png)
         End Using
