@@ -351,8 +351,8 @@ Partial Public Class Transfers_2014_Form
 
     ''' <summary>
     ''' Gives the first team the chosen number of free players (no club, no national team, not an
-    ''' ML youngster), in ID order, in its first slots; every other slot is emptied, so the former
-    ''' squad is dropped.
+    ''' ML youngster), in ID order, in its first slots with the number 32 (as from the player
+    ''' list); every other slot is emptied (number 255), so the former squad is dropped.
     ''' </summary>
     Private Sub ToolStripComboBox_Nb_Players_Fill_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox_Nb_Players_Fill.SelectedIndexChanged
         If ToolStripComboBox_Nb_Players_Fill.SelectedIndex < 0 Then Exit Sub
@@ -369,6 +369,7 @@ Partial Public Class Transfers_2014_Form
         Next
         For i As Integer = 0 To 31
             Buffer.BlockCopy(BitConverter.GetBytes(NewID(i)), 0, rosters_OF2014(CInt(Roster)), i * 4, 4)
+            numbers_OF2014(CInt(Roster))(i) = If(NewID(i) > 0, CByte(32), CByte(255))
         Next
 
         ContextMenuStripListview1.Close()

@@ -254,6 +254,8 @@ Partial Class Transfers_2014_Form
         '
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
+        ' Mono sizes a tool strip text box to its text; the minimum keeps an empty one visible.
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.ToolStripTextRecherche.ToolTipText = "Search a player by name"
         '
         'ToolStripButtonSearchExact
