@@ -269,7 +269,7 @@ Partial Public Class Editeur
         End If
     End Sub
 
-    Private Sub PatchMakerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatchMakerToolStripMenuItem.Click
+    Private Sub PatchMakerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatchMakerToolStripMenuItem.Click, ToolStripMenuItem16.Click
         Patch_Maker_2014.Show()
     End Sub
     Private Sub CopyPlayerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyPlayerToolStripMenuItem.Click

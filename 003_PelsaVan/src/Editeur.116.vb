@@ -9,7 +9,7 @@ Partial Public Class Editeur
     ''' tags, and puts the text on the clipboard. Each line ends with vbCrLf, and a blank line
     ''' separates the sections.
     ''' </summary>
-    Private Sub ExportPlayerToHTMLFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportPlayerToHTMLFormatToolStripMenuItem.Click
+    Private Sub ExportPlayerToHTMLFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportPlayerToHTMLFormatToolStripMenuItem.Click, SplitButton1.Click
 
         Dim NumeroCategorie As Integer = ComboBox1.SelectedIndex
 

@@ -159,7 +159,7 @@ Partial Public Class Editeur
 
     End Sub
 
-    Private Sub LockedPlayersManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LockedPlayersManagerToolStripMenuItem.Click
+    Private Sub LockedPlayersManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LockedPlayersManagerToolStripMenuItem.Click, ToolStripMenuItem17.Click
         ' Show opens the form modeless, so this window stays usable.
         Add_Players_Manager_2013.Show()
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class Editeur
     ''' Shows the player selected in ListPlayer. ComboBox1 decides which source backs the list, and
     ''' the "Index" column of that source gives the player's row in table, as in TextBoxID_KeyUp.
     ''' </summary>
-    Private Sub ListPlayer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListPlayer.SelectedIndexChanged
+    Private Sub ListPlayer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListPlayer.SelectedIndexChanged, ListPlayer.Click
         Dim List_Index As Integer = ListPlayer.SelectedIndex
         If List_Index < 0 Then Exit Sub
 

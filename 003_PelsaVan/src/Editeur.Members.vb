@@ -463,7 +463,7 @@ Partial Public Class Editeur
     ''' ID) in Table_Teams_Manager; the panel is usable only when the team has one.
     ''' </summary>
     Private Sub Afficher_Teams_Manager()
-        Table_Teams_Manager = Team_Rows(Parametres_Generaux.Main_Form.Table_Teams_Manager_2013)
+        Table_Teams_Manager = Team_Rows(Parametres_Generaux.Main_Form.Table_Teams_Manager_2013, "ID")
         Panel_Teams_Manager.Enabled = Table_Teams_Manager.Rows.Count > 0
     End Sub
 
@@ -471,15 +471,16 @@ Partial Public Class Editeur
     ''' Same for the location entry of the selected team (Table_Teams_Location_2013).
     ''' </summary>
     Private Sub Afficher_Teams_Location()
-        Table_Teams_Location = Team_Rows(Parametres_Generaux.Main_Form.Table_Teams_Location_2013)
+        Table_Teams_Location = Team_Rows(Parametres_Generaux.Main_Form.Table_Teams_Location_2013, "ID_Team")
         Panel_Team_Location.Enabled = Table_Teams_Location.Rows.Count > 0
+        Afficher_Team_Location_Map()
     End Sub
 
-    Private Function Team_Rows(ByVal Source As DataTable) As DataTable
+    Private Function Team_Rows(ByVal Source As DataTable, ByVal ID_Column As String) As DataTable
         Dim Index As Integer = ListTeam.SelectedIndex
         Dim Result As DataTable = Source.Clone()
         If Index >= 0 Then
-            For Each Team_Row As DataRow In Source.Select("ID = " & CInt(DtTeam.Rows(Index)("ID")))
+            For Each Team_Row As DataRow In Source.Select(ID_Column & " = " & CInt(DtTeam.Rows(Index)("ID")))
                 Result.ImportRow(Team_Row)
             Next
         End If

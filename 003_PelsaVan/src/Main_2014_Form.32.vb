@@ -14,7 +14,7 @@ Partial Public Class Main_2014_Form
 
 
 
-    Private Sub Save_Teams_Locations_DB()
+    Friend Sub Save_Teams_Locations_DB()
 
         Dim Table_View As New DataView
         Table_View.Table = Main_Form.Table_Teams_Location_2013
