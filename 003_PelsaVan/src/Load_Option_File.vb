@@ -11,18 +11,24 @@ Module Load_Option_File
     ''' Decrypts a PES 2014 PC option file into src (the plain buffer every reader and Save use).
     ''' </summary>
     Public Function Load_OF2014_PC(ByVal filename As String) As Boolean
+        Dim Decrypted_Data As Byte() = Read_OF2014_PC(filename)
+        If Decrypted_Data Is Nothing Then Return False
+        src = Decrypted_Data
+        OF_Lenght_2014 = src.Length
+        MyLog.Write("[PES 2014] Option File Decrypted", cLog.LEVEL._EVENT)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The plain bytes of a PES 2014 PC option file, or Nothing when it is not one: a file too short
+    ''' or whose section lengths run past its end makes decryptFile throw.
+    ''' </summary>
+    Public Function Read_OF2014_PC(ByVal filename As String) As Byte()
         Try
-            Dim File_Data As Byte() = File.ReadAllBytes(filename)
-            ' A file too short or whose section lengths run past its end is not an option file:
-            ' decryptFile throws on it.
-            Dim Decrypted_Data As Byte() = OptionsFileUtility.EditFile.decryptFile(File_Data)
-            src = Decrypted_Data
-            OF_Lenght_2014 = src.Length
-            MyLog.Write("[PES 2014] Option File Decrypted", cLog.LEVEL._EVENT)
-            Return True
+            Return OptionsFileUtility.EditFile.decryptFile(File.ReadAllBytes(filename))
         Catch ex As Exception
             MyLog.Write("[PES 2014] Option File not loaded : " & ex.Message, cLog.LEVEL._ERROR)
-            Return False
+            Return Nothing
         End Try
     End Function
 

@@ -112,6 +112,7 @@ Partial Public Class Main_2014_Form
                     ToolStripComboBox_Profiles.SelectedItem = Selected_Profil_Name
                     If ExistFile(Path_OF) = True Then
                         If AutoLoad_OF = CBool("True") Then
+                            ChargerOF1(Path_OF)
                         End If
                     End If
                 Else

@@ -364,19 +364,18 @@ Partial Public Class Options
         If NomOpen.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         Else
-            src = IO.File.ReadAllBytes(NomOpen.FileName)
-            ' The option file must be exactly OF_Lenght_2013 bytes. Any other size is rejected
-            ' before the path is stored, so the profile never points at it.
-            If Not src.Length = Parametres_2013.OF_Lenght_2013 Then
+            ' The file must be a PES 2014 option file; any other is rejected before the path is
+            ' stored, so the profile never points at it. The loaded file (src) is left as it is.
+            Dim OF_Data As Byte() = Load_Option_File.Read_OF2014_PC(NomOpen.FileName)
+            If OF_Data Is Nothing Then
                 MessageBox.Show("WRONG FILE" & vbLf & "The file is corrupted or open [PC] " & Parametres_Generaux.Original_OF_Name)
-                MsgBox("The file should have : " & Parametres_2013.OF_Lenght_2013 & " octets")
                 Exit Sub
             End If
             TextBoxPathOF1.Text = NomOpen.FileName
             Parametres_Generaux.Path_OF = NomOpen.FileName
             ' The DLC version is read from the bytes just loaded with the 2013 routine and kept in
             ' Parametres_2014.
-            Parametres_2014.DLC_Version_OF2014 = Parametres_2013.Get_DLC_Version_OF2013(src)
+            Parametres_2014.DLC_Version_OF2014 = Parametres_2013.Get_DLC_Version_OF2013(OF_Data)
             TestFiles()
         End If
     End Sub

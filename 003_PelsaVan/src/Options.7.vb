@@ -100,11 +100,10 @@ AutoLoad_Kitserver_Map_Faces = CheckBoxAutoLoadGDBFaces.Checked
         PictureBox_OF.BackgroundImage = My.Resources.Find_24
         ListBoxFileExiste.Items.Add("Option File found")
 
-        ' The whole option file is read into src, which is not declared in this method. A locked
-        ' or unreadable file makes ReadAllBytes throw out of TestFiles.
-        src = File.ReadAllBytes(Path_OF)
-
-        DLC_Version_OF2014 = Get_DLC_Version_OF2013(src)
+        ' The option file is decrypted for its version only; the loaded file (src) is left as it
+        ' is. A file that is not a PES 2014 option file keeps the version shown.
+        Dim OF_Data As Byte() = Load_Option_File.Read_OF2014_PC(Path_OF)
+        If OF_Data IsNot Nothing Then DLC_Version_OF2014 = Get_DLC_Version_OF2013(OF_Data)
         TextBox_OF_Version.Text = DLC_Version_OF2014
 
       Else

@@ -526,6 +526,7 @@ Partial Class Teams_2014_Form
         Me.TabPage1.Controls.Add(Me.GroupControl4)
         Me.TabPage1.Controls.Add(Me.GroupControl16)
         Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.AutoScroll = True
         Me.TabPage1.UseVisualStyleBackColor = True
         Me.TabPage1.Text = "Basic Infos"
         '
