@@ -70,6 +70,26 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>
+    ''' Options checks the profile's option file (TestFiles): a PES 2014 file is found, and the file
+    ''' loaded in the editor (src) stays as it is.
+    ''' </summary>
+    <Fact>
+    Public Sub Options_checks_the_profile_option_file_and_leaves_the_loaded_one()
+        Dim OF_Path = Path.GetTempFileName()
+        File.WriteAllBytes(OF_Path, OptionsFileUtility.EditFile.encryptFile(Plain_OF_2014()))
+        Dim Loaded = New Byte(9) {}
+        ModuleBase.src = Loaded
+        Using Form As New Options()
+            Form.TextBoxPathOF1.Text = OF_Path
+            Form.TestFiles()
+            Assert.Contains("Option File found", Form.ListBoxFileExiste.Items.Cast(Of String)())
+        End Using
+        Assert.Same(Loaded, ModuleBase.src)
+        Assert.Equal(OF_Path, Parametres_Generaux.Path_OF)
+        File.Delete(OF_Path)
+    End Sub
+
+    ''' <summary>
     ''' A file that is no option file is refused and the loaded one stays in src.
     ''' </summary>
     <Fact>
