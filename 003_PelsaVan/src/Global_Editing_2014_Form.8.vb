@@ -315,7 +315,7 @@ Partial Public Class Global_Editing_2014_Form
     End Sub
 
 
-    Private Sub NumericUpDown_Min_Age_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown_Min_Age_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Min_Age.ValueChanged
         ' Keeps the minimum age at or below the maximum by pushing the maximum up. Setting the
         ' maximum raises its own ValueChanged, whose test is then false, so the two handlers do
         ' not keep calling each other.
@@ -325,7 +325,7 @@ Partial Public Class Global_Editing_2014_Form
 
     End Sub
 
-    Private Sub NumericUpDown_Max_Age_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown_Max_Age_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Max_Age.ValueChanged
         ' Mirror of the minimum handler: lowering the maximum below the minimum pulls the minimum
         ' down to the same value.
         If NumericUpDown_Min_Age.Value > NumericUpDown_Max_Age.Value Then

@@ -281,9 +281,9 @@ Partial Public Class PES_DB_2014_Form
                 For id_row_2014 = 0 To .Table_Teams_2014.Rows.Count - 1
 
                     If .Table_PES_Teams_Database_2014.Rows(id_row_2015).Item("ID") = .Table_Teams_2014.Rows(id_row_2014).Item("ID") Then
-                        ' Unlike the other merges, Fake is copied from the edition row instead of
-                        ' being forced to False. A team flagged fake there is marked fake here.
-                        .Table_PES_Teams_Database_2014.Rows(id_row_2015).Item("Fake") = .Table_Teams_2014.Rows(id_row_2014).Item("Fake")
+                        ' Unlike the other merges, Fake is taken from the edition row instead of
+                        ' being forced to False: a team the option file holds unlicensed is fake.
+                        .Table_PES_Teams_Database_2014.Rows(id_row_2015).Item("Fake") = Not .Table_Teams_2014.Rows(id_row_2014).Item("Licensed")
 
                         dvv = New DataView(.Table_Nationalites_2014)
                         dvv.Sort = "ID"
