@@ -149,7 +149,7 @@ Public Class EditorsTests
         Assert.Equal({"2", "41", "Striker", "Leather", "Red", "9"}, {"Index", "ID", "Name", "Material", "Color", "Order"}.Select(Function(c) Row(c).ToString()).ToArray())
     End Sub
 
-    Private Shared Function Country(Index As Integer, ID As Integer, Name As String, Abrev As String) As DataRow
+    Friend Shared Function Country(Index As Integer, ID As Integer, Name As String, Abrev As String) As DataRow
         Dim Row = Parametres_Generaux.Main_Form.Table_Nationalites_2014.NewRow()
         Row("Index") = Index
         Row("ID") = ID
@@ -161,7 +161,7 @@ Public Class EditorsTests
     End Function
 
     ''' <summary>Closes the message box of that title once it shows, as the user would.</summary>
-    Private Shared Sub Answer_Message(Title As String)
+    Friend Shared Sub Answer_Message(Title As String)
         Dim Answer As New Timer With {.Interval = 200}
         AddHandler Answer.Tick, Sub()
                                     For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = Title).ToList()
