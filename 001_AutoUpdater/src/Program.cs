@@ -49,5 +49,19 @@ namespace AutoUpdater
                 Application.Run(new UpdateForm() { Checker = checker });
             }
         }
+
+        /// <summary>
+        /// Waits while the application (ServerConfig.Name) runs, then downloads its package
+        /// Name_Version.zip from the server folder of the config and unpacks it over folder
+        /// </summary>
+        internal static void Update(UpdateChecker checker, string folder)
+        {
+            while (checker.IsProcessOpen(checker.ServerConfg.Name))
+                Thread.Sleep(500);
+            Uri uri = new Uri(checker.ClientConfg.ClientPathType.ToString() + "://" + checker.ClientConfg.ClientPath.TrimEnd("/".ToCharArray())
+                + "/" + checker.ServerConfg.Name + "_" + checker.ServerConfg.Version + ".zip");
+            using (ZipFile zip = ZipFile.Read(new MemoryStream(checker.Downloader.DownloadData(uri))))
+                zip.ExtractAll(folder, ExtractExistingFileAction.OverwriteSilently);
+        }
     }
 }

@@ -44,19 +44,8 @@ namespace AutoUpdater
 
         public bool IsProcessOpen(string name)
         {
-
-            foreach (Process clsProcess in Process.GetProcesses())
-            {
-
-                if (clsProcess.ProcessName == name)
-                {
-
-                    return true;
-
-                }
-
-            }
-            return false;
+            // by name: a process that ends while the list is read is passed over
+            return Process.GetProcessesByName(name).Length > 0;
         }
 
         public UpdateChecker(string configPath, Version actualVersion)

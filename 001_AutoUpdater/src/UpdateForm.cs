@@ -5,7 +5,7 @@ using System.Windows.Forms;
 namespace AutoUpdater
 {
     /// <summary>
-    /// Shows the current and the new version; runs the update or the application
+    /// Shows the current and the new version; updates and runs the application, or only runs it
     /// </summary>
     public class UpdateForm : Form
     {
@@ -44,9 +44,11 @@ namespace AutoUpdater
 
         void btnUpdate_Click(object sender, EventArgs e)
         {
-            // let the new instance take the single-instance mutex
-            Program.AppMutex.ReleaseMutex();
-            Checker.RunUpdate();
+            btnUpdate.Enabled = btnRun.Enabled = false;
+            lblStatus.Text = "Waiting for " + Checker.ServerConfg.Name + " to close, then updating...";
+            lblStatus.Refresh();
+            Program.Update(Checker, Environment.CurrentDirectory);
+            Checker.RunApplication();
             Close();
         }
 

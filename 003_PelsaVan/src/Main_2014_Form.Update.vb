@@ -35,11 +35,11 @@ Partial Public Class Main_2014_Form
 
                 Dim reply As DialogResult = MessageBox.Show("A new version of " & Application_Name & " is available : " & Server_Version.ToString & vbCrLf & "Your version : " & Current_Version.ToString & vbCrLf & vbCrLf & Changelog & vbCrLf & "Do you want to update ?", "PEES Update", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 If reply = DialogResult.Yes Then
-                    ' The updater of this program sits beside it; without it the server's page
-                    ' is opened.
+                    ' The updater of this program sits beside it and is given its ClientConfig.xml
+                    ' and this program's version; without it the server's page is opened.
                     Dim Updater As String = Path.Combine(Application.StartupPath, "AutoUpdater.exe")
                     If File.Exists(Updater) Then
-                        Process.Start(Updater)
+                        Process.Start(Updater, """" & Path.Combine(Application.StartupPath, "ClientConfig.xml") & """ " & Current_Version.ToString)
                     Else
                         Process.Start(Serveur_URL)
                     End If
