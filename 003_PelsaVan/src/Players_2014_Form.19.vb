@@ -424,6 +424,9 @@ Partial Public Class Players_2014_Form
 
             Dim Save_File As String = saveFileDialog1.FileName
 
+            ' The player's row is written into his record first, so the file holds him as edited.
+            Save_Player_OF(PlayerIndex)
+
             ' This allocates a buffer of exactly one record for this player's slot, so the
             ' exported file holds one whole record and nothing more.
             ReDim Parametres_2014.players_OF2014(PlayerIndex)(Parametres_2014.Data_Players_Lenght_2014 - 1)

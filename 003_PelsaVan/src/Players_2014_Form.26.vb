@@ -148,18 +148,18 @@ Partial Public Class Players_2014_Form
     End Sub
     ''' <summary>
     ''' Copies column values from row Ini to row Dest of Main_Form.Table_Players_2014, one group per
-    ''' ticked Options check box. Unticked groups are left unchanged on Dest. Only the DataTable is
-    ''' written here, not Players_Data_OF2014.
+    ''' import option that the preferences turn on (Options' check boxes). Groups turned off are
+    ''' left unchanged on Dest. Only the DataTable is written here, not Players_Data_OF2014.
     ''' </summary>
     Private Sub Copy_Player(ByVal Dest As Integer, ByVal Ini As Integer)
         ' The name group covers the display name, the shirt name and the commentary entry
         ' together.
-        If Options.CheckBox_Import_Player_Name.Checked = True Then
+        If Import_Player_Name_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("Name") = Main_Form.Table_Players_2014.Rows(Ini)("Name")
             Main_Form.Table_Players_2014.Rows(Dest)("Shirt_Name") = Main_Form.Table_Players_2014.Rows(Ini)("Shirt_Name")
             Main_Form.Table_Players_2014.Rows(Dest)("Commentary") = Main_Form.Table_Players_2014.Rows(Ini)("Commentary")
         End If
-        If Options.CheckBox_Import_Player_Basic_Settings.Checked = True Then
+        If Import_Player_Basic_Settings_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("Nationality") = Main_Form.Table_Players_2014.Rows(Ini)("Nationality")
             Main_Form.Table_Players_2014.Rows(Dest)("Age") = Main_Form.Table_Players_2014.Rows(Ini)("Age")
             Main_Form.Table_Players_2014.Rows(Dest)("Stronger_Foot") = Main_Form.Table_Players_2014.Rows(Ini)("Stronger_Foot")
@@ -167,7 +167,7 @@ Partial Public Class Players_2014_Form
 
         ' Registered_Position is copied along with the position columns, so the registered
         ' position and the position values come from the same source player.
-        If Options.CheckBox_Import_Player_Positions.Checked = True Then
+        If Import_Player_Positions_Option = True Then
 
             Main_Form.Table_Players_2014.Rows(Dest)("CF") = Main_Form.Table_Players_2014.Rows(Ini)("CF")
             Main_Form.Table_Players_2014.Rows(Dest)("SS") = Main_Form.Table_Players_2014.Rows(Ini)("SS")
@@ -186,7 +186,7 @@ Partial Public Class Players_2014_Form
         End If
         ' Besides the ability scores, this group also carries Injury_Resistance and the two
         ' weak-foot values.
-        If Options.CheckBox_Import_Player_Abilities.Checked = True Then
+        If Import_Player_Abilities_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("Attacking_Prowess") = Main_Form.Table_Players_2014.Rows(Ini)("Attacking_Prowess")
             Main_Form.Table_Players_2014.Rows(Dest)("Ball_Control") = Main_Form.Table_Players_2014.Rows(Ini)("Ball_Control")
             Main_Form.Table_Players_2014.Rows(Dest)("Dribbling") = Main_Form.Table_Players_2014.Rows(Ini)("Dribbling")
@@ -214,7 +214,7 @@ Partial Public Class Players_2014_Form
 
         End If
         ' The Index check box governs the playing style and skill columns.
-        If Options.CheckBox_Import_Player_Index.Checked = True Then
+        If Import_Player_Index_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("Playing_Styles") = Main_Form.Table_Players_2014.Rows(Ini)("Playing_Styles")
             Main_Form.Table_Players_2014.Rows(Dest)("Trickster") = Main_Form.Table_Players_2014.Rows(Ini)("Trickster")
             Main_Form.Table_Players_2014.Rows(Dest)("Mazing_Run") = Main_Form.Table_Players_2014.Rows(Ini)("Mazing_Run")
@@ -246,22 +246,22 @@ Partial Public Class Players_2014_Form
 
         End If
 
-        If Options.CheckBox_Import_Player_Appearance.Checked = True Then
+        If Import_Player_Appearance_Option = True Then
 
         End If
         ' Only height and weight are copied for physique.
-        If Options.CheckBox_Import_Player_Physique.Checked = True Then
+        If Import_Player_Physique_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("Height") = Main_Form.Table_Players_2014.Rows(Ini)("Height")
             Main_Form.Table_Players_2014.Rows(Dest)("Weight") = Main_Form.Table_Players_2014.Rows(Ini)("Weight")
 
         End If
 
-        If Options.CheckBox_Import_Player_Accessories.Checked = True Then
+        If Import_Player_Accessories_Option = True Then
 
         End If
         ' The motion columns are copied as stored, without any check against the destination
         ' player.
-        If Options.CheckBox_Import_Player_Motions.Checked = True Then
+        If Import_Player_Motions_Option = True Then
             Main_Form.Table_Players_2014.Rows(Dest)("MouvDribble") = Main_Form.Table_Players_2014.Rows(Ini)("MouvDribble")
             Main_Form.Table_Players_2014.Rows(Dest)("CoupFranc") = Main_Form.Table_Players_2014.Rows(Ini)("CoupFranc")
             Main_Form.Table_Players_2014.Rows(Dest)("TirauBut") = Main_Form.Table_Players_2014.Rows(Ini)("TirauBut")

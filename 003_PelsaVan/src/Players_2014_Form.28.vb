@@ -44,7 +44,7 @@ Partial Public Class Players_2014_Form
     ' cleared and earlier lines were already written.
     If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
       Dim texte As String
-      Dim dv3 As New DataView(Main_Form.Table_Nationalites_2013)
+      Dim dv3 As New DataView(Main_Form.Table_Nationalites_2014)
       dv3.Sort = "Nationalite_PSD"
       texte = CStr(Clipboard.GetDataObject.GetData(DataFormats.Text))
       ' le is the second character of vbCrLf, a line feed. Splitting on it leaves a carriage
@@ -57,10 +57,9 @@ Partial Public Class Players_2014_Form
       Dim tt() As String
       tt = texte2.Split(CChar(le)) 'Passage à la ligne
 
-      ' Every skill and position flag is cleared before parsing, so only those present in the
-      ' pasted text end up true. This must stay ahead of the loop. All other fields keep their old
-      ' value when their line is missing.
-      Main_Form.Table_Players_2014.Rows(pls)("P01") = False
+      ' Every skill is cleared and every position graded C before parsing, so only those present
+      ' in the pasted text end up set (positions graded A). This must stay ahead of the loop. All
+      ' other fields keep their old value when their line is missing.
       Main_Form.Table_Players_2014.Rows(pls)("Trickster") = False
       Main_Form.Table_Players_2014.Rows(pls)("Mazing_Run") = False
       Main_Form.Table_Players_2014.Rows(pls)("Speeding_Bullet") = False
@@ -79,9 +78,6 @@ Partial Public Class Players_2014_Form
       Main_Form.Table_Players_2014.Rows(pls)("Acrobatic_Finishing") = False
       Main_Form.Table_Players_2014.Rows(pls)("First_Time_Shot") = False
       Main_Form.Table_Players_2014.Rows(pls)("One_Touch_Pass") = False
-      Main_Form.Table_Players_2014.Rows(pls)("PasseSansControle") = False
-      Main_Form.Table_Players_2014.Rows(pls)("Exterieur") = False
-      Main_Form.Table_Players_2014.Rows(pls)("ToucheLongue") = False
       Main_Form.Table_Players_2014.Rows(pls)("Weighted_Pass") = False
       Main_Form.Table_Players_2014.Rows(pls)("Pinpoint_Crossing") = False
       Main_Form.Table_Players_2014.Rows(pls)("Outside_Curler") = False
@@ -92,33 +88,19 @@ Partial Public Class Players_2014_Form
       Main_Form.Table_Players_2014.Rows(pls)("Track_Back") = False
       Main_Form.Table_Players_2014.Rows(pls)("Captaincy") = False
       Main_Form.Table_Players_2014.Rows(pls)("Super_Sub") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S14") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S15") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S16") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S17") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S18") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S19") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S20") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S21") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S22") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S23") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S24") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S25") = False
-      Main_Form.Table_Players_2014.Rows(pls)("S26") = False
-      Main_Form.Table_Players_2014.Rows(pls)("CF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("SS") = False
-      Main_Form.Table_Players_2014.Rows(pls)("RWF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("LWF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("AMF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("RMF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("LMF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("CMF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("DMF") = False
-      Main_Form.Table_Players_2014.Rows(pls)("LB") = False
-      Main_Form.Table_Players_2014.Rows(pls)("RB") = False
-      Main_Form.Table_Players_2014.Rows(pls)("CB") = False
-      Main_Form.Table_Players_2014.Rows(pls)("SW") = False
-      Main_Form.Table_Players_2014.Rows(pls)("GK") = False
+      Main_Form.Table_Players_2014.Rows(pls)("CF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("SS") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("RWF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("LWF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("AMF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("RMF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("LMF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("CMF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("DMF") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("LB") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("RB") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("CB") = "C"
+      Main_Form.Table_Players_2014.Rows(pls)("GK") = "C"
 
       Dim foot As String = ""
       Dim cote As String = ""
@@ -134,18 +116,18 @@ Partial Public Class Players_2014_Form
           Main_Form.Table_Players_2014.Rows(pls)("Name") = n
         ElseIf s.StartsWith("Shirt Name") Or s.StartsWith(" Shirt Name") Then
           Dim n As String = s.Split(":")(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("NomDos") = n
+          Main_Form.Table_Players_2014.Rows(pls)("Shirt_Name") = n
         ElseIf s.StartsWith("Foot") Or s.StartsWith(" Foot") Then
           Dim n As String = s.Split(":")(1).trim()
-          ' A value other than R or L leaves foot as it was, so PiedFort gets "" or the value from
-          ' an earlier Foot line.
+          ' A value other than R or L leaves foot as it was, so Stronger_Foot gets "" or the value
+          ' from an earlier Foot line.
           Select Case n
             Case "R"
               foot = "Right"
             Case "L"
               foot = "Left"
           End Select
-          Main_Form.Table_Players_2014.Rows(pls)("PiedFort") = foot
+          Main_Form.Table_Players_2014.Rows(pls)("Stronger_Foot") = foot
         ElseIf s.StartsWith("Side") Then
           Dim n As String = s.Split(":")(1).trim()
           Dim s1 As String = ""
@@ -172,11 +154,11 @@ Partial Public Class Players_2014_Form
             Case "GK"
               Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "GK"
             Case "SW"
-              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "SW"
+              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "CB"
             Case "SWP"
-              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "SW"
+              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "CB"
             Case "CWP"
-              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "SW"
+              Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "CB"
             Case "CB"
               Main_Form.Table_Players_2014.Rows(pls)("Registered_Position") = "CB"
             Case "SB"
@@ -237,88 +219,88 @@ Partial Public Class Players_2014_Form
             Dim pos As String = s2(i7).trim()
             Select Case pos
               Case "GK"
-                Main_Form.Table_Players_2014.Rows(pls)("GK") = True
+                Main_Form.Table_Players_2014.Rows(pls)("GK") = "A"
               Case "SW"
-                Main_Form.Table_Players_2014.Rows(pls)("SW") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CB") = "A"
               Case "SWP"
-                Main_Form.Table_Players_2014.Rows(pls)("SW") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CB") = "A"
               Case "CWP"
-                Main_Form.Table_Players_2014.Rows(pls)("SW") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CB") = "A"
               Case "CB"
-                Main_Form.Table_Players_2014.Rows(pls)("CB") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CB") = "A"
               Case "SB"
                 ' The side codes also clear the opposite flag. With foot "Right", a list such as
                 ' "LB, SB" ends with LB false and RB true, so the order of codes within the line
                 ' matters.
                 Select Case foot
                   Case "Right"
-                    Main_Form.Table_Players_2014.Rows(pls)("LB") = False
-                    Main_Form.Table_Players_2014.Rows(pls)("RB") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LB") = "C"
+                    Main_Form.Table_Players_2014.Rows(pls)("RB") = "A"
                   Case "Left"
-                    Main_Form.Table_Players_2014.Rows(pls)("LB") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RB") = False
+                    Main_Form.Table_Players_2014.Rows(pls)("LB") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RB") = "C"
                   Case "Both"
-                    Main_Form.Table_Players_2014.Rows(pls)("LB") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RB") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LB") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RB") = "A"
                 End Select
               Case "LB"
-                Main_Form.Table_Players_2014.Rows(pls)("LB") = True
+                Main_Form.Table_Players_2014.Rows(pls)("LB") = "A"
               Case "RB"
-                Main_Form.Table_Players_2014.Rows(pls)("RB") = True
+                Main_Form.Table_Players_2014.Rows(pls)("RB") = "A"
               Case "DMF"
-                Main_Form.Table_Players_2014.Rows(pls)("DMF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("DMF") = "A"
               Case "WB"
                 Select Case foot
                   Case "Right"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = False
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "C"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
                   Case "Left"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = False
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "C"
                   Case "Both"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
                 End Select
               Case "CMF"
-                Main_Form.Table_Players_2014.Rows(pls)("CMF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CMF") = "A"
               Case "SMF"
                 Select Case foot
                   Case "Right"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = False
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "C"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
                   Case "Left"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = False
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "C"
                   Case "Both"
-                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LMF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
                 End Select
               Case "LMF"
-                Main_Form.Table_Players_2014.Rows(pls)("LMF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("LMF") = "A"
               Case "RMF"
-                Main_Form.Table_Players_2014.Rows(pls)("RMF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
               Case "AMF"
-                Main_Form.Table_Players_2014.Rows(pls)("AMF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("AMF") = "A"
               Case "WF"
                 Select Case foot
                   Case "Right"
-                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = False
-                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = "C"
+                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = "A"
                   Case "Left"
-                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = False
+                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = "C"
                   Case "Both"
-                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = True
-                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = True
+                    Main_Form.Table_Players_2014.Rows(pls)("LWF") = "A"
+                    Main_Form.Table_Players_2014.Rows(pls)("RWF") = "A"
                 End Select
               Case "LWF"
-                Main_Form.Table_Players_2014.Rows(pls)("LWF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("LWF") = "A"
               Case "RWF"
-                Main_Form.Table_Players_2014.Rows(pls)("RWF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("RWF") = "A"
               Case "SS"
-                Main_Form.Table_Players_2014.Rows(pls)("SS") = True
+                Main_Form.Table_Players_2014.Rows(pls)("SS") = "A"
               Case "CF"
-                Main_Form.Table_Players_2014.Rows(pls)("CF") = True
+                Main_Form.Table_Players_2014.Rows(pls)("CF") = "A"
             End Select
 
           Next
@@ -328,11 +310,11 @@ Partial Public Class Players_2014_Form
           Dim pays3 As String = pays2.Trim()
           ' Single quotes are doubled so the value stays inside the quoted pattern. Without
           ' wildcard characters, LIKE compares the whole of Nationalite_PSD. The player gets the
-          ' first column of the first matching row. A name with no match leaves rows3 empty, and
+          ' ID of the first matching row. A name with no match leaves rows3 empty, and
           ' rows3(0) throws.
           Dim expr3 As String = "Nationalite_PSD LIKE '" + pays3.Replace("'", "''") + "' "
-          Dim rows3() As DataRow = Main_Form.Table_Nationalites_2013.Select(expr3)
-          Main_Form.Table_Players_2014.Rows(pls)("Nationality") = rows3(0)(0)
+          Dim rows3() As DataRow = Main_Form.Table_Nationalites_2014.Select(expr3)
+          Main_Form.Table_Players_2014.Rows(pls)("Nationality") = rows3(0)("ID")
         ElseIf s.StartsWith("Age") Then
           ' The value after the colon is used unless it is above 45, in which case the number in
           ' parentheses is used. "Age: 24" gives 24. "Age: 1990 (24)" splits to "Age", " 1990 ",
@@ -407,15 +389,15 @@ Partial Public Class Players_2014_Form
         ElseIf s.StartsWith("Weak Foot Accuracy") Then
           Dim piedsfaiblerow() As String = s.Split(":")
           Dim sk As String = piedsfaiblerow(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("PrPiedFaible") = CInt(sk.trim())
+          Main_Form.Table_Players_2014.Rows(pls)("Weak_Foot_Accuracy") = CInt(sk.trim())
         ElseIf s.StartsWith("Weak Foot Frequency") Then
           Dim japrow() As String = s.Split(":") 'freq
           Dim jap As String = japrow(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("FrPiedFaible") = CInt(jap.trim())
+          Main_Form.Table_Players_2014.Rows(pls)("Weak_Foot_Usage") = CInt(jap.trim())
         ElseIf s.StartsWith("Goal Keeping Skills") Then
           Dim goalkprow() As String = s.Split(":") 'TechGardien
           Dim goalk As String = goalkprow(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("TechniqueGardien") = CInt(goalk.trim())
+          Main_Form.Table_Players_2014.Rows(pls)("Saving") = CInt(goalk.trim())
         ElseIf s.StartsWith("Response") Then
           Dim pcrow() As String = s.Split(":") 'PlaceKicking
           Dim pc As String = pcrow(1).trim()
@@ -464,7 +446,7 @@ Partial Public Class Players_2014_Form
             Case Else
               lap = tb
           End Select
-          Main_Form.Table_Players_2014.Rows(pls)("FrequenceBlessure") = lap.trim()
+          Main_Form.Table_Players_2014.Rows(pls)("Injury_Resistance") = lap.trim()
         ElseIf s.StartsWith("Attack Awareness") Then
           Dim aarow() As String = s.Split(":")
           Dim aa As String = aarow(1).trim()
@@ -476,17 +458,13 @@ Partial Public Class Players_2014_Form
         ElseIf s.StartsWith("Form") Then
           Dim jarow() As String = s.Split(":")
           Dim ja As String = jarow(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("Endurance") = CInt(ja.trim())
+          Main_Form.Table_Players_2014.Rows(pls)("Form") = CInt(ja.trim())
         ElseIf s.StartsWith("Tenacity") Then
           Dim aarow() As String = s.Split(":")
           Dim aa As String = aarow(1).trim()
           Main_Form.Table_Players_2014.Rows(pls)("Weak_Foot_Accuracy") = CInt(aa.trim())
-        ElseIf s.StartsWith("Teamwork") Then
-          Dim aarow() As String = s.Split(":")
-          Dim aa As String = aarow(1).trim()
-          Main_Form.Table_Players_2014.Rows(pls)("Jeud'equipe") = CInt(aa.trim())
         ElseIf s.StartsWith("P01") Then
-          Main_Form.Table_Players_2014.Rows(pls)("P01") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Playing_Styles") = 4
         ElseIf s.StartsWith("Trickster") Then
           Main_Form.Table_Players_2014.Rows(pls)("Trickster") = True
         ElseIf s.StartsWith("Mazing_Run") Then
@@ -522,11 +500,12 @@ Partial Public Class Players_2014_Form
         ElseIf s.StartsWith("One_Touch_Pass") Then
           Main_Form.Table_Players_2014.Rows(pls)("One_Touch_Pass") = True
         ElseIf s.StartsWith("S01") Then
-          Main_Form.Table_Players_2014.Rows(pls)("PasseSansControle") = True
+          Main_Form.Table_Players_2014.Rows(pls)("First_Time_Shot") = True
+          Main_Form.Table_Players_2014.Rows(pls)("One_Touch_Pass") = True
         ElseIf s.StartsWith("S02") Then
-          Main_Form.Table_Players_2014.Rows(pls)("Exterieur") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Outside_Curler") = True
         ElseIf s.StartsWith("S03") Then
-          Main_Form.Table_Players_2014.Rows(pls)("ToucheLongue") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Long_Throw") = True
         ElseIf s.StartsWith("Weighted_Pass") Then
           Main_Form.Table_Players_2014.Rows(pls)("Weighted_Pass") = True
         ElseIf s.StartsWith("Pinpoint_Crossing") Then
@@ -547,32 +526,16 @@ Partial Public Class Players_2014_Form
           Main_Form.Table_Players_2014.Rows(pls)("Captaincy") = True
         ElseIf s.StartsWith("Super_Sub") Then
           Main_Form.Table_Players_2014.Rows(pls)("Super_Sub") = True
-        ElseIf s.StartsWith("S14") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S14") = True
         ElseIf s.StartsWith("S15") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S15") = True
-        ElseIf s.StartsWith("S16") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S16") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Knuckle_Shot") = True
         ElseIf s.StartsWith("S17") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S17") = True
-        ElseIf s.StartsWith("S18") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S18") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Acrobatic_Finishing") = True
         ElseIf s.StartsWith("S19") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S19") = True
-        ElseIf s.StartsWith("S20") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S20") = True
-        ElseIf s.StartsWith("S21") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S21") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Weighted_Pass") = True
         ElseIf s.StartsWith("S22") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S22") = True
-        ElseIf s.StartsWith("S23") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S23") = True
-        ElseIf s.StartsWith("S24") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S24") = True
-        ElseIf s.StartsWith("S25") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S25") = True
+          Main_Form.Table_Players_2014.Rows(pls)("Sombrero") = True
         ElseIf s.StartsWith("S26") Then
-          Main_Form.Table_Players_2014.Rows(pls)("S26") = True
+          Main_Form.Table_Players_2014.Rows(pls)("GK_Long_Throw") = True
         ElseIf s.StartsWith("ATTACK / DEFENCE AWARENESS") Then
           Dim dltrow() As String = s.Split(":")
           Dim dlt As String = dltrow(1).trim()

@@ -146,114 +146,119 @@ Partial Public Class Players_2014_Form
     ''' fake ID, player type) keep their bytes.
     ''' </summary>
     Public Sub Save_Players_OF()
-        Dim Player_Row As DataRow
-
         For i As Integer = 0 To Main_Form.Table_Players_2014.Rows.Count - 1
-            Player_Row = Main_Form.Table_Players_2014.Rows(i)
-
-            ' The record is taken from the block as it stands, so bytes that no column carries are
-            ' kept.
-            ReDim players_OF2014(i)(Data_Players_Lenght_2014 - 1)
-            Buffer.BlockCopy(Players_Data_OF2014, Data_Players_Lenght_2014 * i, players_OF2014(i), 0, Data_Players_Lenght_2014)
-            pl14 = New Player2014.Player(players_OF2014(i), Editing_Mode)
-
-            pl14.PlayerName.PlayerID = Player_Row("ID")
-            pl14.PlayerName.Name = Player_Row("Name").ToString
-            pl14.PlayerName.ShirtName = Player_Row("Shirt_Name").ToString
-            pl14.PlayerName.Commentary = Player_Row("Commentary")
-            ' The edited flag spans two bytes that also carry other bits, so it is written only when
-            ' it changed.
-            If pl14.PlayerName.Edited <> CBool(Player_Row("Edited")) Then pl14.PlayerName.Edited = Player_Row("Edited")
-
-            pl14.BasicSettings.Nationality = Player_Row("Nationality")
-            pl14.BasicSettings.Age = Player_Row("Age")
-            pl14.BasicSettings.StrongerFoot = Player_Row("Stronger_Foot").ToString
-
-            pl14.Position.GK = Player_Row("GK").ToString
-            pl14.Position.CB = Player_Row("CB").ToString
-            pl14.Position.RB = Player_Row("RB").ToString
-            pl14.Position.LB = Player_Row("LB").ToString
-            pl14.Position.RMF = Player_Row("RMF").ToString
-            pl14.Position.AMF = Player_Row("AMF").ToString
-            pl14.Position.CMF = Player_Row("CMF").ToString
-            pl14.Position.DMF = Player_Row("DMF").ToString
-            pl14.Position.LMF = Player_Row("LMF").ToString
-            pl14.Position.RWF = Player_Row("RWF").ToString
-            pl14.Position.LWF = Player_Row("LWF").ToString
-            pl14.Position.SS = Player_Row("SS").ToString
-            pl14.Position.CF = Player_Row("CF").ToString
-            pl14.Position.Registered_Position = Player_Row("Registered_Position").ToString
-
-            pl14.AbilitySettings.Attacking_Prowess = Player_Row("Attacking_Prowess")
-            pl14.AbilitySettings.Ball_Control = Player_Row("Ball_Control")
-            pl14.AbilitySettings.Dribbling = Player_Row("Dribbling")
-            pl14.AbilitySettings.Low_Pass = Player_Row("Low_Pass")
-            pl14.AbilitySettings.Lofted_Pass = Player_Row("Lofted_Pass")
-            pl14.AbilitySettings.Finishing = Player_Row("Finishing")
-            pl14.AbilitySettings.Place_Kicking = Player_Row("Place_Kicking")
-            pl14.AbilitySettings.Controlled_Spin = Player_Row("Controlled_Spin")
-            pl14.AbilitySettings.Header = Player_Row("Header")
-            pl14.AbilitySettings.Defensive_Prowess = Player_Row("Defensive_Prowess")
-            pl14.AbilitySettings.Ball_Winning = Player_Row("Ball_Winning")
-            pl14.AbilitySettings.Kicking_Power = Player_Row("Kicking_Power")
-            pl14.AbilitySettings.Speed = Player_Row("Speed")
-            pl14.AbilitySettings.Explosive_Power = Player_Row("Explosive_Power")
-            pl14.AbilitySettings.Body_Balance = Player_Row("Body_Balance")
-            pl14.AbilitySettings.Jump = Player_Row("Jump")
-            pl14.AbilitySettings.Goalkeeping = Player_Row("Goalkeeping")
-            pl14.AbilitySettings.Saving = Player_Row("Saving")
-            pl14.AbilitySettings.Tenacity = Player_Row("Tenacity")
-            pl14.AbilitySettings.Stamina = Player_Row("Stamina")
-            pl14.AbilitySettings.Form = Player_Row("Form")
-            pl14.AbilitySettings.Injury_Resistance = Player_Row("Injury_Resistance")
-            pl14.AbilitySettings.Weak_Foot_Usage = Player_Row("Weak_Foot_Usage")
-            pl14.AbilitySettings.Weak_Foot_Accuracy = Player_Row("Weak_Foot_Accuracy")
-
-            pl14.PlayerIndex.PlayingStyles = Player_Row("Playing_Styles")
-            pl14.PlayerIndex.COMPlayingStyles.Trickster = Player_Row("Trickster")
-            pl14.PlayerIndex.COMPlayingStyles.Mazing_Run = Player_Row("Mazing_Run")
-            pl14.PlayerIndex.COMPlayingStyles.Speeding_Bullet = Player_Row("Speeding_Bullet")
-            pl14.PlayerIndex.COMPlayingStyles.Incisive_Run = Player_Row("Incisive_Run")
-            pl14.PlayerIndex.COMPlayingStyles.Long_Ball_Expert = Player_Row("Long_Ball_Expert")
-            pl14.PlayerIndex.COMPlayingStyles.Early_Cross = Player_Row("Early_Cross")
-            pl14.PlayerIndex.COMPlayingStyles.Long_Ranger = Player_Row("Long_Ranger")
-
-            pl14.PlayerIndex.SkillsPlayingStyles.Scissors_Feint = Player_Row("Scissors_Feint")
-            pl14.PlayerIndex.SkillsPlayingStyles.Flip_Flap = Player_Row("Flip_Flap")
-            pl14.PlayerIndex.SkillsPlayingStyles.Marseille_Turn = Player_Row("Marseille_Turn")
-            pl14.PlayerIndex.SkillsPlayingStyles.Sombrero = Player_Row("Sombrero")
-            pl14.PlayerIndex.SkillsPlayingStyles.Precise_Touch = Player_Row("Precise_Touch")
-            pl14.PlayerIndex.SkillsPlayingStyles.Long_Range_Drive = Player_Row("Long_Range_Drive")
-            pl14.PlayerIndex.SkillsPlayingStyles.Knuckle_Shot = Player_Row("Knuckle_Shot")
-            pl14.PlayerIndex.SkillsPlayingStyles.Acrobatic_Finishing = Player_Row("Acrobatic_Finishing")
-            pl14.PlayerIndex.SkillsPlayingStyles.First_Time_Shot = Player_Row("First_Time_Shot")
-            pl14.PlayerIndex.SkillsPlayingStyles.One_Touch_Pass = Player_Row("One_Touch_Pass")
-            pl14.PlayerIndex.SkillsPlayingStyles.Weighted_Pass = Player_Row("Weighted_Pass")
-            pl14.PlayerIndex.SkillsPlayingStyles.Pinpoint_Crossing = Player_Row("Pinpoint_Crossing")
-            pl14.PlayerIndex.SkillsPlayingStyles.Outside_Curler = Player_Row("Outside_Curler")
-            pl14.PlayerIndex.SkillsPlayingStyles.Low_Punt_Trajectory = Player_Row("Low_Punt_Trajectory")
-            pl14.PlayerIndex.SkillsPlayingStyles.Long_Throw = Player_Row("Long_Throw")
-            pl14.PlayerIndex.SkillsPlayingStyles.GK_Long_Throw = Player_Row("GK_Long_Throw")
-            pl14.PlayerIndex.SkillsPlayingStyles.Man_Marking = Player_Row("Man_Marking")
-            pl14.PlayerIndex.SkillsPlayingStyles.Track_Back = Player_Row("Track_Back")
-            pl14.PlayerIndex.SkillsPlayingStyles.Captaincy = Player_Row("Captaincy")
-            pl14.PlayerIndex.SkillsPlayingStyles.Super_Sub = Player_Row("Super_Sub")
-
-            pl14.Physique.Height = Player_Row("Height")
-            pl14.Physique.Weight = Player_Row("Weight")
-
-            pl14.Motion.Dribbling = Player_Row("MouvDribble")
-            pl14.Motion.FreeKick = Player_Row("CoupFranc")
-            pl14.Motion.PenaltyKick = Player_Row("TirauBut")
-            pl14.Motion.PuntKick = Player_Row("Degagement")
-            pl14.Motion.GoalCelebration1 = Player_Row("Danseapresbut1")
-            pl14.Motion.GoalCelebration2 = Player_Row("Danseapresbut2")
-
-            Buffer.BlockCopy(players_OF2014(i), 0, Players_Data_OF2014, Data_Players_Lenght_2014 * i, Data_Players_Lenght_2014)
+            Save_Player_OF(i)
         Next
 
         Buffer.BlockCopy(Players_Data_OF2014, 0, src, Offset_OF_Players_2014, NB_Max_Players_OF_2014 * Data_Players_Lenght_2014)
         MyLog.Write("Save Players Data in OF", cLog.LEVEL._NORMAL)
+    End Sub
+
+    ''' <summary>
+    ''' Writes row i of Table_Players_2014 into record i of Players_Data_OF2014.
+    ''' </summary>
+    Public Sub Save_Player_OF(i As Integer)
+        Dim Player_Row As DataRow = Main_Form.Table_Players_2014.Rows(i)
+
+        ' The record is taken from the block as it stands, so bytes that no column carries are
+        ' kept.
+        ReDim players_OF2014(i)(Data_Players_Lenght_2014 - 1)
+        Buffer.BlockCopy(Players_Data_OF2014, Data_Players_Lenght_2014 * i, players_OF2014(i), 0, Data_Players_Lenght_2014)
+        pl14 = New Player2014.Player(players_OF2014(i), Editing_Mode)
+
+        pl14.PlayerName.PlayerID = Player_Row("ID")
+        pl14.PlayerName.Name = Player_Row("Name").ToString
+        pl14.PlayerName.ShirtName = Player_Row("Shirt_Name").ToString
+        pl14.PlayerName.Commentary = Player_Row("Commentary")
+        ' The edited flag spans two bytes that also carry other bits, so it is written only when
+        ' it changed.
+        If pl14.PlayerName.Edited <> CBool(Player_Row("Edited")) Then pl14.PlayerName.Edited = Player_Row("Edited")
+
+        pl14.BasicSettings.Nationality = Player_Row("Nationality")
+        pl14.BasicSettings.Age = Player_Row("Age")
+        pl14.BasicSettings.StrongerFoot = Player_Row("Stronger_Foot").ToString
+
+        pl14.Position.GK = Player_Row("GK").ToString
+        pl14.Position.CB = Player_Row("CB").ToString
+        pl14.Position.RB = Player_Row("RB").ToString
+        pl14.Position.LB = Player_Row("LB").ToString
+        pl14.Position.RMF = Player_Row("RMF").ToString
+        pl14.Position.AMF = Player_Row("AMF").ToString
+        pl14.Position.CMF = Player_Row("CMF").ToString
+        pl14.Position.DMF = Player_Row("DMF").ToString
+        pl14.Position.LMF = Player_Row("LMF").ToString
+        pl14.Position.RWF = Player_Row("RWF").ToString
+        pl14.Position.LWF = Player_Row("LWF").ToString
+        pl14.Position.SS = Player_Row("SS").ToString
+        pl14.Position.CF = Player_Row("CF").ToString
+        pl14.Position.Registered_Position = Player_Row("Registered_Position").ToString
+
+        pl14.AbilitySettings.Attacking_Prowess = Player_Row("Attacking_Prowess")
+        pl14.AbilitySettings.Ball_Control = Player_Row("Ball_Control")
+        pl14.AbilitySettings.Dribbling = Player_Row("Dribbling")
+        pl14.AbilitySettings.Low_Pass = Player_Row("Low_Pass")
+        pl14.AbilitySettings.Lofted_Pass = Player_Row("Lofted_Pass")
+        pl14.AbilitySettings.Finishing = Player_Row("Finishing")
+        pl14.AbilitySettings.Place_Kicking = Player_Row("Place_Kicking")
+        pl14.AbilitySettings.Controlled_Spin = Player_Row("Controlled_Spin")
+        pl14.AbilitySettings.Header = Player_Row("Header")
+        pl14.AbilitySettings.Defensive_Prowess = Player_Row("Defensive_Prowess")
+        pl14.AbilitySettings.Ball_Winning = Player_Row("Ball_Winning")
+        pl14.AbilitySettings.Kicking_Power = Player_Row("Kicking_Power")
+        pl14.AbilitySettings.Speed = Player_Row("Speed")
+        pl14.AbilitySettings.Explosive_Power = Player_Row("Explosive_Power")
+        pl14.AbilitySettings.Body_Balance = Player_Row("Body_Balance")
+        pl14.AbilitySettings.Jump = Player_Row("Jump")
+        pl14.AbilitySettings.Goalkeeping = Player_Row("Goalkeeping")
+        pl14.AbilitySettings.Saving = Player_Row("Saving")
+        pl14.AbilitySettings.Tenacity = Player_Row("Tenacity")
+        pl14.AbilitySettings.Stamina = Player_Row("Stamina")
+        pl14.AbilitySettings.Form = Player_Row("Form")
+        pl14.AbilitySettings.Injury_Resistance = Player_Row("Injury_Resistance")
+        pl14.AbilitySettings.Weak_Foot_Usage = Player_Row("Weak_Foot_Usage")
+        pl14.AbilitySettings.Weak_Foot_Accuracy = Player_Row("Weak_Foot_Accuracy")
+
+        pl14.PlayerIndex.PlayingStyles = Player_Row("Playing_Styles")
+        pl14.PlayerIndex.COMPlayingStyles.Trickster = Player_Row("Trickster")
+        pl14.PlayerIndex.COMPlayingStyles.Mazing_Run = Player_Row("Mazing_Run")
+        pl14.PlayerIndex.COMPlayingStyles.Speeding_Bullet = Player_Row("Speeding_Bullet")
+        pl14.PlayerIndex.COMPlayingStyles.Incisive_Run = Player_Row("Incisive_Run")
+        pl14.PlayerIndex.COMPlayingStyles.Long_Ball_Expert = Player_Row("Long_Ball_Expert")
+        pl14.PlayerIndex.COMPlayingStyles.Early_Cross = Player_Row("Early_Cross")
+        pl14.PlayerIndex.COMPlayingStyles.Long_Ranger = Player_Row("Long_Ranger")
+
+        pl14.PlayerIndex.SkillsPlayingStyles.Scissors_Feint = Player_Row("Scissors_Feint")
+        pl14.PlayerIndex.SkillsPlayingStyles.Flip_Flap = Player_Row("Flip_Flap")
+        pl14.PlayerIndex.SkillsPlayingStyles.Marseille_Turn = Player_Row("Marseille_Turn")
+        pl14.PlayerIndex.SkillsPlayingStyles.Sombrero = Player_Row("Sombrero")
+        pl14.PlayerIndex.SkillsPlayingStyles.Precise_Touch = Player_Row("Precise_Touch")
+        pl14.PlayerIndex.SkillsPlayingStyles.Long_Range_Drive = Player_Row("Long_Range_Drive")
+        pl14.PlayerIndex.SkillsPlayingStyles.Knuckle_Shot = Player_Row("Knuckle_Shot")
+        pl14.PlayerIndex.SkillsPlayingStyles.Acrobatic_Finishing = Player_Row("Acrobatic_Finishing")
+        pl14.PlayerIndex.SkillsPlayingStyles.First_Time_Shot = Player_Row("First_Time_Shot")
+        pl14.PlayerIndex.SkillsPlayingStyles.One_Touch_Pass = Player_Row("One_Touch_Pass")
+        pl14.PlayerIndex.SkillsPlayingStyles.Weighted_Pass = Player_Row("Weighted_Pass")
+        pl14.PlayerIndex.SkillsPlayingStyles.Pinpoint_Crossing = Player_Row("Pinpoint_Crossing")
+        pl14.PlayerIndex.SkillsPlayingStyles.Outside_Curler = Player_Row("Outside_Curler")
+        pl14.PlayerIndex.SkillsPlayingStyles.Low_Punt_Trajectory = Player_Row("Low_Punt_Trajectory")
+        pl14.PlayerIndex.SkillsPlayingStyles.Long_Throw = Player_Row("Long_Throw")
+        pl14.PlayerIndex.SkillsPlayingStyles.GK_Long_Throw = Player_Row("GK_Long_Throw")
+        pl14.PlayerIndex.SkillsPlayingStyles.Man_Marking = Player_Row("Man_Marking")
+        pl14.PlayerIndex.SkillsPlayingStyles.Track_Back = Player_Row("Track_Back")
+        pl14.PlayerIndex.SkillsPlayingStyles.Captaincy = Player_Row("Captaincy")
+        pl14.PlayerIndex.SkillsPlayingStyles.Super_Sub = Player_Row("Super_Sub")
+
+        pl14.Physique.Height = Player_Row("Height")
+        pl14.Physique.Weight = Player_Row("Weight")
+
+        pl14.Motion.Dribbling = Player_Row("MouvDribble")
+        pl14.Motion.FreeKick = Player_Row("CoupFranc")
+        pl14.Motion.PenaltyKick = Player_Row("TirauBut")
+        pl14.Motion.PuntKick = Player_Row("Degagement")
+        pl14.Motion.GoalCelebration1 = Player_Row("Danseapresbut1")
+        pl14.Motion.GoalCelebration2 = Player_Row("Danseapresbut2")
+
+        Buffer.BlockCopy(players_OF2014(i), 0, Players_Data_OF2014, Data_Players_Lenght_2014 * i, Data_Players_Lenght_2014)
     End Sub
 
     ''' <summary>

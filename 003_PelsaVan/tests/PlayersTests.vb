@@ -8,14 +8,14 @@ Imports PES2014Lib
 Public Class PlayersTests
 
     ' Absolute offsets in a file whose PNG length (L2 at 384) is 72770.
-    Const Players_At As Integer = 73238, Rosters_At As Integer = 4160158
+    Friend Const Players_At As Integer = 73238, Rosters_At As Integer = 4160158
     Const Player_ID As Integer = 1234, Slot As Integer = 5, Number As Byte = 17, Team_ID As Integer = 100, Order_Base As Integer = 42
 
     ''' <summary>
     ''' A plain option file with two players (the second with ID Player_ID, its bytes other than the
     ''' names filled), one team (Team_ID, its name record blank) and its roster: Player_ID in Slot, shirt Number.
     ''' </summary>
-    Private Shared Function Small_OF() As Byte()
+    Friend Shared Function Small_OF() As Byte()
         Dim P(4727349) As Byte
         Dim C As Integer = 388 + 72770
         BitConverter.GetBytes(72770).CopyTo(P, 384)

@@ -1,0 +1,124 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports PES2014Lib
+
+''' <summary>
+''' The Players window bringing other data into a player of the loaded option file: an older
+''' year's player file, and a PES Stats Database profile pasted from the clipboard.
+''' </summary>
+<Collection("Main window")>
+Public Class PlayersImportTests
+
+    ''' <summary>
+    ''' PlayersTests' option file loaded in the Players window as ChargerOF1 does, with the 2014
+    ''' nationalities read at start-up.
+    ''' </summary>
+    Private Shared Function Loaded_Window() As Players_2014_Form
+        ModuleBase.src = PlayersTests.Small_OF()
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_Generaux.Editing_Mode = "PC"
+        Parametres_Generaux.Path_Nationalities_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Countries.cfg")
+        Parametres_Generaux.Main_Form.LireNationalite()
+        Parametres_Generaux.Main_Form.Find_OF_Offsets_PC()
+        Dim Players As New Players_2014_Form()
+        Players.Read_data_players_OF()
+        Return Players
+    End Function
+
+    Private Shared Function Saved_Player(Index As Integer) As Player2014.Player
+        Dim Saved(107) As Byte
+        Buffer.BlockCopy(ModuleBase.src, PlayersTests.Players_At + 108 * Index, Saved, 0, 108)
+        Return New Player2014.Player(Saved, "PC")
+    End Function
+
+    ''' <summary>
+    ''' Import Player from .player12 and .player10: each record lands in the selected player's
+    ''' 2014 columns (a 2010 record recoded: age + 2, its side-neutral SB made LB by the favoured
+    ''' side), and File > Save writes the imported player into the option file.
+    ''' </summary>
+    <Fact>
+    Public Sub An_older_years_player_file_is_imported_into_the_player_and_saved()
+        Using Players = Loaded_Window()
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(1)
+            Dim P12 As New PES2012Lib.Player12 With {.playerData = New Byte(Parametres_2013.Data_Players_Lenght_2013 - 1) {}}
+            P12.PlayerName = "Player Twelve"
+            P12.Nationality = 7
+            P12.CF = True
+            P12.Registered_Position = "CF"
+            Players.LireDataPlayer_2012(P12.playerData, 1)
+            Assert.Equal("Player Twelve", Row("Name"))
+            Assert.Equal(7, CInt(Row("Nationality")))
+            Assert.Equal("A", Row("CF"))
+            Assert.Equal("C", Row("GK"))
+
+            ' A 2010 player with the values a game record holds (a 2014 rating is at least 40).
+            Dim P10 As New PES2010Lib.Player10 With {.playerData = New Byte(219) {}}
+            For Each Ability In {"Attack", "Defence", "BodyBalance", "Stamina", "TopSpeed", "Response", "Agility", "DribbleAcc", "ShortPassAcc",
+                                 "LongPassAcc", "ShootAcc", "ShootPower", "FKAcc", "Swerve", "Header", "Jump", "Technique", "Mentality", "GKSkill"}
+                CallByName(P10, Ability, CallType.Let, 70)
+            Next
+            P10.WeakFootAcc = 3
+            P10.WeakFootFreq = 3
+            P10.ConditionFitness = 4
+            P10.Injury = "B"
+            P10.Height = 180
+            P10.Weight = 75
+            P10.PlayerName = "Player Ten"
+            P10.Age = 25
+            P10.StrongerFoot = "Left"
+            P10.FavouredSide = "Left"
+            P10.SB = True
+            P10.Registered = "SB"
+            GetType(Players_2014_Form).GetMethod("LireDataPlayer_2010", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Players, {P10.playerData, 1})
+            Assert.Equal(27, CInt(Row("Age")))
+            Assert.Equal("A", Row("LB"))
+            Assert.Equal("C", Row("RB"))
+
+            Players.Save_Players_OF()
+            Dim Saved = Saved_Player(1)
+            Assert.Equal("Player Ten", Saved.PlayerName.Name)
+            Assert.Equal(27, Saved.BasicSettings.Age)
+            Assert.Equal("LB", Saved.Position.Registered_Position)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Paste Clipboard Data with no player selected fills the first player from the profile: the
+    ''' 2014 columns that hold each value, positions graded A (SB by the foot, CWP as CB) or C, the
+    ''' nationality by its PSD name; File > Save writes him.
+    ''' </summary>
+    <Fact>
+    Public Sub A_pasted_profile_fills_the_player_and_is_saved()
+        Using Players = Loaded_Window()
+            Clipboard.SetText(String.Join(vbCrLf, {"Name: Pasted Player", "Shirt Name: PASTED", "Foot: L",
+                                                   "Position: SB*, CWP, CF", "Nationality: Country7.psd",
+                                                   "Weak Foot Frequency: 3", "P01", "S01"}))
+            ' The paste ends on a "PEES Info" message: answer it as the user would.
+            Dim Answer As New Timer With {.Interval = 200}
+            AddHandler Answer.Tick, Sub()
+                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "PEES Info").ToList()
+                                            Box.Close()
+                                        Next
+                                    End Sub
+            Answer.Start()
+            Players.PasteClipboardDataToolStripMenuItem.PerformClick()
+            Answer.Dispose()
+
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0)
+            Assert.Equal("PASTED", Row("Shirt_Name"))
+            Assert.Equal("Left", Row("Stronger_Foot"))
+            Assert.Equal("LB", Row("Registered_Position"))
+            Assert.Equal({"A", "C", "A", "A", "C"}, {"LB", "RB", "CB", "CF", "GK"}.Select(Function(c) Row(c).ToString()))
+            Assert.Equal(7, CInt(Row("Nationality")))
+            Assert.Equal(3, CInt(Row("Weak_Foot_Usage")))
+            Assert.Equal(4, CInt(Row("Playing_Styles")))
+            Assert.True(CBool(Row("One_Touch_Pass")))
+
+            Players.Save_Players_OF()
+            Dim Pasted = Saved_Player(0)
+            Assert.Equal("Pasted Player", Pasted.PlayerName.Name)
+            Assert.Equal("A", Pasted.Position.CB)
+        End Using
+    End Sub
+
+End Class
