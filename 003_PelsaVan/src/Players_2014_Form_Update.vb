@@ -135,9 +135,9 @@ Partial Public Class Players_2014_Form
                 Case trueValue
                     Main_Form.Table_Players_2014.Rows(Dest)("GK") = "A"
             End Select
+            ' 2014 has no SW: a sweeper is graded A at CB, and a player who is no sweeper keeps
+            ' the CB grade set above.
             Select Case Parametres_2013.pl13.SW
-                Case False
-                    Main_Form.Table_Players_2014.Rows(Dest)("CB") = "C"
                 Case trueValue
                     Main_Form.Table_Players_2014.Rows(Dest)("CB") = "A"
             End Select

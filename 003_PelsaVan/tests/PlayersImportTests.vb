@@ -34,7 +34,7 @@ Public Class PlayersImportTests
     ''' <summary>
     ''' Import Player from .player12 and .player10: each record lands in the selected player's
     ''' 2014 columns (a 2010 record recoded: age + 2, its side-neutral SB made LB by the favoured
-    ''' side), and File > Save writes the imported player into the option file.
+    ''' side, a 2013 CB without the sweeper flag kept), and File > Save writes the imported player.
     ''' </summary>
     <Fact>
     Public Sub An_older_years_player_file_is_imported_into_the_player_and_saved()
@@ -44,12 +44,12 @@ Public Class PlayersImportTests
             P12.PlayerName = "Player Twelve"
             P12.Nationality = 7
             P12.CF = True
+            P12.CB = True
             P12.Registered_Position = "CF"
             Players.LireDataPlayer_2012(P12.playerData, 1)
             Assert.Equal("Player Twelve", Row("Name"))
             Assert.Equal(7, CInt(Row("Nationality")))
-            Assert.Equal("A", Row("CF"))
-            Assert.Equal("C", Row("GK"))
+            Assert.Equal({"A", "A", "C"}, {"CF", "CB", "GK"}.Select(Function(c) Row(c).ToString()))
 
             ' A 2010 player with the values a game record holds (a 2014 rating is at least 40).
             Dim P10 As New PES2010Lib.Player10 With {.playerData = New Byte(219) {}}
