@@ -58,32 +58,32 @@ Partial Public Class PES2013_Import_OF2_Form
         Dim CountryName2 As Integer
 
         Dim csv_file As StreamWriter = Nothing
-        ' Only Export_Encoding values 0 to 3 open a writer. The setting must hold one of them by
-        ' this point, because every Write below goes through csv_file and nothing else assigns it.
+        ' Export_Encoding holds the name Options keeps ("ASCII", "Unicode", "UTF8"); any other
+        ' value writes in the system ANSI code page.
         Select Case Export_Encoding
-            ' Encoding.Default is the machine's ANSI code page, so a file written with choice 0
-            ' reads back correctly only under the same regional settings.
-            Case 0
+            ' ASCII has no accented letters. Every character above 127, such as é in a player
+            ' name, is written as a question mark and cannot be recovered from the file.
+            Case "ASCII"
+                csv_file = New IO.StreamWriter(saveFile1. _
+                FileName, False, System.Text.Encoding.ASCII)
+            ' Encoding.Unicode is UTF-16 little-endian with two bytes per character, and the
+            ' writer starts the file with its byte order mark.
+            Case "Unicode"
+                csv_file = New IO.StreamWriter(saveFile1. _
+                FileName, False, System.Text.Encoding.Unicode)
+            ' With Encoding.UTF8 the writer puts a three-byte byte order mark first. This lets
+            ' spreadsheet programs detect UTF-8 instead of guessing the code page.
+            Case "UTF8"
+                csv_file = New IO.StreamWriter(saveFile1. _
+                FileName, False, System.Text.Encoding.UTF8)
+            ' Encoding.Default is the machine's ANSI code page, so such a file reads back
+            ' correctly only under the same regional settings.
+            Case Else
                 ' The False argument truncates an existing file rather than appending to it. The
                 ' dialog's default overwrite prompt is the only confirmation the user gets before
                 ' old contents are lost.
                 csv_file = New IO.StreamWriter(saveFile1. _
                 FileName, False, System.Text.Encoding.Default)
-            ' ASCII has no accented letters. Every character above 127, such as é in a player
-            ' name, is written as a question mark and cannot be recovered from the file.
-            Case 1
-                csv_file = New IO.StreamWriter(saveFile1. _
-                FileName, False, System.Text.Encoding.ASCII)
-            ' Encoding.Unicode is UTF-16 little-endian with two bytes per character, and the
-            ' writer starts the file with its byte order mark.
-            Case 2
-                csv_file = New IO.StreamWriter(saveFile1. _
-                FileName, False, System.Text.Encoding.Unicode)
-            ' With Encoding.UTF8 the writer puts a three-byte byte order mark first. This lets
-            ' spreadsheet programs detect UTF-8 instead of guessing the code page.
-            Case 3
-                csv_file = New IO.StreamWriter(saveFile1. _
-                FileName, False, System.Text.Encoding.UTF8)
         End Select
 
         'Write the "headers" into the CSV file

@@ -19,19 +19,19 @@ Partial Public Class PES2013_Import_OF2_Form
 
 
         Dim REader As System.IO.StreamReader = Nothing
-        ' Import_Encoding selects how the file's bytes are read: 0 is the system ANSI code page, 1
-        ' is ASCII, 2 is UTF-16 little-endian and 3 is UTF-8. ASCII turns every non-ASCII byte
-        ' into '?', so accented names only survive with 0, 2 or 3 when they match how the file was
-        ' saved.
+        ' Import_Encoding selects how the file's bytes are read: "ASCII", "Unicode" (UTF-16
+        ' little-endian), "UTF8", any other value the system ANSI code page. ASCII turns every
+        ' non-ASCII byte into '?', so accented names only survive with the others when they match
+        ' how the file was saved.
         Select Case Parametres_Generaux.Import_Encoding
-            Case 0
-                REader = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.Default) 'default system
-            Case 1
+            Case "ASCII"
                 REader = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.ASCII) 'ANSI encoding
-            Case 2
+            Case "Unicode"
                 REader = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.Unicode) 'UNICODE encoding
-            Case 3
+            Case "UTF8"
                 REader = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.UTF8) 'UTF-8 encoding
+            Case Else
+                REader = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.Default) 'default system
 
         End Select
 
@@ -169,8 +169,8 @@ Partial Public Class PES2013_Import_OF2_Form
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S22") = a(93)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S23") = a(94)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S24") = a(95)
-                Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S23") = a(96)
-                Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S24") = a(97)
+                Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S25") = a(96)
+                Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("S26") = a(97)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("MouvDribble") = a(98)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("CoupFranc") = a(99)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("TirauBut") = a(100)

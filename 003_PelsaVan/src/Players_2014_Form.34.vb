@@ -38,19 +38,19 @@ Partial Public Class Players_2014_Form
             ' Players with ID 0 or below are left out of the export.
             dv_player.RowFilter = "ID >0"
             Dim fs As System.IO.StreamWriter = Nothing
-            ' Export_Encoding must be 0 to 3 for a writer to be created. Default is the system
-            ' ANSI code page. ASCII turns characters outside 7-bit ASCII into "?". Unicode is
+            ' Export_Encoding holds the name Options keeps; any other value gives the system ANSI
+            ' code page. ASCII turns characters outside 7-bit ASCII into "?". Unicode is
             ' UTF-16 little-endian. Both Unicode and UTF8 start the file with a byte order mark.
             Select Case Export_Encoding
-                Case 0
+                Case "ASCII"
+                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.ASCII)
+                Case "Unicode"
+                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.Unicode)
+                Case "UTF8"
+                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.UTF8)
+                Case Else
                     ' False overwrites an existing file instead of appending to it.
                     fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.Default)
-                Case 1
-                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.ASCII)
-                Case 2
-                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.Unicode)
-                Case 3
-                    fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.UTF8)
             End Select
 
             fs.Write("ID")

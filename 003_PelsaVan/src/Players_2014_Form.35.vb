@@ -36,23 +36,23 @@ Partial Public Class Players_2014_Form
         Dim Readcsv As StreamReader = Nothing
         Dim ReadcsvTotal As StreamReader = Nothing
 
-        ' Both readers use the same encoding, so the line count matches the lines read later. 0 =
-        ' system ANSI code page, 1 = ASCII, 2 = UTF-16 little endian, 3 = UTF-8.
+        ' Both readers use the same encoding, so the line count matches the lines read later.
+        ' Import_Encoding holds the name Options keeps; any other value is the system ANSI code page.
         Select Case Import_Encoding
-            Case Is = 0 'ANSI
+            Case "ASCII"
+                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.ASCII)
+                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.ASCII)
+            Case "Unicode"
+                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.Unicode)
+                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.Unicode)
+            Case "UTF8"
+                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.UTF8)
+                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.UTF8)
+            Case Else 'ANSI
                 ' This StreamReader constructor also detects a byte order mark, which overrides
                 ' the chosen encoding.
                 Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.Default)
                 ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.Default)
-            Case Is = 1 'US-ASCII
-                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.ASCII)
-                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.ASCII)
-            Case Is = 2 'Unicode
-                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.Unicode)
-                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.Unicode)
-            Case Is = 3 'UTF-8
-                Readcsv = New StreamReader(OpenFileDialog1.FileName, Encoding.UTF8)
-                ReadcsvTotal = New StreamReader(OpenFileDialog1.FileName, Encoding.UTF8)
         End Select
 
         Dim intLignes As Integer = 0
