@@ -2473,6 +2473,7 @@ Partial Class Countries_2014_Form
         '
         Me.ToolStripTextRecherche.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(130, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(130, 30)
         Me.ToolStripTextRecherche.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '

@@ -2028,6 +2028,7 @@ Partial Class FIFA_Converter_2014_Form
         'ToolStripTextRecherche
         '
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
         '
         'ToolStripButtonCaseSensitive

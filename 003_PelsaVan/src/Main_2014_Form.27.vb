@@ -217,9 +217,9 @@ Partial Public Class Main_2014_Form
     Public Sub CheckMdiChildren(ByVal form As Form)
         For Each child As Form In Me.MdiChildren
             If child.GetType Is form.GetType Then
-                ' When a child of the same type is already open, that child gets focus and the
-                ' form passed in is never shown.
-                child.Focus()
+                ' When a child of the same type is already open, that child is brought to the
+                ' front and activated, and the form passed in is never shown.
+                child.Activate()
                 Return
             End If
         Next

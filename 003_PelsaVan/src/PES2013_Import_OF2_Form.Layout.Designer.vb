@@ -5211,6 +5211,7 @@ Partial Class PES2013_Import_OF2_Form
         'ToolStripTextRecherche
         '
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
         '
         'ToolStripButtonCaseSensitive

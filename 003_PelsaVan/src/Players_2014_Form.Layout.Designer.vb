@@ -763,6 +763,7 @@ Partial Class Players_2014_Form
         'ToolStripTextRecherche
         '
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(130, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(130, 25)
         '
         'ToolStripButtonSearchExact

@@ -233,7 +233,7 @@ Partial Public Class Teams_2014_Form
 
     Private Sub ComboBox_Change_Preset_Tactics_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Change_Preset_Tactics.SelectedIndexChanged
         Try
-
+            Showing_Tactics = True
             Dim index As Integer = ComboBox_Change_Preset_Tactics.SelectedIndex
             Dim index2 As Integer = ComboBox_GeneForm.SelectedIndex
             ' Switching tactics always resets ComboBox_GeneForm to its first item.
@@ -255,6 +255,8 @@ Partial Public Class Teams_2014_Form
                     Afficher_Preset_Tactics_3(Current_Team_Index)
             End Select
         Catch ex As Exception
+        Finally
+            Showing_Tactics = False
         End Try
     End Sub
 

@@ -17,6 +17,12 @@ Partial Public Class Teams_2014_Form
     Private Logo_Unz As Byte()
     Private Logo_Slot As Integer = -1
 
+    ''' <summary>
+    ''' True while the form shows a preset's stored tactics, so that the sliders' ValueChanged tells
+    ''' it from the user's move (under Mono a moved TrackBar is not Focused when that fires).
+    ''' </summary>
+    Private Showing_Tactics As Boolean
+
 #Region "Teams list"
 
     ''' <summary>
@@ -873,7 +879,7 @@ Partial Public Class Teams_2014_Form
         Dim Value_Labels As Control() = Controls.Find("Label_" & Style & "_Value", True)
         If Value_Labels.Length > 0 Then Value_Labels(0).Text = CStr(Bar.Value)
 
-        If Bar.Focused And ToolStripListTeam.SelectedIndex >= 0 And ComboBox_Change_Preset_Tactics.SelectedIndex >= 0 Then
+        If Not Showing_Tactics And ToolStripListTeam.SelectedIndex >= 0 And ComboBox_Change_Preset_Tactics.SelectedIndex >= 0 Then
             Dim Formation As String = Find_Index_Formation(CInt(Main_Form.Table_Teams_2014.Rows(Current_Team_Index)("ID")))
             If Formation <> "" Then Main_Form.Table_Formations_2014.Rows(CInt(Formation))(Style & "_PT" & (ComboBox_Change_Preset_Tactics.SelectedIndex + 1)) = Bar.Value
         End If

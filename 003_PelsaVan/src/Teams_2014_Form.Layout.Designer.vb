@@ -3188,6 +3188,7 @@ Partial Class Teams_2014_Form
         'ToolStripTextRecherche
         '
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
         '
         'ToolStripButtonCaseSensitive
