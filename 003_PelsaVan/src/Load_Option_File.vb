@@ -33,6 +33,25 @@ Module Load_Option_File
     End Function
 
     ''' <summary>
+    ''' The DLC version of a PES 2014 PC option file, read from its own version block, or Nothing
+    ''' when it is not one. The loaded file (src) and its version block are left as they are.
+    ''' </summary>
+    Public Function Read_DLC_Version_OF2014_PC(ByVal filename As String) As String
+        Dim OF_Data As Byte() = Read_OF2014_PC(filename)
+        If OF_Data Is Nothing Then Return Nothing
+        Return Get_DLC_Version_2014(OF_Data, Find_DLC_Version_Checksum_Offset(OF_Data) + Offset_OF_DLC_Version_2014)
+    End Function
+
+    ''' <summary>
+    ''' Where the version and checksum block of a plain PES 2014 file starts: right after the PNG
+    ''' block, which is a 4-byte length field at Offset_OF_PNG_2014 followed by that many bytes.
+    ''' For example, a PNG offset of 80 and a length of 1000 give 80 + 4 + 1000 = 1084.
+    ''' </summary>
+    Public Function Find_DLC_Version_Checksum_Offset(ByVal data As Byte()) As Integer
+        Return Offset_OF_PNG_2014 + 4 + BitConverter.ToUInt32(data, Offset_OF_PNG_2014)
+    End Function
+
+    ''' <summary>
     ''' Reads a PES 2013 PC option file into src_OF2013. Every 2013 offset assumes the exact length
     ''' OF_Lenght_2013, so a file of any other size is refused.
     ''' </summary>

@@ -18,10 +18,8 @@ Partial Public Class Main_2014_Form
 
         'Gets the Datas from PC file
         Parametres_2014.Data_PNG_Lenght_2014 = BitConverter.ToUInt32(src, Parametres_2014.Offset_OF_PNG_2014)
-        ' The checksum block starts right after the PNG block, which is a 4-byte length field
-        ' followed by that many bytes. For example, a PNG offset of 80 and a length of 1000 give
-        ' 80 + 4 + 1000 = 1084.
-        Parametres_2014.Offset_OF_DLC_Version_Checksum_2014 = Parametres_2014.Offset_OF_PNG_2014 + 4 + Parametres_2014.Data_PNG_Lenght_2014
+        ' The checksum block starts right after the PNG block.
+        Parametres_2014.Offset_OF_DLC_Version_Checksum_2014 = Load_Option_File.Find_DLC_Version_Checksum_Offset(src)
 
         ' The array is sized to exactly the checksum block length, so Save_DLC_Data_OF can copy it
         ' back byte for byte to the same offset.

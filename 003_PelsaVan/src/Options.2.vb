@@ -328,6 +328,9 @@ Partial Public Class Options
         ' The profile and the general settings are written after the checks in every case, then
         ' the main window's list is rebuilt.
         Parametres_Generaux.Save_Profil(Parametres_Generaux.Selected_Profil_Name)
+        ' The profile keeps the DLC version of its own option file, as TestFiles shows it, not
+        ' the loaded file's.
+        EcrireINI(Parametres_Generaux.Path_Profils_Folder & Parametres_Generaux.Selected_Profil_Name & ".ini", "Profil", "Version_DLC_OF", TextBox_OF_Version.Text)
         Parametres_Generaux.Save_Parametres()
         Update_Main_Form()
     End Sub
@@ -365,17 +368,14 @@ Partial Public Class Options
             Exit Sub
         Else
             ' The file must be a PES 2014 option file; any other is rejected before the path is
-            ' stored, so the profile never points at it. The loaded file (src) is left as it is.
-            Dim OF_Data As Byte() = Load_Option_File.Read_OF2014_PC(NomOpen.FileName)
-            If OF_Data Is Nothing Then
+            ' stored, so the profile never points at it. The loaded file is left as it is.
+            If Load_Option_File.Read_DLC_Version_OF2014_PC(NomOpen.FileName) Is Nothing Then
                 MessageBox.Show("WRONG FILE" & vbLf & "The file is corrupted or open [PC] " & Parametres_Generaux.Original_OF_Name)
                 Exit Sub
             End If
             TextBoxPathOF1.Text = NomOpen.FileName
             Parametres_Generaux.Path_OF = NomOpen.FileName
-            ' The DLC version is read from the bytes just loaded with the 2013 routine and kept in
-            ' Parametres_2014.
-            Parametres_2014.DLC_Version_OF2014 = Parametres_2013.Get_DLC_Version_OF2013(OF_Data)
+            ' TestFiles reads and shows the chosen file's DLC version.
             TestFiles()
         End If
     End Sub

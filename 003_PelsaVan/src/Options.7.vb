@@ -100,11 +100,11 @@ AutoLoad_Kitserver_Map_Faces = CheckBoxAutoLoadGDBFaces.Checked
         PictureBox_OF.BackgroundImage = My.Resources.Find_24
         ListBoxFileExiste.Items.Add("Option File found")
 
-        ' The option file is decrypted for its version only; the loaded file (src) is left as it
-        ' is. A file that is not a PES 2014 option file keeps the version shown.
-        Dim OF_Data As Byte() = Load_Option_File.Read_OF2014_PC(Path_OF)
-        If OF_Data IsNot Nothing Then DLC_Version_OF2014 = Get_DLC_Version_OF2013(OF_Data)
-        TextBox_OF_Version.Text = DLC_Version_OF2014
+        ' The option file is decrypted for its version only; the loaded file is left as it is. A
+        ' file that is not a PES 2014 option file shows the version the profile holds.
+        Dim OF_Version As String = Load_Option_File.Read_DLC_Version_OF2014_PC(Path_OF)
+        If OF_Version Is Nothing Then OF_Version = DLC_Version_OF2014
+        TextBox_OF_Version.Text = OF_Version
 
       Else
         ' Both the setting and the text box are emptied, so the rejected path is not kept. An

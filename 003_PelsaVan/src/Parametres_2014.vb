@@ -830,30 +830,9 @@ Module Parametres_2014
     ''' </summary>
     Public Property DLC_Version_OF2014() As String
         Get
-            Dim retours As String = ""
             ' Only the first of the three stored copies is read. The copies at +4 and +32 are
             ' never compared with it.
-            Dim result As UShort = BitConverter.ToUInt16(DLC_Version_Checksum_Data_OF2014, Offset_OF_DLC_Version_2014)
-            ' Only 0 and multiples of 100 up to 700 are recognised, for example 300 gives "3.00".
-            ' Any other stored value, such as 150, falls through and returns "".
-            If result = 0 Then
-                Return "0.00"
-            ElseIf result = 100 Then
-                Return "1.00"
-            ElseIf result = 200 Then
-                Return "2.00"
-            ElseIf result = 300 Then
-                Return "3.00"
-            ElseIf result = 400 Then
-                Return "4.00"
-            ElseIf result = 500 Then
-                Return "5.00"
-            ElseIf result = 600 Then
-                Return "6.00"
-            ElseIf result = 700 Then
-                Return "7.00"
-            End If
-            Return retours
+            Return Get_DLC_Version_2014(DLC_Version_Checksum_Data_OF2014, Offset_OF_DLC_Version_2014)
         End Get
         Set(ByVal value As String)
             ' The same value is written at offset 20, 24 (+4) and 52 (+32). All three end within
@@ -898,6 +877,35 @@ Module Parametres_2014
             End Select
         End Set
     End Property
+
+    ''' <summary>
+    ''' The add-on version stored as a 16-bit value at offset in source: the loaded file's version
+    ''' block, or a whole plain option file whose version is read without loading it.
+    ''' </summary>
+    Public Function Get_DLC_Version_2014(ByVal source() As Byte, ByVal offset As Integer) As String
+        Dim retours As String = ""
+        Dim result As UShort = BitConverter.ToUInt16(source, offset)
+        ' Only 0 and multiples of 100 up to 700 are recognised, for example 300 gives "3.00".
+        ' Any other stored value, such as 150, falls through and returns "".
+        If result = 0 Then
+            Return "0.00"
+        ElseIf result = 100 Then
+            Return "1.00"
+        ElseIf result = 200 Then
+            Return "2.00"
+        ElseIf result = 300 Then
+            Return "3.00"
+        ElseIf result = 400 Then
+            Return "4.00"
+        ElseIf result = 500 Then
+            Return "5.00"
+        ElseIf result = 600 Then
+            Return "6.00"
+        ElseIf result = 700 Then
+            Return "7.00"
+        End If
+        Return retours
+    End Function
 
 #End Region
 
