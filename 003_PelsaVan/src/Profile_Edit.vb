@@ -33,6 +33,8 @@ Public Class Profile_Edit
             End If
 
             File.Move(Old_Path, New_Path)
+            ' The profile carries its name inside too: Load_Profil reads it back from there.
+            EcrireINI(New_Path, "Profil", "Profil_Name", New_Name)
             Parametres_Generaux.Selected_Profil_Name = New_Name
 
             Options.Charger_Listbox_Profils()
