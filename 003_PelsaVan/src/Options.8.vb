@@ -316,54 +316,54 @@ Partial Public Class Options
                         Dim infosfile As System.IO.FileInfo
                         infosfile = My.Computer.FileSystem.GetFileInfo(Fichier)
 
-                        ' The info file is written as SaveInfo.txt; this lowercase name resolves
-                        ' to it because Windows paths are case-insensitive.
-                        If System.IO.Path.GetFileName(LireINI("INFO", "OptionFile", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Option As String = LireINI("INFO", "OptionFile", AppBackup & "\saveinfo.txt")
+                        ' The info file is read under the name Create writes, SaveInfo.txt: paths
+                        ' are case-sensitive under Mono.
+                        If System.IO.Path.GetFileName(LireINI("INFO", "OptionFile", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Option As String = LireINI("INFO", "OptionFile", AppBackup & "\SaveInfo.txt")
                             ' The source is always the backup root and the target is the original
                             ' full path recorded at backup time; an existing file there is
                             ' overwritten.
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Option), FileInfo_DB_Option, True)
                         End If
 
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Balls_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Balls_Data As String = LireINI("INFO", "DB_Balls_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Balls_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Balls_Data As String = LireINI("INFO", "DB_Balls_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Balls_Data), FileInfo_DB_Balls_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Teams_Location_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Teams_Location_Data As String = LireINI("INFO", "DB_Teams_Location_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Teams_Location_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Teams_Location_Data As String = LireINI("INFO", "DB_Teams_Location_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Teams_Location_Data), FileInfo_DB_Teams_Location_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Players_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Players_Data As String = LireINI("INFO", "DB_Players_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Players_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Players_Data As String = LireINI("INFO", "DB_Players_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Players_Data), FileInfo_DB_Players_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Nb_Players_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Nb_Players_Data As String = LireINI("INFO", "DB_Nb_Players_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Nb_Players_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Nb_Players_Data As String = LireINI("INFO", "DB_Nb_Players_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Nb_Players_Data), FileInfo_DB_Nb_Players_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Locked_Players_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Locked_Players_Data As String = LireINI("INFO", "DB_Locked_Players_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Locked_Players_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Locked_Players_Data As String = LireINI("INFO", "DB_Locked_Players_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Locked_Players_Data), FileInfo_DB_Locked_Players_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Boots_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Boots_Data As String = LireINI("INFO", "DB_Boots_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Boots_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Boots_Data As String = LireINI("INFO", "DB_Boots_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Boots_Data), FileInfo_DB_Boots_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Formations_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Formations_Data As String = LireINI("INFO", "DB_Formations_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Formations_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Formations_Data As String = LireINI("INFO", "DB_Formations_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Formations_Data), FileInfo_DB_Formations_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Teams_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Teams_Data As String = LireINI("INFO", "DB_Teams_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Teams_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Teams_Data As String = LireINI("INFO", "DB_Teams_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Teams_Data), FileInfo_DB_Teams_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Leagues_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Leagues_Data As String = LireINI("INFO", "DB_Leagues_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Leagues_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Leagues_Data As String = LireINI("INFO", "DB_Leagues_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Leagues_Data), FileInfo_DB_Leagues_Data, True)
                         End If
-                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Kits_Data", AppBackup & "\saveinfo.txt")) = FileBackup Then
-                            Dim FileInfo_DB_Kits_Data As String = LireINI("INFO", "DB_Kits_Data", AppBackup & "\saveinfo.txt")
+                        If System.IO.Path.GetFileName(LireINI("INFO", "DB_Kits_Data", AppBackup & "\SaveInfo.txt")) = FileBackup Then
+                            Dim FileInfo_DB_Kits_Data As String = LireINI("INFO", "DB_Kits_Data", AppBackup & "\SaveInfo.txt")
                             My.Computer.FileSystem.CopyFile(AppBackup & "\" & System.IO.Path.GetFileName(FileInfo_DB_Kits_Data), FileInfo_DB_Kits_Data, True)
                         End If
 

@@ -1063,6 +1063,7 @@ Partial Class Options
         'ListViewBackupContent
         '
         Me.ListViewBackupContent.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.FileName, Me.Repertoire, Me.ColumnHeader1})
+        Me.ListViewBackupContent.CheckBoxes = True
         Me.ListViewBackupContent.FullRowSelect = True
         Me.ListViewBackupContent.Location = New System.Drawing.Point(8, 20)
         Me.ListViewBackupContent.Size = New System.Drawing.Size(550, 252)
