@@ -512,10 +512,14 @@ Partial Public Class Options
         TextBoxCommentaire.Text = LireINI("INFO", "Commentary", PathLanguage)
     End Sub
 
+    ''' <summary>
+    ''' Keeps the language selected in the list (its Language column) as the editor's language and
+    ''' writes it to PEES.ini; Options selects it again at the next start.
+    ''' </summary>
     Private Sub BtnSaveLanguage_Click(sender As System.Object, e As System.EventArgs) Handles BtnSaveLanguage.Click
-
-
-
+        If ListViewLanguage.SelectedItems.Count = 0 Then Exit Sub
+        Parametres_Generaux.Language_Editor = ListViewLanguage.SelectedItems(0).SubItems(1).Text
+        Parametres_Generaux.Save_Parametres()
     End Sub
 
     ''' <summary>

@@ -91,6 +91,7 @@ Partial Public Class Options
                 ' Languages folder.
                 ListView.SubItems.Add(Name_File)
                 ListViewLanguage.Items.Add(ListView)
+                ListView.Selected = (ListView.SubItems(1).Text = Parametres_Generaux.Language_Editor)
             Next
 
 
