@@ -11,7 +11,7 @@ Public Class MainWindowTests
     ''' A plain option file as parts.md lays it out: the PNG length (72770) at 384, the checksum
     ''' block C after it with the section-3 length, versions and counts, and one player record.
     ''' </summary>
-    Private Shared Function Plain_OF_2014() As Byte()
+    Friend Shared Function Plain_OF_2014() As Byte()
         Dim P = New Byte(4727350 - 1) {}, C = 388 + 72770
         Buffer.BlockCopy(BitConverter.GetBytes(72770), 0, P, 384, 4)
         Buffer.BlockCopy(BitConverter.GetBytes(P.Length - C - 4), 0, P, C, 4)
@@ -66,26 +66,6 @@ Public Class MainWindowTests
         Assert.Equal(Expected.Skip(1).Take(48), Written.Skip(1).Take(48))
         Assert.Equal(ModuleBase.src, OptionsFileUtility.EditFile.decryptFile(Written))
         Assert.Equal("Saved Player", System.Text.Encoding.UTF8.GetString(ModuleBase.src, 73238 + &H2E, 12))
-        File.Delete(OF_Path)
-    End Sub
-
-    ''' <summary>
-    ''' Options checks the profile's option file (TestFiles): a PES 2014 file is found, and the file
-    ''' loaded in the editor (src) stays as it is.
-    ''' </summary>
-    <Fact>
-    Public Sub Options_checks_the_profile_option_file_and_leaves_the_loaded_one()
-        Dim OF_Path = Path.GetTempFileName()
-        File.WriteAllBytes(OF_Path, OptionsFileUtility.EditFile.encryptFile(Plain_OF_2014()))
-        Dim Loaded = New Byte(9) {}
-        ModuleBase.src = Loaded
-        Using Form As New Options()
-            Form.TextBoxPathOF1.Text = OF_Path
-            Form.TestFiles()
-            Assert.Contains("Option File found", Form.ListBoxFileExiste.Items.Cast(Of String)())
-        End Using
-        Assert.Same(Loaded, ModuleBase.src)
-        Assert.Equal(OF_Path, Parametres_Generaux.Path_OF)
         File.Delete(OF_Path)
     End Sub
 

@@ -1,0 +1,94 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Options > Configurations and Backups: the profile's option file is checked for its version
+''' without touching the loaded one, and a backup made there is restored from it.
+''' </summary>
+<Collection("Main window")>
+Public Class OptionsTests
+
+    ''' <summary>
+    ''' TestFiles (run by the "…" button and by Save) shows the DLC version of the profile's option
+    ''' file, read from its own version block; the loaded file keeps its DLC 2.00. A file that is no
+    ''' option file is refused and shows the version the program holds.
+    ''' </summary>
+    <Fact>
+    Public Sub Options_reads_the_profile_option_file_version_and_leaves_the_loaded_one()
+        Dim Plain = MainWindowTests.Plain_OF_2014(), OF_Path = Path.GetTempFileName(), Garbage = Path.GetTempFileName()
+        Buffer.BlockCopy(BitConverter.GetBytes(CShort(300)), 0, Plain, 388 + 72770 + 20, 2)
+        File.WriteAllBytes(OF_Path, OptionsFileUtility.EditFile.encryptFile(Plain))
+        File.WriteAllText(Garbage, "not an option file")
+        Dim Loaded = New Byte(9) {}
+        ModuleBase.src = Loaded
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
+        Parametres_2014.DLC_Version_OF2014 = "2.00"
+
+        Using Form As New Options()
+            Form.TextBoxPathOF1.Text = OF_Path
+            Form.TestFiles()
+            Assert.Contains("Option File found", Form.ListBoxFileExiste.Items.Cast(Of String)())
+            Assert.Equal("3.00", Form.TextBox_OF_Version.Text)
+
+            Assert.Null(Load_Option_File.Read_DLC_Version_OF2014_PC(Garbage))
+            Form.TextBoxPathOF1.Text = Garbage
+            Form.TestFiles()
+            Assert.Equal("2.00", Form.TextBox_OF_Version.Text)
+        End Using
+        Assert.Same(Loaded, ModuleBase.src)
+        Assert.Equal("2.00", Parametres_2014.DLC_Version_OF2014)
+        File.Delete(OF_Path)
+        File.Delete(Garbage)
+    End Sub
+
+    ''' <summary>
+    ''' Backups: Create copies the option file into a dated folder; once the file has changed,
+    ''' choosing that backup, checking the file in its content and Restore put it back.
+    ''' </summary>
+    <Fact>
+    Public Sub A_checked_file_of_a_backup_is_restored()
+        Dim PES_Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(PES_Folder)
+        Dim OF_Path = Path.Combine(PES_Folder, "data.dat")
+        File.WriteAllText(OF_Path, "before")
+        Parametres_Generaux.Path_PES = PES_Folder
+        Parametres_Generaux.Path_OF = OF_Path
+        Parametres_Generaux.Profil_Name = "Backup test"
+        ' Each step ends on a message box: answer it as the user would.
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Options AndAlso TypeOf f IsNot Main_2014_Form).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Try
+            Using Form As New Options()
+                ' Showing the form makes the list's handle; its selection needs one.
+                Assert.NotEqual(IntPtr.Zero, Form.ListViewBackup.Handle)
+                Form.ComboBoxProfilesBackup.Items.Add("Backup test")
+                Form.ComboBoxProfilesBackup.SelectedIndex = 0
+                Form.CheckBoxbackup_OF.Checked = True
+                Click(Form.BtnCreateBackup)
+                File.WriteAllText(OF_Path, "after")
+
+                Form.ListViewBackup.Items(0).Selected = True
+                Click(Form.ListViewBackup)
+                ' The rows offer check boxes, and the user checks the file's row.
+                Assert.True(Form.ListViewBackupContent.CheckBoxes)
+                Form.ListViewBackupContent.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "data.dat").Checked = True
+                Click(Form.BtnRestoreBackup)
+            End Using
+        Finally
+            Answer.Dispose()
+        End Try
+        Assert.Equal("before", File.ReadAllText(OF_Path))
+        Directory.Delete(PES_Folder, True)
+    End Sub
+
+    ''' <summary>A click on the control, as the user's raises it.</summary>
+    Private Shared Sub Click(Target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+End Class
