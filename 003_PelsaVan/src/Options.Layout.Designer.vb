@@ -1001,6 +1001,7 @@ Partial Class Options
         '
         Me.ListViewLanguage.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.Flag, Me.Language, Me.Version, Me.Auteur, Me.Fichier})
         Me.ListViewLanguage.FullRowSelect = True
+        Me.ListViewLanguage.HideSelection = False
         Me.ListViewLanguage.Location = New System.Drawing.Point(8, 20)
         Me.ListViewLanguage.Size = New System.Drawing.Size(544, 230)
         Me.ListViewLanguage.SmallImageList = Me.ImageListLanguage
