@@ -1860,7 +1860,7 @@ Module Parametres_Generaux
     Public Path_Leagues_Manager_cfg As String = Application.StartupPath + "\cfg\PES2013_Leagues_Manager.cfg"
     Public Path_Nationalities_Groups_cfg As String = Application.StartupPath + "\cfg\PES2013_Nationalities_Groups.cfg"
     Public Path_ID_Teams_cfg As String = Application.StartupPath + "\cfg\PES2014_Teams.cfg"
-    Public Path_Chants_cfg As String = Application.StartupPath + "\cfg\PES2013_Pattern_Chants.cfg"
+    Public Path_Chants_cfg As String = Application.StartupPath + "\cfg\PES2013\PES2013_Pattern_Chants.cfg"
     Public Path_ID_Teams_DLC_6_cfg As String = Application.StartupPath + "\cfg\PES2013_Teams_DLC_6.cfg"
     Public Path_Logos_DLC_6_cfg As String = Application.StartupPath + "\cfg\PES2013_Logos_DLC_6.cfg"
     Public Path_Konami_Players_DB As String = Application.StartupPath & "\Ressources\DB\Konami_Players_DB.csv"
