@@ -85,11 +85,11 @@ Partial Public Class Players_2014_Form
         Club = Main_Form.Table_Players_2014.Rows(indexbase)("Team")
 
 
-        ' Club is used as a row position in Table_Teams_2013, not as a team ID. A negative value
-        ' means no club, and the Club line is then printed empty. ToString turns a null Teamname1
-        ' into an empty name rather than an error.
+        ' Club is the team's Order_Base, looked up in Table_Teams_2014. A negative value means no
+        ' club, and the Club line is then printed empty. ToString turns a null Teamname1 into an
+        ' empty name rather than an error.
         If Club >= 0 Then
-            Ligue = Main_Form.Table_Teams_2013.Rows(Club)("Teamname1").ToString
+            Ligue = Main_Form.Table_Teams_2014.Rows(Find_IndexTeam_With_Order_Base(Club))("Teamname1").ToString
         Else
             Ligue = ""
         End If
@@ -126,50 +126,49 @@ Partial Public Class Players_2014_Form
                 ' Registered_Position is printed as read. Inside this case it always equals the
                 ' case label.
                 Pos = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                ' Each flag is compared with True. The cell must hold a Boolean, or a value that
-                ' converts to one, for the comparison to succeed.
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                ' Each position holds its grade A, B or C: A and B are positions the player plays.
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     ' Left empty on purpose, because GK is already shown in Pos. The same pattern
                     ' appears in every case for its own position.
                     gk_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
 
@@ -177,581 +176,581 @@ Partial Public Class Players_2014_Form
             ' they leave empty.
             Case "SW"
                 Pos = "[color=blue]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
 
             Case "CB"
                 Pos = "[color=blue]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "LB"
                 Pos = "[color=blue]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "RB"
                 Pos = "[color=blue]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             ' Midfield cases (DMF to AMF) print Pos in green. Otherwise they follow the defender
             ' pattern.
             Case "DMF"
                 Pos = "[color=green]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
 
             Case "CMF"
                 Pos = "[color=green]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "LMF"
                 Pos = "[color=green]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "RMF"
                 Pos = "[color=green]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
 
             Case "AMF"
                 Pos = "[color=green]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             ' Forward cases (LWF, RWF, SS, CF) print Pos in red.
             Case "LWF"
                 Pos = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
 
             Case "RWF"
                 Pos = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "SS"
                 Pos = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ", [color=red]CF[/color]"
                 End If
             Case "CF"
                 Pos = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(indexbase)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("GK").ToString Like "[AB]" Then
                     gk_txt = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SW").ToString Like "[AB]" Then
                     sw_txt = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CB").ToString Like "[AB]" Then
                     cb_txt = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LB").ToString Like "[AB]" Then
                     lb_txt = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RB").ToString Like "[AB]" Then
                     rb_txt = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("DMF").ToString Like "[AB]" Then
                     dmf_txt = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CMF").ToString Like "[AB]" Then
                     cmf_txt = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LMF").ToString Like "[AB]" Then
                     lmf_txt = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RMF").ToString Like "[AB]" Then
                     rmf_txt = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("AMF").ToString Like "[AB]" Then
                     amf_txt = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("LWF").ToString Like "[AB]" Then
                     lwf_txt = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("RWF").ToString Like "[AB]" Then
                     rwf_txt = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("SS").ToString Like "[AB]" Then
                     ss_txt = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(indexbase)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(indexbase)("CF").ToString Like "[AB]" Then
                     cf_txt = ""
                 End If
 
@@ -768,7 +767,7 @@ Partial Public Class Players_2014_Form
 
         ' PiedFort must read exactly "Left" or "Right". Any other value, an empty cell included,
         ' leaves the Foot line empty.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("PiedFort")
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Stronger_Foot")
 
             Case "Left"
                 PiedFaible = "L"
@@ -780,8 +779,9 @@ Partial Public Class Players_2014_Form
         ' Starts empty for the same reason, for Coteprefere.
         PiedOptimum_ = ""
 
-        ' Coteprefere maps to L, R or B. Any other value leaves the Side line empty.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Coteprefere")
+        ' Coteprefere maps to L, R or B. Any other value, or none (the 2014 option file has no
+        ' favoured side), leaves the Side line empty.
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Coteprefere").ToString
 
             Case "Left"
                 PiedOptimum_ = "L"
@@ -791,13 +791,13 @@ Partial Public Class Players_2014_Form
                 PiedOptimum_ = "B"
         End Select
         ' A new view is built on every click, so it reflects the nationality table as it is now.
-        dv = New DataView(Main_Form.Table_Nationalites_2013)
+        dv = New DataView(Main_Form.Table_Nationalites_2014)
         ' DataView.Find searches only the sort key and raises an error when no sort is set.
         ' Setting Sort to "ID" here is what lets the next line look up a nationality by its ID.
         dv.Sort = "ID"
 
         ' Find returns -1 when no row has the given ID. Every player's Nationality must therefore
-        ' exist in the ID column of Table_Nationalites_2013 for dv(position) to succeed.
+        ' exist in the ID column of Table_Nationalites_2014 for dv(position) to succeed.
         position = dv.Find(Main_Form.Table_Players_2014.Rows(indexbase)("Nationality"))
         Dim nat_txt As String
         ' The two columns from the matched nationality row are joined with one space and printed
@@ -814,16 +814,16 @@ Partial Public Class Players_2014_Form
         ' Only the values 1, 2 and 3 are printed: 3 in red, 2 in orange, 1 with no colour. There
         ' is no Case Else, so any other value leaves the Injury Tolerance line blank between its
         ' bold tags.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("FrequenceBlessure")
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Injury_Resistance")
 
             Case 3
                 ' The value between the colour tags is the raw column value, turned into text by
                 ' concatenation.
-                Frequence_Blessure = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("FrequenceBlessure") & "[/color]"
+                Frequence_Blessure = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Injury_Resistance") & "[/color]"
             Case 2
-                Frequence_Blessure = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("FrequenceBlessure") & "[/color]"
+                Frequence_Blessure = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Injury_Resistance") & "[/color]"
             Case 1
-                Frequence_Blessure = Main_Form.Table_Players_2014.Rows(indexbase)("FrequenceBlessure")
+                Frequence_Blessure = Main_Form.Table_Players_2014.Rows(indexbase)("Injury_Resistance")
 
         End Select
 
@@ -831,15 +831,15 @@ Partial Public Class Players_2014_Form
         Endurance = ""
         ' Unlike the injury value, every Endurance value is printed: 8 in red, 7 in orange, 6 in
         ' yellow, anything else with no colour. The result appears on the Form line.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Endurance")
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Form")
             Case 8
-                Endurance = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Endurance") & "[/color]"
+                Endurance = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Form") & "[/color]"
             Case 7
-                Endurance = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Endurance") & "[/color]"
+                Endurance = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Form") & "[/color]"
             Case 6
-                Endurance = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("Endurance") & "[/color]"
+                Endurance = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("Form") & "[/color]"
             Case Else
-                Endurance = Main_Form.Table_Players_2014.Rows(indexbase)("Endurance")
+                Endurance = Main_Form.Table_Players_2014.Rows(indexbase)("Form")
         End Select
 
         Dim Pr_WeakFoot As String
@@ -848,45 +848,45 @@ Partial Public Class Players_2014_Form
         Pr_WeakFoot = ""
         ' Same colour scale as Endurance: 8 red, 7 orange, 6 yellow, other values with no colour.
         ' The result is printed as Weak Foot Accuracy.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("PrPiedFaible")
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy")
             Case 8
-                Pr_WeakFoot = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("PrPiedFaible") & "[/color]"
+                Pr_WeakFoot = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy") & "[/color]"
             Case 7
-                Pr_WeakFoot = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("PrPiedFaible") & "[/color]"
+                Pr_WeakFoot = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy") & "[/color]"
             Case 6
-                Pr_WeakFoot = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("PrPiedFaible") & "[/color]"
+                Pr_WeakFoot = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy") & "[/color]"
             Case Else
-                Pr_WeakFoot = Main_Form.Table_Players_2014.Rows(indexbase)("PrPiedFaible")
+                Pr_WeakFoot = Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy")
         End Select
 
 
         Fr_WeakFoot = ""
         ' Same scale again, printed as Weak Foot Frequency.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("FrPiedFaible")
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage")
             Case 8
-                Fr_WeakFoot = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("FrPiedFaible") & "[/color]"
+                Fr_WeakFoot = "[color=red]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage") & "[/color]"
             Case 7
-                Fr_WeakFoot = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("FrPiedFaible") & "[/color]"
+                Fr_WeakFoot = "[color=orange]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage") & "[/color]"
             Case 6
-                Fr_WeakFoot = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("FrPiedFaible") & "[/color]"
+                Fr_WeakFoot = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage") & "[/color]"
             Case Else
-                Fr_WeakFoot = Main_Form.Table_Players_2014.Rows(indexbase)("FrPiedFaible")
+                Fr_WeakFoot = Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage")
         End Select
 
         Attack = ""
         ' Five levels fold into three labels: 0 and 1 give OFF, 2 gives BAL, 3 and 4 give DEF. Any
-        ' other value leaves Attack empty.
-        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Attack_Level")
+        ' other value, or none (the 2014 option file has no level), leaves Attack empty.
+        Select Case Main_Form.Table_Players_2014.Rows(indexbase)("Attack_Level").ToString
 
-            Case 0
+            Case "0"
                 Attack = "OFF"
-            Case 1
+            Case "1"
                 Attack = "OFF"
-            Case 2
+            Case "2"
                 Attack = "BAL"
-            Case 3
+            Case "3"
                 Attack = "DEF"
-            Case 4
+            Case "4"
                 Attack = "DEF"
         End Select
         Dim player_info_txt As String
@@ -897,7 +897,7 @@ Partial Public Class Players_2014_Form
         ' strings built above, which already carry their own colour tags.
         player_info_txt = "Club: [b]" & Ligue & "[/b]" & vbNewLine &
         "Name: [b]" & Main_Form.Table_Players_2014.Rows(indexbase)("Name") & "[/b]" & vbNewLine &
-        "Shirt Name: [b]" & Main_Form.Table_Players_2014.Rows(indexbase)("NomDos") & "[/b]" & vbNewLine &
+        "Shirt Name: [b]" & Main_Form.Table_Players_2014.Rows(indexbase)("Shirt_Name") & "[/b]" & vbNewLine &
         "Number: [b]" & Main_Form.Table_Players_2014.Rows(indexbase)("NumeroClub") & "[/b]" & vbNewLine &
         "Positions: [b]" & position_txt & "[/b]" & vbNewLine & vbNewLine &
         "Nationality: [b]" & nat_txt & "[/b]" & vbNewLine &
@@ -921,7 +921,7 @@ Partial Public Class Players_2014_Form
          "Ball Control: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Injury_Resistance")) & vbNewLine &
          "Weak Foot Accuracy: [b]" & Pr_WeakFoot & "[/b]" & vbNewLine &
          "Weak Foot Frequency: [b]" & Fr_WeakFoot & "[/b]" & vbNewLine &
-         "Goal Keeping Skills: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("TechniqueGardien")) & vbNewLine &
+         "Goal Keeping Skills: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Goalkeeping")) & vbNewLine &
          "[color=red]SPEED[/color]" & vbNewLine &
          "Response: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Place_Kicking")) & vbNewLine &
          "Explosive Power: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Controlled_Spin")) & vbNewLine &
@@ -937,19 +937,15 @@ Partial Public Class Players_2014_Form
          "Atk Awareness: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Usage")) & vbNewLine &
          "Def Awareness: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Finishing")) & vbNewLine &
          "Form: [b]" & Endurance & "[/b]" & vbNewLine &
-         "Tenacity: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy")) & vbNewLine &
-         "Teamwork: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Jeud'equipe")) & vbNewLine & vbNewLine &
+         "Tenacity: " & Color_Value(Main_Form.Table_Players_2014.Rows(indexbase)("Weak_Foot_Accuracy")) & vbNewLine & vbNewLine &
           "[b][u]PLAYER INDEX CARDS:[/b][/u]" & vbNewLine
 
 
-        ' Card lines are appended in a fixed order, P01 to P18 and then S01 to S26, one line for
+        ' Card lines are appended in a fixed order, P02 to P18 and then S04 to S13, one line for
         ' each flag that is True. A player with no flag set gets only the header. As with the
         ' ratings, the printed card name and the column tested are paired line by line; for
         ' example, P02 "Anchor Man" tests the Trickster column. Moving or renaming a line must
         ' keep its pair.
-        If Main_Form.Table_Players_2014.Rows(indexbase)("P01") = True Then
-            player_info_txt = player_info_txt & "[color=orange][b]P01[/b][/color] - Classic n°10" & vbNewLine
-        End If
 
         ' Only a True flag adds a line. A False flag adds nothing, not even an empty line.
         If Main_Form.Table_Players_2014.Rows(indexbase)("Trickster") = True Then
@@ -1022,17 +1018,8 @@ Partial Public Class Players_2014_Form
 
         ' From here on the codes are S-codes, printed in green instead of orange. Readers see only
         ' the code and the name, never the column tested.
-        If Main_Form.Table_Players_2014.Rows(indexbase)("Passesanscontrole") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S01[/b][/color] - One Touch Play" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("Exterieur") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S02[/b][/color] - Outside Curve" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("ToucheLongue") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S03[/b][/color] - Long Throw" & vbNewLine
-        End If
 
         If Main_Form.Table_Players_2014.Rows(indexbase)("Weighted_Pass") = True Then
             player_info_txt = player_info_txt & "[color=green][b]S04[/b][/color] - Super-Sub" & vbNewLine
@@ -1074,56 +1061,17 @@ Partial Public Class Players_2014_Form
             player_info_txt = player_info_txt & "[color=green][b]S13[/b][/color] - Step On Skills" & vbNewLine
         End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S14") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S14[/b][/color] - Deft Touch Skills" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S15") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S15[/b][/color] - Knuckle Shot" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S16") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S16[/b][/color] - Jumping Volley" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S17") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S17[/b][/color] - Scissor Kick" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S18") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S18[/b][/color] - Heel Flick" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S19") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S19[/b][/color] - Weighted Pass" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S20") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S20[/b][/color] - Double Touch" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S21") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S21[/b][/color] - Run Around" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S22") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S22[/b][/color] - Sombrero" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S23") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S23[/b][/color] - 180 Drag" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S24") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S24[/b][/color] - Lunging Tackle" & vbNewLine
-        End If
 
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S25") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S25[/b][/color] - Diving Header" & vbNewLine
-        End If
-        If Main_Form.Table_Players_2014.Rows(indexbase)("S26") = True Then
-            player_info_txt = player_info_txt & "[color=green][b]S26[/b][/color] - GK Long Throw" & vbNewLine
-        End If
         player_info_txt = player_info_txt & vbNewLine & "[b][u]SPECIAL ABILITIES:[/b][/u]" & vbNewLine & vbNewLine
         player_info_txt = player_info_txt & vbNewLine & "[b][u]MOTION STYLE:[/b][/u]" & vbNewLine & vbNewLine
 

@@ -83,17 +83,15 @@ Partial Public Class Players_2014_Form
                 End If
         End Select
 
-        ' Team holds a row number in Table_Teams_2013. It is not looked up by key, so the team
-        ' table's row order must stay aligned with the stored team numbers.
+        ' Team holds the team's Order_Base, looked up in Table_Teams_2014.
         NumeroEquipe = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Team")
 
         Dim EquipeFaite As String
         ' A negative team number means the player has no team. It gives an empty name instead of
         ' indexing the team table with a negative row.
         If NumeroEquipe >= 0 Then
-            ' The team name is taken from the Teamname1 column of the row at the player's team
-            ' number.
-            EquipeFaite = Main_Form.Table_Teams_2013.Rows(NumeroEquipe)("Teamname1").ToString()
+            ' The team name is taken from the Teamname1 column of the player's team.
+            EquipeFaite = Main_Form.Table_Teams_2014.Rows(Find_IndexTeam_With_Order_Base(NumeroEquipe))("Teamname1").ToString()
         Else
             EquipeFaite = ""
         End If
@@ -121,52 +119,52 @@ Partial Public Class Players_2014_Form
         ' Colours follow the line of the pitch: orange for GK, blue for SW, CB, LB and RB, green
         ' for DMF, CMF, LMF, RMF and AMF, and red for LWF, RWF, SS and CF. Each case writes the
         ' registered position in its colour and blanks that position's own flag, so it is not
-        ' listed a second time after the asterisk.
+        ' listed a second time after the asterisk. A position graded A or B is one the player plays.
         Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position")
             ' In the GK case TP01 stays empty even when the GK flag is set, because GK is already
             ' shown as the registered position.
             Case Is = "GK"
                 ChaineChaine = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -174,46 +172,46 @@ Partial Public Class Players_2014_Form
             ' extra positions.
             Case Is = "SW"
                 ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -221,46 +219,46 @@ Partial Public Class Players_2014_Form
             ' colours.
             Case Is = "CB"
                 ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -268,92 +266,92 @@ Partial Public Class Players_2014_Form
             ' In the LB case TP05 is blanked.
             Case Is = "LB"
                 ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the RB case TP06 is blanked.
             Case Is = "RB"
                 ChaineChaine = "[color=blue]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -361,230 +359,230 @@ Partial Public Class Players_2014_Form
             ' position is written in green.
             Case Is = "DMF"
                 ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the CMF case TP08 is blanked.
             Case Is = "CMF"
                 ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the LMF case TP09 is blanked.
             Case Is = "LMF"
                 ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the RMF case TP10 is blanked.
             Case Is = "RMF"
                 ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the AMF case TP11 is blanked.
             Case Is = "AMF"
                 ChaineChaine = "[color=green]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -592,92 +590,92 @@ Partial Public Class Players_2014_Form
             ' position is written in red.
             Case Is = "LWF"
                 ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the RWF case TP13 is blanked.
             Case Is = "RWF"
                 ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
@@ -685,92 +683,92 @@ Partial Public Class Players_2014_Form
             ' In the SS case TP14 is blanked.
             Case Is = "SS"
                 ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ""
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ", [color=red]CF[/color]"
                 End If
 
             ' In the CF case TP15 is blanked.
             Case Is = "CF"
                 ChaineChaine = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Registered_Position") & "[/color]"
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("GK").ToString Like "[AB]" Then
                     TP01 = ", [color=orange]GK[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SW").ToString Like "[AB]" Then
                     TP02 = ", [color=blue]SW[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CB").ToString Like "[AB]" Then
                     TP04 = ", [color=blue]CB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LB").ToString Like "[AB]" Then
                     TP05 = ", [color=blue]LB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RB").ToString Like "[AB]" Then
                     TP06 = ", [color=blue]RB[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("DMF").ToString Like "[AB]" Then
                     TP07 = ", [color=green]DMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CMF").ToString Like "[AB]" Then
                     TP08 = ", [color=green]CMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LMF").ToString Like "[AB]" Then
                     TP09 = ", [color=green]LMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RMF").ToString Like "[AB]" Then
                     TP10 = ", [color=green]RMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("AMF").ToString Like "[AB]" Then
                     TP11 = ", [color=green]AMF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("LWF").ToString Like "[AB]" Then
                     TP12 = ", [color=red]LWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("RWF").ToString Like "[AB]" Then
                     TP13 = ", [color=red]RWF[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("SS").ToString Like "[AB]" Then
                     TP14 = ", [color=red]SS[/color]"
                 End If
-                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF") = True Then
+                If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("CF").ToString Like "[AB]" Then
                     TP15 = ""
                 End If
 
@@ -787,7 +785,7 @@ Partial Public Class Players_2014_Form
 
         ' Only "Left" and "Right" are mapped, to L and R. Any other stored value leaves the Foot
         ' line empty.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PiedFort")
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Stronger_Foot")
             Case Is = "Left"
                 ChainePieds = "L"
             Case Is = "Right"
@@ -797,8 +795,8 @@ Partial Public Class Players_2014_Form
         PieddEquipe = ""
 
         ' Side accepts "Left", "Right" and "Both", giving L, R or B. Any other value leaves the
-        ' Side line empty.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Coteprefere")
+        ' Side line empty, as does none (the 2014 option file has no favoured side).
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Coteprefere").ToString
             Case Is = "Left"
                 PieddEquipe = "L"
             Case Is = "Right"
@@ -810,13 +808,13 @@ Partial Public Class Players_2014_Form
         Dim combien As Integer
         Dim Nationalite As String
 
-        dtw = New DataView(Main_Form.Table_Nationalites_2013)
+        dtw = New DataView(Main_Form.Table_Nationalites_2014)
         ' Find searches only the sort key, so the sort must be "ID" for the Nationality value
         ' below to match the nationality ID.
         dtw.Sort = "ID"
         ' DataView.Find returns -1 when no row has this ID. The index is used directly on the next
         ' line, so every Nationality value in the player table must exist in
-        ' Table_Nationalites_2013.
+        ' Table_Nationalites_2014.
         combien = dtw.Find(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Nationality"))
         ' The nationality text is the name and the flag code joined by one space, for example
         ' "France" plus a space plus the flag code.
@@ -832,18 +830,18 @@ Partial Public Class Players_2014_Form
 
         ' Injury frequency 3 is shown in red and 2 in orange, while 1 is shown as a plain number.
         ' Any other value leaves T empty, so the Injury Tolerance line shows only empty bold tags.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure")
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance")
 
             Case Is = 3
                 ' The raw number is wrapped in colour tags and the tags are not stripped later, so
                 ' the forum renders the colour.
-                T = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure") & "[/color]"
+                T = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance") & "[/color]"
 
             Case Is = 2
-                T = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure") & "[/color]"
+                T = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance") & "[/color]"
 
             Case Is = 1
-                T = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrequenceBlessure")
+                T = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance")
 
         End Select
 
@@ -852,21 +850,21 @@ Partial Public Class Players_2014_Form
         ' Endurance 8 is shown in red, 7 in orange and 6 in yellow. Every other value, including
         ' values below 6, is written as a plain number. The result is printed on the "Form" line
         ' further down.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance")
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form")
 
             Case Is = 8
-                ChaineFaibles = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+                ChaineFaibles = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form") & "[/color]"
 
             Case Is = 7
-                ChaineFaibles = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+                ChaineFaibles = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form") & "[/color]"
 
             Case Is = 6
-                ChaineFaibles = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance") & "[/color]"
+                ChaineFaibles = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form") & "[/color]"
 
             Case Else
                 ' The Else branch also covers values above 8, which are shown uncoloured like low
                 ' values.
-                ChaineFaibles = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Endurance")
+                ChaineFaibles = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Form")
         End Select
 
 
@@ -874,30 +872,30 @@ Partial Public Class Players_2014_Form
 
         ' Weak foot accuracy uses the same 8 red, 7 orange and 6 yellow scale as endurance. Any
         ' other value is shown uncoloured.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible")
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy")
             Case Is = 8
-                TP38 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+                TP38 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy") & "[/color]"
             Case Is = 7
-                TP38 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+                TP38 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy") & "[/color]"
             Case Is = 6
-                TP38 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible") & "[/color]"
+                TP38 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy") & "[/color]"
             Case Else
-                TP38 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("PrPiedFaible")
+                TP38 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy")
         End Select
 
         TP39 = ""
 
         ' Weak foot frequency uses the same 8, 7 and 6 colour scale. Any other value is shown
         ' uncoloured.
-        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible")
+        Select Case Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage")
             Case Is = 8
-                TP39 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+                TP39 = "[color=red]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage") & "[/color]"
             Case Is = 7
-                TP39 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+                TP39 = "[color=orange]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage") & "[/color]"
             Case Is = 6
-                TP39 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible") & "[/color]"
+                TP39 = "[color=yellow]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage") & "[/color]"
             Case Else
-                TP39 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("FrPiedFaible")
+                TP39 = Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Usage")
         End Select
 
         ' This builds the whole export as forum BBCode, with [b], [u], [i] and [color=...] tags
@@ -905,7 +903,7 @@ Partial Public Class Players_2014_Form
         ' fixed text paired with the column named beside it. The label text alone decides what the
         ' reader sees, so moving a line changes both the label and the value it shows.
         TP40 = "Name: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Name") & "[/b]" _
-        & vbNewLine & "Shirt Name: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("NomDos") & "[/b]" _
+        & vbNewLine & "Shirt Name: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Shirt_Name") & "[/b]" _
         & vbNewLine & "Shirt Number: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("NumeroClub") & "[/b]" _
         & vbNewLine & "Nationality: [b]" & Nationalite & "[/b]" _
         & vbNewLine & "Height: [b]" & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Height") & " cm" & "[/b]" _
@@ -927,7 +925,7 @@ Partial Public Class Players_2014_Form
         & vbNewLine & "Place Kicking: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Saving")) _
         & vbNewLine & "Swerve: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Tenacity")) _
         & vbNewLine & "Ball Control: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Injury_Resistance")) _
-        & vbNewLine & "Goal Keeping Skills: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("TechniqueGardien")) _
+        & vbNewLine & "Goal Keeping Skills: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Goalkeeping")) _
         & vbNewLine & "Weak Foot Accuracy: [b]" & TP38 & "[/b]" _
         & vbNewLine & "Weak Foot Frequency: [b]" & TP39 & "[/b]" _
         & vbNewLine & "[b][u][i]SPEED[/i][/u][/b]" _
@@ -946,17 +944,8 @@ Partial Public Class Players_2014_Form
         & vbNewLine & "Defence Awareness: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Finishing")) _
         & vbNewLine & "Form: [b]" & ChaineFaibles & "[/b]" _
         & vbNewLine & "Tenacity: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weak_Foot_Accuracy")) _
-        & vbNewLine & "Teamwork: " & Color_Value(Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Jeud'equipe")) _
         & vbNewLine & vbNewLine & "[b][u][i]PLAYER INDEX CARDS:[/i][/u][/b]" & vbNewLine
 
-        ' Si le joueur a la P01
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("P01") = True Then
-            ' Card lines are appended only for flags set to True, in the fixed order P01 to P18
-            ' and then S01 to S26. The code and name printed come from the literal text, not from
-            ' the column name tested above. A player with no cards gets only the heading followed
-            ' by a blank line.
-            TP40 = TP40 & "[color=orange][b]P01[/b][/color] - Classic n°10" & vbNewLine
-        End If
         ' Si le joueur a la P02
         If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Trickster") = True Then
             ' The printed "P02 - Anchor Man" text is tied to the Trickster column. Changing either
@@ -1032,19 +1021,6 @@ Partial Public Class Players_2014_Form
             TP40 = TP40 & "[color=orange][b]P18[/b][/color] - Track Back" & vbNewLine
         End If
 
-        ' Si le joueur a la S01
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Passesanscontrole") = True Then
-            ' S cards are coloured green to set them apart from the orange P cards.
-            TP40 = TP40 & "[color=green][b]S01[/b][/color] - One Touch Play" & vbNewLine
-        End If
-        ' Si le joueur a la S02
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Exterieur") = True Then
-            TP40 = TP40 & "[color=green][b]S02[/b][/color] - Outside Curve" & vbNewLine
-        End If
-        ' Si le joueur a la S03
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("ToucheLongue") = True Then
-            TP40 = TP40 & "[color=green][b]S03[/b][/color] - Long Throw" & vbNewLine
-        End If
         ' Si le joueur a la S04
         If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Weighted_Pass") = True Then
             ' The printed "S04 - Super-Sub" text is tied to the Weighted_Pass column.
@@ -1087,59 +1063,6 @@ Partial Public Class Players_2014_Form
         If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("Super_Sub") = True Then
             ' The printed "S13 - Step On Skills" text is tied to the Super_Sub column.
             TP40 = TP40 & "[color=green][b]S13[/b][/color] - Step On Skills" & vbNewLine
-        End If
-        ' Si le joueur a la S14
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S14") = True Then
-            ' From S14 to S26 the column names match the printed card codes one to one.
-            TP40 = TP40 & "[color=green][b]S14[/b][/color] - Deft Touch Skills" & vbNewLine
-        End If
-        ' Si le joueur a la S15
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S15") = True Then
-            TP40 = TP40 & "[color=green][b]S15[/b][/color] - Knuckle Shot" & vbNewLine
-        End If
-        ' Si le joueur a la S16
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S16") = True Then
-            TP40 = TP40 & "[color=green][b]S16[/b][/color] - Jumping Volley" & vbNewLine
-        End If
-        ' Si le joueur a la S17
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S17") = True Then
-            TP40 = TP40 & "[color=green][b]S17[/b][/color] - Scissor Kick" & vbNewLine
-        End If
-        ' Si le joueur a la S18
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S18") = True Then
-            TP40 = TP40 & "[color=green][b]S18[/b][/color] - Heel Flick" & vbNewLine
-        End If
-        ' Si le joueur a la S19
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S19") = True Then
-            TP40 = TP40 & "[color=green][b]S19[/b][/color] - Weighted Pass" & vbNewLine
-        End If
-        ' Si le joueur a la S20
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S20") = True Then
-            TP40 = TP40 & "[color=green][b]S20[/b][/color] - Double Touch" & vbNewLine
-        End If
-        ' Si le joueur a la S21
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S21") = True Then
-            TP40 = TP40 & "[color=green][b]S21[/b][/color] - Run Around" & vbNewLine
-        End If
-        ' Si le joueur a la S22
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S22") = True Then
-            TP40 = TP40 & "[color=green][b]S22[/b][/color] - Sombrero" & vbNewLine
-        End If
-        ' Si le joueur a la S23
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S23") = True Then
-            TP40 = TP40 & "[color=green][b]S23[/b][/color] - 180 Drag" & vbNewLine
-        End If
-        ' Si le joueur a la S24
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S24") = True Then
-            TP40 = TP40 & "[color=green][b]S24[/b][/color] - Lunging Tackle" & vbNewLine
-        End If
-        ' Si le joueur a la S25
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S25") = True Then
-            TP40 = TP40 & "[color=green][b]S25[/b][/color] - Diving Header" & vbNewLine
-        End If
-        ' Si le joueur a la S26
-        If Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("S26") = True Then
-            TP40 = TP40 & "[color=green][b]S26[/b][/color] - GK Long Throw" & vbNewLine
         End If
 
 

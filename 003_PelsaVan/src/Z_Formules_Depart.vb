@@ -508,29 +508,29 @@ Private Nb_Blocks_un1 As Integer
     End Sub
     Sub Export_Callnames(ByVal Name As String)
         ' The file is named from the prefix, the Name argument and the suffix, for example
-        ' "French" gives PES2013_French_Callnames.cfg.
-        Dim DataBallsStream As New StreamWriter("PES2013_" & Name & "_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        ' "French" gives PES2014_French_Callnames.cfg.
+        Dim DataBallsStream As New StreamWriter("PES2014_" & Name & "_Callnames.cfg", False, System.Text.Encoding.UTF8)
 
 
-        For K = 0 To Main_Form.Table_Callnames_2013.Rows.Count - 1
+        For K = 0 To Main_Form.Table_Callnames_2014.Rows.Count - 1
 
             ' Write(Object) writes the cell's text, and a DBNull cell writes nothing, leaving an
             ' empty field.
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("ID"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("ID"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Callname"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Callname"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot1"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot1"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot2"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot2"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot3"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot3"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot4"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot4"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.Write(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot5"))
+            DataBallsStream.Write(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot5"))
             DataBallsStream.Write(CsvSeparator)
-            DataBallsStream.WriteLine(Main_Form.Table_Callnames_2013.Rows(K).Item("Slot6"))
+            DataBallsStream.WriteLine(Main_Form.Table_Callnames_2014.Rows(K).Item("Slot6"))
 
         Next
 

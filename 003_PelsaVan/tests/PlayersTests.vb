@@ -15,7 +15,7 @@ Public Class PlayersTests
     ''' A plain option file with two players (the second with ID Player_ID, its bytes other than the
     ''' names filled), one team (Team_ID, its name record blank) and its roster: Player_ID in Slot, shirt Number.
     ''' </summary>
-    Private Shared Function Small_OF() As Byte()
+    Friend Shared Function Small_OF() As Byte()
         Dim P(4727349) As Byte
         Dim C As Integer = 388 + 72770
         BitConverter.GetBytes(72770).CopyTo(P, 384)
