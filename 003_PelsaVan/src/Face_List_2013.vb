@@ -5,15 +5,43 @@ Public Class Face_List_2013
     ''' </summary>
     Private SI As Integer
 
+    ''' <summary>
+    ''' The row of Table_Players_2014 that the Players window relinks; Nothing when the 2013
+    ''' importer opened the list.
+    ''' </summary>
+    Public Player_2014 As DataRow
+
+    ''' <summary>
+    ''' The faces listed: Table_Faces for 2013, the 2014 faces for the Players window.
+    ''' </summary>
+    Private Faces As DataTable
+
     Private Sub FaceRelink_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "PEES 2013 | Faces/Hairs Relink " & Faces_Relink_Version
 
         ' The face table must be filled before it is displayed, and the list must be filled before
         ' a face item can be selected below.
-        Update_Faces_List()     'On met à jour la table des faces
+        If Player_2014 Is Nothing Then
+            Faces = Main_Form.Table_Faces
+            Update_Faces_List()     'On met à jour la table des faces
+        Else
+            Update_Faces_List_2014()
+        End If
         AfficherAllListFace()   'On affiche tout
         FreeFaceSlot()          'On regarde combien de slot de faces sont libres
         FreeHairSlot()          'On regarde combien de slot de cheveux sont libres
+
+        If Player_2014 IsNot Nothing Then
+            Me.GroupControl1.Text = Player_2014("Name").ToString
+            ' The player's linked face is selected and shown.
+            For Each Item As ListViewItem In ListViewFaces.Items
+                If Player_2014("LinkingFace").Equals(True) AndAlso Item.SubItems(1).Text = Player_2014("FaceSlot").ToString Then
+                    Item.Selected = True
+                    ListViewFaces.TopItem = Item
+                End If
+            Next
+            Exit Sub
+        End If
 
         Dim selectedIndex, joueurSelectionne As Integer
 
@@ -202,14 +230,37 @@ Public Class Face_List_2013
 
     End Sub
 
+    ''' <summary>
+    ''' Lists the 2014 faces (Table_Real_Faces_2014) as Table_Faces lists the 2013 slots: each face
+    ''' by its ID, with the player of Table_Players_2014 whose face or hair is linked to it, or "-".
+    ''' </summary>
+    Private Sub Update_Faces_List_2014()
+        Faces = Main_Form.Table_Faces.Clone()
+        For Each Face As DataRow In Main_Form.Table_Real_Faces_2014.Rows
+            Dim Face_Players = Main_Form.Table_Players_2014.Select("LinkingFace = True And FaceSlot = " & Face("ID"))
+            Dim Hair_Players = Main_Form.Table_Players_2014.Select("LinkingHair = True And HairSlot = " & Face("ID"))
+            Dim row = Faces.NewRow()
+            row("SlotFace") = Face("ID")
+            row("NomFace") = If(Face_Players.Length > 0, Face_Players(0)("Name"), "-")
+            row("IndexFace") = If(Face_Players.Length > 0, Face_Players(0)("Index"), "")
+            row("SlotHair") = Face("ID")
+            row("NomHair") = If(Hair_Players.Length > 0, Hair_Players(0)("Name"), "-")
+            row("IndexHair") = If(Hair_Players.Length > 0, Hair_Players(0)("Index"), "")
+            row("DefaultFace") = Face("Name")
+            row("Index") = Face("Index")
+            row("Img") = ""
+            Faces.Rows.Add(row)
+        Next
+    End Sub
+
     Private Sub AfficherAllListFace()
 
         'On efface tout ce qui est dans la listview
         ListViewFaces.Items.Clear()
 
-        vueFaceTriee = New DataView(Main_Form.Table_Faces)
+        vueFaceTriee = New DataView(Faces)
 
-        For i = 0 To NB_Faces_2013 + NB_ExtraFaces_2013 - 1
+        For i = 0 To vueFaceTriee.Count - 1
 
             'On créer un objet ListViewItem qui va permettre de remplir notre control ListView
             Dim item As New ListViewItem
@@ -237,7 +288,7 @@ Public Class Face_List_2013
         'On efface tout ce qui est dans la listview
         ListViewFaces.Items.Clear()
 
-        vueFaceTriee = New DataView(Main_Form.Table_Faces)
+        vueFaceTriee = New DataView(Faces)
         vueFaceTriee.RowFilter = "NomFace = '-'"
 
         'On récupère le nombre de ligne de notre vue
@@ -270,7 +321,7 @@ Public Class Face_List_2013
         'On efface tout ce qui est dans la listview
         ListViewFaces.Items.Clear()
 
-        vueFaceTriee = New DataView(Main_Form.Table_Faces)
+        vueFaceTriee = New DataView(Faces)
         vueFaceTriee.RowFilter = "NomHair = '-'"
 
         'On récupère le nombre de ligne de notre vue
@@ -323,7 +374,7 @@ Public Class Face_List_2013
 
         ' A separate view keeps the count from replacing the filter on vueFaceTriee, which feeds
         ' both the list and the grid.
-        vueFaceTriee2 = New DataView(Main_Form.Table_Faces)
+        vueFaceTriee2 = New DataView(Faces)
         vueFaceTriee2.RowFilter = "NomFace = '-'"
         TextBox1.Text = vueFaceTriee2.Count
 
@@ -331,13 +382,18 @@ Public Class Face_List_2013
 
     Private Sub FreeHairSlot()
 
-        vueFaceTriee2 = New DataView(Main_Form.Table_Faces)
+        vueFaceTriee2 = New DataView(Faces)
         vueFaceTriee2.RowFilter = "NomHair = '-'"
         TextBox4.Text = vueFaceTriee2.Count
 
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
+        ' From the Players window, the selected face is linked to the 2014 player.
+        If Player_2014 IsNot Nothing AndAlso ListViewFaces.SelectedItems.Count > 0 Then
+            Player_2014("FaceSlot") = ListViewFaces.SelectedItems(0).SubItems(1).Text
+            Player_2014("LinkingFace") = True
+        End If
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub

@@ -80,7 +80,10 @@ Partial Public Class Players_2014_Form
 
   
     Private Sub ButtonFacesRelink_Click(sender As System.Object, e As System.EventArgs) Handles ButtonFacesRelink.Click
+        ' The list shows the 2014 faces and relinks the selected player.
+        Face_List_2013.Player_2014 = Main_Form.Table_Players_2014.Rows(Current_Player_Index)
         Face_List_2013.ShowDialog()
+        Face_List_2013.Player_2014 = Nothing
     End Sub
 
 
