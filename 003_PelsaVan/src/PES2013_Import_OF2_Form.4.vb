@@ -73,6 +73,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche exact sensitive active ! /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim max As Integer = vue_triee.Count
                                 Dim nombre As String = ToolStripTextRecherche.Text
@@ -102,6 +103,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche contient sensitive active ! /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim dataView As DataView = vue_triee
                                 Dim max As Integer = dataView.Count
@@ -130,6 +132,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche commence par sensitive active ! /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim max As Integer = vue_triee.Count
                                 Dim nombre As String = ToolStripTextRecherche.Text
@@ -173,6 +176,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche exact Active /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim max As Integer = vue_triee.Count
                                 Dim nombre As String = ToolStripTextRecherche.Text
@@ -200,6 +204,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche Contains Active /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim max As Integer = vue_triee.Count
                                 Dim nombre As String = ToolStripTextRecherche.Text
@@ -229,6 +234,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                 ' //////// Si recherche StartWith Active /////////
 
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
 
                                 Dim max As Integer = vue_triee.Count
                                 Dim nombre As String = ToolStripTextRecherche.Text

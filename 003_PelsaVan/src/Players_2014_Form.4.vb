@@ -300,10 +300,11 @@ Partial Public Class Players_2014_Form
                             ' checked, no branch runs, the list is not switched and tableSearch
                             ' stays empty.
                             If ToolStripButtonSearchExact.Checked = True And ToolStripButtonSearchContains.Checked = False And ToolStripButtonSearchStartWith.Checked = False Then
-                                ' Switching to mode 11 runs its SelectedIndexChanged case, which
-                                ' clears the list. This must happen before matches are added, or
-                                ' they would be appended to the old list.
+                                ' Mode 11 lists the search results. Its SelectedIndexChanged case
+                                ' runs only when the mode changes, so a search made in mode 11
+                                ' clears the old results here before the matches are added.
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 ' The search covers only the rows vue_triee holds at this point,
                                 ' not necessarily the whole player table.
                                 count = vue_triee.Count
@@ -327,6 +328,7 @@ Partial Public Class Players_2014_Form
 
                             ElseIf ToolStripButtonSearchExact.Checked = False And ToolStripButtonSearchContains.Checked = True And ToolStripButtonSearchStartWith.Checked = False Then
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 With vue_triee
                                     count = .Count
                                     recherche = ToolStripTextRecherche.Text
@@ -349,6 +351,7 @@ Partial Public Class Players_2014_Form
                                 End With
                             ElseIf ToolStripButtonSearchExact.Checked = False And ToolStripButtonSearchContains.Checked = False And ToolStripButtonSearchStartWith.Checked = True Then
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 count = vue_triee.Count
                                 recherche = ToolStripTextRecherche.Text
                                 nom_joueur = ""
@@ -393,6 +396,7 @@ Partial Public Class Players_2014_Form
 
                             If ToolStripButtonSearchExact.Checked = True And ToolStripButtonSearchContains.Checked = False And ToolStripButtonSearchStartWith.Checked = False Then
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 count = vue_triee.Count
                                 recherche = ToolStripTextRecherche.Text
                                 nom_joueur = ""
@@ -414,6 +418,7 @@ Partial Public Class Players_2014_Form
                                 Next
                             ElseIf ToolStripButtonSearchExact.Checked = False And ToolStripButtonSearchContains.Checked = True And ToolStripButtonSearchStartWith.Checked = False Then
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 count = vue_triee.Count
                                 recherche = ToolStripTextRecherche.Text
                                 nom_joueur = ""
@@ -434,6 +439,7 @@ Partial Public Class Players_2014_Form
                                 Next
                             ElseIf ToolStripButtonSearchExact.Checked = False And ToolStripButtonSearchContains.Checked = False And ToolStripButtonSearchStartWith.Checked = True Then
                                 ToolStripComboBox1.SelectedIndex = 11
+                                ToolStripListPlayer.Items.Clear()
                                 count = vue_triee.Count
                                 recherche = ToolStripTextRecherche.Text
                                 nom_joueur = ""
