@@ -14,20 +14,10 @@ Public Class KonamiDbMergeTests
     <Fact>
     Public Sub Merging_the_teams_writes_the_option_file_teams_fake_when_unlicensed()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
-        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(Parametres_2014.Data_DLC_Version_Checksum_Lenght_2014 - 1) {}
-        Parametres_2014.NB_Teams_OF_2014 = 2
-        Parametres_2014.Offset_OF_TeamsNames_2014 = 0
-        ModuleBase.src = New Byte(Parametres_2014.NB_Max_Teams_OF_2014 * TL - 1) {}
-        For i As Integer = 0 To 1
-            Parametres_2014.team14.teamData = New Byte(TL - 1) {}
-            Parametres_2014.team14.IDTeam = 700 + i
-            Parametres_2014.team14.TeamName = "Team " & i
-            Parametres_2014.team14.Country = 7
-            Parametres_2014.team14.Licensed = (i = 1)
-            Buffer.BlockCopy(Parametres_2014.team14.teamData, 0, ModuleBase.src, i * TL, TL)
-        Next
-        Main.Table_ID_Teams_2014.Clear()
+        TeamsTests.Teams_OF(2, Edit:=Sub(i)
+                                         Parametres_2014.team14.Country = 7
+                                         Parametres_2014.team14.Licensed = (i = 1)
+                                     End Sub)
         Using Teams As New Teams_2014_Form()
             Teams.Lire_Teamname_OF()
         End Using

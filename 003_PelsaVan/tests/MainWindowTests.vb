@@ -50,15 +50,8 @@ Public Class MainWindowTests
 
         Main.Table_Players_2014.Rows(0)("Name") = "Saved Player"
         ' Save ends on a "PEES Info" message: answer it as the user would.
-        Dim Answer As New Timer With {.Interval = 200}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "PEES Info").ToList()
-                                        Box.Close()
-                                    Next
-                                End Sub
-        Answer.Start()
+        EditorsTests.Answer_Message("PEES Info")
         Main.SaveToolStripMenuItem.PerformClick()
-        Answer.Dispose()
 
         Dim Written = File.ReadAllBytes(OF_Path)
         Dim Expected = OptionsFileUtility.EditFile.encryptFile(ModuleBase.src)

@@ -94,15 +94,8 @@ Public Class PlayersImportTests
                                                    "Position: SB*, CWP, CF", "Nationality: Country7.psd",
                                                    "Weak Foot Frequency: 3", "P01", "S01"}))
             ' The paste ends on a "PEES Info" message: answer it as the user would.
-            Dim Answer As New Timer With {.Interval = 200}
-            AddHandler Answer.Tick, Sub()
-                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "PEES Info").ToList()
-                                            Box.Close()
-                                        Next
-                                    End Sub
-            Answer.Start()
+            EditorsTests.Answer_Message("PEES Info")
             Players.PasteClipboardDataToolStripMenuItem.PerformClick()
-            Answer.Dispose()
 
             Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0)
             Assert.Equal("PASTED", Row("Shirt_Name"))

@@ -10,31 +10,11 @@ Public Class TeamsTacticsTests
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
         Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
         Dim FL As Integer = Parametres_2014.Data_Formations_Lenght_2014
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(Parametres_2014.Data_DLC_Version_Checksum_Lenght_2014 - 1) {}
-        Parametres_2014.NB_Teams_OF_2014 = 1
-        Parametres_2014.Offset_OF_TeamsNames_2014 = 0
         Parametres_2014.Offset_OF_Formations_2014 = Parametres_2014.NB_Max_Teams_OF_2014 * TL
-        ModuleBase.src = New Byte(Parametres_2014.Offset_OF_Formations_2014 + FL - 1) {}
-        Parametres_2014.team14.teamData = New Byte(TL - 1) {}
-        Parametres_2014.team14.IDTeam = 700
-        Parametres_2014.team14.TeamName = "Team 0"
-        Buffer.BlockCopy(Parametres_2014.team14.teamData, 0, ModuleBase.src, 0, TL)
+        TeamsTests.Teams_OF(1, FL)
         Parametres_2014.Formations_Data_OF2014 = New Byte(FL - 1) {}
         Parametres_2014.formation_OF2014(0) = New Byte(FL - 1) {}
         If Main.TableFormationTmp_2014.Rows.Count < 32 Then ModuleBase.Remplir_Tables_Formations()
-        If Main.Table_Players_2014.Rows.Count = 0 Then
-            Dim Player As DataRow = Main.Table_Players_2014.NewRow
-            Player("Index") = 0
-            Player("ID") = 1
-            Player("Name") = "Player"
-            Player("Registered_Position") = "GK"
-            Main.Table_Players_2014.Rows.Add(Player)
-        End If
-        Main.Table_ID_Teams_2014.Clear()
-        Main.Table_Rosters_2014.Clear()
-        Main.Table_Kits_2014.Clear()
-        Main.Table_Formations_2014.Clear()
         ' The team's formation: index 0, every value 1.
         Dim Formation As DataRow = Main.Table_Formations_2014.NewRow
         For Each Column As DataColumn In Main.Table_Formations_2014.Columns

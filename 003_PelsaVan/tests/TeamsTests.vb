@@ -7,33 +7,9 @@ Public Class TeamsTests
 
     <Fact>
     Public Sub A_team_picked_in_the_list_shows_and_its_edited_name_is_saved_in_the_option_file()
-        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
         Dim N As Integer = 2
         Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(Parametres_2014.Data_DLC_Version_Checksum_Lenght_2014 - 1) {}
-        Parametres_2014.NB_Teams_OF_2014 = N
-        Parametres_2014.Offset_OF_TeamsNames_2014 = 0
-        ModuleBase.src = New Byte(Parametres_2014.NB_Max_Teams_OF_2014 * TL - 1) {}
-        For i As Integer = 0 To N - 1
-            Dim Record As Byte() = New Byte(TL - 1) {}
-            Parametres_2014.team14.teamData = Record
-            Parametres_2014.team14.IDTeam = 700 + i
-            Parametres_2014.team14.TeamName = "Team " & i
-            Buffer.BlockCopy(Record, 0, ModuleBase.src, i * TL, TL)
-        Next
-        If Main.Table_Players_2014.Rows.Count = 0 Then
-            Dim Player As DataRow = Main.Table_Players_2014.NewRow
-            Player("Index") = 0
-            Player("ID") = 1
-            Player("Name") = "Player"
-            Player("Registered_Position") = "GK"
-            Main.Table_Players_2014.Rows.Add(Player)
-        End If
-        Main.Table_ID_Teams_2014.Clear()
-        Main.Table_Formations_2014.Clear()
-        Main.Table_Rosters_2014.Clear()
-        Main.Table_Kits_2014.Clear()
+        Teams_OF(N)
 
         Dim Teams As New Teams_2014_Form()
         Teams.Lire_Teamname_OF()
@@ -57,6 +33,41 @@ Public Class TeamsTests
         Finally
             Teams.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' An option file whose team block holds N team records from offset 0 (IDs from 700, named
+    ''' "Team i", Edit giving record i its other values) with Extra bytes after the block; the
+    ''' tables the Teams screen fills are emptied, and one player stands in the players table.
+    ''' </summary>
+    Friend Shared Sub Teams_OF(N As Integer, Optional Extra As Integer = 0, Optional Edit As Action(Of Integer) = Nothing)
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(Parametres_2014.Data_DLC_Version_Checksum_Lenght_2014 - 1) {}
+        Parametres_2014.NB_Teams_OF_2014 = N
+        Parametres_2014.Offset_OF_TeamsNames_2014 = 0
+        ModuleBase.src = New Byte(Parametres_2014.NB_Max_Teams_OF_2014 * TL + Extra - 1) {}
+        For i As Integer = 0 To N - 1
+            Dim Record As Byte() = New Byte(TL - 1) {}
+            Parametres_2014.team14.teamData = Record
+            Parametres_2014.team14.IDTeam = 700 + i
+            Parametres_2014.team14.TeamName = "Team " & i
+            If Edit IsNot Nothing Then Edit(i)
+            Buffer.BlockCopy(Record, 0, ModuleBase.src, i * TL, TL)
+        Next
+        If Main.Table_Players_2014.Rows.Count = 0 Then
+            Dim Player As DataRow = Main.Table_Players_2014.NewRow
+            Player("Index") = 0
+            Player("ID") = 1
+            Player("Name") = "Player"
+            Player("Registered_Position") = "GK"
+            Main.Table_Players_2014.Rows.Add(Player)
+        End If
+        Main.Table_ID_Teams_2014.Clear()
+        Main.Table_Formations_2014.Clear()
+        Main.Table_Rosters_2014.Clear()
+        Main.Table_Kits_2014.Clear()
     End Sub
 
 End Class
