@@ -1325,6 +1325,7 @@ Module Parametres_2013
             Case "Mexican" : path = Path_Callnames_Mexican_2013_cfg
             Case "Portuguese" : path = Path_Callnames_Portuguese_2013_cfg
             Case "Spanish" : path = Path_Callnames_Spanish_2013_cfg
+            Case Else : path = Path_Callnames_English_2013_cfg
         End Select
 
         ' This file and the chants file are read as UTF-8, while the other cfg files use the ANSI

@@ -21,4 +21,15 @@ Public Class CallnamesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' File > Open OF2 > PES 2013 reads the 2013 callnames for Callnames_Country. Arabic is a 2014-only
+    ''' country with no 2013 table: the English one is read instead of an empty path.
+    ''' </summary>
+    <Fact>
+    Public Sub A_2014_only_country_reads_the_English_2013_callnames()
+        Parametres_2013.Path_Callnames_English_2013_cfg = MainWindowFixture.InFolder("cfg", "PES2013", "PES2013_English_Callnames.cfg")
+        Parametres_2013.Lire_Callnames_OF_2013("Arabic")
+        Assert.Equal(1224, Parametres_Generaux.Main_Form.Table_Callnames_2013.Rows.Count)
+    End Sub
+
 End Class
