@@ -47,7 +47,7 @@ namespace OptionsFileUtility
                 Buffer.BlockCopy(hashbytes, 0, output, 1, hashbytes.Length);
                 hashbytes = md5Hash.ComputeHash(input, 388, chunkSize[1]);
                 Buffer.BlockCopy(hashbytes, 0, output, 17, hashbytes.Length);
-                hashbytes = md5Hash.ComputeHash(input, 73162, chunkSize[2]);
+                hashbytes = md5Hash.ComputeHash(input, chunkSize[0] + chunkSize[1] + 8, chunkSize[2]);
                 Buffer.BlockCopy(hashbytes, 0, output, 33, hashbytes.Length);
             }
         }

@@ -7,11 +7,10 @@ using Xunit;
 public class EditFileTests
 {
     // A plain option file as EditFile describes it: section 1 (384 bytes), the length of section 2
-    // and section 2 (72770 bytes, the size the fixed hash offset 73162 fits), the length of
-    // section 3 and section 3, then trailing bytes.
-    static byte[] PlainFile(int l3, int trailing)
+    // and section 2 (72770 bytes in a 2014 file), the length of section 3 and section 3, then
+    // trailing bytes.
+    static byte[] PlainFile(int l3, int trailing, int l2 = 72770)
     {
-        const int l2 = 72770;
         var p = new byte[392 + l2 + l3 + trailing];
         new Random(7).NextBytes(p);
         BitConverter.GetBytes(l2).CopyTo(p, 384);
@@ -40,5 +39,12 @@ public class EditFileTests
         Assert.Equal(plain.Skip(plain.Length - 10), enc.Skip(enc.Length - 10));
 
         Assert.Equal(plain, EditFile.decryptFile(enc));
+    }
+
+    [Fact]
+    public void TheThirdHashCoversSectionThreeWhateverTheSecondLength()
+    {
+        var plain = PlainFile(1000, 10, 5000);
+        Assert.Equal(Md5(plain, 5392, 1000), EditFile.encryptFile(plain).Skip(33).Take(16));
     }
 }
