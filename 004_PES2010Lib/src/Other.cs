@@ -1,5 +1,4 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace PES2010Lib
 {
@@ -20,7 +19,7 @@ namespace PES2010Lib
         {
             // Gives uppercase hex with no leading zero, so 26 reads as "1A" and 5 as "5".
             get { return Conversion.Hex(OtherData[2]); }
-            set { OtherData[2] = Conversions.ToByte(value); }
+            set { OtherData[2] = System.Convert.ToByte(value, 16); }
         }
     }
 
@@ -38,7 +37,7 @@ namespace PES2010Lib
         public string HexChant
         {
             get { return Conversion.Hex(OtherData[0]); }
-            set { OtherData[0] = Conversions.ToByte(value); }
+            set { OtherData[0] = System.Convert.ToByte(value, 16); }
         }
     }
     
