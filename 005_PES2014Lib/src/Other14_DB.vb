@@ -13,15 +13,15 @@ Public Class Other14_DB
         End Set
     End Property
     ''' <summary>
-    ''' The getter gives uppercase hex without padding (10 -&gt; "A"). The setter parses decimal, so
-    ''' hex input needs the &amp;H prefix, as in "&amp;HA".
+    ''' The getter gives uppercase hex without padding (10 -&gt; "A"), and the setter reads the same
+    ''' hex text back.
     ''' </summary>
     Public Property HexChant() As String
         Get
             Return Hex(OtherData(&H0))
         End Get
         Set(ByVal value As String)
-            OtherData(&H0) = CByte(value)
+            OtherData(&H0) = Convert.ToByte(value, 16)
         End Set
     End Property
 End Class

@@ -13,15 +13,14 @@ Public Class Other14_OF
         End Set
     End Property
     ''' <summary>
-    ''' Works as in Other14_DB: the getter returns hex and the setter parses decimal, so pass
-    ''' "&amp;HA" for hex A.
+    ''' Works as in Other14_DB: the getter returns hex and the setter reads hex, so "A" is 10.
     ''' </summary>
     Public Property HexChant() As String
         Get
             Return Hex(OtherData(&H2))
         End Get
         Set(ByVal value As String)
-            OtherData(&H2) = CByte(value)
+            OtherData(&H2) = Convert.ToByte(value, 16)
         End Set
     End Property
 End Class
