@@ -26,7 +26,7 @@ namespace OptionsFileUtility
             int[] chPtr = new int[3];
             chPtr[0] = 384;
             chPtr[1] = BitConverter.ToInt32(input, 384);
-            // Reads the third length just after the second section. Section 2 therefore begins 4
+            // Reads the third length just after the second section. Section 3 therefore begins 4
             // bytes later, at 392 plus the second length.
             chPtr[2] = BitConverter.ToInt32(input, chPtr[0]+chPtr[1]+4);
             return chPtr;
