@@ -59,7 +59,7 @@ namespace AutoUpdater.Core
             {
                 using (StreamReader reader = new StreamReader(sFilePath))
                 {
-                    return (XmlSerializationBase)Load(reader, objectType, true);
+                    return Load(reader, objectType, true);
 
                 }
             }
