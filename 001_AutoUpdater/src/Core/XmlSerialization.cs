@@ -190,9 +190,9 @@ namespace AutoUpdater.Core
 
         public void Save(string sFilePath)
         {
-            using (StreamWriter reader = new StreamWriter(sFilePath, false, Encoding.UTF8))
+            using (StreamWriter writer = new StreamWriter(sFilePath, false, Encoding.UTF8))
             {
-                Save((TextWriter)reader, true);
+                Save(writer, true);
 
             }
         }
