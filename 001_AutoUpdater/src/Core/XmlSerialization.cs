@@ -31,7 +31,7 @@ namespace AutoUpdater.Core
         }
         #endregion
 
-        #region Serialize object from disk, stream reader, text reader or xml reader based upon object type
+        #region Deserialize object from disk, stream reader, text reader or xml reader based upon object type
         /// <summary>
         /// Deserializes an object from a stream
         /// </summary>
@@ -79,7 +79,7 @@ namespace AutoUpdater.Core
 
 
         /// <summary>
-        /// Serialize objects from forward reading stream
+        /// Deserialize objects from forward reading stream
         /// </summary>
         /// <param name="fs">stream which contains xml</param>
         /// <param name="objectType">Objecttype which is retrieved from xml document</param>
@@ -107,7 +107,7 @@ namespace AutoUpdater.Core
 
 
         /// <summary>
-        /// Serialize objects from text reader
+        /// Deserialize objects from text reader
         /// </summary>
         /// <param name="reader">stream which contains xml</param>
         /// <param name="objectType">Objecttype which is retrieved from xml document</param>
@@ -137,7 +137,7 @@ namespace AutoUpdater.Core
         }
 
         /// <summary>
-        /// Serialize objects from forward reading stream
+        /// Deserialize objects from forward reading stream
         /// </summary>
         /// <param name="reader">stream which contains xml fragments</param>
         /// <param name="objectType">Objecttype which is retrieved from xml document</param>
