@@ -22,7 +22,7 @@ namespace OptionsFileUtility
         private static int[] getChunkSizes(byte[] input)
         {
             // Section 1 always has 384 bytes. Sections 2 and 3 each have a 4-byte length just
-            // before them, at 384 and after section 1's data.
+            // before them, at 384 and after section 2's data.
             int[] chPtr = new int[3];
             chPtr[0] = 384;
             chPtr[1] = BitConverter.ToInt32(input, 384);
