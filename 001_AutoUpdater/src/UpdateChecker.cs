@@ -115,9 +115,8 @@ namespace AutoUpdater
         {
             public WebRequest Create(Uri uri)
             {
-                string u = uri.AbsoluteUri.Remove(3, 1);
                 FtpWebRequest req
-                 = WebRequest.Create(u) as FtpWebRequest;
+                 = WebRequest.Create(uri.AbsoluteUri.Remove(3, 1)) as FtpWebRequest;
                 req.EnableSsl = true;
                 req.UseBinary = true;
                 req.Method = WebRequestMethods.Ftp.DownloadFile;
