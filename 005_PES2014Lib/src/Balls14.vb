@@ -41,8 +41,9 @@ Public Class Balls14
                 BallsData(i) = 0
             Next
 
-            ' A name whose UTF-8 form is longer than 100 bytes makes GetBytes throw. A Nothing
-            ' value fails on value.Length.
+            ' A name whose UTF-8 form is longer than 100 bytes runs on into the bytes after the
+            ' field; GetBytes throws only past the end of BallsData. A Nothing value fails on
+            ' value.Length.
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BallsData, Ball_Name_Offset)
         End Set
     End Property

@@ -75,7 +75,7 @@ Public Class Boots14
         Set(value As String)
 
             ' Zeroed first so that the getter stops at the end of the new text. Text longer than
-            ' 72 UTF-8 bytes makes GetBytes throw.
+            ' 72 UTF-8 bytes runs on into the name at 148.
             For i = Boot_Material_Offset To Boot_Material_Offset + Boot_Material_Lenght - 1
                 BootsData(i) = 0
             Next
