@@ -577,12 +577,10 @@ Partial Public Class Player144
             Dim low7 As Integer = playerData(Beard_Type_Offset) Mod 128
             Dim quotient As Integer = low7 \ 4
             Dim remainder As Integer = low7 Mod 4
-            Dim wholeValue As Integer = low7
-            If wholeValue = 0 Then
+            If low7 = 0 Then
                 Return 0
             End If
-            Dim remainderValue As Integer = remainder
-            If remainderValue = 0 Then
+            If remainder = 0 Then
                 Return quotient
             End If
             Return quotient + 1
@@ -591,9 +589,8 @@ Partial Public Class Player144
             Dim low7 As Integer = playerData(Beard_Type_Offset) Mod 128
             Dim quotient As Integer = low7 \ 4
             Dim remainder As Integer = low7 Mod 4
-            Dim newValue As Integer = value
             ' Zero clears bits 0 to 6, which also reads back as darkness 0.
-            If newValue = 0 Then
+            If value = 0 Then
                 playerData(Beard_Type_Offset) = CByte(playerData(Beard_Type_Offset) - low7)
             Else
                 ' The stored number depends on the current Beard_Darkness, which is read before
@@ -620,12 +617,10 @@ Partial Public Class Player144
             Dim low7 As Integer = playerData(Beard_Darkness_Offset) Mod 128
             Dim quotient As Integer = low7 \ 4
             Dim remainder As Integer = low7 Mod 4
-            Dim wholeValue As Integer = low7
-            If wholeValue = 0 Then
+            If low7 = 0 Then
                 Return 0
             End If
-            Dim remainderValue As Integer = remainder
-            If remainderValue = 0 Then
+            If remainder = 0 Then
                 ' remainder is 0 here, so this returns 1.
                 Return 1 + remainder
             End If
@@ -635,16 +630,14 @@ Partial Public Class Player144
             Dim low7 As Integer = playerData(Beard_Darkness_Offset) Mod 128
             Dim quotient As Integer = low7 \ 4
             Dim remainder As Integer = low7 Mod 4
-            Dim newValue As Integer = value
             ' Zero clears only bits 0 and 1.
-            If newValue = 0 Then
+            If value = 0 Then
                 playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + value * 1)
             Else
-                Dim remainderValue As Integer = remainder
                 ' The branch is picked by the current low bits, not by the new value. With
                 ' remainder 0 it adds value - 1; otherwise it adds 5 - value after removing the
                 ' remainder.
-                If remainderValue = 0 Then
+                If remainder = 0 Then
                     playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + (value - 1) * 1)
                 Else
                     playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + (5 - value) * 1)
