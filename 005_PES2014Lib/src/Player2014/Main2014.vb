@@ -33,8 +33,7 @@ Public Class Player
     End Sub
     Public Sub New(p() As Byte)
         ' Without an explicit mode, the player is built in "PC" mode.
-        Dim GoodMode = "PC"
-        _Mode = GoodMode
+        _Mode = "PC"
         ' Every section is given the same array p.
         PlayerName = New PlayerNameClass(p, _Mode)
         BasicSettings = New BasicSettingsClass(p, _Mode)
@@ -50,26 +49,24 @@ Public Class Player
     End Sub
     Public Sub New(p() As Byte, EditingMode As String)
         _Mode = EditingMode
-        Dim GoodMode = EditingMode
-        PlayerName = New PlayerNameClass(p, GoodMode)
-        BasicSettings = New BasicSettingsClass(p, GoodMode)
-        Position = New PositionClass(p, GoodMode)
-        AbilitySettings = New AbilitySettingsClass(p, GoodMode)
-        CombinatedAbility = New CombinatedAbilityClass(p, GoodMode)
-        PlayerIndex = New PlayerIndexClass(p, GoodMode)
-        Face = New FaceClass(p, GoodMode)
-        HairStyle = New HairStyleClass(p, GoodMode)
-        Physique = New PhysiqueClass(p, GoodMode)
-        Accessories = New AccessoriesClass(p, GoodMode)
-        Motion = New MotionClass(p, GoodMode)
+        PlayerName = New PlayerNameClass(p, EditingMode)
+        BasicSettings = New BasicSettingsClass(p, EditingMode)
+        Position = New PositionClass(p, EditingMode)
+        AbilitySettings = New AbilitySettingsClass(p, EditingMode)
+        CombinatedAbility = New CombinatedAbilityClass(p, EditingMode)
+        PlayerIndex = New PlayerIndexClass(p, EditingMode)
+        Face = New FaceClass(p, EditingMode)
+        HairStyle = New HairStyleClass(p, EditingMode)
+        Physique = New PhysiqueClass(p, EditingMode)
+        Accessories = New AccessoriesClass(p, EditingMode)
+        Motion = New MotionClass(p, EditingMode)
     End Sub
     ''' <summary>
     ''' Changes only the value GetMode returns. The sections are not rebuilt and keep the mode they
     ''' were given when constructed.
     ''' </summary>
     Public Sub SetMode(EditingMode As String)
-        Dim GoodMode = EditingMode
-        _Mode = GoodMode
+        _Mode = EditingMode
     End Sub
     Public Function GetMode() As String
         Return _Mode
