@@ -57,11 +57,10 @@ Public Class Stadium14
         End Get
         Set(value As Boolean)
             Dim Edited_Value As Integer = StadiumData(Edited_Offset)
-            Dim CheckYES As Boolean = True
 
             ' The setter always writes exactly 0 or 1, whatever the byte held before.
             If value = False Then StadiumData(Edited_Offset) = 0
-            If value = CheckYES Then StadiumData(Edited_Offset) = 1
+            If value = True Then StadiumData(Edited_Offset) = 1
         End Set
     End Property
 
@@ -145,10 +144,9 @@ Public Class Stadium14DB
         End Get
         Set(value As Boolean)
             Dim Edited_Value As Integer = StadiumDataDB(1)
-            Dim CheckYES As Boolean = True
 
             If value = False Then StadiumDataDB(1) = 1
-            If value = CheckYES Then StadiumDataDB(1) = 0
+            If value = True Then StadiumDataDB(1) = 0
         End Set
     End Property
 
