@@ -132,12 +132,11 @@ Public NotInheritable Class AccessoriesClass
 
     Public Property Wristband_Right_Colour As Integer
         Get
-            Dim d, c, s As Integer
+            Dim d, c As Integer
             ' Bits 4-6 hold 0 to 7; Mod &H80 keeps bit 7 out of the result.
             c = playerData(Wristband_Right_Color_Offset) Mod &H80
             d = c \ &H10
-            s = d
-            Return s
+            Return d
         End Get
 
         Set(Wristband_Right_ColorValue As Integer)
@@ -341,7 +340,7 @@ Public NotInheritable Class AccessoriesClass
 
     Public Property Spectacles As Integer
         Get
-            Dim b, c, d, e, f, g, h, j, i, s As Integer
+            Dim b, c, d, e, f, g, h, j, i As Integer
             b = BitConverter.ToUInt16(playerData, Spectacles_Offset)
             c = b Mod &H8000
             d = c Mod &H4000
@@ -353,8 +352,7 @@ Public NotInheritable Class AccessoriesClass
             ' The chain reduces to (word Mod &H200) \ &H40, which is bits 6-8 and gives 0 to 7.
             ' The field straddles two bytes: bits 6-7 of &H54 and bit 0 of &H55.
             i = j \ &H40
-            s = i
-            Return s
+            Return i
         End Get
         Set(SpectaclesValue As Integer)
             Dim bb As Integer
@@ -484,15 +482,14 @@ Public NotInheritable Class MotionClass
 
     Public Property PuntKick As Integer
         Get
-            Dim a, b, c, d, e, f As Integer
+            Dim a, b, c, d, e As Integer
             a = playerData(Punt_Kick_Offset) Mod &H40
             b = a Mod &H20
             c = b Mod &H10
             d = c Mod &H8
             ' The chain reduces to byte Mod 4, which is bits 0-1, returned as 1 to 4.
             e = d Mod &H4
-            f = e * &H1
-            Return f + 1
+            Return e + 1
         End Get
         Set(PuntKickValue As Integer)
             Dim a, b, c, d, e As Integer
