@@ -111,7 +111,7 @@ Public NotInheritable Class PlayerNameClass
         Set(value As String)
             ' Truncation counts characters, not encoded bytes; the field is 16 bytes, from 0x5C to
             ' 0x6B.
-            If (value.Length > &H10) Then value = value.Substring(0, &H10) Else value = value
+            If (value.Length > Shirt_Name_Lenght) Then value = value.Substring(0, Shirt_Name_Lenght)
             For i = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
                 playerData(i) = &H0
             Next
