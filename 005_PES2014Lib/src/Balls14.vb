@@ -23,15 +23,10 @@ Public Class Balls14
     Public Property Name As String
         Get
 
-            Dim token2 As String
-
             ' Decodes the whole 100-byte field and keeps only the text before the first NUL. If
             ' the field has no NUL, all 100 bytes come back as the name.
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -81,8 +76,6 @@ Public Class Balls14
     Public Property Brand As String
 
         Get
-            Dim token2 As String = ""
-
             ' A code not listed below reads as an empty string.
             Select Case BallsData(Ball_Brand_Offset)
                 Case 1
@@ -99,7 +92,7 @@ Public Class Balls14
                     Return "Mizuno"
 
             End Select
-            Return token2
+            Return ""
         End Get
         Set(value As String)
 

@@ -24,12 +24,9 @@ Public Class Boots14
     Public Property BootsName As String
         Get
 
-            Dim token2 As String
             ' Keeps the text before the first NUL in the 100-byte field.
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Name_Offset, Boot_Name_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Name_Offset, Boot_Name_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -65,12 +62,8 @@ Public Class Boots14
     Public Property Material As String
         Get
 
-            Dim token2 As String
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Material_Offset, Boot_Material_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Material_Offset, Boot_Material_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -87,12 +80,8 @@ Public Class Boots14
     Public Property Color As String
         Get
 
-            Dim token2 As String
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Color_Offset, Boot_Color_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Color_Offset, Boot_Color_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -106,13 +95,8 @@ Public Class Boots14
 
     Public Property Order As Integer
         Get
-            Dim token2 As Integer
-
-
             ' Two bytes here, unlike the single-byte Order in Balls14.
-            token2 = BitConverter.ToUInt16(BootsData, Boot_Order_Offset)
-
-            Return token2
+            Return BitConverter.ToUInt16(BootsData, Boot_Order_Offset)
         End Get
         Set(value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(value), 0, BootsData, Boot_Order_Offset, 2)

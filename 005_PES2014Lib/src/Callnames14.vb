@@ -16,13 +16,8 @@ Public Class Callnames14
     Public Property Name As String
         Get
 
-            Dim token2 As String
-
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -37,12 +32,12 @@ Public Class Callnames14
 
     Public Property ID As Integer
         Get
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_ID_Offset, Callnames_ID_Lenght)
-            Dim token2 As String = shorty.Split(Chr(0))(0)
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_ID_Offset, Callnames_ID_Lenght)
+            Dim idText As String = fieldText.Split(Chr(0))(0)
 
             ' Needs at least 14 characters before the first NUL, or Substring throws. The five
             ' characters are converted to Integer on return, and text that is not numeric throws.
-            Return token2.Substring(9, 5)
+            Return idText.Substring(9, 5)
 
         End Get
         Set(value As Integer)
