@@ -374,14 +374,12 @@ Partial Public Class Player144
 
     Public Property Player_Japanese_Name As String
         Get
-            Dim PlayerName As String
             Dim converter As New System.Text.UTF8Encoding
             ' The field is fixed-length UTF-8 padded with NULs, and the text before the first NUL
             ' is returned. An all-NUL field gives "", and a name that fills the field completely
             ' needs no terminator.
             Dim name As String = converter.GetString(playerData, Player_Japanese_Name_Offset, Player_Japanese_Name_Lenght)
-            PlayerName = name.Split(New Char() {Chr(&H0)})(0)
-            Return PlayerName
+            Return name.Split(New Char() {Chr(&H0)})(0)
         End Get
 
         Set(value As String)
@@ -399,11 +397,9 @@ Partial Public Class Player144
 
     Public Property PlayerName As String
         Get
-            Dim Player_Name As String
             Dim converter As New System.Text.UTF8Encoding
             Dim name As String = converter.GetString(playerData, Player_Name_Offset, Player_Name_Lenght)
-            Player_Name = name.Split(New Char() {Chr(&H0)})(0)
-            Return Player_Name
+            Return name.Split(New Char() {Chr(&H0)})(0)
         End Get
 
         Set(value As String)
@@ -418,13 +414,11 @@ Partial Public Class Player144
 
     Public Property ShirtName As String
         Get
-            Dim PlayerName As String
             Dim converter As New System.Text.UTF8Encoding
             Dim name As String = converter.GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
-            PlayerName = name.Split(New Char() {Chr(&H0)})(0)
             ' Padding spaces are stripped on read, so a name stored with trailing or leading
             ' spaces does not round-trip.
-            Return PlayerName.Trim(" "c)
+            Return name.Split(New Char() {Chr(&H0)})(0).Trim(" "c)
         End Get
 
         Set(value As String)

@@ -83,12 +83,10 @@ Public NotInheritable Class PlayerNameClass
 
     Public Property Name As String
         Get
-            Dim mybuffer As String
             ' The name field is 0x2E bytes long starting at 0x2E, so it ends at 0x5B, just before
             ' the shirt name at 0x5C; text stops at the first NUL.
-            Dim tmp As String = New UTF8Encoding().GetString(playerData, Player_Name_Offset, Player_Name_Lenght)
-            mybuffer = tmp.Split({Chr(&H0)})(0)
-            Return mybuffer
+            Dim fieldText As String = New UTF8Encoding().GetString(playerData, Player_Name_Offset, Player_Name_Lenght)
+            Return fieldText.Split({Chr(&H0)})(0)
         End Get
         Set(value As String)
             ' Clearing the whole field first leaves NUL after shorter text, so the getter stops at
@@ -102,11 +100,9 @@ Public NotInheritable Class PlayerNameClass
     End Property
     Public Property ShirtName As String
         Get
-            Dim mybuffer As String
-            Dim tmp As String = New UTF8Encoding().GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
-            mybuffer = tmp.Split({Chr(&H0)})(0)
+            Dim fieldText As String = New UTF8Encoding().GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
             ' Padding spaces are removed after cutting at the first NUL.
-            Return mybuffer.Trim(" "c)
+            Return fieldText.Split({Chr(&H0)})(0).Trim(" "c)
         End Get
         Set(value As String)
             ' Truncation counts characters, not encoded bytes; the field is 16 bytes, from 0x5C to
