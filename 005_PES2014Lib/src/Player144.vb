@@ -385,8 +385,8 @@ Partial Public Class Player144
         Set(value As String)
             ' The whole field is zeroed first so that a shorter new name leaves no tail of the old
             ' one. The NUL bytes then end the string for the getter.
-            For loop_files As Integer = Player_Japanese_Name_Offset To Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Player_Japanese_Name_Offset To Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             ' GetBytes writes the full UTF-8 encoding without limiting it to the field. The
             ' encoded name must fit in the field's byte length, or it spills into the following
@@ -405,8 +405,8 @@ Partial Public Class Player144
         Set(value As String)
             ' The field is cleared first so that leftovers from a longer previous name are not
             ' read back. The encoded value must fit in the field's byte length.
-            For loop_files As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
         End Set
@@ -424,8 +424,8 @@ Partial Public Class Player144
         Set(value As String)
             ' The field is cleared first. The UTF-8 bytes of value must fit in the field's byte
             ' length, or the following bytes are overwritten.
-            For loop_files As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
         End Set
