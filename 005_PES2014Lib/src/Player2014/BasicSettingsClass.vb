@@ -37,7 +37,7 @@ Public NotInheritable Class BasicSettingsClass
             Dim age1 As Integer = result Mod &H40
 
             ' Replaces only the low six bits; values from 0 to 63 leave bits 6 and 7 unchanged.
-            playerData(Age_Offset) = CInt(playerData(Age_Offset)) - age1 + value
+            playerData(Age_Offset) = playerData(Age_Offset) - age1 + value
         End Set
     End Property
 
