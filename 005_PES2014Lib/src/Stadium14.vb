@@ -56,8 +56,6 @@ Public Class Stadium14
             Return Edited_tmp
         End Get
         Set(value As Boolean)
-            Dim Edited_Value As Integer = StadiumData(Edited_Offset)
-
             ' The setter always writes exactly 0 or 1, whatever the byte held before.
             If value = False Then StadiumData(Edited_Offset) = 0
             If value = True Then StadiumData(Edited_Offset) = 1
@@ -131,9 +129,9 @@ Public Class Stadium14DB
             Dim FLAG As Boolean
             ' The flag is inverted: byte 1 holding 0 means True and 1 means False. Any other value
             ' reads as False.
-            Dim Edited_Value As Integer = StadiumDataDB(1)
+            Dim Fake_Value As Integer = StadiumDataDB(1)
 
-            Select Case Edited_Value
+            Select Case Fake_Value
                 Case 0
                     FLAG = True
                 Case 1
@@ -143,8 +141,6 @@ Public Class Stadium14DB
             Return FLAG
         End Get
         Set(value As Boolean)
-            Dim Edited_Value As Integer = StadiumDataDB(1)
-
             If value = False Then StadiumDataDB(1) = 1
             If value = True Then StadiumDataDB(1) = 0
         End Set
