@@ -136,7 +136,7 @@ Partial Public Class ZlibEditor
         Select Case type_file_Niveau_2
             Case "Packed Multi Files"
                 Me.Label9.Text = "Packed Multi Files"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 ' Bytes 8-11 are shown as the compressed size and bytes 12-15 as the decompressed
                 ' size. For example, bytes 00 10 00 00 at offset 8 read as 4096.
                 Me.Label11.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_2, 8))
@@ -144,7 +144,7 @@ Partial Public Class ZlibEditor
                 Me.Label16.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_2, 0)
             Case "Multi Files"
                 Me.Label9.Text = "Multi Files"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 ' For "Multi Files" the count sits at offset 16 of the raw entry, so no
                 ' decompressed buffer is involved.
                 Me.Label11.Text = "Subfiles : " & BitConverter.ToUInt32(SubFile_Niveau_2, 16)
@@ -152,61 +152,61 @@ Partial Public Class ZlibEditor
                 Me.Label16.Text = ""
             Case "Packed File"
                 Me.Label9.Text = "Packed File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_2, 8))
                 Me.Label12.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_2, 12))
                 Me.Label16.Text = ""
             Case "Zlib High Compressed File"
                 Me.Label9.Text = "Zlib High Compressed File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = "Compressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_2, 8))
                 Me.Label12.Text = "Decompressed : " & PES_Explorer_2014_Form.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_2, 12))
                 Me.Label16.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_2, 0)
             Case "Texture File"
                 Me.Label9.Text = "Texture File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "System File"
                 Me.Label9.Text = "System File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "3D model File"
                 Me.Label9.Text = "3D model File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "3D animation File"
                 Me.Label9.Text = "3D animation File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "Compiled Vertex Shader File"
                 Me.Label9.Text = "Compiled Vertex Shader File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "String File"
                 Me.Label9.Text = "String File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "Unknown File"
                 Me.Label9.Text = "Unknown File"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
             Case "-"
                 Me.Label9.Text = "-"
-                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(CInt(SubFile_Niveau_2.Length))
+                Me.Label10.Text = "Size : " & PES_Explorer_2014_Form.GetDisplayBytes(SubFile_Niveau_2.Length)
                 Me.Label11.Text = ""
                 Me.Label12.Text = ""
                 Me.Label16.Text = ""
