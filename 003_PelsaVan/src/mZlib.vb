@@ -78,8 +78,8 @@ Module mZlib
 
         ' Bytes 8-11 hold the packed length and bytes 12-15 the unpacked length. For example, 100
         ' input bytes packed to 40 give a 56-byte result with 40 and 100 here.
-        System.Buffer.BlockCopy(BitConverter.GetBytes(CInt(output.Length)), 0, output_2, 8, 4)
-        System.Buffer.BlockCopy(BitConverter.GetBytes(CInt(InputBytes.Length)), 0, output_2, 12, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(output.Length), 0, output_2, 8, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(InputBytes.Length), 0, output_2, 12, 4)
         System.Buffer.BlockCopy(output, 0, output_2, 16, output.Length)
 
         Return output_2
@@ -189,7 +189,7 @@ Module mZlib
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, source, 5, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(89), 0, source, 6, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, source, 7, 1)
-        System.Buffer.BlockCopy(BitConverter.GetBytes(CInt(cs)), 0, source, 8, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(cs), 0, source, 8, 4)
         Return source
     End Function
 
@@ -202,7 +202,7 @@ Module mZlib
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, all, 5, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(89), 0, all, 6, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, all, 7, 1)
-        System.Buffer.BlockCopy(BitConverter.GetBytes(CInt(cs)), 0, all, 8, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(cs), 0, all, 8, 4)
         ' Overwrites the file with the repaired header.
         My.Computer.FileSystem.WriteAllBytes(filename, all, False)
     End Sub
@@ -219,7 +219,7 @@ Module mZlib
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, all, 5, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(89), 0, all, 6, 1)
         System.Buffer.BlockCopy(BitConverter.GetBytes(83), 0, all, 7, 1)
-        System.Buffer.BlockCopy(BitConverter.GetBytes(CInt(cs)), 0, all, 8, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(cs), 0, all, 8, 4)
         My.Computer.FileSystem.WriteAllBytes(filename, all, False)
     End Sub
 
