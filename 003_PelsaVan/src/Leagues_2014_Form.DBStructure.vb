@@ -10,7 +10,7 @@ Partial Public Class Leagues_2014_Form
 
     Private Sub ComboBox_Leagues_DB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Leagues_DB.SelectedIndexChanged
         ListView2.Items.Clear()
-        Dim ID_League As Integer = CInt(ComboBox_Leagues_DB.SelectedIndex)
+        Dim ID_League As Integer = ComboBox_Leagues_DB.SelectedIndex
 
         Dim idCol As DataColumn
         tableBlockTmp = New DataTable
@@ -178,7 +178,7 @@ Partial Public Class Leagues_2014_Form
     Private Sub Listview2_DragDrop(sender As Object, e As DragEventArgs) Handles ListView2.DragDrop
         Dim dg2 As Windows.Forms.ListViewItem = New Windows.Forms.ListViewItem
         Dim listV As Windows.Forms.ListView = CType(sender, Windows.Forms.ListView)
-        Dim ID_League As Integer = CInt(ComboBox_Leagues_DB.SelectedIndex)
+        Dim ID_League As Integer = ComboBox_Leagues_DB.SelectedIndex
         Dim Nb_Teams_In_League_Index As Integer = ListView2.Items.Count
 
 
@@ -262,7 +262,7 @@ Partial Public Class Leagues_2014_Form
             ' Leagues are stored back to back, so a change in this league's byte length moves the
             ' offset of every later league. For example, inserting into 20 teams gives 21, so the
             ' length goes from 40 to 42 and each later Offset gains 2.
-            Dim ID_League_Index As Integer = CInt(ComboBox_Leagues_DB.SelectedIndex)
+            Dim ID_League_Index As Integer = ComboBox_Leagues_DB.SelectedIndex
             Dim Orignial_Lenght_League As Integer = CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(ID_League_Index)("Lenght"))
             Dim Full_Lenght_League As Integer = Nb_Teams_In_League_Index * 2
             Dim Delta_Size_Lenght_league As Integer = Full_Lenght_League - Orignial_Lenght_League
@@ -352,7 +352,7 @@ Partial Public Class Leagues_2014_Form
 
         Nb_Teams_In_League -= 1
 
-        Dim ID_League As Integer = CInt(ComboBox_Leagues_DB.SelectedIndex)
+        Dim ID_League As Integer = ComboBox_Leagues_DB.SelectedIndex
         Dim Orignial_Lenght_League As Integer = CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(ID_League)("Lenght"))
         Dim Full_Lenght_League As Integer = Nb_Teams_In_League * 2
         Dim Delta_Size_Lenght_league As Integer = Full_Lenght_League - Orignial_Lenght_League
@@ -388,7 +388,7 @@ Partial Public Class Leagues_2014_Form
         ListView2.Items(ListView2.SelectedIndices(0)).SubItems.Item(1).Text = "---"
         ListView2.Items(ListView2.SelectedIndices(0)).SubItems.Item(2).Text = "-----------"
 
-        Dim ID_League As Integer = CInt(ComboBox_Leagues_DB.SelectedIndex)
+        Dim ID_League As Integer = ComboBox_Leagues_DB.SelectedIndex
         Dim Orignial_Lenght_League As Integer = CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(ID_League)("Lenght"))
         ' The count is unchanged here, so the delta is zero whenever the stored length already
         ' equals twice the slot count.
