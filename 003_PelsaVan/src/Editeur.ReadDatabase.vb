@@ -515,10 +515,10 @@ Partial Public Class Editeur
         ' receives a single zero byte.
         If FileSize = 0 Then
 
-            ReDim FileTmp2(CInt(FileSize))
+            ReDim FileTmp2(FileSize)
 
         Else
-            ReDim FileTmp2(CInt(FileSize - 1))
+            ReDim FileTmp2(FileSize - 1)
 
         End If
         Stream_dt03.Seek(Offset, SeekOrigin.Begin)

@@ -268,7 +268,7 @@ Partial Public Class PES_DB_2014_Form
             Nationalite = Main_Form.Table_PES_Players_Database_2014.Rows(id_index)("Nationality")
             ' Find works on the Name_English sort set above and returns -1 for a nationality
             ' absent from the table. In that case the item keeps no flag.
-            Dim Indexnationality As Integer = vue_nation.Find(CStr(Nationalite))
+            Dim Indexnationality As Integer = vue_nation.Find(Nationalite)
             If Indexnationality >= 0 Then
                 ' The flag image index comes from the nationality table's "Index" column. The
                 ' list's image list must be ordered to match that column.
@@ -419,7 +419,7 @@ Partial Public Class PES_DB_2014_Form
             item = New ListViewItem
             item.UseItemStyleForSubItems = False
             Nationalite = Main_Form.Table_PES_Players_Database_2014.Rows(id_index)("Nationality")
-            Dim Indexnationality As Integer = vue_nation.Find(CStr(Nationalite))
+            Dim Indexnationality As Integer = vue_nation.Find(Nationalite)
             If Indexnationality >= 0 Then
                 item.ImageIndex = vue_nation(Indexnationality)("Index").ToString
 

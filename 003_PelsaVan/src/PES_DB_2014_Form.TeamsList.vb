@@ -77,7 +77,7 @@ Partial Public Class PES_DB_2014_Form
             Dim index_real_Country As Integer = ligue_triee_Nat.Find(team_Country)
 
             If index_real_Country >= 0 Then
-                LvItem.ImageIndex = ligue_triee_Nat.Item(CInt(index_real_Country))("Index").ToString
+                LvItem.ImageIndex = ligue_triee_Nat.Item(index_real_Country)("Index").ToString
             End If
 
             LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("ID"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
@@ -181,7 +181,7 @@ Partial Public Class PES_DB_2014_Form
 
                 Dim Index_real_Country As Integer = dataView.Find(Team_Country)
                 If Index_real_Country >= 0 Then
-                    List_Teams.Items.Item(index_lst).ImageIndex = dataView.Item(CInt(Index_real_Country))("Index").ToString
+                    List_Teams.Items.Item(index_lst).ImageIndex = dataView.Item(Index_real_Country)("Index").ToString
                 End If
 
             End If

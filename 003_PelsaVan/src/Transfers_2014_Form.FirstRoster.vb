@@ -228,7 +228,7 @@ Partial Public Class Transfers_2014_Form
 
                 Else
                     Index_Genuine_Team = Find_Index_IDTeam2(Main_Form.Table_Rosters_2014.Rows(Genuine_Team)("ID"))
-                    index_Exist_Team = CInt(Index_Genuine_Team)
+                    index_Exist_Team = Index_Genuine_Team
 
                     ' The team's index range decides which number column the player keeps: club,
                     ' national team, classic or extra club. Any other index falls back to
