@@ -503,8 +503,8 @@ Partial Public Class Main_2014_Form
 
     ''' <summary>
     ''' Copies an embedded PNG out of ModuleBase.src and shows it in a new PictureBox added to the
-    ''' form. The byte count is the UInt32 stored at offset 384 of src, but the bytes are copied
-    ''' from Parametres_2014.Offset_OF_PNG_2014, so both ranges must lie inside src or BlockCopy
+    ''' form. The byte count is the UInt32 stored at Parametres_2014.Offset_OF_PNG_2014, and that
+    ''' many bytes are copied from the same offset, so they must lie inside src or BlockCopy
     ''' throws. The MemoryStream stays open because Image.FromStream needs its stream for as long as
     ''' the image is used.
     ''' </summary>
@@ -513,7 +513,7 @@ Partial Public Class Main_2014_Form
         Dim PictureBox1 As New PictureBox
 
         ' On lit la taille du fichier PNG : 
-        Dim taille As Integer = System.BitConverter.ToUInt32(ModuleBase.src, 384)
+        Dim taille As Integer = System.BitConverter.ToUInt32(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014)
         ' On crée le tableau qui va contenir le PNG : 
         Dim toto(taille - 1) As Byte
         ' On copie le PNG : 
