@@ -515,11 +515,11 @@ Partial Public Class Main_2014_Form
         ' On lit la taille du fichier PNG : 
         Dim taille As Integer = System.BitConverter.ToUInt32(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014)
         ' On crée le tableau qui va contenir le PNG : 
-        Dim toto(taille - 1) As Byte
+        Dim PNG_Data(taille - 1) As Byte
         ' On copie le PNG : 
-        Buffer.BlockCopy(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014, toto, 0, taille)
+        Buffer.BlockCopy(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014, PNG_Data, 0, taille)
         ' On crée un Stream : 
-        Dim memstr As IO.Stream = New IO.MemoryStream(toto)
+        Dim memstr As IO.Stream = New IO.MemoryStream(PNG_Data)
         ' On affiche l'image : 
         PictureBox1.Image = System.Drawing.Image.FromStream(memstr)
         PictureBox1.Visible = True
