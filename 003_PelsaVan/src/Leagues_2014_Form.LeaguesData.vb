@@ -418,13 +418,13 @@ Partial Public Class Leagues_2014_Form
 
 					Dim Table_Ball As DataView = New DataView(Main_Form.Table_Balls_2014)
 					Table_Ball.Sort = "ID"
-					Dim toto As Integer = Main_Form.Table_Leagues_2014.Rows(index)("Ball_Type")
+					Dim Ball_Type As Integer = Main_Form.Table_Leagues_2014.Rows(index)("Ball_Type")
 					' Ball_Type must match an ID in Table_Balls_2014. Find returns -1 otherwise,
 					' and indexing the view with it fails.
-					Dim titi As Integer = Table_Ball.Find(toto)
+					Dim Ball_Row As Integer = Table_Ball.Find(Ball_Type)
 					' This relies on the row's Index column matching the item's position in the
 					' ball combo.
-					Me.ComboBox_Balls_Leagues.SelectedIndex = Table_Ball(titi)("Index")
+					Me.ComboBox_Balls_Leagues.SelectedIndex = Table_Ball(Ball_Row)("Index")
 
 
 					Me.NumericUpDown_Number_Teams_Leagues.Value = Main_Form.Table_Leagues_2014.Rows(index)("Numbers_Of_Teams")
@@ -454,9 +454,9 @@ Partial Public Class Leagues_2014_Form
 
 					Dim Table_Ball As DataView = New DataView(Main_Form.Table_Balls_2014)
 					Table_Ball.Sort = "ID"
-					Dim toto As Integer = Main_Form.Table_Leagues_2014.Rows(index)("Ball_Type")
-					Dim titi As Integer = Table_Ball.Find(toto)
-					Me.ComboBox_Balls_Cups.SelectedIndex = Table_Ball(titi)("Index")
+					Dim Ball_Type As Integer = Main_Form.Table_Leagues_2014.Rows(index)("Ball_Type")
+					Dim Ball_Row As Integer = Table_Ball.Find(Ball_Type)
+					Me.ComboBox_Balls_Cups.SelectedIndex = Table_Ball(Ball_Row)("Index")
 
 					Me.NumericUpDown_Number_Teams_Cup.Value = Main_Form.Table_Leagues_2014.Rows(index)("Numbers_Of_Teams")
 
