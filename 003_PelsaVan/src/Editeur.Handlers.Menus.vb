@@ -83,7 +83,7 @@ Partial Public Class Editeur
         Try
             Dim Data_src() As Byte = File.ReadAllBytes(Application.StartupPath & "\Ressources\Dummy.player11")
             For Each Player As Integer In Team2_Players()
-                Buffer.BlockCopy(Data_src, 4, Parametres_2011.Players_Data_2011, 4 + (228 * Player), 224)
+                Buffer.BlockCopy(Data_src, 4, Parametres_2011.Players_Data_2011, 4 + (Data_Players_Lenght_2011 * Player), 224)
                 LireDataPlayer(Player)
             Next
             MessageBox.Show("Players have been erased in " & ComboLST2.Text, "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -100,7 +100,7 @@ Partial Public Class Editeur
             Dim idplayer As Integer = CInt(TableFormationTmp1.Rows(Slot)("Index"))
             Dim Data_src() As Byte = File.ReadAllBytes(Application.StartupPath & "\Ressources\Dummy.player11")
             ' 228-byte records; the first 4 bytes (the ID) are kept.
-            Buffer.BlockCopy(Data_src, 4, Parametres_2011.Players_Data_2011, 4 + (228 * idplayer), 224)
+            Buffer.BlockCopy(Data_src, 4, Parametres_2011.Players_Data_2011, 4 + (Data_Players_Lenght_2011 * idplayer), 224)
             LireDataPlayer(idplayer)
         End If
         AfficherListTeam1()

@@ -442,7 +442,7 @@ Partial Public Class Editeur
             pl10.DropKickStyle = Player_Row("Degagement")
             pl10.GoalCelebration1 = Player_Row("Danseapresbut1")
             pl10.GoalCelebration2 = Player_Row("Danseapresbut2")
-            Buffer.BlockCopy(players_OF2010(i), 0, src_OF2010, Offset_OF_Players_2010 + 220 * i, 220)
+            Buffer.BlockCopy(players_OF2010(i), 0, src_OF2010, Offset_OF_Players_2010 + Data_Players_Lenght_2010 * i, Data_Players_Lenght_2010)
         Next
     End Sub
 
