@@ -85,10 +85,9 @@ Partial Public Class Options
                 File.Copy(TextBoxKitserver.Text + "config.txt", Application.StartupPath + "\tmp\tmp2\config.txt", True)
 
                 Dim TextBuff As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath + "\tmp\tmp2\config.txt", System.Text.Encoding.Default)
-                Dim TextBuff2 As String = TextBuff
                 ' The copy is read with the system ANSI code page and written back as ASCII before
                 ' LireINI4 reads it. Any character outside ASCII becomes "?" in the copy.
-                My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\tmp\tmp2\config.txt", TextBuff2, False, System.Text.Encoding.ASCII)
+                My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\tmp\tmp2\config.txt", TextBuff, False, System.Text.Encoding.ASCII)
                 ' The IMG folder is built as kitserver folder, then the img.dir value from the
                 ' afs2fs section, then "\img\". For example, "D:\PES\kitserver\" with img.dir =
                 ' "afs" gives "D:\PES\kitserver\afs\img\".
@@ -190,8 +189,7 @@ Partial Public Class Options
             File.Copy(TextBoxKitserver.Text + "config.txt", Application.StartupPath + "\tmp\tmp2\config.txt", True)
 
             Dim TextBuff As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath + "\tmp\tmp2\config.txt", System.Text.Encoding.Default)
-            Dim TextBuff2 As String = TextBuff
-            My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\tmp\tmp2\config.txt", TextBuff2, False, System.Text.Encoding.ASCII)
+            My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\tmp\tmp2\config.txt", TextBuff, False, System.Text.Encoding.ASCII)
             TextBoxKitserverIMG.Text = TextBoxKitserver.Text + LireINI4("afs2fs", "img.dir", Application.StartupPath + "\tmp\tmp2\config.txt") + "\img\"
 
         End If
