@@ -382,9 +382,7 @@ Partial Public Class Editeur
                                 ' Quotes are removed and spaces trimmed, so an entry written as
                                 ' "Club\p_face.bin" with a leading space is stored as
                                 ' Club\p_face.bin.
-                                Dim temp As String = Replace(tbFaces(1), """", "")
-                                Dim temp2 As String = temp.Trim
-                                table.Rows(index_Table)("FaceKitserver") = temp2
+                                table.Rows(index_Table)("FaceKitserver") = Replace(tbFaces(1), """", "").Trim
                             End If
 
                             ' Two fields mean no hair entry, and only a third field counts toward
@@ -392,9 +390,7 @@ Partial Public Class Editeur
                             If NombreTotal < 3 Then
                                 table.Rows(index_Table)("HairKitserver") = ""
                             Else
-                                Dim temp3 As String = Replace(tbFaces(2), """", "")
-                                Dim temp4 As String = temp3.Trim
-                                table.Rows(index_Table)("HairKitserver") = temp4
+                                table.Rows(index_Table)("HairKitserver") = Replace(tbFaces(2), """", "").Trim
                                 NbreCryoInMapGDB = NbreCryoInMapGDB + 1
                             End If
 
