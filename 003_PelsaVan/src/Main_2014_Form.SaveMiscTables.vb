@@ -339,21 +339,21 @@ Partial Public Class Main_2014_Form
         Dim LogoData_Lenght As Integer
 
         ' Offsets in this table are relative to byte 16 of the data. With a last Offset_Text of
-        ' 5000, the total is 5040, the length field is 5024, and zz holds 5041 bytes because VB
-        ' bounds are inclusive.
+        ' 5000, the total is 5040, the length field is 5024, and Logos_128_Data holds 5041 bytes
+        ' because VB bounds are inclusive.
         LogoData_Lenght = (Main_Form.Table_Logos_128.Rows(Nb_Logos - 1).Item("Offset_Text") + 40)
-        Dim zz(LogoData_Lenght) As Byte
+        Dim Logos_128_Data(LogoData_Lenght) As Byte
         Dim Text_Byte_Count As Integer
         Dim sztext As String
         Dim tempDataText() As Byte
 
         ' Only the first 24 bytes of the old header are kept; the count and length fields inside
         ' them are overwritten next.
-        System.Buffer.BlockCopy(Flags_128_dt04, 0, zz, 0, 24)
+        System.Buffer.BlockCopy(Flags_128_dt04, 0, Logos_128_Data, 0, 24)
 
         ' Only the low two bytes of the count are stored, so the logo count must not exceed 65535.
-        System.Buffer.BlockCopy(BitConverter.GetBytes(Nb_Logos), 0, zz, 16, 2)
-        System.Buffer.BlockCopy(BitConverter.GetBytes(LogoData_Lenght - 16), 0, zz, 8, 4)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(Nb_Logos), 0, Logos_128_Data, 16, 2)
+        System.Buffer.BlockCopy(BitConverter.GetBytes(LogoData_Lenght - 16), 0, Logos_128_Data, 8, 4)
 
         For i As Integer = 0 To Nb_Logos - 1
             ' A row with offset 0 gets no data or text, and its 12-byte entry stays all zero.
@@ -368,11 +368,11 @@ Partial Public Class Main_2014_Form
             sztext = CStr((Main_Form.Table_Logos_128.Rows(i).Item("Text")))
 
             ' Each entry is 12 bytes starting at byte 24: data offset, data length, text offset.
-            System.Buffer.BlockCopy(BitConverter.GetBytes(Data_Offset), 0, zz, 24 + (i * 12), 4)
-            System.Buffer.BlockCopy(BitConverter.GetBytes(Data_Lenght), 0, zz, 28 + (i * 12), 4)
-            System.Buffer.BlockCopy(BitConverter.GetBytes(Text_Offset), 0, zz, 32 + (i * 12), 4)
+            System.Buffer.BlockCopy(BitConverter.GetBytes(Data_Offset), 0, Logos_128_Data, 24 + (i * 12), 4)
+            System.Buffer.BlockCopy(BitConverter.GetBytes(Data_Lenght), 0, Logos_128_Data, 28 + (i * 12), 4)
+            System.Buffer.BlockCopy(BitConverter.GetBytes(Text_Offset), 0, Logos_128_Data, 32 + (i * 12), 4)
 
-            System.Buffer.BlockCopy(Block_Logos_128(i), 0, zz, Data_Offset + 16, Data_Lenght)
+            System.Buffer.BlockCopy(Block_Logos_128(i), 0, Logos_128_Data, Data_Offset + 16, Data_Lenght)
 
             ' Text is stored as UTF-8 with no terminator added; the following bytes are zero
             ' unless later data overwrites them. Empty text writes nothing.
@@ -380,12 +380,12 @@ Partial Public Class Main_2014_Form
             ReDim tempDataText(Text_Byte_Count - 1)
 
             System.Text.Encoding.UTF8.GetBytes(sztext, 0, sztext.Length, tempDataText, 0)
-            System.Buffer.BlockCopy(tempDataText, 0, zz, Text_Offset + 16, tempDataText.Length)
+            System.Buffer.BlockCopy(tempDataText, 0, Logos_128_Data, Text_Offset + 16, tempDataText.Length)
         Next
 
         ' The rebuilt buffer replaces Flags_128_dt04, so a later save copies its header from this
         ' result.
-        Flags_128_dt04 = zz
+        Flags_128_dt04 = Logos_128_Data
 
     End Sub
 
