@@ -2,7 +2,7 @@ Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended
 
     Private Sub ConvertirImageEnPNG(ByVal filename As String)
-        Dim endianess As Integer
+        Dim Pixel_Data_Offset As Integer
         srcImageBMPtemp = IO.File.ReadAllBytes(filename)
         ' The output is 38 bytes longer than the input: a 54-byte BMP header replaces the
         ' game's 16-byte header, so every source offset moves by 38 in the output.
@@ -24,7 +24,7 @@ Partial Public Class Editeur
                 Dim Data1_3() As Byte
                 y = CInt(BitConverter.ToInt16(head, 8))
                 x = CInt(BitConverter.ToInt16(head, 10))
-                endianess = CInt(BitConverter.ToInt16(head, 14))
+                Pixel_Data_Offset = CInt(BitConverter.ToInt16(head, 14))
                 ' One byte per pixel at 8 bits, so k2 is the size of the pixel block; 64 by 64
                 ' gives 4096.
                 k2 = y * x
@@ -34,11 +34,11 @@ Partial Public Class Editeur
                 ' The 256-entry, 4-byte palette sits right after the 16-byte header and is
                 ' copied to offset 54 in the output (16 + 38).
                 Buffer.BlockCopy(srcImageBMPtemp, 16, pal, 0, 1024)
-                Buffer.BlockCopy(srcImageBMPtemp, endianess, Data1_2, 0, k2)
+                Buffer.BlockCopy(srcImageBMPtemp, Pixel_Data_Offset, Data1_2, 0, k2)
                 Dim narray7 As Byte() = BitConverter.GetBytes(19778)
                 Dim narray8 As Byte() = BitConverter.GetBytes(srcImageBMPtemp.Length + 38)
                 Dim narray9 As Byte() = BitConverter.GetBytes(0)
-                Dim narray10 As Byte() = BitConverter.GetBytes(endianess + 38)
+                Dim narray10 As Byte() = BitConverter.GetBytes(Pixel_Data_Offset + 38)
                 Dim narray3 As Byte() = BitConverter.GetBytes(40)
                 Dim narray11 As Byte() = BitConverter.GetBytes(y)
                 Dim narray12 As Byte() = BitConverter.GetBytes(x)
@@ -99,7 +99,7 @@ Partial Public Class Editeur
                 Buffer.BlockCopy(pal, 0, srcImageBMP, 54, 1024)
                 ' The pixel data keeps its source offset plus the 38-byte shift, matching the
                 ' data offset written into the header at 10.
-                Buffer.BlockCopy(Data1_3, 0, srcImageBMP, endianess + 38, k2)
+                Buffer.BlockCopy(Data1_3, 0, srcImageBMP, Pixel_Data_Offset + 38, k2)
                 My.Computer.FileSystem.WriteAllBytes(filename & ".bmp", srcImageBMP, False)
                 ' The .bmp file is written first because ConvertBMP reads the image back from
                 ' disk.
@@ -115,16 +115,16 @@ Partial Public Class Editeur
                 Dim k3 As Integer
                 y = CInt(BitConverter.ToInt16(head, 8))
                 x = CInt(BitConverter.ToInt16(head, 10))
-                endianess = CInt(BitConverter.ToInt16(head, 14))
+                Pixel_Data_Offset = CInt(BitConverter.ToInt16(head, 14))
                 ' Four bytes per pixel at 32 bits, so 64 by 64 gives 16384 bytes.
                 k2 = y * x * 4
                 Dim Data1_2(k2 - 1) As Byte
                 Dim Data1_3(k2 - 1) As Byte
-                Buffer.BlockCopy(srcImageBMPtemp, endianess, Data1_2, 0, k2)
+                Buffer.BlockCopy(srcImageBMPtemp, Pixel_Data_Offset, Data1_2, 0, k2)
                 Dim narray7 As Byte() = BitConverter.GetBytes(19778)
                 Dim narray8 As Byte() = BitConverter.GetBytes(srcImageBMPtemp.Length + 38)
                 Dim narray9 As Byte() = BitConverter.GetBytes(0)
-                Dim narray10 As Byte() = BitConverter.GetBytes(endianess + 38)
+                Dim narray10 As Byte() = BitConverter.GetBytes(Pixel_Data_Offset + 38)
                 Dim narray3 As Byte() = BitConverter.GetBytes(40)
                 Dim narray11 As Byte() = BitConverter.GetBytes(y)
                 Dim narray12 As Byte() = BitConverter.GetBytes(x)
@@ -168,7 +168,7 @@ Partial Public Class Editeur
                 Dim array16(4 * y - 1) As Byte
                 For k3 = 0 To x - 1
                 Next k3
-                Buffer.BlockCopy(Data1_2, 0, srcImageBMP, endianess + 38, k2)
+                Buffer.BlockCopy(Data1_2, 0, srcImageBMP, Pixel_Data_Offset + 38, k2)
                 My.Computer.FileSystem.WriteAllBytes(filename & ".bmp", srcImageBMP, False)
                 ConvertBMP(filename & ".bmp", System.Drawing.Imaging.ImageFormat.Png)
 
