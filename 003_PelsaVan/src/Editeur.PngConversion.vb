@@ -50,7 +50,6 @@ Partial Public Class Editeur
                 Dim narray17 As Byte() = BitConverter.GetBytes(3796)
                 Dim narray18 As Byte() = BitConverter.GetBytes(256)
                 Dim narray19 As Byte() = BitConverter.GetBytes(256)
-                Dim obj1 As New Text.UTF8Encoding
                 ' Offsets 0 to 53 follow the standard BMP file header and 40-byte info header:
                 ' file size at 2, data offset at 10, y as width at 18, x as height at 22, bit
                 ' depth at 28 and image size at 34.
@@ -136,7 +135,6 @@ Partial Public Class Editeur
                 Dim narray17 As Byte() = BitConverter.GetBytes(3796)
                 Dim narray18 As Byte() = BitConverter.GetBytes(256)
                 Dim narray19 As Byte() = BitConverter.GetBytes(256)
-                Dim obj1 As New Text.UTF8Encoding
                 Buffer.BlockCopy(narray7, 0, srcImageBMP, 0, 2)
                 Buffer.BlockCopy(narray8, 0, srcImageBMP, 2, 4)
                 Buffer.BlockCopy(narray9, 0, srcImageBMP, 6, 4)
