@@ -76,12 +76,12 @@ Partial Public Class Editeur
                 ' Swaps bytes 0 and 2 of each palette entry, because BMP stores palette
                 ' entries blue first. Byte 3 goes to tRNSpng, one byte per palette index.
                 For i = 0 To 255
-                    Dim tmp4 As Integer = CInt(pal.GetValue(0 + (i * 4)))
-                    Dim tmp3 As Integer = CInt(pal.GetValue(2 + (i * 4)))
-                    Dim tmp5 As Integer = CInt(pal.GetValue(3 + (i * 4)))
-                    array17 = BitConverter.GetBytes(tmp4)
-                    array18 = BitConverter.GetBytes(tmp3)
-                    array19 = BitConverter.GetBytes(tmp5)
+                    Dim Red As Integer = CInt(pal.GetValue(0 + (i * 4)))
+                    Dim Blue As Integer = CInt(pal.GetValue(2 + (i * 4)))
+                    Dim Alpha As Integer = CInt(pal.GetValue(3 + (i * 4)))
+                    array17 = BitConverter.GetBytes(Red)
+                    array18 = BitConverter.GetBytes(Blue)
+                    array19 = BitConverter.GetBytes(Alpha)
                     Buffer.BlockCopy(array17, 0, pal, 2 + (i * 4), 1)
                     Buffer.BlockCopy(array18, 0, pal, 0 + (i * 4), 1)
                     ' Only the low byte of the Int32 is copied, which is the value itself on a
