@@ -1013,7 +1013,6 @@ Partial Module ModuleBase
 
         Dim ASC As Double
         Dim i As Double
-        Dim Ttt As Double
         Dim Dec As Double
 
         For i = 1 To Len(HexVal)
