@@ -220,11 +220,10 @@ Partial Public Class ZlibEditor
                                             Lenght = CInt(PosfinOtherInfoSuivant - PosfinOtherInfo)
                                             rowOpenIMG3File.Item("LenghtOtherInfo") = Lenght
 
-                                            Dim tmp As String = UTF8.GetString(Unz_SubFile_Niveau_1, PosfinOtherInfo, Lenght)
                                             ' Only the text before the first zero byte is kept, so
                                             ' the padding between names is dropped. For example
                                             ' "a.tex" followed by three zeros gives "a.tex".
-                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                            OtherInfo = (UTF8.GetString(Unz_SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                             ' Path.GetExtension keeps the leading dot, so the
                                             ' cases are written with it. Names with no extension
@@ -416,8 +415,7 @@ Partial Public Class ZlibEditor
                                             Lenght = CInt(CLng(Unz_SubFile_Niveau_1.Length) - PosfinOtherInfo)
                                             rowOpenIMG3File.Item("LenghtOtherInfo") = Lenght
 
-                                            Dim tmp As String = UTF8.GetString(Unz_SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                            OtherInfo = (UTF8.GetString(Unz_SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                             Select Case Path.GetExtension(OtherInfo)
                                                 Case ".tex"
@@ -708,8 +706,7 @@ Partial Public Class ZlibEditor
                                                                             ' The name is read from the container at the entry's
                                                                             ' name offset, and everything from the first zero
                                                                             ' byte on is dropped.
-                                                                            Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                             type_subfile_Niveau_2 = "Multi Files"
                                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -719,8 +716,7 @@ Partial Public Class ZlibEditor
                                                                         Case &H1
                                                                             Select Case FileTmp(1)
                                                                                 Case &H0 'Packed File
-                                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                                     type_subfile_Niveau_2 = "Packed File"
                                                                                     rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -732,8 +728,7 @@ Partial Public Class ZlibEditor
                                                                                     SubItem.ImageIndex = 0
 
                                                                                 Case &H1 ' Packed Multi Files
-                                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                                     type_subfile_Niveau_2 = "Packed Multi Files"
                                                                                     rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -745,8 +740,7 @@ Partial Public Class ZlibEditor
                                                                             End Select
 
                                                                         Case Else
-                                                                            Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                             FileName = OtherInfo
                                                                             rowOpenIMG3File.Item("Nom") = FileName
@@ -757,8 +751,7 @@ Partial Public Class ZlibEditor
 
 
                                                                 Case Else
-                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                     FileName = OtherInfo
                                                                     rowOpenIMG3File.Item("Nom") = FileName
@@ -783,8 +776,7 @@ Partial Public Class ZlibEditor
                                                         ' as Packed Multi Files with ".bin" appended,
                                                         ' without reading the sub-file.
                                                         Case &H1 ' Packed Multi Files
-                                                            Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                             type_subfile_Niveau_2 = "Packed Multi Files"
                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -795,8 +787,7 @@ Partial Public Class ZlibEditor
                                                     End Select
 
                                                 Case Else
-                                                    Dim tmp1 As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                    OtherInfo = (tmp1.Split(Chr(0)))(0)
+                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                     ' For a container without the "WESYS" header, every
                                                     ' named entry is listed with ".tex" appended to its
@@ -1005,8 +996,7 @@ Partial Public Class ZlibEditor
                                                                 Case "WESYS"
                                                                     Select Case FileTmp(2)
                                                                         Case &H0
-                                                                            Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                             type_subfile_Niveau_2 = "Multi Files"
                                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -1016,8 +1006,7 @@ Partial Public Class ZlibEditor
                                                                         Case &H1
                                                                             Select Case FileTmp(1)
                                                                                 Case &H0 'Packed File
-                                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                                     type_subfile_Niveau_2 = "Packed File"
                                                                                     rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -1026,8 +1015,7 @@ Partial Public Class ZlibEditor
                                                                                     SubItem.ImageIndex = 0
 
                                                                                 Case &H1 ' Packed Multi Files
-                                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                                     type_subfile_Niveau_2 = "Packed Multi Files"
                                                                                     rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -1037,8 +1025,7 @@ Partial Public Class ZlibEditor
 
                                                                             End Select
                                                                         Case Else
-                                                                            Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                            OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                             FileName = OtherInfo
                                                                             rowOpenIMG3File.Item("Nom") = FileName
@@ -1047,8 +1034,7 @@ Partial Public Class ZlibEditor
                                                                             SubItem.ImageIndex = 3
                                                                     End Select
                                                                 Case Else
-                                                                    Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                    OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                     FileName = OtherInfo
                                                                     rowOpenIMG3File.Item("Nom") = FileName
@@ -1068,8 +1054,7 @@ Partial Public Class ZlibEditor
 
                                                             End Select
                                                         Case &H1
-                                                            Dim tmp1 As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                            OtherInfo = (tmp1.Split(Chr(0)))(0)
+                                                            OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                             rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                             type_subfile_Niveau_2 = "Packed Multi Files"
                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
@@ -1080,8 +1065,7 @@ Partial Public Class ZlibEditor
                                                     End Select
 
                                                 Case Else
-                                                    Dim tmp1 As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                    OtherInfo = (tmp1.Split(Chr(0)))(0)
+                                                    OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                     FileName = OtherInfo & ".tex"
                                                     rowOpenIMG3File.Item("Nom") = FileName
