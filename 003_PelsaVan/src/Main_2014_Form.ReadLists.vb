@@ -503,8 +503,8 @@ Partial Public Class Main_2014_Form
 
     ''' <summary>
     ''' Copies an embedded PNG out of ModuleBase.src and shows it in a new PictureBox added to the
-    ''' form. The byte count is the UInt32 stored at offset 384 of src, but the bytes are copied
-    ''' from Parametres_2014.Offset_OF_PNG_2014, so both ranges must lie inside src or BlockCopy
+    ''' form. The byte count is the UInt32 stored at Parametres_2014.Offset_OF_PNG_2014, and that
+    ''' many bytes are copied from the same offset, so they must lie inside src or BlockCopy
     ''' throws. The MemoryStream stays open because Image.FromStream needs its stream for as long as
     ''' the image is used.
     ''' </summary>
@@ -513,13 +513,13 @@ Partial Public Class Main_2014_Form
         Dim PictureBox1 As New PictureBox
 
         ' On lit la taille du fichier PNG : 
-        Dim taille As Integer = System.BitConverter.ToUInt32(ModuleBase.src, 384)
+        Dim taille As Integer = System.BitConverter.ToUInt32(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014)
         ' On crée le tableau qui va contenir le PNG : 
-        Dim toto(taille - 1) As Byte
+        Dim PNG_Data(taille - 1) As Byte
         ' On copie le PNG : 
-        Buffer.BlockCopy(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014, toto, 0, taille)
+        Buffer.BlockCopy(ModuleBase.src, Parametres_2014.Offset_OF_PNG_2014, PNG_Data, 0, taille)
         ' On crée un Stream : 
-        Dim memstr As IO.Stream = New IO.MemoryStream(toto)
+        Dim memstr As IO.Stream = New IO.MemoryStream(PNG_Data)
         ' On affiche l'image : 
         PictureBox1.Image = System.Drawing.Image.FromStream(memstr)
         PictureBox1.Visible = True

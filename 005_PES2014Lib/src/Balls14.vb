@@ -23,15 +23,10 @@ Public Class Balls14
     Public Property Name As String
         Get
 
-            Dim token2 As String
-
             ' Decodes the whole 100-byte field and keeps only the text before the first NUL. If
             ' the field has no NUL, all 100 bytes come back as the name.
-            Dim shorty As String = New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght)
-            token2 = shorty.Split(Chr(0))(0)
-
-
-            Return token2
+            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght)
+            Return fieldText.Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -41,8 +36,9 @@ Public Class Balls14
                 BallsData(i) = 0
             Next
 
-            ' A name whose UTF-8 form is longer than 100 bytes makes GetBytes throw. A Nothing
-            ' value fails on value.Length.
+            ' A name whose UTF-8 form is longer than 100 bytes runs on into the bytes after the
+            ' field; GetBytes throws only past the end of BallsData. A Nothing value fails on
+            ' value.Length.
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BallsData, Ball_Name_Offset)
         End Set
     End Property
@@ -80,8 +76,6 @@ Public Class Balls14
     Public Property Brand As String
 
         Get
-            Dim token2 As String = ""
-
             ' A code not listed below reads as an empty string.
             Select Case BallsData(Ball_Brand_Offset)
                 Case 1
@@ -98,7 +92,7 @@ Public Class Balls14
                     Return "Mizuno"
 
             End Select
-            Return token2
+            Return ""
         End Get
         Set(value As String)
 

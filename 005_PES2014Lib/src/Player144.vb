@@ -374,21 +374,19 @@ Partial Public Class Player144
 
     Public Property Player_Japanese_Name As String
         Get
-            Dim PlayerName As String
             Dim converter As New System.Text.UTF8Encoding
             ' The field is fixed-length UTF-8 padded with NULs, and the text before the first NUL
             ' is returned. An all-NUL field gives "", and a name that fills the field completely
             ' needs no terminator.
             Dim name As String = converter.GetString(playerData, Player_Japanese_Name_Offset, Player_Japanese_Name_Lenght)
-            PlayerName = name.Split(New Char() {Chr(&H0)})(0)
-            Return PlayerName
+            Return name.Split(New Char() {Chr(&H0)})(0)
         End Get
 
         Set(value As String)
             ' The whole field is zeroed first so that a shorter new name leaves no tail of the old
             ' one. The NUL bytes then end the string for the getter.
-            For loop_files As Integer = Player_Japanese_Name_Offset To Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Player_Japanese_Name_Offset To Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             ' GetBytes writes the full UTF-8 encoding without limiting it to the field. The
             ' encoded name must fit in the field's byte length, or it spills into the following
@@ -399,18 +397,16 @@ Partial Public Class Player144
 
     Public Property PlayerName As String
         Get
-            Dim Player_Name As String
             Dim converter As New System.Text.UTF8Encoding
             Dim name As String = converter.GetString(playerData, Player_Name_Offset, Player_Name_Lenght)
-            Player_Name = name.Split(New Char() {Chr(&H0)})(0)
-            Return Player_Name
+            Return name.Split(New Char() {Chr(&H0)})(0)
         End Get
 
         Set(value As String)
             ' The field is cleared first so that leftovers from a longer previous name are not
             ' read back. The encoded value must fit in the field's byte length.
-            For loop_files As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
         End Set
@@ -418,20 +414,18 @@ Partial Public Class Player144
 
     Public Property ShirtName As String
         Get
-            Dim PlayerName As String
             Dim converter As New System.Text.UTF8Encoding
             Dim name As String = converter.GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
-            PlayerName = name.Split(New Char() {Chr(&H0)})(0)
             ' Padding spaces are stripped on read, so a name stored with trailing or leading
             ' spaces does not round-trip.
-            Return PlayerName.Trim(" "c)
+            Return name.Split(New Char() {Chr(&H0)})(0).Trim(" "c)
         End Get
 
         Set(value As String)
             ' The field is cleared first. The UTF-8 bytes of value must fit in the field's byte
             ' length, or the following bytes are overwritten.
-            For loop_files As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
-                playerData(loop_files) = &H0
+            For i As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
+                playerData(i) = &H0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
         End Set

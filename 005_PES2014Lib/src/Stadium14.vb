@@ -56,12 +56,9 @@ Public Class Stadium14
             Return Edited_tmp
         End Get
         Set(value As Boolean)
-            Dim Edited_Value As Integer = StadiumData(Edited_Offset)
-            Dim CheckYES As Boolean = True
-
             ' The setter always writes exactly 0 or 1, whatever the byte held before.
             If value = False Then StadiumData(Edited_Offset) = 0
-            If value = CheckYES Then StadiumData(Edited_Offset) = 1
+            If value = True Then StadiumData(Edited_Offset) = 1
         End Set
     End Property
 
@@ -132,9 +129,9 @@ Public Class Stadium14DB
             Dim FLAG As Boolean
             ' The flag is inverted: byte 1 holding 0 means True and 1 means False. Any other value
             ' reads as False.
-            Dim Edited_Value As Integer = StadiumDataDB(1)
+            Dim Fake_Value As Integer = StadiumDataDB(1)
 
-            Select Case Edited_Value
+            Select Case Fake_Value
                 Case 0
                     FLAG = True
                 Case 1
@@ -144,11 +141,8 @@ Public Class Stadium14DB
             Return FLAG
         End Get
         Set(value As Boolean)
-            Dim Edited_Value As Integer = StadiumDataDB(1)
-            Dim CheckYES As Boolean = True
-
             If value = False Then StadiumDataDB(1) = 1
-            If value = CheckYES Then StadiumDataDB(1) = 0
+            If value = True Then StadiumDataDB(1) = 0
         End Set
     End Property
 
