@@ -148,6 +148,7 @@ Partial Public Class Boots_2014_Form
         ' it again.
         Button_Accept_Boots.Enabled = False
         ToolStripListBoots.Items.Clear()
+        vue_triee = New DataView(Main_Form.Table_Boots_2014)
 
         For i = 0 To Main_Form.Table_Boots_2014.Rows.Count - 1
             ToolStripListBoots.Items.Add(Main_Form.Table_Boots_2014.Rows(i)("Name"))
@@ -162,8 +163,7 @@ Partial Public Class Boots_2014_Form
     End Sub
 
     ''' <summary>
-    ''' The list position is used as a row number in Table_Boots_2014, so this relies on the list
-    ''' holding the rows in table order.
+    ''' The list position is mapped through vue_triee to its row number in Table_Boots_2014.
     ''' </summary>
     Private Sub ToolStripListBoots_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripListBoots.SelectedIndexChanged
 
@@ -176,7 +176,7 @@ Partial Public Class Boots_2014_Form
 
         Dim index As Integer
 
-        index = ToolStripListBoots.SelectedIndex
+        index = Ligne_Table(ToolStripListBoots.SelectedIndex)
 
         TextBox_Boots_ID.Text = Main_Form.Table_Boots_2014.Rows(index)("ID").ToString
         TextBox_Boots_Name.Text = Main_Form.Table_Boots_2014.Rows(index)("Name").ToString
@@ -319,7 +319,7 @@ Partial Public Class Boots_2014_Form
 
             Dim index As Integer
 
-            index = ToolStripListBoots.SelectedIndex
+            index = Ligne_Table(ToolStripListBoots.SelectedIndex)
 
 
             ' Only Table_Boots_2014 is changed here; the byte arrays read from the file are left
@@ -339,6 +339,12 @@ Partial Public Class Boots_2014_Form
         End If
 
     End Sub
+
+    Private Function Ligne_Table(ByVal position As Integer) As Integer
+
+        Return Main_Form.Table_Boots_2014.Rows.IndexOf(vue_triee(position).Row)
+
+    End Function
 
 #End Region
 
