@@ -69,7 +69,9 @@ Partial Public Class Boots_2014_Form
         Taille = table_dt0c.Rows(Slot)("Taille")
 
         If Taille = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Boots_Texture.BackgroundImage = Nothing
+            PictureBox_Boots_Texture.Image = Nothing
             Exit Sub
         End If
 
@@ -95,10 +97,12 @@ Partial Public Class Boots_2014_Form
         Start_Texture = BitConverter.ToUInt32(Boots_bin_Unz, 8)
         Lenght_Texture = BitConverter.ToUInt32(Boots_bin_Unz, 12)
 
-        ' A zero length still allocates a one-element array, and BlockCopy then copies nothing
-        ' into it.
+        ' A zero length still allocates a one-element array, and the picture is then cleared.
         If Lenght_Texture = 0 Then
             ReDim Boots_Subfile(Lenght_Texture)
+            PictureBox_Boots_Texture.BackgroundImage = Nothing
+            PictureBox_Boots_Texture.Image = Nothing
+            Exit Sub
         Else
             ReDim Boots_Subfile(Lenght_Texture - 1)
         End If
@@ -120,6 +124,9 @@ Partial Public Class Boots_2014_Form
 
         Dim Lenght_Texture, Start_Texture As Long
 
+        Path_Boots_Texture = ""
+        PictureBox_Boots_Texture.Image = Nothing
+
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             ' Every match overwrites the path, so when several files end in "_<Slot>.bin" the last
             ' one listed wins. Slot 5 matches "a_5.bin" but not "a_15.bin".
@@ -129,8 +136,8 @@ Partial Public Class Boots_2014_Form
             Next
         End If
 
-        ' When no file matched, Path_Boots_Texture keeps the path set by an earlier call, and that
-        ' file is read here.
+        ' When no file matched, Path_Boots_Texture is empty, nothing is read here and the texture
+        ' stays cleared.
         If IO.File.Exists(Path_Boots_Texture) Then
 
             BeforeDecompress(Path_Boots_Texture)
@@ -146,6 +153,7 @@ Partial Public Class Boots_2014_Form
 
             If Lenght_Texture = 0 Then
                 PictureBox_Boots_Texture.BackgroundImage = Nothing
+                PictureBox_Boots_Texture.Image = Nothing
                 Exit Sub
             Else
                 ReDim Boots_Subfile(Lenght_Texture - 1)
@@ -165,6 +173,9 @@ Partial Public Class Boots_2014_Form
     Public Sub Lire_Boots_Texture_Kitserver_DLC(Slot As Integer)
 
         Dim Lenght_Texture, Start_Texture As Long
+
+        Path_Boots_Texture = ""
+        PictureBox_Boots_Texture.Image = Nothing
 
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder,
@@ -214,7 +225,9 @@ Partial Public Class Boots_2014_Form
         Taille = table_dt0c.Rows(Slot)("Taille")
 
         If Taille = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            PictureBox_Boots_Preview.Image = Nothing
             Exit Sub
         End If
 
@@ -237,6 +250,7 @@ Partial Public Class Boots_2014_Form
 
         If Lenght_Preview = 0 Then
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            PictureBox_Boots_Preview.Image = Nothing
             Exit Sub
         Else
             ReDim Boots_Subfile(Lenght_Preview - 1)
@@ -344,7 +358,9 @@ Partial Public Class Boots_2014_Form
         Taille = table_dt0f.Rows(Slot)("Taille")
 
         If Taille = 0 Then
+            Stream_dt0f.Close()
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            PictureBox_Boots_Preview.Image = Nothing
             Exit Sub
         End If
 
@@ -365,6 +381,7 @@ Partial Public Class Boots_2014_Form
 
         If Lenght_Preview = 0 Then
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            PictureBox_Boots_Preview.Image = Nothing
             Exit Sub
         Else
             ReDim Boots_Subfile(Lenght_Preview - 1)
@@ -393,6 +410,7 @@ Partial Public Class Boots_2014_Form
         Taille = table_dt0c.Rows(Slot)("Taille")
 
         If Taille = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Boots_Brand.Image = Nothing
             Exit Sub
         End If
@@ -415,6 +433,8 @@ Partial Public Class Boots_2014_Form
 
         If Lenght_Brand = 0 Then
             ReDim Boots_Subfile(Lenght_Brand)
+            PictureBox_Boots_Brand.Image = Nothing
+            Exit Sub
         Else
             ReDim Boots_Subfile(Lenght_Brand - 1)
         End If
@@ -431,6 +451,9 @@ Partial Public Class Boots_2014_Form
         ' The add-on brand data goes into Boots_Brand_Unz, so Boots_bin_Unz from the archive
         ' readers is left as it was.
         Dim Lenght_Brand, Start_Brand As Long
+
+        Path_Boots_Brand = ""
+        PictureBox_Boots_Brand.Image = Nothing
 
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder,
@@ -451,6 +474,7 @@ Partial Public Class Boots_2014_Form
 
             If Lenght_Brand = 0 Then
                 PictureBox_Boots_Brand.BackgroundImage = Nothing
+                PictureBox_Boots_Brand.Image = Nothing
                 Exit Sub
             Else
                 ReDim Boots_Subfile(Lenght_Brand - 1)
@@ -468,6 +492,9 @@ Partial Public Class Boots_2014_Form
     Private Sub Lire_Boots_Brand_Kitserver_DLC(Slot As Integer)
 
         Dim Lenght_Brand, Start_Brand As Long
+
+        Path_Boots_Brand = ""
+        PictureBox_Boots_Brand.Image = Nothing
 
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder,
@@ -517,6 +544,7 @@ Partial Public Class Boots_2014_Form
         Taille = table_dt0c.Rows(Slot)("Taille")
 
         If Taille = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
             Exit Sub
         End If
@@ -539,6 +567,8 @@ Partial Public Class Boots_2014_Form
 
         If Lenght_Brand = 0 Then
             ReDim Boots_Subfile(Lenght_Brand)
+            PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
+            Exit Sub
         Else
             ReDim Boots_Subfile(Lenght_Brand - 1)
         End If
@@ -555,6 +585,9 @@ Partial Public Class Boots_2014_Form
         ' Decompresses into Boots_3DModel_Unz but shares Boots_Subfile with the texture and brand
         ' readers, so the last reader to run owns its contents.
         Dim Lenght_3DModel, Start_3DModel As Long
+
+        Path_Boots_3DModel = ""
+        PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
 
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder,
@@ -592,6 +625,9 @@ Partial Public Class Boots_2014_Form
     Private Sub Lire_Boots_3DModel_Kitserver_DLC(Slot As Integer)
 
         Dim Lenght_3DModel, Start_3DModel As Long
+
+        Path_Boots_3DModel = ""
+        PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
 
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder,
