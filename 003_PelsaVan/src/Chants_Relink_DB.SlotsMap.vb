@@ -53,6 +53,8 @@ Partial Public Class Chants_Relink_DB
             ' placed.
             Dim Slot_Team_Chant As Integer = Main_Form.Table_Chants_2013.Rows(i).Item("ID_Team")
 
+            Team_Name = ""
+
             ' An empty result from Find_Index_Team skips the name lookup for this row. Any other
             ' result is converted to an Integer and used as a row index into Table_Teams_2013, so
             ' it must lie below that table's Rows.Count.
