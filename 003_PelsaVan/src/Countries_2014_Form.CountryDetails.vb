@@ -157,6 +157,7 @@ Partial Public Class Countries_2014_Form
 
         ' Replaces only the visible text of the selected item, without re-sorting; a changed ID
         ' keeps its old place in an ID-sorted list until the list is refilled.
+        If ToolStripList_Countries.SelectedIndex >= 0 Then
         Select Case Language_OF
             Case "English"
                 ToolStripList_Countries.Items(ToolStripList_Countries.SelectedIndex) = TextBox_ENG.Text
@@ -199,6 +200,7 @@ Partial Public Class Countries_2014_Form
             Case "Arabic"
                 ToolStripList_Countries.Items(ToolStripList_Countries.SelectedIndex) = TextBox_ARA.Text
         End Select
+        End If
         ' The status text and the log always use the English name, whatever display language is
         ' chosen.
         Me.ToolStripStatusLabel1.Text = Main_Form.Table_Nationalites_2014.Rows(SI)("Name_English") & " save !"
