@@ -141,7 +141,7 @@ Partial Public Class Countries_2014_Form
                 t_block_id_Row.Sort = "ID"
                 ' Find returns -1 when no row has this ID.
                 Dim idx As Integer = t_block_id_Row.Find(v)
-                If idx > 0 Then
+                If idx >= 0 Then
                     ' The Index column is then used as a row position in the table, so Index
                     ' values have to match row order.
                     Dim z As String = t_block_id_Row(idx).Item("Index").ToString
@@ -191,6 +191,8 @@ Partial Public Class Countries_2014_Form
 
                         Case "Unknown"
                             Teamname = Main_Form.Table_Nationalites_2014.Rows(z)("Name_Unk")
+                        Case "Arabic"
+                            Teamname = Main_Form.Table_Nationalites_2014.Rows(z)("Name_Arabic")
 
                     End Select
 
