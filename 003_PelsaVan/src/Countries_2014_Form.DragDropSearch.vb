@@ -413,6 +413,11 @@ Partial Public Class Countries_2014_Form
 
             Case 0
 
+                ToolStripButtonCaseSensitive.Enabled = True
+                ToolStripButtonSearchContains.Enabled = True
+                ToolStripButtonSearchStartWith.Enabled = True
+                ToolStripButtonSearchExact.Enabled = True
+
             Case 1
 
                 ' Modes 1 and 2 search on Enter in KeyUp, which does not read these options.
@@ -556,11 +561,13 @@ Partial Public Class Countries_2014_Form
                         Case 1 ' Name  
                             ' Find searches the view's sort key and returns the row's position in
                             ' the view, which is used here as the combo index, so the view must be
-                            ' ordered like the combo. On no match it returns -1, which clears the
-                            ' selection; find is set anyway, so no message shows.
+                            ' ordered like the combo. On no match it returns -1 and find stays
+                            ' False, so the message shows.
                             indexsearch = vue_triee.Find(myValue)
-                            ToolStripList_Countries.SelectedIndex = indexsearch
-                            find = True
+                            If indexsearch <> -1 Then
+                                ToolStripList_Countries.SelectedIndex = indexsearch
+                                find = True
+                            End If
                     End Select
                     If find = False Then
                         MessageBox.Show("No Country find !", "PEES Infos", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -580,8 +587,10 @@ Partial Public Class Countries_2014_Form
                         Case 0 ' Name           
 
                             indexsearch = vue_triee.Find(myValue)
-                            ToolStripList_Countries.SelectedIndex = indexsearch
-                            find = True
+                            If indexsearch <> -1 Then
+                                ToolStripList_Countries.SelectedIndex = indexsearch
+                                find = True
+                            End If
 
                         Case 1 'ID
 
