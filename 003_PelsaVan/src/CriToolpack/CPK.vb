@@ -21,6 +21,7 @@ Public Class CPK
         If File.Exists(sPath) Then
 
             Dim reader As New EndianReader(File.OpenRead(sPath), True)
+            Try
             If tools.ReadCString(reader, 4, -1L, Nothing) <> "CPK " Then
                 reader.Close()
                 Return False
@@ -86,6 +87,9 @@ Public Class CPK
             reader.Close()
             files = Nothing
             Return True
+            Finally
+                reader.Close()
+            End Try
         End If
 
         Return False
@@ -328,7 +332,7 @@ Public Class CPK
             [cbyte] = input(i)
             [cbyte] = [cbyte] Xor CByte(key And &HFF)
             output(i) = [cbyte]
-            key = key * magic
+            key = CInt((CLng(key) * magic) And &HFFFFL)
         Next
         Return output
 
