@@ -119,10 +119,10 @@ Partial Public Class Editeur
             For Each sFile As String In My.Computer.FileSystem.GetFiles( _
                 FilenameGDBBoots, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bin")
 
-                Dim Occurence As Integer = sFile.IndexOf("GDB")
+                Dim Occurence As Integer = sFile.IndexOf("\GDB\Boots\", StringComparison.OrdinalIgnoreCase) + 1
                 ' Adding 10 skips "GDB\Boots\", so FilePath is relative to the Boots folder. For
-                ' example, "...\GDB\Boots\adidas\x.bin" gives "adidas\x.bin". This relies on the
-                ' first "GDB" in the path being the GDB folder itself.
+                ' example, "...\GDB\Boots\adidas\x.bin" gives "adidas\x.bin". Occurence is the
+                ' "GDB" of the first "\GDB\Boots\" folder pair in the path.
                 Dim StringAfterIndex As String = sFile.Substring(Occurence + 10)
                 rowBootGDB = tableBootGDB.NewRow()
 
@@ -163,7 +163,12 @@ Partial Public Class Editeur
         ' FilenameMapBoots is set only by BtnLoadGDBBoots_Click, so loading must run before
         ' saving. The file is overwritten and written as UTF-8, while loading reads it with
         ' Encoding.Default.
+        If FilenameMapBoots Is Nothing Then
+            MessageBox.Show("Load the boots map before")
+            Exit Sub
+        End If
         swGDBMapBoot = New StreamWriter(FilenameMapBoots, False, System.Text.Encoding.UTF8)
+        Try
 
         swGDBMapBoot.WriteLine("# Boots map")
         swGDBMapBoot.WriteLine("# ~~~~~~~~~~~~~")
@@ -280,11 +285,20 @@ Partial Public Class Editeur
             MsgBox(Save & " boots_OF2012 saved")
         End If
 
+        Finally
+            swGDBMapBoot.Close()
+        End Try
+
     End Sub
 
     Private Sub BtnCheckBootMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCheckBootMap.Click
 
         ListBox2.Items.Clear()
+
+        If tableBootGDB Is Nothing Then
+            MessageBox.Show("Load the boots map before")
+            Exit Sub
+        End If
 
         Dim Boot As String
         Dim CheckOK As Integer = 0
@@ -329,6 +343,7 @@ Partial Public Class Editeur
         ListBoxTeamStadium.Click
         Dim num As Integer
         num = ListBoxTeamStadium.SelectedIndex
+        If num < 0 Then Exit Sub
 
         TextBoxTeamNameStadium.Text = num & ", " & ListBoxTeamStadium.SelectedItem
         ' The list position is used as the DtTeam row index, so both must be in the same order.
