@@ -289,6 +289,7 @@ Partial Public Class Editeur
 
         ' Read a cell in DtTeam
         Dim SelectItem As Integer = ListBoxTeamStadium.SelectedIndex
+        If SelectItem < 0 Then Exit Sub
         ' An empty string is what the save handler writes out as "#ID".
         DtTeam.Rows(SelectItem)("HomeStadium") = ""
         TextBoxNomStade.Text = ""
@@ -301,6 +302,10 @@ Partial Public Class Editeur
 
             Dim SelectItemStadium As String
             SelectItemStadium = CStr(ListBoxGDBStadium.SelectedItem)
+            If SelectItemStadium = "" Then
+                MessageBox.Show("Select a stadium before")
+                Exit Sub
+            End If
             ' The file is overwritten in the selected stadium's folder. Any failure while
             ' creating or writing it shows the same message.
             swFileInfo = New StreamWriter(Path_Kitserver & "\GDB\Stadiums\" & SelectItemStadium & "\info.txt")
@@ -336,6 +341,7 @@ Partial Public Class Editeur
     ''' </summary>
     Private Sub ListBoxTeamBalls_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxTeamBalls.SelectedIndexChanged, ListBoxTeamBalls.Click
         Dim SelectItem As Integer = ListBoxTeamBalls.SelectedIndex
+        If SelectItem < 0 Then Exit Sub
         TextBoxTeamNameBall.Text = SelectItem & ", " & ListBoxTeamBalls.SelectedItem
         If DtTeam.Rows(SelectItem)("HomeBall") <> "" Then    ' if the ball assigned is not empty
             TextBoxNomBall.Text = DtTeam.Rows(SelectItem)("HomeBall")
@@ -346,7 +352,7 @@ Partial Public Class Editeur
 
     End Sub
 
-    Private Sub ListBoxGDBBalls_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxGDBBalls.SelectedIndexChanged, ListBoxGDBStadium.Click
+    Private Sub ListBoxGDBBalls_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxGDBBalls.SelectedIndexChanged, ListBoxGDBBalls.Click
 
         TextBoxBallsName.Text = ListBoxGDBBalls.SelectedItem
 
@@ -360,6 +366,11 @@ Partial Public Class Editeur
     ''' GDB\balls_OF2012.
     ''' </summary>
     Private Sub BtnLoadGDBBalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadGDBBalls.Click
+
+        ' Clear listbox
+        ListBoxGDBBalls.Items.Clear()
+
+        Try
 
         ' Fichier contenant la liste des GDB
         FilenameMapBall = Path_Kitserver & "\GDB\balls_OF2012\map.txt"
@@ -457,13 +468,24 @@ Partial Public Class Editeur
         Next
 
         TextBoxNbBalls.Text = CptBallsNbr
+        Catch
+
+            MessageBox.Show("Select Kitserver folder before")
+
+        End Try
 
         Show_Tables.DataGridView1.DataSource = DtTeam
 
         ' Remove *.unz
-        Kill(Application.StartupPath & "\tmp\tmp2\*.unz")
+        Try
+            Kill(Application.StartupPath & "\tmp\tmp2\*.unz")
+        Catch
+        End Try
         ' Remove *.bin
-        Kill(Application.StartupPath & "\tmp\tmp2\*.bin")
+        Try
+            Kill(Application.StartupPath & "\tmp\tmp2\*.bin")
+        Catch
+        End Try
 
     End Sub
 
