@@ -239,9 +239,9 @@ Partial Public Class Editeur
             If Lenght <> 0 Then
                 Dim ImageArray(Lenght - 1) As Byte
                 Buffer.BlockCopy(srcMultiImage, Offset, ImageArray, 0, Lenght)
-                ' Files are numbered from 301: entry 0 becomes hairs_301. The append flag is True,
-                ' so bytes are added to any hairs_N.bin still present in tmp\tmp2.
-                My.Computer.FileSystem.WriteAllBytes(Application.StartupPath + "\tmp\tmp2\hairs_" + CStr(Index + 301) + ".bin", ImageArray, True)
+                ' Files are numbered from 301: entry 0 becomes hairs_301. The append flag is False,
+                ' so any hairs_N.bin still present in tmp\tmp2 is replaced.
+                My.Computer.FileSystem.WriteAllBytes(Application.StartupPath + "\tmp\tmp2\hairs_" + CStr(Index + 301) + ".bin", ImageArray, False)
                 ConvertirImageEnPNG(Application.StartupPath + "\tmp\tmp2\hairs_" + CStr(Index + 301) + ".bin")
                 If NbBits = 8 Then
                     TransparenceAlphaPNG(Application.StartupPath + "\tmp\tmp2\hairs_" + CStr(Index + 301) + ".bin" + ".png")
@@ -342,9 +342,8 @@ Partial Public Class Editeur
 
         Dim namefic As String = OpenFileDialog4.FileName
 
-        ' Modes 11 and 12 have no case here, so Sel stays 0 for them.
         Select Case ComboSelecteditem1
-            Case 0, 1, 2, 4, 5, 6, 7, 8
+            Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If Listselecteditem >= 0 Then
                     Sel = vuetriee(Listselecteditem).Item("Index")
                 End If
@@ -363,6 +362,11 @@ Partial Public Class Editeur
             Case 10
                 If Listselecteditem >= 0 Then
                     Sel = tableDuplicate2.Rows(Listselecteditem).Item("Index")
+                End If
+
+            Case 11
+                If Listselecteditem >= 0 Then
+                    Sel = tableSearch.Rows(Listselecteditem).Item("Index")
                 End If
 
         End Select
