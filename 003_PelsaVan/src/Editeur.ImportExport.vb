@@ -77,9 +77,9 @@ Partial Public Class Editeur
             ' have an entry at TrueIndex.
             ReDim players_OF2011(TrueIndex)(Data_Players_Lenght_2011 - 1)
             Buffer.BlockCopy(Players_Data_2011, Data_Players_Lenght_2011 * TrueIndex, players_OF2011(TrueIndex), 0, Data_Players_Lenght_2011)
-            ' Files are named by last name only and overwritten, so of players sharing a name only
-            ' the last one written remains.
-            My.Computer.FileSystem.WriteAllBytes(foldername + "\" + lastname + ".player11", players_OF2011(TrueIndex), False)
+            ' Files are named by true index and last name, so players sharing a name each keep
+            ' their own file.
+            My.Computer.FileSystem.WriteAllBytes(foldername + "\" + CStr(TrueIndex) + "-" + lastname + ".player11", players_OF2011(TrueIndex), False)
             ToolStripProgressBar1.PerformStep()
         Next i
         MessageBox.Show("All Players have been exported and saved here :" & vbCrLf & vbCrLf & foldername, "PEES Players Export Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -134,9 +134,9 @@ Partial Public Class Editeur
 
             ' Blocks are appended in the order nations, other, rosters, numbers, formation, which
             ' is not the order they were read above. That gives 156 + 20 + 128 + 32 + 576 = 912
-            ' bytes. If a file of this name already exists, these bytes land after its old
+            ' bytes. If a file of this name already exists, the first write replaces its old
             ' content.
-            My.Computer.FileSystem.WriteAllBytes(filename, nations_OF2011(indexTeam), True)
+            My.Computer.FileSystem.WriteAllBytes(filename, nations_OF2011(indexTeam), False)
             My.Computer.FileSystem.WriteAllBytes(filename, other_OF2012(indexTeam), True)
             My.Computer.FileSystem.WriteAllBytes(filename, rosters_OF2011(indexTeam), True)
             My.Computer.FileSystem.WriteAllBytes(filename, numbers_OF2012(indexTeam), True)
@@ -289,9 +289,8 @@ Partial Public Class Editeur
         Dim kit_Data As Byte() = File.ReadAllBytes(name)
 
         ' Skips the first 2 bytes on both sides, like the kits import. The bytes go into
-        ' formation_OF2012 for this team only; Formations_Data_2011, which the export reads, is
-        ' not touched here.
-        Buffer.BlockCopy(kit_Data, 2, formation_OF2012(indexTeam), 2, Data_Formations_Lenght_2011 - 2)
+        ' Formations_Data_2011 at this team's record, which the export reads.
+        Buffer.BlockCopy(kit_Data, 2, Formations_Data_2011, 2 + Data_Formations_Lenght_2011 * indexTeam, Data_Formations_Lenght_2011 - 2)
 
         MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
