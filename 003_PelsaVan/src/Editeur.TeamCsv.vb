@@ -11,6 +11,7 @@ Partial Public Class Editeur
         ' A team must be selected. The list's selected index is used directly as a row number in
         ' DtTeam, so the list and DtTeam must stay in the same order.
         Dim sel As Integer = ListTeam.SelectedIndex
+        If sel < 0 Then Exit Sub
         Dim Team As String = DtTeam.Rows(sel)("TeamName1")
 
         Dim SaveDialog As New SaveFileDialog()
@@ -35,6 +36,7 @@ Partial Public Class Editeur
             ' Only values 0 to 3 create a writer. Default uses the system ANSI code page. ASCII
             ' turns every non-ASCII character into "?". Unicode writes UTF-16 with a byte order
             ' mark. UTF8 writes UTF-8 with a byte order mark.
+            Try
             Select Case Export_Encoding
                 Case 0
                     ' False makes the writer overwrite an existing file instead of appending to
@@ -588,7 +590,9 @@ Partial Public Class Editeur
             Next
             ' Closing flushes the writer's buffer. Until this runs, rows written above may not yet
             ' be on disk.
-            sw.Close()
+            Finally
+                If sw IsNot Nothing Then sw.Close()
+            End Try
         End If
 
     End Sub
