@@ -77,6 +77,7 @@ Partial Class Editeur
         While MyTextFile.AtEndOfStream <> True
             szReader = MyTextFile.readall
             maxLine = MyTextFile.Line - 1
+            If szReader.Length > 0 AndAlso Not (szReader.EndsWith(vbLf) OrElse szReader.EndsWith(vbCr)) Then maxLine = MyTextFile.Line
         End While
 
         MyTextFile.Close()
@@ -86,6 +87,7 @@ Partial Class Editeur
         Dim Line As String
         Dim array As Object
 
+        Try
         For a As Integer = 0 To maxLine - 1
 
             ToolStripProgressBar1.Maximum = maxLine - 1
@@ -107,7 +109,9 @@ Partial Class Editeur
         Next
 
         Show_Tables.DataGridView1.DataSource = tableCSVTeam
+        Finally
         Reader.Close()
+        End Try
 
 
         Dim TeamTmp As DataView
