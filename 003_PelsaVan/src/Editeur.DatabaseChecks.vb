@@ -52,236 +52,236 @@ Partial Public Class Editeur
 
             AccentsFound = 0
 
-            ' NomDos holds the name as it was before any replacement. Every test and Replace below
-            ' reads from this copy, not from the row.
+            ' NomDos holds the name as it was before any replacement. Every test below reads from
+            ' this copy, while each Replace works on the row so earlier replacements are kept.
             NomDos = table.Rows(j)("NomDos")
 
             'On remplace les ' par des espaces
             If NomDos.Contains("'") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "'", " ")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "'", " ")
                 AccentsFound = 1
             End If
 
 
             'On remplace les Ä par des A
             If NomDos.Contains("Ä") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ä", "A")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ä", "A")
                 AccentsFound = 1
             End If
 
             'On remplace les À par des A
             If NomDos.Contains("À") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "À", "A")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "À", "A")
                 AccentsFound = 1
             End If
 
             'On remplace les Á par des A
             If NomDos.Contains("Á") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Á", "A")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Á", "A")
                 AccentsFound = 1
             End If
 
             'On remplace les Ã par des A
             If NomDos.Contains("Ã") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ã", "A")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ã", "A")
                 AccentsFound = 1
             End If
 
             'On remplace les Æ par des AE
             If NomDos.Contains("Æ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Æ", "AE")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Æ", "AE")
                 AccentsFound = 1
             End If
 
             'On remplace les É par des E
             If NomDos.Contains("É") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "É", "E")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "É", "E")
                 AccentsFound = 1
             End If
 
             'On remplace les È par des E
             If NomDos.Contains("È") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "È", "E")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "È", "E")
                 AccentsFound = 1
             End If
 
             'On remplace les Ě par des E
             If NomDos.Contains("Ě") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ě", "E")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ě", "E")
                 AccentsFound = 1
             End If
 
             'On remplace les Ì par des I
             If NomDos.Contains("Ì") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ì", "I")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ì", "I")
                 AccentsFound = 1
             End If
 
             'On remplace les Í par des I
             If NomDos.Contains("Í") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Í", "I")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Í", "I")
                 AccentsFound = 1
             End If
 
             'On remplace les Ï par des I
             If NomDos.Contains("Ï") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ï", "I")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ï", "I")
                 AccentsFound = 1
             End If
 
             'On remplace les Ö par des O
             If NomDos.Contains("Ö") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ö", "O")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ö", "O")
                 AccentsFound = 1
             End If
 
             'On remplace les Õ par des O
             If NomDos.Contains("Õ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Õ", "O")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Õ", "O")
                 AccentsFound = 1
             End If
 
             'On remplace les Ò par des O
             If NomDos.Contains("Ò") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ò", "O")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ò", "O")
                 AccentsFound = 1
             End If
 
             'On remplace les Ó par des O
             If NomDos.Contains("Ó") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ó", "O")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ó", "O")
                 AccentsFound = 1
             End If
 
             'On remplace les Ü par des U
             If NomDos.Contains("Ü") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ü", "U")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ü", "U")
                 AccentsFound = 1
             End If
 
             'On remplace les Ú par des U
             If NomDos.Contains("Ú") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ú", "U")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ú", "U")
                 AccentsFound = 1
             End If
 
             'On remplace les Ù par des U
             If NomDos.Contains("Ù") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ù", "U")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ù", "U")
                 AccentsFound = 1
             End If
 
             'On remplace les Ý par des Y
             If NomDos.Contains("Ý") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ý", "Y")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ý", "Y")
                 AccentsFound = 1
             End If
 
             'On remplace les Č par des C
             If NomDos.Contains("Č") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Č", "C")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Č", "C")
                 AccentsFound = 1
             End If
 
             'On remplace les Ç par des C
             If NomDos.Contains("Ç") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ç", "C")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ç", "C")
                 AccentsFound = 1
             End If
 
             'On remplace les Ć par des C
             If NomDos.Contains("Ć") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ć", "C")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ć", "C")
                 AccentsFound = 1
             End If
 
             'On remplace les Ď par des D
             If NomDos.Contains("Ď") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ď", "D")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ď", "D")
                 AccentsFound = 1
             End If
 
             'On remplace les Ľ par des L
             If NomDos.Contains("Ľ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ľ", "L")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ľ", "L")
                 AccentsFound = 1
             End If
 
             'On remplace les Ĺ par des L
             If NomDos.Contains("Ĺ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ĺ", "L")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ĺ", "L")
                 AccentsFound = 1
             End If
 
             'On remplace les Ł par des L
             If NomDos.Contains("Ł") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ł", "L")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ł", "L")
                 AccentsFound = 1
             End If
 
             'On remplace les Ň par des N
             If NomDos.Contains("Ň") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ň", "N")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ň", "N")
                 AccentsFound = 1
             End If
 
             'On remplace les Ń par des N
             If NomDos.Contains("Ń") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ń", "N")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ń", "N")
                 AccentsFound = 1
             End If
 
             'On remplace les Ñ par des N
             If NomDos.Contains("Ñ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ñ", "N")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ñ", "N")
                 AccentsFound = 1
             End If
 
             'On remplace les Ř par des R
             If NomDos.Contains("Ř") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ř", "R")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ř", "R")
                 AccentsFound = 1
             End If
 
             'On remplace les Ŕ par des R
             If NomDos.Contains("Ŕ") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ŕ", "R")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ŕ", "R")
                 AccentsFound = 1
             End If
 
             'On remplace les Š par des S
             If NomDos.Contains("Š") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Š", "S")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Š", "S")
                 AccentsFound = 1
             End If
 
             'On remplace les Ś par des S
             If NomDos.Contains("Ś") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ś", "S")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ś", "S")
                 AccentsFound = 1
             End If
 
             'On remplace les Ť par des T
             If NomDos.Contains("Ť") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ť", "T")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ť", "T")
                 AccentsFound = 1
             End If
 
             'On remplace les Ž par des Z
             If NomDos.Contains("Ž") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ž", "Z")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ž", "Z")
                 AccentsFound = 1
             End If
 
             'On remplace les Ø par des O
             If NomDos.Contains("Ø") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "Ø", "O")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "Ø", "O")
                 AccentsFound = 1
             End If
 
             'On remplace les ß par des SS
             If NomDos.Contains("ß") = True Then
-                table.Rows(j)("NomDos") = Replace(NomDos, "ß", "SS")
+                table.Rows(j)("NomDos") = Replace(CStr(table.Rows(j)("NomDos")), "ß", "SS")
                 AccentsFound = 1
             End If
 
@@ -680,9 +680,11 @@ Partial Public Class Editeur
         Dim myFileDialog As New FolderBrowserDialog
 
         myFileDialog.Description = "Select the root folder of PES 2010"
-        ' The dialog result is not checked, so Path_PES is whatever SelectedPath holds after the
-        ' dialog closes.
-        myFileDialog.ShowDialog()
+        ' When the dialog is not confirmed with OK, nothing is loaded and Path_PES is left as it
+        ' was.
+        If myFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
 
         Path_PES = myFileDialog.SelectedPath
         Path_PES_EXE = Path_PES & "\" & "pes2010.exe"
