@@ -207,9 +207,9 @@ Partial Public Class Editeur
             FBD = New FolderBrowserDialog
             FBD.SelectedPath = Path_kit
             FBD.Description = "Select the dt0f.img folder manually !"
-            FBD.ShowDialog()
-
-            dt0f_OF2 = FBD.SelectedPath & "\"
+            If FBD.ShowDialog() = DialogResult.OK Then
+                dt0f_OF2 = FBD.SelectedPath & "\"
+            End If
 
         End If
 
@@ -226,9 +226,8 @@ Partial Public Class Editeur
         If S >= 0 Then
             ' vueFaceList_OF2 maps the list position to a row index in table.
             N_Player = vueFaceList_OF2(S)("Index")
+            Afficher_Faces_Manager_OF1(N_Player)
         End If
-
-        Afficher_Faces_Manager_OF1(N_Player)
     End Sub
     ' ********************************************************************
     Private Sub Afficher_Faces_Manager_OF1(ByVal SI As Integer)
@@ -272,7 +271,7 @@ Partial Public Class Editeur
 
 
                 If Not Parametres_2011.Path_IMG_Kits_Faces = "" Then
-                    If System.IO.Directory.Exists(dt0c_OF2) = True Then
+                    If System.IO.Directory.Exists(Parametres_2011.Path_IMG_Kits_Faces) = True Then
                         Dim n As Integer = 0
 
                         Dim sFolder2 As String
@@ -329,7 +328,7 @@ Partial Public Class Editeur
             Else
                 ' Face slots above 1500 are shown shifted down by 1360. For example, 1600 shows as
                 ' 240. Their files are searched in the extra DLC folder instead.
-                Label1268.Text = "Special Face : " & table.Rows(SI)("FaceSlot") - 1360
+                Label1269.Text = "Special Face : " & table.Rows(SI)("FaceSlot") - 1360
 
 
                 If System.IO.Directory.Exists(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder) = True Then
@@ -382,10 +381,10 @@ Partial Public Class Editeur
 
         Else
             ' Without special mode the raw slot numbers are shown and no file is looked up.
-            Label1268.Text = "Face : " & table.Rows(SI)("FaceSlot")
-            Label1280.Text = "Hair : " & table.Rows(SI)("HairSlot")
-            Label1270.Text = "None"
-            Label1278.Text = "None"
+            Label1269.Text = "Face : " & table.Rows(SI)("FaceSlot")
+            Label1281.Text = "Hair : " & table.Rows(SI)("HairSlot")
+            Label1271.Text = "None"
+            Label1279.Text = "None"
         End If
 
 
@@ -414,6 +413,11 @@ Partial Public Class Editeur
                     nb = TableFormationListPlayer_OF2.Rows(n2)("Index")
                 End If
         End Select
+
+        If n2 < 0 Then
+            MsgBox("You must select a player !")
+            Exit Sub
+        End If
 
         Dim n3 As Integer = ListBox3.SelectedIndex
 
