@@ -145,6 +145,7 @@ Partial Public Class Editeur
         ' False overwrites any earlier New_Players.txt, and Encoding.Default writes in the system
         ' ANSI code page.
         writer = New System.IO.StreamWriter(Name_File, False, System.Text.Encoding.Default)
+        Try
         writer.WriteLine("# New Players List" & vbCrLf & " ")
         writer.WriteLine("# " & My.Application.Info.Title.ToString)
         writer.WriteLine("# " & My.Application.Info.Version.ToString)
@@ -207,7 +208,9 @@ Partial Public Class Editeur
 
         writer.WriteLine(" ")
         writer.WriteLine("#" & CStr(clint) & " new players_OF2011 found !")
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
         If MessageBox.Show("File with New Players List has been saved here :" + vbCrLf + vbCrLf + _
                       Name_File + vbCrLf + vbCrLf + "Do you want to open it now ?", _
                       "Error(s)found", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
