@@ -13,7 +13,7 @@ Partial Public Class Editeur
 
         Dim NumeroCategorie As Integer = ComboBox1.SelectedIndex
 
-        Dim NumeroJoueur As Integer
+        Dim NumeroJoueur As Integer = -1
 
         Dim NumeroSelection As Integer = ComboSelec.SelectedIndex
 
@@ -30,7 +30,7 @@ Partial Public Class Editeur
         Select Case NumeroCategorie
             Case 0, 1, 2, 4, 5, 6, 7, 12, 8
                 ' SelectedIndex is -1 when nothing is selected. The lookup is then skipped and
-                ' NumeroJoueur keeps its default 0, so the card describes row 0 of table. The same
+                ' NumeroJoueur stays -1, so no card is built. The same
                 ' happens for any category number not listed here.
                 If selectedJoueur >= 0 Then
                     ' The "Index" column holds the player's row position in table. Every later
@@ -55,6 +55,10 @@ Partial Public Class Editeur
                     NumeroJoueur = tableSearch.Rows(selectedJoueur)("Index")
                 End If
         End Select
+
+        If NumeroJoueur < 0 Then
+            Exit Sub
+        End If
 
         ' A negative Team value means the player has no club, and the Club line is then left
         ' empty. Any other value is used directly as a row position in DtTeam.
