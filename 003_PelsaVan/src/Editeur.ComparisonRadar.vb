@@ -52,7 +52,7 @@ Partial Public Class Editeur
                 Case 1, 2, 3, 6, 7 'CB
                     TeamDef_tmp += System.Math.Round(table.Rows(PlNb).Item("Defense"), 0)
                     Def += 1
-                Case 4
+                Case 4, 5
                     TeamDef_tmp += System.Math.Round(table.Rows(PlNb).Item("Defense"), 0)
                     Def += 1
                 Case 8 'récupérateur
@@ -96,12 +96,12 @@ Partial Public Class Editeur
         Loop Until pl = 11
 
         ' Teamwork, technique and speed are averaged over all 11 players. Defence and attack are
-        ' averaged only over the players counted, so Def and fwd must each be at least 1.
+        ' averaged only over the players counted; with none counted they stay 0 without dividing.
         TeamAer_tmp = System.Math.Round(TeamAer_tmp * (1 / 11), 0)
-        TeamDef_tmp = System.Math.Round(TeamDef_tmp * (1 / Def), 0)
+        If Def > 0 Then TeamDef_tmp = System.Math.Round(TeamDef_tmp * (1 / Def), 0)
         TeamDrib_tmp = System.Math.Round(TeamDrib_tmp * (1 / 11), 0)
         TeamTech_tmp = System.Math.Round(TeamTech_tmp * (1 / 11), 0)
-        radar_2 = System.Math.Round(radar_1 * (1 / fwd), 0)
+        If fwd > 0 Then radar_2 = System.Math.Round(radar_1 * (1 / fwd), 0)
 
         ' Rescaling: 0–50 is halved (50→25), 51–70 is divided by 1.4 (70→50), and 71–99 maps onto
         ' 52–98 (80→67). Values outside 0–99 pass through unchanged. The same mapping is repeated
