@@ -38,6 +38,7 @@ Partial Class Editeur
                 Nrow("Top_Speed") = 0
                 Nrow("Swerve") = 0
                 TableBoots.Rows.Add(Nrow)
+                Count += 1
 
 
             End While
@@ -188,6 +189,7 @@ Partial Class Editeur
 
             DtStadiums.Rows.Add(Srow)
         Next D
+        f1.Close()
     End Sub
 
     Sub AfficherNomStades()
