@@ -29,6 +29,7 @@ Partial Public Class Editeur
             Nrow("ID") = LeagueBytes
             ' A negative ID marks an empty slot and gets the dash placeholder instead of a lookup.
             If LeagueBytes >= 0 Then
+                TeamName = ""
                 Dim dv As New DataView
                 dv.Table = DtTeam
                 ' Find searches on the sort key, so the view must be sorted on "ID", the game's
