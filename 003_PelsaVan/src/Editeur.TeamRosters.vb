@@ -120,10 +120,11 @@ Partial Public Class Editeur
                         ' (table.Rows.Item(CInt(index))), so it must equal the row's position in
                         ' table.
                         index_of = DV.Item(index_table)("Index").ToString
-                        ' Only found players get a new Index. A row whose ID is not in table keeps
-                        ' the Index it held before, which may belong to the previously loaded
-                        ' team.
+                        ' Found players get a new Index. A row whose ID is not in table gets
+                        ' Index 0, the empty slot that TriJoueursParEquipe skips.
                         TableFormationListPlayer.Rows(row)("Index") = index_of
+                    Else
+                        TableFormationListPlayer.Rows(row)("Index") = 0
                     End If
                 Next
 
