@@ -43,6 +43,7 @@ Partial Public Class Editeur
             Case 3
                 sReader = New StreamReader(fileOpen.FileName, System.Text.Encoding.UTF8)
         End Select
+        Try
 
         Dim sCSV As String
         Dim fso, MyFile
@@ -52,6 +53,7 @@ Partial Public Class Editeur
         Do While MyFile.AtEndOfStream <> True
             Dim readall As String = MyFile.readall
             maxLine = MyFile.Line - 1
+            If readall.Length > 0 AndAlso Not (readall.EndsWith(vbLf) OrElse readall.EndsWith(vbCr)) Then maxLine = maxLine + 1
         Loop
         MyFile.Close()
         Dim mvar As Integer
@@ -187,13 +189,13 @@ Partial Public Class Editeur
                             Next
                             rowCSV.Item(80) = 0
                             rowCSV.Item(81) = 0
-                            ' A zero in field 78 blanks both columns 82 and 83, not just one.
-                            If sValues2(78) = 0 Or sValues2(78) Is Nothing Then
+                            ' A zero in field 79 blanks both columns 82 and 83, not just one.
+                            If sValues2(79) = 0 Or sValues2(79) Is Nothing Then
                                 rowCSV.Item(82) = ("")
                                 rowCSV.Item(83) = ("")
                             Else
-                                rowCSV.Item(82) = sValues2(77)
-                                rowCSV.Item(83) = sValues2(78)
+                                rowCSV.Item(82) = sValues2(78)
+                                rowCSV.Item(83) = sValues2(79)
                             End If
                             ' A zero in field 81 blanks both columns 84 and 85.
                             If sValues2(81) = 0 Or sValues2(81) Is Nothing Then
@@ -365,6 +367,9 @@ Partial Public Class Editeur
             Case 105
                 MessageBox.Show(fileOpen.SafeFileName & " have been imported !" & vbCrLf & "[CSV Version 2010]", "PEES Import Info", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Select
+        Finally
+            If sReader IsNot Nothing Then sReader.Close()
+        End Try
 
         ' LoadCSV marks that an import has run, and the combo box is reset to its first entry.
         LoadCSV = 1
