@@ -154,7 +154,9 @@ Partial Public Class Editeur
                 ' The nationality ID is found through ComboNation's SelectedIndex, so the combo's
                 ' items must stay in the same order as the rows of TableNationalite.
                 ComboNation.Text = vuetrieeCSV(i)(5)
-                table.Rows(iindex).Item("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex).Item("ID")
+                If ComboNation.SelectedIndex >= 0 Then
+                    table.Rows(iindex).Item("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex).Item("ID")
+                End If
 
                 If CheckBoxImportPlayerNumberCSV.Checked = True Then
                     Positioncsv = CInt(vuetrieeCSV(i)(85))
@@ -213,13 +215,18 @@ Partial Public Class Editeur
                 sRead = New StreamReader(fPath, Encoding.UTF8)
 
         End Select
+        Try
         fs = CreateObject("Scripting.FileSystemObject")
         ' This FileSystemObject pass (mode 1 is ForReading) only counts lines. The rows themselves
         ' come from sRead, which is opened with the chosen encoding.
         a = fs.opentextfile(fPath, 1, 0)
         Do While a.AtEndOfStream <> True
             ln = a.readall
-            maxLine = a.Line - 1
+            If ln.EndsWith(vbLf) Then
+                maxLine = a.Line - 1
+            Else
+                maxLine = a.Line
+            End If
 
         Loop
         a.Close()
@@ -275,8 +282,10 @@ Partial Public Class Editeur
             ToolStripProgressBar1.PerformStep()
 
         Next
+        Finally
+            If sRead IsNot Nothing Then sRead.Close()
+        End Try
         Show_Tables.DataGridView1.DataSource = tableCSV
-        sRead.Close()
         MsgBox("Done !")
         ' Sets ComboCSV back to its first entry after loading.
         ComboCSV.SelectedIndex = 0
