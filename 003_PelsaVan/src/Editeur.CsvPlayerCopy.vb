@@ -158,7 +158,7 @@ Partial Public Class Editeur
                         ' This relies on ComboNation items being in the same order as the
                         ' TableNationalite rows. The selected index is used as a row position in
                         ' that table, not as an ID.
-                        vuetriee(IndexdInsertion2)("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex)("ID")
+                        If ComboNation.SelectedIndex >= 0 Then vuetriee(IndexdInsertion2)("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex)("ID")
                         ' Once the copy is done, the roster list stops accepting drops.
                         ListPlayer.AllowDrop = False
                 End Select
@@ -270,7 +270,7 @@ Partial Public Class Editeur
 
                         ComboNation.Text = vuetrieeCSV(selectedIndexcsv)(5)
                         ' As above, ComboNation order must match the TableNationalite row order.
-                        table.Rows(Identifiant)("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex)("ID")
+                        If ComboNation.SelectedIndex >= 0 Then table.Rows(Identifiant)("Nationalite") = TableNationalite.Rows(ComboNation.SelectedIndex)("ID")
                         ListPlayer.AllowDrop = False
 
                         ' Runs only after every field has been written, so the refreshed team
