@@ -400,7 +400,7 @@ Partial Public Class Editeur
                         Verif2 = 0
                         For Each File In My.Computer.FileSystem.GetFiles(MPath, FileIO.SearchOption.SearchAllSubDirectories, "*.bin")
                             N = File
-                            If N.EndsWith("_" & table.Rows(SI).Item("FaceSlot") - 208 & ".bin") Then
+                            If N.EndsWith("_" & table.Rows(SI).Item("HairSlot") - 208 & ".bin") Then
                                 TextBoxBinHair.Text = Path.GetFileName(File)
                                 Verif2 = 1
                             Else
