@@ -24,6 +24,7 @@ Partial Public Class Editeur
     ''' </summary>
     Private Sub Afficher_Position()
         Dim Position As String = ComboPosEnreg.Text
+        Dim AncienneImage As System.Drawing.Image = PictureBoxPos.BackgroundImage
         Select Case Position
             Case "GK"
                 ' The path is built from the executable's folder, so the Ressources folder must
@@ -64,6 +65,9 @@ Partial Public Class Editeur
                 PictureBoxPos.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath + "\Ressources\Positions\positionCF.png")
                 ComboCotePref.Enabled = False
         End Select
+        If AncienneImage IsNot Nothing AndAlso PictureBoxPos.BackgroundImage IsNot AncienneImage Then
+            AncienneImage.Dispose()
+        End If
     End Sub
     Private Sub Afficher_Radar()
         Dim Ovr As Integer
