@@ -29,14 +29,24 @@ Partial Public Class Editeur
     Private Sub BtnSave3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave3.Click
         Dim iTeam As Integer = ListTeam.SelectedIndex
         ' With no team selected nothing is saved. The four ID boxes must each hold text that CInt
-        ' accepts. If a later box fails, the columns written before it stay changed.
+        ' accepts. If any box fails, nothing in the row is changed.
         If iTeam >= 0 Then
+            Dim idTeam, idForm, idKits, id22 As Integer
+            Try
+                idTeam = CInt(Me.TextBoxIDTeam.Text)
+                idForm = CInt(Me.TextBoxIDForm.Text)
+                idKits = CInt(Me.TextBoxIDKits.Text)
+                id22 = CInt(Me.TextBoxID22.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Return
+            End Try
             'Sauvegarde des valeurs de quelques controles dans le table Team
-            Me.DtTeam.Rows(iTeam).Item("ID") = CInt(Me.TextBoxIDTeam.Text)
-            ' From here on, a CInt failure leaves the ID column already written above.
-            Me.DtTeam.Rows(iTeam).Item("ID_Formation") = CInt(Me.TextBoxIDForm.Text)
-            Me.DtTeam.Rows(iTeam).Item("ID_Kits") = CInt(Me.TextBoxIDKits.Text)
-            Me.DtTeam.Rows(iTeam).Item("ID_Rosters") = CInt(Me.TextBoxID22.Text)
+            Me.DtTeam.Rows(iTeam).Item("ID") = idTeam
+            ' All four IDs were converted above, before any column was written.
+            Me.DtTeam.Rows(iTeam).Item("ID_Formation") = idForm
+            Me.DtTeam.Rows(iTeam).Item("ID_Kits") = idKits
+            Me.DtTeam.Rows(iTeam).Item("ID_Rosters") = id22
 
             ' TeamName1 is filled from the English box, the same text the "English" case shows
             ' below.
