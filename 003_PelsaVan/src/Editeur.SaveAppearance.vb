@@ -288,9 +288,9 @@ Partial Public Class Editeur
         ' branches cover both Boolean values.
         Dim PES2014 As Boolean = True
 
-        ' Any exception here, including no team selected (SI = -1) or fewer than 32 rows in
-        ' TableFormationTmp, ends in the same "Select a Team to save" message. Any copy not yet
-        ' done is skipped.
+        ' Any exception here ends the save. With no team selected (SI = -1) the message is
+        ' "Select a Team to save", otherwise the exception's own message is shown. Any copy not
+        ' yet done is skipped.
         Try
 
             Dim SI As Integer
@@ -393,7 +393,11 @@ Partial Public Class Editeur
             Parametres_Generaux.Teams_Form.AfficherListTeamFormation(ListTeam.SelectedIndex)
 
         Catch ex As Exception
-            MsgBox("Select a Team to save !")
+            If ListTeam.SelectedIndex < 0 Then
+                MsgBox("Select a Team to save !")
+            Else
+                MsgBox(ex.Message)
+            End If
         End Try
 
     End Sub
