@@ -170,9 +170,13 @@ Partial Public Class Editeur
             Parametres_Generaux.Teams_Form.AfficherListTeamFormation(ListTeam.SelectedIndex)
 
         Catch ex As Exception
-            ' Any exception in the save or the refresh lands here, including a bad cell value. It
-            ' shows the same message, not only when no team is selected.
-            MsgBox("Select a Team to save !")
+            ' Any exception in the save or the refresh lands here, including a bad cell value. The
+            ' underlying error is shown unless no team is selected.
+            If ListTeam.SelectedIndex < 0 Then
+                MsgBox("Select a Team to save !")
+            Else
+                MsgBox(ex.Message)
+            End If
         End Try
 
     End Sub
