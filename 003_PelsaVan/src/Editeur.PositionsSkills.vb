@@ -95,6 +95,7 @@ Partial Public Class Editeur
             ' These codes must match, letter for letter, the strings the position checkboxes add
             ' to ComboPosEnreg. A text not listed here leaves both the image and the state of
             ' ComboCotePref as they were.
+            Dim OldPos As Image = PictureBoxPos.BackgroundImage
             Select Case ComboPosEnreg.Text
                 Case "GK"
                     PictureBoxPos.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\positionGK.png")
@@ -135,6 +136,7 @@ Partial Public Class Editeur
                     PictureBoxPos.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Positions\positionCF.png")
                     ComboCotePref.Enabled = False
             End Select
+            If OldPos IsNot Nothing AndAlso OldPos IsNot PictureBoxPos.BackgroundImage Then OldPos.Dispose()
         End If
     End Sub
 
@@ -142,6 +144,7 @@ Partial Public Class Editeur
 
         ' Any failure falls through to the built-in flag64 resource: no selection, a missing ID
         ' column, a missing or non-numeric cfg entry, or a missing image file.
+        Dim OldFlag As Image = PictureBox_Nation.BackgroundImage
         Try
             Dim IdOnly As Integer
             ' The combo's SelectedIndex is used directly as a row index into TableNationalite, so
@@ -156,6 +159,7 @@ Partial Public Class Editeur
         Catch EX As Exception
             PictureBox_Nation.BackgroundImage = My.Resources.flag64
         End Try
+        If OldFlag IsNot Nothing AndAlso OldFlag IsNot PictureBox_Nation.BackgroundImage AndAlso OldFlag IsNot My.Resources.flag64 Then OldFlag.Dispose()
 
 
     End Sub
@@ -163,12 +167,14 @@ Partial Public Class Editeur
     Private Sub ComboPiedFort_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboPiedFort.SelectedIndexChanged
         ' Index 0 is the right foot and index 1 the left. Any other index, including -1, leaves
         ' the current image.
+        Dim OldFoot As Image = PictureBoxStronger_Foot.BackgroundImage
         Select Case ComboPiedFort.SelectedIndex
             Case 0
                 PictureBoxStronger_Foot.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Right_foot.png")
             Case 1
                 PictureBoxStronger_Foot.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Left_foot.png")
         End Select
+        If OldFoot IsNot Nothing AndAlso OldFoot IsNot PictureBoxStronger_Foot.BackgroundImage Then OldFoot.Dispose()
     End Sub
 
     Private Sub ComboFreqBles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboFreqBles.SelectedIndexChanged
