@@ -298,7 +298,7 @@ Partial Public Class Editeur
     Private Sub listTeam_MouseDown(sender As Object, e As MouseEventArgs) Handles ListTeam.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             SelTeam = ListTeam.IndexFromPoint(e.X, e.Y)
-            ListTeam.SetSelected(SelTeam, True)
+            If SelTeam >= 0 Then ListTeam.SetSelected(SelTeam, True)
         End If
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class Editeur
     Private Sub listPlayer_MouseDown(sender As Object, e As MouseEventArgs) Handles ListPlayer.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             SelPlayer = ListPlayer.IndexFromPoint(e.X, e.Y)
-            ListPlayer.SetSelected(SelPlayer, True)
+            If SelPlayer >= 0 Then ListPlayer.SetSelected(SelPlayer, True)
         End If
     End Sub
 
