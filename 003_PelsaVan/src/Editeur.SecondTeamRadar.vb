@@ -71,10 +71,10 @@ Partial Public Class Editeur
         ' Defence is averaged only over the starters counted in PrDef2, which are those with a
         ' position from 0 to 16. Attack below likewise divides by PrTir, the count of starters
         ' with a position from 17 to 40.
-        PrDef = Math.Round((PrDef * (1 / PrDef2)), 0)
+        If PrDef2 > 0 Then PrDef = Math.Round((PrDef * (1 / PrDef2)), 0)
         VitesseMilieu = Math.Round(VitesseMilieu * 0.09090909090909091, 0)
         VitesseAttaque = Math.Round((VitesseAttaque * 0.09090909090909091), 0)
-        Attaque = Math.Round((Attaque * (1 / PrTir)), 0)
+        If PrTir > 0 Then Attaque = Math.Round((Attaque * (1 / PrTir)), 0)
         ' The text boxes get the plain averages before the rescaling below. Their colours
         ' therefore follow the unscaled values, and only the chart uses the rescaled ones.
         TextBox216.Text = VitesseMDef

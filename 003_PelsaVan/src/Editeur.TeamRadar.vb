@@ -116,16 +116,15 @@ Partial Public Class Editeur
         ' many starters fell in their position ranges.
         ValueRadarPas = CInt(Math.Round(ValueRadarPas * (1 / 11), 0))
 
-        ' If no starter has a code from 0 to 16, CountRadarDef is 0 and so is Moyenne_Def. 1 / 0
-        ' is then infinity, 0 times infinity is NaN, and CInt throws an OverflowException. The
-        ' same holds for attack at the CountRadarTir division.
-        Moyenne_Def = CInt(Math.Round(Moyenne_Def * (1 / CountRadarDef), 0))
+        ' If no starter has a code from 0 to 16, CountRadarDef is 0 and so is Moyenne_Def, which
+        ' then stays 0 without dividing. The same holds for attack with CountRadarTir.
+        If CountRadarDef > 0 Then Moyenne_Def = CInt(Math.Round(Moyenne_Def * (1 / CountRadarDef), 0))
 
         Moyenne_Tec = CInt(Math.Round(Moyenne_Tec * (1 / 11), 0))
 
         Moyenne_Spd = CInt(Math.Round(Moyenne_Spd * (1 / 11), 0))
 
-        ValueRadarTir = CInt(Math.Round(ValueRadarTir * (1 / CountRadarTir), 0))
+        If CountRadarTir > 0 Then ValueRadarTir = CInt(Math.Round(ValueRadarTir * (1 / CountRadarTir), 0))
 
         '################################### Add Chart Team Data For Display 
         Select Case ValueRadarPas
