@@ -42,11 +42,11 @@ Partial Public Class Editeur
                 Dim B As Integer = CInt(PictureBoxFanColor1.BackColor.B / 255 * 31)
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
-                ' Only a zero channel is padded here. A zero must still take five places, or the
-                ' fields after it shift in the 16-bit value.
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
+                ' Every channel is padded to five places, or the fields after it shift in the
+                ' 16-bit value.
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
@@ -111,9 +111,9 @@ Partial Public Class Editeur
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
 
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
@@ -149,9 +149,9 @@ Partial Public Class Editeur
                 Dim B As Integer = CInt(PictureBoxFanColor3.BackColor.B / 255 * 31)
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
@@ -179,9 +179,10 @@ Partial Public Class Editeur
     Private Sub TextBoxIDTeam_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBoxIDTeam.KeyUp
         If e.KeyCode = Keys.Enter Then
             Dim ID As Integer = ListTeam.SelectedIndex
-            If ID >= 0 Then
-                ' Empty or non-numeric text makes CInt throw on this first write, so no column
-                ' changes. When it succeeds, the team, kit, roster and formation IDs and ID3 all
+            Dim NewID As Integer
+            If ID >= 0 AndAlso Integer.TryParse(TextBoxIDTeam.Text, NewID) Then
+                ' Empty or non-numeric text is not accepted, so no column
+                ' changes. When it is accepted, the team, kit, roster and formation IDs and ID3 all
                 ' get the same number.
                 DtTeam.Rows(ID).Item("ID") = CInt(TextBoxIDTeam.Text)
                 DtTeam.Rows(ID).Item("ID3") = CInt(TextBoxIDTeam.Text)
@@ -230,9 +231,9 @@ Partial Public Class Editeur
                 Dim B As Integer = CInt(PictureBoxPlHomeColor.BackColor.B / 255 * 31)
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
@@ -269,9 +270,9 @@ Partial Public Class Editeur
                 Dim B As Integer = CInt(PictureBoxPlAwayColor.BackColor.B / 255 * 31)
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
@@ -308,9 +309,9 @@ Partial Public Class Editeur
                 Dim B As Integer = CInt(PictureBoxGKHomeColor.BackColor.B / 255 * 31)
                 Dim Rbin, Gbin, Bbin, RGBbin, Hex1, Hex2, HexColor3, DecColor3 As String
                 Dim PCColor3 As String
-                Rbin = DecToBin(R)
-                Gbin = DecToBin(G)
-                Bbin = DecToBin(B)
+                Rbin = DecToBin(R).PadLeft(5, "0"c)
+                Gbin = DecToBin(G).PadLeft(5, "0"c)
+                Bbin = DecToBin(B).PadLeft(5, "0"c)
                 If Rbin = "0" Then
                     Rbin = "00000"
                 End If
