@@ -10,6 +10,10 @@ Partial Public Class Editeur
 
     Friend WithEvents TableFormationTmp1 As System.Data.DataTable
 
+    ' Fonts shared by every list item, so each rebuild reuses them.
+    Private ReadOnly PoliceListeGras As New Font("Verdana", 10, FontStyle.Bold)
+    Private ReadOnly PoliceListeNormale As New Font("Verdana", 10, FontStyle.Regular)
+
     ''' <summary>
     ''' Fills the 32-row working table for one team. Formation data goes on rows 0 to 10, and shirt
     ''' numbers and player IDs on all 32 rows. Each row then gets the player's table index and
@@ -107,8 +111,8 @@ Partial Public Class Editeur
                     ' on every pass.
                     x.Sort = "PlayerID"
                     ID = x.Find(TableFormationTmp1.Rows(R).Item("IDJoueur"))
-                    ' Find returns -1 when the ID is not in table. That row then keeps whatever
-                    ' Index and position values it held before.
+                    ' Find returns -1 when the ID is not in table. That row's Index is then set
+                    ' to 0, so the list shows it as an empty slot.
                     If ID >= 0 Then
                         ' Values are copied as strings, whatever type the source column has.
                         TableFormationTmp1.Rows(R).Item("Index") = x(ID).Item("Index").ToString
@@ -125,6 +129,8 @@ Partial Public Class Editeur
                         TableFormationTmp1.Rows(R).Item("WF") = x(ID).Item("AI").ToString
                         TableFormationTmp1.Rows(R).Item("SS") = x(ID).Item("SA").ToString
                         TableFormationTmp1.Rows(R).Item("CF") = x(ID).Item("AV").ToString
+                    Else
+                        TableFormationTmp1.Rows(R).Item("Index") = "0"
                     End If
                 Next
         End Select
@@ -289,14 +295,14 @@ Partial Public Class Editeur
                     ' reserves. Moving a player between these row ranges changes his colour.
                     Select Case R
                         Case 0 To 10
-                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Blue, Color.LightYellow, New Font("Verdana", 10, FontStyle.Bold))
-                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Blue, Color.LightYellow, New Font("Verdana", 10, FontStyle.Bold))
+                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Blue, Color.LightYellow, PoliceListeGras)
+                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Blue, Color.LightYellow, PoliceListeGras)
                         Case 11 To 23
-                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Green, Nothing, New Font("Verdana", 10, FontStyle.Regular))
-                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Green, Nothing, New Font("Verdana", 10, FontStyle.Regular))
+                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Green, Nothing, PoliceListeNormale)
+                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Green, Nothing, PoliceListeNormale)
                         Case Else
-                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Red, Nothing, New Font("Verdana", 10, FontStyle.Regular))
-                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Red, Nothing, New Font("Verdana", 10, FontStyle.Regular))
+                            lvi.SubItems.Add(table.Rows(indexofplayer)("Nom"), Color.Red, Nothing, PoliceListeNormale)
+                            lvi.SubItems.Add(TableFormationTmp1.Rows(R)("N°"), Color.Red, Nothing, PoliceListeNormale)
                     End Select
                     ListView1.Items.Add(lvi)
                 Else
