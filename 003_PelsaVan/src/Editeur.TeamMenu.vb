@@ -61,9 +61,10 @@ Partial Public Class Editeur
             Afficher_Radar_Team1()
 
         Catch ex As Exception
-            ' Failures, such as a missing template file, are only logged. Players copied before
-            ' the failure stay erased.
+            ' Failures, such as a missing template file, are logged and shown to the user. Players
+            ' copied before the failure stay erased.
             Parametres_Generaux.MyLog.Write(ex.Message, cLog.LEVEL._ERROR)
+            MessageBox.Show("Players could not be erased in " & ComboLST1.Text & " : " & ex.Message, "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
