@@ -111,7 +111,7 @@ Partial Public Class Editeur
                     'hair
                     If table.Rows(Slot)("LinkingHair") = True Then
                         'restent sur le panel normal
-                        If CInt(table.Rows(Slot)("FaceSlot")) < Parametres_2011.NB_Faces Then
+                        If CInt(table.Rows(Slot)("HairSlot")) < Parametres_2011.NB_Faces Then
                             ' The hair code uses the same rule as the face. HairSlot 1 gives
                             ' First_Hair_Slot, and HairSlot 3 gives First_Hair_Slot + 2.
                             TmpHairCode = CInt(table.Rows(Slot)("HairSlot")) + Parametres_2011.First_Hair_Slot - 1
@@ -596,9 +596,8 @@ Partial Public Class Editeur
                     Hair = TableJoueurs_OF2.Rows(slot)("HairSlot")
                 End If
 
-                ' The text is built from the FaceSlot and HairSlot columns read straight from the
-                ' row. Face and Hair above do not feed into it.
-                TextBox182.Text = TableJoueurs_OF2.Rows(slot)("FaceSlot").ToString + "/" + TableJoueurs_OF2.Rows(slot)("HairSlot").ToString
+                ' The text is built from the Face and Hair codes computed above.
+                TextBox182.Text = Face.ToString + "/" + Hair.ToString
 
                 'COULEUR DES TEXTBOX OVERALL LEVEL
                 AffichageCouleurTextboxPlayer2()
