@@ -31,7 +31,7 @@ Partial Public Class Editeur
             Select Case TableFormationTmp2.Rows(Index)("PlayerPosition")
                 Case 0
                     PrDef += Math.Round(table.Rows(index_tmp)("Defense"), 0) : PrDef2 += 1
-                Case 1, 2, 3, 6, 7
+                Case 1, 2, 3, 5, 6, 7
                     PrDef += Math.Round(table.Rows(index_tmp)("Defense"), 0) : PrDef2 += 1
                 Case 4
                     PrDef += Math.Round(table.Rows(index_tmp)("Defense"), 0) : PrDef2 += 1

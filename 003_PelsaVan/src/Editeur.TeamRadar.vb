@@ -52,7 +52,7 @@ Partial Public Class Editeur
             Select Case TableFormationTmp.Rows(CompteurAttaque).Item("PlayerPosition")
                 Case 0
                     Moyenne_Def += Math.Round(table.Rows(Posteamjoueur).Item("Defense"), 0) : CountRadarDef += 1
-                Case 1, 2, 3, 6, 7
+                Case 1, 2, 3, 5, 6, 7
                     Moyenne_Def += Math.Round(table.Rows(Posteamjoueur).Item("Defense"), 0) : CountRadarDef += 1
                 Case 4
                     Moyenne_Def += Math.Round(table.Rows(Posteamjoueur).Item("Defense"), 0) : CountRadarDef += 1
