@@ -114,7 +114,7 @@ Partial Public Class Editeur
         TableShowOF2.Rows(31).Item("IDJoueur") = Parametres_2010.rost10.Pl32
 
         ' Names are looked up by PlayerID in TableJoueurs_OF2. When an ID is not found, that row
-        ' keeps the Index and Nom it already held.
+        ' gets Index 0 and an empty Nom.
         Dim DV As New DataView
         DV.Table = TableJoueurs_OF2
         Dim i As Integer
@@ -123,6 +123,8 @@ Partial Public Class Editeur
             DV.Sort = "PlayerID"
             ' Find only works on a sorted view and returns -1 when no row matches.
             position = DV.Find(TableShowOF2.Rows(i).Item("IDJoueur"))
+            TableShowOF2.Rows(i).Item("Index") = 0
+            TableShowOF2.Rows(i).Item("Nom") = ""
             If position >= 0 Then
                 Dim IndexJoueur As String
                 Dim Nom As String
