@@ -53,16 +53,31 @@ Partial Public Class Editeur
             ' runs.
             Comparaison = dv.Count
 
-            ' Only the positions listed below are searched. The GK case ends the method, and the
-            ' others all finish by overwriting the starter row and moving the substitute out.
+            ' Only the positions listed below are searched. They all finish by overwriting the
+            ' starter row and moving the substitute out.
             If Comparaison = 0 Then
+                ' With no non-empty substitute on the bench, the slot is emptied as it is
+                ' without auto substitution.
+                Dim dvBanc As New DataView(TableFormation)
+                dvBanc.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
+                If dvBanc.Count = 0 Then
+                    TableFormation.Rows(Selected_player)("Nom") = ""
+                    TableFormation.Rows(Selected_player)("IDJoueur") = 0
+                    TableFormation.Rows(Selected_player)("Index") = 0
+                    TableFormation.Rows(Selected_player)("N°") = 255
+                    Return
+                End If
                 ' Pour GK
                 Select Case Ppos.ToString
                     Case "GK"
-                        ' For a goalkeeper, the method returns right after the message. No row is
-                        ' copied, removed or inserted, so the formation stays as it was.
+                        ' For a goalkeeper, the first non-empty substitute is taken right after
+                        ' the message, whatever his position.
                         MessageBox.Show("There is no player with this position in the team !" & vbCrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        Return
+                        dv = New DataView(TableFormation)
+                        dv.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
+                        Row_Index_team = CInt(dv.Item(0)("IDJoueur"))
+                        ID_Line_Team = CInt(dv.Item(0)("IDLigne"))
+                        index = CInt(dv.Item(0)("Index")) 'index de la table joueurs
                         '-==========================================================================================================================================================================
                     Case "SWP"  'VERIFIE si il y a un joueurs en CB sinon SB sinon remplacement par autre
                         ' Sweeper order: CB, then SB, then any substitute. Only defensive
@@ -85,8 +100,6 @@ Partial Public Class Editeur
                                 ' non-empty substitute is taken whatever his position, a
                                 ' goalkeeper included.
                                 dv.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
-                                ' Item(0) needs at least one non-empty substitute in the view.
-                                ' With none, there is no row to read.
                                 Row_Index_team = CInt(dv.Item(0)("IDJoueur"))
                                 ID_Line_Team = CInt(dv.Item(0)("IDLigne"))
                                 index = CInt(dv.Item(0)("Index")) 'index de la table joueurs
@@ -422,9 +435,9 @@ Partial Public Class Editeur
                         '-==========================================================================================================================================================================
 
 
-                    Case "WF"  'vers CF puis WF remplacement par autre
+                    Case "WF"  'vers CF puis SS remplacement par autre
 
-                        ' Winger order: CF, then WF, then any substitute.
+                        ' Winger order: CF, then SS, then any substitute.
                         Dim Pos As String = "CF"
 
                         dv = New DataView(TableFormation)
@@ -432,7 +445,7 @@ Partial Public Class Editeur
 
                         Comparaison = dv.Count
                         If Comparaison = 0 Then
-                            Pos = "WF"
+                            Pos = "SS"
                             dv = New DataView(TableFormation)
                             dv.RowFilter = "IDJoueur <> 0 and IDLigne > 10 And PositionEnre =  '" & Pos & "' "
 
