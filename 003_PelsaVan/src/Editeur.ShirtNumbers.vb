@@ -18,6 +18,13 @@ Partial Public Class Editeur
                 Dim sic As Integer
                 sic = CInt(ListView1.SelectedIndices.Item(0).ToString)
 
+                Try
+                    CByte(TextBox283.Text).ToString()
+                Catch exNum As Exception
+                    MsgBox("Enter a number from 0 to 255 !")
+                    Exit Sub
+                End Try
+
                 TableFormationTmp1.Rows(sic)("N°") = TextBox283.Text
 
                 ListView1.Items(sic).SubItems(2).Text = TextBox283.Text
@@ -37,9 +44,8 @@ Partial Public Class Editeur
                     Case Else ' cas par défaut de l'absence de reconnaisancce 
                         table.Rows(index)("Numero_Other") = TextBox283.Text
                 End Select
-                ' sic is also the byte position within the team's 32 number bytes. The text must
-                ' convert to a Byte (0–255). Otherwise this throws after the tables and list have
-                ' already changed, and the catch still reports "Select a player !".
+                ' sic is also the byte position within the team's 32 number bytes. The text was
+                ' checked above to convert to a Byte (0–255) before the tables and list changed.
                 numbers_OF2012(teamL1)(sic) = CByte(TableFormationTmp1.Rows(sic)("N°"))
                 ' The team is reloaded and both squad lists are redrawn so every view shows the
                 ' new number.
@@ -80,6 +86,13 @@ Partial Public Class Editeur
 
                 Dim sic As Integer
                 sic = CInt(ListView2.SelectedIndices.Item(0).ToString)
+
+                Try
+                    CByte(TextBox282.Text).ToString()
+                Catch exNum As Exception
+                    MsgBox("Enter a number from 0 to 255 !")
+                    Exit Sub
+                End Try
 
                 TableFormationTmp2.Rows(sic)("N°") = TextBox282.Text
 
@@ -134,6 +147,13 @@ Partial Public Class Editeur
 
                 Dim sic As Integer
                 sic = CInt(ListViewForm.SelectedIndices.Item(0).ToString)
+
+                Try
+                    CByte(TextBoxNum.Text).ToString()
+                Catch exNum As Exception
+                    MsgBox("Enter a number from 0 to 255 !")
+                    Exit Sub
+                End Try
 
                 TableFormationTmp.Rows(sic)("N°") = TextBoxNum.Text
 
