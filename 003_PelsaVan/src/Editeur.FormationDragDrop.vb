@@ -82,11 +82,12 @@ Partial Public Class Editeur
                 Dim SelectedPlayerNum As Integer = SelectedPlayer.Index
 
 
+                Dim TargetedPlayer As ListViewItem = LVForm2.GetItemAt(index2, formationIndex2)
+                ' A drop on empty space below the items finds no target, and nothing changes.
+                If TargetedPlayer Is Nothing Then Exit Sub
                 Dim TargetedPlayerNum As Integer
-                ' In this mode the swap target is the first currently selected item, not the item
-                ' under the pointer. At least one item must be selected, otherwise
-                ' SelectedIndices.Item(0) throws.
-                TargetedPlayerNum = ListViewForm.SelectedIndices.Item(0)
+                ' In this mode the swap target is the item under the pointer.
+                TargetedPlayerNum = TargetedPlayer.Index
 
                 ' All eight values are read before any write, so the second row's details are not
                 ' overwritten before they are copied across. Only Nom, N°, IDJoueur and Index move
@@ -247,6 +248,7 @@ Partial Public Class Editeur
                     Next
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
             Case Else
@@ -353,6 +355,7 @@ Partial Public Class Editeur
                     Next
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
         End Select
