@@ -36,8 +36,8 @@ Partial Public Class Editeur
             ' Exécuter les actions du bloc 2
             Me.dvOrder = New DataView
             Me.dvOrder.Table = Me.TableFormationTmp
-            ' The sort does not change the count. It fixes which row dvOrder.Item(0) returns to
-            ' AfficherJoueursSpeciaux: the occupied row with the lowest PlayerOrder.
+            ' The sort does not change the count. It orders the occupied rows by PlayerOrder for
+            ' the player details that the formation list shows on selection.
             Me.dvOrder.Sort = "PlayerOrder ASC"
             Me.dvOrder.RowFilter = "IDJoueur > 0"
             Dim idJoueur = dvOrder.Count()
@@ -136,48 +136,48 @@ Partial Public Class Editeur
             Case False
 
 
-                ' Each test reads row 0 of the table, while the value assigned comes from the
-                ' first row of dvOrder.
+                ' Each test and the value assigned both read row 0 of the table, where the combo
+                ' handlers store these values.
                 Try
 
                     If Me.TableFormationTmp.Rows(0).Item("FKL") < 11 Then
-                        Me.ComboBoxFKL.SelectedIndex = Me.dvOrder.Item(0).Item("FKL")
+                        Me.ComboBoxFKL.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("FKL")
                     Else
                         Me.ComboBoxFKL.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("FKS") < 11 Then
-                        Me.ComboBoxFKS.SelectedIndex = Me.dvOrder.Item(0).Item("FKS")
+                        Me.ComboBoxFKS.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("FKS")
                     Else
                         Me.ComboBoxFKS.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("FK2") < 11 Then
-                        Me.ComboBoxFK2.SelectedIndex = Me.dvOrder.Item(0).Item("FK2")
+                        Me.ComboBoxFK2.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("FK2")
                     Else
                         Me.ComboBoxFK2.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("CKL") < 11 Then
-                        Me.ComboBoxCKL.SelectedIndex = Me.dvOrder.Item(0).Item("CKL")
+                        Me.ComboBoxCKL.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("CKL")
                     Else
                         Me.ComboBoxCKL.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("CKR") < 11 Then
-                        Me.ComboBoxCKR.SelectedIndex = Me.dvOrder.Item(0).Item("CKR")
+                        Me.ComboBoxCKR.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("CKR")
                     Else
                         Me.ComboBoxCKR.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("Pen") < 11 Then
-                        Me.ComboBoxPEN.SelectedIndex = Me.dvOrder.Item(0).Item("Pen")
+                        Me.ComboBoxPEN.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("Pen")
                     Else
                         Me.ComboBoxPEN.SelectedIndex = 11
                     End If
 
                     If Me.TableFormationTmp.Rows(0).Item("Cap") < 11 Then
-                        Me.ComboBoxCap.SelectedIndex = Me.dvOrder.Item(0).Item("Cap")
+                        Me.ComboBoxCap.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("Cap")
                     Else
                         Me.ComboBoxCap.SelectedIndex = 11
                     End If
@@ -567,10 +567,9 @@ Partial Public Class Editeur
             Me.ComboBoxGPY.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("GamePlanY")
             Me.ComboBoxGPX.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("GamePlanX")
 
-            ' A stored 255 leaves the method early, so the overlap combo keeps whatever selection
-            ' it already showed.
+            ' A stored 255 selects the "none" entry at index 11.
             If Me.TableFormationTmp.Rows(0).Item("OverlapCB") = 255 Then
-                Exit Sub
+                Me.ComboBoxCBOverlap.SelectedIndex = 11
             Else
                 Me.ComboBoxCBOverlap.SelectedIndex = Me.TableFormationTmp.Rows(0).Item("OverlapCB")
             End If
