@@ -474,14 +474,14 @@ Partial Public Class Editeur
             ' The panel moves after each event, while currentX and currentY stay fixed. So e.X -
             ' currentX is the pointer's travel since the last move, and adding it to Left makes
             ' the marker follow the cursor.
-            newX = PanelP2.Top + (e.Y - currentY)
-            newY = PanelP2.Left + (e.X - currentX)
+            newX = PanelP2.Left + (e.X - currentX)
+            newY = PanelP2.Top + (e.Y - currentY)
 
             PanelP2.Top = PanelP2.Top + (e.Y - currentY)
             PanelP2.Left = PanelP2.Left + (e.X - currentX)
 
-            LabelP2.Top = PanelP2.Top + (e.Y - currentY - 12)
-            LabelP2.Left = PanelP2.Left + (e.X - currentX)
+            LabelP2.Top = PanelP2.Top - 12
+            LabelP2.Left = PanelP2.Left
 
             If newX >= 5 And newX <= 102 Then
                 PanelP2.BackgroundImage = My.Resources.DEF
