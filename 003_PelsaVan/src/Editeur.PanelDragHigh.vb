@@ -122,8 +122,8 @@ Partial Public Class Editeur
             PanelP7.Top = PanelP7.Top + (e.Y - currentY)
             PanelP7.Left = PanelP7.Left + (e.X - currentX)
 
-            LabelP7.Top = PanelP7.Top + (e.Y - currentY - 12)
-            LabelP7.Left = PanelP7.Left + (e.X - currentX)
+            LabelP7.Top = PanelP7.Top - 12
+            LabelP7.Left = PanelP7.Left
         End If
     End Sub
 
@@ -266,8 +266,8 @@ Partial Public Class Editeur
             PanelP8.Top = PanelP8.Top + (e.Y - currentY)
             PanelP8.Left = PanelP8.Left + (e.X - currentX)
 
-            LabelP8.Top = PanelP8.Top + (e.Y - currentY - 12)
-            LabelP8.Left = PanelP8.Left + (e.X - currentX)
+            LabelP8.Top = PanelP8.Top - 12
+            LabelP8.Left = PanelP8.Left
         End If
     End Sub
 
@@ -401,8 +401,8 @@ Partial Public Class Editeur
             PanelP9.Top = PanelP9.Top + (e.Y - currentY)
             PanelP9.Left = PanelP9.Left + (e.X - currentX)
 
-            LabelP9.Top = PanelP9.Top + (e.Y - currentY - 12)
-            LabelP9.Left = PanelP9.Left + (e.X - currentX)
+            LabelP9.Top = PanelP9.Top - 12
+            LabelP9.Left = PanelP9.Left
         End If
     End Sub
     ''' <summary>
@@ -537,8 +537,8 @@ Partial Public Class Editeur
             PanelP10.Top = PanelP10.Top + (e.Y - currentY)
             PanelP10.Left = PanelP10.Left + (e.X - currentX)
 
-            LabelP10.Top = PanelP10.Top + (e.Y - currentY - 12)
-            LabelP10.Left = PanelP10.Left + (e.X - currentX)
+            LabelP10.Top = PanelP10.Top - 12
+            LabelP10.Left = PanelP10.Left
         End If
     End Sub
     ''' <summary>
