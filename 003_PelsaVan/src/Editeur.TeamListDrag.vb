@@ -138,8 +138,8 @@ Partial Public Class Editeur
             Me.PanelP11.Left = Me.PanelP11.Left + (e.X - currentX)
             ' The label is placed after the panel has already moved, so it is offset from the new
             ' Top and Left.
-            Me.LabelP11.Top = Me.PanelP11.Top + (e.Y - currentY - 12)
-            Me.LabelP11.Left = Me.PanelP11.Left + (e.X - currentX)
+            Me.LabelP11.Top = Me.PanelP11.Top - 12
+            Me.LabelP11.Left = Me.PanelP11.Left
         End If
     End Sub
 
