@@ -171,9 +171,11 @@ Partial Public Class Editeur
                         ' value X with player 1234 gives "X = True and IDJoueur <> 1234".
                         DV3.RowFilter = "" & "" & PositionEnreg33 & " = True" & " and IDJoueur <> " & IDJoueur2 & ""
                         Dim Count3 = DV3.Count
+                        If Count3 > 0 Then
                         IndexS1 = DV3(0).Item("IDJoueur")
                         IDS1 = DV3(0).Item("IDLigne")
                         IDJS1 = DV3(0).Item("Index")
+                        End If
                     Else
                         IndexS1 = DV1(0).Item("IDJoueur")
                         IDS1 = DV1(0).Item("IDLigne")
@@ -203,11 +205,13 @@ Partial Public Class Editeur
 
                     Dim DVC As New DataView(TableFormationTmp1)
                     DVC.RowFilter = "IDJoueur > 0"
-                    Dim CountC = DVC.Count
+                    Dim CountC = 0
+                    Do While CountC < TableFormationTmp1.Rows.Count AndAlso CInt(TableFormationTmp1.Rows(CountC)("IDJoueur")) > 0
+                        CountC += 1
+                    Loop
+                    If CountC < TableFormationTmp1.Rows.Count Then
 
-                    ' CountC is used as the first free row, which holds only while occupied slots
-                    ' are packed from row 0. With 16 players the added one lands in row 16,
-                    ' whatever row is selected.
+                    ' CountC is the first row holding no player, whatever row is selected.
                     TableFormationTmp1.Rows(CountC)("Nom") = Nom2
                     TableFormationTmp1.Rows(CountC)("N°") = N2
                     TableFormationTmp1.Rows(CountC)("IDJoueur") = IDJoueur2
@@ -229,9 +233,11 @@ Partial Public Class Editeur
                         Dim DV4 As New DataView(TableFormationTmp2)
                         DV4.RowFilter = "" & "" & PositionEnreg33 & " = True" & " and IDJoueur <> " & IDJoueur2 & ""
                         Dim Count4 = DV4.Count
+                        If Count4 > 0 Then
                         IndexS = DV4(0).Item("IDJoueur")
                         IDS = DV4(0).Item("IDLigne")
                         IDJS = DV4(0).Item("Index")
+                        End If
                     Else
                         IndexS = DV2(0).Item("IDJoueur")
                         IDS = DV2(0).Item("IDLigne")
@@ -249,6 +255,7 @@ Partial Public Class Editeur
                         TableFormationTmp2.Rows(Index1)("Index") = 0
                         TableFormationTmp2.Rows(Index1)("N°") = ""
 
+                    End If
                     End If
                 End If
             End If
@@ -451,9 +458,11 @@ Partial Public Class Editeur
                         Dim DV3 As New DataView(TableFormationTmp1)
                         DV3.RowFilter = "" & "" & PositionEnreg33 & " = True" & " and IDJoueur <> " & IDJoueur2 & ""
                         Dim Count3 = DV3.Count
+                        If Count3 > 0 Then
                         IndexS1 = DV3(0).Item("IDJoueur")
                         IDS1 = DV3(0).Item("IDLigne")
                         IDJS1 = DV3(0).Item("Index")
+                        End If
                     Else
                         IndexS1 = DV1(0).Item("IDJoueur")
                         IDS1 = DV1(0).Item("IDLigne")
@@ -481,10 +490,14 @@ Partial Public Class Editeur
 
                     Dim DVC As New DataView(TableFormationTmp2)
                     DVC.RowFilter = "IDJoueur > 0"
-                    Dim CountC = DVC.Count
+                    Dim CountC = 0
+                    Do While CountC < TableFormationTmp2.Rows.Count AndAlso CInt(TableFormationTmp2.Rows(CountC)("IDJoueur")) > 0
+                        CountC += 1
+                    Loop
+                    If CountC < TableFormationTmp2.Rows.Count Then
 
-                    ' Same packing rule as team 1: the added player goes to the first row after
-                    ' the occupied ones in TableFormationTmp2.
+                    ' Same rule as team 1: the added player goes to the first row holding no
+                    ' player in TableFormationTmp2.
                     TableFormationTmp2.Rows(CountC)("Nom") = Nom2
                     TableFormationTmp2.Rows(CountC)("N°") = N2
                     TableFormationTmp2.Rows(CountC)("IDJoueur") = IDJoueur2
@@ -506,9 +519,11 @@ Partial Public Class Editeur
                         Dim DV4 As New DataView(TableFormationTmp1)
                         DV4.RowFilter = "" & "" & PositionEnreg33 & " = True" & " and IDJoueur <> " & IDJoueur2 & ""
                         Dim Count4 = DV4.Count
+                        If Count4 > 0 Then
                         IndexS = DV4(0).Item("IDJoueur")
                         IDS = DV4(0).Item("IDLigne")
                         IDJS = DV4(0).Item("Index")
+                        End If
                     Else
                         IndexS = DV2(0).Item("IDJoueur")
                         IDS = DV2(0).Item("IDLigne")
@@ -526,6 +541,7 @@ Partial Public Class Editeur
                         TableFormationTmp1.Rows(Index1)("Index") = 0
                         TableFormationTmp1.Rows(Index1)("N°") = ""
 
+                    End If
                     End If
 
 
