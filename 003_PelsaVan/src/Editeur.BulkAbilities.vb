@@ -1,6 +1,8 @@
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended
 
+    Private boldSpecAbilityFont As Drawing.Font
+
     '#####################################################################################################BTN
     Private Sub CheckBoxSpecAbility_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSpecAbility.CheckedChanged
         ' The check box label mirrors its own state as "True" or "False". This shows the exact
@@ -8,7 +10,8 @@ Partial Public Class Editeur
         If CheckBoxSpecAbility.Checked = True Then
             ' The bold font marks the checked state, which sets abilities, so it stands apart from
             ' the unchecked state, which clears them.
-            CheckBoxSpecAbility.Font = New Drawing.Font("Arial", 10, FontStyle.Bold)
+            If boldSpecAbilityFont Is Nothing Then boldSpecAbilityFont = New Drawing.Font("Arial", 10, FontStyle.Bold)
+            CheckBoxSpecAbility.Font = boldSpecAbilityFont
             CheckBoxSpecAbility.Text = "True"
         Else
             ' Returns to the form's own font instead of a fixed one, so the unchecked look follows
@@ -110,7 +113,7 @@ Partial Public Class Editeur
                     ToolStripProgressBar1.Maximum = n - 1
                     ' Increment adds its argument to the current Value, and ProgressBar keeps
                     ' Value within Minimum and Maximum.
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 ' The writes above went through the rows of tableStats itself. Binding the grid to
                 ' that same view shows the edited values, not a separate copy.
@@ -124,7 +127,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Reflexe") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 2
@@ -133,7 +136,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Passeur") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 3
@@ -142,7 +145,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Buteur1contre1") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 4
@@ -151,7 +154,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Penalty") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 5
@@ -160,7 +163,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("PassesansControle") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 6
@@ -169,7 +172,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Exterieur") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 7
@@ -178,7 +181,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Marquage") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 8
@@ -187,7 +190,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("TacleGlisse") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 9
@@ -196,7 +199,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Couverture") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 10
@@ -205,7 +208,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("DefenseenLigne") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 11
@@ -214,7 +217,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("GardiensurPenalty") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 12
@@ -223,7 +226,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Gardien1contre1") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 13
@@ -232,7 +235,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("ToucheLongue") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 14
@@ -241,7 +244,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("CruyffTurn") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 15
@@ -250,7 +253,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("ClassicalRoulette") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 16
@@ -259,7 +262,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("OneFootedRoulette") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 17
@@ -268,7 +271,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("FlipFlapDribble") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 18
@@ -277,7 +280,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("CRonaldoDribble") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 19
@@ -286,7 +289,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("SpecialStepOver") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 20
@@ -295,7 +298,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("ChipBall") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             ' Cases 21 to 42 write S21 and then P01 to P21. This is the same order those names
@@ -306,7 +309,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("S21") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 22
@@ -315,7 +318,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P01") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 23
@@ -324,7 +327,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P02") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 24
@@ -333,7 +336,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P03") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 25
@@ -342,7 +345,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P04") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 26
@@ -351,7 +354,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P05") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 27
@@ -360,7 +363,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P06") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 28
@@ -369,7 +372,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P07") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 29
@@ -378,7 +381,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P08") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 30
@@ -387,7 +390,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P09") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 31
@@ -396,7 +399,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P10") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 32
@@ -405,7 +408,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P11") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 33
@@ -414,7 +417,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P12") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 34
@@ -423,7 +426,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P13") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 35
@@ -432,7 +435,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P14") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 36
@@ -441,7 +444,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P15") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 37
@@ -450,7 +453,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P16") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 38
@@ -459,7 +462,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P17") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 39
@@ -468,7 +471,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P18") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 40
@@ -477,7 +480,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P19") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 41
@@ -486,7 +489,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P20") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 42
@@ -495,7 +498,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("P21") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 43
@@ -504,7 +507,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Dribble") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 44
@@ -513,7 +516,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Garderleballonendribble") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 45
@@ -522,7 +525,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Placement") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 46
@@ -531,7 +534,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Leader") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 47
@@ -540,7 +543,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Buteur") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 48
@@ -549,7 +552,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("JoueurdePointe") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 49
@@ -558,7 +561,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Lignes") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 50
@@ -567,7 +570,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Tiraucentre") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 51
@@ -576,7 +579,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Cote") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             Case 52
@@ -585,7 +588,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("Centre") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
             ' Case 53 is the last handled index. The combo box needs exactly 54 items, the "all"
@@ -596,7 +599,7 @@ Partial Public Class Editeur
                 For i = 0 To n - 1
                     tableStats(i)("SpecialCurling") = CheckBoxSpecAbility.Checked
                     ToolStripProgressBar1.Maximum = n - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
                 Next i
                 DataGridView10.DataSource = tableStats
         End Select
