@@ -216,7 +216,7 @@ Partial Public Class Editeur
             row("Eyelid_Shape") = pl10.Eyelid_Shape
             row("Eye_Corner_Height") = pl10.Eye_Corner_Height
             row("Eye_Size_Lenght") = pl10.Eye_Size_Lenght
-            row("Eye_Size_Width") = pl10.Ears_Size_Width
+            row("Eye_Size_Width") = pl10.Eyes_Size_Width
             row("Eye_Position_Height") = pl10.Eye_Position_Height
             row("Eye_Position_Distance") = pl10.Eye_Position_Gap_Between_Eyes
             row("Eyes_Angle") = pl10.Eyes_Angle
