@@ -242,7 +242,7 @@ Partial Public Class Editeur
             dtTeam_OF2.Rows(f)("GKHomeSleeve") = kits10.GKHomeSleeve
             dtTeam_OF2.Rows(f)("GKAwaySleeve") = kits10.GKAwaySleeve
             dtTeam_OF2.Rows(f)("PlHomeSleeve") = kits10.PlHomeSleeve
-            dtTeam_OF2.Rows(f)("PlAwaySleeve") = kits10.GKHomeSleeve
+            dtTeam_OF2.Rows(f)("PlAwaySleeve") = kits10.PlAwaySleeve
         Next
         ' Textbox And List
         Show_Tables.DataGridView1.DataSource = dtTeam_OF2

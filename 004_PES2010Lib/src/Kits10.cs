@@ -178,6 +178,11 @@ namespace PES2010Lib
             get { return Bits(200, 0, 4); }
             set { SetBits(200, 0, 4, value); }
         }
+        public int PlAwaySleeve
+        {
+            get { return Bits(200, 4, 4); }
+            set { SetBits(200, 4, 4, value); }
+        }
         public int PlAwayColor
         {
             get { return Record10.GetWord(KitsData, 202); }
