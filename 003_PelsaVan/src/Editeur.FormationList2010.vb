@@ -101,9 +101,8 @@ Partial Public Class Editeur
             ' DataView.Find needs Sort set on the column being searched, so this must come before
             ' Find.
             TableView.Sort = "PlayerID"
-            ' Find returns -1 when no player has this ID. In that case the row's Index is not
-            ' changed, so it keeps whatever it held before. If several players share the ID, only
-            ' one match is used.
+            ' Find returns -1 when no player has this ID. In that case the row's Index is set to
+            ' 0, the empty slot. If several players share the ID, only one match is used.
             liGNE = TableView.Find(TableFormationListPlayer_OF2.Rows(i)("IDJoueur"))
             If liGNE >= 0 Then
 
@@ -111,6 +110,8 @@ Partial Public Class Editeur
                 Dim indexValue As String = TableView.Item(liGNE)("Index").ToString
                 TableFormationListPlayer_OF2.Rows(i)("Index") = indexValue
 
+            Else
+                TableFormationListPlayer_OF2.Rows(i)("Index") = 0
             End If
 
         Next
