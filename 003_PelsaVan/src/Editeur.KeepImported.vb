@@ -69,15 +69,15 @@ Partial Public Class Editeur
                     ' destination slot.
                     LireDataPlayer(indexJoueur)
 
-                    ' The destination row turns into a club member. Its Team and club number come
-                    ' from the source's national team and national number, and the national-team
-                    ' fields are set to -1.
+                    ' The destination row turns into a club member, as the club roster patched below
+                    ' says. Its Team and club number come from the source's club and club number, and
+                    ' the national-team fields are set to -1.
                     table.Rows(indexJoueur)("SelNat") = -1
-                    table.Rows(indexJoueur)("Team") = ViewOF(i)("SelNat")
+                    table.Rows(indexJoueur)("Team") = ViewOF(i)("Team")
                     table.Rows(indexJoueur)("Other") = -1
                     table.Rows(indexJoueur)("FreePlayers") = -1
                     table.Rows(indexJoueur)("NumeroSelNat") = -1
-                    table.Rows(indexJoueur)("NumeroClub") = ViewOF(i)("NumeroSelNat")
+                    table.Rows(indexJoueur)("NumeroClub") = ViewOF(i)("NumeroClub")
 
                     ViewTeam.Sort = "IDJoueur"
                     ' Find returns -1 when the player id is not in that roster. The roster bytes
