@@ -111,14 +111,17 @@ Partial Public Class Editeur
                 ' Find returns -1 when no row has this PlayerID.
                 found2 = viewjoueursOF2.Find(TableFormationTmp_OF2.Rows(nmax).Item("IDJoueur"))
 
-                ' When there is no match, Index and Nom are not touched and keep the values from
-                ' the previously loaded team. Index is stored as text from ToString.
+                ' When there is no match, Index becomes 0 (an empty slot) and Nom empty, so no
+                ' value from the previously loaded team remains. Index is stored as text from
+                ' ToString.
                 If found2 >= 0 Then
                     NDej = viewjoueursOF2(found2).Item("Index").ToString
                     nomj = viewjoueursOF2(found2).Item("Nom").ToString
                     TableFormationTmp_OF2.Rows(nmax).Item("Index") = NDej
                     TableFormationTmp_OF2.Rows(nmax).Item("Nom") = nomj
-
+                Else
+                    TableFormationTmp_OF2.Rows(nmax).Item("Index") = 0
+                    TableFormationTmp_OF2.Rows(nmax).Item("Nom") = ""
                 End If
 
 
