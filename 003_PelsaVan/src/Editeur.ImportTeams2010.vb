@@ -112,7 +112,13 @@ Partial Public Class Editeur
             ' OF1 gets a fresh squad of free players, and OF2 data is written into those records.
             ' The players it had before are not overwritten.
             If RadioButton_KeepAllPlayers.Checked = True Then
+                Dim dv_Free As DataView = New DataView(table)
+                dv_Free.RowFilter = "PlayerID >0 and Nom = ' '"
+                Dim dv_OF2 As DataView = New DataView(TableFormationTmp_OF2)
+                dv_OF2.RowFilter = "IDJoueur > 0"
+                Dim Squad_Rebuilt As Boolean = dv_Free.Count > 0 And dv_Free.Count >= dv_OF2.Count
                 Remplir_Nouveaux_Joueurs(IDTeamOF1)
+                If Squad_Rebuilt Then
                 For i = 0 To 31
                     ToolStripProgressBar1.Maximum = 32
                     ' Row i of each table is the same squad slot. OF2 player data at IDIndex is
@@ -122,6 +128,7 @@ Partial Public Class Editeur
                     Import_Datas_Players_OF2010(IndexEvo, IDIndex)
                     ToolStripProgressBar1.PerformStep()
                 Next
+                End If
             End If
 
 
@@ -417,8 +424,8 @@ Partial Public Class Editeur
 
         Dim Count_players_OF2 As Object = Count_Players_FormationOF2 - Count_Players_FormationOF1
 
-        ' With no free player at all, the message is shown and the roster is not saved.
-        If Count_players_available = 0 Then
+        ' With too few free players to fill the new slots, the message is shown and the roster is not saved.
+        If Count_players_available = 0 Or Count_players_available < Count_players_OF2 Then
             MessageBox.Show("You don't have enought free players_OF2011 to make this operation !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Else
@@ -430,11 +437,10 @@ Partial Public Class Editeur
                 ' and 22 are filled.
                 If Count_Players_FormationOF1 < Count_Players_FormationOF2 Then
                     If i > Count_Players_FormationOF1 - 1 And i <= Count_Players_FormationOF2 - 1 Then
-                        ' Slot i takes the free player at position i in the pool, not position i
-                        ' minus the OF1 count. The pool therefore needs at least as many entries
-                        ' as the OF2 squad.
-                        Me.TableFormationTmpOF1.Rows(i).Item("Index") = dv_Players_Available(i).Item("Index")
-                        Me.TableFormationTmpOF1.Rows(i).Item("IDJoueur") = dv_Players_Available(i).Item("PlayerID")
+                        ' Slot i takes the free player at position i minus the OF1 count in the
+                        ' pool, so the pool needs as many entries as there are new slots.
+                        Me.TableFormationTmpOF1.Rows(i).Item("Index") = dv_Players_Available(i - Count_Players_FormationOF1).Item("Index")
+                        Me.TableFormationTmpOF1.Rows(i).Item("IDJoueur") = dv_Players_Available(i - Count_Players_FormationOF1).Item("PlayerID")
 
                     End If
 
