@@ -22,14 +22,14 @@ Partial Public Class Editeur
     End Sub
 
     ''' <summary>
-    ''' Keeps the four range fields off but turns the option group on.
+    ''' Keeps the four range fields off but turns the option group on when roster import is ticked.
     ''' </summary>
     Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
         NumericUpDown105.Enabled = False
         NumericUpDown106.Enabled = False
         NumericUpDown107.Enabled = False
         NumericUpDown108.Enabled = False
-        GroupBox178.Enabled = True
+        GroupBox178.Enabled = CheckBox_Import_Rosters_2010.Checked
     End Sub
 
     Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
@@ -38,7 +38,7 @@ Partial Public Class Editeur
         NumericUpDown106.Enabled = True
         NumericUpDown107.Enabled = True
         NumericUpDown108.Enabled = True
-        GroupBox178.Enabled = True
+        GroupBox178.Enabled = CheckBox_Import_Rosters_2010.Checked
     End Sub
 
     Private Sub CheckBox133_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Import_Rosters_2010.CheckedChanged
