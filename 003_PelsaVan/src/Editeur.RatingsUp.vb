@@ -1067,7 +1067,7 @@ Partial Public Class Editeur
         Dim ligne As Integer = vuetrieeCSV.Count - 1
 
         For aa As Integer = 0 To ligne
-            ' Only rows from index 1 on are checked. A row is added only when its text differs
+            ' Row 0 is always added. From index 1 on, a row is added only when its text differs
             ' from the row just before it, so each run of equal values gives at most one entry.
             If aa > 0 Then
                 If vuetrieeCSV(aa)(5).ToString _
@@ -1076,6 +1076,8 @@ Partial Public Class Editeur
                     ' cell shows as an empty string entry.
                     ComboSelecCSV.Items.Add(vuetrieeCSV(aa)(5).ToString)
                 End If
+            Else
+                ComboSelecCSV.Items.Add(vuetrieeCSV(aa)(5).ToString)
             End If
         Next
 
@@ -1108,6 +1110,8 @@ Partial Public Class Editeur
                     ' cell shows as an empty string entry.
                     ComboSelecCSV.Items.Add(vuetrieeCSV(aa)(84).ToString)
                 End If
+            Else
+                ComboSelecCSV.Items.Add(vuetrieeCSV(aa)(84).ToString)
             End If
         Next
 
