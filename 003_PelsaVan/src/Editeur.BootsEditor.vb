@@ -96,6 +96,7 @@ Partial Public Class Editeur
     ''' </summary>
     Private Sub Lire_Stadiums_Data(ByVal Index As Integer)
         Stream_dt06 = New FileStream(Path_dt06, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+        Try
 
         Dim Position_File_Stadiums As Long = table_dt06.Rows(937)("Offset")
         Dim Size_File_Stadiums As Long = table_dt06.Rows(937)("Taille")
@@ -128,6 +129,9 @@ Partial Public Class Editeur
             PictureBoxStade2.Image = Image.FromStream(Decode_Image(Stadiums_Subfile))
 
         End If
+        Finally
+            Stream_dt06.Close()
+        End Try
     End Sub
 
 #Region "Page Boots"
