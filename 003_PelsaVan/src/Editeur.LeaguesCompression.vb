@@ -61,6 +61,7 @@ Partial Public Class Editeur
         Do Until file.AtEndOfStream = True
             Dim Texte As String = file.ReadAll
             maxLine = file.Line - 1
+            If Not Texte.EndsWith(vbLf) Then maxLine = file.Line
         Loop
         file.Close()
 
@@ -137,10 +138,10 @@ Partial Public Class Editeur
 
                     ComboBox43.SelectedIndex = DtLeagues.Rows(slct)("Badge")
                     Select Case DtLeagues.Rows(slct)("Standing_Ranking")
-                        ' A stored -1 disables the combo and leaves its current selection
-                        ' untouched.
+                        ' A stored -1 disables the combo and clears its current selection.
                         Case -1
                             ComboBox44.Enabled = False
+                            ComboBox44.SelectedIndex = -1
                         Case Else
                             ComboBox44.Enabled = True
                             ComboBox44.SelectedIndex = DtLeagues.Rows(slct)("Standing_Ranking")
@@ -149,6 +150,7 @@ Partial Public Class Editeur
                     Select Case DtLeagues.Rows(slct)("Cards_Collected")
                         Case -1
                             ComboBox45.Enabled = False
+                            ComboBox45.SelectedIndex = -1
                         Case Else
                             ComboBox45.Enabled = True
                             ComboBox45.SelectedIndex = DtLeagues.Rows(slct)("Cards_Collected")
@@ -163,6 +165,7 @@ Partial Public Class Editeur
                     Select Case DtLeagues.Rows(slct)("Standing_Ranking")
                         Case -1
                             ComboBox48.Enabled = False
+                            ComboBox48.SelectedIndex = -1
                         Case Else
                             ComboBox48.Enabled = True
                             ComboBox48.SelectedIndex = DtLeagues.Rows(slct)("Standing_Ranking")
@@ -171,6 +174,7 @@ Partial Public Class Editeur
                     Select Case DtLeagues.Rows(slct)("Cards_Collected")
                         Case -1
                             ComboBox46.Enabled = False
+                            ComboBox46.SelectedIndex = -1
                         Case Else
                             ComboBox46.Enabled = True
                             ComboBox46.SelectedIndex = DtLeagues.Rows(slct)("Cards_Collected")
@@ -470,7 +474,7 @@ Partial Public Class Editeur
 
                 Dim LenDDS As Integer = DtAbstract.Rows(a + 1)("Index") - DtAbstract.Rows(a)("Index")
 
-                bufsave(a) = New Byte(LenDDS) {}
+                bufsave(a) = New Byte(LenDDS - 1) {}
 
                 Array.Copy(srcImg, PosDDS, bufsave(a), 0, LenDDS)
 
@@ -481,13 +485,16 @@ Partial Public Class Editeur
 
                 Dim LenDDS As Integer = fileLength - DtAbstract.Rows(a)("Index")
 
-                bufsave(a) = New Byte(LenDDS) {}
+                bufsave(a) = New Byte(LenDDS - 1) {}
 
                 Array.Copy(srcImg, PosDDS, bufsave(a), 0, LenDDS)
 
                 My.Computer.FileSystem.WriteAllBytes(filename & a & ".dds", bufsave(a), False)
             End If
         Next
+
+        reader.Close()
+        fs.Close()
 
     End Sub
 
@@ -500,7 +507,7 @@ Partial Public Class Editeur
         srcImg = File.ReadAllBytes(filename)
 
         Dim fileLength As Integer = srcImg.Length
-        Dim bufsave(fileLength - 16) As Byte
+        Dim bufsave(fileLength - 17) As Byte
 
         Buffer.BlockCopy(srcImg, 16, bufsave, 0, fileLength - 16)
 
@@ -622,6 +629,9 @@ Partial Public Class Editeur
             My.Computer.FileSystem.WriteAllBytes(filename & i, ZlibBuffer, False)
 
         Next
+
+        reader.Close()
+        fs.Close()
 
     End Sub
 
