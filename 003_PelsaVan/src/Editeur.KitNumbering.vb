@@ -1,6 +1,9 @@
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended
 
+    Private ReadOnly KitBoldFont As New Font("Trebuchet MS", 9, FontStyle.Bold)
+    Private ReadOnly KitRegularFont As New Font("Trebuchet MS", 8, FontStyle.Regular)
+
 #Region "RDIOBTNKITAWAY"
 
     ''' <summary>
@@ -11,9 +14,9 @@ Partial Public Class Editeur
     Private Sub RdioBtnKitAway_CheckedChanged(sender As System.Object,
                                                    e As System.EventArgs) Handles RdioBtnKitAway.CheckedChanged
         If RdioBtnKitAway.Checked = True Then
-            RdioBtnKitAway.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)
+            RdioBtnKitAway.Font = KitBoldFont
         Else
-            RdioBtnKitAway.Font = New Font("Trebuchet MS", 8, FontStyle.Regular)
+            RdioBtnKitAway.Font = KitRegularFont
         End If
 
         ComboBox_kit_loc.Items.Clear()
@@ -125,25 +128,37 @@ Partial Public Class Editeur
         ' the file is absent. 0 removes the image. Any other value leaves the picture unchanged.
         Select Case NumericUpDown_Collar.Value
             Case 0
-                PictureBox_Collar.BackgroundImage = Nothing
+                SetPanelImage(PictureBox_Collar, Nothing)
 
             Case 1
-                PictureBox_Collar.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_001.png")
+                SetPanelImage(PictureBox_Collar, Application.StartupPath & "\Ressources\Edit mode\edit_collar_001.png")
                 Label903.Text = "On Round"
 
             Case 2
-                PictureBox_Collar.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_002.png")
+                SetPanelImage(PictureBox_Collar, Application.StartupPath & "\Ressources\Edit mode\edit_collar_002.png")
                 Label903.Text = "Off Round"
 
             Case 3
-                PictureBox_Collar.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_003.png")
+                SetPanelImage(PictureBox_Collar, Application.StartupPath & "\Ressources\Edit mode\edit_collar_003.png")
                 Label903.Text = "On V Shape"
 
             Case 4
-                PictureBox_Collar.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_004.png")
+                SetPanelImage(PictureBox_Collar, Application.StartupPath & "\Ressources\Edit mode\edit_collar_004.png")
                 Label903.Text = "Off V Shape"
 
         End Select
+    End Sub
+
+    Private Shared Sub SetPanelImage(target As Control, path As String)
+        Dim old As Image = target.BackgroundImage
+        If path Is Nothing Then
+            target.BackgroundImage = Nothing
+        Else
+            Using img As Image = System.Drawing.Image.FromFile(path)
+                target.BackgroundImage = New Bitmap(img)
+            End Using
+        End If
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
 #Region "Kit VISUALISATION"
@@ -178,11 +193,11 @@ Partial Public Class Editeur
                 Panel9.Location = New Point(220, 100)
                 ' The image file names contain a space before ".png", and the files on disk must
                 ' be named exactly that way.
-                Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                SetPanelImage(Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
 
                 Panel9.Visible = True
                 KitsView.Panel9.Location = New Point(440, 200)
-                KitsView.Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                SetPanelImage(KitsView.Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
 
                 KitsView.Panel9.Visible = True
 
@@ -195,30 +210,30 @@ Partial Public Class Editeur
         ComboBox_NameShape.SelectedIndexChanged
         Select Case ComboBox_NameShape.SelectedIndex
             Case 0
-                Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
-                KitsView.Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                SetPanelImage(Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                SetPanelImage(KitsView.Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
 
             Case 1
-                Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
-                KitsView.Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
+                SetPanelImage(Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
+                SetPanelImage(KitsView.Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
 
             Case 2
 
                 ' Shapes 2 and 3 move the panel to y = 14, or y = 28 in the preview. Shapes 0 and
                 ' 1 keep whatever location the back-name position set.
                 Panel9.Location = New Point(220, 14)
-                Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
+                SetPanelImage(Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
 
                 KitsView.Panel9.Location = New Point(440, 28)
-                KitsView.Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
+                SetPanelImage(KitsView.Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
 
             Case 3
 
                 Panel9.Location = New Point(220, 14)
-                Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
+                SetPanelImage(Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
 
                 KitsView.Panel9.Location = New Point(440, 28)
-                KitsView.Panel9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
+                SetPanelImage(KitsView.Panel9, Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
 
         End Select
 
@@ -281,9 +296,9 @@ Partial Public Class Editeur
                                                  e As System.EventArgs) Handles CheckBox_Kit_Flag.CheckedChanged
         ' Bold text marks the flag as set.
         If CheckBox_Kit_Flag.Checked = True Then
-            CheckBox_Kit_Flag.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)
+            CheckBox_Kit_Flag.Font = KitBoldFont
         Else
-            CheckBox_Kit_Flag.Font = New Font("Trebuchet MS", 8, FontStyle.Regular)
+            CheckBox_Kit_Flag.Font = KitRegularFont
         End If
 
     End Sub
