@@ -269,7 +269,10 @@ Private Sub Save_Players_04()
     ' in the file.
     Dim offset As Integer = CInt(table_dt04.Rows(4).Item("Offset"))
     Dim taille_dt04 As Integer = CInt(table_dt04.Rows(4).Item("Taille"))
-    ' Array.Resize pads with zero bytes or cuts the compressed data to exactly the slot length, so
+    If playerdb.Length > taille_dt04 Then
+        Throw New IOException("The compressed player data is larger than its slot in the dt04 file.")
+    End If
+    ' Array.Resize pads the compressed data with zero bytes to exactly the slot length, so
     ' the write below covers that slot and never reaches the bytes after it.
     Array.Resize(playerdb, taille_dt04)
 
