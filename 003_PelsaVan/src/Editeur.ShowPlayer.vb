@@ -288,6 +288,7 @@ Partial Public Class Editeur
                 ' 24. A slot of 0, or one beyond the item count, throws
                 ' ArgumentOutOfRangeException.
                 ComboBoxSpecialFace.SelectedIndex = table.Rows(SI).Item("FaceSlot") - 1
+                TextBoxBinFace.Text = "Default special face"
                 ' Slots up to 1500 are looked up under the kitserver img folder; higher slots go
                 ' to the extra DLC folder below.
                 If Not table.Rows(SI).Item("FaceSlot") > 1500 Then
@@ -303,8 +304,7 @@ Partial Public Class Editeur
                             ' each load. The fallback text is written only while no match has been
                             ' seen, so a match is not overwritten by later non-matching files, but
                             ' a later match replaces an earlier one. With no .bin file at all, or
-                            ' a missing folder, TextBoxBinFace keeps whatever it held before this
-                            ' call.
+                            ' a missing folder, TextBoxBinFace shows the default set above.
                             For Each File In My.Computer.FileSystem.GetFiles(MPath, FileIO.SearchOption.SearchAllSubDirectories, "*.bin")
                                 N = File
                                 ' The leading underscore keeps slot 25 from matching a name ending
@@ -367,6 +367,7 @@ Partial Public Class Editeur
             Case "Special"
                 ' As with faces, Special hair slots are 1-based, so HairSlot 10 selects item 9.
                 ComboBoxSpecialHair.SelectedIndex = table.Rows(SI).Item("HairSlot") - 1
+                TextBoxBinHair.Text = "Default special hair"
                 If Not table.Rows(SI).Item("HairSlot") > 1500 Then
                     If Not Parametres_Generaux.Path_Kitserver_Img = "" Then
                         If Directory.Exists(Parametres_Generaux.Path_Kitserver_Img & "dt0c.img\") Then
@@ -375,8 +376,8 @@ Partial Public Class Editeur
                             Dim Verif2 As Integer
                             Verif2 = 0
                             ' Same search as for the face: the fallback text is written only until
-                            ' a match is seen. With no .bin file, TextBoxBinHair keeps whatever it
-                            ' held before this call.
+                            ' a match is seen. With no .bin file, TextBoxBinHair shows the default
+                            ' set above.
                             For Each File In My.Computer.FileSystem.GetFiles(MPath, FileIO.SearchOption.SearchAllSubDirectories, "*.bin")
                                 N = File
                                 If N.EndsWith("_" & ComboBoxSpecialHair.Text & ".bin") Then

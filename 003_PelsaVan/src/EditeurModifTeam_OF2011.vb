@@ -32,9 +32,10 @@ Partial Public Class Editeur
                 Me.ListPlayer_OF2010.DoDragDrop(Me.ListPlayer_OF2010.Items(Me.ListPlayer_OF2010.IndexFromPoint(e.X, e.Y)), System.Windows.Forms.DragDropEffects.Copy Or System.Windows.Forms.DragDropEffects.Move)
             End If
 
-            Me.ListPlayer.AllowDrop = False
         Catch ex As Exception
 
+        Finally
+            Me.ListPlayer.AllowDrop = False
         End Try
     End Sub
 
@@ -81,6 +82,7 @@ Partial Public Class Editeur
             If TableJoueurs_OF2.Rows(SI)("FaceSlot") <= 1500 Then
                 Me.Label1268.Text = "Special Face : " & TableJoueurs_OF2.Rows(SI)("FaceSlot") + 258
                 Dim i As Integer = 0
+                Me.Label1270.Text = "Default special face"
                 If dt0c_OF2 <> Nothing Then
                     If IO.Directory.Exists(dt0c_OF2) Then
                         For Each found As String In My.Computer.FileSystem.GetFiles( _
@@ -109,6 +111,7 @@ Partial Public Class Editeur
                     ' Linked hair in this range is shown as HairSlot + 3832, so HairSlot 5 is
                     ' looked for as a file ending in _3837.bin.
                     Me.Label1280.Text = "Special Hair : " & TableJoueurs_OF2.Rows(SI)("HairSlot") + 3832
+                    Me.Label1278.Text = "Default special hair"
                     If dt0c_OF2 <> Nothing Then
                         If IO.Directory.Exists(dt0c_OF2) Then
                             Dim k As Integer = 0
@@ -135,6 +138,7 @@ Partial Public Class Editeur
 
             Else
                 Me.Label1268.Text = "Special Face : " & TableJoueurs_OF2.Rows(SI)("FaceSlot") - 1360
+                Me.Label1270.Text = "Default special face"
 
                 If IO.Directory.Exists(dt0f_OF2) Then
                     Dim i As Integer = 0
@@ -157,6 +161,7 @@ Partial Public Class Editeur
                     ' Linked hair in this range is shown as HairSlot - 208, so HairSlot 300 is
                     ' looked for as a file ending in _92.bin.
                     Me.Label1280.Text = "Special Hair : " & TableJoueurs_OF2.Rows(SI)("HairSlot") - 208
+                    Me.Label1278.Text = "Default special hair"
                     If IO.Directory.Exists(dt0f_OF2) Then
                         Dim k As Integer = 0
                         For Each found As String In My.Computer.FileSystem.GetFiles( _
