@@ -56,7 +56,7 @@ Partial Public Class Editeur
         Parametres_2010.team10.teamData = Parametres_2011.nations_OF2011(index_remplace)
         'Chants Activate
         Parametres_2012.other_OF2012(index_remplace) = New Byte(3) {}
-        Buffer.BlockCopy(backup_Chants_data_pour_equipe_a_modifier, 4 + (4 * index_remplace), Parametres_2012.other_OF2012(index_remplace), 0, 4)
+        Buffer.BlockCopy(backup_Chants_data_pour_equipe_a_modifier, 4 * index_remplace, Parametres_2012.other_OF2012(index_remplace), 0, 4)
         Parametres_2010.other10.OtherData = Parametres_2012.other_OF2012(index_remplace)
         'Maj dataTable
         DtTeam.Rows(index_change).Item("TeamName1") = Parametres_2010.team10.TeamName
@@ -94,7 +94,7 @@ Partial Public Class Editeur
         Parametres_2010.team10.teamData = Parametres_2011.nations_OF2011(index_change)
         'Chants Activate
         Parametres_2012.other_OF2012(index_change) = New Byte(3) {}
-        Buffer.BlockCopy(Parametres_2011.Chants_Data_2011, 4 + (4 * index_change), Parametres_2012.other_OF2012(index_change), 0, 4)
+        Buffer.BlockCopy(Parametres_2011.Chants_Data_2011, 4 * index_change, Parametres_2012.other_OF2012(index_change), 0, 4)
         Parametres_2010.other10.OtherData = Parametres_2012.other_OF2012(index_change)
 
         '///////////////////////////////////////////////////////
