@@ -130,9 +130,8 @@ Partial Public Class Editeur
             test_2 = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
 
             If test_2 > 0 Then
-                ' Only filled slots are added, yet the click handler reads formation row n for
-                ' list line n. Lines and slots stay matched only while the filled slots come
-                ' first.
+                ' Only filled slots are added, so the click handler counts filled rows to find
+                ' the formation row of list line n.
                 ListPlayer_OF2010.Items.Add(TableJoueurs_OF2.Rows(test_2)("Nom"))
             End If
 
@@ -346,7 +345,14 @@ Partial Public Class Editeur
 
                 If n >= 0 Then
 
-                    index_OF2010 = CType(TableFormationListPlayer_OF2.Rows(n)("Index"), Integer)
+                    Dim k As Integer = -1
+                    For i As Integer = 0 To 31
+                        If CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer) > 0 Then k += 1
+                        If k = n Then
+                            index_OF2010 = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
+                            Exit For
+                        End If
+                    Next
 
                 End If
 
