@@ -44,8 +44,8 @@ Partial Public Class Global_Editing_2014_Form
         ' SelectedIndex is -1 when nothing is chosen. No Case matches -1 or any index above 7, so
         ' the call then only resets the progress bar and leaves every rating unchanged.
         Method = ComboBox_Abilities_Method.SelectedIndex
-        ' The bar is cleared first because each loop below adds to it with Increment instead of
-        ' setting it, so a value left over from an earlier run would carry over.
+        ' The bar is cleared first, so a value left over from an earlier run does not stay shown
+        ' when the table is empty.
         ToolStripProgressBar1.Value = 0
         Select Case Method
             ' Index 0 lowers every rating by NUDStats and then floors the result at 40. This case
@@ -189,10 +189,10 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ' Maximum is reassigned from the row count on every row. Increment adds i to
-                    ' the current value, and ProgressBar keeps that value within Maximum. On an
+                    ' Maximum is reassigned from the row count on every row. Value is set to the
+                    ' index of the row just done, so the last row fills the bar. On an
                     ' empty table the loop never runs, so the bar stays at the 0 set above.
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 1 raises every rating by NUDStats and then caps the result at 99. This case
             ' enforces only the upper bound.
@@ -331,7 +331,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 2 writes NUDStats into all twenty columns of every row without reading the old
             ' ratings. Only the low end is adjusted, up to 40. No 99 cap is applied here, so the
@@ -400,7 +400,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 3 lowers each rating by NUDStats times 5 % of itself, then floors the result
             ' at 40.
@@ -543,7 +543,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 4 raises each rating by NUDStats times 5 % of itself, then caps the result at
             ' 99.
@@ -684,7 +684,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 5 lowers every rating above NUDStats to NUDStats and leaves lower ratings
             ' alone. No 40 floor follows, so a NUDStats value below 40 brings ratings below 40.
@@ -800,7 +800,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             ' Index 6 raises every rating below NUDStats to NUDStats and leaves higher ratings
@@ -916,7 +916,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             ' Index 7 only changes ratings that already lie between NumericUpDown_Min_Range and
             ' NumericUpDown_Max_Range, with both ends included. It clamps those ratings into the
@@ -1169,7 +1169,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     'progress bar
                     ToolStripProgressBar1.Maximum = tableStats.Count - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
         End Select
 
