@@ -46,7 +46,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)(Ability) = 40
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
                 Next
@@ -66,7 +66,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
                 Next
@@ -80,7 +80,7 @@ Partial Public Class Global_Editing_2014_Form
                     tableStats.Item(I)(Ability) = NUDStats.Value
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -101,7 +101,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
                 Next
@@ -122,7 +122,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
                 Next
@@ -134,14 +134,14 @@ Partial Public Class Global_Editing_2014_Form
 
                     noStats = CInt(tableStats.Item(I)(Ability))
 
-                    ' Only values above NUDStats are lowered to it. Lower values are left alone,
-                    ' so no extra floor is needed.
+                    ' Only values above NUDStats are lowered to it, but never below the floor of
+                    ' 40. Lower values are left alone.
                     If tableStats.Item(I)(Ability) > NUDStats.Value Then
-                        tableStats.Item(I)(Ability) = NUDStats.Value
+                        tableStats.Item(I)(Ability) = Math.Max(NUDStats.Value, 40)
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -160,7 +160,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
                 Next
@@ -175,20 +175,20 @@ Partial Public Class Global_Editing_2014_Form
                     ' Values outside the range are not changed.
                     Select Case tableStats.Item(I)(Ability)
                         Case NumericUpDown_Min_Range.Value To NumericUpDown_Max_Range.Value
-                            ' Together the two checks set every in-range value to NUDStats. A
-                            ' value already equal to it is left as it is.
-                            If tableStats.Item(I)(Ability) < NUDStats.Value Then
-                                tableStats.Item(I)(Ability) = NUDStats.Value
+                            ' Together the two checks bring every in-range value into the span
+                            ' from NumericUpDown_Min_Value to NumericUpDown_Max_Value.
+                            If tableStats.Item(I)(Ability) < NumericUpDown_Min_Value.Value Then
+                                tableStats.Item(I)(Ability) = NumericUpDown_Min_Value.Value
                             End If
 
-                            If tableStats.Item(I)(Ability) > NUDStats.Value Then
-                                tableStats.Item(I)(Ability) = NUDStats.Value
+                            If tableStats.Item(I)(Ability) > NumericUpDown_Max_Value.Value Then
+                                tableStats.Item(I)(Ability) = NumericUpDown_Max_Value.Value
                             End If
                     End Select
 
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
 
 
@@ -231,7 +231,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)("Weak_Foot_Accuracy") = 1
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -257,7 +257,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(i)
+                    Me.ToolStripProgressBar1.Value = i
 
 
                 Next
@@ -270,7 +270,7 @@ Partial Public Class Global_Editing_2014_Form
                     tableStats.Item(I)("Weak_Foot_Usage") = NUDStats.Value
                     tableStats.Item(I)("Weak_Foot_Accuracy") = NUDStats.Value
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -296,7 +296,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)("Weak_Foot_Accuracy") = 1
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -320,7 +320,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)("Weak_Foot_Accuracy") = 8
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -341,7 +341,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)("Weak_Foot_Accuracy") = NUDStats.Value
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -353,17 +353,17 @@ Partial Public Class Global_Editing_2014_Form
                     noStatsAbility = CInt(tableStats.Item(I)("Weak_Foot_Accuracy"))
 
                     If tableStats.Item(I)("Form") < NUDStats.Value Then
-                        tableStats.Item(I)("Form") = NUDStats.Value
+                        tableStats.Item(I)("Form") = Math.Min(NUDStats.Value, 8)
                     End If
                     If tableStats.Item(I)("Weak_Foot_Usage") < NUDStats.Value Then
-                        tableStats.Item(I)("Weak_Foot_Usage") = NUDStats.Value
+                        tableStats.Item(I)("Weak_Foot_Usage") = Math.Min(NUDStats.Value, 8)
                     End If
                     If tableStats.Item(I)("Weak_Foot_Accuracy") < NUDStats.Value Then
-                        tableStats.Item(I)("Weak_Foot_Accuracy") = NUDStats.Value
+                        tableStats.Item(I)("Weak_Foot_Accuracy") = Math.Min(NUDStats.Value, 8)
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -389,7 +389,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)(Ability) = 1
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -406,7 +406,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -418,7 +418,7 @@ Partial Public Class Global_Editing_2014_Form
                     tableStats.Item(I)(Ability) = NUDStats.Value
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -437,7 +437,7 @@ Partial Public Class Global_Editing_2014_Form
                         tableStats.Item(I)(Ability) = 1
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -457,7 +457,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -473,7 +473,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -485,10 +485,10 @@ Partial Public Class Global_Editing_2014_Form
                     noStats = CInt(tableStats.Item(I)(Ability))
 
                     If tableStats.Item(I)(Ability) < NUDStats.Value Then
-                        tableStats.Item(I)(Ability) = NUDStats.Value
+                        tableStats.Item(I)(Ability) = Math.Min(NUDStats.Value, 8)
                     End If
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -503,15 +503,15 @@ Partial Public Class Global_Editing_2014_Form
                     ' NumericUpDown_Max_Range as set for the 1 to 8 scale.
                     Select Case tableStats.Item(I)(Ability)
                         Case NumericUpDown_Min_Range.Value To NumericUpDown_Max_Range.Value
-                            If tableStats.Item(I)(Ability) < NUDStats.Value Then
-                                tableStats.Item(I)(Ability) = NUDStats.Value
+                            If tableStats.Item(I)(Ability) < NumericUpDown_Min_Value.Value Then
+                                tableStats.Item(I)(Ability) = NumericUpDown_Min_Value.Value
                             End If
-                            If tableStats.Item(I)(Ability) > NUDStats.Value Then
-                                tableStats.Item(I)(Ability) = NUDStats.Value
+                            If tableStats.Item(I)(Ability) > NumericUpDown_Max_Value.Value Then
+                                tableStats.Item(I)(Ability) = NumericUpDown_Max_Value.Value
                             End If
                     End Select
                     Me.ToolStripProgressBar1.Maximum = nbRows - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
 
                 Next
 
@@ -610,7 +610,7 @@ Partial Public Class Global_Editing_2014_Form
     ''' <summary>
     ''' Sets the NUDStats bounds for the chosen method. These bounds replace the ones set from the
     ''' ability selection, so choosing a method after an ability resets NUDStats to 1 to 99, or 40
-    ''' to 99 for index 2.
+    ''' to 99 for index 2 (1 to 8 for abilities on that scale).
     ''' </summary>
     Private Sub ComboBox_Abilities_Method_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Abilities_Method.SelectedIndexChanged
         Dim Method = ComboBox_Abilities_Method.SelectedIndex
@@ -621,17 +621,22 @@ Partial Public Class Global_Editing_2014_Form
                 NUDStats.Minimum = 1
                 NUDStats.Maximum = 99
             ' For set, the lower bound of 40 keeps the value at or above the floor used on the 99
-            ' scale.
+            ' scale. Abilities on the 1 to 8 scale keep the bounds 1 to 8.
             Case 2
                 NUDStats.Enabled = True
-                NUDStats.Minimum = 40
-                NUDStats.Maximum = 99
+                If ComboBox_Abilities.SelectedIndex >= 21 AndAlso ComboBox_Abilities.SelectedIndex <= 24 Then
+                    NUDStats.Minimum = 1
+                    NUDStats.Maximum = 8
+                Else
+                    NUDStats.Minimum = 40
+                    NUDStats.Maximum = 99
+                End If
             Case 3, 4, 5, 6
                 NUDStats.Enabled = True
                 NUDStats.Minimum = 1
                 NUDStats.Maximum = 99
-            ' The range method takes its interval from the range controls, so NUDStats is
-            ' disabled. Its bounds are still reset so a later method starts from 1 to 99.
+            ' The range method takes its interval and values from the range controls, so NUDStats
+            ' is disabled. Its bounds are still reset so a later method starts from 1 to 99.
             Case 7
                 NUDStats.Enabled = False
                 NUDStats.Minimum = 1

@@ -687,9 +687,12 @@ Partial Public Class Global_Editing_2014_Form
                     ToolStripProgressBar1.Value = i
                 Next
             ' Index 5 lowers every rating above NUDStats to NUDStats and leaves lower ratings
-            ' alone. No 40 floor follows, so a NUDStats value below 40 brings ratings below 40.
+            ' alone. A NUDStats value below 40 is first raised to the floor of 40, as in index 2.
             Case 5
                 'math.min
+                If NUDStats.Value < 40 Then
+                    NUDStats.Value = 40
+                End If
                 For i As Integer = 0 To tableStats.Count - 1
 
                     Attacking_Prowess = CInt(tableStats.Item(i).Item("Attacking_Prowess"))
