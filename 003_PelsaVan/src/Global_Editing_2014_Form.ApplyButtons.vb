@@ -148,10 +148,9 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = N - 1
 
-                            ' Increment adds i, not 1, to Value. The bar stops at Maximum, so it
-                            ' fills well before the last row. Maximum is N - 1, so a single row
-                            ' gives a Maximum of 0.
-                            ToolStripProgressBar1.Increment(i)
+                            ' Increment adds 1 per row to Value. The bar stops at Maximum.
+                            ' Maximum is N - 1, so a single row gives a Maximum of 0.
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -170,7 +169,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = M - 1
 
-                            ToolStripProgressBar1.Increment(j)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -189,7 +188,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = G - 1
 
-                            ToolStripProgressBar1.Increment(H)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -217,7 +216,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = N2 - 1
 
-                            ToolStripProgressBar1.Increment(i2)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -242,7 +241,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = N3 - 1
 
-                            ToolStripProgressBar1.Increment(i3)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -267,7 +266,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = N4 - 1
 
-                            ToolStripProgressBar1.Increment(i4)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -292,7 +291,7 @@ Partial Public Class Global_Editing_2014_Form
 
                             ToolStripProgressBar1.Maximum = N5 - 1
 
-                            ToolStripProgressBar1.Increment(i5)
+                            ToolStripProgressBar1.Increment(1)
 
                         Next
 
@@ -346,7 +345,7 @@ Partial Public Class Global_Editing_2014_Form
 
             ToolStripProgressBar1.Maximum = N - 1
 
-            ToolStripProgressBar1.Increment(i)
+            ToolStripProgressBar1.Increment(1)
 
         Next
 
@@ -402,7 +401,7 @@ Partial Public Class Global_Editing_2014_Form
 
                     ToolStripProgressBar1.Maximum = N - 1
 
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Increment(1)
 
 
                 Next
@@ -550,7 +549,7 @@ Partial Public Class Global_Editing_2014_Form
                     ' combo.
                     tableStats(i2)("MouvDribble") = ComboBox_Boots_Nationality.SelectedItem
                     ToolStripProgressBar1.Maximum = N2 - 1
-                    ToolStripProgressBar1.Increment(i2)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
                 Me.DataGridView10.DataSource = tableStats
@@ -570,7 +569,7 @@ Partial Public Class Global_Editing_2014_Form
                             ' that text as is.
                             tableStats(G2)("Injury_Resistance") = ComboBox_Boots_Nationality.SelectedItem
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -581,7 +580,7 @@ Partial Public Class Global_Editing_2014_Form
                         For G2 = 0 To G1 - 1
                             tableStats(G2)("Injury_Resistance") = ComboBox_Boots_Nationality.SelectedItem
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -593,7 +592,7 @@ Partial Public Class Global_Editing_2014_Form
                         For G2 = 0 To G1 - 1
                             tableStats(G2)("Injury_Resistance") = ComboBox_Boots_Nationality.SelectedItem
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -610,7 +609,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "2"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -624,7 +623,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "3"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -638,7 +637,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "1"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -652,7 +651,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "3"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -666,7 +665,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "1"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -680,7 +679,7 @@ Partial Public Class Global_Editing_2014_Form
                                 tableStats(G2)("Injury_Resistance") = "2"
                             End If
                             ToolStripProgressBar1.Maximum = G1 - 1
-                            ToolStripProgressBar1.Increment(G2)
+                            ToolStripProgressBar1.Increment(1)
                         Next
 
                         Me.DataGridView10.DataSource = tableStats
@@ -697,7 +696,7 @@ Partial Public Class Global_Editing_2014_Form
                     ' The ID, not the displayed name, is stored.
                     tableStats(G2)("Nationality") = Parametres_Generaux.Main_Form.Table_Nationalites_2014.Rows(ComboBox_Boots_Nationality.SelectedIndex)("ID")
                     ToolStripProgressBar1.Maximum = G1 - 1
-                    ToolStripProgressBar1.Increment(G2)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
                 Me.DataGridView10.DataSource = tableStats
