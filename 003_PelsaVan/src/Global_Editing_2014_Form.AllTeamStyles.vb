@@ -108,7 +108,7 @@ Partial Public Class Global_Editing_2014_Form
                         ' This runs only inside the loop, so Team_Count is at least 1 here and
                         ' Maximum is never negative.
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -179,7 +179,7 @@ Partial Public Class Global_Editing_2014_Form
                         End If
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -216,7 +216,7 @@ Partial Public Class Global_Editing_2014_Form
                         Main_Form.Table_Formations_2014.Rows(Index).Item("Attack_Defence_Level_PT1") = NumericUpDown_Team_Style.Value
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -288,7 +288,7 @@ Partial Public Class Global_Editing_2014_Form
                         End If
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -359,7 +359,7 @@ Partial Public Class Global_Editing_2014_Form
                         End If
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -419,7 +419,7 @@ Partial Public Class Global_Editing_2014_Form
                         End If
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
 
@@ -477,7 +477,7 @@ Partial Public Class Global_Editing_2014_Form
                         End If
 
                         ToolStripProgressBar1.Maximum = Team_Count - 1
-                        ToolStripProgressBar1.Increment(i2)
+                        ToolStripProgressBar1.Value = i2
                     End If
                 Next
         End Select
