@@ -39,10 +39,10 @@ Partial Public Class Global_Editing_2014_Form
                     If Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) < 0 Then
                         Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = 0
                     End If
-                    ' Maximum is reset to the same value on every pass, and Increment adds i to
-                    ' the bar's current value rather than setting it to i.
+                    ' Maximum is reset to the same value on every pass, and the bar's value is
+                    ' set to i.
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 1
@@ -64,7 +64,7 @@ Partial Public Class Global_Editing_2014_Form
                         Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = 20
                     End If
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 2
@@ -83,7 +83,7 @@ Partial Public Class Global_Editing_2014_Form
                     ' so the stored value is exactly what the NumericUpDown allows.
                     Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = NumericUpDown_Team_Style.Value
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 3
@@ -110,7 +110,7 @@ Partial Public Class Global_Editing_2014_Form
                         Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = 0
                     End If
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 4
@@ -136,7 +136,7 @@ Partial Public Class Global_Editing_2014_Form
                         Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = 20
                     End If
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 5
@@ -159,7 +159,7 @@ Partial Public Class Global_Editing_2014_Form
                     End If
 
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
 
             Case 6
@@ -180,7 +180,7 @@ Partial Public Class Global_Editing_2014_Form
                         Main_Form.Table_Formations_2014.Rows(index).Item(Team_Style) = NumericUpDown_Team_Style.Value
                     End If
                     ToolStripProgressBar1.Maximum = nb_rows - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
         End Select
 
