@@ -275,6 +275,8 @@ Partial Public Class Leagues_2014_Form
 			Main_Form.Table_Leagues_2014.Rows.Add(row)
 
 		Next
+		'Close the stream.
+		sr.Close()
 
 		MyLog.Write("Read Leagues Data from OF", cLog.LEVEL._NORMAL)
 
@@ -361,7 +363,7 @@ Partial Public Class Leagues_2014_Form
 		For i As Integer = 0 To nbre - 1
 
 			' An empty or null name is shown as the default name, so the entry stays selectable.
-			If (Main_Form.Table_Leagues_2014.Rows(i)("Nom") = "" Or Main_Form.Table_Leagues_2014.Rows(i)("Nom") Is DBNull.Value) Then
+			If (Main_Form.Table_Leagues_2014.Rows(i)("Nom") Is DBNull.Value OrElse Main_Form.Table_Leagues_2014.Rows(i)("Nom") = "") Then
 				Me.ToolStripListLeagues.Items.Add("<" & Main_Form.Table_Leagues_2014.Rows(i)("Default_Name") & " (Default Name)>")
 			Else
 				Me.ToolStripListLeagues.Items.Add(Main_Form.Table_Leagues_2014.Rows(i)("Nom"))
