@@ -50,7 +50,7 @@ Partial Public Class Leagues_2014_Form
         If e.KeyCode = Keys.Enter Then
             Dim i As Integer = ToolStripListLeagues.SelectedIndex
             If i >= 0 Then
-                ToolStripListLeagues.Items(i).Text = TextBox_Name.Text
+                ToolStripListLeagues.Items(i) = TextBox_Name.Text
                 TextBox_Name_2.Text = TextBox_Name.Text
             End If
         End If
