@@ -53,6 +53,11 @@ namespace FreeImageAPI
             catch (ArgumentException) { return new FIBITMAP(); }
         }
 
+        public static void Unload(FIBITMAP dib)
+        {
+            if (!dib.IsNull) dib.Bitmap.Dispose();
+        }
+
         public static bool FlipVertical(FIBITMAP dib)
         {
             if (dib.IsNull) return false;

@@ -40,7 +40,7 @@ Partial Public Class Leagues_2014_Form
 
                 Dim RowIndexSearch As Integer = TeamView_By_Index.Find(Id_Team_Tmp)
 
-                If RowIndexSearch > 0 Then
+                If RowIndexSearch >= 0 Then
                     ' The view is sorted by ID, so its positions differ from the table's. The
                     ' Index column maps back to the row in Table_Teams_2014.
                     Dim TeamIndex As String = TeamView_By_Index(RowIndexSearch).Item("Index").ToString
@@ -89,6 +89,8 @@ Partial Public Class Leagues_2014_Form
                             Teamname = CType(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(TeamIndex)("TeamName_Turkish"), String)
                         Case "Unknown"
                             Teamname = CType(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(TeamIndex)("TeamName_Unk"), String)
+                        Case "Arabic"
+                            Teamname = CType(Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(TeamIndex)("TeamName_Arabic"), String)
                     End Select
 
                 End If
@@ -307,6 +309,13 @@ Partial Public Class Leagues_2014_Form
             ListView2.Items((draggedItem)).SubItems.Item(1).Text = Abrev2
             ListView2.Items((draggedItem)).SubItems.Item(2).Text = Teamname2
 
+            tableBlockTmp.Rows(iindex2)("ID") = Sel_ID_Team
+            tableBlockTmp.Rows(iindex2)("Abrev") = Abrev
+            tableBlockTmp.Rows(iindex2)("Name") = Teamname
+            tableBlockTmp.Rows(draggedItem)("ID") = Sel_ID_Team2
+            tableBlockTmp.Rows(draggedItem)("Abrev") = Abrev2
+            tableBlockTmp.Rows(draggedItem)("Name") = Teamname2
+
             ' Only the two affected 2-byte pairs are rewritten in place. The rest of the block is
             ' left as is.
             Buffer.BlockCopy(BitConverter.GetBytes(Sel_ID_Team), 0, Block_Leagues_DB(ID_League), iindex2 * 2, 2)
@@ -445,6 +454,8 @@ Partial Public Class Leagues_2014_Form
             Dim bitmap As System.Drawing.Bitmap = System.Drawing.Image.FromStream(Stream_League_Emblem)
             Dim quantized As System.Drawing.Bitmap = quantizer.QuantizeImage(bitmap)
             quantized.Save(saveFileDialog.FileName, System.Drawing.Imaging.ImageFormat.Png)
+            quantized.Dispose()
+            bitmap.Dispose()
 
         End If
 
@@ -463,6 +474,8 @@ Partial Public Class Leagues_2014_Form
         If (saveFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
 
             Dim bitmap As New FreeImageAPI.FIBITMAP()
+            ' The stream is rewound because an earlier read may have left its position at the end.
+            Stream_League_Emblem.Seek(0, SeekOrigin.Begin)
             bitmap = FreeImageAPI.FreeImage.LoadFromStream(Stream_League_Emblem, FreeImageAPI.FREE_IMAGE_LOAD_FLAGS.DEFAULT, FreeImageAPI.FREE_IMAGE_FORMAT.FIF_PNG)
             Dim quantized As New FreeImageAPI.FIBITMAP()
             ' Converting to 32 bits gives the exported PNG a full alpha channel whatever the
@@ -470,6 +483,8 @@ Partial Public Class Leagues_2014_Form
             quantized = FreeImageAPI.FreeImage.ConvertTo32Bits(bitmap)
 
             FreeImageAPI.FreeImage.Save(FreeImageAPI.FREE_IMAGE_FORMAT.FIF_PNG, quantized, saveFileDialog.FileName, FreeImageAPI.FREE_IMAGE_SAVE_FLAGS.DEFAULT)
+            FreeImageAPI.FreeImage.Unload(quantized)
+            FreeImageAPI.FreeImage.Unload(bitmap)
 
         End If
     End Sub
