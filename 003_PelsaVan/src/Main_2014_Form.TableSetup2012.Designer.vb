@@ -1971,6 +1971,7 @@ Partial Class Main_2014_Form
         'DataColumn2818
         '
         Me.DataColumn2818.ColumnName = "PlAway_Short_Sleeve_Badge_Right_Pos"
+        Me.DataColumn2818.DataType = GetType(Short)
         '
         'DataColumn2653
         '
