@@ -81,6 +81,11 @@ Partial Public Class Main_2014_Form
         buffer_Offset = CInt(table_dt04.Rows(Teams_Location_DB_2013)("Offset"))
         buffer_lenght = CInt(table_dt04.Rows(Teams_Location_DB_2013)("Taille"))
 
+        If buffer_Data.Length > buffer_lenght Then
+            MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         ' Resized to exactly the slot size recorded in table_dt04, so the write below covers that
         ' slot and nothing beyond it; shorter compressed output is padded with zero bytes.
         Array.Resize(buffer_Data, buffer_lenght)
