@@ -83,9 +83,10 @@ Partial Public Class Main_2014_Form
 
         ElseIf pathExists = bol Then
 
-            ' The wait form is closed only after every loader below returns. If one throws,
-            ' CloseWaitForm and the status text are skipped.
+            ' The wait form is closed once the loaders below return or one throws. The status text
+            ' is set only when every loader returns.
             SplashScreenManager1.ShowWaitForm()
+            Try
             ' EDIT_MODE is set before any loader runs, so every step below sees KITSERVER_MODE.
             EDIT_MODE = "KITSERVER_MODE"
             ToolStripSplitButton_Game_Version.Text = Game_Version_OF2014
@@ -150,7 +151,9 @@ Partial Public Class Main_2014_Form
 
             MyLog.Write("[PES 2013] Kitserver Files from Game Base loaded", cLog.LEVEL._NORMAL)
 
+            Finally
             SplashScreenManager1.CloseWaitForm()
+            End Try
             ToolStripStatusLabel_Infos.Text = "[PES 2013] Kitserver Mode loaded !"
         End If
 
@@ -252,6 +255,7 @@ Partial Public Class Main_2014_Form
         ElseIf pathExists = bol Then
 
             SplashScreenManager1.ShowWaitForm()
+            Try
             EDIT_MODE = "KITSERVER_MODE"
             ToolStripSplitButton_Game_Version.Text = Game_Version_OF2014
 
@@ -268,7 +272,9 @@ Partial Public Class Main_2014_Form
 
             MyLog.Write("[PES 2013] Kitserver Files from DLC loaded", cLog.LEVEL._NORMAL)
 
+            Finally
             SplashScreenManager1.CloseWaitForm()
+            End Try
             ToolStripStatusLabel_Infos.Text = "[PES 2013] Kitserver Mode loaded !"
 
         End If
