@@ -84,7 +84,7 @@ Partial Public Class Main_2014_Form
         ' The GDB folder is checked separately from the IMG folder, so either one can be present
         ' without the other.
         If Directory.Exists(Path_Kitserver_Gdb) Then
-            MyLog.Write("Kitserver GDB folder found", cLog.LEVEL._WARNING)
+            MyLog.Write("Kitserver GDB folder found", cLog.LEVEL._EVENT)
             ' Once the GDB folder exists, its uni and faces subfolders must exist too, because
             ' GetFiles raises DirectoryNotFoundException for a missing folder. Only a file named
             ' exactly map.txt at the top level of each subfolder is taken.
