@@ -85,15 +85,19 @@ Partial Public Class Main_2014_Form
         ' without the other.
         If Directory.Exists(Path_Kitserver_Gdb) Then
             MyLog.Write("Kitserver GDB folder found", cLog.LEVEL._EVENT)
-            ' Once the GDB folder exists, its uni and faces subfolders must exist too, because
-            ' GetFiles raises DirectoryNotFoundException for a missing folder. Only a file named
+            ' The uni and faces subfolders are searched only if they exist, because GetFiles
+            ' raises DirectoryNotFoundException for a missing folder. Only a file named
             ' exactly map.txt at the top level of each subfolder is taken.
-            For Each searchresult_gdb_folder In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\uni", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
-                Path_Kitserver_Map_Uni = searchresult_gdb_folder
-            Next
-            For Each searchresult_gdb_folder In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\faces", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
-                Path_Kitserver_Map_Faces = searchresult_gdb_folder
-            Next
+            If Directory.Exists(Path_Kitserver_Gdb & "\uni") Then
+                For Each searchresult_gdb_folder In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\uni", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
+                    Path_Kitserver_Map_Uni = searchresult_gdb_folder
+                Next
+            End If
+            If Directory.Exists(Path_Kitserver_Gdb & "\faces") Then
+                For Each searchresult_gdb_folder In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\faces", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
+                    Path_Kitserver_Map_Faces = searchresult_gdb_folder
+                Next
+            End If
         Else
             MyLog.Write("Kitserver GDB folder not found", cLog.LEVEL._WARNING)
         End If

@@ -75,19 +75,23 @@ Partial Public Class Main_2014_Form
         ' The gdb section does not depend on the img folder. Its results are used only by the map
         ' file checks at the end.
         If Directory.Exists(Path_Kitserver_Gdb) Then
-            MyLog.Write("Kitserver GDB folder found", LEVEL._WARNING)
-            ' GetFiles throws if the uni subfolder does not exist, even though the gdb folder
-            ' itself was checked just above. The same holds for the faces subfolder below.
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\uni", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
+            MyLog.Write("Kitserver GDB folder found", LEVEL._EVENT)
+            ' The uni subfolder is searched only if it exists, since GetFiles would throw
+            ' otherwise. The same holds for the faces subfolder below.
+            If Directory.Exists(Path_Kitserver_Gdb & "\uni") Then
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\uni", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
 
-                Path_Kitserver_Map_Uni = foundFile
+                    Path_Kitserver_Map_Uni = foundFile
 
-            Next
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\faces", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
+                Next
+            End If
+            If Directory.Exists(Path_Kitserver_Gdb & "\faces") Then
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Gdb & "\faces", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
 
-                Path_Kitserver_Map_Faces = foundFile
+                    Path_Kitserver_Map_Faces = foundFile
 
-            Next
+                Next
+            End If
         Else
             MyLog.Write("Kitserver GDB folder not found", LEVEL._WARNING)
         End If
