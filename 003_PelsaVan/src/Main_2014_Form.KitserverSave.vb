@@ -347,7 +347,7 @@ Partial Public Class Main_2014_Form
         Dim ReadLine As String
         ' Encoding.Default reads the file in the system ANSI code page, so accented names must be
         ' saved in that code page.
-        Dim InReader As New StreamReader(Parametres_Generaux.Path_ID_Teams_cfg, System.Text.Encoding.Default)
+        Using InReader As New StreamReader(Parametres_Generaux.Path_ID_Teams_cfg, System.Text.Encoding.Default)
 
         Dim Index_line As Integer = 0
         While Not InReader.EndOfStream
@@ -369,7 +369,7 @@ Partial Public Class Main_2014_Form
             End If
             Index_line += 1
         End While
-        InReader.Close()
+        End Using
 
     End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class Main_2014_Form
 
         Table_Nationalites_2014.Clear()
         Dim ReadLine As String
-        Dim InReader As New StreamReader(Parametres_Generaux.Path_Nationalities_cfg, System.Text.Encoding.Default)
+        Using InReader As New StreamReader(Parametres_Generaux.Path_Nationalities_cfg, System.Text.Encoding.Default)
         Dim i As Integer = 0
 
         While Not InReader.EndOfStream
@@ -406,7 +406,7 @@ Partial Public Class Main_2014_Form
                 i += 1
             End If
         End While
-        InReader.Close()
+        End Using
 
     End Sub
 
