@@ -47,11 +47,11 @@ Partial Public Class Main_2014_Form
 
         ' Encoding.Default is the machine's ANSI code page, so accented names in this file can
         ' decode differently on another system. Most of the other lists are read as UTF-8.
-        Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Nationalities_Konami_DB_cfg, Encoding.Default)
+        Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Nationalities_Konami_DB_cfg, Encoding.Default)
 
         ' The file must hold at least NB_Nationalities_DB_2013 lines, each with at least 23
-        ' semicolon-separated fields (indexes 0 to 22). A shorter file or line throws before Close
-        ' is reached, and any lines past the count are never read.
+        ' semicolon-separated fields (indexes 0 to 22). A shorter file or line throws, and any
+        ' lines past the count are never read.
         For index As Integer = 0 To Parametres_2013.NB_Nationalities_DB_2013 - 1
 
             Line_txt_u = reader.ReadLine()
@@ -92,8 +92,7 @@ Partial Public Class Main_2014_Form
 
         Next
 
-        'Close
-        reader.Close()
+        End Using
 
     End Sub
 
@@ -104,7 +103,7 @@ Partial Public Class Main_2014_Form
 
         Table_Logos_2014.Clear()
 
-        Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Logos_cfg, Encoding.Default)
+        Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Logos_cfg, Encoding.Default)
 
         index = 0
         Dim Count_Team As Integer = 0
@@ -133,7 +132,7 @@ Partial Public Class Main_2014_Form
 
         End While
 
-        reader.Close()
+        End Using
 
     End Sub
 
@@ -146,7 +145,7 @@ Partial Public Class Main_2014_Form
 
         Table_Boots_2014.Clear()
 
-        Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Boots_cfg, System.Text.Encoding.UTF8)
+        Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Boots_cfg, System.Text.Encoding.UTF8)
 
         index = 0
         ' The reader is opened before the mode is checked, so the boots file must exist even in
@@ -240,7 +239,7 @@ Partial Public Class Main_2014_Form
 
         End Select
 
-        reader.Close()
+        End Using
 
     End Sub
 
@@ -251,7 +250,7 @@ Partial Public Class Main_2014_Form
 
         Table_Balls_2014.Clear()
 
-        Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Balls_cfg, Encoding.Default)
+        Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Balls_cfg, Encoding.Default)
 
         index = 0
 
@@ -319,7 +318,7 @@ Partial Public Class Main_2014_Form
 
         End Select
 
-        reader.Close()
+        End Using
 
     End Sub
 
@@ -378,7 +377,7 @@ Partial Public Class Main_2014_Form
         End Select
 
 
-        Dim reader As StreamReader = New StreamReader(Path_Callnames_cfg_u, System.Text.Encoding.UTF8)
+        Using reader As StreamReader = New StreamReader(Path_Callnames_cfg_u, System.Text.Encoding.UTF8)
 
         Dim index As Integer = 0
 
@@ -408,7 +407,7 @@ Partial Public Class Main_2014_Form
 
         End While
 
-        reader.Close()
+        End Using
 
     End Sub
 
@@ -421,7 +420,7 @@ Partial Public Class Main_2014_Form
 
         Table_Chants_2013.Clear()
 
-        Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Chants_cfg, System.Text.Encoding.UTF8)
+        Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Chants_cfg, System.Text.Encoding.UTF8)
 
         Dim index As Integer = 0
 
@@ -448,7 +447,7 @@ Partial Public Class Main_2014_Form
 
         End While
 
-        reader.Close()
+        End Using
 
 
     End Sub
@@ -463,7 +462,7 @@ Partial Public Class Main_2014_Form
             Dim Line_txt_u As String
 
             Table_Real_Faces_2014.Clear()
-            Dim reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Faces_cfg, System.Text.Encoding.UTF8)
+            Using reader As StreamReader = New StreamReader(Parametres_Generaux.Path_Faces_cfg, System.Text.Encoding.UTF8)
 
             Dim index As Integer = 0
 
@@ -490,7 +489,7 @@ Partial Public Class Main_2014_Form
                 End If
             End While
 
-            reader.Close()
+            End Using
 
         Else
 
