@@ -908,6 +908,7 @@ Partial Public Class Main_2014_Form
         Me.DataColumn5436.ColumnName = "PlAway_Long_Sleeve_Badge_Right_Pos"
         Me.DataColumn5436.DataType = GetType(Short)
         Me.DataColumn5437.ColumnName = "PlAway_Short_Sleeve_Badge_Right_Pos"
+        Me.DataColumn5437.DataType = GetType(Short)
         Me.DataColumn5438.ColumnName = "TeamName_Arabic"
         Me.DataColumn5439.ColumnName = "Order_Base"
         Me.DataColumn5439.DataType = GetType(Short)
