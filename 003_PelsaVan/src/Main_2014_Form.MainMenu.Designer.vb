@@ -149,7 +149,6 @@ Partial Class Main_2014_Form
         '
         Me.ToolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CabryDecrypter2014ToolStripMenuItem, Me.WildDecrypterToolStripMenuItem, Me.ToolStripSeparator10, Me.CompressFileToolStripMenuItem, Me.DecompressFileToolStripMenuItem, Me.ToolStripSeparator16, Me.DecryptFileToolStripMenuItem, Me.EncryptFileToolStripMenuItem, Me.ToolStripSeparator8, Me.ChecksumUtilityToolStripMenuItem, Me.FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem, Me.PatchMakerToolStripMenuItem, Me.ToolStripSeparator25, Me.AfficherLesTablesToolStripMenuItem, Me.ShowTableOFOverviewToolStripMenuItem})
         Me.ToolsMenu.Name = "ToolsMenu"
-        Me.ToolsMenu.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
         Me.ToolsMenu.Size = New System.Drawing.Size(48, 20)
         Me.ToolsMenu.Text = "&Tools"
         '
