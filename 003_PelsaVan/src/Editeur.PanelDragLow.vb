@@ -156,8 +156,8 @@ Partial Public Class Editeur
             PanelP3.Left = PanelP3.Left + (e.X - currentX)
 
             ' The name label is moved together with its marker so that it stays just above it.
-            LabelP3.Top = PanelP3.Top + (e.Y - currentY - 12)
-            LabelP3.Left = PanelP3.Left + (e.X - currentX)
+            LabelP3.Top = PanelP3.Top - 12
+            LabelP3.Left = PanelP3.Left
 
         End If
     End Sub
@@ -308,8 +308,8 @@ Partial Public Class Editeur
             PanelP4.Top = PanelP4.Top + (e.Y - currentY)
             PanelP4.Left = PanelP4.Left + (e.X - currentX)
 
-            LabelP4.Top = PanelP4.Top + (e.Y - currentY - 12)
-            LabelP4.Left = PanelP4.Left + (e.X - currentX)
+            LabelP4.Top = PanelP4.Top - 12
+            LabelP4.Left = PanelP4.Left
 
         End If
     End Sub
@@ -447,8 +447,8 @@ Partial Public Class Editeur
             PanelP5.Top = PanelP5.Top + (e.Y - currentY)
             PanelP5.Left = PanelP5.Left + (e.X - currentX)
 
-            LabelP5.Top = PanelP5.Top + (e.Y - currentY - 12)
-            LabelP5.Left = PanelP5.Left + (e.X - currentX)
+            LabelP5.Top = PanelP5.Top - 12
+            LabelP5.Left = PanelP5.Left
 
         End If
     End Sub
@@ -585,8 +585,8 @@ Partial Public Class Editeur
             PanelP6.Top = PanelP6.Top + (e.Y - currentY)
             PanelP6.Left = PanelP6.Left + (e.X - currentX)
 
-            LabelP6.Top = PanelP6.Top + (e.Y - currentY - 12)
-            LabelP6.Left = PanelP6.Left + (e.X - currentX)
+            LabelP6.Top = PanelP6.Top - 12
+            LabelP6.Left = PanelP6.Left
 
 
         End If
