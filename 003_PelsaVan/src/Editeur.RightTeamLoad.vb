@@ -152,8 +152,8 @@ Partial Public Class Editeur
           dv.Sort = "PlayerID"
           i_num = dv.Find(TableFormationTmp2.Rows(i)("IDJoueur"))
 
-          ' When the player ID is not in table, this row's Index, PositionEnre and rating
-          ' columns keep whatever they held before this call.
+          ' When the player ID is not in table, this row's Index is set to 0, so the list shows
+          ' it as an empty slot.
           If i_num >= 0 Then
             ' Each value is stored as a string. The target columns use different names from the
             ' source columns in table, so each pair must match one to one.
@@ -172,6 +172,8 @@ Partial Public Class Editeur
             TableFormationTmp2.Rows(i)("SS") = dv.Item((i_num))("SA").ToString
             TableFormationTmp2.Rows(i)("CF") = dv.Item((i_num))("AV").ToString
 
+          Else
+            TableFormationTmp2.Rows(i)("Index") = "0"
           End If
 
         Next i
