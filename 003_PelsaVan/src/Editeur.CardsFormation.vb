@@ -583,8 +583,8 @@ Partial Public Class Editeur
 
             DView1.Sort = "PlayerID"
             ' Find searches on the current Sort key, so Sort must name PlayerID before this call.
-            ' It returns -1 when the ID is not in table, and that row then keeps whatever Index
-            ' and Nom it already held. If an ID appears more than once, only one match is used.
+            ' It returns -1 when the ID is not in table, and that row then gets Index 0 and an
+            ' empty Nom. If an ID appears more than once, only one match is used.
             j = DView1.Find(TableFormationTmp.Rows(i).Item("IDJoueur"))
 
             If j >= 0 Then
@@ -597,6 +597,9 @@ Partial Public Class Editeur
                 TableFormationTmp.Rows(i).Item("Index") = Num
                 TableFormationTmp.Rows(i).Item("Nom") = Name_Player
 
+            Else
+                TableFormationTmp.Rows(i).Item("Index") = "0"
+                TableFormationTmp.Rows(i).Item("Nom") = ""
             End If
 
         Next
