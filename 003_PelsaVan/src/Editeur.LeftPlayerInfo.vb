@@ -89,9 +89,8 @@ Partial Public Class Editeur
 
             If table.Rows(SI)("LinkingHair") = True Then
 
-                ' The range test reads FaceSlot, not HairSlot, so the hair always takes the same
-                ' base range (normal or extra) as the face.
-                If CInt(table.Rows(SI)("FaceSlot")) < Parametres_2011.NB_Faces Then
+                ' The hair slot picks its own range (normal or extra), as the face slot does.
+                If CInt(table.Rows(SI)("HairSlot")) < Parametres_2011.NB_Faces Then
                     temp4 = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_Hair_Slot - 1
                 Else
                     temp4 = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_ExtraHair_Slot - 1
