@@ -80,19 +80,19 @@ Partial Public Class Editeur
 
                         Case 0 To 10
 
-                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Blue, Color.LightYellow, New Font("Verdana", 10, FontStyle.Bold))
+                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Blue, Color.LightYellow, PoliceListeGras)
 
-                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Blue, Color.LightYellow, New Font("Verdana", 10, FontStyle.Bold))
+                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Blue, Color.LightYellow, PoliceListeGras)
 
                         Case 11 To 23
-                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Green, Color.Empty, New Font("Verdana", 10, FontStyle.Regular))
+                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Green, Color.Empty, PoliceListeNormale)
 
-                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Green, Color.Empty, New Font("Verdana", 10, FontStyle.Regular))
+                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Green, Color.Empty, PoliceListeNormale)
 
                         Case Else
-                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Red, Color.Empty, New Font("Verdana", 10, FontStyle.Regular))
+                            OI.SubItems.Add(table.Rows(Index)("Nom"), Color.Red, Color.Empty, PoliceListeNormale)
 
-                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Red, Color.Empty, New Font("Verdana", 10, FontStyle.Regular))
+                            OI.SubItems.Add(TableFormationTmp2.Rows(I)("N°"), Color.Red, Color.Empty, PoliceListeNormale)
 
                     End Select
 
