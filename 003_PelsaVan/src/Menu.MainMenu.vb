@@ -49,6 +49,7 @@ Partial Public Class Editeur
             Dim fileContents As String
             fileContents = objFile.readall
             maxLine = objFile.Line - 1
+            If fileContents.Length > 0 AndAlso Not (fileContents.EndsWith(vbLf) OrElse fileContents.EndsWith(vbCr)) Then maxLine = objFile.Line
         Loop
         objFile.Close()
 
@@ -59,6 +60,7 @@ Partial Public Class Editeur
 
         ''Formatage
         '119 elements pour DB 2010 , 87 pour 2009 et moins
+        Try
         For i As Integer = 0 To maxLine - 1 'nombre de lignes
             Dim lne As String
             ToolStripProgressBar1.Maximum = maxLine - 1
@@ -186,7 +188,9 @@ Partial Public Class Editeur
         Next
         ' The grid is bound only after every row is added.
         Show_Tables.DataGridView1.DataSource = tableCSV
+        Finally
         fichier.Close()
+        End Try
 
         Select Case maxc ''Si il s'agit d'un fichier 2009 ou 2010 on affiche une alerte
             Case 87
