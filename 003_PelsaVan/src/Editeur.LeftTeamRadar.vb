@@ -37,7 +37,7 @@ Partial Public Class Editeur
                 Case 0   'Gardien de but
                     Defense += Math.Round(table.Rows(rang).Item("Defense"), 0)
                     TotalJoueur += 1
-                Case 1, 2, 3, 6, 7 'arrieres
+                Case 1, 2, 3, 5, 6, 7 'arrieres
                     Defense += Math.Round(table.Rows(rang).Item("Defense"), 0)
                     TotalJoueur += 1
                 Case 4 'milieux defensifs
@@ -89,12 +89,12 @@ Partial Public Class Editeur
 
         ' 0.0909... is 1/11, one share per starter, so a sum of 880 gives 80.
         Total = Math.Round(Total * 0.09090909090909091, 0)
-        ' This needs at least one starter in positions 0 to 16, and the Technique line needs one
-        ' in 17 to 40; otherwise the divisor is zero.
-        Defense = Math.Round(Defense * (1 / TotalJoueur), 0)
+        ' With no starter in positions 0 to 16, or none in 17 to 40 for Technique, the sum stays
+        ' 0 without dividing.
+        If TotalJoueur > 0 Then Defense = Math.Round(Defense * (1 / TotalJoueur), 0)
         Attaque = Math.Round(Attaque * 0.09090909090909091, 0)
         Vitesse = Math.Round(Vitesse * 0.09090909090909091, 0)
-        Technique = Math.Round(Technique * (1 / TotalTechnique), 0)
+        If TotalTechnique > 0 Then Technique = Math.Round(Technique * (1 / TotalTechnique), 0)
 
 
         ' The boxes take the averages before rescaling. The colour tests below read these box
