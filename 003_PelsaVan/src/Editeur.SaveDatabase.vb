@@ -96,9 +96,10 @@ Partial Public Class Editeur
         Dim OffsetTeams As Integer
         OffsetTeams = table_dt04.Rows(11).Item("Offset")
         TailleNvFichier = table_dt04.Rows(11).Item("Taille")
-        ' Array.Resize pads with zero bytes or cuts to the slot size, so the write always fills
-        ' exactly the slot. For example, a 900-byte result in a 1000-byte slot gains 100 zero
-        ' bytes, and the data after the slot keeps its offset.
+        ' A result larger than the slot is refused; Array.Resize pads a smaller one with zero
+        ' bytes, so the write always fills exactly the slot. For example, a 900-byte result in a
+        ' 1000-byte slot gains 100 zero bytes, and the data after the slot keeps its offset.
+        If bytes.Length > TailleNvFichier Then Throw New IOException("The compressed data is larger than its slot in the dt04 file.")
         System.Array.Resize(bytes, TailleNvFichier)
 
         Stream_dt04.Seek(OffsetTeams, SeekOrigin.Begin)
@@ -252,7 +253,8 @@ Partial Public Class Editeur
         Dim OffsetTeams As Integer
         OffsetTeams = table_dt04.Rows(13).Item("Offset")
         TailleNvFichier = table_dt04.Rows(13).Item("Taille")
-        ' The result is padded or cut to the slot size of subfile 13, as for the team names.
+        ' The result is refused or padded to the slot size of subfile 13, as for the team names.
+        If bytes.Length > TailleNvFichier Then Throw New IOException("The compressed data is larger than its slot in the dt04 file.")
         System.Array.Resize(bytes, TailleNvFichier)
 
         Stream_dt04.Seek(OffsetTeams, SeekOrigin.Begin)
@@ -273,6 +275,7 @@ Partial Public Class Editeur
         Dim TailleNvFichier As Integer
         Dim OffsetTeams As Integer = table_dt04.Rows(10).Item("Offset")
         TailleNvFichier = table_dt04.Rows(10).Item("Taille")
+        If bytes.Length > TailleNvFichier Then Throw New IOException("The compressed data is larger than its slot in the dt04 file.")
         System.Array.Resize(bytes, TailleNvFichier)
         Stream_dt04.Seek(OffsetTeams, SeekOrigin.Begin)
         Stream_dt04.Write(bytes, 0, TailleNvFichier)
@@ -365,6 +368,7 @@ Partial Public Class Editeur
 
         ' The compressed length is recorded before the resize, so this field holds the real
         ' compressed size, not the padded slot size.
+        If bytes.Length > table_dt04.Rows(9).Item("Taille") Then Throw New IOException("The compressed data is larger than its slot in the dt04 file.")
         Stream_dt04.Seek(84, SeekOrigin.Begin)
         Stream_dt04.Write(BitConverter.GetBytes(bytes.Length), 0, 4)
 
@@ -404,6 +408,7 @@ Partial Public Class Editeur
 
         OffsetTeams = table_dt04.Rows(1).Item("Offset")
         ' As with the boots, the length written here is the size before padding.
+        If bytes.Length > table_dt04.Rows(1).Item("Taille") Then Throw New IOException("The compressed data is larger than its slot in the dt04 file.")
         Stream_dt04.Seek(20, SeekOrigin.Begin)
         Stream_dt04.Write(BitConverter.GetBytes(bytes.Length), 0, 4)
 
