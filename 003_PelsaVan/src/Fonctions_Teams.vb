@@ -59,9 +59,9 @@ Module Fonctions_Teams
         Dim BlocVert_Bin As String = DecToBin(BlocVert)
         Dim BlocBleu_Bin As String = DecToBin(BlocBleu)
 
-        If BlocRouge_Bin = "0" Then BlocRouge_Bin = "00000"
-        If BlocVert_Bin = "0" Then BlocVert_Bin = "00000"
-        If BlocBleu_Bin = "0" Then BlocBleu_Bin = "00000"
+        BlocRouge_Bin = BlocRouge_Bin.PadLeft(5, "0"c)
+        BlocVert_Bin = BlocVert_Bin.PadLeft(5, "0"c)
+        BlocBleu_Bin = BlocBleu_Bin.PadLeft(5, "0"c)
 
         ' The leading 1 and the blue, green, red order follow the layout that the readers split.
         Dim FullColor_Bin As String = 1 & BlocBleu_Bin & BlocVert_Bin & BlocRouge_Bin
