@@ -36,6 +36,27 @@ Public Class TeamsTests
     End Sub
 
     ''' <summary>
+    ''' A dark team colour (41224 = 1 01000 01000 01000: blue, green and red 8 of 31) is kept as
+    ''' it was when the team's basic infos are saved.
+    ''' </summary>
+    <Fact>
+    Public Sub A_dark_team_colour_is_kept_when_the_team_is_saved()
+        Teams_OF(2)
+        Dim Teams As New Teams_2014_Form()
+        Teams.Lire_Teamname_OF()
+        Dim Team_Row As DataRow = Parametres_Generaux.Main_Form.Table_Teams_2014.Rows(1)
+        Team_Row("Color1") = "41224"
+        Teams.Show()
+        Try
+            Teams.ToolStripListTeam.SelectedIndex = 1
+            Teams.BtnSave_Basic_Infos.PerformClick()
+            Assert.Equal("41224", CStr(Team_Row("Color1")))
+        Finally
+            Teams.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' An option file whose team block holds N team records from offset 0 (IDs from 700, named
     ''' "Team i", Edit giving record i its other values) with Extra bytes after the block; the
     ''' tables the Teams screen fills are emptied, and one player stands in the players table.
