@@ -49,11 +49,10 @@ Partial Public Class Teams_2014_Form
             LabelControl_P2.Top = LabelControl_P2.Top + (e.Y - currentY)
             LabelControl_P2.Left = LabelControl_P2.Left + (e.X - currentX)
 
-            ' Moves the caption along with its marker, 22 px lower and 15 px further left. These
-            ' lines add the step on top of the marker's already-updated Top and Left. Putting them
-            ' above the marker lines would change where the caption lands.
-            LabelP2.Top = LabelControl_P2.Top + (e.Y - currentY + 22)
-            LabelP2.Left = LabelControl_P2.Left + (e.X - currentX - 15)
+            ' Moves the caption along with its marker, 22 px lower and 15 px further left, as the
+            ' formation drawing places it.
+            LabelP2.Top = LabelControl_P2.Top + 22
+            LabelP2.Left = LabelControl_P2.Left - 15
 
         End If
 
@@ -130,8 +129,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P3.Top = LabelControl_P3.Top + (e.Y - currentY)
             LabelControl_P3.Left = LabelControl_P3.Left + (e.X - currentX)
 
-            LabelP3.Top = LabelControl_P3.Top + (e.Y - currentY + 22)
-            LabelP3.Left = LabelControl_P3.Left + (e.X - currentX - 15)
+            LabelP3.Top = LabelControl_P3.Top + 22
+            LabelP3.Left = LabelControl_P3.Left - 15
         End If
 
     End Sub
@@ -189,8 +188,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P4.Top = LabelControl_P4.Top + (e.Y - currentY)
             LabelControl_P4.Left = LabelControl_P4.Left + (e.X - currentX)
 
-            LabelP4.Top = LabelControl_P4.Top + (e.Y - currentY + 22)
-            LabelP4.Left = LabelControl_P4.Left + (e.X - currentX - 15)
+            LabelP4.Top = LabelControl_P4.Top + 22
+            LabelP4.Left = LabelControl_P4.Left - 15
 
         End If
 
@@ -249,8 +248,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P5.Top = LabelControl_P5.Top + (e.Y - currentY)
             LabelControl_P5.Left = LabelControl_P5.Left + (e.X - currentX)
 
-            LabelP5.Top = LabelControl_P5.Top + (e.Y - currentY + 22)
-            LabelP5.Left = LabelControl_P5.Left + (e.X - currentX - 15)
+            LabelP5.Top = LabelControl_P5.Top + 22
+            LabelP5.Left = LabelControl_P5.Left - 15
 
         End If
 
@@ -309,8 +308,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P6.Top = LabelControl_P6.Top + (e.Y - currentY)
             LabelControl_P6.Left = LabelControl_P6.Left + (e.X - currentX)
 
-            LabelP6.Top = LabelControl_P6.Top + (e.Y - currentY + 22)
-            LabelP6.Left = LabelControl_P6.Left + (e.X - currentX - 15)
+            LabelP6.Top = LabelControl_P6.Top + 22
+            LabelP6.Left = LabelControl_P6.Left - 15
 
         End If
 
@@ -370,8 +369,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P7.Top = LabelControl_P7.Top + (e.Y - currentY)
             LabelControl_P7.Left = LabelControl_P7.Left + (e.X - currentX)
 
-            LabelP7.Top = LabelControl_P7.Top + (e.Y - currentY + 22)
-            LabelP7.Left = LabelControl_P7.Left + (e.X - currentX - 15)
+            LabelP7.Top = LabelControl_P7.Top + 22
+            LabelP7.Left = LabelControl_P7.Left - 15
 
         End If
 
@@ -432,8 +431,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P8.Top = LabelControl_P8.Top + (e.Y - currentY)
             LabelControl_P8.Left = LabelControl_P8.Left + (e.X - currentX)
 
-            LabelP8.Top = LabelControl_P8.Top + (e.Y - currentY + 22)
-            LabelP8.Left = LabelControl_P8.Left + (e.X - currentX - 15)
+            LabelP8.Top = LabelControl_P8.Top + 22
+            LabelP8.Left = LabelControl_P8.Left - 15
 
         End If
 
@@ -494,8 +493,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P9.Top = LabelControl_P9.Top + (e.Y - currentY)
             LabelControl_P9.Left = LabelControl_P9.Left + (e.X - currentX)
 
-            LabelP9.Top = LabelControl_P9.Top + (e.Y - currentY + 22)
-            LabelP9.Left = LabelControl_P9.Left + (e.X - currentX - 15)
+            LabelP9.Top = LabelControl_P9.Top + 22
+            LabelP9.Left = LabelControl_P9.Left - 15
 
         End If
 
@@ -557,8 +556,8 @@ Partial Public Class Teams_2014_Form
             LabelControl_P10.Top = LabelControl_P10.Top + (e.Y - currentY)
             LabelControl_P10.Left = LabelControl_P10.Left + (e.X - currentX)
 
-            LabelP10.Top = LabelControl_P10.Top + (e.Y - currentY + 22)
-            LabelP10.Left = LabelControl_P10.Left + (e.X - currentX - 15)
+            LabelP10.Top = LabelControl_P10.Top + 22
+            LabelP10.Left = LabelControl_P10.Left - 15
 
         End If
 
