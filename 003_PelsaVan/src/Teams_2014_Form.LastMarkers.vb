@@ -60,8 +60,8 @@ Partial Public Class Teams_2014_Form
 
             ' The name label is placed from the marker's already updated position, with fixed 22
             ' and -15 pixel offsets.
-            LabelP11.Top = LabelControl_P11.Top + (e.Y - currentY + 22)
-            LabelP11.Left = LabelControl_P11.Left + (e.X - currentX - 15)
+            LabelP11.Top = LabelControl_P11.Top + 22
+            LabelP11.Left = LabelControl_P11.Left - 15
         End If
     End Sub
 
