@@ -22,14 +22,15 @@ Partial Public Class Transfers_2014_Form
     ''' Fills a vacated formation slot. A starter (rows 0 to 10) is overwritten by a bench player of
     ''' the same or a related position, and that bench row is removed. For a bench slot (row above
     ''' 10) the row is simply removed. Either way a blank row is appended, so the row count is
-    ''' unchanged afterwards. The one exception is the GK fallback, which returns early.
+    ''' unchanged afterwards. The one exception is a starter with an empty bench, whose slot is
+    ''' just emptied.
     ''' </summary>
     Private Sub autosub(ByVal TableFormation As DataTable, ByVal Selected_player As Integer, ByVal Selected_Team As Integer)
 
         'Insert Line Empty
         Dim newRow As DataRow
-        ' This row is only added to the table on the paths that reach InsertAt. When the GK branch
-        ' exits early, it is discarded.
+        ' This row is only added to the table on the paths that reach InsertAt. When the bench is
+        ' empty, it is discarded.
         newRow = TableFormation.NewRow()
         newRow("Nom") = ""
         newRow("N°") = 255
@@ -68,13 +69,22 @@ Partial Public Class Transfers_2014_Form
             ' in a fixed order, and finally any bench player. Whichever view is assigned last is
             ' the one Item(0) reads from, so each step must rebuild myview before filtering.
             If nombre = 0 Then
+                ' With no filled bench row, the slot is emptied as without auto substitution.
+                myview = New DataView(TableFormation)
+                myview.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
+                If myview.Count = 0 Then
+                    Vider_Ligne(TableFormation.Rows(Selected_player))
+                    Exit Sub
+                End If
                 Select Case myposition.ToString
 
-                    ' A goalkeeper is never swapped for another position. The notice is shown and
-                    ' the sub returns with the formation left untouched and no blank row added.
+                    ' A goalkeeper is replaced, after the notice, by the first filled bench row,
+                    ' whatever its position.
                     Case "GK" 'ok
                         Call MessageBox.Show("There is no player with this position in the team !" & vbCrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        Exit Sub
+                        Id_player_replace = myview.Item(0).Item("IDJoueur")
+                        Line_ID_temp = myview.Item(0).Item("IDLigne")
+                        index_player_replace = myview.Item(0).Item("Index")
 
                     ' Fallback order for SW is CB, then SB, then any bench player.
                     Case "SW" 'ok
@@ -95,8 +105,7 @@ Partial Public Class Transfers_2014_Form
                                 Call MessageBox.Show("There is no player with this position in the team !" & vbCrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 myview = New DataView(TableFormation)
                                 ' This is the last resort: any filled bench row, whatever its
-                                ' position. Item(0) needs at least one such row; with an empty
-                                ' bench the indexer throws.
+                                ' position. There is at least one, as checked above.
                                 myview.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
                                 ' With no Sort set, Item(0) is the first match in table order, so
                                 ' the highest bench row with a player wins.
