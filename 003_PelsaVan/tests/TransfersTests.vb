@@ -107,6 +107,29 @@ Public Class TransfersTests
     End Sub
 
     ''' <summary>
+    ''' Replace with auto substitution on: B2, a starter of team 2 whose bench is empty, takes team
+    ''' 1's first slot and his slot in team 2 is emptied. The position notice is closed if shown.
+    ''' </summary>
+    <Fact>
+    Public Sub Auto_substitution_with_an_empty_bench_empties_the_slot()
+        Teams_and_rosters(2)
+        Using Form As New Transfers_2014_Form(), Answer As New Timer With {.Interval = 200}
+            AddHandler Answer.Tick, Sub()
+                                        For Each Box In Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Text = "Player's position error").ToList()
+                                            Box.Close()
+                                        Next
+                                    End Sub
+            Answer.Start()
+            Form.Show()
+            Form.RBtnRemplace.Checked = True
+            Form.CheckBoxAS.Checked = True
+            Drop_From_Team_2(Form, 1)
+            Assert.Equal({22, 9}, Slot_Of(0, 0))
+            Assert.Equal({0, 255}, Slot_Of(1, 1))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Filter entry 1 lists Order_Base 0 to 19 (entry 0 all teams) by their names, and loads the
     ''' first of them as team 1.
     ''' </summary>
