@@ -70,7 +70,7 @@ Partial Public Class Boots_2014_Form
 
         If ToolStripListBoots.SelectedIndex >= 0 Then
             ' Only the row is kept: a paste copies what the row holds at paste time.
-            Index_Copy_Boot = ToolStripListBoots.SelectedIndex
+            Index_Copy_Boot = Ligne_Table(ToolStripListBoots.SelectedIndex)
             PastePlayerToolStripMenuItem.Enabled = True
         Else
             MessageBox.Show("Select a boot", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -91,10 +91,11 @@ Partial Public Class Boots_2014_Form
         ElseIf index < 0 Then
             MessageBox.Show("Select a boot", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
+            Dim Ligne As Integer = Ligne_Table(index)
             For Each Column As String In New String() {"Name", "Material", "Color", "Brand"}
-                Main_Form.Table_Boots_2014.Rows(index)(Column) = Main_Form.Table_Boots_2014.Rows(Index_Copy_Boot)(Column)
+                Main_Form.Table_Boots_2014.Rows(Ligne)(Column) = Main_Form.Table_Boots_2014.Rows(Index_Copy_Boot)(Column)
             Next
-            ToolStripListBoots.Items(index) = Main_Form.Table_Boots_2014.Rows(index)("Name")
+            ToolStripListBoots.Items(index) = Main_Form.Table_Boots_2014.Rows(Ligne)("Name")
             ToolStripListBoots_SelectedIndexChanged(ToolStripListBoots, EventArgs.Empty)
         End If
 
@@ -108,9 +109,10 @@ Partial Public Class Boots_2014_Form
         Dim index As Integer = ToolStripListBoots.SelectedIndex
 
         If index >= 0 Then
-            Main_Form.Table_Boots_2014.Rows(index)("Name") = ""
-            Main_Form.Table_Boots_2014.Rows(index)("Material") = ""
-            Main_Form.Table_Boots_2014.Rows(index)("Color") = ""
+            Dim Ligne As Integer = Ligne_Table(index)
+            Main_Form.Table_Boots_2014.Rows(Ligne)("Name") = ""
+            Main_Form.Table_Boots_2014.Rows(Ligne)("Material") = ""
+            Main_Form.Table_Boots_2014.Rows(Ligne)("Color") = ""
             ToolStripListBoots.Items(index) = ""
             ToolStripListBoots_SelectedIndexChanged(ToolStripListBoots, EventArgs.Empty)
         Else
