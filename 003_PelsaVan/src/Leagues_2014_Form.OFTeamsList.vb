@@ -156,7 +156,7 @@ Partial Public Class Leagues_2014_Form
                 ' of Table_Teams_2014.
                 Dim index As Integer = vue_triee.Find(num_teams)
 
-                If index > 0 Then
+                If index >= 0 Then
                     Dim rowview As DataRowView = vue_triee(index)
                     Dim index2 As String = rowview("Index").ToString
 
