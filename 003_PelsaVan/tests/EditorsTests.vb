@@ -46,6 +46,29 @@ Public Class EditorsTests
     End Sub
 
     ''' <summary>
+    ''' COUNTRIES, search mode ID: Enter selects the country of that ID in the ID-sorted list; an ID
+    ''' that no country has shows "No Country find !" and keeps the selection.
+    ''' </summary>
+    <Fact>
+    Public Sub Countries_search_by_ID_selects_that_country_and_a_miss_keeps_it()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Main.Table_Nationalites_2014.Clear()
+        Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
+        Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
+
+        Using Form As New Countries_2014_Form()
+            Form.Show()
+            Form.ToolStripComboBox_Search_Mode.SelectedIndex = 1
+            For Each ID In {"7", "9"}
+                Form.ToolStripTextRecherche.Text = ID
+                If ID = "9" Then Answer_Message("PEES Infos")
+                GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
+                Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Lire_Leagues_OF reads the 45 league records at Offset_Leagues_OF_2014 with the cfg names;
     ''' Save_Leagues_OF writes an edited name back into its own record of src and nowhere else.
     ''' </summary>
