@@ -108,6 +108,30 @@ Public Class EditorsTests
     End Sub
 
     ''' <summary>
+    ''' LEAGUES/CUPS: Enter in the name box renames the selected entry of the list and copies the
+    ''' name into the second name box.
+    ''' </summary>
+    <Fact>
+    Public Sub Leagues_Enter_in_the_name_box_renames_the_list_entry()
+        Parametres_Generaux.Path_Leagues_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Leagues_OF.cfg")
+        Parametres_2014.Offset_Leagues_OF_2014 = 0
+        ModuleBase.src = New Byte(45 * Parametres_2014.Data_Leagues_Lenght_2014 - 1) {}
+        Parametres_Generaux.Path_Balls_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Balls.cfg")
+        Parametres_Generaux.Main_Form.LireBalls()
+
+        Using Form As New Leagues_2014_Form()
+            Form.Lire_Leagues_OF()
+            Form.Charger_ComboBox_Balls()
+            Form.Tri_All_Leagues()
+            Form.ToolStripListLeagues.SelectedIndex = 3
+            Form.TextBox_Name.Text = "Serie Y"
+            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.TextBox_Name, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("Serie Y", Form.ToolStripListLeagues.Items(3))
+            Assert.Equal("Serie Y", Form.TextBox_Name_2.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Global editing: the teams filter "French Ligue 1" keeps the teams of Order_Base 20 to 39 and
     ''' the players of those teams within the age range.
     ''' </summary>
