@@ -171,6 +171,45 @@ Public Class EditorsTests
     End Sub
 
     ''' <summary>
+    ''' Global editing, abilities: " =" on Form writes a value of its 1 to 8 scale, and "Limits Check"
+    ''' on Speed brings the ratings of its range into the Min / Max values.
+    ''' </summary>
+    <Fact>
+    Public Sub Global_editing_abilities_keep_the_scale_and_values_of_the_chosen_ability()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
+        Main.Table_Players_2014.Clear()
+        For Each Speed In {50, 65, 80}
+            Dim Row = Main.Table_Players_2014.NewRow()
+            Row("Index") = Main.Table_Players_2014.Rows.Count
+            Row("Team") = 0
+            Row("Age") = 25
+            Row("Form") = 4
+            Row("Speed") = Speed
+            Main.Table_Players_2014.Rows.Add(Row)
+        Next
+
+        Using Form As New Global_Editing_2014_Form()
+            Form.Show()
+            Form.ComboBox_Abilities.SelectedIndex = 22
+            Form.ComboBox_Abilities_Method.SelectedIndex = 0
+            Form.ComboBox_Abilities_Method.SelectedIndex = 2
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal({8, 8, 8}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Form"))).ToArray())
+
+            Form.ComboBox_Abilities.SelectedIndex = 13
+            Form.ComboBox_Abilities_Method.SelectedIndex = 7
+            Form.NumericUpDown_Min_Value.Value = 60
+            Form.NumericUpDown_Max_Value.Value = 70
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal({60, 65, 70}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Speed"))).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Lire_Boots_DB cuts the boots DB file into 248-byte records, one Table_Boots_2014 row each, and
     ''' reading again replaces the rows.
     ''' </summary>
