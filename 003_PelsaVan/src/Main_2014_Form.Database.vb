@@ -57,6 +57,7 @@ Partial Public Class Main_2014_Form
         End If
 
         SplashScreenManager1.ShowWaitForm()
+        Try
         EDIT_MODE = "DB_MODE"
         Copa_Libertadores_Loaded = ""
 
@@ -89,7 +90,9 @@ Partial Public Class Main_2014_Form
         Initialisation_Database()
 
         MyLog.Write("[PES 2014] Database loaded", cLog.LEVEL._NORMAL)
+        Finally
         SplashScreenManager1.CloseWaitForm()
+        End Try
         ToolStripStatusLabel_Infos.Text = "[PES 2014] Database Mode loaded !"
 
     End Sub
