@@ -290,6 +290,7 @@ Partial Public Class Main_2014_Form
                 ' The wait form stays up for the whole read sequence and is closed after
                 ' initialisation.
                 SplashScreenManager1.ShowWaitForm()
+                Try
                 ' The edit mode is recorded before any reads start.
                 Parametres_Generaux.EDIT_MODE = "OF_KITSERVER_MODE"
                 Parametres_Generaux.MyLog.Write("OF and Kitserver Mode", cLog.LEVEL._EVENT)
@@ -317,7 +318,9 @@ Partial Public Class Main_2014_Form
                 LoadFiles_OF_Kitserver_Mode()
                 Initialisation_OF_and_Kitserver()
                 Parametres_Generaux.MyLog.Write("[PES 2013] OF and Kitserver Files loaded", cLog.LEVEL._NORMAL)
+                Finally
                 SplashScreenManager1.CloseWaitForm()
+                End Try
                 ToolStripStatusLabel_Infos.Text = "[PES 2013] OF + Kitserver Mode loaded !"
 
         End Select
