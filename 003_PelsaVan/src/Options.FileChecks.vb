@@ -258,19 +258,22 @@ AutoLoad_Kitserver_Map_Faces = CheckBoxAutoLoadGDBFaces.Checked
         ListBoxFileExiste.Items.Add("Kitserver GDB folder found")
 
         ' My.Computer.FileSystem.GetFiles throws DirectoryNotFoundException when the folder it
-        ' searches is absent. Once the GDB folder exists, its uni and faces subfolders must exist
-        ' too, and nothing in this method catches the exception.
+        ' searches is absent, so the uni and faces subfolders are searched only if they exist.
+        If Directory.Exists(Path_Kitserver_Gdb & "\uni") Then
         For Each foundFile As String In My.Computer.FileSystem.GetFiles _
         (Path_Kitserver_Gdb & "\uni", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
 
           Path_Kitserver_Map_Uni = foundFile
         Next
+        End If
 
+        If Directory.Exists(Path_Kitserver_Gdb & "\faces") Then
         For Each foundFile As String In My.Computer.FileSystem.GetFiles _
         (Path_Kitserver_Gdb & "\faces", FileIO.SearchOption.SearchTopLevelOnly, "map.txt")
 
           Path_Kitserver_Map_Faces = foundFile
         Next
+        End If
       Else
         PictureBox_Kitserver_GDB_Folder.BackgroundImage = My.Resources.Not_Find_24
         ListBoxFileNotFound.Items.Add("Kitserver GDB folder not found")
