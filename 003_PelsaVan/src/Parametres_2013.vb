@@ -1064,7 +1064,7 @@ Module Parametres_2013
 
         ' Encoding.Default is the system ANSI code page. The file has to be saved in that code
         ' page for accented names to read correctly.
-        Dim objReader As New System.IO.StreamReader(Path_ID_Teams_2013_cfg, System.Text.Encoding.Default)
+        Using objReader As New System.IO.StreamReader(Path_ID_Teams_2013_cfg, System.Text.Encoding.Default)
 
         i = 0
         Do While Not objReader.EndOfStream
@@ -1088,7 +1088,7 @@ Module Parametres_2013
             i = i + 1
         Loop
 
-        objReader.Close()
+        End Using
 
     End Sub
 #End Region
@@ -1141,7 +1141,7 @@ Module Parametres_2013
         '           37           Albania
         '           38           Russia
 
-        Dim objReader As New System.IO.StreamReader(Path_Nationalities_2013_cfg, System.Text.Encoding.Default)
+        Using objReader As New System.IO.StreamReader(Path_Nationalities_2013_cfg, System.Text.Encoding.Default)
         Dim i As Integer
 
         For i = 0 To NB_Nationalities_DB_2013 - 1
@@ -1178,7 +1178,7 @@ Module Parametres_2013
         Next
 
 
-        objReader.Close()
+        End Using
         Main_Form.Table_Nationalites_2012_OF2 = Main_Form.Table_Nationalites_2013.Copy
 
     End Sub
@@ -1201,7 +1201,7 @@ Module Parametres_2013
             Case Else : Path_Logos_2013_cfg = Path_Logos_2013_cfg
         End Select
 
-        Dim objReader As New System.IO.StreamReader(Path_Logos_2013_cfg, System.Text.Encoding.Default)
+        Using objReader As New System.IO.StreamReader(Path_Logos_2013_cfg, System.Text.Encoding.Default)
         Dim idx As Integer = 0
         Dim ii As Integer = 0
 
@@ -1226,7 +1226,7 @@ Module Parametres_2013
             ii = ii + 1
         Loop
 
-        objReader.Close()
+        End Using
 
 
     End Sub
@@ -1243,7 +1243,7 @@ Module Parametres_2013
 
         Main_Form.Table_Boots_2013.Clear()
         Dim ligne As String
-        Dim objReader As New System.IO.StreamReader(Path_Boots_2013_cfg, System.Text.Encoding.Default)
+        Using objReader As New System.IO.StreamReader(Path_Boots_2013_cfg, System.Text.Encoding.Default)
         Dim idx As Integer
         idx = 0
         Do While Not objReader.EndOfStream
@@ -1269,7 +1269,7 @@ Module Parametres_2013
             idx = idx + 1
         Loop
 
-        objReader.Close()
+        End Using
 
     End Sub
 #End Region
@@ -1284,7 +1284,7 @@ Module Parametres_2013
 
         Main_Form.Table_Balls_2013.Clear()
         Dim ligne As String
-        Dim objReader As New System.IO.StreamReader(Path_Balls_2013_cfg, System.Text.Encoding.Default)
+        Using objReader As New System.IO.StreamReader(Path_Balls_2013_cfg, System.Text.Encoding.Default)
         Dim idx As Integer
         idx = 0
         Do While Not objReader.EndOfStream
@@ -1300,7 +1300,7 @@ Module Parametres_2013
             idx = idx + 1
         Loop
 
-        objReader.Close()
+        End Using
 
     End Sub
 #End Region
@@ -1330,7 +1330,7 @@ Module Parametres_2013
 
         ' This file and the chants file are read as UTF-8, while the other cfg files use the ANSI
         ' code page. Each file has to be saved in the encoding its loader uses.
-        Dim objReader As New System.IO.StreamReader(path, System.Text.Encoding.UTF8)
+        Using objReader As New System.IO.StreamReader(path, System.Text.Encoding.UTF8)
         Dim idx As Integer
         idx = 0
         Do While Not objReader.EndOfStream
@@ -1351,7 +1351,7 @@ Module Parametres_2013
             Main_Form.Table_Callnames_2013.Rows.Add(row)
             idx = idx + 1
         Loop
-        objReader.Close()
+        End Using
 
     End Sub
 
@@ -1368,7 +1368,7 @@ Module Parametres_2013
 
         Main_Form.Table_Chants_2013.Clear()
         Dim ligne As String
-        Dim objReader As New System.IO.StreamReader(Path_Chants_2013_cfg, System.Text.Encoding.UTF8)
+        Using objReader As New System.IO.StreamReader(Path_Chants_2013_cfg, System.Text.Encoding.UTF8)
         Dim i As Integer
         i = 0
         Do While Not objReader.EndOfStream
@@ -1382,7 +1382,7 @@ Module Parametres_2013
             Main_Form.Table_Chants_2013.Rows.Add(row)
             i = i + 1
         Loop
-        objReader.Close()
+        End Using
 
     End Sub
 
@@ -1400,8 +1400,8 @@ Module Parametres_2013
         ' previous rows; only the missing files are logged.
         If ExistFile(Path_Faces_2013_cfg) = True And ExistFile(Path_Extra_Faces_2013_cfg) = True Then
 
-            Dim objReader As New System.IO.StreamReader(Path_Faces_2013_cfg, System.Text.Encoding.Default)
-            Dim objReader1 As New System.IO.StreamReader(Path_Extra_Faces_2013_cfg, System.Text.Encoding.Default)
+            Using objReader As New System.IO.StreamReader(Path_Faces_2013_cfg, System.Text.Encoding.Default)
+            Using objReader1 As New System.IO.StreamReader(Path_Extra_Faces_2013_cfg, System.Text.Encoding.Default)
             Main_Form.Table_Faces.Clear()
 
             Dim ex As Integer = 0
@@ -1443,8 +1443,8 @@ Module Parametres_2013
                 Main_Form.Table_Faces.Rows.Add(row)
             Next
 
-            objReader.Close()
-            objReader1.Close()
+            End Using
+            End Using
 
 
         Else
