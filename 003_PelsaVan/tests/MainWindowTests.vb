@@ -77,6 +77,26 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>
+    ''' The file checks of Kitserver Mode and of OF + Kitserver Mode, with a GDB folder that holds
+    ''' faces but no uni folder: the faces map is still found and the checks run to their end.
+    ''' </summary>
+    <Fact>
+    Public Sub A_GDB_folder_without_uni_still_gives_the_faces_map()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim Gdb = Path.Combine(Path.GetTempPath(), "T_GDB_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Gdb, "faces"))
+        File.WriteAllText(Path.Combine(Gdb, "faces", "map.txt"), "")
+        Parametres_Generaux.Path_Kitserver_Gdb = Gdb & "\"
+
+        For Each Check As Action In New Action() {AddressOf Main.TestFiles_Kitserver_Mode, AddressOf Main.TestFiles_OF_Kitserver_Mode}
+            Parametres_Generaux.Path_Kitserver_Map_Faces = ""
+            Check()
+            Assert.True(File.Exists(Parametres_Generaux.Path_Kitserver_Map_Faces))
+        Next
+        Directory.Delete(Gdb, True)
+    End Sub
+
+    ''' <summary>
     ''' Compress puts the 16-byte header in front of the zlib data ("WESYS" at 3, packed length at
     ''' 8, unpacked length at 12), and DeCompress gives the data back.
     ''' </summary>
