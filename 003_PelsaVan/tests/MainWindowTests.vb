@@ -97,6 +97,23 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>
+    ''' Database Mode on a game folder whose database archive is no archive: the load fails and
+    ''' its wait form is closed again.
+    ''' </summary>
+    <Fact>
+    Public Sub A_database_that_fails_to_load_closes_the_wait_form()
+        Dim Mode = Parametres_Generaux.EDIT_MODE, Game = Path.Combine(Path.GetTempPath(), "T_PES_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Game, "img"))
+        File.WriteAllText(Path.Combine(Game, "img", Parametres_2013.DataBase_IMG_Name_2013), "no archive")
+
+        Assert.ThrowsAny(Of Exception)(Sub() Parametres_Generaux.Main_Form.Charger_Database(Game))
+
+        Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+        Parametres_Generaux.EDIT_MODE = Mode
+        Directory.Delete(Game, True)
+    End Sub
+
+    ''' <summary>
     ''' Compress puts the 16-byte header in front of the zlib data ("WESYS" at 3, packed length at
     ''' 8, unpacked length at 12), and DeCompress gives the data back.
     ''' </summary>
