@@ -252,7 +252,7 @@ Partial Public Class Transfers_2014_Form
                 Sur_Index = Vue_triee_Players.Find(Parametres_Generaux.Main_Form.TableFormationTmp1_2014.Rows(i)("IDJoueur"))
                 ' DataView.Find returns -1 when no player row has this ID. In that case only Index
                 ' is reset to 0, and the position columns keep whatever this row held before.
-                If Sur_Index > 0 Then
+                If Sur_Index >= 0 Then
                     ' Every copied value is stored as its string form.
                     Parametres_Generaux.Main_Form.TableFormationTmp1_2014.Rows(i)("Index") = Vue_triee_Players(Sur_Index)("Index").ToString
                     Parametres_Generaux.Main_Form.TableFormationTmp1_2014.Rows(i)("PositionEnre") = Vue_triee_Players(Sur_Index)("Registered_Position").ToString
