@@ -208,7 +208,7 @@ Partial Public Class Transfers_2014_Form
                 SI = vue_triee_Players_2.Find(Main_Form.TableFormationTmp2_2014.Rows(Ligne).Item("IDJoueur"))
                 ' On a failed lookup only Index is set to 0. The position and rating columns keep
                 ' whatever the row held for the previously loaded team.
-                If SI > 0 Then
+                If SI >= 0 Then
                     ' Values are written as strings from ToString, whatever the column types of
                     ' the player table.
                     Main_Form.TableFormationTmp2_2014.Rows(Ligne).Item("Index") = vue_triee_Players_2(SI)("Index").ToString
