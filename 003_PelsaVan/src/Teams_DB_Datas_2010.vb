@@ -177,7 +177,7 @@ Module Teams_DB_Datas_2010
                 dv.Sort = "IDTeam"
                 Dim Data_Index As Integer = dv.Find(ID)
 
-                If Data_Index > 0 Then
+                If Data_Index >= 0 Then
 
                     ' The view position differs from the table position, so the row's own Index
                     ' column is used to reach the table row.
