@@ -191,7 +191,7 @@ Module Teams_DB_Datas_2013
 
                 ' When no row matches, or Language_OF is not listed, Team_Name keeps the value
                 ' from the previous record.
-                If R > 0 Then
+                If R >= 0 Then
 
                     ' The matched row's Index value is used as a row position in Table_Teams_2013,
                     ' so Index must equal each row's position.
