@@ -106,7 +106,7 @@ Partial Public Class Teams_2014_Form
         For i = 0 To Main_Form.Table_Stadiums_2014.Rows.Count - 1
             ' An empty or null name falls back to the default name. Otherwise the ID is appended.
             ' Item index always equals the table row index.
-            If (Main_Form.Table_Stadiums_2014.Rows(i).Item("Nom") = "" Or Main_Form.Table_Stadiums_2014.Rows(i).Item("Nom") Is DBNull.Value) Then
+            If (Main_Form.Table_Stadiums_2014.Rows(i).Item("Nom") Is DBNull.Value OrElse Main_Form.Table_Stadiums_2014.Rows(i).Item("Nom") = "") Then
                 Me.ComboBox_Stadiums.Items.Add("<" & (Main_Form.Table_Stadiums_2014.Rows(i).Item("Default_Name")) & " (Default Name)>")
             Else : Me.ComboBox_Stadiums.Items.Add(Main_Form.Table_Stadiums_2014.Rows(i).Item("Nom") & " (" & Main_Form.Table_Stadiums_2014.Rows(i).Item("ID") & ")")
             End If
