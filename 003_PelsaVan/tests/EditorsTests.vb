@@ -235,6 +235,30 @@ Public Class EditorsTests
         Assert.Equal({"2", "41", "Striker", "Leather", "Red", "9"}, {"Index", "ID", "Name", "Material", "Color", "Order"}.Select(Function(c) Row(c).ToString()).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' A boot whose dt0c entry holds an empty first image shows no texture, not the one of the boot
+    ''' shown before.
+    ''' </summary>
+    <Fact>
+    Public Sub Boots_texture_of_an_empty_image_entry_clears_the_picture()
+        Dim Header = New Byte(15) {}
+        Header(0) = 1
+        Header(8) = 16
+        Dim Entry = New PESLib.Misc.Zlib().Compress(Header)
+        ModuleBase.Path_dt0c = Path.Combine(Path.GetTempPath(), "EditorsTests_dt0c.img")
+        File.WriteAllBytes(ModuleBase.Path_dt0c, Entry)
+        ModuleBase.table_dt0c = New DataTable()
+        ModuleBase.table_dt0c.Columns.Add("Offset", GetType(Long))
+        ModuleBase.table_dt0c.Columns.Add("Taille", GetType(Long))
+        ModuleBase.table_dt0c.Rows.Add(0L, CLng(Entry.Length))
+
+        Using Form As New Boots_2014_Form()
+            Form.PictureBox_Boots_Texture.Image = New System.Drawing.Bitmap(4, 4)
+            Form.Lire_Boots_Texture_DB(0)
+            Assert.Null(Form.PictureBox_Boots_Texture.Image)
+        End Using
+    End Sub
+
     Friend Shared Function Country(Index As Integer, ID As Integer, Name As String, Abrev As String) As DataRow
         Dim Row = Parametres_Generaux.Main_Form.Table_Nationalites_2014.NewRow()
         Row("Index") = Index
