@@ -45,17 +45,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                ' Every channel is padded to five places, or the fields after it shift in the
-                ' 16-bit value.
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 ' The stored value is 16 bits: a leading 1, then blue, green and red in five bits
                 ' each, so every part must be exactly five characters. With plain binary strings,
                 ' pure red (255, 0, 0) gives 1 00000 00000 11111, hex 801F, stored as 32799.
@@ -114,15 +103,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 RGBbin = "1" & Bbin & Gbin & Rbin
                 Hex1 = BinToHex(RGBbin)
                 Hex2 = Mid(Hex1, 1, 2)
@@ -152,15 +132,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 RGBbin = "1" & Bbin & Gbin & Rbin
                 Hex1 = BinToHex(RGBbin)
                 Hex2 = Mid(Hex1, 1, 2)
@@ -234,15 +205,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 RGBbin = "1" & Bbin & Gbin & Rbin
                 Hex1 = BinToHex(RGBbin)
                 Hex2 = Mid(Hex1, 1, 2)
@@ -273,15 +235,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 RGBbin = "1" & Bbin & Gbin & Rbin
                 Hex1 = BinToHex(RGBbin)
                 Hex2 = Mid(Hex1, 1, 2)
@@ -312,15 +265,6 @@ Partial Public Class Editeur
                 Rbin = DecToBin(R).PadLeft(5, "0"c)
                 Gbin = DecToBin(G).PadLeft(5, "0"c)
                 Bbin = DecToBin(B).PadLeft(5, "0"c)
-                If Rbin = "0" Then
-                    Rbin = "00000"
-                End If
-                If Gbin = "0" Then
-                    Gbin = "00000"
-                End If
-                If Bbin = "0" Then
-                    Bbin = "00000"
-                End If
                 RGBbin = "1" & Bbin & Gbin & Rbin
                 Hex1 = BinToHex(RGBbin)
                 Hex2 = Mid(Hex1, 1, 2)
