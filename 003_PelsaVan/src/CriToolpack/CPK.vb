@@ -23,7 +23,6 @@ Public Class CPK
             Dim reader As New EndianReader(File.OpenRead(sPath), True)
             Try
             If tools.ReadCString(reader, 4, -1L, Nothing) <> "CPK " Then
-                reader.Close()
                 Return False
             End If
 
@@ -35,7 +34,6 @@ Public Class CPK
             Dim reader_utf As New EndianReader(input, False)
             utf = New UTF(tools)
             If Not utf.ReadUTF(reader_utf) Then
-                reader.Close()
                 Return False
             End If
             reader_utf.Close()
@@ -84,7 +82,6 @@ Public Class CPK
                 End If
             End If
 
-            reader.Close()
             files = Nothing
             Return True
             Finally
