@@ -531,9 +531,7 @@ Partial Public Class Main_2014_Form
         Stream_dt03.Write(FileCompress, 0, FileCompress.Length)
         ' The entry's size field follows its offset in the header index.
         Stream_dt03.Seek(8 + (Chants_DB_2013 * 8) + 4, SeekOrigin.Begin)
-        Dim dt03_Writer As New BinaryWriter(Stream_dt03)
-        dt03_Writer.Write(CUInt(FileCompress.Length))
-        dt03_Writer.Flush()
+        Stream_dt03.Write(BitConverter.GetBytes(CUInt(FileCompress.Length)), 0, 4)
         table_dt04.Rows(Chants_DB_2013).Item("Taille") = CLng(FileCompress.Length)
     End Sub
 
