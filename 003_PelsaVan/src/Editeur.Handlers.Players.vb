@@ -73,12 +73,7 @@ Partial Public Class Editeur
         ElseIf ListPlayer_OF2010.Focused AndAlso ListPlayer_OF2010.SelectedIndex >= 0 Then
             Dim Ini As Integer
             If ComboBox1_OF2010.SelectedIndex = 3 Then
-                ' The club list holds only filled slots, so line n is the n-th filled row.
-                Dim k As Integer = -1
-                For i As Integer = 0 To 31
-                    If CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer) > 0 Then k += 1
-                    If k = ListPlayer_OF2010.SelectedIndex Then Ini = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer) : Exit For
-                Next
+                Ini = Index_Ligne_Club_OF2010(ListPlayer_OF2010.SelectedIndex)
             Else
                 Ini = vuetriee_OF2(ListPlayer_OF2010.SelectedIndex)("Index")
             End If

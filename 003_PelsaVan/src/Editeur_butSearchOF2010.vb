@@ -345,14 +345,7 @@ Partial Public Class Editeur
 
                 If n >= 0 Then
 
-                    Dim k As Integer = -1
-                    For i As Integer = 0 To 31
-                        If CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer) > 0 Then k += 1
-                        If k = n Then
-                            index_OF2010 = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
-                            Exit For
-                        End If
-                    Next
+                    index_OF2010 = Index_Ligne_Club_OF2010(n)
 
                 End If
 
@@ -368,5 +361,18 @@ Partial Public Class Editeur
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' The club list holds only filled slots, so its line n is the n-th row of
+    ''' TableFormationListPlayer_OF2 with an Index above 0. Returns that Index, or 0 when no row matches.
+    ''' </summary>
+    Private Function Index_Ligne_Club_OF2010(ByVal n As Integer) As Integer
+        Dim k As Integer = -1
+        For i As Integer = 0 To 31
+            If CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer) > 0 Then k += 1
+            If k = n Then Return CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
+        Next
+        Return 0
+    End Function
 
 End Class
