@@ -8,7 +8,7 @@ Module Module1
     ''' the first loop just wrote.
     ''' </summary>
     Public Sub Main()
-        Dim dirInfo As New DirectoryInfo("c:\users\pubic\reports")
+        Dim dirInfo As New DirectoryInfo("c:\users\public\reports")
         For Each fi As FileInfo In dirInfo.GetFiles()
             Compress(fi)
         Next
@@ -32,10 +32,11 @@ Module Module1
                     ' are not in the format the mZlib routines read.
                     Using compressionStream As New DeflateStream(compressedFileStream, CompressionMode.Compress)
                         originalFileStream.CopyTo(compressionStream)
+                        compressionStream.Close()
                         Console.WriteLine("Compressed {0} from {1} to {2} bytes.", _
                           fileToCompress.Name, _
                           fileToCompress.Length.ToString(), _
-                          compressedFileStream.Length.ToString())
+                          New FileInfo(fileToCompress.FullName & ".cmp").Length.ToString())
                     End Using
                 End Using
             End If
