@@ -103,12 +103,14 @@ Partial Public Class Options
         TextBox_PES_Folder.Text = Parametres_Generaux.Path_PES
         TextBox_Path_PES_Exe.Text = Parametres_Generaux.Path_PES_EXE
         TextBoxKitserverIMG.Text = Parametres_Generaux.Path_Kitserver_Img
+        TextBoxKitserverGDB.Text = Parametres_Generaux.Path_Kitserver_Gdb
         TextBox_DLC_Folder.Text = Parametres_Generaux.Path_DLC_Folder
 
         CheckBox_AutoLoad_OF.Checked = Parametres_Generaux.AutoLoad_OF
         CheckBox_AutoLoad_PES_EXE.Checked = Parametres_Generaux.AutoLoad_PES_EXE
         CheckBox_AutoLoad_Boots_Preview.Checked = Parametres_Generaux.AutoLoad_Boots_Preview_File
 
+        CheckBox_AutoLoad_Callnames_ENG_Data.Checked = Parametres_Generaux.AutoLoad_Callnames_ENG_Data_DB
         CheckBox_AutoLoad_Chants_Data.Checked = Parametres_Generaux.AutoLoad_Chants_Data_DB
         CheckBox_AutoLoad_CL_Kits_DB.Checked = Parametres_Generaux.AutoLoad_CL_Kits_Data_DB
         CheckBox_AutoLoad_Balls_DB.Checked = Parametres_Generaux.AutoLoad_Balls_Data_DB
@@ -132,10 +134,12 @@ Partial Public Class Options
         CheckBox_AutoLoad_Teams_Data_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Teams_CLB_Data_DB
         CheckBox_AutoLoad_Leagues_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Leagues_CLB_Data_DB
         CheckBox_AutoLoad_Kits_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Kits_CLB_Data_DB
+        CheckBox_AutoLoad_Banners_Preview.Checked = Parametres_Generaux.AutoLoad_Banners_Preview_File
 
         'PES 2014
         CheckBox_AutoLoad_Extra_DLC_CL_Kits_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_CL_Kits_Data_DB
         CheckBox_AutoLoad_Extra_DLC_Balls_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Balls_Data_DB
+        CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Locked_Players_Data_DB
         CheckBox_AutoLoad_Extra_DLC_Players_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Players_Data_DB
         CheckBox_AutoLoad_Extra_DLC_Boots_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Boots_Data_DB
         CheckBox_AutoLoad_Extra_DLC_Formations_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Formations_Data_DB
@@ -155,6 +159,17 @@ Partial Public Class Options
 
         CheckBox_AutoLoad_Extra_DLC_Chants_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Chants_Data_DB
         CheckBox_AutoLoad_Extra_DLC_Boots_Preview.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Boots_Preview_File
+
+        CheckBox_AutoLoad_Extra_DLC_Callnames_BRA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_BRA_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_ENG_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_ENG_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_FRE_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_FRE_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_GER_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_GER_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_GRE_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_GRE_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_ITA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_ITA_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_JAP_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_JAP_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_MEX_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_MEX_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_POR_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_POR_Data_DB
+        CheckBox_AutoLoad_Extra_DLC_Callnames_SPA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_SPA_Data_DB
 
         CheckBoxAutoLoadGDBUni.Checked = Parametres_Generaux.AutoLoad_Kitserver_Map_Uni
         CheckBoxAutoLoadGDBFaces.Checked = Parametres_Generaux.AutoLoad_Kitserver_Map_Faces
@@ -260,7 +275,8 @@ Partial Public Class Options
             MessageBox.Show(Parametres_Generaux.Original_Game_Version & " is not installed on this PC !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        value = regKey.GetValue("installdir").ToString
+        value = regKey.GetValue("installdir", "").ToString
+        regKey.Close()
         ' An empty installdir is treated the same as a missing key.
         If Not value = "" Then
 
