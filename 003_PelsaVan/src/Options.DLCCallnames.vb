@@ -370,7 +370,7 @@ Partial Public Class Options
 
         ' Plain concatenation, and the literal supplies the leading backslash after
         ' Path_Kitserver.
-        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\uni\map.txt"
+        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\uni"
         OpenFileDialog1.Title = "Select your map.txt file for uni in GDB kitserver"
         OpenFileDialog1.FileName = "map.txt"
         ' Only .txt files are listed, with no all-files entry as the database pickers have.
