@@ -82,10 +82,8 @@ Partial Public Class Options
             Exit Sub
         End If
 
-        ' A backup goes ahead only if at least one of these six boxes is checked; the other file
-        ' and map boxes are not tested here, so checking only those shows this message and copies
-        ' nothing.
-        If CheckBoxbackup_OF.Checked = False And CheckBox_backup_un4.Checked = False And CheckBox_backup_un10.Checked = False And CheckBox_backup_un11.Checked = False And CheckBoxMapFaces.Checked = False And CheckBoxMapStadiums.Checked = False Then
+        ' A backup goes ahead only if at least one of the file or map boxes is checked.
+        If CheckBoxbackup_OF.Checked = False And CheckBox_backup_un1.Checked = False And CheckBox3.Checked = False And CheckBox_backup_un4.Checked = False And CheckBox_backup_un6.Checked = False And CheckBox_backup_un7.Checked = False And CheckBox_backup_un9.Checked = False And CheckBox_backup_un10.Checked = False And CheckBox_backup_un11.Checked = False And CheckBox_backup_un12.Checked = False And CheckBox_backup_un13.Checked = False And CheckBoxMapFaces.Checked = False And CheckBoxMapBoots.Checked = False And CheckBoxMapBalls.Checked = False And CheckBoxMapStadiums.Checked = False And CheckBoxMapUni.Checked = False Then
             MsgBox("Select a file to save before !")
         Else
 
@@ -261,9 +259,10 @@ Partial Public Class Options
         ' If the backup root is missing, the list is left as it was and is not cleared.
         If Directory.Exists(Path_PES & PEES_Backup_Name) Then
             ListViewBackup.Items.Clear()
-            ' The filter is a prefix match. Profile "A" also lists backup folders of any profile
-            ' whose name starts with "A".
+            ' The filter is a prefix match; a folder is kept only if the profile name is followed
+            ' directly by "_" and the backup date.
             For Each FileBackInfo As String In My.Computer.FileSystem.GetDirectories(Path_PES & PEES_Backup_Name, FileIO.SearchOption.SearchTopLevelOnly, profil & "*")
+                If Not (String.IsNullOrEmpty(profil) OrElse Mid(System.IO.Path.GetFileName(FileBackInfo), Len(profil) + 1) Like "_##-##-#### *") Then Continue For
 
                 Dim saveitem As New ListViewItem
                 ' Each lookup reads the info file again; a folder without SaveInfo.txt still adds
@@ -368,11 +367,18 @@ Partial Public Class Options
                         End If
 
                     Next
+                    Restore_Map(AppBackup, "Faces", "Faces_Map", ListViewBackupContent.Items(b))
+                    Restore_Map(AppBackup, "Boots", "Boots_Map", ListViewBackupContent.Items(b))
+                    Restore_Map(AppBackup, "Balls", "Balls_Map", ListViewBackupContent.Items(b))
+                    Restore_Map(AppBackup, "Stadiums", "Stadiums_Map", ListViewBackupContent.Items(b))
+                    Restore_Map(AppBackup, "Uni", "Uni_Map", ListViewBackupContent.Items(b))
                 End If
             Next
             MsgBox("Backup restored !")
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             MsgBox("Select a backup before !")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -386,9 +392,19 @@ Partial Public Class Options
             ' selection.
             ListViewBackup.Items.Clear()
             ListViewBackupContent.Items.Clear()
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             MsgBox("Select a backup before !")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
+    End Sub
+    Private Sub Restore_Map(ByVal AppBackup As String, ByVal Folder As String, ByVal Key As String, ByVal Item As ListViewItem)
+        If Item.Text = "map.txt" AndAlso Item.SubItems(1).Text = PEES_Backup_Name & Folder Then
+            Dim Target As String = LireINI("INFO", Key, AppBackup & "\SaveInfo.txt")
+            If Target <> "" Then
+                My.Computer.FileSystem.CopyFile(AppBackup & "\" & Folder & "\map.txt", Target, True)
+            End If
+        End If
     End Sub
     ''' <summary>
     ''' A missing file unchecks the box here, which raises CheckedChanged again and runs the Else
