@@ -186,12 +186,14 @@ Partial Public Class Options
     ''' </summary>
     Private Sub CheckBoxAll_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxAll.CheckedChanged
         ' Ajout des options Common
-        CheckBoxbackup_OF.Checked = True
-        CheckBox_backup_un4.Checked = True
-        CheckBox_backup_un10.Checked = True
-        CheckBox_backup_un11.Checked = True
-        CheckBoxMapFaces.Checked = True
-        CheckBoxMapStadiums.Checked = True
+        If CheckBoxAll.Checked = True Then
+            CheckBoxbackup_OF.Checked = True
+            CheckBox_backup_un4.Checked = True
+            CheckBox_backup_un10.Checked = True
+            CheckBox_backup_un11.Checked = True
+            CheckBoxMapFaces.Checked = True
+            CheckBoxMapStadiums.Checked = True
+        End If
 
         Try
             If CheckBoxAll.Checked = True Then
@@ -502,6 +504,7 @@ Partial Public Class Options
         TextBoxCommentaire.Text = ""
         ' Needs at least one selected item, because SelectedItems(0) throws otherwise. The item
         ' also needs at least five subitems, because the file name is read from index 4.
+        If ListViewLanguage.SelectedItems.Count = 0 Then Exit Sub
         Dim Nom_Langue As String = ListViewLanguage.SelectedItems(0).SubItems(4).Text
 
         ' Application.StartupPath has no trailing backslash, so the separator is written out on
