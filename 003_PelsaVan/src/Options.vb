@@ -17,7 +17,7 @@ Partial Public Class Options
         Parametres_Generaux.Load_Parametres()
         Afficher_Parametres()
 
-        If Parametres_Generaux.Selected_Profil_Name <> "" Or Parametres_Generaux.Selected_Profil_Name <> " " Then
+        If Parametres_Generaux.Selected_Profil_Name <> "" And Parametres_Generaux.Selected_Profil_Name <> " " Then
 
             ' Selection is matched against the names shown, which are profile file names without
             ' the .ini extension.
