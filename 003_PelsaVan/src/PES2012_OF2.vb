@@ -421,6 +421,8 @@ Module PES2012_OF2
     ''' </summary>
     Public Sub Lire_Rosters_Numbers_OF2_2012()
 
+        Main_Form.Table_Rosters_2012.Clear()
+
         ReDim Rosters_Numbers_Data_OF2_2012(NB_Max_Teams_OF_2012 * Data_Rosters_Numbers_Lenght_2012 - 1)
 
         Buffer.BlockCopy(src_OF2012, Offset_OF_Rosters_Numbers_2012, Rosters_Numbers_Data_OF2_2012, 0, NB_Max_Teams_OF_2012 * Data_Rosters_Numbers_Lenght_2012)
@@ -730,6 +732,7 @@ Module PES2012_OF2
     ''' </summary>
     Public Sub Lire_Kits_OF2_2012()
 
+        Main_Form.Table_Kits_2012.Clear()
 
         ReDim Kits_Data_OF2_2012(NB_Max_Teams_OF_2012 * Data_Kits_Lenght_2012 - 1)
         Buffer.BlockCopy(src_OF2012, Offset_OF_Kits_2012, Kits_Data_OF2_2012, 0, NB_Max_Teams_OF_2012 * Data_Kits_Lenght_2012)
@@ -919,7 +922,7 @@ Module PES2012_OF2
             Dim team_Id As Integer
             Dim Find As Integer
             Dim roster_Index As Integer
-            Dim Team_Index As Integer
+            Dim Team_Index As Integer = -1
 
             team_Id = CType(Main_Form.Table_Teams_2012.Rows(e)("IDTeam"), Integer)
 
@@ -1117,13 +1120,14 @@ Module PES2012_OF2
         ' Cleared so that reloading with another DLC version does not mix the two lists.
         Main_Form.Table_ID_Teams_2012_OF2.Clear()
         Dim idteams12 As String
+        Dim idteams_path As String
 
         Select Case Version_DLC_OF_2012
 
             Case "4.00"
-                Path_ID_Teams_2012_cfg = Path_ID_Teams_DLC_4_2012_cfg
+                idteams_path = Path_ID_Teams_DLC_4_2012_cfg
             Case Else
-                Path_ID_Teams_2012_cfg = Path_ID_Teams_2012_cfg
+                idteams_path = Path_ID_Teams_2012_cfg
         End Select
 
         ' Creating the IDTeam Table
@@ -1131,7 +1135,7 @@ Module PES2012_OF2
 
         ' Encoding.Default reads the file in the system's ANSI code page, so names are decoded
         ' with that code page.
-        streader = New IO.StreamReader(Path_ID_Teams_2012_cfg, System.Text.Encoding.Default)
+        streader = New IO.StreamReader(idteams_path, System.Text.Encoding.Default)
 
         Dim cpt2012 As Integer = 0
 
