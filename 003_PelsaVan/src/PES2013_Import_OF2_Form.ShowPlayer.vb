@@ -38,9 +38,9 @@ Partial Public Class PES2013_Import_OF2_Form
       ' Find returns the position in the sorted view, or -1 when no callname has this ID.
       Dim Index_callname As Integer = dv_callname.Find(Main_Form.Table_Players_2013.Rows(SI)("Commentaire"))
 
-      ' A result of -1 (no match), and also position 0, selects the last item of
+      ' A result of -1 (no match) selects the last item of
       ' ComboBoxCommentaire.
-      If Index_callname <= 0 Then
+      If Index_callname < 0 Then
          ComboBoxCommentaire.SelectedIndex = ComboBoxCommentaire.Items.Count - 1
       Else
          ' The combo index comes from the matched row's Index column, so the items of
