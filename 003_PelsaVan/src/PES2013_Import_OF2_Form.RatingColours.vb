@@ -6,6 +6,12 @@ Imports PelsaVan.Editeur
 Partial Public Class PES2013_Import_OF2_Form
     Inherits System.Windows.Forms.Form
 
+    Private Polices_Ratings_Creees As Boolean
+
+    Private Function Polices_Ratings() As Font()
+        Return New Font() {TextBox_CF_Rating.Font, TextBox_SS_Rating.Font, TextBox_LWF_Rating.Font, TextBox_RWF_Rating.Font, TextBox_AMF_Rating.Font, TextBox_LMF_Rating.Font, TextBox_RMF_Rating.Font, TextBox_CMF_Rating.Font, TextBox_DMF_Rating.Font, TextBox_LB_Rating.Font, TextBox_RB_Rating.Font, TextBox_CB_Rating.Font, TextBox_SW_Rating.Font, TextBox_GK_Rating.Font}
+    End Function
+
     ''' <summary>
     ''' Restyles the rating boxes for the position currently chosen in ComboPosEnreg, then updates
     ''' the overall label. Exactly one box ends up coloured by its score band and set bold. The
@@ -15,6 +21,7 @@ Partial Public Class PES2013_Import_OF2_Form
     ''' to 110.
     ''' </summary>
     Private Sub Afficher_Couleurs_Ratings()
+        Dim Polices_Avant As Font() = Polices_Ratings()
         ' The combo text is compared with the fourteen position labels exactly as written. Any
         ' other text, an empty selection included, runs no branch. Overall then keeps the value
         ' left by an earlier call, no box is restyled, and the label at the end is still rewritten
@@ -691,6 +698,18 @@ Partial Public Class PES2013_Import_OF2_Form
                 TextBox_GK_Rating.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
 
         End Select
+
+        ' Fonts replaced by a previous call of this method are released once the boxes no
+        ' longer use them. Fonts the boxes had before the first restyle are left alone.
+        Dim Polices_Apres As Font() = Polices_Ratings()
+        If Polices_Avant(0) IsNot Polices_Apres(0) Then
+            If Polices_Ratings_Creees Then
+                For i As Integer = 0 To Polices_Avant.Length - 1
+                    If Polices_Avant(i) IsNot Polices_Apres(i) Then Polices_Avant(i).Dispose()
+                Next
+            End If
+            Polices_Ratings_Creees = True
+        End If
 
         ' The label shows the same value that picks its colour below. When a position matched,
         ' this is the score of the bold box. When none matched, it is whatever Overall already
