@@ -21,6 +21,7 @@ Partial Public Class PES2013_Import_OF2_Form
         ' both slot ranges below.
         If Find_Slot_Logo(IDLogo) = 99999 Then
             Panel_Team1.BackgroundImage = My.Resources.flag128
+            Exit Sub
         Else
             LogoSlot = Find_Slot_Logo(IDLogo)
         End If
@@ -61,6 +62,7 @@ Partial Public Class PES2013_Import_OF2_Form
         Dim IDLogo As Integer = Main_Form.Table_Teams_2013.Rows(Index_Team).Item("IDLogo")
         If Find_Slot_Logo(IDLogo) = 99999 Then
             Panel_Team2.BackgroundImage = My.Resources.flag128
+            Exit Sub
         Else
             LogoSlot = Find_Slot_Logo(IDLogo)
         End If
@@ -96,6 +98,7 @@ Partial Public Class PES2013_Import_OF2_Form
         Dim IDLogo As Integer = Main_Form.Table_Teams_2013.Rows(Index_Team).Item("IDLogo")
         If Find_Slot_Logo(IDLogo) = 99999 Then
             Panel_Team3.BackgroundImage = My.Resources.flag128
+            Exit Sub
         Else
             LogoSlot = Find_Slot_Logo(IDLogo)
         End If
@@ -186,12 +189,12 @@ Partial Public Class PES2013_Import_OF2_Form
 
         ' Only top-level .bin files in OF_Folder are scanned.
         For Each File As String In My.Computer.FileSystem.GetFiles(OF_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*.bin")
-            If File.Contains("FACE") Then
-                Dim NomFichier As String = Path.GetFileName(File)
-                ' The characters at positions 4 to 6 of the file name must be the 1-based slot
-                ' number, so "FACE012.bin" gives 12 and replaces item 11. A name whose number is
-                ' not between 1 and NB_Faces_Scan_2013 fails here.
-                Dim Donnee As Integer = CInt(NomFichier.Substring(4, 3))
+            Dim NomFichier As String = Path.GetFileName(File)
+            ' The characters at positions 4 to 6 of the file name must be the 1-based slot
+            ' number, so "FACE012.bin" gives 12 and replaces item 11. A name whose number is
+            ' not between 1 and NB_Faces_Scan_2013 is skipped here.
+            Dim Donnee As Integer
+            If NomFichier.Contains("FACE") AndAlso NomFichier.Length >= 7 AndAlso Integer.TryParse(NomFichier.Substring(4, 3), Donnee) AndAlso Donnee >= 1 AndAlso Donnee <= ComboBoxScanFaceFile.Items.Count Then
                 ComboBoxScanFaceFile.Items(Donnee - 1) = NomFichier
             End If
         Next
@@ -301,10 +304,10 @@ Partial Public Class PES2013_Import_OF2_Form
                     Else
                         i = vue_triee.Item(index_select).Item("Index")
                     End If
-                    ' Index 0 is treated as no link and any other index as linked.
+                    ' Index 0 is treated as no link, except in Face Link mode, and any other index as linked.
                     Select Case ComboBoxSpecialFace.SelectedIndex
                         Case 0      'Aucun Face Link
-                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = False
+                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = (ComboBoxFaceMode.SelectedIndex = 1)
                         Case Else
                             Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = True
                     End Select
