@@ -438,6 +438,7 @@ Partial Public Class PES2013_Import_OF2_Form
 
         ' Nothing happens until a player is selected in the list; an index of -1 means none.
         If PlayerIndex >= 0 Then
+            Dim Previous_Position_Image As Image = PictureBox_Registered_Position.BackgroundImage
             ' Only the side positions (LB, RB, LMF, RMF, LWF, RWF) enable the preferred-side
             ' combo; central positions and the keeper disable it. Text not listed here leaves the
             ' picture and the combo unchanged, but the rating colours are still redrawn.
@@ -486,6 +487,7 @@ Partial Public Class PES2013_Import_OF2_Form
                     PictureBox_Registered_Position.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Ressources", "Positions", "Position_CF.png"))
                     ComboCotePref.Enabled = False
             End Select
+            If Previous_Position_Image IsNot Nothing AndAlso Previous_Position_Image IsNot PictureBox_Registered_Position.BackgroundImage Then Previous_Position_Image.Dispose()
             Call Afficher_Couleurs_Ratings()
         End If
     End Sub
