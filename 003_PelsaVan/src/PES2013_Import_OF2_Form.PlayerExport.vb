@@ -7,6 +7,9 @@ Partial Public Class PES2013_Import_OF2_Form
 
 #Region "SQUAD CARDS (%OF Version .2)"
 
+    Private Shared ReadOnly Card_S21_Font_Checked As New Font("Tahoma", 9, FontStyle.Bold)
+    Private Shared ReadOnly Card_S21_Font_Unchecked As New Font("Tahoma", 8, FontStyle.Regular)
+
     ''' <summary>
     ''' Any change to Checked raises this event, including one made from code, and the count moves
     ''' by one each time.
@@ -16,10 +19,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S21.Checked
             Case Is = PES_CARD1
-                CheckEdit_S21.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                CheckEdit_S21.Font = Card_S21_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S21.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                CheckEdit_S21.Font = Card_S21_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         ' Run this after the count changes so the remaining-card display reflects the new total.
@@ -126,7 +129,7 @@ Partial Public Class PES2013_Import_OF2_Form
 
         End Select
 
-        Dim saveFileDialog1 As New SaveFileDialog
+        Using saveFileDialog1 As New SaveFileDialog
         saveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveFileDialog1.Title = "Export Player .player13"
         saveFileDialog1.FileName = player_name & ".player13"
@@ -154,6 +157,7 @@ Partial Public Class PES2013_Import_OF2_Form
                  MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
+        End Using
     End Sub
 
     Private Sub CopyPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyPlayerToolStripMenuItem.Click
@@ -165,7 +169,7 @@ Partial Public Class PES2013_Import_OF2_Form
         Dim num_list_1 As Integer = ToolStripComboBox1.SelectedIndex
         num_list_player = ToolStripListPlayer.SelectedIndex
 
-        Dim index1 As Integer
+        Dim index1 As Integer = -1
         ' These cases must mirror the export handler so that copy and export pick the same player
         ' for the same selection.
         Select Case num_list_1
@@ -198,6 +202,7 @@ Partial Public Class PES2013_Import_OF2_Form
                     index1 = CInt(tableSearch.Rows(num_list_player).Item("Index"))
                 End If
         End Select
+        If index1 < 0 Then Exit Sub
 
         ' This holds a row index into Table_Players_2013, not the list position, so it stays valid
         ' after the list is re-sorted or filtered.
