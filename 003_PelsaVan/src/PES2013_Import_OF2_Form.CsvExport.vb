@@ -86,6 +86,7 @@ Partial Public Class PES2013_Import_OF2_Form
                 FileName, False, System.Text.Encoding.Default)
         End Select
 
+        Try
         'Write the "headers" into the CSV file
         csv_file.Write("PlayerID")
         ' Header and data are paired only by position. The Nth label here heads the Nth value
@@ -352,7 +353,9 @@ Partial Public Class PES2013_Import_OF2_Form
             ' Find returns the row position within the sorted view, or -1 when no nationality has
             ' that ID.
             CountryName2 = Country_dv2.Find(Index_country2)
-            csv_file.Write(Country_dv2(CountryName2)("Name_English").ToString())
+            If CountryName2 >= 0 Then
+                csv_file.Write(Country_dv2(CountryName2)("Name_English").ToString())
+            End If
             csv_file.Write(CsvSeparator)
             csv_file.Write(Main_Form.Table_Players_2013.Rows(i_2014).Item("PiedFort"))
             csv_file.Write(CsvSeparator)
@@ -600,7 +603,9 @@ Partial Public Class PES2013_Import_OF2_Form
 
         ' Close flushes the buffered text and releases the file. It has to come before the message
         ' so the file is complete and unlocked when the user is told it was saved.
-        csv_file.Close()
+        Finally
+            If csv_file IsNot Nothing Then csv_file.Close()
+        End Try
 
         ' GetFileName gives just the file name for the first part of the message. The full path
         ' follows after a blank line.
