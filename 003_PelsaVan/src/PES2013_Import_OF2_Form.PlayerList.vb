@@ -36,14 +36,12 @@ Partial Public Class PES2013_Import_OF2_Form
 
                     For i As Integer = 0 To maxID - 1
                         playerID = vue_triee.Item(i)("PlayerID")
-                        Dim indexID As Integer = vue_triee.Item(i)("Index")
 
                         If playerID = texteID Then
-                            ' The row's Index value is used directly as the position in the player
-                            ' list, so this lands on the right player only while list positions
-                            ' match Index values; the loop does not stop, so with several equal
+                            ' The row's position in the view is used as the position in the player
+                            ' list; the loop does not stop, so with several equal
                             ' IDs the last match stays selected.
-                            ToolStripListPlayer.SelectedIndex = indexID
+                            ToolStripListPlayer.SelectedIndex = i
                             idFind = True
                         End If
                     Next
@@ -84,9 +82,8 @@ Partial Public Class PES2013_Import_OF2_Form
                                     Dim indexx As Integer = vue_triee.Item(i)("Index")
 
 
-                                    ' Exact and start-with matches ignore case in this branch; the
-                                    ' contains branch below uses String.Contains, which is ordinal
-                                    ' and case-sensitive.
+                                    ' Exact, contains and start-with matches all ignore case in
+                                    ' this branch.
                                     If String.Equals(nombre, str, StringComparison.InvariantCultureIgnoreCase) Then
                                         ToolStripListPlayer.Items.Add(str)
 
@@ -114,7 +111,7 @@ Partial Public Class PES2013_Import_OF2_Form
                                     str = dataView(i)("Nom")
                                     Dim indexx As Integer = vue_triee.Item(i)("Index")
 
-                                    If str.Contains(nombre) = True Then
+                                    If str.IndexOf(nombre, StringComparison.InvariantCultureIgnoreCase) >= 0 Then
 
                                         'Copy row from dataview to a datatable
                                         ToolStripListPlayer.Items.Add(str)
@@ -280,9 +277,9 @@ Partial Public Class PES2013_Import_OF2_Form
 
                         If indexTexte = texteIndex Then
                             ' The match is on text, so typing "007" does not find Index 7; the
-                            ' matched text is then converted to the list position, with the same
-                            ' position rule as the ID search.
-                            ToolStripListPlayer.SelectedIndex = indexTexte
+                            ' row's position in the view is then used as the list position, as in
+                            ' the ID search.
+                            ToolStripListPlayer.SelectedIndex = i
                             indexFind = True
                         End If
                     Next
@@ -542,7 +539,7 @@ Partial Public Class PES2013_Import_OF2_Form
         Dim Cbb_Tri = ToolStripComboBox1.SelectedIndex
         Dim Cbb_Select = ToolStripComboSelec.SelectedIndex
         ' Read before the rebuild, because clearing the list drops the selection; if the rebuilt
-        ' list is shorter than this position, setting it back throws.
+        ' list is shorter than this position, it is not set back.
         Dim LB_Select = ToolStripListPlayer.SelectedIndex
         Dim position As String
 
@@ -590,12 +587,12 @@ Partial Public Class PES2013_Import_OF2_Form
             Case 7
 
                 ToolStripComboSelec.Enabled = True
-                ' Modes 7 and 8 refill the criteria combo and reset it to its first entry, so the
-                ' criterion chosen before is not kept.
+                ' Modes 7 and 8 refill the criteria combo and select the criterion chosen before
+                ' again.
                 ToolStripComboSelec.Items.Clear()
 
                 AfficherCapacitesComboSelec()
-                ToolStripComboSelec.SelectedIndex = 0
+                ToolStripComboSelec.SelectedIndex = Cbb_Select
                 ToolStripStatusLabel_Number_Players.Text = ToolStripListPlayer.Items.Count & " players found "
 
             Case 8
@@ -604,7 +601,7 @@ Partial Public Class PES2013_Import_OF2_Form
                 ToolStripComboSelec.Items.Clear()
 
                 AfficherCapacitesSpecialesComboSelec()
-                ToolStripComboSelec.SelectedIndex = 0
+                ToolStripComboSelec.SelectedIndex = Cbb_Select
                 ToolStripStatusLabel_Number_Players.Text = ToolStripListPlayer.Items.Count & " players found "
 
             Case 9
@@ -696,7 +693,9 @@ Partial Public Class PES2013_Import_OF2_Form
 
         End Select
 
-        ToolStripListPlayer.SelectedIndex = LB_Select
+        If LB_Select < ToolStripListPlayer.Items.Count Then
+            ToolStripListPlayer.SelectedIndex = LB_Select
+        End If
 
     End Sub
 
