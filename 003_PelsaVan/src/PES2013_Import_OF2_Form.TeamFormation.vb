@@ -106,13 +106,15 @@ Partial Public Class PES2013_Import_OF2_Form
                 ' Find searches on the sort key, so Sort has to name PlayerID before each lookup.
                 R.Sort = "PlayerID"
                 Index = R.Find(Main_Form.TableFormationListPlayer_2013.Rows(i)("IDJoueur"))
-                ' Find gives -1 when no player row has that ID. The formation row then keeps the
-                ' Index it held before, which may come from another team.
+                ' Find gives -1 when no player row has that ID. The formation row's Index is then
+                ' set to 0, the mark of an empty slot.
                 If Index >= 0 Then
 
                     Dim ID As String = R.Item(Index).Item("Index").ToString
                     ' Index is stored as text, whatever type the players table column has.
                     Main_Form.TableFormationListPlayer_2013.Rows(i)("Index") = ID
+                Else
+                    Main_Form.TableFormationListPlayer_2013.Rows(i)("Index") = 0
                 End If
             Next
 
