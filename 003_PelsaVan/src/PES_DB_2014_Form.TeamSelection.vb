@@ -441,6 +441,7 @@ Partial Public Class PES_DB_2014_Form
             newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Name"), Color.Black, Color.Empty, Font_Teams_Bold)
             newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Abrev"), Color.Black, Color.Empty, Font_Teams_Regular)
             newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Fake_Name"), Color.Black, Color.Empty, Font_Teams_Regular)
+            newrow_teams.Tag = index_search
 
             List_Teams.Items.Add(newrow_teams)
 

@@ -4,6 +4,9 @@ Imports System.Data.OleDb
 Partial Public Class PES_DB_2014_Form
     Inherits PESLib.Player.FormExtended
 
+    Private Team_Font_Regular As Font
+    Private Team_Font_Bold As Font
+
     Public Sub Tri_Teams(Filter As String)
 
         Dim ligue_triee_Nat As DataView = New DataView(Parametres_Generaux.Main_Form.Table_Nationalites_2013)
@@ -67,6 +70,9 @@ Partial Public Class PES_DB_2014_Form
 
         End If
 
+        If Team_Font_Regular Is Nothing Then Team_Font_Regular = New Font(Calibri_FF, 9, FontStyle.Regular)
+        If Team_Font_Bold Is Nothing Then Team_Font_Bold = New Font(Calibri_FF, 9, FontStyle.Bold)
+
         For j As Integer = 0 To vue_triee_teams.Count - 1
 
             Dim index_id_real_lige As Integer = vue_triee_teams.Item(j)("Index")
@@ -80,10 +86,11 @@ Partial Public Class PES_DB_2014_Form
                 LvItem.ImageIndex = ligue_triee_Nat.Item(index_real_Country)("Index").ToString
             End If
 
-            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("ID"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Name"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
-            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Abrev"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Fake_Name"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("ID"), Color.Black, Color.Empty, Team_Font_Regular)
+            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Name"), Color.Black, Color.Empty, Team_Font_Bold)
+            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Abrev"), Color.Black, Color.Empty, Team_Font_Regular)
+            LvItem.SubItems.Add(Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Fake_Name"), Color.Black, Color.Empty, Team_Font_Regular)
+            LvItem.Tag = index_id_real_lige
 
 
             List_Teams.Items.Add(LvItem)
@@ -103,7 +110,7 @@ Partial Public Class PES_DB_2014_Form
 
             Dim index_lst As Integer = If(List_Teams.SelectedIndices.Count > 0, CInt(List_Teams.SelectedIndices(0).ToString), -1)
             If index_lst >= 0 Then
-                Dim index_id_real_lige As Integer = vue_triee_teams.Item(index_lst)("Index")
+                Dim index_id_real_lige As Integer = CInt(List_Teams.Items.Item(index_lst).Tag)
                 Select Case CheckEdit_Name.Checked
 
                     Case False
@@ -128,7 +135,7 @@ Partial Public Class PES_DB_2014_Form
 
             Dim index_lst As Integer = If(List_Teams.SelectedIndices.Count > 0, CInt(List_Teams.SelectedIndices(0).ToString), -1)
             If index_lst >= 0 Then
-                Dim index_id_real_lige As Integer = vue_triee_teams.Item(index_lst)("Index")
+                Dim index_id_real_lige As Integer = CInt(List_Teams.Items.Item(index_lst).Tag)
                 Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Abrev") = TextBox_Team_Abrev.Text.ToUpper
                 List_Teams.Items.Item(index_lst).SubItems(3).Text = TextBox_Team_Abrev.Text.ToUpper
 
@@ -146,7 +153,7 @@ Partial Public Class PES_DB_2014_Form
 
             Dim index_lst As Integer = If(List_Teams.SelectedIndices.Count > 0, CInt(List_Teams.SelectedIndices(0).ToString), -1)
             If index_lst >= 0 Then
-                Dim index_id_real_lige As Integer = vue_triee_teams.Item(index_lst)("Index")
+                Dim index_id_real_lige As Integer = CInt(List_Teams.Items.Item(index_lst).Tag)
                 Select Case CheckEdit_Name.Checked
 
                     Case False
@@ -174,7 +181,7 @@ Partial Public Class PES_DB_2014_Form
             Dim index_lst As Integer = If(List_Teams.SelectedIndices.Count > 0, CInt(List_Teams.SelectedIndices(0).ToString), -1)
             If index_lst >= 0 Then
 
-                Dim index_id_real_lige As Integer = vue_triee_teams.Item(index_lst)("Index")
+                Dim index_id_real_lige As Integer = CInt(List_Teams.Items.Item(index_lst).Tag)
                 Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Country") = Parametres_Generaux.Main_Form.Table_Nationalites_2013.Rows(ImageComboBox_Country_Teams.SelectedIndex).Item("Name_English")
 
                 Dim Team_Country As String = Parametres_Generaux.Main_Form.Table_PES_Teams_Database_2014.Rows(index_id_real_lige).Item("Country")
@@ -198,7 +205,7 @@ Partial Public Class PES_DB_2014_Form
 
         Dim index_lst As Integer = If(List_Teams.SelectedIndices.Count > 0, CInt(List_Teams.SelectedIndices(0).ToString), -1)
         If index_lst >= 0 Then
-            Dim index_id_real_lige As Integer = vue_triee_teams.Item(index_lst)("Index")
+            Dim index_id_real_lige As Integer = CInt(List_Teams.Items.Item(index_lst).Tag)
             Select Case CheckEdit27.Checked
 
                 Case False
