@@ -88,7 +88,7 @@ Partial Public Class PES_DB_2014_Form
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.4") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.4")
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.5") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.5")
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.6") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.6")
-                        Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7")
+                        Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7") = True
 
                     Else
 
@@ -135,7 +135,7 @@ Partial Public Class PES_DB_2014_Form
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.4") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.4")
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.5") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.5")
                         Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.6") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.6")
-                        Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7") = Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7")
+                        Main_Form.Table_PES_Players_Database_2014.Rows(A).Item("PES2010_1.7") = True
 
                     End If
                 End If
