@@ -47,9 +47,10 @@ Partial Public Class PES_DB_2014_Form
             'texte players TYPE ( REAL ou FAKE )
             Select Case Parametres_Generaux.Main_Form.Table_PES_Players_Database_2014.Rows(Index_Player).Item("Fake")
                 ' A player whose Fake value is False gets no lookup, and
-                ' TextBox_Find_Player_Name_In_DB is not written on this path.
+                ' TextBox_Find_Player_Name_In_DB is emptied on this path.
                 Case Is = False
                     TextBox_Player_Type.Text = "Standard"
+                    TextBox_Find_Player_Name_In_DB.Text = ""
 
                 ' For a fake player, the name in the database is found by matching this player's
                 ' Real_ID in the filtered view built above.
@@ -83,11 +84,13 @@ Partial Public Class PES_DB_2014_Form
             Nationaliter = vue_triee_Nationalite.Find(Parametres_Generaux.Main_Form.Table_PES_Players_Database_2014.Rows(Index_Player).Item("Nationality"))
 
             ' A negative result means the Nationality value matched no Name_English entry. The
-            ' combo is then left on whatever it showed before.
+            ' combo is then cleared.
             If Nationaliter >= 0 Then
                 ' The combo's position is taken from the nationality table's "Index" column, so
                 ' the combo items must be loaded in that column's order.
                 ImageComboBox_Nationality_Player.SelectedIndex = vue_triee_Nationalite.Item(Nationaliter).Item("Index")
+            Else
+                ImageComboBox_Nationality_Player.SelectedIndex = -1
             End If
 
             'age
