@@ -65,12 +65,14 @@ Partial Public Class PES_Explorer_2014_Form
 
         Dim fi As New FileInfo(filename)
         inputStream = New IO.FileStream(filename, IO.FileMode.Open, IO.FileAccess.Read)
+        Dim binStream As BinaryReader = Nothing
+        Try
         Source = ModuleBase.GetStreamAsByteArray(New IO.FileStream(filename, IO.FileMode.Open, IO.FileAccess.Read))
         ' Both fields refer to the same array, so a change made through one is seen through the
         ' other.
         Source_HexEditor = Source
 
-        Dim binStream As New BinaryReader(inputStream)
+        binStream = New BinaryReader(inputStream)
 
         Main_Form.Table_Open_IMG_File.Clear()
 
@@ -79,7 +81,7 @@ Partial Public Class PES_Explorer_2014_Form
         Dim utf8 As New System.Text.UTF8Encoding
         ' The first three bytes pick the format. Any signature other than AFS or CPK fills no
         ' list, but the hex view below is still loaded.
-        Signature = utf8.GetString(binStream.ReadBytes(3), 0, 3)
+        Signature = utf8.GetString(binStream.ReadBytes(3))
 
         Select Case Signature
             Case "AFS"
@@ -90,8 +92,10 @@ Partial Public Class PES_Explorer_2014_Form
                 Info_CPK()
         End Select
 
-        inputStream.Close()
-        binStream.Close()
+        Finally
+            inputStream.Close()
+            If binStream IsNot Nothing Then binStream.Close()
+        End Try
 
         hexa_editor(filename)
 
@@ -186,7 +190,7 @@ Partial Public Class PES_Explorer_2014_Form
                 ' the header added the Date Time column.
                 If cpk.FileTable(0).UpdateDateTime > 0 Then
                     ' convert updateDateTime
-                    item.SubItems.Add(ConvertCPKTime(cpk.FileTable(i).UpdateDateTime).ToString())
+                    item.SubItems.Add(If(cpk.FileTable(i).UpdateDateTime > 0, ConvertCPKTime(cpk.FileTable(i).UpdateDateTime).ToString(), ""))
                 End If
                 contentsList.Items.Add(item)
             Next
