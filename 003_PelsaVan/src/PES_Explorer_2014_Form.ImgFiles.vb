@@ -13,6 +13,7 @@ Partial Public Class PES_Explorer_2014_Form
         Source = ModuleBase.GetStreamAsByteArray(New FileStream(filename, FileMode.Open, FileAccess.Read))
         Source_HexEditor = Source
         Dim br As BinaryReader = New BinaryReader(inputStream)
+        Try
         Main_Form.Table_Open_IMG_File.Clear() 'on vide le datagridview1
 
         Dim Format_IMG As String 'Stocke le type de IMG ouvert
@@ -66,7 +67,7 @@ Partial Public Class PES_Explorer_2014_Form
                         ' ReadBytes returns fewer bytes than asked when the stream ends first, so
                         ' the length of this buffer can be below size_IMG.
                         Dim calsification As Byte() = br.ReadBytes(size_IMG)
-                        If size_IMG = 0 Then
+                        If calsification.Length < 8 Then
                             Type_IMG = "-"
                             row.Item("Type") = Type_IMG
                             name_IMG = "unnamed_" & i & ".bin"
@@ -79,9 +80,9 @@ Partial Public Class PES_Explorer_2014_Form
                             System.Buffer.BlockCopy(calsification, 3, Bytes_Array2, 0, 1)
                             System.Buffer.BlockCopy(calsification, 2, Bytes_Array2, 1, 1)
                             So = BitConverter.ToUInt16(Bytes_Array2, 0) + 1
-                            ' If So points past the data, the "CRI" test falls back to the start
-                            ' of the buffer.
-                            If So >= calsification.Length Then 'on ajoute cette ligne pour éviter le plantage lors de la lecture de fichiers relief.img qui ne sont pas compatible avec cette méthode de lecture
+                            ' If fewer than three bytes remain from So, the "CRI" test falls back
+                            ' to the start of the buffer.
+                            If So > calsification.Length - 3 Then 'on ajoute cette ligne pour éviter le plantage lors de la lecture de fichiers relief.img qui ne sont pas compatible avec cette méthode de lecture
                                 So = 0
                             End If
                             ' The order of tests matters. WESYS at bytes 3 to 7 is checked first,
@@ -214,8 +215,8 @@ Partial Public Class PES_Explorer_2014_Form
                         Main_Form.Table_Open_IMG_File.Rows(i - 1).Item("Taille_Max") = taille_max 'on ajoute la taille maximal du fichier si on veut remplacer ou agrandir le fichier
                         inputStream.Seek(Offset_IMG, SeekOrigin.Begin)
                         Dim calsification2 As Byte() = br.ReadBytes(size_IMG)
-                        ' Fewer than 3 bytes is marked "-" and not classified.
-                        If calsification2.Length = 0 Or calsification2.Length < 3 Then
+                        ' Fewer than 8 bytes is marked "-" and not classified.
+                        If calsification2.Length = 0 Or calsification2.Length < 8 Then
                             Type_IMG = "-"
                             row.Item("Type") = Type_IMG
                             name_IMG = "unnamed_" & i & ".bin"
@@ -225,7 +226,7 @@ Partial Public Class PES_Explorer_2014_Form
                             System.Buffer.BlockCopy(calsification2, 3, Bytes_Array2, 0, 1)
                             System.Buffer.BlockCopy(calsification2, 2, Bytes_Array2, 1, 1)
                             So = BitConverter.ToUInt16(Bytes_Array2, 0) + 1
-                            If So >= calsification2.Length Then 'on ajoute cette ligne pour éviter le plantage lors de la lecture de fichiers relief.img qui ne sont pas compatible avec cette méthode de lecture
+                            If So > calsification2.Length - 3 Then 'on ajoute cette ligne pour éviter le plantage lors de la lecture de fichiers relief.img qui ne sont pas compatible avec cette méthode de lecture
                                 So = 0
                             End If
                             If UTF.GetString(calsification2, 3, 5) = "WESYS" Then
@@ -339,8 +340,10 @@ Partial Public Class PES_Explorer_2014_Form
         End If
 
         ' Only the table stream is closed here. Source was read through its own stream.
+        Finally
         inputStream.Close() 'On ferme
         br.Close() 'On ferme
+        End Try
         Info_IMG()
         ' The whole archive is shown, opened read-only from disk because the second argument is
         ' True.
@@ -369,6 +372,7 @@ Partial Public Class PES_Explorer_2014_Form
         ' hexa_editor_decompress know the current row.
         For Each sel_bin In SelectedIndices
             inputStream = New FileStream(Full_Path_IMG, FileMode.Open, FileAccess.Read)
+            Try
             Subfile = Main_Form.Table_Open_IMG_File.Rows(sel_bin).Item("Nom")
 
             Dim offset_Subfile As Integer
@@ -413,16 +417,19 @@ Partial Public Class PES_Explorer_2014_Form
                     ' selection. The folder must already exist.
                     My.Computer.FileSystem.WriteAllBytes(tmp, Source_Lecture_Sub, False)
                     Call hexa_editor(tmp)
+                    Source_HexEditor = Source_Lecture_Sub
                     Info_subfile()
                 Case "ADX Audio File"
                     Dim tmp As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
                     My.Computer.FileSystem.WriteAllBytes(tmp, Source_Lecture_Sub, False)
                     Call hexa_editor(tmp)
+                    Source_HexEditor = Source_Lecture_Sub
                     Info_subfile()
                 Case "CSB Multi Audio File"
                     Dim tmp As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
                     My.Computer.FileSystem.WriteAllBytes(tmp, Source_Lecture_Sub, False)
                     Call hexa_editor(tmp)
+                    Source_HexEditor = Source_Lecture_Sub
                     Info_subfile()
                 Case "Zlib High Compressed File"
                     Dim tmp As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
@@ -431,24 +438,29 @@ Partial Public Class PES_Explorer_2014_Form
                     ' then shows them as they are, or replaces them with the inflated data.
                     mZlib.Uncompress(Source_Lecture_Sub, Unz_SubFile_Niveau_0)
                     Call hexa_editor_decompress(tmp)
+                    Source_HexEditor = System.IO.File.ReadAllBytes(tmp)
                     Info_subfile()
                 Case "System File"
                     Dim tmp As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
                     My.Computer.FileSystem.WriteAllBytes(tmp, Source_Lecture_Sub, False)
                     Call hexa_editor(tmp)
+                    Source_HexEditor = Source_Lecture_Sub
                     Info_subfile()
                 Case "Unknown File"
                     Dim tmp As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
                     My.Computer.FileSystem.WriteAllBytes(tmp, Source_Lecture_Sub, False)
                     Call hexa_editor(tmp)
+                    Source_HexEditor = Source_Lecture_Sub
                     Info_subfile()
             End Select
             If Main_Form.Table_Open_IMG_File.Rows(sel_bin).Item("Description") Is DBNull.Value Then
             Else
 
             End If
+            Finally
+                inputStream.Close() 'On ferme
+            End Try
         Next
-        inputStream.Close() 'On ferme
     End Sub
 
     Private Sub Info_subfile()
