@@ -154,7 +154,7 @@ Partial Public Class PES_Explorer_2014_Form
 
                                                         Select Case BitConverter.ToUInt32(FileTmp, 0)
 
-                                                            Case 4278255617 '0xFF004201L
+                                                            Case 4278255617 '0xFF010001L
 
                                                                 type_subfile_Niveau_1 = "3D animation File"
                                                                 row("Type") = type_subfile_Niveau_1
@@ -189,6 +189,7 @@ Partial Public Class PES_Explorer_2014_Form
                             Case Else
 
                                 next_offset = BitConverter.ToUInt32(source, 16 + ((i + 1) * 12))
+                                If next_offset = 0 OrElse next_offset = 4294967280 Then next_offset = source.Length
                                 OtherInfoSize = CInt(next_offset - OthInfo_offset)
                                 row("LenghtOtherInfo") = OtherInfoSize
                                 Dim originalstring As String
@@ -386,7 +387,7 @@ Partial Public Class PES_Explorer_2014_Form
 
                                                         Select Case BitConverter.ToUInt32(FileTmp, 0)
 
-                                                            Case 4278255617 '0xFF004201L
+                                                            Case 4278255617 '0xFF010001L
 
                                                                 type_subfile_Niveau_1 = "3D animation File"
                                                                 row("Type") = type_subfile_Niveau_1
