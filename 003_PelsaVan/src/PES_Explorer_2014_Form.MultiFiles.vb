@@ -119,7 +119,7 @@ Partial Public Class PES_Explorer_2014_Form
                                     inputStream2.Read(FileTmp, 0, Subfile_Buffer_Length(source, Offset_subfile_Niveau_1, Size_subfile_Niveau_1))
                                     ' Entries of 5 bytes or fewer are listed as System File
                                     ' without their signature being checked.
-                                    If Size_subfile_Niveau_1 <= 5 Then
+                                    If Size_subfile_Niveau_1 <= 5 OrElse FileTmp.Length < 8 Then
                                         type_subfile_Niveau_1 = "System File"
                                         row("Type") = type_subfile_Niveau_1
                                         Other_Info_subfile_Niveau_1 = "No description"
@@ -247,7 +247,7 @@ Partial Public Class PES_Explorer_2014_Form
                                                 ' Entries of 5 bytes or fewer set nothing in this
                                                 ' branch.
                                                 If Size_subfile_Niveau_1 > 5 Then
-                                                    If UTF8.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                    If FileTmp.Length >= 8 AndAlso UTF8.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                         Select Case FileTmp(2)
                                                             Case 0
                                                                 ' The name bytes are decoded as UTF-8 and cut at the
@@ -340,11 +340,16 @@ Partial Public Class PES_Explorer_2014_Form
 
                     ' Rows are added only here and in the last-entry block. A row made on any
                     ' other pass is never added.
+                    If row.IsNull("Nom") Then
+                        Me.Name = "Unnamed_" & slot & "_" & i & ".bin"
+                        row("Nom") = Me.Name
+                        Slot_Id_File = -1
+                    End If
                     Main_Form.Table_Open_IMG2_File.Rows.Add(row)
                     ' The second argument is the icon index in the list's image list: 0 packed or
                     ' zlib, 2 texture, 3 system, 4 model, 5 shader, 7 packed multi, 8 multi, and
                     ' -1 for empty entries. Slot_Id_File and Me.Name live outside the loop, so a
-                    ' branch that sets neither keeps the previous entry's values.
+                    ' branch that sets neither is given a generated name and icon -1 above.
                     ImageListBoxControl1.Items.Add(Me.Name, Slot_Id_File)
                 ' This block repeats the steps above for the last entry only. Keep both in step;
                 ' they differ only in how the name length is found.
@@ -393,7 +398,7 @@ Partial Public Class PES_Explorer_2014_Form
                                     End If
                                     inputStream2.Seek(Offset_subfile_Niveau_1, SeekOrigin.Begin)
                                     inputStream2.Read(FileTmp, 0, Subfile_Buffer_Length(source, Offset_subfile_Niveau_1, Size_subfile_Niveau_1))
-                                    If Size_subfile_Niveau_1 <= 5 Then
+                                    If Size_subfile_Niveau_1 <= 5 OrElse FileTmp.Length < 8 Then
                                         type_subfile_Niveau_1 = "System File"
                                         row("Type") = type_subfile_Niveau_1
                                         Other_Info_subfile_Niveau_1 = "No description"
@@ -496,7 +501,7 @@ Partial Public Class PES_Explorer_2014_Form
                                                 inputStream2.Seek(Offset_subfile_Niveau_1, SeekOrigin.Begin)
                                                 inputStream2.Read(FileTmp, 0, Subfile_Buffer_Length(source, Offset_subfile_Niveau_1, Size_subfile_Niveau_1))
                                                 If Size_subfile_Niveau_1 > 5 Then
-                                                    If UTF8.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                    If FileTmp.Length >= 8 AndAlso UTF8.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                         Select Case FileTmp(2)
                                                             Case 0 'Multi Files
                                                                 Other_Info_subfile_Niveau_1 = UTF8.GetString(source, Offset_Other_Info_subfile_Niveau_1, Lenght_Other_Info_subfile_Niveau_1).Split(vbNullChar)(0)
@@ -571,6 +576,11 @@ Partial Public Class PES_Explorer_2014_Form
                                     End If
                             End Select
                     End Select
+                    If row.IsNull("Nom") Then
+                        Me.Name = "Unnamed_" & slot & "_" & i & ".bin"
+                        row("Nom") = Me.Name
+                        Slot_Id_File = -1
+                    End If
                     Main_Form.Table_Open_IMG2_File.Rows.Add(row)
                     ImageListBoxControl1.Items.Add(Me.Name, Slot_Id_File)
             End Select
