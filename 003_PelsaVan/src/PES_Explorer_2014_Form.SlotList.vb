@@ -29,7 +29,7 @@ Partial Public Class PES_Explorer_2014_Form
             ' This first Select runs before the one below and chooses the source by the parent
             ' archive's type: "Packed Multi Files" copies from Unz_SubFile_Niveau_0 and "Multi
             ' Files" from SubFile_Niveau_0. For entry types handled below, SubFile_Niveau_1 is
-            ' then rebuilt from Unz_SubFile_Niveau_0, so this copy survives only for entry types
+            ' then rebuilt from that same source, so this copy survives only for entry types
             ' with no case there.
             Select Case Main_Form.Table_Open_IMG_File.Rows(sel_bin).Item("Type").ToString()
 
@@ -62,11 +62,13 @@ Partial Public Class PES_Explorer_2014_Form
             ' The entry's own type decides which tab is shown: 0 is hex, 1 is picture and 3 is
             ' string. A type with no case here, such as audio, changes neither the hex view nor
             ' the tab.
+            Dim Source_Niveau_0 As Array = Unz_SubFile_Niveau_0
+            If Main_Form.Table_Open_IMG_File.Rows(sel_bin).Item("Type").ToString() = "Multi Files" Then Source_Niveau_0 = SubFile_Niveau_0
             Select Case Main_Form.Table_Open_IMG2_File.Rows(sel_block).Item("Type").ToString()
                 Case "Packed Multi Files"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -75,7 +77,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Multi Files"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -84,7 +86,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Packed File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -94,7 +96,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Zlib High Compressed File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -106,7 +108,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Texture File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 1            'We select the good Tabpage >> 1 = Picture
@@ -149,7 +151,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "System File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -159,7 +161,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "3D model File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -169,7 +171,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "3D animation File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -179,7 +181,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Compiled Vertex Shader File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
@@ -189,7 +191,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "String File"
                     If Not Len = Nothing Then
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 3            'We select the good Tabpage >> 3 = String
@@ -199,7 +201,7 @@ Partial Public Class PES_Explorer_2014_Form
                 Case "Unknown File"
                     If Not Len = Nothing Then   'If the Type need to be define then we reload the unknown file, maybe the constant of the reloaded file would give us the type
                         ReDim SubFile_Niveau_1(Len - 1)
-                        System.Buffer.BlockCopy(Unz_SubFile_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
+                        System.Buffer.BlockCopy(Source_Niveau_0, Offset, SubFile_Niveau_1, 0, Len)
                         Dim memoryStream As DynamicByteProvider = New DynamicByteProvider(SubFile_Niveau_1)
                         HexBox1.ByteProvider = memoryStream                 'We transmit the Hexdump in the Hexeditor
                         XtraTabControl1.SelectedTabPageIndex = 0            'We select the good Tabpage >> 0 = Hexdump
