@@ -95,7 +95,7 @@ Module Parametres_2010
     ''' Rosters follow the 4-byte team ID at the start of each rosters/numbers record.
     ''' </summary>
     Public Offset_OF_Rosters_2010 As Integer = Offset_OF_Rosters_Numbers_2010 + 4
-    Public Offset_OF_Numbers_2010 As Integer = Offset_OF_Rosters_2010 + 128 + 4
+    Public Offset_OF_Numbers_2010 As Integer = Offset_OF_Rosters_2010 + 128
     ''' <summary>
     ''' 0x1B6620 + 400 * 0xA4 = 0x1C6660. Kits then end at 0x1C6660 + 400 * 0x184 = 0x1EC4A0, which
     ''' is where formations begin.
