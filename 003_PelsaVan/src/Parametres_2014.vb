@@ -570,7 +570,7 @@ Module Parametres_2014
     Public ExtraSlots_First_Kits_GK_2014 As Integer = 2741
     Public ExtraSlots_First_Kits_Pl_2014 As Integer = 2742
     Public ExtraSlots_First_Fonts_GKHome_2014 As Integer = 412
-    Public ExtraSlots_First_Fonts_GKAway_2014 As Integer = 414
+    Public ExtraSlots_First_Fonts_GKAway_2014 As Integer = 413
     Public ExtraSlots_First_Fonts_PlHome_2014 As Integer = 414
     Public ExtraSlots_First_Fonts_PlAway_2014 As Integer = 415
     Public ExtraSlots_First_Numbers_GKHome_2014 As Integer = 924
@@ -715,7 +715,7 @@ Module Parametres_2014
     Public Offset_Stadiums_DB_2014_NO_CD_1_01 As Integer = 17907056
     Public Offset_Stadiums_DB_2014_NO_CD_1_02 As Integer = 17903984
     Public Offset_Stadiums_DB_2014_NO_CD_1_03 As Integer = 17885728
-    Public Offset_Stadiums_DB_2014_NO_CD_1_04 As Integer = 17941484
+    Public Offset_Stadiums_DB_2014_NO_CD_1_04 As Integer = 17941384
     ''' <summary>
     ''' Stays 0 until it is set to one of the per-version offsets above.
     ''' </summary>
