@@ -1058,6 +1058,9 @@ Module Parametres_Generaux
         '' Returns Path_PES_EXE
         Path_PES_EXE = ""
 
+        '' Returns AutoLoad_PES_EXE
+        AutoLoad_PES_EXE = False
+
         '' Returns Path_Settings_EXE
         Path_Settings_EXE = ""
 
