@@ -249,8 +249,8 @@ Partial Public Class Players_2014_Form
             Case 95 To 110
                 TextBox_Intercepting.BackColor = Color.Red
         End Select
-        ' These shared ratings colour only the outfield text boxes, whichever branch set the
-        ' field.
+        ' These shared ratings colour the outfield text boxes, whichever branch set the
+        ' field, and the matching _GK boxes then take the same colour.
         Select Case Physical_Strength
             Case 0 To 74
                 TextBox_Physical_Strength.BackColor = Color.White
@@ -347,6 +347,14 @@ Partial Public Class Players_2014_Form
             Case 95 To 110
                 TextBox_Penalties.BackColor = Color.Red
         End Select
+        TextBox_Physical_Strength_GK.BackColor = TextBox_Physical_Strength.BackColor
+        TextBox_Covering_GK.BackColor = TextBox_Covering.BackColor
+        TextBox_Strength_In_The_Air_GK.BackColor = TextBox_Strength_In_The_Air.BackColor
+        TextBox_Long_Ball_Accuracy_GK.BackColor = TextBox_Long_Ball_Accuracy.BackColor
+        TextBox_Speed_And_Agility_GK.BackColor = TextBox_Speed_And_Agility.BackColor
+        TextBox_Free_Kick_GK.BackColor = TextBox_Free_Kick.BackColor
+        TextBox_Corner_Kick_GK.BackColor = TextBox_Corner_Kick.BackColor
+        TextBox_Penalties_GK.BackColor = TextBox_Penalties.BackColor
         ' The four keeper-only ratings, down to Consistency, colour the _GK boxes.
         Select Case Marauding
             Case 0 To 74
