@@ -93,7 +93,13 @@ Partial Public Class Players_2014_Form
                         ' CInt throws on empty or non-numeric text, so the row is changed only
                         ' when the whole entry converts. A decimal such as "12.6" is rounded to
                         ' 13.
-                        Main_Form.Table_Players_2014.Rows(index_array)("ID") = CInt(TextBoxID.Text)
+                        Try
+                            Main_Form.Table_Players_2014.Rows(index_array)("ID") = CInt(TextBoxID.Text)
+                        Catch ex As InvalidCastException
+                            Exit Sub
+                        Catch ex As OverflowException
+                            Exit Sub
+                        End Try
                         ' Reading the stored value back shows the number as it is kept, so "0042"
                         ' is shown again as "42".
                         TextBoxID.Text = Main_Form.Table_Players_2014.Rows(index_array)("ID")
@@ -298,6 +304,7 @@ Partial Public Class Players_2014_Form
 
                 End Select
 
+                Dim Old_Image As System.Drawing.Image = Panel_Team1.BackgroundImage
                 Select Case Index_Team_Array
                     ' This range is tested on the row number, not on Order_Base, and it includes
                     ' NB_Teams_Logos_128_2014 itself. Rows past it, other than 65535, get the
@@ -328,6 +335,7 @@ Partial Public Class Players_2014_Form
                     Case Else
                         Panel_Team1.BackgroundImage = My.Resources.flag128
                 End Select
+                If Old_Image IsNot Nothing AndAlso Old_Image IsNot Panel_Team1.BackgroundImage AndAlso Old_Image IsNot My.Resources.flag128 Then Old_Image.Dispose()
 
         End Select
 
@@ -492,6 +500,7 @@ Partial Public Class Players_2014_Form
 
                 End Select
 
+                Dim Old_Image As System.Drawing.Image = Panel_Team2.BackgroundImage
                 Select Case Index_Team_Array
                     Case 0 To NB_Teams_Logos_128_2014
 
@@ -513,6 +522,7 @@ Partial Public Class Players_2014_Form
                     Case Else
                         Panel_Team2.BackgroundImage = My.Resources.flag128
                 End Select
+                If Old_Image IsNot Nothing AndAlso Old_Image IsNot Panel_Team2.BackgroundImage AndAlso Old_Image IsNot My.Resources.flag128 Then Old_Image.Dispose()
 
         End Select
 
@@ -680,6 +690,7 @@ Partial Public Class Players_2014_Form
 
                 End Select
 
+                Dim Old_Image As System.Drawing.Image = Panel_Team3.BackgroundImage
                 Select Case Index_Team_Array
                     Case 0 To NB_Teams_Logos_128_2014
 
@@ -701,6 +712,7 @@ Partial Public Class Players_2014_Form
                     Case Else
                         Panel_Team3.BackgroundImage = My.Resources.flag128
                 End Select
+                If Old_Image IsNot Nothing AndAlso Old_Image IsNot Panel_Team3.BackgroundImage AndAlso Old_Image IsNot My.Resources.flag128 Then Old_Image.Dispose()
 
         End Select
 
