@@ -132,6 +132,7 @@ Partial Public Class Players_2014_Form
 
         If (LengthFile = 0) Then
             PictureBox_Face_Preview.BackgroundImage = Nothing
+            Stream_dt0c.Close()
         Else
             ' The buffer holds exactly LengthFile bytes. The single Read call below can return
             ' fewer bytes, and any bytes it does not fill stay zero.
@@ -195,6 +196,7 @@ Partial Public Class Players_2014_Form
 
         If (LengthFile = 0) Then
             PictureBox_Hairs_Preview.BackgroundImage = Nothing
+            Stream_dt0c.Close()
         Else
             ReDim FileTmp(LengthFile - 1)
             Stream_dt0c.Seek(Offset_File, SeekOrigin.Begin)
@@ -243,9 +245,10 @@ Partial Public Class Players_2014_Form
 
     Private Sub Lire_Face_Kitserver(Slot As Integer)
 
+        Path_Faces = Nothing
         If Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             ' When several files match "*_<Slot>.bin", the last one enumerated wins. When none
-            ' match, Path_Faces keeps whatever value it already had.
+            ' match, Path_Faces stays empty.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 Path_Kitserver_Graphics_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Faces = foundFile
