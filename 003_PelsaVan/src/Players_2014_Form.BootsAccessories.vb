@@ -109,8 +109,7 @@ Partial Public Class Players_2014_Form
 
                     If ExistFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png") = True Then
 
-                        ' Image.FromFile keeps the PNG file open until the image is disposed.
-                        PictureBoxBoots.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png")
+                        Definir_Fond_Boots(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png")
 
                     Else
                         PictureBoxBoots.BackgroundImage = Nothing
@@ -137,7 +136,7 @@ Partial Public Class Players_2014_Form
 
                 If ExistFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png") = True Then
 
-                    PictureBoxBoots.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png")
+                    Definir_Fond_Boots(Application.StartupPath & "\Ressources\Boots\edit_spike_" & ID_WEAR & ".png")
 
                 Else
                     PictureBoxBoots.BackgroundImage = My.Resources.Default_Boots
@@ -145,6 +144,14 @@ Partial Public Class Players_2014_Form
 
         End Select
 
+    End Sub
+
+    Private Sub Definir_Fond_Boots(ByVal Chemin As String)
+        Dim Ancienne As Image = PictureBoxBoots.BackgroundImage
+        Using Fichier As Image = Image.FromFile(Chemin)
+            PictureBoxBoots.BackgroundImage = New Bitmap(Fichier)
+        End Using
+        If Ancienne IsNot Nothing AndAlso Ancienne IsNot My.Resources.Default_Boots Then Ancienne.Dispose()
     End Sub
 
     Public Sub Lire_Boots_Preview_DB(ByVal Slot As Integer, ByVal Index_Image As Integer)
@@ -164,6 +171,7 @@ Partial Public Class Players_2014_Form
         If Current_Size = 0 Then ' Slot vide
             Stream_dt0c.Close()
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
@@ -190,6 +198,7 @@ Partial Public Class Players_2014_Form
         ' empty array.
         If FileSize_Boots_Image = 0 Then
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
@@ -245,6 +254,7 @@ Partial Public Class Players_2014_Form
         If Current_Size = 0 Then ' Slot vide
             Stream_dt0f.Close()
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
@@ -268,6 +278,7 @@ Partial Public Class Players_2014_Form
 
         If FileSize_Boots_Image = 0 Then
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
