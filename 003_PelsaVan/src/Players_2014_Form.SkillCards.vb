@@ -360,7 +360,7 @@ Partial Public Class Players_2014_Form
     Private Sub ExportPlayerAsplayer14FileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportPlayerAsplayer14FileToolStripMenuItem.Click
 
         Dim FilterIndex As Integer = ToolStripComboBox1.SelectedIndex
-        Dim PlayerIndex As Integer
+        Dim PlayerIndex As Integer = -1
 
         Dim SelecIndex As Integer = ToolStripComboSelec.SelectedIndex
         Dim PlayerNameIndex As Integer = ToolStripListPlayer.SelectedIndex
@@ -374,7 +374,7 @@ Partial Public Class Players_2014_Form
         Select Case FilterIndex
 
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
-                ' With no row selected, PlayerIndex keeps its default of 0 and Name_Player stays
+                ' With no row selected, PlayerIndex keeps its default of -1 and Name_Player stays
                 ' empty.
                 If PlayerNameIndex >= 0 Then
                     PlayerIndex = vue_triee.Item(PlayerNameIndex)("Index")
@@ -411,6 +411,10 @@ Partial Public Class Players_2014_Form
                 End If
 
         End Select
+
+        If PlayerIndex < 0 Then
+            Exit Sub
+        End If
 
         Dim saveFileDialog1 As New SaveFileDialog()
 
@@ -451,7 +455,7 @@ Partial Public Class Players_2014_Form
 
 
         Dim FilterIndex As Integer = ToolStripComboBox1.SelectedIndex
-        Dim PlayerIndex As Integer
+        Dim PlayerIndex As Integer = -1
 
         Dim SelecIndex As Integer = ToolStripComboSelec.SelectedIndex
         Dim PlayerNameIndex As Integer = ToolStripListPlayer.SelectedIndex
@@ -499,14 +503,23 @@ Partial Public Class Players_2014_Form
 
         End Select
 
+        If PlayerIndex < 0 Then
+            Exit Sub
+        End If
+
         ' The whole file is read into memory before anything is copied, so a missing or locked
         ' file throws before the record is touched.
         Dim Import_bytes() As Byte = System.IO.File.ReadAllBytes(Import_file)
 
+        If Import_bytes.Length < Parametres_2014.Data_Players_Lenght_2014 Then
+            MessageBox.Show("Invalid file !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
         ' Only bytes 4 up to the record length are copied, so the slot's first 4 bytes keep their
         ' current value whatever the file holds. For example, with a record length of 100 and
         ' PlayerIndex 3, file bytes 4..99 land at 304..399 and bytes 300..303 stay unchanged. A
-        ' file shorter than one record makes BlockCopy throw, and bytes past one record are
+        ' file shorter than one record is refused above, and bytes past one record are
         ' ignored.
         System.Buffer.BlockCopy(Import_bytes, 4, Parametres_2014.Players_Data_OF2014, 4 + Parametres_2014.Data_Players_Lenght_2014 * PlayerIndex, Parametres_2014.Data_Players_Lenght_2014 - 4)
 
