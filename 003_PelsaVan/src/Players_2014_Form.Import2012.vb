@@ -16,7 +16,7 @@ Partial Public Class Players_2014_Form
         ' The selections are read before the dialog opens, so the import goes to the player chosen
         ' when the menu was clicked.
         Dim leIndex_player_list_combobox As Integer = ToolStripComboBox1.SelectedIndex
-        Dim index_dbb As Integer
+        Dim index_dbb As Integer = -1
         Dim leIndex_ComboSelec As Integer = ToolStripComboSelec.SelectedIndex
 
         Dim leIndex_player As Integer = ToolStripListPlayer.SelectedIndex
@@ -60,6 +60,10 @@ Partial Public Class Players_2014_Form
                     index_dbb = tableSearch.Rows(leIndex_player).Item("Index")
                 End If
         End Select
+
+        If index_dbb < 0 Then
+            Exit Sub
+        End If
 
         ' Open the file to read from.
         Dim byte_data_file() As Byte = System.IO.File.ReadAllBytes(filePath)
