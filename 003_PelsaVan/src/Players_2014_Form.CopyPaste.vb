@@ -98,10 +98,12 @@ Partial Public Class Players_2014_Form
         End Select
         ' Only the index is stored, not the data. A paste copies whatever the source row holds at
         ' paste time, including edits made after the copy.
-        Index_Copy_Player = Playerindex
-        Player_Copy = True
-        ' Paste is enabled only once a source index has been stored.
-        PastePlayerToolStripMenuItem.Enabled = True
+        If player >= 0 Then
+            Index_Copy_Player = Playerindex
+            Player_Copy = True
+            ' Paste is enabled only once a source index has been stored.
+            PastePlayerToolStripMenuItem.Enabled = True
+        End If
     End Sub
     Private Sub PastePlayerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PastePlayerToolStripMenuItem.Click
         If Player_Copy = True Then
@@ -135,13 +137,15 @@ Partial Public Class Players_2014_Form
             End Select
             ' The destination comes first and the source second. Pasting a player onto itself
             ' leaves the row unchanged.
-            Copy_Player(Playerindex, Index_Copy_Player)
-            ' The list is refreshed so that pasted names and values show up.
-            AfficherListPlayer()
-            MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            ' This restores the list position saved before the refresh. It is a position, not a
-            ' player index.
-            ToolStripListPlayer.SelectedIndex = player
+            If player >= 0 Then
+                Copy_Player(Playerindex, Index_Copy_Player)
+                ' The list is refreshed so that pasted names and values show up.
+                AfficherListPlayer()
+                MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' This restores the list position saved before the refresh. It is a position, not a
+                ' player index.
+                ToolStripListPlayer.SelectedIndex = player
+            End If
         Else
             MessageBox.Show("No player datas selected to copy !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
