@@ -68,7 +68,7 @@ Partial Public Class Players_2014_Form
     End Sub
 
     Private Sub SearchOnPSDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchOnPSDToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://pesstatsdatabase.com/PSD/Search.php?q=" & TextNom.Text & "&Submit=Search")
+        System.Diagnostics.Process.Start("http://pesstatsdatabase.com/PSD/Search.php?q=" & Uri.EscapeDataString(TextNom.Text) & "&Submit=Search")
     End Sub
 
     Private Sub SearchOnPSDForumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchOnPSDForumToolStripMenuItem.Click
