@@ -15,8 +15,8 @@ Partial Public Class Players_2014_Form
     i = ToolStripListPlayer.SelectedIndex
 
     ' num picks which list the player list is showing, and the "Index" column of the row at
-    ' position i gives the row in Table_Players_2014. When nothing is selected (i < 0) or num
-    ' matches no case, pls keeps its default of 0.
+    ' position i gives the row in Table_Players_2014. When num matches no case, pls keeps its
+    ' default of 0.
     Select Case num
       Case 0, 1, 2, 4, 5, 6, 7, 8, 12
         If i >= 0 Then
@@ -39,10 +39,11 @@ Partial Public Class Players_2014_Form
           pls = tableSearch.Rows(i)("Index")
         End If
     End Select
-    ' Nothing is changed and no message is shown when the clipboard holds no text. A value that
+    ' Nothing is changed and no message is shown when no player is selected (i < 0) or the
+    ' clipboard holds no text. A value that
     ' CInt, CDbl or the lookups cannot handle stops the method part way, after the flags were
     ' cleared and earlier lines were already written.
-    If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
+    If i >= 0 AndAlso Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
       Dim texte As String
       Dim dv3 As New DataView(Main_Form.Table_Nationalites_2014)
       dv3.Sort = "Nationalite_PSD"
@@ -232,7 +233,7 @@ Partial Public Class Players_2014_Form
                 ' The side codes also clear the opposite flag. With foot "Right", a list such as
                 ' "LB, SB" ends with LB false and RB true, so the order of codes within the line
                 ' matters.
-                Select Case foot
+                Select Case If(cote = "Both", cote, foot)
                   Case "Right"
                     Main_Form.Table_Players_2014.Rows(pls)("LB") = "C"
                     Main_Form.Table_Players_2014.Rows(pls)("RB") = "A"
@@ -250,7 +251,7 @@ Partial Public Class Players_2014_Form
               Case "DMF"
                 Main_Form.Table_Players_2014.Rows(pls)("DMF") = "A"
               Case "WB"
-                Select Case foot
+                Select Case If(cote = "Both", cote, foot)
                   Case "Right"
                     Main_Form.Table_Players_2014.Rows(pls)("LMF") = "C"
                     Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
@@ -264,7 +265,7 @@ Partial Public Class Players_2014_Form
               Case "CMF"
                 Main_Form.Table_Players_2014.Rows(pls)("CMF") = "A"
               Case "SMF"
-                Select Case foot
+                Select Case If(cote = "Both", cote, foot)
                   Case "Right"
                     Main_Form.Table_Players_2014.Rows(pls)("LMF") = "C"
                     Main_Form.Table_Players_2014.Rows(pls)("RMF") = "A"
@@ -282,7 +283,7 @@ Partial Public Class Players_2014_Form
               Case "AMF"
                 Main_Form.Table_Players_2014.Rows(pls)("AMF") = "A"
               Case "WF"
-                Select Case foot
+                Select Case If(cote = "Both", cote, foot)
                   Case "Right"
                     Main_Form.Table_Players_2014.Rows(pls)("LWF") = "C"
                     Main_Form.Table_Players_2014.Rows(pls)("RWF") = "A"
@@ -333,7 +334,7 @@ Partial Public Class Players_2014_Form
           ' Weight line works the same way with "kg".
           Dim taille3 = taille2.Replace("cm", "")
           Main_Form.Table_Players_2014.Rows(pls)("Height") = CInt(taille3.trim())
-        ElseIf s.StartsWith("Weight") Then
+        ElseIf s.StartsWith("Weight") AndAlso Not s.StartsWith("Weighted_Pass") Then
           Dim poid() As String = s.Split(":")
           Dim poid2 As String = poid(1).trim()
           Dim poid3 = poid2.Replace("kg", "")
