@@ -8,9 +8,8 @@ Partial Public Class Players_2014_Form
         '////////////////////////////////////////////////
 
         Dim dtw As DataView
-        ' This stays at its default of 0 when no list entry is selected (ligne_select is -1) or
-        ' when Combosaison matches none of the cases below. In both situations the export reads
-        ' row 0 of Table_Players_2014.
+        ' This stays at its default of 0 when Combosaison matches none of the cases below. In that
+        ' situation the export reads row 0 of Table_Players_2014.
         Dim ligne_reelle_selectionne As Integer
         Dim NumeroEquipe As Integer
         Dim T As String
@@ -48,39 +47,31 @@ Partial Public Class Players_2014_Form
         ' the moment of the click.
         Combosaison = Me.ToolStripComboBox1.SelectedIndex
         Comboequipes = Me.ToolStripComboSelec.SelectedIndex
-        ' SelectedIndex is -1 when nothing is selected, which is why every branch below checks
-        ' ligne_select >= 0 before indexing.
+        ' SelectedIndex is -1 when nothing is selected, and nothing is exported then.
         ligne_select = Me.ToolStripListPlayer.SelectedIndex
+        If ligne_select < 0 Then
+            Exit Sub
+        End If
 
         Select Case Combosaison
             ' Modes 0, 1, 2, 4 to 8 and 12 all share the sorted view vue_triee. Only modes 3, 9,
             ' 10 and 11 have their own tables. A new mode must be added to one of these cases, or
             ' the index stays 0.
             Case Is = 0, 1, 2, 4, 5, 6, 7, 8, 12
-                If ligne_select >= 0 Then
-                    ' Each list mode fills the player list from its own source, and that source's
-                    ' "Index" column maps a list position back to a row of Table_Players_2014. For
-                    ' this to pick the right player, the list order must match the row order of
-                    ' vue_triee, the formation table, tableDuplicate, tableDuplicate2 or
-                    ' tableSearch, whichever fits the mode.
-                    ligne_reelle_selectionne = vue_triee(ligne_select)("Index")
-                End If
+                ' Each list mode fills the player list from its own source, and that source's
+                ' "Index" column maps a list position back to a row of Table_Players_2014. For
+                ' this to pick the right player, the list order must match the row order of
+                ' vue_triee, the formation table, tableDuplicate, tableDuplicate2 or
+                ' tableSearch, whichever fits the mode.
+                ligne_reelle_selectionne = vue_triee(ligne_select)("Index")
             Case Is = 3
-                If ligne_select >= 0 Then
-                    ligne_reelle_selectionne = Main_Form.TableFormationListPlayer_2014.Rows(ligne_select)("Index")
-                End If
+                ligne_reelle_selectionne = Main_Form.TableFormationListPlayer_2014.Rows(ligne_select)("Index")
             Case Is = 9
-                If ligne_select >= 0 Then
-                    ligne_reelle_selectionne = tableDuplicate.Rows(ligne_select)("Index")
-                End If
+                ligne_reelle_selectionne = tableDuplicate.Rows(ligne_select)("Index")
             Case Is = 10
-                If ligne_select >= 0 Then
-                    ligne_reelle_selectionne = tableDuplicate2.Rows(ligne_select)("Index")
-                End If
+                ligne_reelle_selectionne = tableDuplicate2.Rows(ligne_select)("Index")
             Case Is = 11
-                If ligne_select >= 0 Then
-                    ligne_reelle_selectionne = tableSearch.Rows(ligne_select)("Index")
-                End If
+                ligne_reelle_selectionne = tableSearch.Rows(ligne_select)("Index")
         End Select
 
         ' Team holds the team's Order_Base, looked up in Table_Teams_2014.
@@ -1068,7 +1059,7 @@ Partial Public Class Players_2014_Form
 
         ' The motion style values are copied as stored, with no colour and no mapping. An empty
         ' column gives a label with nothing after it.
-        TP40 = TP40 & vbNewLine & "[b][u][i]MOTION STYLE:[/b][/u][/i]" & vbNewLine
+        TP40 = TP40 & vbNewLine & "[b][u][i]MOTION STYLE:[/i][/u][/b]" & vbNewLine
         ' Each motion style line ends with vbNewLine, so the export ends with a line break after
         ' the penalty style.
         TP40 = TP40 & "Dribble Style: " & Main_Form.Table_Players_2014.Rows(ligne_reelle_selectionne)("MouvDribble") & vbNewLine
