@@ -53,6 +53,7 @@ Partial Public Class Players_2014_Form
                     fs = New StreamWriter(sf.FileName, False, System.Text.Encoding.Default)
             End Select
 
+            Try
             fs.Write("ID")
             fs.Write(CsvSeparator)
             fs.Write("Name")
@@ -253,7 +254,11 @@ Partial Public Class Players_2014_Form
                 ' the result is used to index dv_Nation itself. The position is -1 when no
                 ' nationality has this ID.
                 Index_Nation = dv_Nation.Find(NationID)
-                fs.Write(dv_Nation(Index_Nation)("Name_English").ToString)
+                If Index_Nation >= 0 Then
+                    fs.Write(dv_Nation(Index_Nation)("Name_English").ToString)
+                Else
+                    fs.Write("")
+                End If
                 fs.Write(CsvSeparator)
 
                 fs.Write(dv_player(j)("Stronger_Foot"))
@@ -523,9 +528,12 @@ Partial Public Class Players_2014_Form
                 Main_Form.ToolStripProgressBar1.PerformStep()
             Next
 
+            Finally
+
             ' Close flushes the writer's buffer to disk. Without it, the last rows could be
             ' missing from the file.
             fs.Close()
+            End Try
             MessageBox.Show(Path.GetFileName(sf.FileName) + " have been exported and saved here :" + vbNewLine + vbNewLine + sf.FileName, "PEES CSV Export Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' This status text is set only after the file has been closed and the message has been
             ' dismissed.
