@@ -85,6 +85,10 @@ Partial Public Class Players_2014_Form
             ' The loop runs Rows.Count + 1 times because the first pass reads the header line.
             ' Line i fills row i - 1, so with 3 rows, i = 0 is the header and i = 1 to 3 fill rows
             ' 0 to 2.
+            ' A copy of the rows is kept so that a line that cannot be read leaves the table as it was.
+            Dim Backup_Players As DataTable = Main_Form.Table_Players_2014.Copy()
+
+            Try
             For i = 0 To Main_Form.Table_Players_2014.Rows.Count
                 ' The maximum is the number of rows. There is one step per line read, header
                 ' included.
@@ -114,11 +118,13 @@ Partial Public Class Players_2014_Form
                     View_nationalities.Sort = "Name_English"
 
                     ' The nationality is stored by ID, matched from its English name. Find returns
-                    ' -1 when no nationality has that name.
+                    ' -1 when no nationality has that name, and the current nationality is then kept.
                     intRow = View_nationalities.Find(strcolumn(4))
 
-                    If intRow >= 0 Then intnationality = CInt(View_nationalities(intRow).Item("ID").ToString())
-                    Main_Form.Table_Players_2014.Rows(i - 1).Item("Nationality") = intnationality
+                    If intRow >= 0 Then
+                        intnationality = CInt(View_nationalities(intRow).Item("ID").ToString())
+                        Main_Form.Table_Players_2014.Rows(i - 1).Item("Nationality") = intnationality
+                    End If
                     '--------------------------------------------     
 
                     Main_Form.Table_Players_2014.Rows(i - 1).Item("Stronger_Foot") = strcolumn(5)
@@ -206,6 +212,15 @@ Partial Public Class Players_2014_Form
                 Main_Form.ToolStripProgressBar1.PerformStep()
 
             Next
+            Catch ex As Exception
+                For r = 0 To Backup_Players.Rows.Count - 1
+                    Main_Form.Table_Players_2014.Rows(r).ItemArray = Backup_Players.Rows(r).ItemArray
+                Next
+                Readcsv.Close()
+                MessageBox.Show("The CSV file could not be imported : " & ex.Message, "PEES Import Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                AfficherListPlayer()
+                Exit Sub
+            End Try
 
             Readcsv.Close()
 
@@ -216,6 +231,7 @@ Partial Public Class Players_2014_Form
 
             ' Nothing has been written to the table at this point. The player list below is
             ' refreshed in both cases.
+            Readcsv.Close()
             MessageBox.Show("There are too much players in your CSV file !", "PEES Import Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
