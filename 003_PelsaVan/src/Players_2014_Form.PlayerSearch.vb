@@ -135,7 +135,7 @@ Partial Public Class Players_2014_Form
         End If
 
 
-        ToolStripStatusLabel1.Text = Main_Form.Table_Players_2014.Rows(SI).Item("Name") & " Appearance save !"
+        If Not LI < 0 Then ToolStripStatusLabel1.Text = Main_Form.Table_Players_2014.Rows(SI).Item("Name") & " Appearance save !"
 
     End Sub
 
@@ -490,7 +490,7 @@ Partial Public Class Players_2014_Form
                             ' The loop does not stop at the first hit. If several rows share the
                             ' ID, the last one decides the selection.
                             If nom_joueur = recherche Then
-                                ToolStripListPlayer.SelectedIndex = index
+                                ToolStripListPlayer.SelectedIndex = i
                                 isFound = True
                             End If
                         Next
@@ -518,8 +518,8 @@ Partial Public Class Players_2014_Form
                             ' The comparison is on text, so "7" finds Index 7 but "07" or " 7"
                             ' does not.
                             If nom_joueur = recherche Then
-                                ' The matched Index value is used directly as the list position.
-                                ToolStripListPlayer.SelectedIndex = CInt(nom_joueur)
+                                ' The matched row's position in vue_triee is used as the list position.
+                                ToolStripListPlayer.SelectedIndex = i
                                 isFound = True
                             End If
                         Next
