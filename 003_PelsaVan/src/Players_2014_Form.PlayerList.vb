@@ -273,7 +273,9 @@ Partial Public Class Players_2014_Form
 
 
         'On restaure l'index pris au début 
-        ToolStripListPlayer.SelectedIndex = IndexListPlayer
+        If IndexListPlayer < ToolStripListPlayer.Items.Count Then
+            ToolStripListPlayer.SelectedIndex = IndexListPlayer
+        End If
         ' The counters are refreshed after every rebuild, because edits may have changed Team,
         ' SelNat or ID values since they were last shown.
         AfficherFreePlayer()
