@@ -114,13 +114,15 @@ Partial Public Class Players_2014_Form
                 ' DataView.Find searches the Sort column, so Sort has to be "ID" before each Find.
                 dvColor.Sort = "ID"
                 Index = dvColor.Find(Main_Form.TableFormationListPlayer_2014.Rows(x).Item("IDJoueur"))
-                ' Find returns -1 when no player has this ID. Such a row keeps whatever "Index" it
-                ' held before, possibly from the previously loaded team.
+                ' Find returns -1 when no player has this ID. Such a row gets "Index" 0, the value
+                ' Remplir_Tables_Formations starts every row with.
                 If Index >= 0 Then
                     ' The value is stored as text, so a later reader of "Index" gets a String, not
                     ' a number.
                     Dim Cou As String = dvColor(Index).Item("Index").ToString
                     Main_Form.TableFormationListPlayer_2014.Rows(x).Item("Index") = Cou
+                Else
+                    Main_Form.TableFormationListPlayer_2014.Rows(x).Item("Index") = 0
                 End If
             Next
         End If
