@@ -169,7 +169,9 @@ Partial Public Class Teams_2014_Form
                         ComboBox_dt0f_LOC.Text = "N/A"
 
                         ' Image.FromFile throws if the file at Path_Kit_Base cannot be opened.
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
                         Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
 
@@ -372,7 +374,9 @@ Partial Public Class Teams_2014_Form
 
                         ComboBox_dt0f_LOC.Text = "N/A"
 
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
                         Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
 
