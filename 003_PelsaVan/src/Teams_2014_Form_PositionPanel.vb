@@ -533,7 +533,7 @@ Partial Public Class Teams_2014_Form
 
         'Labels + position
         Try
-            ' From here on, any failure is caught below and the method ends quietly. This covers a
+            ' From here on, any failure is caught below, shown in a message, and the method ends. This covers a
             ' missing row, a missing column, or a value that will not convert to text or Integer.
             ' Labels updated before the failing line keep their new values, and the rest keep the
             ' previous team's values. The EDIT_MODE value decides where numbers and names are read
@@ -746,7 +746,7 @@ Partial Public Class Teams_2014_Form
             LabelControl_P11.Location = New Point(X11, Y11)
             LabelP11.Location = New Point(X11 - 15, Y11 + 22)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
