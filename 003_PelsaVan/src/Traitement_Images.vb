@@ -418,6 +418,7 @@ Partial Module Traitement_Images
                 FreeImage.FlipVertical(fib)
 
                 FreeImage.SaveToStream(fib, IHDR_Image_PNG, FREE_IMAGE_FORMAT.FIF_PNG, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
+                FreeImage.Unload(fib)
 #End Region
 
 #Region "255"
@@ -440,6 +441,7 @@ Partial Module Traitement_Images
 
                 fib = FreeImage.LoadFromStream(New_Image_BMP, FREE_IMAGE_LOAD_FLAGS.DEFAULT, FREE_IMAGE_FORMAT.FIF_DDS)
                 FreeImage.SaveToStream(fib, IHDR_Image_PNG, FREE_IMAGE_FORMAT.FIF_PNG, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
+                FreeImage.Unload(fib)
 #End Region
 
         End Select
@@ -682,6 +684,7 @@ Partial Module Traitement_Images
 
                 fib = FreeImage.LoadFromStream(New_Image_BMP, FREE_IMAGE_LOAD_FLAGS.DEFAULT, FREE_IMAGE_FORMAT.FIF_DDS)
                 FreeImage.SaveToStream(fib, IHDR_Image_PNG, FREE_IMAGE_FORMAT.FIF_PNG, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
+                FreeImage.Unload(fib)
 
                 PNG = GetStreamAsByteArray(IHDR_Image_PNG)
 #End Region
@@ -716,6 +719,7 @@ Partial Module Traitement_Images
         Dim Pic_Height As Integer = BitConverter.ToInt16(source, Source_Header_Length + 10)
 
         New_Bitmap = FreeImageBitmap.FromFile(filename)
+        Try
         Dim Height As Integer = New_Bitmap.Height
         Dim Width As Integer = New_Bitmap.Width
         Dim ColorDepth As Integer = New_Bitmap.ColorDepth
@@ -742,6 +746,9 @@ Partial Module Traitement_Images
         New_Bitmap.Save(Stream_Source, FREE_IMAGE_FORMAT.FIF_PNG, FREE_IMAGE_SAVE_FLAGS.DEFAULT)
 
         Return Stream_Source
+        Finally
+            New_Bitmap.Dispose()
+        End Try
 
     End Function
     Public Function Encode_Image(ByVal source() As Byte, ByVal New_Stream As IO.Stream, ByVal New_Image As FreeImageAPI.FreeImageBitmap) As Byte()
@@ -769,11 +776,11 @@ Partial Module Traitement_Images
                 Dim BR3(0 To 1) As Byte
                 Dim BR2(0 To 1) As Byte
                 Dim alpha3(0 To 1) As Byte
-                For i2 = 0 To 255
+                For i2 = 0 To paletteFreeImage.Length \ 4 - 1
                     'Get the color from the paletteFreeImage
                     Dim B2 As Integer = paletteFreeImage.GetValue(0 + (i2 * 4))
                     Dim R2 As Integer = paletteFreeImage.GetValue(2 + (i2 * 4))
-                    Dim alpha_value As Integer = transparencyTable(i2)
+                    Dim alpha_value As Integer = If(transparencyTable IsNot Nothing AndAlso i2 < transparencyTable.Length, transparencyTable(i2), 255)
                     BR3 = BitConverter.GetBytes(B2)
                     BR2 = BitConverter.GetBytes(R2)
                     alpha3 = BitConverter.GetBytes(alpha_value)
@@ -791,7 +798,10 @@ Partial Module Traitement_Images
                 New_Image.Save(New_Image_Copy1, FREE_IMAGE_FORMAT.FIF_BMP, FREE_IMAGE_SAVE_FLAGS.DEFAULT)
                 Dim DataBin_to_write As Byte() = StreamToByteArray(New_Image_Copy1)
                 Dim Palette_HeaderLength_inNewStreamImage As Integer = BitConverter.ToInt16(DataBin_to_write, 10)
-                Buffer.BlockCopy(DataBin_to_write, Palette_HeaderLength_inNewStreamImage, source, PallletOffset, zDataBinLength)
+                Dim Row_Stride As Integer = (pic_width + 3) And Not 3
+                For row As Integer = 0 To pic_height - 1
+                    Buffer.BlockCopy(DataBin_to_write, Palette_HeaderLength_inNewStreamImage + row * Row_Stride, source, PallletOffset + row * pic_width, pic_width)
+                Next
 
 #End Region
 
@@ -857,6 +867,7 @@ Partial Module Traitement_Images
         Dim G As Graphics
         G = Graphics.FromImage(ReturnImage)
         G.DrawImage(Image, Location)
+        G.Dispose()
         Return ReturnImage
     End Function
     Private Function SetPictureAtPoint(ByVal Image As Image, ByVal Location As Point) As Image
@@ -865,6 +876,7 @@ Partial Module Traitement_Images
         Dim G As Graphics
         G = Graphics.FromImage(ReturnImage)
         G.DrawImage(Image, Location)
+        G.Dispose()
         Return ReturnImage
     End Function
 
