@@ -218,7 +218,7 @@ Partial Public Class Transfers_2014_Form
                 Select Case IND_C
 
                     Case 0
-                        Tri_Teams_2_OF2_2011(0, Parametres_2013.NB_Max_Teams_OF_2013 - 1)
+                        Tri_Teams_2_OF2_2011(0, Parametres_2011.NB_Max_Teams_OF_2011 - 1)
                         ComboLST2.SelectedIndex = 0
                     Case 1
                         Tri_Teams_2_OF2_2011(0, 33)
