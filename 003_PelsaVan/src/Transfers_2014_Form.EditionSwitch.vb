@@ -108,6 +108,7 @@ Partial Public Class Transfers_2014_Form
     Private Sub EditPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditPlayerToolStripMenuItem.Click
 
         ' At least one player must be selected in ListView1.
+        If ListView1.SelectedIndices.Count = 0 Then Exit Sub
         Parametres_Generaux.Selected_Player_From_ListFormation = ListView1.SelectedIndices(0)
         Parametres_Generaux.Selected_Team_From_ListFormation = vue_triee_Teams_1.Item(ComboLST1.SelectedIndex).Item("Order_Base")
 
