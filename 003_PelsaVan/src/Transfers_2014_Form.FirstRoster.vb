@@ -2,6 +2,10 @@ Imports PelsaVan.ModuleBase
 Partial Public Class Transfers_2014_Form
     Inherits System.Windows.Forms.Form
 
+    ' Fonts shared by every item of ListView1, created once and released with the form.
+    Private Font_List1_Bold As System.Drawing.Font
+    Private Font_List1_Regular As System.Drawing.Font
+
     'Manage list of players team football to edit
     Public Sub AfficherListTeam1()
         Dim View_Nationalites_2014 As New DataView(Main_Form.Table_Nationalites_2014)
@@ -12,6 +16,8 @@ Partial Public Class Transfers_2014_Form
         Dim Color_Position_Background As Color = Color.Empty
 
         ListView1.Items.Clear()
+        If Font_List1_Bold Is Nothing Then Font_List1_Bold = New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold)
+        If Font_List1_Regular Is Nothing Then Font_List1_Regular = New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular)
 
 
 
@@ -60,24 +66,24 @@ Partial Public Class Transfers_2014_Form
                 Player.ImageIndex = View_Nationalites_2014.Item(index_nat)("Index").ToString
                 'Add item that cannot be subitem ( to keep the icon) in the list that can be drawned by subitem because the drawn color now and not beh color selected before
                 If i >= 0 And i < 11 Then
-                    Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Registered_Position"), Color_Position_Text, Color.Black, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold))
+                    Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Registered_Position"), Color_Position_Text, Color.Black, Font_List1_Bold)
                 Else
-                    Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Registered_Position"), Color_Position_Text, Color.Gray, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold))
+                    Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Registered_Position"), Color_Position_Text, Color.Gray, Font_List1_Bold)
                 End If
 
                 ' Cases 11 To 23 and Case Else give the same output; only slots 0 to 10 are drawn
                 ' bold.
                 Select Case i
                     Case 0 To 10
-                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold))
-                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold))
+                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, Font_List1_Bold)
+                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, Font_List1_Bold)
                     Case 11 To 23
-                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular))
-                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular))
+                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, Font_List1_Regular)
+                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, Font_List1_Regular)
 
                     Case Else
-                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular))
-                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular))
+                        Player.SubItems.Add(Main_Form.Table_Players_2014.Rows(index)("Name"), Color.Black, Color.Empty, Font_List1_Regular)
+                        Player.SubItems.Add(Main_Form.TableFormationTmp1_2014.Rows(i)("N°"), Color.Black, Color.Empty, Font_List1_Regular)
 
                 End Select
             Else
@@ -117,6 +123,11 @@ Partial Public Class Transfers_2014_Form
 
         Label190.Text = NbPlayer & " players"
 
+    End Sub
+
+    Private Sub Transfers_2014_Form_List1Fonts_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If Font_List1_Bold IsNot Nothing Then Font_List1_Bold.Dispose()
+        If Font_List1_Regular IsNot Nothing Then Font_List1_Regular.Dispose()
     End Sub
 
     ' When we select player in box football , fill informations in another tab
