@@ -17,6 +17,7 @@ Private Nb_Blocks_un1 As Integer
         ' False overwrites any existing file. The relative name is resolved against the current
         ' working directory.
         Dim DataBootsStream As New StreamWriter("PES2014_Boots.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Boots = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_win_dat\common\etc\pesdb\Boots.bin")
 
         ' The first 16 bytes are a header and are skipped before the zlib stream. A file of
@@ -67,7 +68,9 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBootsStream.Close()
+        Finally
+            DataBootsStream.Close()
+        End Try
 
 
     End Sub
@@ -643,16 +646,19 @@ Private Nb_Blocks_un1 As Integer
             DataStream.Write(Main_Form.Table_Nationalites_2013.Rows(K).Item("Name_Arabic"))
             DataStream.Write(CsvSeparator)
 
-            ' The line break is written only when an ID matches in Table_Nationalites_2012_OF2. A
-            ' country with no match gets no line end, so the next country's ID follows on the same
-            ' line. A duplicate ID writes the PSD pair again.
+            ' The PSD pair is written only when an ID matches in Table_Nationalites_2012_OF2. A
+            ' country with no match gets a bare line end after its names. A duplicate ID writes
+            ' the PSD pair again.
+            Dim Matched As Boolean = False
             For j = 0 To Main_Form.Table_Nationalites_2012_OF2.Rows.Count - 1
                 If Main_Form.Table_Nationalites_2013.Rows(K).Item("ID") = Main_Form.Table_Nationalites_2012_OF2.Rows(j).Item("ID") Then
+                    Matched = True
                     DataStream.Write(Main_Form.Table_Nationalites_2012_OF2.Rows(j).Item("Nationalite_PSD"))
                     DataStream.Write(CsvSeparator)
                     DataStream.WriteLine(Main_Form.Table_Nationalites_2012_OF2.Rows(j).Item("Flag_PSD"))
                 End If
             Next
+            If Not Matched Then DataStream.WriteLine()
 
         Next
 
@@ -1048,6 +1054,7 @@ Private Nb_Blocks_un1 As Integer
             Try
                 ID_2014 = CInt(objectArray_2014.Name)
             Catch ex As Exception
+                Continue For
 
             End Try
             ' Index_2014 is reset for each folder so that a missing ID cannot reuse the previous
@@ -1073,6 +1080,7 @@ Private Nb_Blocks_un1 As Integer
             Try
                 ID_2013 = CInt(objectArray_2014.Name)
             Catch ex As Exception
+                Continue For
 
             End Try
 
