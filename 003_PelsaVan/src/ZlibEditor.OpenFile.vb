@@ -58,8 +58,8 @@ Partial Public Class ZlibEditor
 
     ''' <summary>
     ''' Rebuilds tableOpenIMGFile as a new one-row table for this file and returns the detected
-    ''' type. The source must hold at least 8 bytes, or the WESYS check throws before any other test
-    ''' runs.
+    ''' type. A source shorter than 8 bytes skips the WESYS check and goes on to the other tests
+    ''' instead.
     ''' </summary>
     Public Function Type_File_0(filename As String, source As Byte()) As String
         ' The list and the table are replaced on each call, so they only ever describe the last
@@ -94,7 +94,7 @@ Partial Public Class ZlibEditor
 
         ' Bytes 3 to 7 hold the WESYS tag. Byte 2 = 1 marks a packed file, and byte 1 = 1 marks a
         ' multi-file one. Any other value in either byte falls back to "System File".
-        If _encoder.GetString(source, 3, 5) = "WESYS" Then
+        If source.Length >= 8 AndAlso _encoder.GetString(source, 3, 5) = "WESYS" Then
             Select Case source(2)
                 Case 0
                     Select Case source(1)
@@ -143,7 +143,7 @@ Partial Public Class ZlibEditor
         Else
             ' This is only tested when the WESYS tag is absent, so a WESYS file is never classed
             ' as CSB.
-            If (_encoder.GetString(source, 0, 4) = "@UTF") Then
+            If (source.Length >= 4 AndAlso _encoder.GetString(source, 0, 4) = "@UTF") Then
                 _type = "CSB Multi Audio File"
                 rowOpenIMGFile.Item("Type") = _type
                 _nomfichier = "unnamed_" & i & ".csb"
@@ -151,7 +151,7 @@ Partial Public Class ZlibEditor
             Else
                 ' BitConverter reads in machine byte order. On little-endian Windows this matches
                 ' source(0) = &H78 and source(1) = &H9C.
-                If (BitConverter.ToUInt16(source, 0) = &H9C78) Then
+                If (source.Length >= 2 AndAlso BitConverter.ToUInt16(source, 0) = &H9C78) Then
                     _type = "Zlib High Compressed File"
                     rowOpenIMGFile.Item("Type") = _type
                     _nomfichier = "unnamed_" & i & ".bin"
