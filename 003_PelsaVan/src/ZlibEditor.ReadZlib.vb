@@ -188,6 +188,9 @@ Partial Public Class ZlibEditor
                                         Case Else
                                             'Description trouvée
                                             offsetnextother = BitConverter.ToUInt32(Unz_SubFile_Niveau_0, 16 + (i + 1) * 12)
+                                            If offsetnextother <= offsetother OrElse offsetnextother > Unz_SubFile_Niveau_0.Length Then
+                                                offsetnextother = Unz_SubFile_Niveau_0.Length
+                                            End If
                                             lenghtotherinfo = CInt(offsetnextother - offsetother)
                                             rowOpenIMG2File("LenghtOtherInfo") = lenghtotherinfo
 
@@ -554,7 +557,7 @@ Partial Public Class ZlibEditor
 
 
                                                 Case Else
-                                                    If UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                    If sizefile > 7 AndAlso UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                         Select Case FileTmp(2)
                                                             Case 0
                                                                 type_subfile_Niveau_1 = "Multi Files"
@@ -649,6 +652,9 @@ Partial Public Class ZlibEditor
                                         Case Else
                                             'Description trouvée
                                             offsetnextother = BitConverter.ToUInt32(SubFile_Niveau_0, 32 + (i + 1) * 12) + 16
+                                            If offsetnextother <= offsetother OrElse offsetnextother > SubFile_Niveau_0.Length Then
+                                                offsetnextother = SubFile_Niveau_0.Length
+                                            End If
                                             lenghtotherinfo = CInt(offsetnextother - offsetother)
                                             rowOpenIMG2File("LenghtOtherInfo") = lenghtotherinfo
 
@@ -665,7 +671,7 @@ Partial Public Class ZlibEditor
                                                         inputStream.Seek(offsetfile, SeekOrigin.Begin)
                                                         inputStream.Read(FileTmp, 0, CInt(sizefile))
 
-                                                        If UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                        If sizefile > 7 AndAlso UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                             Select Case FileTmp(2)
                                                                 Case 0
                                                                     otherinfo = UTF_Text.GetString(SubFile_Niveau_0, CInt(offsetother), lenghtotherinfo).Split(ControlChars.NullChar)(0)
@@ -727,6 +733,10 @@ Partial Public Class ZlibEditor
                                                                     type_subfile_Niveau_1 = "Compiled Vertex Shader File"
                                                                     rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                                                     item.ImageIndex = 5
+                                                                Case Else
+                                                                    type_subfile_Niveau_1 = "System File"
+                                                                    rowOpenIMG2File("Type") = type_subfile_Niveau_1
+                                                                    item.ImageIndex = 3
                                                             End Select
 
                                                         End If
@@ -750,6 +760,8 @@ Partial Public Class ZlibEditor
 
                                                 nomfichier2 = otherinfo & ".tex"
                                                 rowOpenIMG2File("Nom") = nomfichier2
+                                                type_subfile_Niveau_1 = "Texture File"
+                                                rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                                 item.ImageIndex = 2
 
                                             End If
@@ -1093,7 +1105,7 @@ Partial Public Class ZlibEditor
 
                         Select Case sizefile
                             Case 0 To 5
-                                type_subfile_Niveau_2 = "System File"
+                                type_subfile_Niveau_1 = "System File"
                                 rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                 otherinfo = "No description"
                                 rowOpenIMG2File("OtherInfo") = otherinfo
@@ -1125,7 +1137,7 @@ Partial Public Class ZlibEditor
                                     item.ImageIndex = 2
 
                                 ElseIf BitConverter.ToUInt32(FileTmp, 0) = &HFF010001UL Then
-                                    type_subfile_Niveau_2 = "3D animation File"
+                                    type_subfile_Niveau_1 = "3D animation File"
                                     rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                     otherinfo = "No description"
                                     rowOpenIMG2File("OtherInfo") = otherinfo
@@ -1135,7 +1147,7 @@ Partial Public Class ZlibEditor
                                     item.ImageIndex = 2
 
                                 Else
-                                    type_subfile_Niveau_2 = "System File"
+                                    type_subfile_Niveau_1 = "System File"
                                     rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                     otherinfo = "No description"
                                     rowOpenIMG2File("OtherInfo") = otherinfo
