@@ -565,7 +565,7 @@ Partial Public Class ZlibEditor
                                                     ' Multi Files. Byte 2 = 1 with byte 1 = 0 means
                                                     ' Packed File, and with byte 1 = 1 means Packed
                                                     ' Multi Files.
-                                                    Select Case UTF8.GetString(FileTmp, 3, 5)
+                                                    Select Case If(BytImg >= 8, UTF8.GetString(FileTmp, 3, 5), "")
                                                         Case "WESYS"
                                                             Select Case FileTmp(2)
                                                                 Case &H0 'Multi Files
@@ -694,12 +694,20 @@ Partial Public Class ZlibEditor
                                                             inputStream.Read(FileTmp, 0, BytImg)
                                                             If (BytImg <= 5) Then
                                                                 ' Exit Select leaves the Select on the container's
-                                                                ' byte 2. A sub-file of 5 bytes or less therefore
-                                                                ' gets no name or type from this branch.
+                                                                ' byte 2. A sub-file of 5 bytes or less is therefore
+                                                                ' listed as System File under its stored name.
+                                                                Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
+                                                                OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                rowOpenIMG3File.Item("OtherInfo") = OtherInfo
+                                                                FileName = OtherInfo
+                                                                rowOpenIMG3File.Item("Nom") = FileName
+                                                                type_subfile_Niveau_2 = "System File"
+                                                                rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
+                                                                SubItem.ImageIndex = 3
                                                                 Exit Select
                                                             End If
 
-                                                            Select Case UTF8.GetString(FileTmp, 3, 5)
+                                                            Select Case If(BytImg >= 8, UTF8.GetString(FileTmp, 3, 5), "")
                                                                 Case "WESYS"
                                                                     Select Case FileTmp(2)
                                                                         Case &H0
@@ -794,6 +802,8 @@ Partial Public Class ZlibEditor
                                                     ' stored name.
                                                     FileName = OtherInfo & ".tex"
                                                     rowOpenIMG3File.Item("Nom") = FileName
+                                                    type_subfile_Niveau_2 = "Texture File"
+                                                    rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
                                                     SubItem.ImageIndex = 2
                                             End Select
 
