@@ -35,8 +35,9 @@ Partial Public Class ZlibEditor
                     SubFile_Niveau_2 = FileTmp
                 Case "Packed File"
                     ' The entry is the whole decompressed level-1 buffer, with no slicing. FileTmp
-                    ' is not refilled in this branch.
+                    ' is set to that same buffer.
                     SubFile_Niveau_2 = Unz_SubFile_Niveau_1
+                    FileTmp = Unz_SubFile_Niveau_1
                 Case Else
                     Dim longueur As Integer
                     Dim offset As Integer
@@ -233,8 +234,9 @@ Partial Public Class ZlibEditor
     Private Sub ExportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExportToolStripMenuItem.Click
         ' The focused list decides what is exported. ListView1 writes the level-1 entry under the
         ' name in Label2; otherwise ListView2's level-2 entry is written under the name in Label8.
-        ' SelectedIndices(0) throws when the list has no selection.
+        ' Nothing is exported when the list has no selection.
         If ListView1.Focused Then
+            If ListView1.SelectedIndices.Count = 0 Then Exit Sub
             sel_bin2 = ListView1.SelectedIndices(0)
             Dim saveFileDialog1 As New SaveFileDialog()
 
@@ -247,6 +249,7 @@ Partial Public Class ZlibEditor
                 My.Computer.FileSystem.WriteAllBytes(saveFileDialog1.FileName, SubFile_Niveau_1, False)
             End If
         Else
+            If ListView2.SelectedIndices.Count = 0 Then Exit Sub
             sel_bin3 = ListView2.SelectedIndices(0)
             Dim saveFileDialog1 As New SaveFileDialog()
 
@@ -332,11 +335,17 @@ Partial Public Class ZlibEditor
 
         saveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveFileDialog1.Title = "Decompress file"
-        saveFileDialog1.FileName = Me.ListView1.Items(sel_bin2).SubItems(0).Text.ToString & ".unz"
+        ' Both lists share this menu: the focused one decides which entry is decompressed.
+        Dim Level_1 As Boolean = ListView1.Focused
+        If Level_1 Then
+            saveFileDialog1.FileName = Me.ListView1.Items(sel_bin2).SubItems(0).Text.ToString & ".unz"
+        Else
+            saveFileDialog1.FileName = Me.ListView2.Items(sel_bin3).SubItems(0).Text.ToString & ".unz"
+        End If
 
         If (saveFileDialog1.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
             Dim _filename As String = saveFileDialog1.FileName
-            My.Computer.FileSystem.WriteAllBytes(saveFileDialog1.FileName, SubFile_Niveau_1, False)
+            My.Computer.FileSystem.WriteAllBytes(saveFileDialog1.FileName, If(Level_1, SubFile_Niveau_1, SubFile_Niveau_2), False)
             mZlib.BeforeDecompress(saveFileDialog1.FileName)
 
             Dim imageNotCompressed As Byte() = IO.File.ReadAllBytes(saveFileDialog1.FileName)
