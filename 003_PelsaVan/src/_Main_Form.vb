@@ -11,13 +11,28 @@ Partial Public Class _Main_Form
     Private Sub TextBox1_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles txtSearch_Kit.TextChanged
         With Me
             If .txtSearch_Kit.Text <> "" Then
-                vueKitsTriee.RowFilter = "TeamNameSearchKits LIKE '%" & txtSearch_Kit.Text.Replace("'", "''") & "%' "
+                vueKitsTriee.RowFilter = "TeamNameSearchKits LIKE '%" & EscapeLikeValue(txtSearch_Kit.Text) & "%' "
                 Me.Grid_Kits.DataSource = vueKitsTriee
             Else
                 Me.Grid_Kits.DataSource = Table_CL_Kits_2013
             End If
         End With
     End Sub
+
+    Private Shared Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder(value.Length)
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 #End Region
 
