@@ -25,9 +25,10 @@ Module mZlib
         ' Passing a level makes ZOutputStream deflate what is written to it. Without a level it
         ' inflates.
         Dim zOut As New zlib.ZOutputStream(outFileStream, -1)
-        Dim fi As New FileStream(inFile, FileMode.Open)
+        Dim fi As FileStream = Nothing
 
         Try
+            fi = New FileStream(inFile, FileMode.Open)
             CopyStream(fi, zOut)
             ' finish writes the remaining deflate data and the trailer. Without it the file is cut
             ' short.
@@ -35,7 +36,7 @@ Module mZlib
         Finally
             zOut.Close()
             outFileStream.Close()
-            fi.Close()
+            If fi IsNot Nothing Then fi.Close()
         End Try
     End Sub
 
