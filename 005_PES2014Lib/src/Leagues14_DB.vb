@@ -65,9 +65,12 @@ Public Class Leagues14_DB
             For i As Integer = League_Name_Offset To League_Name_Offset + League_Name_Lenght - 1
                 LeagueData(i) = AscW(vbNullChar)
             Next
-            ' The UTF-8 form of value must fit in 30 bytes, and characters outside ASCII take two
-            ' to four bytes each. value must not be Nothing.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, LeagueData, League_Name_Offset)
+            ' Only the whole characters whose UTF-8 form fits in 30 bytes are written, and the rest
+            ' is dropped. Characters outside ASCII take two to four bytes each. value must not be
+            ' Nothing.
+            Dim charsUsed, bytesUsed As Integer
+            Dim completed As Boolean
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, LeagueData, League_Name_Offset, League_Name_Lenght, True, charsUsed, bytesUsed, completed)
         End Set
     End Property
     Public Property ID_Logo As Integer
