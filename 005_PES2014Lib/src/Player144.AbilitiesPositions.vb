@@ -476,9 +476,8 @@ Partial Public Class Player144
             Dim temp1 = playerData(LB_Offset) Mod &H40
 
             Dim temp2 = temp1 Mod &H10
-            Dim temp3 = temp2 Mod &H4
-            ' The Mod chain leaves the low two bits, and \ 2 then takes bit 1.
-            Select Case temp3 \ &H2
+            ' The Mod chain leaves the low two bits, which hold the grade.
+            Select Case temp2 Mod &H4
                 Case 0
                     Return "C"
                 Case 1
@@ -493,25 +492,24 @@ Partial Public Class Player144
             Dim temp1 = playerData(LB_Offset) Mod &H40
 
             Dim temp2 = temp1 Mod &H10
-            Dim temp3 = temp2 Mod &H4
-            Dim temp4 = temp3 \ &H2
+            Dim temp4 = temp2 Mod &H4
 
             If value = "C" And temp4 = 0 Then
                 playerData(LB_Offset) = playerData(LB_Offset)
             ElseIf value = "C" And temp4 = 1 Then
-                playerData(LB_Offset) += 1
-            ElseIf value = "C" And temp4 = 2 Then
-                playerData(LB_Offset) += 2
-            ElseIf value = "B" And temp4 = 0 Then
                 playerData(LB_Offset) -= 1
+            ElseIf value = "C" And temp4 = 2 Then
+                playerData(LB_Offset) -= 2
+            ElseIf value = "B" And temp4 = 0 Then
+                playerData(LB_Offset) += 1
             ElseIf value = "B" And temp4 = 1 Then
                 playerData(LB_Offset) = playerData(LB_Offset)
             ElseIf value = "B" And temp4 = 2 Then
-                playerData(LB_Offset) += 1
-            ElseIf value = "A" And temp4 = 0 Then
-                playerData(LB_Offset) -= 2
-            ElseIf value = "A" And temp4 = 1 Then
                 playerData(LB_Offset) -= 1
+            ElseIf value = "A" And temp4 = 0 Then
+                playerData(LB_Offset) += 2
+            ElseIf value = "A" And temp4 = 1 Then
+                playerData(LB_Offset) += 1
             ElseIf value = "A" And temp4 = 2 Then
                 playerData(LB_Offset) = playerData(LB_Offset)
             End If
@@ -566,9 +564,8 @@ Partial Public Class Player144
             Dim temp1 = playerData(CMF_Offset) Mod &H40
 
             Dim temp2 = temp1 Mod &H10
-            Dim temp3 = temp2 Mod &H4
-            ' Same reading as LB, using bit 1 of the byte.
-            Select Case temp3 \ &H2
+            ' Same reading as LB, using the low two bits of the byte.
+            Select Case temp2 Mod &H4
                 Case 0
                     Return "C"
                 Case 1
@@ -583,25 +580,24 @@ Partial Public Class Player144
             Dim temp1 = playerData(CMF_Offset) Mod &H40
 
             Dim temp2 = temp1 Mod &H10
-            Dim temp3 = temp2 Mod &H4
-            Dim temp4 = temp3 \ &H2
+            Dim temp4 = temp2 Mod &H4
 
             If value = "C" And temp4 = 0 Then
                 playerData(CMF_Offset) = playerData(CMF_Offset)
             ElseIf value = "C" And temp4 = 1 Then
-                playerData(CMF_Offset) += 1
-            ElseIf value = "C" And temp4 = 2 Then
-                playerData(CMF_Offset) += 2
-            ElseIf value = "B" And temp4 = 0 Then
                 playerData(CMF_Offset) -= 1
+            ElseIf value = "C" And temp4 = 2 Then
+                playerData(CMF_Offset) -= 2
+            ElseIf value = "B" And temp4 = 0 Then
+                playerData(CMF_Offset) += 1
             ElseIf value = "B" And temp4 = 1 Then
                 playerData(CMF_Offset) = playerData(CMF_Offset)
             ElseIf value = "B" And temp4 = 2 Then
-                playerData(CMF_Offset) += 1
-            ElseIf value = "A" And temp4 = 0 Then
-                playerData(CMF_Offset) -= 2
-            ElseIf value = "A" And temp4 = 1 Then
                 playerData(CMF_Offset) -= 1
+            ElseIf value = "A" And temp4 = 0 Then
+                playerData(CMF_Offset) += 2
+            ElseIf value = "A" And temp4 = 1 Then
+                playerData(CMF_Offset) += 1
             ElseIf value = "A" And temp4 = 2 Then
                 playerData(CMF_Offset) = playerData(CMF_Offset)
             End If
