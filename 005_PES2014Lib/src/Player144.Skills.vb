@@ -693,10 +693,10 @@ Partial Public Class Player144
 
     Public Property S18_CR7 As Boolean
         Get
-            Return (playerData(S09_Offset) \ 64) > 0
+            Return ((playerData(S09_Offset) Mod 128) \ 64) > 0
         End Get
         Set(value As Boolean)
-            Dim Status As Integer = playerData(S09_Offset) \ 64
+            Dim Status As Integer = (playerData(S09_Offset) Mod 128) \ 64
             If value = True And Status < 1 Then
                 playerData(S09_Offset) += 64
             ElseIf value = False And Status > 0 Then
