@@ -206,7 +206,7 @@ Partial Public Class Player144
 
             tmp1 = playerData(Drop_Kick_Style_Offset) Mod 64
             tmp2 = tmp1 Mod 4
-            Return tmp1 + 1
+            Return tmp2 + 1
         End Get
         Set(value As Integer)
             Dim tmp1 As Integer
@@ -361,8 +361,8 @@ Partial Public Class Player144
                         playerData(Edited_Mode3_Offset) -= 64
                     End If
 
-                ' Both branches set bit 6 and leave Edited_Mode3_Offset alone. Special takes
-                ' effect over a Build mark only because the getter tests Special first.
+                ' Both branches set bit 6, and the second also clears the Build mark in
+                ' Edited_Mode3_Offset.
                 Case "Special"
                     '0, 0
                     '0, 1 enable
@@ -371,6 +371,7 @@ Partial Public Class Player144
                         playerData(Hair_Mode_Offset) += 64
                     ElseIf (tmp1 = 0) And (tmp2 > 0) Then
                         playerData(Hair_Mode_Offset) += 64
+                        playerData(Edited_Mode3_Offset) -= 64
                     End If
 
                 Case "Build"
@@ -381,6 +382,7 @@ Partial Public Class Player144
                         'Visage 0, invisible 1
                     ElseIf (tmp1 = 1) Then
                         playerData(Hair_Mode_Offset) -= 64
+                        If tmp2 = 0 Then playerData(Edited_Mode3_Offset) += 64
                     End If
 
 
@@ -1142,7 +1144,7 @@ Partial Public Class Player144
             Return playerData(Height_Offset) + 132
         End Get
         Set(value As Integer)
-            playerData(Height_Offset) = playerData(Height_Offset) + value - 132
+            playerData(Height_Offset) = value - 132
         End Set
     End Property
 
@@ -1152,7 +1154,7 @@ Partial Public Class Player144
             Return playerData(Weight_Offset) + 30
         End Get
         Set(value As Integer)
-            playerData(Weight_Offset) = playerData(Weight_Offset) + value - 30
+            playerData(Weight_Offset) = value - 30
         End Set
     End Property
 
