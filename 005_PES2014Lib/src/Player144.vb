@@ -10,7 +10,7 @@ Partial Public Class Player144
     Dim Fake_ID_Offset As Integer = &H2
 
     Dim Player_Japanese_Name_Offset As Integer = &H4
-    Dim Player_Japanese_Name_Lenght As Integer = &H2E
+    Dim Player_Japanese_Name_Lenght As Integer = &H2A
 
     Dim Player_Name_Offset As Integer = &H2E '46
     Dim Player_Name_Lenght As Integer = &H2E '46
@@ -791,8 +791,8 @@ Partial Public Class Player144
         Set(value As Integer)
 
             Dim s1 As Integer
-            s1 = playerData(Defence_Resistance_Offset) Mod 128
-            ' Only bit 7 of the byte is kept, and value - 1 becomes the whole low 7 bits.
+            s1 = playerData(Defence_Resistance_Offset) Mod 4
+            ' Bits 2 to 7 of the byte are kept, and value - 1 becomes the low 2 bits.
             playerData(Defence_Resistance_Offset) = playerData(Defence_Resistance_Offset) - (s1 * 1) + ((value - 1) * 1)
         End Set
 
