@@ -25,6 +25,17 @@ Public NotInheritable Class PlayerNameClass
         _Mode = EditingMode
     End Sub
 
+    Private Shared Function FitUtf8(ByVal value As String, ByVal maxBytes As Integer) As Byte()
+        Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+        If bytes.Length <= maxBytes Then Return bytes
+        Dim n As Integer = maxBytes
+        While n > 0 AndAlso (bytes(n) And &HC0) = &H80
+            n -= 1
+        End While
+        Array.Resize(bytes, n)
+        Return bytes
+    End Function
+
     Public Property PlayerID As UInt32
         Get
             Select Case _Mode
@@ -37,13 +48,15 @@ Public NotInheritable Class PlayerNameClass
                     Dim idBytes as Byte() = new Byte(3){}
                     Buffer.BlockCopy(playerData, Player_ID_Offset, idBytes, 0, 4)
                     Array.Reverse(idBytes)
-                    Return CUInt(BitConverter.ToInt32(idBytes,0))
+                    Return BitConverter.ToUInt32(idBytes, 0)
                 Case Else
 
             End Select
         End Get
         Set(value As UInt32)
-            Buffer.BlockCopy(BitConverter.GetBytes(value), 0, playerData, Player_ID_Offset, 4)
+            Dim idBytes As Byte() = BitConverter.GetBytes(value)
+            If _Mode = "XBOX" OrElse _Mode = "PS3" Then Array.Reverse(idBytes)
+            Buffer.BlockCopy(idBytes, 0, playerData, Player_ID_Offset, 4)
         End Set
     End Property
 
@@ -62,7 +75,10 @@ Public NotInheritable Class PlayerNameClass
     Public ReadOnly Property PlayerType As String
         Get
             Dim out As String = ""
-            Dim PID As Integer = BitConverter.ToInt32(playerData, Player_ID_Offset)
+            Dim pidBytes As Byte() = New Byte(3) {}
+            Buffer.BlockCopy(playerData, Player_ID_Offset, pidBytes, 0, 4)
+            If _Mode = "XBOX" OrElse _Mode = "PS3" Then Array.Reverse(pidBytes)
+            Dim PID As Integer = BitConverter.ToInt32(pidBytes, 0)
             ' Ranges are inclusive and tried in order; anything outside them, including negative
             ' values and the gap from 1048736 to 268435905, is reported as Added.
             Select Case PID
@@ -94,7 +110,8 @@ Public NotInheritable Class PlayerNameClass
             For i = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
                 playerData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
+            Dim nameBytes As Byte() = FitUtf8(value, Player_Name_Lenght)
+            Buffer.BlockCopy(nameBytes, 0, playerData, Player_Name_Offset, nameBytes.Length)
 
         End Set
     End Property
@@ -105,13 +122,14 @@ Public NotInheritable Class PlayerNameClass
             Return fieldText.Split({Chr(&H0)})(0).Trim(" "c)
         End Get
         Set(value As String)
-            ' Truncation counts characters, not encoded bytes; the field is 16 bytes, from 0x5C to
+            ' Text is cut to 16 characters and its encoded bytes to the 16-byte field, from 0x5C to
             ' 0x6B.
             If (value.Length > Shirt_Name_Lenght) Then value = value.Substring(0, Shirt_Name_Lenght)
             For i = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
                 playerData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
+            Dim shirtBytes As Byte() = FitUtf8(value, Shirt_Name_Lenght)
+            Buffer.BlockCopy(shirtBytes, 0, playerData, Shirt_Name_Offset, shirtBytes.Length)
 
         End Set
     End Property
