@@ -76,6 +76,20 @@ Public Class Team14
         End Set
     End Property
 
+    ''' <summary>
+    ''' Writes the UTF-8 form of value at Offset, cut to the whole characters that fit in Lenght
+    ''' bytes.
+    ''' </summary>
+    Private Sub Write_Text(ByVal value As String, ByVal Offset As Integer, ByVal Lenght As Integer)
+        Dim TextBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+        Dim Count As Integer = Math.Min(TextBytes.Length, Lenght)
+        ' A cut inside a character moves back to its first byte.
+        While Count < TextBytes.Length AndAlso Count > 0 AndAlso (TextBytes(Count) And &HC0) = &H80
+            Count -= 1
+        End While
+        Buffer.BlockCopy(TextBytes, 0, teamData, Offset, Count)
+    End Sub
+
     Public Property TeamName As String
         Get
             ' The name is cut at the first NUL. A name that fills all 29 bytes has no terminator
@@ -87,7 +101,7 @@ Public Class Team14
             For lp As Integer = TeamName_English_Offset To TeamName_English_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_English_Offset)
+            Write_Text(value, TeamName_English_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -328,7 +342,7 @@ Public Class Team14
             For lp As Integer = TeamName_Abrev_Offset To TeamName_Abrev_Offset + 3 - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Abrev_Offset)
+            Write_Text(value, TeamName_Abrev_Offset, 3)
         End Set
     End Property
     Public Property IDTeam As Integer
