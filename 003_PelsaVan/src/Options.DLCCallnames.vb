@@ -389,7 +389,7 @@ Partial Public Class Options
     ''' </summary>
     Private Sub BtnLoadFacesMap_Click(sender As Object, e As EventArgs) Handles BtnLoadFacesMap.Click
 
-        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\faces\map.txt"
+        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\faces"
         OpenFileDialog1.Title = "Select your map.txt file for faces in GDB kitserver"
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
@@ -406,7 +406,7 @@ Partial Public Class Options
     ''' </summary>
     Private Sub BtnLoadBootsMap_Click(sender As Object, e As EventArgs) Handles BtnLoadBootsMap.Click
 
-        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\boots\map.txt"
+        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\boots"
         OpenFileDialog1.Title = "Select your map.txt file for boots in GDB kitserver"
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
@@ -423,7 +423,7 @@ Partial Public Class Options
     ''' </summary>
     Private Sub BtnLoadBallsMap_Click(sender As Object, e As EventArgs) Handles BtnLoadBallsMap.Click
 
-        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\balls\map.txt"
+        OpenFileDialog1.InitialDirectory = Path_Kitserver & "\GDB\balls"
         OpenFileDialog1.Title = "Select your map.txt file for balls in GDB kitserver"
         OpenFileDialog1.FileName = "map.txt"
         OpenFileDialog1.Filter = "(*.txt)|*.txt"
