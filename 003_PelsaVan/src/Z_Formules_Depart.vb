@@ -79,6 +79,7 @@ Private Nb_Blocks_un1 As Integer
         Dim Data() As Byte
         Dim Data_Decompres() As Byte
         Dim DataBallsStream As New StreamWriter("PES2014_Balls.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\TORRETRO\Documents\Cyrelio\Divers\Full Game\DLC\pes14_win_dat\common\etc\pesdb\Ball.bin")
 
         ' The same 16-byte header is skipped as in the boots file before decompressing.
@@ -119,13 +120,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_AGS()
         Dim DataBallsStream As New StreamWriter("PES2014_Argentinian_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
 
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_AGS.bin")
 
@@ -163,13 +167,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_BRA()
         Dim DataBallsStream As New StreamWriter("PES2014_Brasilian_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_BRA.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -198,7 +205,9 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
@@ -206,6 +215,7 @@ Private Nb_Blocks_un1 As Integer
 
     Sub Lire_Callnames_Data_CHL()
         Dim DataBallsStream As New StreamWriter("PES2014_Chilean_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_CHL.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -233,13 +243,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_ENG()
         Dim DataBallsStream As New StreamWriter("PES2014_English_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_ENG.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -267,13 +280,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_FRA()
         Dim DataBallsStream As New StreamWriter("PES2014_French_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_FRA.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -301,13 +317,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_GER()
         Dim DataBallsStream As New StreamWriter("PES2014_German_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_GER.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -335,13 +354,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_GRE()
         Dim DataBallsStream As New StreamWriter("PES2014_Greek_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_GRE.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -369,13 +391,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_ITA()
         Dim DataBallsStream As New StreamWriter("PES2014_Italian_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_ITA.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -403,13 +428,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_MEX()
         Dim DataBallsStream As New StreamWriter("PES2014_Mexican_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_MEX.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -437,13 +465,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_POR()
         Dim DataBallsStream As New StreamWriter("PES2014_Portuguese_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_POR.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -471,13 +502,16 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
 
     Sub Lire_Callnames_Data_SPA()
         Dim DataBallsStream As New StreamWriter("PES2014_Spanish_Callnames.cfg", False, System.Text.Encoding.UTF8)
+        Try
         src_Balls = File.ReadAllBytes("C:\Users\Dalvafen\Documents\PES 2014\Full Game\DLC 2.00\pes14_snd\common\edit\EditPlayerName_SPA.bin")
 
         NBBalls_1 = BitConverter.ToUInt32(src_Balls, 16)
@@ -505,7 +539,9 @@ Private Nb_Blocks_un1 As Integer
         Next
 
 
-        DataBallsStream.Close()
+        Finally
+            DataBallsStream.Close()
+        End Try
 
 
     End Sub
