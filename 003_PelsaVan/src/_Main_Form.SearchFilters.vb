@@ -43,7 +43,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearch_ByFace.TextChanged
         With Me
             If .txtSearch_ByFace.Text <> "" Then
-                vueFaceTriee.RowFilter = "Name LIKE '%" & txtSearch_ByFace.Text.Replace("'", "''") & "%' "
+                vueFaceTriee.RowFilter = "Name LIKE '%" & EscapeLikeValue(txtSearch_ByFace.Text) & "%' "
                 Me.Grd_Face_Infos.DataSource = vueFaceTriee
             Else
                 Me.Grd_Face_Infos.DataSource = tableFace
@@ -71,7 +71,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles txtSearch_ByFace_Reverse.TextChanged
         With Me
             If .txtSearch_ByFace_Reverse.Text <> "" Then
-                vueFaceTriee3.RowFilter = "Name LIKE '%" & txtSearch_ByFace_Reverse.Text.Replace("'", "''") & "%' "
+                vueFaceTriee3.RowFilter = "Name LIKE '%" & EscapeLikeValue(txtSearch_ByFace_Reverse.Text) & "%' "
                 Me.Grid_Images.DataSource = vueFaceTriee3
             Else
                 Me.Grid_Images.DataSource = tableFace2
@@ -101,7 +101,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles txtSearch_ByHair.TextChanged
         With Me
             If .txtSearch_ByHair.Text <> "" Then
-                vueHairTriee.RowFilter = "Name LIKE '%" & txtSearch_ByHair.Text.Replace("'", "''") & "%' "
+                vueHairTriee.RowFilter = "Name LIKE '%" & EscapeLikeValue(txtSearch_ByHair.Text) & "%' "
                 Me.Grd_Face_Infos.DataSource = vueHairTriee
             Else
                 Me.Grd_Face_Infos.DataSource = tableFace
@@ -127,7 +127,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox14_TextChanged(sender As Object, e As EventArgs) Handles txtSearch_ByHair_Reverse.TextChanged
         With Me
             If .txtSearch_ByHair_Reverse.Text <> "" Then
-                vueHairTriee3.RowFilter = "Name LIKE '%" & txtSearch_ByHair_Reverse.Text.Replace("'", "''") & "%' "
+                vueHairTriee3.RowFilter = "Name LIKE '%" & EscapeLikeValue(txtSearch_ByHair_Reverse.Text) & "%' "
                 ' Matches are listed by Name in descending order.
                 vueHairTriee3.Sort = "Name desc"
                 Me.Grid_Images.DataSource = vueHairTriee3
@@ -159,7 +159,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox1_TextChanged_2(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         With Me
             If .TextBox1.Text <> "" Then
-                vueEquipesTriee2.RowFilter = "TeamName LIKE '%" & TextBox1.Text.Replace("'", "''") & "%' "
+                vueEquipesTriee2.RowFilter = "TeamName LIKE '%" & EscapeLikeValue(TextBox1.Text) & "%' "
                 Me.Grid_Equipes_Location_2013.DataSource = vueEquipesTriee2
             Else
                 Me.Grid_Equipes_Location_2013.DataSource = Table_Teams_Location_2013
@@ -174,7 +174,7 @@ Partial Public Class _Main_Form
     Private Sub TextBox2_TextChanged_1(sender As Object, e As EventArgs)
         With Me
             If .TextBox2.Text <> "" Then
-                vueEquipesTriee5.RowFilter = "TeamName LIKE '%" & TextBox2.Text.Replace("'", "''") & "%' "
+                vueEquipesTriee5.RowFilter = "TeamName LIKE '%" & EscapeLikeValue(TextBox2.Text) & "%' "
                 Me.Grid_Equipes_Manager_2013.DataSource = vueEquipesTriee5
             Else
                 Me.Grid_Equipes_Manager_2013.DataSource = Table_Teams_Manager_2013
