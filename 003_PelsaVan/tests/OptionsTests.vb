@@ -86,6 +86,86 @@ Public Class OptionsTests
         Directory.Delete(PES_Folder, True)
     End Sub
 
+    ''' <summary>
+    ''' Backups: a backup of the leagues database alone is made (no option file, players,
+    ''' formations, teams or faces/stadiums map box checked). A backup that holds the uni map
+    ''' (written here as Create writes it: under Mono the uni box and the copy differ in case)
+    ''' gives its map.txt back to the map path it recorded once its row is checked and restored.
+    ''' </summary>
+    <Fact>
+    Public Sub A_database_alone_is_backed_up_and_a_backed_up_map_restored()
+        Dim PES_Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+        Dim Leagues = Path.Combine(PES_Folder, "leagues.bin"), Map = Path.Combine(PES_Folder, "kitserver", "GDB", "uni", "map.txt")
+        Dim Saved = "Map test_01-02-2026 3_4_5", Backup = Path.Combine(PES_Folder, "PEES2014_Backups", "Map test_01-02-2026 3_4_5")
+        Directory.CreateDirectory(Path.Combine(Backup, "Uni"))
+        Directory.CreateDirectory(Path.GetDirectoryName(Map))
+        File.WriteAllText(Path.Combine(Backup, "Uni", "map.txt"), "before")
+        File.WriteAllLines(Path.Combine(Backup, "SaveInfo.txt"), {"[INFO]", "SaveName=" & Saved, "Profile=Map test", "Uni_Map=" & Map})
+        File.WriteAllText(Map, "after")
+        File.WriteAllText(Leagues, "leagues")
+        Parametres_Generaux.Path_PES = PES_Folder
+        Parametres_Generaux.Path_Leagues_Data_DB = Leagues
+        Parametres_Generaux.Profil_Name = "Map test"
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Options AndAlso TypeOf f IsNot Main_2014_Form).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Try
+            Using Form As New Options()
+                Assert.NotEqual(IntPtr.Zero, Form.ListViewBackup.Handle)
+                Form.ComboBoxProfilesBackup.Items.Add("Map test")
+                Form.ComboBoxProfilesBackup.SelectedIndex = 0
+                Form.CheckBox_backup_un12.Checked = True
+                Click(Form.BtnCreateBackup)
+                Assert.Equal(2, Form.ListViewBackup.Items.Count)
+
+                Form.ListViewBackup.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Saved).Selected = True
+                Click(Form.ListViewBackup)
+                Form.ListViewBackupContent.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "map.txt").Checked = True
+                Click(Form.BtnRestoreBackup)
+            End Using
+        Finally
+            Answer.Dispose()
+        End Try
+        Assert.Single(Directory.GetFiles(Path.Combine(PES_Folder, "PEES2014_Backups"), "leagues.bin", SearchOption.AllDirectories))
+        Assert.Equal("before", File.ReadAllText(Map))
+        Directory.Delete(PES_Folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' Configurations: after a profile that auto-loads the game and the banners preview, choosing
+    ''' a profile whose file is gone unchecks both boxes; TestFiles and Save read the boxes, so
+    ''' they would carry the old profile's choices over.
+    ''' </summary>
+    <Fact>
+    Public Sub A_missing_profile_keeps_no_auto_load_of_the_one_before()
+        Dim Profiles = Parametres_Generaux.Path_Profils_Folder
+        Parametres_Generaux.Path_Profils_Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(Parametres_Generaux.Path_Profils_Folder)
+        Parametres_Generaux.Clear_Values_Profile()
+        Parametres_Generaux.AutoLoad_PES_EXE = True
+        Parametres_Generaux.AutoLoad_Banners_Preview_File = True
+        Parametres_Generaux.Save_Profil("Old")
+        Try
+            Using Form As New Options()
+                Form.ListBox_Profils.Items.AddRange({"Old", "Gone"})
+                Form.ListBox_Profils.SelectedIndex = 0
+                Assert.True(Form.CheckBox_AutoLoad_PES_EXE.Checked And Form.CheckBox_AutoLoad_Banners_Preview.Checked)
+
+                Form.ListBox_Profils.SelectedIndex = 1
+                Assert.False(Form.CheckBox_AutoLoad_PES_EXE.Checked)
+                Assert.False(Form.CheckBox_AutoLoad_Banners_Preview.Checked)
+                Assert.False(Parametres_Generaux.AutoLoad_PES_EXE Or Parametres_Generaux.AutoLoad_Banners_Preview_File)
+            End Using
+        Finally
+            Directory.Delete(Parametres_Generaux.Path_Profils_Folder, True)
+            Parametres_Generaux.Path_Profils_Folder = Profiles
+        End Try
+    End Sub
+
     ''' <summary>A click on the control, as the user's raises it.</summary>
     Private Shared Sub Click(Target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
