@@ -126,8 +126,8 @@ Partial Public Class PES_DB_2014_Form
 
 #Region "List_Teams"
     ''' <summary>
-    ''' Shows the details of the selected team. The list position indexes vue_triee_teams, and that
-    ''' row's Index column is then used as a row position in the master table.
+    ''' Shows the details of the selected team. The item's Tag holds the team's Index column, which
+    ''' is used as a row position in the master table.
     ''' </summary>
     Private Sub List_Teams_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Teams.SelectedIndexChanged
 
@@ -147,7 +147,7 @@ Partial Public Class PES_DB_2014_Form
         For Each selectedIndex As Integer In selectedIndices
 
             NbreLignes = selectedIndex
-            ID_Teams = vue_triee_teams(NbreLignes).Item("Index")
+            ID_Teams = CInt(List_Teams.Items.Item(NbreLignes).Tag)
 
             TextBox_Team_Index.Text = Main_Form.Table_PES_Teams_Database_2014.Rows(ID_Teams).Item("Index")
             TextBox_Team_ID.Text = Main_Form.Table_PES_Teams_Database_2014.Rows(ID_Teams).Item("ID")
