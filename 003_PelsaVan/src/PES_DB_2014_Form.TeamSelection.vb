@@ -312,7 +312,7 @@ Partial Public Class PES_DB_2014_Form
                 Tri_Teams("PES2009_1.0")
                 ToolStripStatusLabelNumberTeams.Text = List_Teams.Items.Count.ToString & " teams found "
             Case 3
-                Tri_Teams("PES2010_1.0")
+                Tri_Teams("PES2010_1.00")
                 ToolStripStatusLabelNumberTeams.Text = List_Teams.Items.Count.ToString & " teams found "
             Case 4
                 Tri_Teams("PES2011_0.00")
