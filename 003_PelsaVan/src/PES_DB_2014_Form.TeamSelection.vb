@@ -183,11 +183,13 @@ Partial Public Class PES_DB_2014_Form
 
             ligne_country_teams = vue_triee_nationalites_2013.Find(Main_Form.Table_PES_Teams_Database_2014.Rows(ID_Teams).Item("Country"))
 
-            ' An unknown or empty country leaves the combo on the previous team's selection.
+            ' An unknown or empty country clears the combo.
             If ligne_country_teams >= 0 Then
                 ' The combo position is taken from the nationality's Index column. The combo items
                 ' must follow that numbering.
                 ImageComboBox_Country_Teams.SelectedIndex = CInt(vue_triee_nationalites_2013(ligne_country_teams).Item("Index"))
+            Else
+                ImageComboBox_Country_Teams.SelectedIndex = -1
             End If
 
             CheckEdit_T_2008.Checked = Main_Form.Table_PES_Teams_Database_2014.Rows(ID_Teams).Item("PES2008_1.0")
