@@ -848,7 +848,7 @@ Partial Public Class ZlibEditor
                                                     item.ImageIndex = 3
 
                                                 Case Else
-                                                    If UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                    If sizefile > 7 AndAlso UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                         Select Case FileTmp(2)
                                                             Case 0
                                                                 type_subfile_Niveau_1 = "Multi Files"
@@ -958,8 +958,7 @@ Partial Public Class ZlibEditor
                                                         inputStream.Seek(offsetfile, SeekOrigin.Begin)
                                                         inputStream.Read(FileTmp, 0, CInt(sizefile))
 
-                                                        If sizefile > 5 Then
-                                                            If UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                            If sizefile > 7 AndAlso UTF_Text.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                                 Select Case FileTmp(2)
                                                                     Case 0
                                                                         otherinfo = UTF_Text.GetString(SubFile_Niveau_0, CInt(offsetother), lenghtotherinfo).Split(ControlChars.NullChar)(0)
@@ -1022,10 +1021,12 @@ Partial Public Class ZlibEditor
                                                                         type_subfile_Niveau_1 = "Compiled Vertex Shader File"
                                                                         rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                                                         item.ImageIndex = 5
+                                                                    Case Else
+                                                                        type_subfile_Niveau_1 = "System File"
+                                                                        rowOpenIMG2File("Type") = type_subfile_Niveau_1
+                                                                        item.ImageIndex = 3
                                                                 End Select
                                                             End If
-
-                                                        End If
 
                                                     Case 1
                                                         otherinfo = UTF_Text.GetString(SubFile_Niveau_0, CInt(offsetother), lenghtotherinfo).Split(ControlChars.NullChar)(0)
@@ -1046,6 +1047,8 @@ Partial Public Class ZlibEditor
 
                                                 nomfichier2 = otherinfo & ".tex"
                                                 rowOpenIMG2File("Nom") = nomfichier2
+                                                type_subfile_Niveau_1 = "Texture File"
+                                                rowOpenIMG2File("Type") = type_subfile_Niveau_1
                                                 item.ImageIndex = 2
 
                                             End If
