@@ -217,6 +217,9 @@ Partial Public Class ZlibEditor
                                             ' where the next one begins, for example 0x120 to
                                             ' 0x134 gives 20 bytes.
                                             PosfinOtherInfoSuivant = BitConverter.ToUInt32(Unz_SubFile_Niveau_1, 16 + ((k1 + 1) * 12))
+                                            If PosfinOtherInfoSuivant <= PosfinOtherInfo OrElse PosfinOtherInfoSuivant > Unz_SubFile_Niveau_1.Length Then
+                                                PosfinOtherInfoSuivant = Unz_SubFile_Niveau_1.Length
+                                            End If
                                             Lenght = CInt(PosfinOtherInfoSuivant - PosfinOtherInfo)
                                             rowOpenIMG3File.Item("LenghtOtherInfo") = Lenght
 
@@ -671,6 +674,9 @@ Partial Public Class ZlibEditor
                                             ' bounds this entry's name. For example raw 0x200 and
                                             ' 0x210 give 16 bytes starting at 0x210.
                                             PosfinOtherInfoSuivant = BitConverter.ToUInt32(SubFile_Niveau_1, 32 + ((j1 + 1) * 12)) + 16
+                                            If PosfinOtherInfoSuivant <= PosfinOtherInfo OrElse PosfinOtherInfoSuivant > SubFile_Niveau_1.Length Then
+                                                PosfinOtherInfoSuivant = SubFile_Niveau_1.Length
+                                            End If
                                             Lenght = CInt(PosfinOtherInfoSuivant - PosfinOtherInfo)
                                             rowOpenIMG3File.Item("LenghtOtherInfo") = Lenght
 
@@ -765,8 +771,8 @@ Partial Public Class ZlibEditor
                                                                     rowOpenIMG3File.Item("Nom") = FileName
 
                                                                     ' Here the name is used as stored with no extension
-                                                                    ' added, and the type is set only for the .vso and
-                                                                    ' .pso extensions.
+                                                                    ' added. The .vso and .pso extensions are shaders,
+                                                                    ' any other is listed as System File.
                                                                     Select Case Path.GetExtension(FileName)
                                                                         Case ".vso"
                                                                             type_subfile_Niveau_2 = "Compiled Vertex Shader File"
@@ -776,6 +782,10 @@ Partial Public Class ZlibEditor
                                                                             type_subfile_Niveau_2 = "Compiled Vertex Shader File"
                                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
                                                                             SubItem.ImageIndex = 5
+                                                                        Case Else
+                                                                            type_subfile_Niveau_2 = "System File"
+                                                                            rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
+                                                                            SubItem.ImageIndex = 3
                                                                     End Select
 
 
@@ -885,7 +895,7 @@ Partial Public Class ZlibEditor
                                                 Case Else
 
 
-                                                    Select Case UTF8.GetString(FileTmp, 3, 5)
+                                                    Select Case If(BytImg >= 8, UTF8.GetString(FileTmp, 3, 5), "")
                                                         Case "WESYS"
                                                             Select Case FileTmp(2)
                                                                 Case &H0
@@ -998,11 +1008,19 @@ Partial Public Class ZlibEditor
                                                             inputStream.Seek(Posdeb, SeekOrigin.Begin) 'positionner au debut du sous-fichier
                                                             inputStream.Read(FileTmp, 0, BytImg)
                                                             If (BytImg <= 5) Then
-                                                                ' As above, a sub-file of 5 bytes or less gets no
-                                                                ' name or type from this branch.
+                                                                ' As above, a sub-file of 5 bytes or less is listed
+                                                                ' as System File under its stored name.
+                                                                Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
+                                                                OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                rowOpenIMG3File.Item("OtherInfo") = OtherInfo
+                                                                FileName = OtherInfo
+                                                                rowOpenIMG3File.Item("Nom") = FileName
+                                                                type_subfile_Niveau_2 = "System File"
+                                                                rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
+                                                                SubItem.ImageIndex = 3
                                                                 Exit Select
                                                             End If
-                                                            Select Case UTF8.GetString(FileTmp, 3, 5)
+                                                            Select Case If(BytImg >= 8, UTF8.GetString(FileTmp, 3, 5), "")
                                                                 Case "WESYS"
                                                                     Select Case FileTmp(2)
                                                                         Case &H0
@@ -1059,6 +1077,10 @@ Partial Public Class ZlibEditor
                                                                             type_subfile_Niveau_2 = "Compiled Vertex Shader File"
                                                                             rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
                                                                             SubItem.ImageIndex = 5
+                                                                        Case Else
+                                                                            type_subfile_Niveau_2 = "System File"
+                                                                            rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
+                                                                            SubItem.ImageIndex = 3
                                                                     End Select
 
 
@@ -1079,6 +1101,8 @@ Partial Public Class ZlibEditor
                                                     rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                     FileName = OtherInfo & ".tex"
                                                     rowOpenIMG3File.Item("Nom") = FileName
+                                                    type_subfile_Niveau_2 = "Texture File"
+                                                    rowOpenIMG3File.Item("Type") = type_subfile_Niveau_2
                                                     SubItem.ImageIndex = 2
                                             End Select
 
