@@ -90,14 +90,15 @@ Module mZlib
         Dim outFileStream As New FileStream(outFile, FileMode.Create)
         ' No level is passed, so this stream inflates the file into outFile.
         Dim zOut As New zlib.ZOutputStream(outFileStream)
-        Dim fi As New FileStream(inFile, FileMode.Open)
+        Dim fi As FileStream = Nothing
 
         Try
+            fi = New FileStream(inFile, FileMode.Open)
             CopyStream(fi, zOut)
         Finally
             zOut.Close()
             outFileStream.Close()
-            fi.Close()
+            If fi IsNot Nothing Then fi.Close()
         End Try
     End Sub
 
