@@ -57,6 +57,34 @@ Public Class TeamsTests
     End Sub
 
     ''' <summary>
+    ''' Logo > Save puts an 8-bit image in the logo data (Encode_Image): its pixels go in row by
+    ''' row, top row first, without the padding the BMP rows carry when the width is no multiple of 4.
+    ''' </summary>
+    <Fact>
+    Public Sub An_8_bit_image_3_pixels_wide_is_put_in_the_logo_data_row_by_row()
+        Dim Image As New System.Drawing.Bitmap(3, 2, System.Drawing.Imaging.PixelFormat.Format8bppIndexed)
+        Dim Bits = Image.LockBits(New System.Drawing.Rectangle(0, 0, 3, 2), System.Drawing.Imaging.ImageLockMode.WriteOnly, Image.PixelFormat)
+        System.Runtime.InteropServices.Marshal.Copy(New Byte() {0, 1, 2}, 0, Bits.Scan0, 3)
+        System.Runtime.InteropServices.Marshal.Copy(New Byte() {3, 4, 5}, 0, Bits.Scan0 + Bits.Stride, 3)
+        Image.UnlockBits(Bits)
+        Dim Png As New MemoryStream()
+        Image.Save(Png, System.Drawing.Imaging.ImageFormat.Png)
+        Png.Position = 0
+        ' The logo data: 32 bytes before the texture header, whose byte 7 is the colour depth, then
+        ' width, height, palette offset and pixel offset (both from byte 32); 256 palette entries.
+        Dim Logo = New Byte(32 + 16 + 1024 + 6 - 1) {}
+        Logo(32 + 7) = 8
+        BitConverter.GetBytes(3S).CopyTo(Logo, 32 + 8)
+        BitConverter.GetBytes(2S).CopyTo(Logo, 32 + 10)
+        BitConverter.GetBytes(16S).CopyTo(Logo, 32 + 12)
+        BitConverter.GetBytes(CShort(16 + 1024)).CopyTo(Logo, 32 + 14)
+
+        Dim Result = Traitement_Images.Encode_Image(Logo, Png, FreeImageAPI.FreeImageBitmap.FromStream(Png))
+
+        Assert.Equal(New Byte() {0, 1, 2, 3, 4, 5}, Result.Skip(32 + 16 + 1024).ToArray())
+    End Sub
+
+    ''' <summary>
     ''' An option file whose team block holds N team records from offset 0 (IDs from 700, named
     ''' "Team i", Edit giving record i its other values) with Extra bytes after the block; the
     ''' tables the Teams screen fills are emptied, and one player stands in the players table.
