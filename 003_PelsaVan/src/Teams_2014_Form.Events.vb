@@ -1054,7 +1054,11 @@ Partial Public Class Teams_2014_Form
                 ComboBox_dt0f_LOC.Text = "N/A"
                 TextBoxFont.Text = "---"
                 TextBoxNumbers.Text = "---"
-                If File.Exists(Path_Kit_Base) Then Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
+                If File.Exists(Path_Kit_Base) Then
+                    Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+                    Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
+                    If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                End If
         End Select
 
         Set_Value(NumericUpDown_Kit_Model, Kit_Row(Prefix & "3DModel"))
