@@ -2,7 +2,7 @@ Imports PelsaVan.ModuleBase
 Partial Public Class Transfers_2014_Form
     Inherits System.Windows.Forms.Form
 
-    ' Fonts shared by every item of ListView1, created once and released with the form.
+    ' Fonts shared by every item of ListView1 and ListView2, created once and released with the form.
     Private Font_List1_Bold As System.Drawing.Font
     Private Font_List1_Regular As System.Drawing.Font
 

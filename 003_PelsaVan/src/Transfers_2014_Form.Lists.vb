@@ -210,6 +210,8 @@ Partial Public Class Transfers_2014_Form
         View_Nationalites.Sort = "ID"
 
         ListView2.Items.Clear()
+        If Font_List1_Bold Is Nothing Then Font_List1_Bold = New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold)
+        If Font_List1_Regular Is Nothing Then Font_List1_Regular = New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular)
         For i As Integer = 0 To 31
             Dim index As Integer = CInt(Formation.Rows(i)("Index"))
             Dim Player As New ListViewItem
@@ -218,11 +220,10 @@ Partial Public Class Transfers_2014_Form
             If index > 0 Then
                 Dim index_nat As Integer = View_Nationalites.Find(Players.Rows(index)("Nationality"))
                 If index_nat >= 0 Then Player.ImageIndex = CInt(View_Nationalites(index_nat)("Index"))
-                Dim Style As FontStyle = If(i < 11, FontStyle.Bold, FontStyle.Regular)
                 Dim Position As String = Players.Rows(index)("Registered_Position").ToString
-                Player.SubItems.Add(Position, Couleur_Position(Position), If(i < 11, Color.Black, Color.Gray), New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold))
-                Player.SubItems.Add(Players.Rows(index)(Name_Column).ToString, Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, Style))
-                Player.SubItems.Add(Formation.Rows(i)("N°").ToString, Color.Black, Color.Empty, New System.Drawing.Font(Calibri_FF, 9, Style))
+                Player.SubItems.Add(Position, Couleur_Position(Position), If(i < 11, Color.Black, Color.Gray), Font_List1_Bold)
+                Player.SubItems.Add(Players.Rows(index)(Name_Column).ToString, Color.Black, Color.Empty, If(i < 11, Font_List1_Bold, Font_List1_Regular))
+                Player.SubItems.Add(Formation.Rows(i)("N°").ToString, Color.Black, Color.Empty, If(i < 11, Font_List1_Bold, Font_List1_Regular))
             Else
                 Player.SubItems.Add("")
                 Player.SubItems.Add("")
