@@ -130,6 +130,20 @@ Public Class TransfersTests
     End Sub
 
     ''' <summary>
+    ''' Edit Player in team 1's menu, opened with no player of team 1 selected, opens no player.
+    ''' </summary>
+    <Fact>
+    Public Sub Edit_player_with_no_player_selected_opens_nothing()
+        Teams_and_rosters(2)
+        Using Form As New Transfers_2014_Form()
+            Form.Show()
+            Assert.Equal(0, Form.ListView1.SelectedIndices.Count)
+            Form.EditPlayerToolStripMenuItem.PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of Players_2014_Form)())
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Filter entry 1 lists Order_Base 0 to 19 (entry 0 all teams) by their names, and loads the
     ''' first of them as team 1.
     ''' </summary>
