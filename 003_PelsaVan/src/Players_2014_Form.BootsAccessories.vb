@@ -227,6 +227,7 @@ Partial Public Class Players_2014_Form
 
         If FileSize_Boots_Image = 0 Then
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
@@ -303,6 +304,7 @@ Partial Public Class Players_2014_Form
 
         If FileSize_Boots_Image = 0 Then
             PictureBoxBoots.BackgroundImage = Nothing
+            PictureBoxBoots.Image = Nothing
             Exit Sub
         End If
 
