@@ -72,6 +72,6 @@ Partial Public Class Players_2014_Form
     End Sub
 
     Private Sub SearchOnPSDForumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchOnPSDForumToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://pesstatsdatabase.com/search.php?keywords=" & TextNom.Text & "&terms=all&author=&fid[]=7&sc=1&sf=titleonly&sk=t&sd=d&sr=topics&st=0&ch=300&t=0&submit=Search")
+        System.Diagnostics.Process.Start("http://pesstatsdatabase.com/search.php?keywords=" & Uri.EscapeDataString(TextNom.Text) & "&terms=all&author=&fid[]=7&sc=1&sf=titleonly&sk=t&sd=d&sr=topics&st=0&ch=300&t=0&submit=Search")
     End Sub
 End Class
