@@ -7,14 +7,14 @@ Partial Public Class Players_2014_Form
     Private Sub ErasePlayerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ErasePlayerToolStripMenuItem.Click
         Dim modeaffichage As Integer = ToolStripComboBox1.SelectedIndex
         Dim player As Integer = ToolStripListPlayer.SelectedIndex
-        Dim Playerindex As Integer
+        Dim Playerindex As Integer = -1
         Dim SelectIndex As Integer = ToolStripComboSelec.SelectedIndex
         ' The template file is read again on every reset, so changes to it on disk take effect
         ' without restarting the form.
         Dim bytes() As Byte = File.ReadAllBytes(Path_Dummy_Players_2014)
 
         ' The display mode decides which table maps the list position to Index. With no selection
-        ' or an unlisted mode, Playerindex keeps its default of 0.
+        ' or an unlisted mode, Playerindex keeps its default of -1 and nothing is reset.
         Select Case modeaffichage
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If player >= 0 Then
@@ -53,6 +53,9 @@ Partial Public Class Players_2014_Form
                     Buffer.BlockCopy(bytes, 4, Players_Data_OF2014, 4 + (Data_Players_Lenght_2014 * Playerindex), Data_Players_Lenght_2014 - 4)
                 End If
         End Select
+        If Playerindex < 0 Then
+            Exit Sub
+        End If
         ' This must come after the byte copy so that it reads the reset record.
         LireDataPlayer_2014(Playerindex)
         ' Display mode 1 skips the list refresh. Every other mode rebuilds the list.
