@@ -114,4 +114,70 @@ Public Class PlayersImportTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' With no player selected in the list, Paste Player (a player copied before) and Import Player
+    ''' from a .player14 or a .player12 file change no player: the first one stays as he was.
+    ''' </summary>
+    <Fact>
+    Public Sub With_no_player_selected_paste_and_imports_leave_the_first_player()
+        Dim Name_Option = Parametres_Generaux.Import_Player_Name_Option
+        Dim File14 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player14")
+        Dim File12 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player12")
+        Using Players = Loaded_Window()
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0)
+            Dim Before = Row("Name").ToString()
+            ' The second player, copied earlier; his name goes along with a paste.
+            Parametres_Generaux.Import_Player_Name_Option = True
+            Players.Player_Copy = True
+            GetType(Players_2014_Form).GetField("Index_Copy_Player", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Players, 1)
+            Dim Record(Parametres_2014.Data_Players_Lenght_2014 - 1) As Byte
+            Buffer.BlockCopy(ModuleBase.src, PlayersTests.Players_At + 108, Record, 0, Record.Length)
+            File.WriteAllBytes(File14, Record)
+            Dim P12 As New PES2012Lib.Player12 With {.playerData = New Byte(Parametres_2013.Data_Players_Lenght_2013 - 1) {}}
+            P12.PlayerName = "Player Twelve"
+            File.WriteAllBytes(File12, P12.playerData)
+            Try
+                For Each Step_ In {(Players.PastePlayerToolStripMenuItem, ""),
+                                   (Players.ImportPlayerFromplayer14FileOrPES14PlayerFileToolStripMenuItem, File14),
+                                   (Players.ImportPlayerFromplayer12FileToolStripMenuItem1, File12)}
+                    Using Answer = Answer_Dialogs(Step_.Item2)
+                        Step_.Item1.Enabled = True
+                        Step_.Item1.PerformClick()
+                    End Using
+                    Assert.Equal(Before, Row("Name"))
+                Next
+            Finally
+                Parametres_Generaux.Import_Player_Name_Option = Name_Option
+                File.Delete(File14)
+                File.Delete(File12)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers as the user would: a file dialog gets File_Path typed as its file name and is
+    ''' opened, a "PEES ..." message box is closed.
+    ''' </summary>
+    Private Shared Function Answer_Dialogs(File_Path As String) As Timer
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().ToList()
+                                        Dim Inside = All_Controls(Box).ToList()
+                                        Dim Name = Inside.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                        If Box.Text.StartsWith("Import Player file") AndAlso Name IsNot Nothing Then
+                                            Name.Text = File_Path
+                                            Inside.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                        ElseIf Box.Text.StartsWith("PEES") Then
+                                            Box.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+        Return Answer
+    End Function
+
+    Private Shared Function All_Controls(Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_Controls(c)))
+    End Function
+
 End Class
