@@ -36,9 +36,9 @@ Partial Public Class Players_2014_Form
         ' Keeps its default of 0 when the Select Case below reads no row.
         Dim indexbase As Integer
 
-        ' SelectedIndex is -1 when no player is selected. Each case below checks r >= 0 before
-        ' reading a row.
+        ' SelectedIndex is -1 when no player is selected, and nothing is exported then.
         r = ToolStripListPlayer.SelectedIndex
+        If r < 0 Then Exit Sub
 
 
         Select Case Mode
@@ -46,42 +46,41 @@ Partial Public Class Players_2014_Form
                 ' vue_triee is read by the list position r. In modes 0 to 2, 4 to 8 and 12,
                 ' ToolStripListPlayer must be filled from vue_triee in the same order, or the
                 ' exported player differs from the one shown as selected.
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 1
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 2
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 3
                 ' Mode 3 takes the selection from TableFormationListPlayer_2014 rather than the
                 ' sorted view. In that mode the list order must match that table's row order.
-                If r >= 0 Then indexbase = Main_Form.TableFormationListPlayer_2014.Rows(r)("Index")
+                indexbase = Main_Form.TableFormationListPlayer_2014.Rows(r)("Index")
             Case 4
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 5
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 6
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 7
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 8
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
             Case 9
                 ' Modes 9, 10 and 11 each read from their own table: tableDuplicate,
                 ' tableDuplicate2 and tableSearch. The list shown in each of these modes must be
                 ' built from that same table, in the same order.
-                If r >= 0 Then indexbase = tableDuplicate.Rows(r)("Index")
+                indexbase = tableDuplicate.Rows(r)("Index")
             Case 10
-                If r >= 0 Then indexbase = tableDuplicate2.Rows(r)("Index")
+                indexbase = tableDuplicate2.Rows(r)("Index")
             Case 11
-                If r >= 0 Then indexbase = tableSearch.Rows(r)("Index")
+                indexbase = tableSearch.Rows(r)("Index")
             Case 12
-                If r >= 0 Then indexbase = vue_triee(r)("Index")
+                indexbase = vue_triee(r)("Index")
         End Select
 
         ' Rows(indexbase) looks up a row by position. The "Index" value read above must therefore
-        ' equal the player's row position in Table_Players_2014, not a player ID. If no row was
-        ' selected (r = -1), or Mode is outside 0 to 12, indexbase keeps its default of 0 and the
-        ' first player row is exported.
+        ' equal the player's row position in Table_Players_2014, not a player ID. If Mode is
+        ' outside 0 to 12, indexbase keeps its default of 0 and the first player row is exported.
         Club = Main_Form.Table_Players_2014.Rows(indexbase)("Team")
 
 
