@@ -10,7 +10,9 @@ Partial Public Class Players_2014_Form
         Dim FilterValue2 As Integer = ToolStripComboSelec.SelectedIndex
 
         ' Captured before the dialog and refresh so the same row can be reselected afterwards.
+        ' With no player selected (-1) nothing is imported.
         Player_SelectedIndex = ToolStripListPlayer.SelectedIndex
+        If Player_SelectedIndex < 0 Then Exit Sub
 
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Title = "Import Player file .player10 or .PES10_Player"
@@ -27,27 +29,15 @@ Partial Public Class Players_2014_Form
             ' not listed here leaves Player_index at 0.
             Select Case FilterValue
                 Case 0, 1, 2, 4, 5, 6, 7, 8, 12
-                    ' A position of -1 (nothing selected) skips the lookup, so Player_index also
-                    ' stays 0.
-                    If Player_SelectedIndex >= 0 Then
-                        Player_index = vue_triee.Item(Player_SelectedIndex).Item("Index")
-                    End If
+                    Player_index = vue_triee.Item(Player_SelectedIndex).Item("Index")
                 Case 3
-                    If Player_SelectedIndex >= 0 Then
-                        Player_index = Main_Form.TableFormationListPlayer_2014.Rows.Item(Player_SelectedIndex).Item("Index")
-                    End If
+                    Player_index = Main_Form.TableFormationListPlayer_2014.Rows.Item(Player_SelectedIndex).Item("Index")
                 Case 9
-                    If Player_SelectedIndex >= 0 Then
-                        Player_index = Me.tableDuplicate.Rows.Item(Player_SelectedIndex).Item("Index")
-                    End If
+                    Player_index = Me.tableDuplicate.Rows.Item(Player_SelectedIndex).Item("Index")
                 Case 10
-                    If Player_SelectedIndex >= 0 Then
-                        Player_index = Me.tableDuplicate2.Rows.Item(Player_SelectedIndex).Item("Index")
-                    End If
+                    Player_index = Me.tableDuplicate2.Rows.Item(Player_SelectedIndex).Item("Index")
                 Case 11
-                    If Player_SelectedIndex >= 0 Then
-                        Player_index = Me.tableSearch.Rows.Item(Player_SelectedIndex).Item("Index")
-                    End If
+                    Player_index = Me.tableSearch.Rows.Item(Player_SelectedIndex).Item("Index")
 
             End Select
 
