@@ -13,6 +13,8 @@ Partial Public Class Players_2014_Form
         Dim indexx = ToolStripComboBox1.SelectedIndex
         Dim index = ToolStripComboSelec.SelectedIndex
         IndexPl = ToolStripListPlayer.SelectedIndex
+        ' With no player selected (-1) nothing is imported.
+        If IndexPl < 0 Then Exit Sub
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Title = "Import Player file .player11 or .PES11_Player"
         ' Cleared so the dialog does not prefill the previously chosen file.
@@ -23,39 +25,38 @@ Partial Public Class Players_2014_Form
             Exit Sub
         End If
         Dim chemin As String = OpenFileDialog1.FileName
-        ' Stays 0 when no player is selected (IndexPl = -1) or the mode is outside 0-12, and 0 is
-        ' then passed on as the target.
+        ' Stays 0 when the mode is outside 0-12, and 0 is then passed on as the target.
         Dim Idplayer As Integer = 0
 
         ' IndexPl is a row position in whichever source the list shows for this mode: modes 3, 9,
         ' 10 and 11 read other tables than vue_triee.
         Select Case indexx
             Case 0
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 1
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 2
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 3
-                If IndexPl >= 0 Then Idplayer = Parametres_Generaux.Main_Form.TableFormationListPlayer_2014.Rows(IndexPl)("Index")
+                Idplayer = Parametres_Generaux.Main_Form.TableFormationListPlayer_2014.Rows(IndexPl)("Index")
             Case 4
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 5
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 6
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 7
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 8
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
             Case 9
-                If IndexPl >= 0 Then Idplayer = tableDuplicate.Rows(IndexPl)("Index")
+                Idplayer = tableDuplicate.Rows(IndexPl)("Index")
             Case 10
-                If IndexPl >= 0 Then Idplayer = tableDuplicate2.Rows(IndexPl)("Index")
+                Idplayer = tableDuplicate2.Rows(IndexPl)("Index")
             Case 11
-                If IndexPl >= 0 Then Idplayer = tableSearch.Rows(IndexPl)("Index")
+                Idplayer = tableSearch.Rows(IndexPl)("Index")
             Case 12
-                If IndexPl >= 0 Then Idplayer = vue_triee.Item(IndexPl)("Index")
+                Idplayer = vue_triee.Item(IndexPl)("Index")
         End Select
         ' The whole file is read into memory and read errors are not caught here.
         Dim buffer() As Byte = IO.File.ReadAllBytes(chemin)
