@@ -554,7 +554,7 @@ Partial Public Class Players_2014_Form
       Next
       ' After the list is refreshed, the position read at the start is selected again.
       AfficherListPlayer()
-      ToolStripListPlayer.SelectedIndex = i
+      If i < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = i
       MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End If
   End Sub
