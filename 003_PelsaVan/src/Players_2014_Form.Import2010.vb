@@ -51,7 +51,7 @@ Partial Public Class Players_2014_Form
 
 
             ' Restores the position captured before AfficherListPlayer rebuilt the list.
-            ToolStripListPlayer.SelectedIndex = Player_SelectedIndex
+            If Player_SelectedIndex < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = Player_SelectedIndex
 
         End If
 
