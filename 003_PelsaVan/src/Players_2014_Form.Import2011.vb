@@ -64,7 +64,7 @@ Partial Public Class Players_2014_Form
         AfficherListPlayer()
         MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' Re-selects the same position after AfficherListPlayer rebuilds the list.
-        ToolStripListPlayer.SelectedIndex = IndexPl
+        If IndexPl < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = IndexPl
     End Sub
 
 End Class
