@@ -601,7 +601,7 @@ Partial Public Class Players_2014_Form
             LireDataPlayer_2013(Dest, Parametres_2013.players_OF2013(Index_Copy_Player_2013))
             AfficherListPlayer()
             MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            ToolStripListPlayer.SelectedIndex = player
+            If player < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = player
         Else
             MessageBox.Show("No player datas selected to copy !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -705,7 +705,7 @@ Partial Public Class Players_2014_Form
 
         AfficherListPlayer()
         MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ToolStripListPlayer.SelectedIndex = player
+        If player < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = player
     End Sub
 
     ''' <summary>
