@@ -23,8 +23,8 @@ Public Class PlayersExportTests
         Using Players As New Players_2014_Form()
             Main.Find_OF_Offsets_PC()
             Players.Read_data_players_OF()
-            ' With no list selection the window exports its first player row.
-            Dim Row = Main.Table_Players_2014.Rows(0)
+            ' The player of row 1 is selected in the list; the export reads him.
+            Dim Row = Main.Table_Players_2014.Rows(1)
             Row("Team") = 42
             For Each P In {"GK", "CB", "LB", "RB", "DMF", "CMF", "LMF", "RMF", "AMF", "LWF", "RWF", "SS", "CF"}
                 Row(P) = "C"
@@ -33,6 +33,7 @@ Public Class PlayersExportTests
             Dim Nation = Main.Table_Nationalites_2014.NewRow()
             Nation("ID") = Row("Nationality") : Nation("Nationalite_PSD") = "Testland" : Nation("Flag_PSD") = ":tl:"
             Main.Table_Nationalites_2014.Rows.Add(Nation)
+            PlayersImportTests.List_By_Index(Players)
             Players.ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem.PerformClick()
 
             Dim Html = Windows.Forms.Clipboard.GetText()

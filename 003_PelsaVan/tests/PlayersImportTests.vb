@@ -13,7 +13,7 @@ Public Class PlayersImportTests
     ''' PlayersTests' option file loaded in the Players window as ChargerOF1 does, with the 2014
     ''' nationalities read at start-up.
     ''' </summary>
-    Private Shared Function Loaded_Window() As Players_2014_Form
+    Friend Shared Function Loaded_Window() As Players_2014_Form
         ModuleBase.src = PlayersTests.Small_OF()
         Parametres_Generaux.EDIT_MODE = "OF_MODE"
         Parametres_Generaux.Editing_Mode = "PC"
@@ -24,6 +24,16 @@ Public Class PlayersImportTests
         Players.Read_data_players_OF()
         Return Players
     End Function
+
+    ''' <summary>
+    ''' Lists the players By Index, where row 1's player, the one with an ID, is the first entry and
+    ''' selected. The selected player is not shown: showing reads art beside the program, which the
+    ''' test runner's folder lacks.
+    ''' </summary>
+    Friend Shared Sub List_By_Index(Players As Players_2014_Form)
+        RemoveHandler Players.ToolStripListPlayer.SelectedIndexChanged, CType([Delegate].CreateDelegate(GetType(EventHandler), Players, "ToolStripListPlayer_SelectedIndexChanged"), EventHandler)
+        Players.ToolStripComboBox1.SelectedIndex = 0
+    End Sub
 
     Private Shared Function Saved_Player(Index As Integer) As Player2014.Player
         Dim Saved(107) As Byte
@@ -83,9 +93,10 @@ Public Class PlayersImportTests
     End Sub
 
     ''' <summary>
-    ''' Paste Clipboard Data with no player selected fills the first player from the profile: the
-    ''' 2014 columns that hold each value, positions graded A (SB by the foot, CWP as CB) or C, the
-    ''' nationality by its PSD name; File > Save writes him.
+    ''' Paste Clipboard Data with no player selected changes no player; with the player selected in
+    ''' the list it fills him from the profile: the 2014 columns that hold each value, positions
+    ''' graded A (SB by the foot, CWP as CB) or C, the nationality by its PSD name; File > Save
+    ''' writes him.
     ''' </summary>
     <Fact>
     Public Sub A_pasted_profile_fills_the_player_and_is_saved()
@@ -95,9 +106,14 @@ Public Class PlayersImportTests
                                                    "Weak Foot Frequency: 3", "P01", "S01"}))
             ' The paste ends on a "PEES Info" message: answer it as the user would.
             EditorsTests.Answer_Message("PEES Info")
+            Dim First = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0).ItemArray
+            Players.PasteClipboardDataToolStripMenuItem.PerformClick()
+            Assert.Equal(First, Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0).ItemArray)
+
+            List_By_Index(Players)
             Players.PasteClipboardDataToolStripMenuItem.PerformClick()
 
-            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0)
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(1)
             Assert.Equal("PASTED", Row("Shirt_Name"))
             Assert.Equal("Left", Row("Stronger_Foot"))
             Assert.Equal("LB", Row("Registered_Position"))
@@ -108,7 +124,7 @@ Public Class PlayersImportTests
             Assert.True(CBool(Row("One_Touch_Pass")))
 
             Players.Save_Players_OF()
-            Dim Pasted = Saved_Player(0)
+            Dim Pasted = Saved_Player(1)
             Assert.Equal("Pasted Player", Pasted.PlayerName.Name)
             Assert.Equal("A", Pasted.Position.CB)
         End Using
@@ -179,5 +195,24 @@ Public Class PlayersImportTests
     Private Shared Function All_Controls(Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_Controls(c)))
     End Function
+
+    ''' <summary>
+    ''' A profile of side B grades both sides of a side code A; the Weighted_Pass skill line sets
+    ''' that skill and is not read as the Weight line.
+    ''' </summary>
+    <Fact>
+    Public Sub A_pasted_profile_of_both_sides_with_Weighted_Pass_is_read_whole()
+        Using Players = Loaded_Window()
+            Clipboard.SetText(String.Join(vbCrLf, {"Foot: R", "Side: B", "Position: SB*, WB", "Weight: 75 kg", "Weighted_Pass"}))
+            EditorsTests.Answer_Message("PEES Info")
+            List_By_Index(Players)
+            Players.PasteClipboardDataToolStripMenuItem.PerformClick()
+
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(1)
+            Assert.Equal({"A", "A", "A", "A"}, {"LB", "RB", "LMF", "RMF"}.Select(Function(c) Row(c).ToString()))
+            Assert.Equal(75, CInt(Row("Weight")))
+            Assert.True(CBool(Row("Weighted_Pass")))
+        End Using
+    End Sub
 
 End Class
