@@ -78,4 +78,22 @@ Public Class PlayersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Search by ID and by Index (Enter in the search box) selects the player's place in the list
+    ''' shown, By Index here, where the player of row 1 is the first entry.
+    ''' </summary>
+    <Fact>
+    Public Sub Search_by_ID_or_Index_selects_the_players_place_in_the_list()
+        Using Players = PlayersImportTests.Loaded_Window()
+            PlayersImportTests.List_By_Index(Players)
+            For Each Search In {(1, Player_ID.ToString()), (2, "1")}
+                Players.ToolStripListPlayer.SelectedIndex = -1
+                Players.ToolStripComboBox_Search_Mode.SelectedIndex = Search.Item1
+                Players.ToolStripTextRecherche.Text = Search.Item2
+                GetType(Windows.Forms.ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Players.ToolStripTextRecherche, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Enter)})
+                Assert.Equal(0, Players.ToolStripListPlayer.SelectedIndex)
+            Next
+        End Using
+    End Sub
+
 End Class
