@@ -61,6 +61,47 @@ Public Class PlayersCsvTests
     End Sub
 
     ''' <summary>
+    ''' A player whose nationality the country table lacks is exported with that field empty and
+    ''' keeps his nationality on import; an import whose line holds a value its column can't take
+    ''' leaves every player as he was.
+    ''' </summary>
+    <Fact>
+    Public Sub An_unknown_nationality_is_kept_and_an_unreadable_line_changes_no_player()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Dim Settings = (Parametres_Generaux.Export_Encoding, Parametres_Generaux.Import_Encoding, Parametres_Generaux.CsvSeparator)
+        Parametres_Generaux.Export_Encoding = "Unicode"
+        Parametres_Generaux.Import_Encoding = "Unicode"
+        Parametres_Generaux.CsvSeparator = ","
+        Try
+            ModuleBase.src = PlayersTests.Small_OF()
+            Parametres_Generaux.EDIT_MODE = "OF_MODE"
+            Parametres_Generaux.Editing_Mode = "PC"
+            Using Players As New Players_2014_Form()
+                Main.Find_OF_Offsets_PC()
+                Players.Read_data_players_OF()
+                Main.Table_Players_2014.Rows(0)("ID") = 1
+                Add_Countries(Main.Table_Nationalites_2014, Main.Table_Players_2014, "Nationality")
+                Dim Unknown = Enumerable.Range(1, 30000).First(Function(ID) Main.Table_Nationalites_2014.Select("ID = " & ID).Length = 0)
+                Main.Table_Players_2014.Rows(1)("Nationality") = Unknown
+                Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                           Sub(Fields) Assert.Equal("", Fields(4)))
+                Assert.Equal(Unknown, CInt(Main.Table_Players_2014.Rows(1)("Nationality")))
+
+                Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                           Sub(Fields)
+                               Fields(1) = "Not Imported"
+                               Fields(3) = "thirty"
+                           End Sub)
+                Assert.Equal("Test Player", Main.Table_Players_2014.Rows(1)("Name"))
+            End Using
+        Finally
+            Parametres_Generaux.Export_Encoding = Settings.Item1
+            Parametres_Generaux.Import_Encoding = Settings.Item2
+            Parametres_Generaux.CsvSeparator = Settings.Item3
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Export_Item writes a new file (UTF-16 with its byte order mark, fields split by ","), Edit
     ''' changes the second player's fields in it, and Import_Item reads it back.
     ''' </summary>
