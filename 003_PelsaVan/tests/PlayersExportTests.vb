@@ -5,8 +5,9 @@
 Public Class PlayersExportTests
 
     ''' <summary>
-    ''' The club is the player's team found by its Order_Base in the 2014 team table; the positions
-    ''' follow the registered one with those graded A or B, not those graded C.
+    ''' With no player selected nothing is exported. The club is the selected player's team found by
+    ''' its Order_Base in the 2014 team table; the positions follow the registered one with those
+    ''' graded A or B, not those graded C.
     ''' </summary>
     <Fact>
     Public Sub Html_export_gives_the_club_and_the_positions_by_grade()
@@ -33,6 +34,11 @@ Public Class PlayersExportTests
             Dim Nation = Main.Table_Nationalites_2014.NewRow()
             Nation("ID") = Row("Nationality") : Nation("Nationalite_PSD") = "Testland" : Nation("Flag_PSD") = ":tl:"
             Main.Table_Nationalites_2014.Rows.Add(Nation)
+            ' With no player selected nothing is exported.
+            Windows.Forms.Clipboard.SetText("Nothing exported")
+            Players.ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem.PerformClick()
+            Assert.Equal("Nothing exported", Windows.Forms.Clipboard.GetText())
+
             PlayersImportTests.List_By_Index(Players)
             Players.ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem.PerformClick()
 
