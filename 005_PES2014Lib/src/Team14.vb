@@ -113,7 +113,7 @@ Public Class Team14
             For lp As Integer = TeamName_French_Offset To TeamName_French_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_French_Offset)
+            Write_Text(value, TeamName_French_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -125,7 +125,7 @@ Public Class Team14
             For lp As Integer = TeamName_German_Offset To TeamName_German_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_German_Offset)
+            Write_Text(value, TeamName_German_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -137,7 +137,7 @@ Public Class Team14
             For lp As Integer = TeamName_Italian_Offset To TeamName_Italian_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Italian_Offset)
+            Write_Text(value, TeamName_Italian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -149,7 +149,7 @@ Public Class Team14
             For lp As Integer = TeamName_Spanish_Offset To TeamName_Spanish_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Spanish_Offset)
+            Write_Text(value, TeamName_Spanish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -161,7 +161,7 @@ Public Class Team14
             For lp As Integer = TeamName_Japanese_Offset To TeamName_Japanese_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Japanese_Offset)
+            Write_Text(value, TeamName_Japanese_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -173,7 +173,7 @@ Public Class Team14
             For lp As Integer = TeamName_Korean_Offset To TeamName_Korean_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Korean_Offset)
+            Write_Text(value, TeamName_Korean_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -185,7 +185,7 @@ Public Class Team14
             For lp As Integer = TeamName_Chinese_Offset To TeamName_Chinese_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Chinese_Offset)
+            Write_Text(value, TeamName_Chinese_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -197,7 +197,7 @@ Public Class Team14
             For lp As Integer = TeamName_USA_Offset To TeamName_USA_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_USA_Offset)
+            Write_Text(value, TeamName_USA_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -209,7 +209,7 @@ Public Class Team14
             For lp As Integer = TeamName_Polish_Offset To TeamName_Polish_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Polish_Offset)
+            Write_Text(value, TeamName_Polish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -221,7 +221,7 @@ Public Class Team14
             For lp As Integer = TeamName_Portugues_Offset To TeamName_Portugues_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Portugues_Offset)
+            Write_Text(value, TeamName_Portugues_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -233,7 +233,7 @@ Public Class Team14
             For lp As Integer = TeamName_Mexican_Offset To TeamName_Mexican_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Mexican_Offset)
+            Write_Text(value, TeamName_Mexican_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -245,7 +245,7 @@ Public Class Team14
             For lp As Integer = TeamName_Russian_Offset To TeamName_Russian_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Russian_Offset)
+            Write_Text(value, TeamName_Russian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -257,7 +257,7 @@ Public Class Team14
             For lp As Integer = TeamName_Greek_Offset To TeamName_Greek_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Greek_Offset)
+            Write_Text(value, TeamName_Greek_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -269,7 +269,7 @@ Public Class Team14
             For lp As Integer = TeamName_Swedish_Offset To TeamName_Swedish_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Swedish_Offset)
+            Write_Text(value, TeamName_Swedish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -281,7 +281,7 @@ Public Class Team14
             For lp As Integer = TeamName_Dutch_Offset To TeamName_Dutch_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Dutch_Offset)
+            Write_Text(value, TeamName_Dutch_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -293,7 +293,7 @@ Public Class Team14
             For lp As Integer = TeamName_Brasilian_Offset To TeamName_Brasilian_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Brasilian_Offset)
+            Write_Text(value, TeamName_Brasilian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -305,7 +305,7 @@ Public Class Team14
             For lp As Integer = TeamName_Turkish_Offset To TeamName_Turkish_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Turkish_Offset)
+            Write_Text(value, TeamName_Turkish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -317,7 +317,7 @@ Public Class Team14
             For lp As Integer = TeamName_Unk_Offset To TeamName_Unk_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Unk_Offset)
+            Write_Text(value, TeamName_Unk_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -329,7 +329,7 @@ Public Class Team14
             For lp As Integer = TeamName_Arabic_Offset To TeamName_Arabic_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Arabic_Offset)
+            Write_Text(value, TeamName_Arabic_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -445,7 +445,7 @@ Public Class Team14
             For lp As Integer = TeamName_Homeground_Stadium_Name_Offset To TeamName_Homeground_Stadium_Name_Offset + TeamNames_Lenght - 1
                 teamData(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Homeground_Stadium_Name_Offset)
+            Write_Text(value, TeamName_Homeground_Stadium_Name_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property ActivChant As Boolean
