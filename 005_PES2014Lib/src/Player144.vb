@@ -372,6 +372,20 @@ Partial Public Class Player144
         End Get
     End Property
 
+    ''' <summary>
+    ''' Writes the UTF-8 form of value at Offset, cut to the whole characters that fit in Lenght
+    ''' bytes.
+    ''' </summary>
+    Private Sub Write_Text(ByVal value As String, ByVal Offset As Integer, ByVal Lenght As Integer)
+        Dim TextBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+        Dim Count As Integer = Math.Min(TextBytes.Length, Lenght)
+        ' A cut inside a character moves back to its first byte.
+        While Count < TextBytes.Length AndAlso Count > 0 AndAlso (TextBytes(Count) And &HC0) = &H80
+            Count -= 1
+        End While
+        Buffer.BlockCopy(TextBytes, 0, playerData, Offset, Count)
+    End Sub
+
     Public Property Player_Japanese_Name As String
         Get
             Dim converter As New System.Text.UTF8Encoding
@@ -388,10 +402,7 @@ Partial Public Class Player144
             For i As Integer = Player_Japanese_Name_Offset To Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght - 1
                 playerData(i) = &H0
             Next
-            ' GetBytes writes the full UTF-8 encoding without limiting it to the field. The
-            ' encoded name must fit in the field's byte length, or it spills into the following
-            ' bytes, or throws if it runs past the end of playerData.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Japanese_Name_Offset)
+            Write_Text(value, Player_Japanese_Name_Offset, Player_Japanese_Name_Lenght)
         End Set
     End Property
 
@@ -404,11 +415,11 @@ Partial Public Class Player144
 
         Set(value As String)
             ' The field is cleared first so that leftovers from a longer previous name are not
-            ' read back. The encoded value must fit in the field's byte length.
+            ' read back.
             For i As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
                 playerData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
+            Write_Text(value, Player_Name_Offset, Player_Name_Lenght)
         End Set
     End Property
 
@@ -422,12 +433,11 @@ Partial Public Class Player144
         End Get
 
         Set(value As String)
-            ' The field is cleared first. The UTF-8 bytes of value must fit in the field's byte
-            ' length, or the following bytes are overwritten.
+            ' The field is cleared first.
             For i As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
                 playerData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
+            Write_Text(value, Shirt_Name_Offset, Shirt_Name_Lenght)
         End Set
     End Property
 
