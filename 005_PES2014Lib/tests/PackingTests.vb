@@ -101,6 +101,60 @@ Public Class PackingTests
     End Sub
 
     <Fact>
+    Public Sub Player_fields_set_again_hold_the_new_value_in_their_own_bits()
+        Dim p As New Player144 With {.playerData = Filled(228, &H45)}
+        p.Height = 180 : p.Height = 180
+        p.Weight = 75 : p.Weight = 75
+        Assert.Equal(180, p.Height)
+        Assert.Equal(75, p.Weight)
+        p.DropKickStyle = 3
+        Assert.Equal(3, p.DropKickStyle)
+        ' LB and CMF are the grades PositionClass reads in the same bytes.
+        p.playerData(&H26) = 0 : p.playerData(&H27) = 0
+        p.LB = "B" : p.CMF = "A"
+        Dim Position As New Player2014.PositionClass(p.playerData, "PC")
+        Assert.Equal("B", Position.LB)
+        Assert.Equal("A", Position.CMF)
+        Assert.Equal("B", p.LB)
+        Assert.Equal("A", p.CMF)
+        p.playerData(&H9B) = &H80
+        Assert.False(p.S18_CR7)
+        p.S18_CR7 = False
+        Assert.True(p.S08)
+        p.HairMode = "Build" : p.HairMode = "Special" : p.HairMode = "Default"
+        Assert.Equal("Default", p.HairMode)
+        p.HairMode = "Build" : p.HairMode = "Special" : p.HairMode = "Build"
+        Assert.Equal("Build", p.HairMode)
+    End Sub
+
+    <Fact>
+    Public Sub Long_accented_names_stay_within_their_fields()
+        Dim Name As String = New String("é"c, 40)
+        Dim t As New Team14 With {.teamData = Filled(1460, &H5)}
+        t.TeamName = Name : t.TeamName_Japanese = Name
+        Assert.Equal(New String("é"c, 14), t.TeamName)
+        Assert.Equal(&H5, CInt(t.teamData(120 + 29)))
+        Assert.Equal(&H5, CInt(t.teamData(360 + 29)))
+        Dim l As New Leagues14_DB With {.LeagueData = Filled(64, &H5)}
+        l.League_Name = Name
+        Assert.Equal(New String("é"c, 15), l.League_Name)
+        Assert.Equal(&H5, CInt(l.LeagueData(&H2E)))
+        Dim p As New Player144 With {.playerData = Filled(228, &H41)}
+        p.Player_Japanese_Name = Name
+        Assert.Equal(&H41, CInt(p.playerData(&H2E)))
+        p.PlayerName = Name
+        Assert.Equal(New String("é"c, 23), p.PlayerName)
+        p.ShirtName = "ÉÉÉÉÉÉÉÉÉÉ"
+        Assert.Equal("ÉÉÉÉÉÉÉÉ", p.ShirtName)
+        Assert.Equal(&H41, CInt(p.playerData(&H6C)))
+        Dim n As New Player2014.PlayerNameClass(p.playerData, "PC")
+        n.Name = Name & "x"
+        n.ShirtName = "ÉÉÉÉÉÉÉÉÉÉ"
+        Assert.Equal(New String("é"c, 23), n.Name)
+        Assert.Equal(&H41, CInt(p.playerData(&H6C)))
+    End Sub
+
+    <Fact>
     Public Sub Kit_fields_cover_the_88_bytes_without_overlap()
         Dim seen(87) As Byte
         For Each p In GetType(Kits14).GetProperties()
