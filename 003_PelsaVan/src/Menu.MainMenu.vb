@@ -5,8 +5,6 @@ Partial Public Class Editeur
 
 
     Private Sub LoadcsvFilegeneratedByPROEVOEditingStudioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadcsvFilegeneratedByPROEVOEditingStudioToolStripMenuItem.Click
-        ' The table is replaced before the dialog opens, so a cancel leaves tableCSV empty.
-        tableCSV = New DataTable
         OpenFileDialog10.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog10.Title = "Load .csv file (made by PRO EVO Editing Studio 2008/2009/2010/2011)"
         OpenFileDialog10.FileName = ""
@@ -15,6 +13,7 @@ Partial Public Class Editeur
 
         If OpenFileDialog10.ShowDialog() = Windows.Forms.DialogResult.Cancel Then : Exit Sub
         End If
+        tableCSV = New DataTable
 
         ToolStripProgressBar1.Minimum = 0
         ToolStripProgressBar1.Value = 0
