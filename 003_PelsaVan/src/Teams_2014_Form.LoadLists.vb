@@ -120,7 +120,7 @@ Partial Public Class Teams_2014_Form
 
         Me.ComboBox_Teams_Chants.Items.Clear()
         Dim line As String
-        Dim file As New System.IO.StreamReader(Path_Chants_cfg, System.Text.Encoding.UTF8)
+        Using file As New System.IO.StreamReader(Path_Chants_cfg, System.Text.Encoding.UTF8)
         Dim array_Chants
         ' Exactly 17 lines are read. Each must contain at least three ";"-separated fields,
         ' because fields 1 and 2 are shown. "Non Defined" therefore lands at index 17.
@@ -129,6 +129,7 @@ Partial Public Class Teams_2014_Form
             array_Chants = Split(line, ";")
             Me.ComboBox_Teams_Chants.Items.Add(array_Chants(1) & " - " & array_Chants(2))
         Next
+        End Using
 
         Me.ComboBox_Teams_Chants.Items.Add("Non Defined")
     End Sub
