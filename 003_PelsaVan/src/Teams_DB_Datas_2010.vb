@@ -170,6 +170,7 @@ Module Teams_DB_Datas_2010
             ID = Teams_Manager11.ID
             ' An ID of zero or less shows a dashed placeholder instead of a name.
             If ID > 0 Then
+                Team_Name_Str = ""
 
                 ' Find returns a position in the view sorted by IDTeam, not in the table.
                 Dim dv As New DataView
