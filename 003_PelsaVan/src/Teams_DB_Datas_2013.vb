@@ -114,6 +114,16 @@ Module Teams_DB_Datas_2013
 
     End Sub
 
+    ' The buffer ends where the furthest block ends: with more than four blocks, a later block
+    ' can lie after block 3.
+    Public Function Fin_Blocs_TeamsDB_2013() As Integer
+        Dim Data_End As Long = 0
+        For j As Integer = 0 To Nb_Blocks_TeamsDB_2013 - 1
+            Data_End = Math.Max(Data_End, CLng(Main_Form.Table_Teams_DB_Datas_2013.Rows(j).Item("Offset")) + CLng(Main_Form.Table_Teams_DB_Datas_2013.Rows(j).Item("Lenght")))
+        Next
+        Return CInt(Data_End)
+    End Function
+
     Public Sub Save_Teams_DB_Datas_As_File()
 
         ' These run first because they write the edited records into the src_ arrays, which are
@@ -128,8 +138,8 @@ Module Teams_DB_Datas_2013
         BlockTeams_DB_Datas_2013(3) = src_DB_TeamsNamesDB_2013
 
         ' Array.Resize keeps the existing prefix, so the block count and header bytes stay as
-        ' loaded. The buffer ends where block 3 ends.
-        Array.Resize(Teams_DB_dt04_Unz, (Main_Form.Table_Teams_DB_Datas_2013.Rows(3).Item("Offset") + Main_Form.Table_Teams_DB_Datas_2013.Rows(3).Item("Lenght")))
+        ' loaded.
+        Array.Resize(Teams_DB_dt04_Unz, Fin_Blocs_TeamsDB_2013())
         For i = 0 To Nb_Blocks_TeamsDB_2013 - 1
 
             ' Offsets and lengths come from the table filled at load, so each block array must
@@ -189,8 +199,8 @@ Module Teams_DB_Datas_2013
 
                 R = DV.Find(Teams_ID)
 
-                ' When no row matches, or Language_OF is not listed, Team_Name keeps the value
-                ' from the previous record.
+                ' When no row matches, or Language_OF is not listed, Team_Name stays empty.
+                Team_Name = ""
                 If R >= 0 Then
 
                     ' The matched row's Index value is used as a row position in Table_Teams_2013,
