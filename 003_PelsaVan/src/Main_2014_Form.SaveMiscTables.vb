@@ -109,9 +109,7 @@ Partial Public Class Main_2014_Form
         Teams_DB_Datas_2013.BlockTeams_DB_Datas_2013(2) = Teams_DB_Datas_2013.src_DB_Block2_Teams_Datas_2013
         Teams_DB_Datas_2013.BlockTeams_DB_Datas_2013(3) = Teams_DB_Datas_2013.src_DB_TeamsNamesDB_2013
 
-        ' The buffer is sized to end with block 3, so row 3 must be the block that ends furthest
-        ' in the data.
-        Array.Resize(Teams_DB_dt04_Unz, CInt(Main_Form.Table_Teams_DB_Datas_2013.Rows(3).Item("Offset") + Main_Form.Table_Teams_DB_Datas_2013.Rows(3).Item("Lenght")))
+        Array.Resize(Teams_DB_dt04_Unz, Fin_Blocs_TeamsDB_2013())
 
 
         For Block_Index As Integer = 0 To Nb_Blocks_TeamsDB_2013 - 1
