@@ -25,7 +25,7 @@ Partial Public Class Transfers_2014_Form
             ElseIf ComboLST2.SelectedIndex < 57 And ComboLST1.SelectedIndex > 212 Then '____________________________________________3-1
                 Label177.ImageIndex = 10
                 Label178.ImageIndex = 9
-            ElseIf ComboLST2.SelectedIndex > 57 And ComboLST1.SelectedIndex < 57 Then '_____________________________________________1-2
+            ElseIf ComboLST2.SelectedIndex > 57 And ComboLST1.SelectedIndex < 63 Then '_____________________________________________1-2
                 Label177.ImageIndex = 10
                 Label178.ImageIndex = 9
             ElseIf ComboLST2.SelectedIndex > 57 And ComboLST1.SelectedIndex < 212 Then '____________________________________________2-2
