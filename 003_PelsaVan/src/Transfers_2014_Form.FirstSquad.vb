@@ -23,7 +23,7 @@ Partial Public Class Transfers_2014_Form
 
 
         ' Label178 is set to 9 in every branch, so only Label177 can change. It shows 10 except in
-        ' these cases: ComboLST2 above 57 with ComboLST1 from 57 to 211, or either index exactly
+        ' these cases: ComboLST2 above 57 with ComboLST1 from 63 to 211, or either index exactly
         ' on a bound (ComboLST2 = 57, or ComboLST1 = 212 with unequal indices). Those cases match
         ' no branch and keep the 9 set above. Example: 100 and 150 give 9, while 100 and 20 give
         ' 10.
@@ -49,7 +49,7 @@ Partial Public Class Transfers_2014_Form
                 Label177.ImageIndex = 10
                 Label178.ImageIndex = 9
 
-            ElseIf ComboLST2.SelectedIndex > 57 And ComboLST1.SelectedIndex < 57 Then
+            ElseIf ComboLST2.SelectedIndex > 57 And ComboLST1.SelectedIndex < 63 Then
 
                 Label177.ImageIndex = 10
                 Label178.ImageIndex = 9
