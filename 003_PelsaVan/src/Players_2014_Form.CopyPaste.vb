@@ -147,7 +147,7 @@ Partial Public Class Players_2014_Form
                 MessageBox.Show("OK !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' This restores the list position saved before the refresh. It is a position, not a
                 ' player index.
-                ToolStripListPlayer.SelectedIndex = player
+                If player < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = player
             End If
         Else
             MessageBox.Show("No player datas selected to copy !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -76,7 +76,7 @@ Partial Public Class Players_2014_Form
         System.Windows.Forms.MessageBox.Show("OK !", "PEES Info", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
 
         ' Reselects the same row position after the list is redrawn.
-        ToolStripListPlayer.SelectedIndex = leIndex_player
+        If leIndex_player < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = leIndex_player
     End Sub
 
 End Class
