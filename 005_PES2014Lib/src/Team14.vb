@@ -81,13 +81,8 @@ Public Class Team14
     ''' bytes.
     ''' </summary>
     Private Sub Write_Text(ByVal value As String, ByVal Offset As Integer, ByVal Lenght As Integer)
-        Dim TextBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
-        Dim Count As Integer = Math.Min(TextBytes.Length, Lenght)
-        ' A cut inside a character moves back to its first byte.
-        While Count < TextBytes.Length AndAlso Count > 0 AndAlso (TextBytes(Count) And &HC0) = &H80
-            Count -= 1
-        End While
-        Buffer.BlockCopy(TextBytes, 0, teamData, Offset, Count)
+        Dim TextBytes As Byte() = Player2014.PlayerNameClass.FitUtf8(value, Lenght)
+        Buffer.BlockCopy(TextBytes, 0, teamData, Offset, TextBytes.Length)
     End Sub
 
     Public Property TeamName As String

@@ -25,7 +25,7 @@ Public NotInheritable Class PlayerNameClass
         _Mode = EditingMode
     End Sub
 
-    Private Shared Function FitUtf8(ByVal value As String, ByVal maxBytes As Integer) As Byte()
+    Friend Shared Function FitUtf8(ByVal value As String, ByVal maxBytes As Integer) As Byte()
         Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
         If bytes.Length <= maxBytes Then Return bytes
         Dim n As Integer = maxBytes
