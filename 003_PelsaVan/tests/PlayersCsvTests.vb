@@ -123,14 +123,15 @@ Public Class PlayersCsvTests
 
     ''' <summary>
     ''' Answers as the user would: a file dialog gets File_Path typed as its file name and is
-    ''' confirmed, a "PEES ..." message box is closed.
+    ''' confirmed, a "PEES ..." message box is closed. Without Title, the file dialog is the one whose
+    ''' name box holds the CSV export's default name; with it, the one whose title starts with Title.
     ''' </summary>
-    Private Shared Function Answer_Dialogs(File_Path As String) As Timer
+    Friend Shared Function Answer_Dialogs(File_Path As String, Optional Title As String = Nothing) As Timer
         Dim Answer As New Timer With {.Interval = 200}
         AddHandler Answer.Tick, Sub()
                                     For Each Box In Application.OpenForms.Cast(Of Form)().ToList()
                                         Dim Inside = All_Controls(Box).ToList()
-                                        Dim Name = Inside.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.EndsWith("_Players_export.csv"))
+                                        Dim Name = Inside.OfType(Of ComboBox)().FirstOrDefault(Function(c) If(Title Is Nothing, c.Text.EndsWith("_Players_export.csv"), Box.Text.StartsWith(Title) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown))
                                         If Name IsNot Nothing Then
                                             Name.Text = File_Path
                                             Inside.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()

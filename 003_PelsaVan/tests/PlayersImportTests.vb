@@ -156,7 +156,7 @@ Public Class PlayersImportTests
                 For Each Step_ In {(Players.PastePlayerToolStripMenuItem, ""),
                                    (Players.ImportPlayerFromplayer14FileOrPES14PlayerFileToolStripMenuItem, File14),
                                    (Players.ImportPlayerFromplayer12FileToolStripMenuItem1, File12)}
-                    Using Answer = Answer_Dialogs(Step_.Item2)
+                    Using Answer = PlayersCsvTests.Answer_Dialogs(Step_.Item2, "Import Player file")
                         Step_.Item1.Enabled = True
                         Step_.Item1.PerformClick()
                     End Using
@@ -169,32 +169,6 @@ Public Class PlayersImportTests
             End Try
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Answers as the user would: a file dialog gets File_Path typed as its file name and is
-    ''' opened, a "PEES ..." message box is closed.
-    ''' </summary>
-    Private Shared Function Answer_Dialogs(File_Path As String) As Timer
-        Dim Answer As New Timer With {.Interval = 200}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().ToList()
-                                        Dim Inside = All_Controls(Box).ToList()
-                                        Dim Name = Inside.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                        If Box.Text.StartsWith("Import Player file") AndAlso Name IsNot Nothing Then
-                                            Name.Text = File_Path
-                                            Inside.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                        ElseIf Box.Text.StartsWith("PEES") Then
-                                            Box.Close()
-                                        End If
-                                    Next
-                                End Sub
-        Answer.Start()
-        Return Answer
-    End Function
-
-    Private Shared Function All_Controls(Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_Controls(c)))
-    End Function
 
     ''' <summary>
     ''' A profile of side B grades both sides of a side code A; the Weighted_Pass skill line sets
