@@ -34,10 +34,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S24.Checked
             Case Is = PES_CARD2
-                CheckEdit_S24.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                CheckEdit_S24.Font = Card_S21_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S24.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                CheckEdit_S24.Font = Card_S21_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
@@ -48,10 +48,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S25.Checked
             Case Is = PES_CARD3
-                CheckEdit_S25.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                CheckEdit_S25.Font = Card_S21_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S25.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                CheckEdit_S25.Font = Card_S21_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
@@ -62,10 +62,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S26.Checked
             Case Is = PES_CARD4
-                CheckEdit_S26.Font = New Font("Tahoma", 9, FontStyle.Bold)
+                CheckEdit_S26.Font = Card_S21_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S26.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                CheckEdit_S26.Font = Card_S21_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
