@@ -323,7 +323,7 @@ Partial Public Class PES2013_Import_OF2_Form
                     End If
                     Select Case ComboBoxSpecialFace.SelectedIndex
                         Case 0      'Aucun Face Link
-                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = False
+                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = (ComboBoxFaceMode.SelectedIndex = 1)
                         Case Else
                             Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = True
                     End Select
@@ -338,7 +338,7 @@ Partial Public Class PES2013_Import_OF2_Form
                     End If
                     Select Case ComboBoxSpecialFace.SelectedIndex
                         Case 0      'Aucun Face Link
-                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = False
+                            Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = (ComboBoxFaceMode.SelectedIndex = 1)
                         Case Else
                             Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = True
                     End Select
@@ -349,7 +349,7 @@ Partial Public Class PES2013_Import_OF2_Form
                         i = tableDuplicate2_2013.Rows(index_select).Item("Index")
                         Select Case ComboBoxSpecialFace.SelectedIndex
                             Case 0      'Aucun Face Link
-                                Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = False
+                                Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = (ComboBoxFaceMode.SelectedIndex = 1)
                             Case Else
                                 Main_Form.Table_Players_2013.Rows(i).Item("LinkingFace") = True
                         End Select
