@@ -63,6 +63,35 @@ Public Class OlderOptionFilesTests
     End Sub
 
     ''' <summary>
+    ''' 2012, two files one after the other: the second file holds team 100's roster in slot 5
+    ''' (player 12345, shirt 7) and, in team slot 4, team 600, which the team list lacks, with
+    ''' player 54321 in its roster (slot 6). Each is linked through the second file's rosters, and
+    ''' team 600 is an Other team, not a club.
+    ''' </summary>
+    <Fact>
+    Public Sub ASecond2012FileLinksThroughItsOwnRostersAndAnUnlistedTeamAsOther()
+        Path_ID_Teams_2012_cfg = MainWindowFixture.InFolder("cfg", "PES2012", "PES2012_Teams.cfg")
+        Path_Nationalities_2013_cfg = MainWindowFixture.InFolder("cfg", "PES2013", "PES2013_Nationalities.cfg")
+        Dim Roster_Of = Function(Data As Byte(), Team_Slot As Integer, Team As Short, Roster_Slot As Integer, Player As Integer, Shirt As Byte) As Byte()
+                            BitConverter.GetBytes(Team).CopyTo(Data, Offset_OF_TeamsNames_2012 + 1460 * Team_Slot)
+                            Dim Roster As Integer = Offset_OF_Rosters_Numbers_2012 + 164 * Roster_Slot
+                            BitConverter.GetBytes(Team).CopyTo(Data, Roster)
+                            BitConverter.GetBytes(Player).CopyTo(Data, Roster + 4)
+                            Data(Roster + 4 + 128) = Shirt
+                            Return Data
+                        End Function
+        Charger_OF2_2012(Saved(Roster_Of(Player_File(OF_Lenght_2012, Offset_OF_Players_2012 + 228 * 8, "Name 2012", 12345), 3, 100, 2, 12345, 9)))
+
+        Dim Second As Byte() = Roster_Of(Player_File(OF_Lenght_2012, Offset_OF_Players_2012 + 228 * 8, "Name 2012", 12345), 3, 100, 5, 12345, 7)
+        BitConverter.GetBytes(54321).CopyTo(Second, Offset_OF_Players_2012 + 228 * 9)
+        Charger_OF2_2012(Saved(Roster_Of(Second, 4, 600, 6, 54321, 11)))
+
+        Dim Players As DataTable = Parametres_Generaux.Main_Form.Table_Players_2012
+        Assert.Equal({"3", "7"}, {Players.Rows(8)("Team").ToString, Players.Rows(8)("NumeroClub").ToString})
+        Assert.Equal({"-1", "4", "11"}, {Players.Rows(9)("Team").ToString, Players.Rows(9)("Other").ToString, Players.Rows(9)("Numero_Other").ToString})
+    End Sub
+
+    ''' <summary>
     ''' One byte more than the size each loader checks: it says so and reads nothing.
     ''' </summary>
     <Fact>
