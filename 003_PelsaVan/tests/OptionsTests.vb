@@ -55,13 +55,7 @@ Public Class OptionsTests
         Parametres_Generaux.Path_OF = OF_Path
         Parametres_Generaux.Profil_Name = "Backup test"
         ' Each step ends on a message box: answer it as the user would.
-        Dim Answer As New Timer With {.Interval = 200}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Options AndAlso TypeOf f IsNot Main_2014_Form).ToList()
-                                        Box.Close()
-                                    Next
-                                End Sub
-        Answer.Start()
+        Dim Answer = Answer_Boxes()
         Try
             Using Form As New Options()
                 ' Showing the form makes the list's handle; its selection needs one.
@@ -106,13 +100,7 @@ Public Class OptionsTests
         Parametres_Generaux.Path_PES = PES_Folder
         Parametres_Generaux.Path_Leagues_Data_DB = Leagues
         Parametres_Generaux.Profil_Name = "Map test"
-        Dim Answer As New Timer With {.Interval = 200}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Options AndAlso TypeOf f IsNot Main_2014_Form).ToList()
-                                        Box.Close()
-                                    Next
-                                End Sub
-        Answer.Start()
+        Dim Answer = Answer_Boxes()
         Try
             Using Form As New Options()
                 Assert.NotEqual(IntPtr.Zero, Form.ListViewBackup.Handle)
@@ -170,5 +158,17 @@ Public Class OptionsTests
     Private Shared Sub Click(Target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>Closes every box that opens over the Options window, as the user would answer it.</summary>
+    Private Shared Function Answer_Boxes() As Timer
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Options AndAlso TypeOf f IsNot Main_2014_Form).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Return Answer
+    End Function
 
 End Class

@@ -15,49 +15,39 @@ Public Class PlayersCsvTests
     <Fact>
     Public Sub Players_exported_in_the_chosen_encoding_and_separator_come_back_edited()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Dim Settings = (Parametres_Generaux.Export_Encoding, Parametres_Generaux.Import_Encoding, Parametres_Generaux.CsvSeparator)
-        Parametres_Generaux.Export_Encoding = "Unicode"
-        Parametres_Generaux.Import_Encoding = "Unicode"
-        Parametres_Generaux.CsvSeparator = ","
-        Try
-            ModuleBase.src = PlayersTests.Small_OF()
-            Parametres_Generaux.EDIT_MODE = "OF_MODE"
-            Parametres_Generaux.Editing_Mode = "PC"
-            Using Players As New Players_2014_Form()
-                Main.Find_OF_Offsets_PC()
-                Players.Read_data_players_OF()
-                ' The export leaves out players whose ID is 0, as the first (blank) record's is.
-                Main.Table_Players_2014.Rows(0)("ID") = 1
-                Add_Countries(Main.Table_Nationalites_2014, Main.Table_Players_2014, "Nationality")
-                Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
-                           Sub(Fields)
-                               Fields(1) = "Zoë Csv"
-                               Fields(3) = "30"
-                           End Sub)
-            End Using
-            Assert.Equal("Zoë Csv", Main.Table_Players_2014.Rows(1)("Name"))
-            Assert.Equal(30, CInt(Main.Table_Players_2014.Rows(1)("Age")))
-            Assert.Equal(1, CInt(Main.Table_Players_2014.Rows(0)("ID")))
+        With_Csv_Options(
+            Sub()
+                Using Players As New Players_2014_Form()
+                    Main.Find_OF_Offsets_PC()
+                    Players.Read_data_players_OF()
+                    ' The export leaves out players whose ID is 0, as the first (blank) record's is.
+                    Main.Table_Players_2014.Rows(0)("ID") = 1
+                    Add_Countries(Main.Table_Nationalites_2014, Main.Table_Players_2014, "Nationality")
+                    Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                               Sub(Fields)
+                                   Fields(1) = "Zoë Csv"
+                                   Fields(3) = "30"
+                               End Sub)
+                End Using
+                Assert.Equal("Zoë Csv", Main.Table_Players_2014.Rows(1)("Name"))
+                Assert.Equal(30, CInt(Main.Table_Players_2014.Rows(1)("Age")))
+                Assert.Equal(1, CInt(Main.Table_Players_2014.Rows(0)("ID")))
 
-            ModuleBase.src_OF2013 = New Byte(Parametres_2013.OF_Lenght_2013 - 1) {}
-            Using Import_2013 As New PES2013_Import_OF2_Form()
-                Import_2013.Read_data_players_OF2013()
-                Add_Countries(Main.Table_Nationalites_2013, Main.Table_Players_2013, "Nationalite")
-                Round_Trip(Import_2013.ExportAllPlayersInCsvToolStripMenuItem, Import_2013.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
-                           Sub(Fields)
-                               Fields(1) = "Zoë Csv"
-                               Fields(96) = "True"
-                               Fields(97) = "True"
-                           End Sub)
-            End Using
-            Dim Row = Main.Table_Players_2013.Rows(1)
-            Assert.Equal("Zoë Csv", Row("Nom"))
-            Assert.Equal({True, True, False, False}, {CBool(Row("S25")), CBool(Row("S26")), CBool(Row("S23")), CBool(Row("S24"))})
-        Finally
-            Parametres_Generaux.Export_Encoding = Settings.Item1
-            Parametres_Generaux.Import_Encoding = Settings.Item2
-            Parametres_Generaux.CsvSeparator = Settings.Item3
-        End Try
+                ModuleBase.src_OF2013 = New Byte(Parametres_2013.OF_Lenght_2013 - 1) {}
+                Using Import_2013 As New PES2013_Import_OF2_Form()
+                    Import_2013.Read_data_players_OF2013()
+                    Add_Countries(Main.Table_Nationalites_2013, Main.Table_Players_2013, "Nationalite")
+                    Round_Trip(Import_2013.ExportAllPlayersInCsvToolStripMenuItem, Import_2013.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                               Sub(Fields)
+                                   Fields(1) = "Zoë Csv"
+                                   Fields(96) = "True"
+                                   Fields(97) = "True"
+                               End Sub)
+                End Using
+                Dim Row = Main.Table_Players_2013.Rows(1)
+                Assert.Equal("Zoë Csv", Row("Nom"))
+                Assert.Equal({True, True, False, False}, {CBool(Row("S25")), CBool(Row("S26")), CBool(Row("S23")), CBool(Row("S24"))})
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -68,6 +58,34 @@ Public Class PlayersCsvTests
     <Fact>
     Public Sub An_unknown_nationality_is_kept_and_an_unreadable_line_changes_no_player()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        With_Csv_Options(
+            Sub()
+                Using Players As New Players_2014_Form()
+                    Main.Find_OF_Offsets_PC()
+                    Players.Read_data_players_OF()
+                    Main.Table_Players_2014.Rows(0)("ID") = 1
+                    Add_Countries(Main.Table_Nationalites_2014, Main.Table_Players_2014, "Nationality")
+                    Dim Unknown = Enumerable.Range(1, 30000).First(Function(ID) Main.Table_Nationalites_2014.Select("ID = " & ID).Length = 0)
+                    Main.Table_Players_2014.Rows(1)("Nationality") = Unknown
+                    Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                               Sub(Fields) Assert.Equal("", Fields(4)))
+                    Assert.Equal(Unknown, CInt(Main.Table_Players_2014.Rows(1)("Nationality")))
+
+                    Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
+                               Sub(Fields)
+                                   Fields(1) = "Not Imported"
+                                   Fields(3) = "thirty"
+                               End Sub)
+                    Assert.Equal("Test Player", Main.Table_Players_2014.Rows(1)("Name"))
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Body on the small option file with the CSV options set to Unicode and ",", and puts the
+    ''' options back after.
+    ''' </summary>
+    Private Shared Sub With_Csv_Options(Body As Action)
         Dim Settings = (Parametres_Generaux.Export_Encoding, Parametres_Generaux.Import_Encoding, Parametres_Generaux.CsvSeparator)
         Parametres_Generaux.Export_Encoding = "Unicode"
         Parametres_Generaux.Import_Encoding = "Unicode"
@@ -76,24 +94,7 @@ Public Class PlayersCsvTests
             ModuleBase.src = PlayersTests.Small_OF()
             Parametres_Generaux.EDIT_MODE = "OF_MODE"
             Parametres_Generaux.Editing_Mode = "PC"
-            Using Players As New Players_2014_Form()
-                Main.Find_OF_Offsets_PC()
-                Players.Read_data_players_OF()
-                Main.Table_Players_2014.Rows(0)("ID") = 1
-                Add_Countries(Main.Table_Nationalites_2014, Main.Table_Players_2014, "Nationality")
-                Dim Unknown = Enumerable.Range(1, 30000).First(Function(ID) Main.Table_Nationalites_2014.Select("ID = " & ID).Length = 0)
-                Main.Table_Players_2014.Rows(1)("Nationality") = Unknown
-                Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
-                           Sub(Fields) Assert.Equal("", Fields(4)))
-                Assert.Equal(Unknown, CInt(Main.Table_Players_2014.Rows(1)("Nationality")))
-
-                Round_Trip(Players.ExportAllPlayersInCsvToolStripMenuItem, Players.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1,
-                           Sub(Fields)
-                               Fields(1) = "Not Imported"
-                               Fields(3) = "thirty"
-                           End Sub)
-                Assert.Equal("Test Player", Main.Table_Players_2014.Rows(1)("Name"))
-            End Using
+            Body()
         Finally
             Parametres_Generaux.Export_Encoding = Settings.Item1
             Parametres_Generaux.Import_Encoding = Settings.Item2
