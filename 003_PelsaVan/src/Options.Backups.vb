@@ -140,20 +140,20 @@ Partial Public Class Options
             If CheckBoxMapFaces.Checked Then
                 ' Map files all share the name map.txt, so each is kept in its own subfolder to
                 ' stop them overwriting one another.
-                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Faces\map.txt", BackupFolder & "\Faces\map.txt", True)
+                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\faces\map.txt", BackupFolder & "\Faces\map.txt", True)
             End If
             If CheckBoxMapBoots.Checked Then
-                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Boots\map.txt", BackupFolder & "\Boots\map.txt", True)
+                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\boots\map.txt", BackupFolder & "\Boots\map.txt", True)
             End If
             If CheckBoxMapBalls.Checked Then
-                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Balls\map.txt", BackupFolder & "\Balls\map.txt", True)
+                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\balls\map.txt", BackupFolder & "\Balls\map.txt", True)
             End If
 
             If CheckBoxMapStadiums.Checked Then
-                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Stadiums\map.txt", BackupFolder & "\Stadiums\map.txt", True)
+                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\stadiums\map.txt", BackupFolder & "\Stadiums\map.txt", True)
             End If
             If CheckBoxMapUni.Checked Then
-                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Uni\map.txt", BackupFolder & "\Uni\map.txt", True)
+                My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\uni\map.txt", BackupFolder & "\Uni\map.txt", True)
             End If
 
 
