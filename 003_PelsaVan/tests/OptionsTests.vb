@@ -81,24 +81,21 @@ Public Class OptionsTests
     End Sub
 
     ''' <summary>
-    ''' Backups: a backup of the leagues database alone is made (no option file, players,
-    ''' formations, teams or faces/stadiums map box checked). A backup that holds the uni map
-    ''' (written here as Create writes it: under Mono the uni box and the copy differ in case)
-    ''' gives its map.txt back to the map path it recorded once its row is checked and restored.
+    ''' Backups: a backup of the leagues database and the uni map alone is made (no option file,
+    ''' players, formations, teams or faces/stadiums map box checked), and gives its map.txt back to
+    ''' the map path it recorded once its row is checked and restored.
     ''' </summary>
     <Fact>
     Public Sub A_database_alone_is_backed_up_and_a_backed_up_map_restored()
         Dim PES_Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
         Dim Leagues = Path.Combine(PES_Folder, "leagues.bin"), Map = Path.Combine(PES_Folder, "kitserver", "GDB", "uni", "map.txt")
-        Dim Saved = "Map test_01-02-2026 3_4_5", Backup = Path.Combine(PES_Folder, "PEES2014_Backups", "Map test_01-02-2026 3_4_5")
-        Directory.CreateDirectory(Path.Combine(Backup, "Uni"))
         Directory.CreateDirectory(Path.GetDirectoryName(Map))
-        File.WriteAllText(Path.Combine(Backup, "Uni", "map.txt"), "before")
-        File.WriteAllLines(Path.Combine(Backup, "SaveInfo.txt"), {"[INFO]", "SaveName=" & Saved, "Profile=Map test", "Uni_Map=" & Map})
-        File.WriteAllText(Map, "after")
+        File.WriteAllText(Map, "before")
         File.WriteAllText(Leagues, "leagues")
         Parametres_Generaux.Path_PES = PES_Folder
         Parametres_Generaux.Path_Leagues_Data_DB = Leagues
+        Parametres_Generaux.Path_Kitserver = Path.Combine(PES_Folder, "kitserver") & Path.DirectorySeparatorChar
+        Parametres_Generaux.Path_Kitserver_Map_Uni = Map
         Parametres_Generaux.Profil_Name = "Map test"
         Dim Answer = Answer_Boxes()
         Try
@@ -107,10 +104,11 @@ Public Class OptionsTests
                 Form.ComboBoxProfilesBackup.Items.Add("Map test")
                 Form.ComboBoxProfilesBackup.SelectedIndex = 0
                 Form.CheckBox_backup_un12.Checked = True
+                Form.CheckBoxMapUni.Checked = True
                 Click(Form.BtnCreateBackup)
-                Assert.Equal(2, Form.ListViewBackup.Items.Count)
+                File.WriteAllText(Map, "after")
 
-                Form.ListViewBackup.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Saved).Selected = True
+                Form.ListViewBackup.Items.Cast(Of ListViewItem)().Single().Selected = True
                 Click(Form.ListViewBackup)
                 Form.ListViewBackupContent.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "map.txt").Checked = True
                 Click(Form.BtnRestoreBackup)
