@@ -7,8 +7,8 @@ Partial Public Class PES2013_Import_OF2_Form
 
 #Region "SQUAD CARDS (%OF Version .2)"
 
-    Private Shared ReadOnly Card_S21_Font_Checked As New Font("Tahoma", 9, FontStyle.Bold)
-    Private Shared ReadOnly Card_S21_Font_Unchecked As New Font("Tahoma", 8, FontStyle.Regular)
+    Private Shared ReadOnly Card_Font_Checked As New Font("Tahoma", 9, FontStyle.Bold)
+    Private Shared ReadOnly Card_Font_Unchecked As New Font("Tahoma", 8, FontStyle.Regular)
 
     ''' <summary>
     ''' Any change to Checked raises this event, including one made from code, and the count moves
@@ -19,10 +19,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S21.Checked
             Case Is = PES_CARD1
-                CheckEdit_S21.Font = Card_S21_Font_Checked
+                CheckEdit_S21.Font = Card_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S21.Font = Card_S21_Font_Unchecked
+                CheckEdit_S21.Font = Card_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         ' Run this after the count changes so the remaining-card display reflects the new total.
@@ -34,10 +34,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S24.Checked
             Case Is = PES_CARD2
-                CheckEdit_S24.Font = Card_S21_Font_Checked
+                CheckEdit_S24.Font = Card_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S24.Font = Card_S21_Font_Unchecked
+                CheckEdit_S24.Font = Card_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
@@ -48,10 +48,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S25.Checked
             Case Is = PES_CARD3
-                CheckEdit_S25.Font = Card_S21_Font_Checked
+                CheckEdit_S25.Font = Card_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S25.Font = Card_S21_Font_Unchecked
+                CheckEdit_S25.Font = Card_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
@@ -62,10 +62,10 @@ Partial Public Class PES2013_Import_OF2_Form
 
         Select Case CheckEdit_S26.Checked
             Case Is = PES_CARD4
-                CheckEdit_S26.Font = Card_S21_Font_Checked
+                CheckEdit_S26.Font = Card_Font_Checked
                 Count_Cards = Count_Cards + 1
             Case Else
-                CheckEdit_S26.Font = Card_S21_Font_Unchecked
+                CheckEdit_S26.Font = Card_Font_Unchecked
                 Count_Cards = Count_Cards - 1
         End Select
         Remaining_Cards()
@@ -76,11 +76,10 @@ Partial Public Class PES2013_Import_OF2_Form
 #Region "CM MENU"
 
     Private Sub ExportPlayerAsplayer13FileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportPlayerAsplayer13FileToolStripMenuItem.Click
-        Dim index1 As Integer
+        Dim index1 As Integer = -1
         Dim player_name As String
 
-        ' If no player is selected, or the mode is not among the cases below, index1 stays 0 and
-        ' player_name stays empty, so record 0 is exported under the default name ".player13".
+        ' If no player is selected, or the mode is not among the cases below, nothing is exported.
         Dim num_list_1 As Integer = ToolStripComboBox1.SelectedIndex
         Dim num_list_2 As Integer = ToolStripComboSelec.SelectedIndex
         Dim num_list_player As Integer = ToolStripListPlayer.SelectedIndex
@@ -128,6 +127,7 @@ Partial Public Class PES2013_Import_OF2_Form
                 End If
 
         End Select
+        If index1 < 0 Then Exit Sub
 
         Using saveFileDialog1 As New SaveFileDialog
         saveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
