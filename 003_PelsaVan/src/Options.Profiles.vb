@@ -91,88 +91,12 @@ Partial Public Class Options
     End Sub
 
     ''' <summary>
-    ''' Resets the profile values through Clear_Values_Profile first, so the assignments below show
-    ''' the reset values.
+    ''' Resets the profile values through Clear_Values_Profile, then shows the reset values.
     ''' </summary>
     Sub Clear_Profil()
 
         Parametres_Generaux.Clear_Values_Profile()
-
-        TextBoxPathOF1.Text = Parametres_Generaux.Path_OF
-        TextBoxKitserver.Text = Parametres_Generaux.Path_Kitserver
-        TextBox_PES_Folder.Text = Parametres_Generaux.Path_PES
-        TextBox_Path_PES_Exe.Text = Parametres_Generaux.Path_PES_EXE
-        TextBoxKitserverIMG.Text = Parametres_Generaux.Path_Kitserver_Img
-        TextBoxKitserverGDB.Text = Parametres_Generaux.Path_Kitserver_Gdb
-        TextBox_DLC_Folder.Text = Parametres_Generaux.Path_DLC_Folder
-
-        CheckBox_AutoLoad_OF.Checked = Parametres_Generaux.AutoLoad_OF
-        CheckBox_AutoLoad_PES_EXE.Checked = Parametres_Generaux.AutoLoad_PES_EXE
-        CheckBox_AutoLoad_Boots_Preview.Checked = Parametres_Generaux.AutoLoad_Boots_Preview_File
-
-        CheckBox_AutoLoad_Callnames_ENG_Data.Checked = Parametres_Generaux.AutoLoad_Callnames_ENG_Data_DB
-        CheckBox_AutoLoad_Chants_Data.Checked = Parametres_Generaux.AutoLoad_Chants_Data_DB
-        CheckBox_AutoLoad_CL_Kits_DB.Checked = Parametres_Generaux.AutoLoad_CL_Kits_Data_DB
-        CheckBox_AutoLoad_Balls_DB.Checked = Parametres_Generaux.AutoLoad_Balls_Data_DB
-        CheckBox_AutoLoad_Teams_Locations_DB.Checked = Parametres_Generaux.AutoLoad_Teams_Location_Data_DB
-        CheckBox_AutoLoad_Nationalities_DB.Checked = Parametres_Generaux.AutoLoad_Nationalities_Data_DB
-        CheckBox_AutoLoad_Nationalities_Groups_DB.Checked = Parametres_Generaux.AutoLoad_Nationalities_Groups_DB
-        CheckBox_AutoLoad_Players_DB.Checked = Parametres_Generaux.AutoLoad_Players_Data_DB
-        CheckBox_AutoLoad_Boots_DB.Checked = Parametres_Generaux.AutoLoad_Boots_Data_DB
-        CheckBox_AutoLoad_Formations_DB.Checked = Parametres_Generaux.AutoLoad_Formations_Data_DB
-        CheckBox_AutoLoad_TeamsNames_DB.Checked = Parametres_Generaux.AutoLoad_TeamsNames_Data_DB
-        CheckBox_AutoLoad_Rosters_DB.Checked = Parametres_Generaux.AutoLoad_Rosters_Data_DB
-        CheckBox_AutoLoad_Teams_Data_DB.Checked = Parametres_Generaux.AutoLoad_Teams_Data_DB
-        CheckBox_AutoLoad_Leagues_DB.Checked = Parametres_Generaux.AutoLoad_Leagues_Data_DB
-        CheckBox_AutoLoad_Kits_DB.Checked = Parametres_Generaux.AutoLoad_Kits_Data_DB
-        CheckBox_AutoLoad_Flags_128.Checked = Parametres_Generaux.AutoLoad_Flags_128_Data_DB
-
-        CheckBox_AutoLoad_Players_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Players_CLB_Data_DB
-        CheckBox_AutoLoad_Formations_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Formations_CLB_Data_DB
-        CheckBox_AutoLoad_TeamsNames_CLB_DB.Checked = Parametres_Generaux.AutoLoad_TeamsNames_CLB_Data_DB
-        CheckBox_AutoLoad_Rosters_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Rosters_CLB_Data_DB
-        CheckBox_AutoLoad_Teams_Data_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Teams_CLB_Data_DB
-        CheckBox_AutoLoad_Leagues_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Leagues_CLB_Data_DB
-        CheckBox_AutoLoad_Kits_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Kits_CLB_Data_DB
-        CheckBox_AutoLoad_Banners_Preview.Checked = Parametres_Generaux.AutoLoad_Banners_Preview_File
-
-        'PES 2014
-        CheckBox_AutoLoad_Extra_DLC_CL_Kits_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_CL_Kits_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Balls_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Balls_Data_DB
-        CheckBoxAutoLoad_Extra_DLC_Locked_Players_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Locked_Players_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Players_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Players_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Boots_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Boots_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Formations_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Formations_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_TeamsNames_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_TeamsNames_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Rosters_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Rosters_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Teams_Data_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Teams_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Leagues_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Leagues_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Kits_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Kits_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Flags_128.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Flags_128_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Players_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Players_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Formations_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Formations_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_TeamsNames_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_TeamsNames_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Rosters_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Rosters_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Teams_Data_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Teams_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Leagues_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Leagues_CLB_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Kits_CLB_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Kits_CLB_Data_DB
-
-        CheckBox_AutoLoad_Extra_DLC_Chants_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Chants_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Boots_Preview.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Boots_Preview_File
-
-        CheckBox_AutoLoad_Extra_DLC_Callnames_BRA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_BRA_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_ENG_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_ENG_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_FRE_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_FRE_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_GER_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_GER_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_GRE_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_GRE_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_ITA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_ITA_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_JAP_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_JAP_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_MEX_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_MEX_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_POR_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_POR_Data_DB
-        CheckBox_AutoLoad_Extra_DLC_Callnames_SPA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_SPA_Data_DB
-
-        CheckBoxAutoLoadGDBUni.Checked = Parametres_Generaux.AutoLoad_Kitserver_Map_Uni
-        CheckBoxAutoLoadGDBFaces.Checked = Parametres_Generaux.AutoLoad_Kitserver_Map_Faces
+        Afficher_Profil()
 
     End Sub
 
