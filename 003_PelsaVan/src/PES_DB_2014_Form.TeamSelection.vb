@@ -352,8 +352,8 @@ Partial Public Class PES_DB_2014_Form
         ' in step.
         vue_triee_teams = New DataView(Main_Form.Table_PES_Teams_Database_2014)
         Dim country_selected, index_search, i As Integer
-        Static Font_Teams_Regular As New System.Drawing.Font(Calibri_FF, 9, FontStyle.Regular)
-        Static Font_Teams_Bold As New System.Drawing.Font(Calibri_FF, 9, FontStyle.Bold)
+        If Team_Font_Regular Is Nothing Then Team_Font_Regular = New Font(Calibri_FF, 9, FontStyle.Regular)
+        If Team_Font_Bold Is Nothing Then Team_Font_Bold = New Font(Calibri_FF, 9, FontStyle.Bold)
 
         Dim Nom_Country, pays_selected, Pays_selected_nom, pays_name, nom_pays, Nom_Country_Fake, pays_selected_fake, pays_name_fake, name_fake_country As String
 
@@ -439,10 +439,10 @@ Partial Public Class PES_DB_2014_Form
 
             ' The item's own text stays empty and only carries the flag. ID, Name, Abrev and
             ' Fake_Name fill the following columns in that order.
-            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("ID"), Color.Black, Color.Empty, Font_Teams_Regular)
-            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Name"), Color.Black, Color.Empty, Font_Teams_Bold)
-            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Abrev"), Color.Black, Color.Empty, Font_Teams_Regular)
-            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Fake_Name"), Color.Black, Color.Empty, Font_Teams_Regular)
+            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("ID"), Color.Black, Color.Empty, Team_Font_Regular)
+            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Name"), Color.Black, Color.Empty, Team_Font_Bold)
+            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Abrev"), Color.Black, Color.Empty, Team_Font_Regular)
+            newrow_teams.SubItems.Add(Main_Form.Table_PES_Teams_Database_2014.Rows(index_search).Item("Fake_Name"), Color.Black, Color.Empty, Team_Font_Regular)
             newrow_teams.Tag = index_search
 
             List_Teams.Items.Add(newrow_teams)
