@@ -28,9 +28,9 @@ namespace zlib
         /// <summary>Deflates what is written into output at the given level (-1 default, 0 to 9).</summary>
         public ZOutputStream(Stream output, int level)
         {
-            if (level < -1 || level > 9) throw new ArgumentOutOfRangeException("level");
+            if (level < zlibConst.Z_DEFAULT_COMPRESSION || level > zlibConst.Z_BEST_COMPRESSION) throw new ArgumentOutOfRangeException("level");
             this.output = output;
-            zlib = new ZlibStream(output, CompressionMode.Compress, level == -1 ? CompressionLevel.Default : (CompressionLevel)level, true);
+            zlib = new ZlibStream(output, CompressionMode.Compress, level == zlibConst.Z_DEFAULT_COMPRESSION ? CompressionLevel.Default : (CompressionLevel)level, true);
         }
 
         public override void Write(byte[] buffer, int offset, int count)
