@@ -136,7 +136,7 @@ namespace PES2010Lib
         // with darkness 1 to 4.
         public int Beard_Type
         {
-            get { int c = Bits(0xAC, 0, 7); return (c + 3) / 4; }
+            get { return (Bits(0xAC, 0, 7) + 3) / 4; }
             set { SetBits(0xAC, 0, 7, value == 0 ? 0 : value * 4 - (Math.Max(Beard_Darkness, 1) - 1)); }
         }
         public int Beard_Darkness
