@@ -356,204 +356,204 @@ Public Class Leagues14_DB
             If value = "Type 1" And ID = 1 Then ' Type 1
                 LeagueData(League_Cards_Collected_Offset) = LeagueData(League_Cards_Collected_Offset)
             ElseIf value = "Type 1" And ID = 2 Then ' Type 2 to Type 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 ' Old and new both lie in 1 to 7, so the sum stays within 16 bits, and the first
                 ' two bytes of GetBytes are its low bytes on a little-endian machine.
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 1" And ID = 3 Then ' Type 3 to 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 1" And ID = 4 Then ' Type 4 to 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 1" And ID = 5 Then ' Type 5 to 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 1" And ID = 6 Then ' Type 6 to 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H140
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H140
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 1" And ID = 7 Then ' Type 7 to 1
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H180
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H180
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 2" And ID = 1 Then ' Type 1 to Type 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 2 Then ' Type 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 3 Then ' Type 3 to 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 4 Then ' Type 4 to 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 5 Then ' Type 5 to 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 6 Then ' Type 6 to 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 2" And ID = 7 Then '  Type 7 to 2
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H140
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H140
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 3" And ID = 1 Then ' Type 1 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 2 Then ' Type 2 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 3 Then  ' Type 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 4 Then  ' Type 4 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 5 Then ' Type 5 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 6 Then ' Type 6 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 3" And ID = 7 Then ' Type 7 to 3
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 4" And ID = 1 Then ' Type 1 to 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 2 Then ' Type 2 to 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 3 Then ' Type 3 to 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 4 Then ' Type 4 
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 5 Then 'Type 5 to Type 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 6 Then 'Type 6 to Type 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 4" And ID = 7 Then 'Type 7 to Type 4
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 5" And ID = 1 Then 'Type 1 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 2 Then 'Type 2 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 3 Then 'Type 3 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 4 Then 'Type 4 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 5 Then 'Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 6 Then 'Type 6 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 5" And ID = 7 Then 'Type 7 to  Type 5
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 6" And ID = 1 Then 'Type 1 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H140
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H140
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 2 Then 'Type 2 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 3 Then 'Type 3 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 4 Then 'Type 4 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 5 Then 'Type 5 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 6 Then 'Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 6" And ID = 7 Then 'Type 7 to Type 6
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset - &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word - &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             ElseIf value = "Type 7" And ID = 1 Then 'Type 1 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H180
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H180
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 2 Then 'Type 2 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H140
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H140
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 3 Then ' Type 3 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H100
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H100
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 4 Then ' Type 4 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &HC0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &HC0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 5 Then ' Type 5 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H80
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H80
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 6 Then ' Type 6 to Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H40
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H40
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
             ElseIf value = "Type 7" And ID = 7 Then ' Type 7
-                Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
-                Dim val As Integer = myoffset + &H0
+                Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Cards_Collected_Offset)
+                Dim val As Integer = Current_Word + &H0
                 Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Cards_Collected_Offset, 2)
 
             End If
@@ -581,12 +581,12 @@ Public Class Leagues14_DB
         Set(value As Integer)
             Dim Current_Value As Integer = BitConverter.ToUInt16(LeagueData, League_Numbers_Teams_Offset) Mod 2048
             Dim ID As Integer = (Current_Value \ 32)
-            Dim myoffset As Integer = BitConverter.ToUInt16(LeagueData, League_Numbers_Teams_Offset)
+            Dim Current_Word As Integer = BitConverter.ToUInt16(LeagueData, League_Numbers_Teams_Offset)
             ' Removes the old count and adds the new one at the same position, keeping bits 0 to 4
             ' and bit 11 upward. For example, 0x0A23 set to 20 gives 0x0A23 - 544 + 640 = 0x0A83,
             ' which still has bit 11 (Activ_Edited) set. value must be 0 to 63, because anything
             ' larger carries into bit 11 and beyond.
-            Dim val As Integer = myoffset - ID * &H20 + value * &H20
+            Dim val As Integer = Current_Word - ID * &H20 + value * &H20
 
             Buffer.BlockCopy(BitConverter.GetBytes(val), 0, LeagueData, League_Numbers_Teams_Offset, 2)
         End Set
