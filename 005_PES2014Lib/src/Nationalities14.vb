@@ -122,16 +122,16 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_English() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_English_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_English_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
             ' The whole field is zeroed first so that a shorter new name does not leave the tail
             ' of the old one behind.
-            Dim Name_len As Integer = Name_English_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_English_Offset To Name_len
+            Dim Name_End As Integer = Name_English_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_English_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             ' The encoded value must fit in 70 bytes. This write is bounded only by the end of the
@@ -147,14 +147,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_French() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_French_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_French_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_French_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_French_Offset To Name_len
+            Dim Name_End As Integer = Name_French_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_French_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_French_Offset)
@@ -163,14 +163,14 @@ Public Class Nationalities14
 
     Property Name_German() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_German_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_German_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_German_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_German_Offset To Name_len
+            Dim Name_End As Integer = Name_German_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_German_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_German_Offset)
@@ -179,14 +179,14 @@ Public Class Nationalities14
 
     Property Name_Italian() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Italian_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Italian_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Italian_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Italian_Offset To Name_len
+            Dim Name_End As Integer = Name_Italian_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Italian_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Italian_Offset)
@@ -195,14 +195,14 @@ Public Class Nationalities14
 
     Property Name_Spanish() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Spanish_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Spanish_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Spanish_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Spanish_Offset To Name_len
+            Dim Name_End As Integer = Name_Spanish_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Spanish_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Spanish_Offset)
@@ -215,14 +215,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Japanese() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Japanese_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Japanese_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Japanese_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Japanese_Offset To Name_len
+            Dim Name_End As Integer = Name_Japanese_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Japanese_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Japanese_Offset)
@@ -234,14 +234,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Korean() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Korean_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Korean_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Korean_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Korean_Offset To Name_len
+            Dim Name_End As Integer = Name_Korean_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Korean_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Korean_Offset)
@@ -253,14 +253,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Chinese() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Chinese_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Chinese_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Chinese_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Chinese_Offset To Name_len
+            Dim Name_End As Integer = Name_Chinese_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Chinese_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Chinese_Offset)
@@ -269,14 +269,14 @@ Public Class Nationalities14
 
     Property Name_USA() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_USA_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_USA_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_USA_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_USA_Offset To Name_len
+            Dim Name_End As Integer = Name_USA_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_USA_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_USA_Offset)
@@ -289,14 +289,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Polish() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Polish_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Polish_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Polish_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Polish_Offset To Name_len
+            Dim Name_End As Integer = Name_Polish_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Polish_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Polish_Offset)
@@ -305,14 +305,14 @@ Public Class Nationalities14
 
     Property Name_Portugues() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Portugues_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Portugues_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Portugues_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Portugues_Offset To Name_len
+            Dim Name_End As Integer = Name_Portugues_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Portugues_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Portugues_Offset)
@@ -321,14 +321,14 @@ Public Class Nationalities14
 
     Property Name_Mexican() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Mexican_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Mexican_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Mexican_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Mexican_Offset To Name_len
+            Dim Name_End As Integer = Name_Mexican_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Mexican_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Mexican_Offset)
@@ -340,14 +340,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Russian() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Russian_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Russian_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Russian_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Russian_Offset To Name_len
+            Dim Name_End As Integer = Name_Russian_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Russian_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Russian_Offset)
@@ -359,14 +359,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Greek() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Greek_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Greek_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Greek_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Greek_Offset To Name_len
+            Dim Name_End As Integer = Name_Greek_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Greek_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Greek_Offset)
@@ -375,14 +375,14 @@ Public Class Nationalities14
 
     Property Name_Swedish() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Swedish_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Swedish_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Swedish_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Swedish_Offset To Name_len
+            Dim Name_End As Integer = Name_Swedish_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Swedish_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Swedish_Offset)
@@ -391,14 +391,14 @@ Public Class Nationalities14
 
     Property Name_Dutch() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Dutch_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Dutch_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Dutch_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Dutch_Offset To Name_len
+            Dim Name_End As Integer = Name_Dutch_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Dutch_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Dutch_Offset)
@@ -407,14 +407,14 @@ Public Class Nationalities14
 
     Property Name_Brasilian() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Brasilian_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Brasilian_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Brasilian_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Brasilian_Offset To Name_len
+            Dim Name_End As Integer = Name_Brasilian_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Brasilian_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Brasilian_Offset)
@@ -423,14 +423,14 @@ Public Class Nationalities14
 
     Property Name_Turkish() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Turkish_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Turkish_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Turkish_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Turkish_Offset To Name_len
+            Dim Name_End As Integer = Name_Turkish_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Turkish_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Turkish_Offset)
@@ -439,14 +439,14 @@ Public Class Nationalities14
 
     Property Name_Unk() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Unk_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Unk_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Unk_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Unk_Offset To Name_len
+            Dim Name_End As Integer = Name_Unk_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Unk_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Unk_Offset)
@@ -458,14 +458,14 @@ Public Class Nationalities14
     ''' </summary>
     Property Name_Arabic() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Name_Arabic_Offset, Nationalities_Name_Lenght)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Name_Arabic_Offset, Nationalities_Name_Lenght)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
-            Dim Name_len As Integer = Name_Arabic_Offset + Nationalities_Name_Lenght - 1
-            For i As Integer = Name_Arabic_Offset To Name_len
+            Dim Name_End As Integer = Name_Arabic_Offset + Nationalities_Name_Lenght - 1
+            For i As Integer = Name_Arabic_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Name_Arabic_Offset)
@@ -478,16 +478,16 @@ Public Class Nationalities14
     ''' </summary>
     Property Abreviation() As String
         Get
-            Dim str As UTF8Encoding = New UTF8Encoding()
-            Dim dummy As String = str.GetString(NationalitiesData, Nationalities_Abrev_Offset, 3)
-            Dim name() As String = dummy.Split(vbNullChar)
+            Dim converter As UTF8Encoding = New UTF8Encoding()
+            Dim fieldText As String = converter.GetString(NationalitiesData, Nationalities_Abrev_Offset, 3)
+            Dim name() As String = fieldText.Split(vbNullChar)
             Return name(0)
         End Get
         Set(ByVal value As String)
             ' Only 3 bytes are cleared. A value that encodes to more than 3 bytes writes the extra
             ' into the following bytes, which this getter never reads.
-            Dim Name_len As Integer = Nationalities_Abrev_Offset + 3 - 1
-            For i As Integer = Nationalities_Abrev_Offset To Name_len
+            Dim Name_End As Integer = Nationalities_Abrev_Offset + 3 - 1
+            For i As Integer = Nationalities_Abrev_Offset To Name_End
                 NationalitiesData(i) = 0
             Next
             System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, NationalitiesData, Nationalities_Abrev_Offset)
