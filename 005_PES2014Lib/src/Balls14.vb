@@ -25,8 +25,7 @@ Public Class Balls14
 
             ' Decodes the whole 100-byte field and keeps only the text before the first NUL. If
             ' the field has no NUL, all 100 bytes come back as the name.
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght)
-            Return fieldText.Split(Chr(0))(0)
+            Return New System.Text.UTF8Encoding().GetString(BallsData, Ball_Name_Offset, Ball_Name_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
 

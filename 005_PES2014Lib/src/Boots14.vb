@@ -25,8 +25,7 @@ Public Class Boots14
         Get
 
             ' Keeps the text before the first NUL in the 100-byte field.
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Name_Offset, Boot_Name_Lenght)
-            Return fieldText.Split(Chr(0))(0)
+            Return New System.Text.UTF8Encoding().GetString(BootsData, Boot_Name_Offset, Boot_Name_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -62,8 +61,7 @@ Public Class Boots14
     Public Property Material As String
         Get
 
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Material_Offset, Boot_Material_Lenght)
-            Return fieldText.Split(Chr(0))(0)
+            Return New System.Text.UTF8Encoding().GetString(BootsData, Boot_Material_Offset, Boot_Material_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -80,8 +78,7 @@ Public Class Boots14
     Public Property Color As String
         Get
 
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(BootsData, Boot_Color_Offset, Boot_Color_Lenght)
-            Return fieldText.Split(Chr(0))(0)
+            Return New System.Text.UTF8Encoding().GetString(BootsData, Boot_Color_Offset, Boot_Color_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
 

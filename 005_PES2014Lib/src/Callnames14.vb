@@ -16,8 +16,7 @@ Public Class Callnames14
     Public Property Name As String
         Get
 
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght)
-            Return fieldText.Split(Chr(0))(0)
+            Return New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
 
@@ -32,12 +31,9 @@ Public Class Callnames14
 
     Public Property ID As Integer
         Get
-            Dim fieldText As String = New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_ID_Offset, Callnames_ID_Lenght)
-            Dim idText As String = fieldText.Split(Chr(0))(0)
-
             ' Needs at least 14 characters before the first NUL, or Substring throws. The five
             ' characters are converted to Integer on return, and text that is not numeric throws.
-            Return idText.Substring(9, 5)
+            Return New System.Text.UTF8Encoding().GetString(CallnamesData, Callnames_ID_Offset, Callnames_ID_Lenght).Split(Chr(0))(0).Substring(9, 5)
 
         End Get
         Set(value As Integer)

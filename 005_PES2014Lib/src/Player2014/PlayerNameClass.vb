@@ -101,8 +101,7 @@ Public NotInheritable Class PlayerNameClass
         Get
             ' The name field is 0x2E bytes long starting at 0x2E, so it ends at 0x5B, just before
             ' the shirt name at 0x5C; text stops at the first NUL.
-            Dim fieldText As String = New UTF8Encoding().GetString(playerData, Player_Name_Offset, Player_Name_Lenght)
-            Return fieldText.Split({Chr(&H0)})(0)
+            Return New UTF8Encoding().GetString(playerData, Player_Name_Offset, Player_Name_Lenght).Split({Chr(&H0)})(0)
         End Get
         Set(value As String)
             ' Clearing the whole field first leaves NUL after shorter text, so the getter stops at
@@ -117,9 +116,8 @@ Public NotInheritable Class PlayerNameClass
     End Property
     Public Property ShirtName As String
         Get
-            Dim fieldText As String = New UTF8Encoding().GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
             ' Padding spaces are removed after cutting at the first NUL.
-            Return fieldText.Split({Chr(&H0)})(0).Trim(" "c)
+            Return New UTF8Encoding().GetString(playerData, Shirt_Name_Offset, Shirt_Name_Lenght).Split({Chr(&H0)})(0).Trim(" "c)
         End Get
         Set(value As String)
             ' Text is cut to 16 characters and its encoded bytes to the 16-byte field, from 0x5C to
