@@ -702,8 +702,7 @@ Partial Public Class ZlibEditor
                                                                 ' Exit Select leaves the Select on the container's
                                                                 ' byte 2. A sub-file of 5 bytes or less is therefore
                                                                 ' listed as System File under its stored name.
-                                                                Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                 rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                 FileName = OtherInfo
                                                                 rowOpenIMG3File.Item("Nom") = FileName
@@ -1010,8 +1009,7 @@ Partial Public Class ZlibEditor
                                                             If (BytImg <= 5) Then
                                                                 ' As above, a sub-file of 5 bytes or less is listed
                                                                 ' as System File under its stored name.
-                                                                Dim tmp As String = UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght)
-                                                                OtherInfo = (tmp.Split(Chr(0)))(0)
+                                                                OtherInfo = (UTF8.GetString(SubFile_Niveau_1, PosfinOtherInfo, Lenght).Split(Chr(0)))(0)
                                                                 rowOpenIMG3File.Item("OtherInfo") = OtherInfo
                                                                 FileName = OtherInfo
                                                                 rowOpenIMG3File.Item("Nom") = FileName
