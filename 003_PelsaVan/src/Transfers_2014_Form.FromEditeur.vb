@@ -1,7 +1,3 @@
-''' <summary>
-''' The colouring of the first team's detail boxes, which stood in Editeur (whose transfer tab does
-''' not call it): the boxes are this form's.
-''' </summary>
 Partial Public Class Transfers_2014_Form
     Inherits System.Windows.Forms.Form
 
