@@ -105,7 +105,7 @@ Partial Public Class Players_2014_Form
         ' IDs 1048576 through 1048735 inclusive make 160 slots, so the edited count is 160 minus
         ' the rows still found in that range. For example, if 150 rows remain there, the label
         ' shows 10.
-        tot2 = 160 - viewEditedPlayers.Count
+        tot2 = Parametres_2014.NB_Players_Edited_2014 - viewEditedPlayers.Count
         ToolStripStatusLabel_Edited_Players.Text = tot2 & " Edited Players"
 
     End Sub
