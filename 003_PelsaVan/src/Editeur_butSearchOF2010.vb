@@ -126,13 +126,13 @@ Partial Public Class Editeur
         ' never listed here.
         For i = 0 To 31
 
-            Dim test_2 As Integer
-            test_2 = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
+            Dim Player_Index As Integer
+            Player_Index = CType(TableFormationListPlayer_OF2.Rows(i)("Index"), Integer)
 
-            If test_2 > 0 Then
+            If Player_Index > 0 Then
                 ' Only filled slots are added, so the click handler counts filled rows to find
                 ' the formation row of list line n.
-                ListPlayer_OF2010.Items.Add(TableJoueurs_OF2.Rows(test_2)("Nom"))
+                ListPlayer_OF2010.Items.Add(TableJoueurs_OF2.Rows(Player_Index)("Nom"))
             End If
 
         Next
