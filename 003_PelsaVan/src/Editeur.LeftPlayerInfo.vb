@@ -65,7 +65,7 @@ Partial Public Class Editeur
         TextBox107.Text = table.Rows(SI)("PrPiedFaible")
         TextBox106.Text = table.Rows(SI)("FrPiedFaible")
 
-        Dim temp3, temp4 As Integer
+        Dim Face, Hair As Integer
 
         ' Only "Special" face mode enables the face/hair box; every other mode shows the raw
         ' stored slot numbers.
@@ -79,33 +79,33 @@ Partial Public Class Editeur
                 If CInt(table.Rows(SI)("FaceSlot")) < Parametres_2011.NB_Faces Then
                     ' The -1 makes stored slot 1 land on the first slot of the range, e.g. with
                     ' First_Face_Slot at 10, stored 3 shows as 12.
-                    temp3 = CInt(table.Rows(SI)("FaceSlot")) + Parametres_2011.First_Face_Slot - 1
+                    Face = CInt(table.Rows(SI)("FaceSlot")) + Parametres_2011.First_Face_Slot - 1
                 Else
-                    temp3 = CInt(table.Rows(SI)("FaceSlot")) + Parametres_2011.First_ExtraFace_Slot - 1
+                    Face = CInt(table.Rows(SI)("FaceSlot")) + Parametres_2011.First_ExtraFace_Slot - 1
                 End If
             Else
-                temp3 = table.Rows(SI)("FaceSlot")
+                Face = table.Rows(SI)("FaceSlot")
             End If
 
             If table.Rows(SI)("LinkingHair") = True Then
 
                 ' The hair slot picks its own range (normal or extra), as the face slot does.
                 If CInt(table.Rows(SI)("HairSlot")) < Parametres_2011.NB_Faces Then
-                    temp4 = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_Hair_Slot - 1
+                    Hair = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_Hair_Slot - 1
                 Else
-                    temp4 = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_ExtraHair_Slot - 1
+                    Hair = CInt(table.Rows(SI)("HairSlot")) + Parametres_2011.First_ExtraHair_Slot - 1
                 End If
             Else
-                temp4 = table.Rows(SI)("HairSlot")
+                Hair = table.Rows(SI)("HairSlot")
             End If
         Else
             TextBox183.Enabled = False
-            temp3 = table.Rows(SI)("FaceSlot")
-            temp4 = table.Rows(SI)("HairSlot")
+            Face = table.Rows(SI)("FaceSlot")
+            Hair = table.Rows(SI)("HairSlot")
         End If
 
         ' Shown as "face/hair", e.g. "12/40".
-        TextBox183.Text = temp3.ToString + "/" + temp4.ToString
+        TextBox183.Text = Face.ToString + "/" + Hair.ToString
 
         ' Values 0 to 4 map to a label; any other value leaves the text of the previously shown
         ' player in place.
