@@ -2,8 +2,8 @@ Imports System.IO
 Imports PESLib.Misc
 
 ''' <summary>
-''' Formation list, pitch markers, position picker and kit preview readers that used to stand in
-''' Editeur. Editeur's calls now go to Parametres_Generaux.Teams_Form.
+''' Formation list, pitch markers, position picker and kit and font previews of the Teams screen.
+''' Editeur calls them through Parametres_Generaux.Teams_Form.
 ''' </summary>
 Partial Public Class Teams_2014_Form
     Inherits System.Windows.Forms.Form
