@@ -1,6 +1,6 @@
-' Controls and fields Editeur's code uses that no Editeur file declared: the text boxes whose
-' declarations stand in Transfers_2014_Form, the formation tables of Teams_2014_Form, and the
-' boxes, labels and table declared nowhere.
+' Controls and fields that Editeur's code uses and its other files do not declare: text boxes
+' declared alike in Transfers_2014_Form, formation tables declared alike in Teams_2014_Form, and
+' further check boxes, labels and a table.
 Partial Class Editeur
     Inherits PESLib.Player.FormExtended
 

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' Handlers of Editeur's lists that no file wrote: the players ID database tab (ListView12 and the
-''' boxes of the player shown, TabPage66), the league structure list and the banner preview.
+''' Handlers of Editeur's lists: the players ID database tab (ListView12 and the boxes of the player
+''' shown, TabPage66), the league structure list and the banner preview.
 ''' </summary>
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended

@@ -1,9 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' Handlers of Editeur's player list and player pages that no file wrote: dragging players in and
-''' out of ListPlayer, the save buttons of the player pages, erasing a player of the transfer tab
-''' and the bulk edits of the stats tab.
+''' Handlers of Editeur's player list and player pages: dragging players in and out of ListPlayer,
+''' the save buttons of the player pages, erasing a player of the transfer tab and the bulk edits of
+''' the stats tab.
 ''' </summary>
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' Handlers of Editeur's controls that no file wrote: each does what its control's name and the
-''' routines beside it call for.
+''' Handlers of Editeur's controls: each does what its control's name and the routines beside it
+''' call for.
 ''' </summary>
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended

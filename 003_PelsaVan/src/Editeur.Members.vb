@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Fields and routines of Editeur that its other files use and none declared.
+''' Fields and routines of Editeur that its other files use.
 ''' </summary>
 Partial Public Class Editeur
     Inherits PESLib.Player.FormExtended

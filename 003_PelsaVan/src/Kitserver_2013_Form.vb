@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Kitserver manager: the kitserver folder of the profile and the version of each of its modules,
-''' as the kitserver page of the old editor (Form.kitserver.vb) showed them.
+''' as the kitserver page of Form.kitserver.vb shows them.
 ''' </summary>
 Public Class Kitserver_2013_Form
 

@@ -401,7 +401,7 @@ Partial Public Class Teams_2014_Form
             Buffer.BlockCopy(src_DB_Teams_Banners_2013, Parametres_2014.Data_Teams_Banners_Lenght_2014 * count, DB_Teams_Banners_2013(count), 0, Parametres_2014.Data_Teams_Banners_Lenght_2014)
             Parametres_2014.flag14.FlagData = DB_Teams_Banners_2013(count)
 
-            ' Record number and team row number go together, as in the older Editeur reader.
+            ' Record number and team row number go together, as in Editeur.Load_DB_Teams_Banners.
             If count < Main_Form.Table_Teams_2014.Rows.Count Then
                 Main_Form.Table_Teams_2014.Rows(count)("Flags") = Parametres_2014.flag14.Flag
                 Main_Form.Table_Teams_2014.Rows(count)("SlotFlag") = Parametres_2014.flag14.SlotFlag

@@ -1,9 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' The handlers of the transfer screen that had no code: the first team filter, dragging between
-''' the three lists, the drop on the second team, the team context menus, the second team's
-''' number box and the search box. Editeur's transfer tab has handlers of the same names for its
+''' The handlers of the transfer screen: the first team filter, dragging between the three lists,
+''' the drop on the second team, the team context menus, the second team's number box and the
+''' search box. Editeur's transfer tab has handlers of the same names for its
 ''' own controls and 2011 tables; these are the 2014 ones.
 ''' </summary>
 Partial Public Class Transfers_2014_Form

@@ -8,8 +8,8 @@ Imports System.Windows.Forms
 Public Class MainWindowTests
 
     ''' <summary>
-    ''' A plain option file as parts.md lays it out: the PNG length (72770) at 384, the checksum
-    ''' block C after it with the section-3 length, versions and counts, and one player record.
+    ''' A plain option file: the PNG length (72770) at 384, the checksum block C after it with the
+    ''' section-3 length, versions and counts, and one player record.
     ''' </summary>
     Friend Shared Function Plain_OF_2014() As Byte()
         Dim P = New Byte(4727350 - 1) {}, C = 388 + 72770
