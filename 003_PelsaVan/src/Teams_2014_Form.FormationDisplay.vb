@@ -55,8 +55,8 @@ Partial Public Class Teams_2014_Form
                 ' with fewer than 32 rows throws when read past its end.
                 For i1 = 0 To 31
 
-                    ' Index is a row number in table, where the name and stored position are
-                    ' looked up. A value of 0 is treated further down as an empty slot.
+                    ' Index is a row number in Main_Form.Table_Players_2014, where the name and stored
+                    ' position are looked up. A value of 0 is treated further down as an empty slot.
                     Index_Joueur = CInt(dvOrder(i1)("Index"))
 
                     Dim iconeIndex As Integer
@@ -121,8 +121,8 @@ Partial Public Class Teams_2014_Form
 
                         End Select
 
-                        ' LabelP1 to LabelP11 are the pitch slots. Each shows the shirt number of
-                        ' the starter in the matching slot.
+                        ' LabelControl_GK and LabelControl_P2 to LabelControl_P11 are the pitch slots.
+                        ' Each shows the shirt number of the starter in the matching slot.
                         Select Case i1
                             Case 0
                                 LabelControl_GK.Text = dvOrder(i1)("N°")
@@ -531,7 +531,7 @@ Partial Public Class Teams_2014_Form
 
     ''' <summary>
     ''' Maps a stored position code from 0 to 40 to a role abbreviation and selects it in
-    ''' ComboBoxPosition. The selection only changes when the string is present in the combo's
+    ''' ComboBox_Player_Role. The selection only changes when the string is present in the combo's
     ''' items.
     ''' </summary>
     Public Sub AfficherPlayerPosition(ByVal Value As Int32)
@@ -616,8 +616,8 @@ Partial Public Class Teams_2014_Form
                 ' The count is fixed at 32, so Main_Form.TableFormationTmp_2014 needs at least 32 rows.
                 For l As Integer = 0 To 31
 
-                    ' Index is a row number in table, which holds the player names and
-                    ' registered positions.
+                    ' Index is a row number in Main_Form.Table_Players_2014, which holds the player names
+                    ' and registered positions.
                     IndexRow = CInt(dvOrder.Item(l)("Index"))
 
                     ' The first 11 entries are the starters and take their icon from the
@@ -888,7 +888,7 @@ Partial Public Class Teams_2014_Form
 
     ''' <summary>
     ''' Marks the chosen slot of the formation pitch and repaints every other marker. Index 0 is the
-    ''' goalkeeper panel, and Index n from 1 to 10 is PanelP(n+1): Index 4 highlights LabelControl_P5. Any
+    ''' goalkeeper panel, and Index n from 1 to 10 is LabelControl_P(n+1): Index 4 highlights LabelControl_P5. Any
     ''' other value highlights nothing. The method does not know which slot was highlighted before,
     ''' so each branch repaints every panel except the chosen one. That overwrite is the only thing
     ''' that removes an earlier highlight.
