@@ -8,9 +8,8 @@ Public Class TeamsTacticsTests
     <Fact>
     Public Sub A_moved_tactics_slider_is_written_into_the_formation_record()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Dim TL As Integer = Parametres_2014.Data_TeamNames_Lenght_2014
         Dim FL As Integer = Parametres_2014.Data_Formations_Lenght_2014
-        Parametres_2014.Offset_OF_Formations_2014 = Parametres_2014.NB_Max_Teams_OF_2014 * TL
+        Parametres_2014.Offset_OF_Formations_2014 = Parametres_2014.NB_Max_Teams_OF_2014 * Parametres_2014.Data_TeamNames_Lenght_2014
         TeamsTests.Teams_OF(1, FL)
         Parametres_2014.Formations_Data_OF2014 = New Byte(FL - 1) {}
         Parametres_2014.formation_OF2014(0) = New Byte(FL - 1) {}
