@@ -43,7 +43,7 @@ Partial Public Class Options
         ' other count, the stored exe paths are left as they were and must be set with the EXE
         ' button.
         If fiDir.Length = 2 Then
-            Dim zenca As String = fiDir(0).Name
+            Dim first_exe As String = fiDir(0).Name
             Dim pes2012 As String = fiDir(1).Name
 
             Dim versionInfo1 As FileVersionInfo = FileVersionInfo.GetVersionInfo(fiDir(0).FullName)
@@ -53,14 +53,14 @@ Partial Public Class Options
             ' other as the settings program. If neither matches, the second file is taken as the
             ' game.
             If versionInfo1.InternalName = Original_Game_Exe_Name Then
-                Game_exe_name = zenca
+                Game_exe_name = first_exe
                 Settings_exe_name = pes2012
                 Path_PES_EXE = fiDir(0).FullName
                 TextBox_Path_PES_Exe.Text = fiDir(0).FullName
                 Path_Settings_EXE = fiDir(1).FullName
             Else
                 Game_exe_name = pes2012
-                Settings_exe_name = zenca
+                Settings_exe_name = first_exe
                 Path_PES_EXE = fiDir(1).FullName
                 TextBox_Path_PES_Exe.Text = fiDir(1).FullName
                 Path_Settings_EXE = fiDir(0).FullName
