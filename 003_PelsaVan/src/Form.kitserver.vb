@@ -289,7 +289,7 @@ Partial Public Class Editeur
     Private Sub BtnLoadGDBFace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadGDBFace.Click
 
         Dim NbreFacesInMapGDB As Integer = 0
-        Dim NbreCryoInMapGDB As Integer
+        Dim NbreHairInMapGDB As Integer
         Dim NbreFacesInGDB As Integer = 0
         Dim NbreHairInGDB As Integer
         Dim index As Integer
@@ -391,7 +391,7 @@ Partial Public Class Editeur
                                 table.Rows(index_Table)("HairKitserver") = ""
                             Else
                                 table.Rows(index_Table)("HairKitserver") = Replace(tbFaces(2), """", "").Trim
-                                NbreCryoInMapGDB = NbreCryoInMapGDB + 1
+                                NbreHairInMapGDB = NbreHairInMapGDB + 1
                             End If
 
                         End If
@@ -455,7 +455,7 @@ Partial Public Class Editeur
             Next
 
             TextBoxFaceFindinMap.Text = NbreFacesInMapGDB
-            TextBoxHairFindinMap.Text = NbreCryoInMapGDB
+            TextBoxHairFindinMap.Text = NbreHairInMapGDB
             TextBoxFaceFindinGDB.Text = NbreFacesInGDB
             TextBoxHairFindinGDB.Text = NbreHairInGDB
 
