@@ -53,13 +53,13 @@ Module PES2009_OF2
 
         Parametres_Generaux.Main_Form.Table_Players_2009.Clear()
 
-        For cpt = 0 To 6659
+        For cpt = 0 To NB_Max_Players_OF2009 - 1
 
             ' ReDim allocates a new 216-byte array (upper bound 215) on each pass, so each
             ' players_OF2009 slot keeps its own bytes. players_OF2009 needs at least 6660 slots or
             ' this line throws.
-            ReDim players_OF2009(cpt)(215)
-            Buffer.BlockCopy(src_OF2009, (288 + 216 * cpt), players_OF2009(cpt), 0, 216)
+            ReDim players_OF2009(cpt)(Data_Players_Lenght_2009 - 1)
+            Buffer.BlockCopy(src_OF2009, (Offset_OF_Players_2009 + Data_Players_Lenght_2009 * cpt), players_OF2009(cpt), 0, Data_Players_Lenght_2009)
             ' pl09 is one parser reused for every record, so all its properties must be read
             ' before the next assignment.
             pl09.playerData = players_OF2009(cpt)

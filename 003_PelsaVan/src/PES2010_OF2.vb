@@ -44,12 +44,12 @@ Module PES2010_OF2
         ' behind.
         Main_Form.Table_Players_2010.Clear()
 
-        For I As Integer = 0 To 8159
+        For I As Integer = 0 To NB_Max_Players_OF_2010 - 1
 
             ' Each record gets a new 220-byte array (the bound 219 is inclusive). Every slot of
             ' players_OF2010 therefore keeps its own record bytes.
-            ReDim players_OF2010(I)(219)
-            System.Buffer.BlockCopy(src_OF2010, 416 + 220 * I, players_OF2010(I), 0, 220)
+            ReDim players_OF2010(I)(Data_Players_Lenght_2010 - 1)
+            System.Buffer.BlockCopy(src_OF2010, Offset_OF_Players_2010 + Data_Players_Lenght_2010 * I, players_OF2010(I), 0, Data_Players_Lenght_2010)
 
             ' pl10 has to point at the current record before any of its properties are read into
             ' the row.
