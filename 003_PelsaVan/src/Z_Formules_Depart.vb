@@ -581,9 +581,7 @@ Private Nb_Blocks_un1 As Integer
     Sub Lire_Nationalities()
         src_Balls = File.ReadAllBytes("C:\Users\TORRETRO\Downloads\Full Game\pes14_win_dat\common\etc\pesdb\Country.bin.unz")
 
-        ' The count divides by 1284, but each copy below steps by Data_Nationalities_Lenght_2014.
-        ' Both must be the same record size for the offsets to line up with the records.
-        NBBalls_1 = CInt(src_Balls.Length / 1284)
+        NBBalls_1 = CInt(src_Balls.Length / Data_Nationalities_Lenght_2014)
 
         For K = 0 To NBBalls_1 - 1
 
