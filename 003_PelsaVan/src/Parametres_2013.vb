@@ -121,7 +121,7 @@ Module Parametres_2013
     Public Offset_OF_Rosters_Numbers_2013 As Integer = 3685968
 
     Public Offset_OF_Rosters_2013 As Integer = Offset_OF_Rosters_Numbers_2013 + 4
-    Public Offset_OF_Numbers_2013 As Integer = Offset_OF_Rosters_Numbers_2013 + 4 + 128
+    Public Offset_OF_Numbers_2013 As Integer = Offset_OF_Rosters_2013 + 128
 
     ''' <summary>
     ''' This block follows straight after the rosters/numbers table: 3,685,968 + 480 teams × 164
