@@ -532,7 +532,7 @@ Partial Public Class Main_2014_Form
         ' The entry's size field follows its offset in the header index.
         Stream_dt03.Seek(8 + (Chants_DB_2013 * 8) + 4, SeekOrigin.Begin)
         Stream_dt03.Write(BitConverter.GetBytes(CUInt(FileCompress.Length)), 0, 4)
-        table_dt04.Rows(Chants_DB_2013).Item("Taille") = CLng(FileCompress.Length)
+        table_dt04.Rows(Chants_DB_2013).Item("Taille") = FileCompress.Length
     End Sub
 
 End Class
