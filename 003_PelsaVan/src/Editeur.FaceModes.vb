@@ -32,20 +32,20 @@ Partial Public Class Editeur
     Private Sub Lire_Numbers_Data(ByVal Index As Integer)
 
         Dim NewSub_Index As Int32
-        Dim Away_Face_Offset As Long
-        Dim Home_Face_Offset As Long
-        Dim Away_Face_Length As Long
-        Dim Home_Face_Length As Long
+        Dim Subfile_Offset As Long
+        Dim Offset_File As Long
+        Dim Length_File As Long
+        Dim Subfile_Length As Long
         Dim Decompressed_Length As Int32
 
         Dim Stream_Face As FileStream
 
         Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
 
-        Home_Face_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Face_Length = table_dt0c.Rows(Index).Item("Taille")
+        Offset_File = table_dt0c.Rows(Index).Item("Offset")
+        Length_File = table_dt0c.Rows(Index).Item("Taille")
 
-        If Away_Face_Length = 0 Then
+        If Length_File = 0 Then
             PictureBoxNumbers.BackgroundImage = Nothing
 
 
@@ -53,10 +53,10 @@ Partial Public Class Editeur
 
         Else
 
-            ReDim FileTmp(Away_Face_Length - 1)
+            ReDim FileTmp(Length_File - 1)
 
-            Stream_dt0c.Seek(Home_Face_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
+            Stream_dt0c.Seek(Offset_File, SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, Length_File)
             Stream_dt0c.Close()
 
             Number_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
@@ -66,17 +66,17 @@ Partial Public Class Editeur
             ' byte 12.
             NewSub_Index = 0
 
-            Away_Face_Offset = BitConverter.ToUInt32(Number_bin_Unz, 8 + NewSub_Index * 12)
-            Home_Face_Length = BitConverter.ToUInt32(Number_bin_Unz, 12 + NewSub_Index * 12)
+            Subfile_Offset = BitConverter.ToUInt32(Number_bin_Unz, 8 + NewSub_Index * 12)
+            Subfile_Length = BitConverter.ToUInt32(Number_bin_Unz, 12 + NewSub_Index * 12)
 
-            If Home_Face_Length = 0 Then
-                ReDim Number_Subfile(Home_Face_Length)
+            If Subfile_Length = 0 Then
+                ReDim Number_Subfile(Subfile_Length)
             Else
-                ReDim Number_Subfile(Home_Face_Length - 1)
+                ReDim Number_Subfile(Subfile_Length - 1)
             End If
 
 
-            System.Buffer.BlockCopy(Number_bin_Unz, Away_Face_Offset, Number_Subfile, 0, Home_Face_Length)
+            System.Buffer.BlockCopy(Number_bin_Unz, Subfile_Offset, Number_Subfile, 0, Subfile_Length)
 
             PictureBoxNumbers.BackgroundImage = Image.FromStream(Decode_Image(Number_Subfile))
 
@@ -386,10 +386,10 @@ Partial Public Class Editeur
     Private Sub Lire_Face_Data(ByVal Index As Integer)
 
         Dim NewSub_Index As Int32
-        Dim Away_Face_Offset As Long
-        Dim Home_Face_Offset As Long
-        Dim Away_Face_Length As Long
-        Dim Home_Face_Length As Long
+        Dim Subfile_Offset As Long
+        Dim Offset_File As Long
+        Dim Length_File As Long
+        Dim Subfile_Length As Long
         Dim SubFileLength As Int32
         Dim Decompressed_Length As Int32
         Dim tmp2_Path As String = Application.StartupPath + "\tmp\tmp2\"
@@ -399,17 +399,17 @@ Partial Public Class Editeur
 
         Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
 
-        Home_Face_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Face_Length = table_dt0c.Rows(Index).Item("Taille")
+        Offset_File = table_dt0c.Rows(Index).Item("Offset")
+        Length_File = table_dt0c.Rows(Index).Item("Taille")
 
-        If Away_Face_Length = 0 Then
+        If Length_File = 0 Then
             PictureBox1.BackgroundImage = Nothing
             Exit Sub
         Else
-            ReDim FileTmp(Away_Face_Length - 1)
+            ReDim FileTmp(Length_File - 1)
 
-            Stream_dt0c.Seek(Home_Face_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
+            Stream_dt0c.Seek(Offset_File, SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, Length_File)
             Stream_dt0c.Close()
 
             Face_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
@@ -418,17 +418,17 @@ Partial Public Class Editeur
 
             ' The face image is the third record of the same 12-byte table: 8 + 2 * 12 = 32 gives
             ' its offset and 12 + 2 * 12 = 36 gives its length.
-            Away_Face_Offset = BitConverter.ToUInt32(Face_bin_Unz, 32)
-            Home_Face_Length = BitConverter.ToUInt32(Face_Bin_Unz, 36)
+            Subfile_Offset = BitConverter.ToUInt32(Face_bin_Unz, 32)
+            Subfile_Length = BitConverter.ToUInt32(Face_Bin_Unz, 36)
 
-            If Home_Face_Length = 0 Then
-                ReDim Face_Subfile(Home_Face_Length)
+            If Subfile_Length = 0 Then
+                ReDim Face_Subfile(Subfile_Length)
             Else
-                ReDim Face_Subfile(Home_Face_Length - 1)
+                ReDim Face_Subfile(Subfile_Length - 1)
             End If
 
 
-            System.Buffer.BlockCopy(Face_Bin_Unz, Away_Face_Offset, Face_Subfile, 0, Home_Face_Length)
+            System.Buffer.BlockCopy(Face_Bin_Unz, Subfile_Offset, Face_Subfile, 0, Subfile_Length)
             SubFileLength = Face_Subfile.Length
 
             ' This copy drops the subfile's first 16 bytes. A subfile shorter than 16 bytes makes

@@ -1870,10 +1870,10 @@ Partial Public Class Teams_2014_Form
 
 
         Dim NewSub_Index As Int32
-        Dim Away_Kits_Offset As Long
-        Dim Home_Kits_Offset As Long
-        Dim Away_Kits_Length As Long
-        Dim Home_Kits_Length As Long
+        Dim Subfile_Offset As Long
+        Dim Offset_File As Long
+        Dim Length_File As Long
+        Dim Subfile_Length As Long
         Dim Decompressed_Length As Int32
 
         Dim Stream_Kits As FileStream
@@ -1882,14 +1882,14 @@ Partial Public Class Teams_2014_Form
         ' open.
         Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
 
-        ' For either kit side, this variable holds the entry's start in the archive and
-        ' Away_Kits_Length holds its compressed size in bytes, read from the Offset and Taille
+        ' For either kit side, Offset_File holds the entry's start in the archive and
+        ' Length_File holds its compressed size in bytes, read from the Offset and Taille
         ' columns.
-        Home_Kits_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Kits_Length = table_dt0c.Rows(Index).Item("Taille")
+        Offset_File = table_dt0c.Rows(Index).Item("Offset")
+        Length_File = table_dt0c.Rows(Index).Item("Taille")
 
         ' An empty entry shows the base kit image on both panels and nothing is decoded.
-        If Away_Kits_Length = 0 Then
+        If Length_File = 0 Then
             Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
 
             KitsView.Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
@@ -1899,10 +1899,10 @@ Partial Public Class Teams_2014_Form
         Else
 
 
-            ReDim FileTmp(Away_Kits_Length - 1)
+            ReDim FileTmp(Length_File - 1)
 
-            Stream_dt0c.Seek(Home_Kits_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Kits_Length)
+            Stream_dt0c.Seek(Offset_File, SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, Length_File)
             ' The archive is closed straight after the read; decompression and decoding work on
             ' the copy in memory.
             Stream_dt0c.Close()
@@ -1919,18 +1919,18 @@ Partial Public Class Teams_2014_Form
             ' Records in the decompressed container are 12 bytes long, with the subfile offset at
             ' byte 8 and its length at byte 12 of the table. The home kit is record 0 (bytes 8 and
             ' 12) and the away kit is record 1 (bytes 20 and 24).
-            Away_Kits_Offset = BitConverter.ToUInt32(Kits_bin_Unz, 8 + (NewSub_Index * 12))
-            Home_Kits_Length = BitConverter.ToUInt32(Kits_bin_Unz, 12 + (NewSub_Index * 12))
+            Subfile_Offset = BitConverter.ToUInt32(Kits_bin_Unz, 8 + (NewSub_Index * 12))
+            Subfile_Length = BitConverter.ToUInt32(Kits_bin_Unz, 12 + (NewSub_Index * 12))
 
             ' A zero length would make the upper bound -1, so a one-byte buffer is allocated
             ' instead. BlockCopy then copies nothing, and the buffer holds a single zero byte.
-            If Home_Kits_Length = 0 Then
-                ReDim Kits_Subfile(Home_Kits_Length)
+            If Subfile_Length = 0 Then
+                ReDim Kits_Subfile(Subfile_Length)
             Else
-                ReDim Kits_Subfile(Home_Kits_Length - 1)
+                ReDim Kits_Subfile(Subfile_Length - 1)
             End If
 
-            System.Buffer.BlockCopy(Kits_bin_Unz, Away_Kits_Offset, Kits_Subfile, 0, Home_Kits_Length)
+            System.Buffer.BlockCopy(Kits_bin_Unz, Subfile_Offset, Kits_Subfile, 0, Subfile_Length)
 
             Panel_Kit.BackgroundImage = Image.FromStream(Traitement_Images.Decode_Image(Kits_Subfile))
 
@@ -1948,20 +1948,20 @@ Partial Public Class Teams_2014_Form
     Public Sub Lire_Font_Data(ByVal Index As Integer)
 
         Dim NewSub_Index As Int32
-        Dim Away_Face_Offset As Long
-        Dim Home_Face_Offset As Long
-        Dim Away_Face_Length As Long
-        Dim Home_Face_Length As Long
+        Dim Subfile_Offset As Long
+        Dim Offset_File As Long
+        Dim Length_File As Long
+        Dim Subfile_Length As Long
         Dim Decompressed_Length As Int32
 
         Dim Stream_Face As FileStream
 
         Stream_dt0c = New FileStream(Path_dt0c, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
 
-        Home_Face_Offset = table_dt0c.Rows(Index).Item("Offset")
-        Away_Face_Length = table_dt0c.Rows(Index).Item("Taille")
+        Offset_File = table_dt0c.Rows(Index).Item("Offset")
+        Length_File = table_dt0c.Rows(Index).Item("Taille")
 
-        If Away_Face_Length = 0 Then
+        If Length_File = 0 Then
             PictureBoxFont.BackgroundImage = Nothing
 
 
@@ -1970,10 +1970,10 @@ Partial Public Class Teams_2014_Form
         Else
 
 
-            ReDim FileTmp(Away_Face_Length - 1)
+            ReDim FileTmp(Length_File - 1)
 
-            Stream_dt0c.Seek(Home_Face_Offset, SeekOrigin.Begin)
-            Stream_dt0c.Read(FileTmp, 0, Away_Face_Length)
+            Stream_dt0c.Seek(Offset_File, SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, Length_File)
             Stream_dt0c.Close()
 
             Font_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
@@ -1984,16 +1984,16 @@ Partial Public Class Teams_2014_Form
             ' the length at byte 12.
             NewSub_Index = 0
 
-            Away_Face_Offset = BitConverter.ToUInt32(Font_bin_Unz, 8 + NewSub_Index * 12)
-            Home_Face_Length = BitConverter.ToUInt32(Font_bin_Unz, 12 + NewSub_Index * 12)
+            Subfile_Offset = BitConverter.ToUInt32(Font_bin_Unz, 8 + NewSub_Index * 12)
+            Subfile_Length = BitConverter.ToUInt32(Font_bin_Unz, 12 + NewSub_Index * 12)
 
-            If Home_Face_Length = 0 Then
-                ReDim Font_Subfile(Home_Face_Length)
+            If Subfile_Length = 0 Then
+                ReDim Font_Subfile(Subfile_Length)
             Else
-                ReDim Font_Subfile(Home_Face_Length - 1)
+                ReDim Font_Subfile(Subfile_Length - 1)
             End If
 
-            System.Buffer.BlockCopy(Font_bin_Unz, Away_Face_Offset, Font_Subfile, 0, Home_Face_Length)
+            System.Buffer.BlockCopy(Font_bin_Unz, Subfile_Offset, Font_Subfile, 0, Subfile_Length)
 
             PictureBoxFont.BackgroundImage = Image.FromStream(Traitement_Images.Decode_Image(Font_Subfile))
 
