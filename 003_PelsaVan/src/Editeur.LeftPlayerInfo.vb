@@ -505,7 +505,13 @@ Partial Public Class Editeur
 
                 ' CInt needs the text to hold an integer; this is the only place the player ID is
                 ' changed.
-                table.Rows(IndexPlayEdit)("PlayerID") = CInt(TextBoxID.Text)
+                Try
+                    table.Rows(IndexPlayEdit)("PlayerID") = CInt(TextBoxID.Text)
+                Catch ex As InvalidCastException
+                    Exit Sub
+                Catch ex As OverflowException
+                    Exit Sub
+                End Try
                 ' Reading the value back shows the stored integer form, e.g. "007" becomes "7".
                 TextBoxID.Text = table.Rows(IndexPlayEdit)("PlayerID")
                 ' Unchecking relocks the field through CheckBox162_CheckedChanged, so each ID

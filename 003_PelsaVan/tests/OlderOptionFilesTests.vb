@@ -143,4 +143,30 @@ Public Class OlderOptionFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Editeur's unlocked ID box: Enter with text that is no number leaves the player's ID as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurKeepsThePlayerIDWhenTheTypedIDIsNoNumber()
+        Dim Players As New DataTable()
+        Players.Columns.Add("Index", GetType(Integer))
+        Players.Columns.Add("PlayerID", GetType(Integer))
+        Players.Rows.Add(0, 42)
+        Dim View As New ComboBox(), List As New ListBox()
+        View.Items.Add("All players")
+        View.SelectedIndex = 0
+        List.Items.Add("Player")
+        List.SelectedIndex = 0
+        Using Form As New Editeur()
+            Form.ComboBox1 = View
+            Form.ComboSelec = New ComboBox()
+            Form.ListPlayer = List
+            Form.table = Players
+            Form.vuetriee = New DataView(Players)
+            Form.TextBoxID = New TextBox With {.Text = "4x"}
+            GetType(Editeur).GetMethod("TextBoxID_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal(42, Players.Rows(0)("PlayerID"))
+    End Sub
+
 End Class
