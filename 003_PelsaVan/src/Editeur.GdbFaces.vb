@@ -122,6 +122,8 @@ Partial Public Class Editeur
                 End If
 
                 For j2 = 0 To 31
+                    ' Slot j2 of team j's roster is the 4-byte player ID at 4 * j2; 0 is empty.
+                    ii = BitConverter.ToUInt32(rosters_OF2011(j), 4 * j2)
 
                     If ii > 0 Then
 
