@@ -232,7 +232,7 @@ Partial Public Class Editeur
                 ' 32 players in each team
 
                 For j As Integer = 0 To 31
-                    Dim PlayerID As Integer = TableFormationListPlayer.Rows(j)("IDJoueur")
+                    Dim PlayerID As Integer = BitConverter.ToUInt32(rosters_OF2011(i), 4 * j)
 
                     ' An ID of 0 or less marks an empty slot.
                     If PlayerID > 0 Then
