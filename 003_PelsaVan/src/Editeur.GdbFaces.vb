@@ -400,12 +400,15 @@ Partial Public Class Editeur
         Else
             ' Team mode writes 281 headings from DtTeam, so DtTeam needs at least 281 rows. Each
             ' heading is followed by "ID name" with one space.
+            Dim Players As New DataView(table)
+            Players.Sort = "PlayerID"
             For i1 As Integer = 0 To 280
                 swPlayersID.WriteLine(" ")
                 swPlayersID.WriteLine("#" & Me.DtTeam.Rows(i1).Item("TeamName1"))
                 swPlayersID.WriteLine(" ")
                 For j As Integer = 0 To 31 'Players
-                    Dim Index As Integer = CInt(Me.TableFormationListPlayer.Rows(j).Item("Index"))
+                    Dim Found As Integer = Players.Find(CInt(BitConverter.ToUInt32(rosters_OF2011(i1), 4 * j)))
+                    Dim Index As Integer = If(Found >= 0, CInt(Players(Found).Item("Index")), 0)
                     ' Index 0 is treated as an empty slot, so table row 0 is never listed here.
                     If Index > 0 Then
                         swPlayersID.WriteLine(table.Rows(Index).Item("PlayerID") & " " & table.Rows(Index).Item("Nom"))
@@ -428,12 +431,15 @@ Partial Public Class Editeur
         swMapFace.WriteLine("# " & DateTime.Now)
         swMapFace.WriteLine(" ")
         swMapFace.WriteLine("# ***************************************")
+        Dim Players As New DataView(table)
+        Players.Sort = "PlayerID"
         For i As Integer = 0 To 224
             swMapFace.WriteLine(" ")
             swMapFace.WriteLine("#" & Me.DtTeam.Rows(i).Item("TeamName1"))
             swMapFace.WriteLine(" ")
             For j As Integer = 0 To 31 'Players
-                Dim Index As Integer = CInt(Me.TableFormationListPlayer.Rows(j).Item("Index"))
+                Dim Found As Integer = Players.Find(CInt(BitConverter.ToUInt32(rosters_OF2011(i), 4 * j)))
+                Dim Index As Integer = If(Found >= 0, CInt(Players(Found).Item("Index")), 0)
                 If Index > 0 Then
                     ' Names are wrapped in Chr(34) quotes. For example, PlayerID 5786 gives
                     ' 5786,"<Nom>_face.bin","<Nom>_hair.bin".
