@@ -17,6 +17,10 @@ Partial Public Class Editeur
 
         ' Overwrites any existing file at FilenameMapFaces, so it must be set before this button
         ' is used. Encoding.UTF8 also writes a byte order mark at the start of the file.
+        If FilenameMapFaces Is Nothing Then
+            MessageBox.Show("Load the faces map before")
+            Exit Sub
+        End If
         swGDBMapFace = New StreamWriter(FilenameMapFaces, False, System.Text.Encoding.UTF8)
 
         swGDBMapFace.WriteLine("# Face/hair map")
