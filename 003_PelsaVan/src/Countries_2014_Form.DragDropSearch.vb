@@ -598,7 +598,8 @@ Partial Public Class Countries_2014_Form
 
                                 ' Compares against "Index", not "ID".
                                 myValue2 = CStr(vue_triee.Item(j).Item("Index"))
-                                indexsearch = CInt(vue_triee.Item(j).Item("Index"))
+                                ' The list is sorted by ID here, so the item's place is the view row j.
+                                indexsearch = j
 
                                 If (myValue2 = myValue) Then ''si on trouve une valeur
 

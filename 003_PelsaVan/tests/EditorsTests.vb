@@ -282,4 +282,24 @@ Public Class EditorsTests
         Answer.Start()
     End Sub
 
+    ''' <summary>
+    ''' COUNTRIES, search mode Index, in the list sorted by ID: Enter selects the country of that
+    ''' Index, not the list item at that position.
+    ''' </summary>
+    <Fact>
+    Public Sub Countries_search_by_Index_in_the_ID_sorted_list_selects_that_country()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Main.Table_Nationalites_2014.Clear()
+        Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
+        Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
+
+        Using Form As New Countries_2014_Form()
+            Form.Show()
+            Form.ToolStripComboBox_Search_Mode.SelectedIndex = 2
+            Form.ToolStripTextRecherche.Text = "0"
+            GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
+        End Using
+    End Sub
+
 End Class
