@@ -364,7 +364,7 @@ Partial Public Class Editeur
             pl10.Eyelid_Shape = Player_Row("Eyelid_Shape")
             pl10.Eye_Corner_Height = Player_Row("Eye_Corner_Height")
             pl10.Eye_Size_Lenght = Player_Row("Eye_Size_Lenght")
-            pl10.Ears_Size_Width = Player_Row("Eye_Size_Width")
+            pl10.Eyes_Size_Width = Player_Row("Eye_Size_Width")
             pl10.Eye_Position_Height = Player_Row("Eye_Position_Height")
             pl10.Eye_Position_Gap_Between_Eyes = Player_Row("Eye_Position_Distance")
             pl10.Eyes_Angle = Player_Row("Eyes_Angle")

@@ -169,4 +169,41 @@ Public Class OlderOptionFilesTests
         Assert.Equal(42, Players.Rows(0)("PlayerID"))
     End Sub
 
+    ''' <summary>
+    ''' Editeur's PES 2010 OF2: player slot 3 has eye width 2 and ear width -3, kit 2 outfield away
+    ''' sleeve 5 and goalkeeper home sleeve 1. The readers put each in its own column, and the
+    ''' players' save writes an edited eye width to the eye width bits, not to the ear width's.
+    ''' Every player has beard type 1 (code 4 at &amp;HAC), whose darkness the save writes back.
+    ''' </summary>
+    <Fact>
+    Public Sub Editeur2010ReadsAndSavesEachEyeEarAndSleeveFieldInItsOwnColumn()
+        src_OF2010 = New Byte(OF2010_Lenght - 1) {}
+        Dim Player As New PES2010Lib.Player10 With {.playerData = New Byte(219) {}}
+        Player.Eyes_Size_Width = 2 : Player.Ears_Size_Width = -3
+        Player.playerData.CopyTo(src_OF2010, 416 + 220 * 3)
+        For i As Integer = 0 To NB_Max_Players_OF_2010 - 1 : src_OF2010(416 + 220 * i + &HAC) = 4 : Next
+        Dim Kit As New PES2010Lib.Kits10 With {.KitsData = New Byte(387) {}}
+        Kit.PlAwaySleeve = 5 : Kit.GKHomeSleeve = 1
+        Kit.KitsData.CopyTo(src_OF2010, 1861216 + 388 * 2)
+        Using Form As New Editeur()
+            Dim Run = Sub(Name As String) GetType(Editeur).GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, Nothing)
+            Dim Part = Sub(Name As String, Value As Object) GetType(Editeur).GetProperty(Name, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, Value)
+            Form.TableJoueurs_OF2 = Parametres_Generaux.Main_Form.Table_Players_2010.Clone()
+            Dim Kits As DataTable = Parametres_Generaux.Main_Form.Table_Teams_2010.Clone()
+            Part("dtTeam_OF2", Kits)
+            Part("ToolStripProgressBar1", New ToolStripProgressBar())
+            Part("ToolStripComboBox2", New ToolStripComboBox())
+            Part("DataGridView11", New DataGridView())
+            Run("Read_data_players_OF2010")
+            Form.Lire_Teamname_OF2010()
+            Form.Lire_Kits_OF2010()
+            Dim Row As DataRow = Form.TableJoueurs_OF2.Rows(3)
+            Assert.Equal({2, -3, 5, 1}, {CInt(Row("Eye_Size_Width")), CInt(Row("Ears_Size_Width")), CInt(Kits.Rows(2)("PlAwaySleeve")), CInt(Kits.Rows(2)("GKHomeSleeve"))})
+            Row("Eye_Size_Width") = -1
+            Run("Save_Players_OF2010")
+        End Using
+        Player.playerData = src_OF2010.Skip(416 + 220 * 3).Take(220).ToArray()
+        Assert.Equal({-1, -3}, {Player.Eyes_Size_Width, Player.Ears_Size_Width})
+    End Sub
+
 End Class
