@@ -237,7 +237,7 @@ Partial Public Class Editeur
             kits10.PlHomeSleeve = DtTeam.Rows(nations)("PlHomeSleeve")
 
 
-            kits10.GKHomeSleeve = DtTeam.Rows(nations)("PlAwaySleeve")
+            kits10.PlAwaySleeve = DtTeam.Rows(nations)("PlAwaySleeve")
 
             ' The copy back reads kits_OF2012, so the edits only land if kits10 writes into that
             ' same array.
