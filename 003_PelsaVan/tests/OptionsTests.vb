@@ -169,4 +169,21 @@ Public Class OptionsTests
         Return Answer
     End Function
 
+    ''' <summary>
+    ''' TestFiles with a GDB folder that holds faces but no uni folder: the faces map is found and
+    ''' the checks run to their end.
+    ''' </summary>
+    <Fact>
+    Public Sub Options_finds_the_faces_map_of_a_GDB_folder_without_uni()
+        Dim Gdb = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Path.Combine(Gdb, "faces"))
+        File.WriteAllText(Path.Combine(Gdb, "faces", "map.txt"), "")
+        Using Form As New Options()
+            Form.TextBoxKitserverGDB.Text = Gdb & "\"
+            Form.TestFiles()
+            Assert.Contains("map.txt found", Form.ListBoxFileExiste.Items.Cast(Of String)())
+        End Using
+        Directory.Delete(Gdb, True)
+    End Sub
+
 End Class
