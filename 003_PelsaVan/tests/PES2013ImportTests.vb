@@ -86,4 +86,33 @@ Public Class PES2013ImportTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A team whose logo ID has no row in the logo table shows the default flag on each of the
+    ''' three team panels, not the flag of slot 0.
+    ''' </summary>
+    <Fact>
+    Public Sub A_team_logo_missing_from_the_logo_table_shows_the_default_flag()
+        Dim Main = Parametres_Generaux.Main_Form
+        Dim Flag0 = Path.Combine(Windows.Forms.Application.StartupPath, "Ressources", "Flags", "2013", "0.png")
+        Directory.CreateDirectory(Path.GetDirectoryName(Flag0))
+        Using Flag As New Drawing.Bitmap(1, 1)
+            Flag.Save(Flag0)
+        End Using
+        Main.Table_Logos_2013.Clear()
+        Main.Table_Teams_2013.Clear()
+        Dim Team = Main.Table_Teams_2013.NewRow()
+        Team("IDLogo") = 5
+        Main.Table_Teams_2013.Rows.Add(Team)
+        Try
+            Using Form As New PES2013_Import_OF2_Form()
+                For Each Panel In {Form.Panel_Team1, Form.Panel_Team2, Form.Panel_Team3}
+                    GetType(PES2013_Import_OF2_Form).GetMethod("Afficher_Logos_" & Panel.Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {0})
+                    Assert.Same(PelsaVan.My.Resources.flag128, Panel.BackgroundImage)
+                Next
+            End Using
+        Finally
+            File.Delete(Flag0)
+        End Try
+    End Sub
+
 End Class
