@@ -49,6 +49,8 @@ Partial Public Class Editeur
             ' stops at Maximum, so the bar ends full.
             Me.ToolStripProgressBar1.Maximum = NB_Max_Players_OF_2011
             Data = SR.ReadLine
+            ' The loop stops at the end of the file, so a short file ends the import early.
+            If Data Is Nothing Then Exit For
             'Use semicolon to split values if the line contains one, else use comma.
             If Data.Contains(";") Then
                 TabInfo = Split(Data, ";")
