@@ -70,11 +70,10 @@ Partial Public Class Editeur
                 ' Find searches the column set in Sort, so Sort must be set before Find is called.
                 DvNationalite.Sort = "Nationalite"
                 NationRowIndex = DvNationalite.Find(TabInfo(5))
-                ' If the nationality text is not found, NationID keeps the value from the previous
-                ' player, or 0 for the first one, and that value is written.
+                ' If the nationality text is not found, the player keeps his nationality.
                 If NationRowIndex >= 0 Then NationID = CInt(DvNationalite(NationRowIndex)("ID").ToString)
 
-                table.Rows((i) - 1).Item("Nationalite") = NationID
+                If NationRowIndex >= 0 Then table.Rows((i) - 1).Item("Nationalite") = NationID
                 table.Rows((i) - 1).Item("PiedFort") = TabInfo(6)
                 table.Rows((i) - 1).Item("Coteprefere") = TabInfo(7)
                 table.Rows((i) - 1).Item("Taille") = TabInfo(8)
