@@ -34,8 +34,9 @@ Partial Class Editeur
     ''' </summary>
     Private Sub ImportTeamRostersFromcsvFileToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImportTeamRostersFromcsvFileToolStripMenuItem.Click
 
-        ' A team must be selected. With no selection the index is -1 and DtTeam.Rows(-1) throws.
+        ' A team must be selected. With no selection the index is -1 and nothing is imported.
         Dim i = ListTeam.SelectedIndex
+        If i < 0 Then Exit Sub
 
         Dim filePath As String = ""
         Dim TeamName1 As String = DtTeam.Rows(i)("TeamName1")
@@ -166,6 +167,7 @@ Partial Class Editeur
     Private Sub ExportTeamAsTeamfiletmToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportTeamAsTeamfiletmToolStripMenuItem.Click
 
         Dim i = ListTeam.SelectedIndex
+        If i < 0 Then Exit Sub
         Dim TeamName1 As String = DtTeam.Rows(i)("TeamName1")
 
         Dim DialogSave As New SaveFileDialog

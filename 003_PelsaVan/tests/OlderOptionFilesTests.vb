@@ -206,4 +206,18 @@ Public Class OlderOptionFilesTests
         Assert.Equal({-1, -3}, {Player.Eyes_Size_Width, Player.Ears_Size_Width})
     End Sub
 
+    ''' <summary>
+    ''' Editeur's team CSV export, roster import and teamfile export act on the selected team;
+    ''' with no team selected they do nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurTeamCsvJobsWithNoTeamSelectedDoNothing()
+        Using Form As New Editeur()
+            GetType(Editeur).GetProperty("ListTeam", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, New ListBox())
+            For Each Job As String In {"ExportTeamcsvFileToolStripMenuItem_Click", "ImportTeamRostersFromcsvFileToolStripMenuItem_Click", "ExportTeamAsTeamfiletmToolStripMenuItem_Click"}
+                GetType(Editeur).GetMethod(Job, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, EventArgs.Empty})
+            Next
+        End Using
+    End Sub
+
 End Class
