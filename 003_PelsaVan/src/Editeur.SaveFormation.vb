@@ -214,6 +214,7 @@ Partial Public Class Editeur
         form11_OF.Pressing = CInt(TableFormationTmp.Rows(0)("Pressing"))
         form11_OF.Defensive_Line = CInt(TableFormationTmp.Rows(0)("DefensiveLine"))
         form11_OF.Compactness = CInt(TableFormationTmp.Rows(0)("Compactness"))
+        form11_OF.Preset_Tactics_1_Strategy = CInt(TableFormationTmp.Rows(0)("DefensiveStrategy"))
 
        
         ' Same slot copy as Save_FormationTmp_Data_OF, with stride and size from

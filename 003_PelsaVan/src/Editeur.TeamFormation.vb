@@ -125,12 +125,12 @@ Partial Public Class Editeur
         TableFormationTmp.Rows(0).Item("Pressing") = form11_OF.Pressing 'Pressing
         TableFormationTmp.Rows(0).Item("DefensiveLine") = form11_OF.Defensive_Line 'Defensive Line
         TableFormationTmp.Rows(0).Item("Compactness") = form11_OF.Compactness 'Compactness
+        TableFormationTmp.Rows(0).Item("DefensiveStrategy") = form11_OF.Preset_Tactics_1_Strategy
 
         'X
         TableFormationTmp.Rows(1).Item("PlayerPositionXPA") = form11_OF.PlayerPosition2XPA
         ' The A plan repeats the base layout: X and Y for rows 1 to 10, a role for rows 0 to 10,
-        ' then support, style and defensive strategy in row 0. The base set has no defensive
-        ' strategy column.
+        ' then support, style and defensive strategy in row 0, as the base set does.
         TableFormationTmp.Rows(2).Item("PlayerPositionXPA") = form11_OF.PlayerPosition3XPA
         TableFormationTmp.Rows(3).Item("PlayerPositionXPA") = form11_OF.PlayerPosition4XPA
         TableFormationTmp.Rows(4).Item("PlayerPositionXPA") = form11_OF.PlayerPosition5XPA

@@ -220,4 +220,26 @@ Public Class OlderOptionFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Editeur in game-file mode: saving the tactics writes the defensive strategy of row 0 into
+    ''' the team's formation record, as the database path does.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurSavesTheDefensiveStrategyOfAGameFileTeam()
+        Dim Tactics As New DataTable()
+        For Each Column As String In {"PlayerSupport", "SupportRange", "PositionSwitch", "AttackingStyle", "Pressing", "DefensiveLine", "Compactness", "DefensiveStrategy"}
+            Tactics.Columns.Add(Column, GetType(Integer))
+        Next
+        Tactics.Rows.Add(1, 2, 3, 4, 5, 6, 7, 2)
+        Dim Record(Parametres_2011.Data_Formations_Lenght_2011 - 1) As Byte
+        Parametres_2012.formation_OF2012(0) = Record
+        Parametres_2011.form11_OF.formationData = Record
+        Parametres_2011.Formations_Data_2011 = New Byte(Record.Length - 1) {}
+        Using Form As New Editeur()
+            Form.TableFormationTmp = Tactics
+            GetType(Editeur).GetMethod("Save_Tactics_Data_OF", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {0})
+        End Using
+        Assert.Equal(2, CInt(Parametres_2011.Formations_Data_2011(&H5A)))
+    End Sub
+
 End Class
