@@ -153,9 +153,8 @@ Partial Public Class Editeur
                 Dim array17(1) As Byte
                 Dim array18(1) As Byte
                 Dim array19(1) As Byte
-                ' Swaps bytes 0 and 2 of each pixel for BMP byte order. The count is fixed at
-                ' 4096 pixels, so it covers the whole buffer only when y * x is 4096.
-                For l = 0 To 4095
+                ' Swaps bytes 0 and 2 of each of the y * x pixels for BMP byte order.
+                For l = 0 To (y * x) - 1
                     k3 = CInt(Data1_2.GetValue(0 + (l * 4)))
                     k1 = CInt(Data1_2.GetValue(2 + (l * 4)))
                     array17 = BitConverter.GetBytes(k3)
