@@ -163,9 +163,13 @@ Partial Public Class Editeur
                     Buffer.BlockCopy(array18, 0, Data1_2, 0 + (l * 4), 1)
                 Next l
                 Dim array16(4 * y - 1) As Byte
+                ' Reverses the row order, as the 8-bit branch does, because BMP rows are stored
+                ' bottom-up.
                 For k3 = 0 To x - 1
+                    Buffer.BlockCopy(Data1_2, k3 * 4 * y, array16, 0, 4 * y)
+                    Buffer.BlockCopy(array16, 0, Data1_3, k2 - 4 * y - (k3 * 4 * y), 4 * y)
                 Next k3
-                Buffer.BlockCopy(Data1_2, 0, srcImageBMP, Pixel_Data_Offset + 38, k2)
+                Buffer.BlockCopy(Data1_3, 0, srcImageBMP, Pixel_Data_Offset + 38, k2)
                 My.Computer.FileSystem.WriteAllBytes(filename & ".bmp", srcImageBMP, False)
                 ConvertBMP(filename & ".bmp", System.Drawing.Imaging.ImageFormat.Png)
 

@@ -270,4 +270,19 @@ Public Class OlderOptionFilesTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' The BMP that ConvertirImageEnPNG makes of a 32-bit texture stores its rows bottom-up, as
+    ''' for an 8-bit one: a 1 by 2 texture's top pixel comes last.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurStoresThe32BitTextureRowsBottomUp()
+        Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFile32.bin")
+        Dim Data As Byte() = {0, 0, 0, 0, 0, 0, 0, 32, 1, 0, 2, 0, 0, 0, 16, 0, 1, 2, 3, 4, 5, 6, 7, 8}
+        File.WriteAllBytes(Path, Data)
+        Using Form As New Editeur()
+            GetType(Editeur).GetMethod("ConvertirImageEnPNG", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
+        End Using
+        Assert.Equal(New Byte() {7, 6, 5, 8, 3, 2, 1, 4}, File.ReadAllBytes(Path & ".bmp").Skip(54).ToArray())
+    End Sub
+
 End Class
