@@ -90,9 +90,9 @@ Partial Public Class Editeur
                 Next i
                 ' Reverses the row order, because BMP rows are stored bottom-up. For a 64 by
                 ' 64 image, j runs from 0 to 63 and row 0 lands at offset 4096 - 64 = 4032.
-                For j = 0 To CInt(CDbl(x - 1) * (CDbl(y) / CDbl(x)))
-                    Buffer.BlockCopy(Data1_2, 0 + (j * x), array16, 0, y)
-                    Buffer.BlockCopy(array16, 0, Data1_3, k2 - y - (j * x), y)
+                For j = 0 To x - 1
+                    Buffer.BlockCopy(Data1_2, 0 + (j * y), array16, 0, y)
+                    Buffer.BlockCopy(array16, 0, Data1_3, k2 - y - (j * y), y)
                 Next j
 
                 Buffer.BlockCopy(pal, 0, srcImageBMP, 54, 1024)

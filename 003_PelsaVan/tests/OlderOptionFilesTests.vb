@@ -285,4 +285,25 @@ Public Class OlderOptionFilesTests
         Assert.Equal(New Byte() {7, 6, 5, 8, 3, 2, 1, 4}, File.ReadAllBytes(Path & ".bmp").Skip(54).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' ConvertirImageEnPNG reverses the rows of an 8-bit texture that is not square too: a 1 by 2
+    ''' texture's top pixel comes last in the BMP.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurStoresTheRowsOfAnOblong8BitTextureBottomUp()
+        Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFile8.bin")
+        Dim Data(16 + 1024 + 2 - 1) As Byte
+        Data(7) = 8
+        Data(8) = 1
+        Data(10) = 2
+        BitConverter.GetBytes(CShort(1040)).CopyTo(Data, 14)
+        Data(1040) = 5
+        Data(1041) = 9
+        File.WriteAllBytes(Path, Data)
+        Using Form As New Editeur()
+            GetType(Editeur).GetMethod("ConvertirImageEnPNG", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
+        End Using
+        Assert.Equal(New Byte() {9, 5}, File.ReadAllBytes(Path & ".bmp").Skip(1078).ToArray())
+    End Sub
+
 End Class
