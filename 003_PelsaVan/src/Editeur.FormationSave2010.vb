@@ -84,6 +84,7 @@ Partial Public Class Editeur
         Parametres_2011.form11_OF.Pressing = Me.TableFormationTmp_OF2.Rows(0).Item("Pressing") \ 5
         Parametres_2011.form11_OF.Defensive_Line = Me.TableFormationTmp_OF2.Rows(0).Item("DefensiveLine") \ 5
         Parametres_2011.form11_OF.Compactness = Me.TableFormationTmp_OF2.Rows(0).Item("Compactness") \ 5
+        Parametres_2011.form11_OF.Preset_Tactics_1_Strategy = Me.TableFormationTmp_OF2.Rows(0).Item("DefensiveStrategy")
         ' Last step. Record index lands at byte offset length × index, so index 3 starts three
         ' record lengths in. The destination must hold at least index + 1 records, and the source
         ' at least one record length.
