@@ -527,10 +527,11 @@ Partial Public Class Global_Editing_2014_Form
         Select Case Position
 
             ' Positions 0 to 20 are abilities on the 40 to 99 scale. NUDStats itself still allows
-            ' 1 so it can hold a small change amount.
+            ' 1 so it can hold a small change amount, but not for set (method 2), whose value is
+            ' written as it is.
             Case 0 To 20
 
-                NUDStats.Minimum = 1
+                NUDStats.Minimum = If(ComboBox_Abilities_Method.SelectedIndex = 2, 40, 1)
                 NUDStats.Maximum = 99
                 NUDStats.Value = 99
 

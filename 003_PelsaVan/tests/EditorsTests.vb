@@ -302,4 +302,32 @@ Public Class EditorsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Global editing, " =": the lowest value the value box allows still writes a Speed of its 40
+    ''' to 99 scale when Speed is chosen after the method.
+    ''' </summary>
+    <Fact>
+    Public Sub Global_editing_set_keeps_the_value_box_on_the_scale_of_the_ability()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
+        Main.Table_Players_2014.Clear()
+        Dim Row = Main.Table_Players_2014.NewRow()
+        Row("Index") = 0
+        Row("Team") = 0
+        Row("Age") = 25
+        Row("Speed") = 70
+        Main.Table_Players_2014.Rows.Add(Row)
+
+        Using Form As New Global_Editing_2014_Form()
+            Form.Show()
+            Form.ComboBox_Abilities_Method.SelectedIndex = 2
+            Form.ComboBox_Abilities.SelectedIndex = 13
+            Form.NUDStats.Value = Form.NUDStats.Minimum
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal(40, CInt(Row("Speed")))
+        End Using
+    End Sub
+
 End Class
