@@ -611,7 +611,7 @@ Partial Public Class Global_Editing_2014_Form
     ''' <summary>
     ''' Sets the NUDStats bounds for the chosen method. These bounds replace the ones set from the
     ''' ability selection, so choosing a method after an ability resets NUDStats to 1 to 99, or 40
-    ''' to 99 for index 2 (1 to 8 for abilities on that scale).
+    ''' to 99 for index 2 (1 to 8 for abilities on that scale, 15 to 50 for Age).
     ''' </summary>
     Private Sub ComboBox_Abilities_Method_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Abilities_Method.SelectedIndexChanged
         Dim Method = ComboBox_Abilities_Method.SelectedIndex
@@ -622,12 +622,15 @@ Partial Public Class Global_Editing_2014_Form
                 NUDStats.Minimum = 1
                 NUDStats.Maximum = 99
             ' For set, the lower bound of 40 keeps the value at or above the floor used on the 99
-            ' scale. Abilities on the 1 to 8 scale keep the bounds 1 to 8.
+            ' scale. Abilities on the 1 to 8 scale keep the bounds 1 to 8, and Age 15 to 50.
             Case 2
                 NUDStats.Enabled = True
                 If ComboBox_Abilities.SelectedIndex >= 21 AndAlso ComboBox_Abilities.SelectedIndex <= 24 Then
                     NUDStats.Minimum = 1
                     NUDStats.Maximum = 8
+                ElseIf ComboBox_Abilities.SelectedIndex = 25 Then
+                    NUDStats.Minimum = 15
+                    NUDStats.Maximum = 50
                 Else
                     NUDStats.Minimum = 40
                     NUDStats.Maximum = 99

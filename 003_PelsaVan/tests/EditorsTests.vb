@@ -304,7 +304,8 @@ Public Class EditorsTests
 
     ''' <summary>
     ''' Global editing, " =": the lowest value the value box allows still writes a Speed of its 40
-    ''' to 99 scale when Speed is chosen after the method.
+    ''' to 99 scale when Speed is chosen after the method, and an Age of 15 when " =" is chosen
+    ''' again after Age.
     ''' </summary>
     <Fact>
     Public Sub Global_editing_set_keeps_the_value_box_on_the_scale_of_the_ability()
@@ -327,6 +328,14 @@ Public Class EditorsTests
             Answer_Message("PEES Info")
             Form.BtnStats.PerformClick()
             Assert.Equal(40, CInt(Row("Speed")))
+
+            Form.ComboBox_Abilities.SelectedIndex = 25
+            Form.ComboBox_Abilities_Method.SelectedIndex = 0
+            Form.ComboBox_Abilities_Method.SelectedIndex = 2
+            Form.NUDStats.Value = Form.NUDStats.Minimum
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal(15, CInt(Row("Age")))
         End Using
     End Sub
 
