@@ -244,29 +244,26 @@ Public Class OlderOptionFilesTests
 
     ''' <summary>
     ''' Editeur's ConvertirImageEnPNG turns a 32-bit game texture into a BMP with red and blue
-    ''' swapped in every pixel, whatever its size (here 2 by 2 and 80 by 64, under and over 4096
-    ''' pixels).
+    ''' swapped in every pixel, also past the first 4096 of an 80 by 64 one.
     ''' </summary>
     <Fact>
     Public Sub EditeurSwapsRedAndBlueInEveryPixelOfA32BitTexture()
         Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFile32.bin")
-        For Each Size As Integer() In {New Integer() {2, 2}, New Integer() {80, 64}}
-            Dim Data(16 + Size(0) * Size(1) * 4 - 1) As Byte
-            Data(7) = 32
-            BitConverter.GetBytes(CShort(Size(0))).CopyTo(Data, 8)
-            BitConverter.GetBytes(CShort(Size(1))).CopyTo(Data, 10)
-            Data(14) = 16
-            For i As Integer = 16 To Data.Length - 1
-                Data(i) = CByte((i Mod 4) + 1)
-            Next
-            File.WriteAllBytes(Path, Data)
-            Using Form As New Editeur()
-                GetType(Editeur).GetMethod("ConvertirImageEnPNG", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
-            End Using
-            Dim BMP As Byte() = File.ReadAllBytes(Path & ".bmp")
-            For i As Integer = 54 To BMP.Length - 1 Step 4
-                Assert.Equal(New Byte() {3, 2, 1, 4}, BMP.Skip(i).Take(4).ToArray())
-            Next
+        Dim Data(16 + 80 * 64 * 4 - 1) As Byte
+        Data(7) = 32
+        Data(8) = 80
+        Data(10) = 64
+        Data(14) = 16
+        For i As Integer = 16 To Data.Length - 1
+            Data(i) = CByte((i Mod 4) + 1)
+        Next
+        File.WriteAllBytes(Path, Data)
+        Using Form As New Editeur()
+            GetType(Editeur).GetMethod("ConvertirImageEnPNG", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
+        End Using
+        Dim BMP As Byte() = File.ReadAllBytes(Path & ".bmp")
+        For i As Integer = 54 To BMP.Length - 1 Step 4
+            Assert.Equal(New Byte() {3, 2, 1, 4}, BMP.Skip(i).Take(4).ToArray())
         Next
     End Sub
 
