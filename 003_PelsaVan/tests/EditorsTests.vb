@@ -50,7 +50,7 @@ Public Class EditorsTests
     ''' that no country has shows "No Country find !" and keeps the selection.
     ''' </summary>
     <Fact>
-    Public Sub Countries_search_by_ID_selects_that_country_and_a_miss_keeps_it()
+    Public Sub Countries_search_by_ID_or_Index_selects_that_country_and_a_miss_keeps_it()
         Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
         Main.Table_Nationalites_2014.Clear()
         Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
@@ -65,6 +65,14 @@ Public Class EditorsTests
                 GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
                 Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
             Next
+
+            ' Search by Index in the list sorted by ID selects the country of that Index, not the
+            ' list item at that position.
+            Form.ToolStripComboBox_Search_Mode.SelectedIndex = 2
+            Form.ToolStripList_Countries.SelectedIndex = 0
+            Form.ToolStripTextRecherche.Text = "0"
+            GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
         End Using
     End Sub
 
@@ -171,8 +179,9 @@ Public Class EditorsTests
     End Sub
 
     ''' <summary>
-    ''' Global editing, abilities: " =" on Form writes a value of its 1 to 8 scale, and "Limits Check"
-    ''' on Speed brings the ratings of its range into the Min / Max values.
+    ''' Global editing, abilities: " =" on Form writes a value of its 1 to 8 scale, "Limits Check"
+    ''' on Speed brings the ratings of its range into the Min / Max values, and " =" keeps the
+    ''' lowest value of Speed (chosen after the method) and of Age on their scales.
     ''' </summary>
     <Fact>
     Public Sub Global_editing_abilities_keep_the_scale_and_values_of_the_chosen_ability()
@@ -206,6 +215,23 @@ Public Class EditorsTests
             Answer_Message("PEES Info")
             Form.BtnStats.PerformClick()
             Assert.Equal({60, 65, 70}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Speed"))).ToArray())
+
+            ' " =" keeps the value box on the scale of Speed chosen after it, and of Age.
+            Form.ComboBox_Abilities.SelectedIndex = 22
+            Form.ComboBox_Abilities_Method.SelectedIndex = 2
+            Form.ComboBox_Abilities.SelectedIndex = 13
+            Form.NUDStats.Value = Form.NUDStats.Minimum
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal(40, CInt(Main.Table_Players_2014.Rows(0)("Speed")))
+
+            Form.ComboBox_Abilities.SelectedIndex = 25
+            Form.ComboBox_Abilities_Method.SelectedIndex = 0
+            Form.ComboBox_Abilities_Method.SelectedIndex = 2
+            Form.NUDStats.Value = Form.NUDStats.Minimum
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal(15, CInt(Main.Table_Players_2014.Rows(0)("Age")))
         End Using
     End Sub
 
@@ -280,63 +306,6 @@ Public Class EditorsTests
                                     Next
                                 End Sub
         Answer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' COUNTRIES, search mode Index, in the list sorted by ID: Enter selects the country of that
-    ''' Index, not the list item at that position.
-    ''' </summary>
-    <Fact>
-    Public Sub Countries_search_by_Index_in_the_ID_sorted_list_selects_that_country()
-        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Main.Table_Nationalites_2014.Clear()
-        Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
-        Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
-
-        Using Form As New Countries_2014_Form()
-            Form.Show()
-            Form.ToolStripComboBox_Search_Mode.SelectedIndex = 2
-            Form.ToolStripTextRecherche.Text = "0"
-            GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
-            Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' Global editing, " =": the lowest value the value box allows still writes a Speed of its 40
-    ''' to 99 scale when Speed is chosen after the method, and an Age of 15 when " =" is chosen
-    ''' again after Age.
-    ''' </summary>
-    <Fact>
-    Public Sub Global_editing_set_keeps_the_value_box_on_the_scale_of_the_ability()
-        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
-        Main.Table_Players_2014.Clear()
-        Dim Row = Main.Table_Players_2014.NewRow()
-        Row("Index") = 0
-        Row("Team") = 0
-        Row("Age") = 25
-        Row("Speed") = 70
-        Main.Table_Players_2014.Rows.Add(Row)
-
-        Using Form As New Global_Editing_2014_Form()
-            Form.Show()
-            Form.ComboBox_Abilities_Method.SelectedIndex = 2
-            Form.ComboBox_Abilities.SelectedIndex = 13
-            Form.NUDStats.Value = Form.NUDStats.Minimum
-            Answer_Message("PEES Info")
-            Form.BtnStats.PerformClick()
-            Assert.Equal(40, CInt(Row("Speed")))
-
-            Form.ComboBox_Abilities.SelectedIndex = 25
-            Form.ComboBox_Abilities_Method.SelectedIndex = 0
-            Form.ComboBox_Abilities_Method.SelectedIndex = 2
-            Form.NUDStats.Value = Form.NUDStats.Minimum
-            Answer_Message("PEES Info")
-            Form.BtnStats.PerformClick()
-            Assert.Equal(15, CInt(Row("Age")))
-        End Using
     End Sub
 
 End Class
