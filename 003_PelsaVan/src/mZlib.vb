@@ -158,7 +158,7 @@ Module mZlib
 
     End Function
 
-    Public Function Uncompress(ByRef Input As Byte(), ByVal OutputFile As Byte()) As Boolean
+    Public Function Uncompress(ByRef Input As Byte(), ByRef OutputFile As Byte()) As Boolean
         Dim ovm As New MemoryStream
         Dim zOut As New zlib.ZOutputStream(ovm)
         Dim fi As New MemoryStream()
@@ -169,6 +169,8 @@ Module mZlib
 
         Try
             CopyStream(fi, zOut)
+            zOut.finish()
+            OutputFile = ovm.ToArray
             Return True
         Catch ex As Exception
             Return False

@@ -81,6 +81,18 @@ Public Class DatabaseToolsTests
     End Sub
 
     ''' <summary>
+    ''' PES Explorer, selecting a Zlib High Compressed File (zlib data starting 78 9C): Uncompress
+    ''' hands the inflated bytes back in the buffer it is given.
+    ''' </summary>
+    <Fact>
+    Public Sub Uncompress_gives_back_the_inflated_bytes()
+        Dim Original = System.Text.Encoding.ASCII.GetBytes("WE00 texture bytes, packed at zlib's high level")
+        Dim Output As Byte() = Nothing
+        Assert.True(mZlib.Uncompress(mZlib.Zlib_Compress(Original), Output))
+        Assert.Equal(Original, Output)
+    End Sub
+
+    ''' <summary>
     ''' KONAMI PES DB > Save DB then the next start: the players go out sorted by ID and come back
     ''' with Index set to their row, blank lines skipped and an empty number read as DBNull.
     ''' </summary>
