@@ -6,11 +6,7 @@ Partial Public Class Player144
             Return tmp + 40
         End Get
         Set(ByVal value As Integer)
-            If Me.playerData(Me.Dribble_Accuracy_Offset) <= 99 Then
-                Me.playerData(Me.Dribble_Accuracy_Offset) = CByte(value)
-            Else
-                Me.playerData(Me.Dribble_Accuracy_Offset) = CByte((value + &H80)) '128
-            End If
+            Me.playerData(Me.Dribble_Accuracy_Offset) = CByte(Me.playerData(Me.Dribble_Accuracy_Offset) - (Me.playerData(Me.Dribble_Accuracy_Offset) Mod &H40) + (value - 40))
         End Set
     End Property
     Public Property DribbleSpeed() As Integer

@@ -125,6 +125,9 @@ Public Class PackingTests
         Assert.Equal("Default", p.HairMode)
         p.HairMode = "Build" : p.HairMode = "Special" : p.HairMode = "Build"
         Assert.Equal("Build", p.HairMode)
+        p.Dribbling2 = 75
+        Assert.Equal(75, p.Dribbling2)
+        Assert.Equal(&H40, p.playerData(&H14) And &HC0)
     End Sub
 
     <Fact>
