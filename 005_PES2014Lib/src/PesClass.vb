@@ -635,10 +635,10 @@ Partial Public Class Player144
                 playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + value * 1)
             Else
                 ' The branch is picked by the current low bits, not by the new value. With
-                ' remainder 0 it adds value - 1; otherwise it adds 5 - value after removing the
-                ' remainder.
-                If remainder = 0 Then
-                    playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + (value - 1) * 1)
+                ' remainder 0 (darkness 1) it subtracts value - 1; otherwise it adds 5 - value
+                ' after removing the remainder, which with no beard gives type 1.
+                If remainder = 0 And low7 > 0 Then
+                    playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 - (value - 1) * 1)
                 Else
                     playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - remainder * 1 + (5 - value) * 1)
                 End If

@@ -128,6 +128,11 @@ Public Class PackingTests
         p.Dribbling2 = 75
         Assert.Equal(75, p.Dribbling2)
         Assert.Equal(&H40, p.playerData(&H14) And &HC0)
+        ' Type 3 with darkness 1, then darkness 2: type 3 is kept.
+        p.playerData(&HAC) = 12
+        p.Beard_Darkness = 2
+        Assert.Equal(2, p.Beard_Darkness)
+        Assert.Equal(3, p.Beard_Type)
     End Sub
 
     <Fact>
