@@ -80,7 +80,8 @@ Public Class PlayersTests
 
     ''' <summary>
     ''' Search by ID and by Index (Enter in the search box) selects the player's place in the list
-    ''' shown, By Index here, where the player of row 1 is the first entry.
+    ''' shown, By Index here, where the player of row 1 is the first entry. A name search made twice
+    ''' lists its matches once, one entry for each search result row.
     ''' </summary>
     <Fact>
     Public Sub Search_by_ID_or_Index_selects_the_players_place_in_the_list()
@@ -93,6 +94,13 @@ Public Class PlayersTests
                 GetType(Windows.Forms.ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Players.ToolStripTextRecherche, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Enter)})
                 Assert.Equal(0, Players.ToolStripListPlayer.SelectedIndex)
             Next
+            Players.ToolStripComboBox_Search_Mode.SelectedIndex = 0
+            Players.ToolStripButtonSearchContains.Checked = True
+            Players.ToolStripTextRecherche.Text = "Test"
+            For Search = 1 To 2
+                GetType(Windows.Forms.ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Players.ToolStripTextRecherche, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Enter)})
+            Next
+            Assert.Equal({"Test Player"}, Players.ToolStripListPlayer.Items.Cast(Of String)())
         End Using
     End Sub
 
