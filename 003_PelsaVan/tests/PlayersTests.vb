@@ -104,4 +104,23 @@ Public Class PlayersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Refresh keeps the list position only where the rebuilt list still has it: the last player
+    ''' listed Without club leaves that list when he joins a team.
+    ''' </summary>
+    <Fact>
+    Public Sub Refresh_of_a_list_that_lost_the_selected_player_selects_none()
+        Using Players = PlayersImportTests.Loaded_Window()
+            PlayersImportTests.List_By_Index(Players)
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(1)
+            Row("Team") = -1
+            Players.ToolStripComboBox1.SelectedIndex = 5
+            Assert.Equal(0, Players.ToolStripListPlayer.SelectedIndex)
+            Row("Team") = Order_Base
+            Players.ToolStripButton_Refresh.PerformClick()
+            Assert.Equal(0, Players.ToolStripListPlayer.Items.Count)
+            Assert.Equal("Players list refreshed", Players.ToolStripStatusLabel1.Text)
+        End Using
+    End Sub
+
 End Class
