@@ -270,8 +270,9 @@ Partial Public Class Players_2014_Form
                 ContextMenuStrip_Edit_Teams2.Enabled = True
                 ContextMenuStrip_Edit_Teams3.Enabled = False
 
-            ' With three teams, all slots are filled and all three menus are enabled.
-            Case Is = 7
+            ' With three teams, all slots are filled and all three menus are enabled. With all four
+            ' (15), the first three are shown, as for 7.
+            Case Is = 7, 15
 
                 TextBox_Team1.Text = Main_Form.Table_Teams_2014.Rows(idteam)("Teamname1").ToString
                 TextBox_Nb_Team1.Text = Main_Form.Table_Players_2014.Rows(SI).Item("NumeroClub")
@@ -327,8 +328,8 @@ Partial Public Class Players_2014_Form
                 ContextMenuStrip_Edit_Teams1.Enabled = True
                 ContextMenuStrip_Edit_Teams2.Enabled = True
                 ContextMenuStrip_Edit_Teams3.Enabled = True
-            ' Reached for a sum of 0, when no team was found, and for 15, when all four were
-            ' found. Every slot is blanked and every edit menu disabled.
+            ' Reached for a sum of 0, when no team was found. Every slot is blanked and every edit
+            ' menu disabled.
             Case Else
                 TextBox_Team1.Text = ""
                 TextBox_Nb_Team1.Text = ""

@@ -38,7 +38,8 @@ Public Class PlayersTests
     ''' <summary>
     ''' Opening: the player in a team's roster gets the team's Order_Base and his shirt number.
     ''' Saving with no edit leaves the players and rosters sections as they were; an edited age
-    ''' lands in the player's record.
+    ''' lands in the player's record. Shown, a player of four teams has the first three in his
+    ''' team slots.
     ''' </summary>
     <Fact>
     Public Sub Players_are_linked_to_their_team_and_saved_back_in_place()
@@ -75,6 +76,18 @@ Public Class PlayersTests
             Dim Saved(107) As Byte
             Buffer.BlockCopy(ModuleBase.src, Players_At + 108, Saved, 0, 108)
             Assert.Equal(31, New Player2014.Player(Saved, "PC").BasicSettings.Age)
+
+            ' A club, a national, a classic and another team.
+            Main.Table_Teams_2014.Clear()
+            For Each Team In {("Club", "Team"), ("Nation", "SelNat"), ("Classic", "Classic"), ("Other", "Other")}
+                Dim T = Main.Table_Teams_2014.NewRow()
+                T("Index") = Main.Table_Teams_2014.Rows.Count : T("Order_Base") = T("Index") : T("Teamname1") = Team.Item1
+                T("IDLogo") = 0 : T("Real_ID") = 0 : T("Licensed") = False : T("TeamAbrev") = ""
+                Main.Table_Teams_2014.Rows.Add(T)
+                Row(Team.Item2) = T("Order_Base")
+            Next
+            GetType(Players_2014_Form).GetMethod("Afficher_Players_Teams", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Players, {1})
+            Assert.Equal({"Club", "Nation", "Classic"}, {Players.TextBox_Team1.Text, Players.TextBox_Team2.Text, Players.TextBox_Team3.Text})
         End Using
     End Sub
 
