@@ -112,7 +112,7 @@ Partial Public Class Players_2014_Form
             row("Tenacity") = pl13.Swerve
             row("Stamina") = pl13.Header
             row("Form") = pl13.Jump
-            row("Injury_Resistance") = pl13.Activation_Hair
+            row("Injury_Resistance") = pl13.Injury
             row("Weak_Foot_Usage") = pl13.Attack_Resistance
             row("Weak_Foot_Accuracy") = pl13.Mentality
             row("TechniqueGardien") = pl13.GKSkill
