@@ -544,7 +544,7 @@ Partial Public Class Players_2014_Form
     Private Sub ImportPlayerFromplayer13FileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportPlayerFromplayer13FileToolStripMenuItem.Click
 
         Dim FilterIndex As Integer = ToolStripComboBox1.SelectedIndex
-        Dim PlayerIndex As Integer
+        Dim PlayerIndex As Integer = -1
 
         Dim SelecIndex As Integer = ToolStripComboSelec.SelectedIndex
         Dim PlayerNameIndex As Integer = ToolStripListPlayer.SelectedIndex
@@ -588,6 +588,10 @@ Partial Public Class Players_2014_Form
                 End If
 
         End Select
+
+        If PlayerIndex < 0 Then
+            Exit Sub
+        End If
 
         Dim Import_bytes() As Byte = System.IO.File.ReadAllBytes(Import_file)
 

@@ -132,13 +132,14 @@ Public Class PlayersImportTests
 
     ''' <summary>
     ''' With no player selected in the list, Paste Player (a player copied before) and Import Player
-    ''' from a .player14 or a .player12 file change no player: the first one stays as he was.
+    ''' from a .player14, .player13 or .player12 file change no player: the first one stays as he was.
     ''' </summary>
     <Fact>
     Public Sub With_no_player_selected_paste_and_imports_leave_the_first_player()
         Dim Name_Option = Parametres_Generaux.Import_Player_Name_Option
         Dim File14 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player14")
         Dim File12 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player12")
+        Dim File13 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player13")
         Using Players = Loaded_Window()
             Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(0)
             Dim Before = Row("Name").ToString()
@@ -152,9 +153,11 @@ Public Class PlayersImportTests
             Dim P12 As New PES2012Lib.Player12 With {.playerData = New Byte(Parametres_2013.Data_Players_Lenght_2013 - 1) {}}
             P12.PlayerName = "Player Twelve"
             File.WriteAllBytes(File12, P12.playerData)
+            File.WriteAllBytes(File13, P12.playerData)
             Try
                 For Each Step_ In {(Players.PastePlayerToolStripMenuItem, ""),
                                    (Players.ImportPlayerFromplayer14FileOrPES14PlayerFileToolStripMenuItem, File14),
+                                   (Players.ImportPlayerFromplayer13FileToolStripMenuItem, File13),
                                    (Players.ImportPlayerFromplayer12FileToolStripMenuItem1, File12)}
                     Using Answer = PlayersCsvTests.Answer_Dialogs(Step_.Item2, "Import Player file")
                         Step_.Item1.Enabled = True
@@ -166,6 +169,7 @@ Public Class PlayersImportTests
                 Parametres_Generaux.Import_Player_Name_Option = Name_Option
                 File.Delete(File14)
                 File.Delete(File12)
+                File.Delete(File13)
             End Try
         End Using
     End Sub
