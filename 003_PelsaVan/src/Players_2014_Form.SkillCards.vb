@@ -533,7 +533,7 @@ Partial Public Class Players_2014_Form
 
         ' PlayerNameIndex was taken before AfficherListPlayer rebuilt the list. It reselects by
         ' row position, not by player.
-        ToolStripListPlayer.SelectedIndex = PlayerNameIndex
+        If PlayerNameIndex < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = PlayerNameIndex
 
     End Sub
 
@@ -605,7 +605,7 @@ Partial Public Class Players_2014_Form
 
 
         ' This restores the row position captured before the list refresh.
-        ToolStripListPlayer.SelectedIndex = PlayerNameIndex
+        If PlayerNameIndex < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = PlayerNameIndex
 
 
     End Sub

@@ -175,6 +175,35 @@ Public Class PlayersImportTests
     End Sub
 
     ''' <summary>
+    ''' Import Player from a .player14 file into the player listed By Position, the record holding
+    ''' another registered position: he leaves the rebuilt list, and the import ends without an error.
+    ''' </summary>
+    <Fact>
+    Public Sub An_import_that_takes_the_player_out_of_the_list_shown_ends_without_error()
+        Dim File14 = Path.Combine(Path.GetTempPath(), "PlayersImportTests.player14")
+        Using Players = Loaded_Window()
+            Dim Row = Parametres_Generaux.Main_Form.Table_Players_2014.Rows(1)
+            Dim Record(Parametres_2014.Data_Players_Lenght_2014 - 1) As Byte
+            Buffer.BlockCopy(ModuleBase.src, PlayersTests.Players_At + 108, Record, 0, Record.Length)
+            File.WriteAllBytes(File14, Record)
+            Parametres_2014.Charger_Positions_2014()
+            Row("Registered_Position") = Parametres_2014.tb_pos_2014.First(Function(p) p <> Row("Registered_Position").ToString())
+            List_By_Index(Players)
+            Players.ToolStripComboBox1.SelectedIndex = 4
+            Players.ToolStripComboSelec.SelectedItem = Row("Registered_Position")
+            Players.ToolStripListPlayer.SelectedIndex = 0
+            Try
+                Using Answer = PlayersCsvTests.Answer_Dialogs(File14, "Import Player file")
+                    Players.ImportPlayerFromplayer14FileOrPES14PlayerFileToolStripMenuItem.PerformClick()
+                End Using
+                Assert.Equal(0, Players.ToolStripListPlayer.Items.Count)
+            Finally
+                File.Delete(File14)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A profile of side B grades both sides of a side code A; the Weighted_Pass skill line sets
     ''' that skill and is not read as the Weight line.
     ''' </summary>
