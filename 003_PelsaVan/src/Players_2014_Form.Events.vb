@@ -284,12 +284,12 @@ Partial Public Class Players_2014_Form
         Save_Basic_Infos(SI)
 
         ' Rebuilding the list clears the selection, so the saved player is selected again: by name
-        ' in alphabetical order, by position otherwise.
+        ' in alphabetical order, by position otherwise where the rebuilt list still has it.
         AfficherListPlayer()
         If ToolStripComboBox1.SelectedIndex = 1 Then
             ToolStripListPlayer.SelectedIndex = ToolStripListPlayer.FindStringExact(TextNom.Text)
         Else
-            ToolStripListPlayer.SelectedIndex = ListIndex
+            If ListIndex < ToolStripListPlayer.Items.Count Then ToolStripListPlayer.SelectedIndex = ListIndex
         End If
 
         ToolStripStatusLabel1.Text = Main_Form.Table_Players_2014.Rows(SI).Item("Name") & " Basic infos save !"

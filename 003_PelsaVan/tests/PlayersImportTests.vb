@@ -176,7 +176,8 @@ Public Class PlayersImportTests
 
     ''' <summary>
     ''' Import Player from a .player14 file into the player listed By Position, the record holding
-    ''' another registered position: he leaves the rebuilt list, and the import ends without an error.
+    ''' another registered position, or Save Basic Infos with another one: he leaves the rebuilt list,
+    ''' and the import or the save ends without an error.
     ''' </summary>
     <Fact>
     Public Sub An_import_that_takes_the_player_out_of_the_list_shown_ends_without_error()
@@ -196,6 +197,14 @@ Public Class PlayersImportTests
                 Using Answer = PlayersCsvTests.Answer_Dialogs(File14, "Import Player file")
                     Players.ImportPlayerFromplayer14FileOrPES14PlayerFileToolStripMenuItem.PerformClick()
                 End Using
+                Assert.Equal(0, Players.ToolStripListPlayer.Items.Count)
+                ' Save Basic Infos takes him out of the list the same way, with another registered position.
+                Players.ToolStripComboSelec.SelectedItem = Row("Registered_Position")
+                Players.ToolStripListPlayer.SelectedIndex = 0
+                ' Showing the position reads art beside the program, which the test runner's folder lacks.
+                RemoveHandler Players.ComboPosEnreg.SelectedIndexChanged, CType([Delegate].CreateDelegate(GetType(EventHandler), Players, "ComboPosEnreg_SelectedIndexChanged"), EventHandler)
+                Players.ComboPosEnreg.SelectedItem = Parametres_2014.tb_pos_2014.First(Function(p) p <> Row("Registered_Position").ToString())
+                GetType(Players_2014_Form).GetMethod("BtnSave_Basic_Infos_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Players, {Nothing, EventArgs.Empty})
                 Assert.Equal(0, Players.ToolStripListPlayer.Items.Count)
             Finally
                 File.Delete(File14)
