@@ -107,8 +107,9 @@ Partial Public Class Transfers_2014_Form
 
     Private Sub EditPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditPlayerToolStripMenuItem.Click
 
-        ' At least one player must be selected in ListView1.
+        ' At least one player must be selected in ListView1, on a slot that holds a player.
         If ListView1.SelectedIndices.Count = 0 Then Exit Sub
+        If Main_Form.TableFormationTmp1_2014.Rows(ListView1.SelectedIndices(0))("Index") = 0 Then Exit Sub
         Parametres_Generaux.Selected_Player_From_ListFormation = ListView1.SelectedIndices(0)
         Parametres_Generaux.Selected_Team_From_ListFormation = vue_triee_Teams_1.Item(ComboLST1.SelectedIndex).Item("Order_Base")
 

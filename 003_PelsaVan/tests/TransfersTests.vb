@@ -130,7 +130,8 @@ Public Class TransfersTests
     End Sub
 
     ''' <summary>
-    ''' Edit Player in team 1's menu, opened with no player of team 1 selected, opens no player.
+    ''' Edit Player in team 1's menu, opened with no player of team 1 selected or on an empty slot,
+    ''' opens no player.
     ''' </summary>
     <Fact>
     Public Sub Edit_player_with_no_player_selected_opens_nothing()
@@ -138,6 +139,10 @@ Public Class TransfersTests
         Using Form As New Transfers_2014_Form()
             Form.Show()
             Assert.Equal(0, Form.ListView1.SelectedIndices.Count)
+            Form.EditPlayerToolStripMenuItem.PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of Players_2014_Form)())
+            ' Nor does an empty slot of team 1's roster.
+            Form.ListView1.Items(5).Selected = True
             Form.EditPlayerToolStripMenuItem.PerformClick()
             Assert.Empty(Application.OpenForms.OfType(Of Players_2014_Form)())
         End Using
