@@ -75,10 +75,10 @@ Partial Public Class PES2013_Import_OF2_Form
                     ' The ID is turned into a string and then converted implicitly to the Integer
                     ' nationNbr.
                     nationNbr = NationaliteView(index)("ID").ToString()
+                    ' The nationality column stores the numeric ID found from the English name,
+                    ' not the name text from the file; a name not in the table keeps the old ID.
+                    Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("Nationalite") = nationNbr
                 End If
-                ' The nationality column stores the numeric ID found from the English name, not
-                ' the name text from the file.
-                Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("Nationalite") = nationNbr
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("PiedFort") = a(6)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("Coteprefere") = a(7)
                 Parametres_Generaux.Main_Form.Table_Players_2013.Rows(i - 1)("Taille") = a(8)

@@ -115,4 +115,31 @@ Public Class PES2013ImportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Export all players in a CSV file, then Import: a player whose nationality the country table
+    ''' lacks gets an empty field and keeps his nationality, not the one of the player before him.
+    ''' </summary>
+    <Fact>
+    Public Sub A_nationality_missing_from_the_country_table_is_kept_through_the_CSV_files()
+        Dim Main = Parametres_Generaux.Main_Form
+        Dim Csv = Path.Combine(Path.GetTempPath(), "PES2013ImportTests.csv")
+        File.Delete(Csv)
+        ModuleBase.src_OF2013 = New Byte(Parametres_2013.OF_Lenght_2013 - 1) {}
+        Using Form As New PES2013_Import_OF2_Form(), Answer = PlayersCsvTests.Answer_Dialogs(Csv)
+            Form.Read_data_players_OF2013()
+            Dim Country = Main.Table_Nationalites_2013.NewRow()
+            Country("ID") = Enumerable.Range(1, 30000).First(Function(ID) Main.Table_Nationalites_2013.Select("ID = " & ID).Length = 0)
+            Country("Name_English") = "CSV country"
+            Main.Table_Nationalites_2013.Rows.Add(Country)
+            Dim Unknown = CInt(Country("ID")) + 1
+            Main.Table_Players_2013.Rows(0)("Nationalite") = Country("ID")
+            Main.Table_Players_2013.Rows(1)("Nationalite") = Unknown
+            Form.ExportAllPlayersInCsvToolStripMenuItem.PerformClick()
+            Assert.Equal("", File.ReadAllLines(Csv)(2).Split(Parametres_Generaux.CsvSeparator(0))(5))
+            Form.ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1.PerformClick()
+            Assert.Equal(Unknown, CInt(Main.Table_Players_2013.Rows(1)("Nationalite")))
+        End Using
+        File.Delete(Csv)
+    End Sub
+
 End Class
