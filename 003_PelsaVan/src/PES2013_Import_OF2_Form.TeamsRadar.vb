@@ -191,7 +191,8 @@ Partial Public Class PES2013_Import_OF2_Form
                 TextBox_Nb_Team3.Text = ""
                 Panel_Team3.BackgroundImage = Nothing
             ' Three teams fill all slots. Sum 7 shows club, national and classic; other is absent.
-            Case Is = 7
+            ' With all four (15), the same first three are shown.
+            Case Is = 7, 15
                 TextBox_Team1.Text = Main_Form.Table_Teams_2013.Rows(idteam).Item("Teamname1").ToString
                 TextBox_Nb_Team1.Text = CStr(Main_Form.Table_Players_2013.Rows(SI).Item("NumeroClub"))
                 Afficher_Logos_Panel_Team1(idteam)
@@ -231,8 +232,7 @@ Partial Public Class PES2013_Import_OF2_Form
                 TextBox_Team3.Text = Main_Form.Table_Teams_2013.Rows(idteam4).Item("Teamname1").ToString
                 TextBox_Nb_Team3.Text = CStr(Main_Form.Table_Players_2013.Rows(SI).Item("Numero_Other"))
                 Afficher_Logos_Panel_Team3(idteam4)
-            ' A sum of 0 (no team found) reaches this branch, as does any sum not listed above.
-            ' All three slots are cleared.
+            ' A sum of 0 (no team found) reaches this branch. All three slots are cleared.
             Case Else
                 TextBox_Team1.Text = ""
                 TextBox_Nb_Team1.Text = ""

@@ -88,10 +88,10 @@ Public Class PES2013ImportTests
 
     ''' <summary>
     ''' A team whose logo ID has no row in the logo table shows the default flag on each of the
-    ''' three team panels, not the flag of slot 0.
+    ''' three team panels, not the flag of slot 0; a player of four teams has the first three shown.
     ''' </summary>
     <Fact>
-    Public Sub A_team_logo_missing_from_the_logo_table_shows_the_default_flag()
+    Public Sub The_team_panels_show_the_default_flag_for_a_missing_logo_and_the_first_three_of_four_teams()
         Dim Main = Parametres_Generaux.Main_Form
         Dim Flag0 = Path.Combine(Windows.Forms.Application.StartupPath, "Ressources", "Flags", "2013", "0.png")
         Directory.CreateDirectory(Path.GetDirectoryName(Flag0))
@@ -109,6 +109,21 @@ Public Class PES2013ImportTests
                     GetType(PES2013_Import_OF2_Form).GetMethod("Afficher_Logos_" & Panel.Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {0})
                     Assert.Same(PelsaVan.My.Resources.flag128, Panel.BackgroundImage)
                 Next
+                ' A player of four teams (club, national, classic, other) has the first three shown.
+                Main.Table_Players_2013.Clear()
+                Dim Player = Main.Table_Players_2013.NewRow()
+                For Each Column As DataColumn In Main.Table_Players_2013.Columns
+                    Player(Column) = If(Column.DataType.IsValueType, Activator.CreateInstance(Column.DataType), CObj(""))
+                Next
+                For Each Kind In {("Club", "Team"), ("Nation", "SelNat"), ("Classic", "Classic"), ("Other", "Other")}
+                    Dim T = Main.Table_Teams_2013.NewRow()
+                    T("Index") = Main.Table_Teams_2013.Rows.Count : T("Order_Base") = 100 + T("Index") : T("Teamname1") = Kind.Item1 : T("IDLogo") = 5
+                    Main.Table_Teams_2013.Rows.Add(T)
+                    Player(Kind.Item2) = T("Order_Base")
+                Next
+                Main.Table_Players_2013.Rows.Add(Player)
+                GetType(PES2013_Import_OF2_Form).GetMethod("Afficher_Players_Teams", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {0})
+                Assert.Equal({"Club", "Nation", "Classic"}, {Form.TextBox_Team1.Text, Form.TextBox_Team2.Text, Form.TextBox_Team3.Text})
             End Using
         Finally
             File.Delete(Flag0)
