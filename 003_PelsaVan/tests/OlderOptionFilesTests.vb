@@ -303,4 +303,30 @@ Public Class OlderOptionFilesTests
         Assert.Equal(New Byte() {9, 5}, File.ReadAllBytes(Path & ".bmp").Skip(1078).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' Editeur's stats-pack CSV: the nationality and club selectors list each value once, the
+    ''' first in sorted order too.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurCsvSelectorsListTheFirstNationalityAndClub()
+        Dim Players As New DataTable()
+        For c As Integer = 0 To 84
+            Players.Columns.Add(CStr(c))
+        Next
+        For Each Player As String() In {New String() {"France", "Chelsea"}, New String() {"Brazil", "Arsenal"}, New String() {"France", "Arsenal"}}
+            Dim Row As DataRow = Players.NewRow()
+            Row(5) = Player(0)
+            Row(84) = Player(1)
+            Players.Rows.Add(Row)
+        Next
+        Using Form As New Editeur()
+            Form.tableCSV = Players
+            Form.ComboSelecCSV = New ComboBox()
+            GetType(Editeur).GetMethod("AfficherNationalitesCSV", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, Nothing)
+            Assert.Equal({"Brazil", "France"}, Form.ComboSelecCSV.Items.Cast(Of String)())
+            GetType(Editeur).GetMethod("AfficherEquipesCSV", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, Nothing)
+            Assert.Equal({"Arsenal", "Chelsea"}, Form.ComboSelecCSV.Items.Cast(Of String)())
+        End Using
+    End Sub
+
 End Class
