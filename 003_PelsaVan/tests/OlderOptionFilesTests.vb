@@ -329,4 +329,60 @@ Public Class OlderOptionFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Closes each message box that opens while the returned timer runs.
+    ''' </summary>
+    Private Shared Function Close_Message_Boxes() As Timer
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().FullName.Contains("MessageBox")).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Return Answer
+    End Function
+
+    ''' <summary>
+    ''' Editeur's faces manager: Copy with a target face but no source player selected copies no
+    ''' player's face and hair onto the target.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurCopiesNoFaceWithNoSourcePlayerSelected()
+        Dim Make = Function(Slot As Integer, Linked As Boolean)
+                       Dim Players As New DataTable()
+                       Players.Columns.Add("Index", GetType(Integer))
+                       Players.Columns.Add("LinkingFace", GetType(Boolean))
+                       Players.Columns.Add("LinkingHair", GetType(Boolean))
+                       Players.Columns.Add("FaceSlot", GetType(Integer))
+                       Players.Columns.Add("HairSlot", GetType(Integer))
+                       Players.Columns.Add("FaceMode", GetType(String))
+                       Players.Rows.Add(0, Linked, Linked, Slot, Slot, "Special")
+                       Return Players
+                   End Function
+        Dim Source As DataTable = Make(77, True), Target As DataTable = Make(5, False)
+        Dim Sort As New ComboBox()
+        For i As Integer = 0 To 11 : Sort.Items.Add(CStr(i)) : Next
+        Sort.SelectedIndex = 0
+        Dim Faces As New ListBox()
+        Faces.Items.Add("Target")
+        Faces.SelectedIndex = 0
+        Dim Sources As New ListBox()
+        Sources.Items.Add("Source")
+        Using Form As New Editeur(), Answer = Close_Message_Boxes()
+            Form.ComboBox1_OF2010 = Sort
+            Form.ComboSelec_OF2010 = New ComboBox()
+            Form.ListPlayer_OF2010 = Sources
+            Form.ListBox3 = Faces
+            Form.Label1269 = New Label()
+            Form.TableJoueurs_OF2 = Source
+            Form.vuetriee_OF2 = New DataView(Source)
+            Form.table = Target
+            GetType(Editeur).GetField("vueFaceList_OF2", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, New DataView(Target))
+            GetType(Editeur).GetMethod("Button76_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal({False, False}, {CBool(Target.Rows(0)("LinkingFace")), CBool(Target.Rows(0)("LinkingHair"))})
+        Assert.Equal({5, 5}, {CInt(Target.Rows(0)("FaceSlot")), CInt(Target.Rows(0)("HairSlot"))})
+    End Sub
+
 End Class
