@@ -385,4 +385,53 @@ Public Class OlderOptionFilesTests
         Assert.Equal({5, 5}, {CInt(Target.Rows(0)("FaceSlot")), CInt(Target.Rows(0)("HairSlot"))})
     End Sub
 
+    ''' <summary>
+    ''' Editeur's PES 2010 team import keeping all players, with one free player for an OF2 squad of
+    ''' two: the squad is not rebuilt, and the OF1 team's own two players keep their names.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurTeamImportKeepingAllPlayersWithTooFewFreeOnesKeepsTheTeamsPlayers()
+        Dim Make = Function(Names As String())
+                       Dim Players As New DataTable("Players")
+                       Players.Columns.Add("Index", GetType(Integer))
+                       Players.Columns.Add("PlayerID", GetType(Integer))
+                       For Each Column As String In {"Nom", "NomDos", "EspacementLettre"}
+                           Players.Columns.Add(Column)
+                       Next
+                       For i As Integer = 0 To Names.Length - 1
+                           Players.Rows.Add(i, i * 10, Names(i), Names(i), "0")
+                       Next
+                       Return Players
+                   End Function
+        Dim Squad = Function(Count As Integer)
+                        Dim Slots As New DataTable()
+                        Slots.Columns.Add("Index", GetType(Integer))
+                        Slots.Columns.Add("IDJoueur", GetType(Integer))
+                        Slots.Columns.Add("N°", GetType(Integer))
+                        For i As Integer = 0 To 31
+                            Slots.Rows.Add(If(i < Count, i + 1, 0), If(i < Count, (i + 1) * 10, 0), 0)
+                        Next
+                        Return Slots
+                    End Function
+        Dim OF1 As DataTable = Make({"", "Keeper", "Striker", " "}), OF2 As DataTable = Make({"", "New keeper", "New striker"})
+        Using Form As New Editeur(), Answer = Close_Message_Boxes()
+            For Each Member In GetType(Editeur).GetProperties(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+                If Member.CanWrite AndAlso (Member.PropertyType Is GetType(CheckBox) OrElse Member.PropertyType Is GetType(RadioButton)) Then
+                    Dim Box As Object = Activator.CreateInstance(Member.PropertyType)
+                    If {"CheckBox_Import_Rosters_2010", "RadioButton_KeepAllPlayers", "CheckBox119"}.Contains(Member.Name) Then
+                        CallByName(Box, "Checked", CallType.Let, True)
+                    End If
+                    Member.SetValue(Form, Box)
+                End If
+            Next
+            Form.ToolStripProgressBar1 = New ToolStripProgressBar()
+            Form.table = OF1
+            Form.TableJoueurs_OF2 = OF2
+            Form.TableFormationTmpOF1 = Squad(2)
+            Form.TableFormationTmp_OF2 = Squad(2)
+            GetType(Editeur).GetMethod("Import_datas_teams_OF2_2010", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {1, 1})
+        End Using
+        Assert.Equal({"Keeper", "Striker"}, {OF1.Rows(1)("Nom"), OF1.Rows(2)("Nom")})
+    End Sub
+
 End Class
