@@ -39,9 +39,10 @@ Public Class Stadium14
             For lp As Integer = Stadium_Name_Offset To Stadium_Name_Offset + Stadium_Name_Lenght - 1
                 StadiumData(lp) = 0
             Next lp
-            ' value.Length counts characters, but UTF-8 writes as many bytes as the text needs,
-            ' and non-ASCII characters take 2 to 4 bytes each.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumData, Stadium_Name_Offset)
+            ' Non-ASCII characters take 2 to 4 bytes each in UTF-8, so the text is cut to the 60
+            ' bytes of the field, at a character boundary, as Team14 does.
+            Dim NameBytes As Byte() = Player2014.PlayerNameClass.FitUtf8(value, Stadium_Name_Lenght)
+            Buffer.BlockCopy(NameBytes, 0, StadiumData, Stadium_Name_Offset, NameBytes.Length)
         End Set
     End Property
 

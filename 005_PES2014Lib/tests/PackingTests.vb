@@ -178,4 +178,12 @@ Public Class PackingTests
         Assert.All(seen, Sub(b) Assert.Equal(255, CInt(b)))
     End Sub
 
+    <Fact>
+    Public Sub Stadium_name_of_many_accented_letters_stays_in_its_60_bytes()
+        Dim s As New Stadium14 With {.StadiumData = Filled(128, &HFF)}
+        s.Stadium_Name = New String("é"c, 40)
+        Assert.Equal(New String("é"c, 30), s.Stadium_Name)
+        Assert.Equal(&HFF, CInt(s.StadiumData(64)))
+    End Sub
+
 End Class
