@@ -97,10 +97,11 @@ Public Class Stadium14DB
             Return New System.Text.UTF8Encoding().GetString(StadiumDataDB, Stadium_Name_Offset, Stadium_Name_Lenght).Split(Chr(0))(0)
         End Get
         Set(value As String)
-            For lp As Integer = Stadium_Name_Offset To Stadium_Name_Offset + Stadium_Name_Lenght
+            For lp As Integer = Stadium_Name_Offset To Stadium_Name_Offset + Stadium_Name_Lenght - 1
                 StadiumDataDB(lp) = 0
             Next lp
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumDataDB, Stadium_Name_Offset)
+            Dim NameBytes As Byte() = Player2014.PlayerNameClass.FitUtf8(value, Stadium_Name_Lenght)
+            Buffer.BlockCopy(NameBytes, 0, StadiumDataDB, Stadium_Name_Offset, NameBytes.Length)
         End Set
     End Property
 

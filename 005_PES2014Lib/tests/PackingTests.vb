@@ -186,4 +186,16 @@ Public Class PackingTests
         Assert.Equal(&HFF, CInt(s.StadiumData(64)))
     End Sub
 
+    <Fact>
+    Public Sub Stadium_DB_name_is_cleared_and_written_within_its_99_bytes()
+        Dim s As New Stadium14DB With {.StadiumDataDB = Filled(240, &HFF)}
+        s.Stadium_Name = "Wembley"
+        Assert.Equal("Wembley", s.Stadium_Name)
+        Assert.Equal(0, CInt(s.StadiumDataDB(215)))
+        Assert.Equal(&HFF, CInt(s.StadiumDataDB(216)))
+        s.Stadium_Name = New String("é"c, 60)
+        Assert.Equal(New String("é"c, 49), s.Stadium_Name)
+        Assert.Equal(&HFF, CInt(s.StadiumDataDB(216)))
+    End Sub
+
 End Class
