@@ -562,8 +562,9 @@ Partial Public Class Countries_2014_Form
                             ' Find searches the view's sort key and returns the row's position in
                             ' the view, which is used here as the combo index, so the view must be
                             ' ordered like the combo. On no match it returns -1 and find stays
-                            ' False, so the message shows.
-                            indexsearch = vue_triee.Find(myValue)
+                            ' False, so the message shows. The view is sorted by ID here, and Find
+                            ' throws on text that is no ID (empty, letters), so that is no match.
+                            indexsearch = If(UShort.TryParse(myValue, Nothing), vue_triee.Find(myValue), -1)
                             If indexsearch <> -1 Then
                                 ToolStripList_Countries.SelectedIndex = indexsearch
                                 find = True
@@ -586,7 +587,8 @@ Partial Public Class Countries_2014_Form
                         ' of mode 1.
                         Case 0 ' Name           
 
-                            indexsearch = vue_triee.Find(myValue)
+                            ' The view is sorted by Index here; text that is no Index is no match.
+                            indexsearch = If(Short.TryParse(myValue, Nothing), vue_triee.Find(myValue), -1)
                             If indexsearch <> -1 Then
                                 ToolStripList_Countries.SelectedIndex = indexsearch
                                 find = True
