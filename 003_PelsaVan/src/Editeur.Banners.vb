@@ -432,7 +432,8 @@ Partial Public Class Editeur
 
         nbBanners = 0
 
-        For i = 0 To cSize - 1
+        ' The last three bytes can start no 4-byte marker, so the scan stops before them.
+        For i = 0 To cSize - 4
             bufferbyte = Banners_bin_Unz(i)
             Select Case bufferbyte
 

@@ -434,4 +434,19 @@ Public Class OlderOptionFilesTests
         Assert.Equal({"Keeper", "Striker"}, {OF1.Rows(1)("Nom"), OF1.Rows(2)("Nom")})
     End Sub
 
+    ''' <summary>
+    ''' Editeur's banner preview file: the "WE00" markers of the unpacked data are counted, also
+    ''' when a "W" byte stands among its last three bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurCountsTheBannersOfAFileEndingInAW()
+        Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFileBanners.bin")
+        File.WriteAllBytes(Path, New PESLib.Misc.Zlib().Compress(System.Text.Encoding.ASCII.GetBytes("WE00WE00xxW")))
+        Using Form As New Editeur()
+            Form.ComboBox29 = New ComboBox()
+            GetType(Editeur).GetMethod("LoadUnnamed_2306", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Path})
+            Assert.Equal(2, Form.nbFile2306)
+        End Using
+    End Sub
+
 End Class
