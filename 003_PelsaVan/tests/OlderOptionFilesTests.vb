@@ -449,4 +449,49 @@ Public Class OlderOptionFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Editeur's first transfer list: Enter with a shirt number above 255 for the selected player
+    ''' leaves his number as it was in the list, the squad table and the player table.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurKeepsTheShirtNumberWhenTheTypedNumberIsAbove255()
+        Dim Squad As New DataTable()
+        Squad.Columns.Add("N°", GetType(String))
+        Squad.Columns.Add("Index", GetType(Integer))
+        Squad.Rows.Add("7", 0)
+        Dim Players As New DataTable()
+        Players.Columns.Add("NumeroSelNat", GetType(String))
+        Players.Rows.Add("7")
+        Dim Teams As New ComboBox(), List As New ListView()
+        Teams.Items.Add("Team")
+        Teams.SelectedIndex = 0
+        List.Items.Add(New ListViewItem({"GK", "Player", "7"}))
+        ' The list holds its selection only once it has a handle.
+        Assert.NotEqual(IntPtr.Zero, List.Handle)
+        List.Items(0).Selected = True
+        Assert.Equal(1, List.SelectedIndices.Count)
+        Parametres_2012.numbers_OF2012(0) = New Byte(31) {}
+        Parametres_2012.numbers_OF2012(0)(0) = 7
+        Using Form As New Editeur()
+            Form.ComboLST1 = Teams
+            Form.ListView1 = List
+            Form.TableFormationTmp1 = Squad
+            Form.table = Players
+            Form.TextBox283 = New TextBox With {.Text = "300"}
+            Dim Answer As New Timer With {.Interval = 200}
+            AddHandler Answer.Tick, Sub()
+                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            Box.Close()
+                                        Next
+                                    End Sub
+            Answer.Start()
+            GetType(Editeur).GetMethod("TextBox283_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, New KeyEventArgs(Keys.Enter)})
+            Answer.Dispose()
+        End Using
+        Assert.Equal("7", List.Items(0).SubItems(2).Text)
+        Assert.Equal("7", Squad.Rows(0)("N°"))
+        Assert.Equal("7", Players.Rows(0)("NumeroSelNat"))
+        Assert.Equal(CByte(7), Parametres_2012.numbers_OF2012(0)(0))
+    End Sub
+
 End Class
