@@ -393,6 +393,10 @@ Partial Public Class Transfers_2014_Form
         If e.KeyCode <> Keys.Enter OrElse CStr(ComboBox_Show_OF2_ListTeam2.SelectedItem) <> "[PES 2014] OF" Then Exit Sub
         Try
             Dim Slot As Integer = ListView2.SelectedIndices(0)
+            If Not Byte.TryParse(TextBox_Nb_Player_2.Text, Nothing) Then
+                MsgBox("Enter a number from 0 to 255 !")
+                Exit Sub
+            End If
             Main_Form.TableFormationTmp2_2014.Rows(Slot)("N°") = TextBox_Nb_Player_2.Text
             SaveTeamdansTableFormationTMP2(Index_Team2_Transfer_Tab)
             Actualiser_Equipes()

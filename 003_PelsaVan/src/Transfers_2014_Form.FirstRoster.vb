@@ -220,10 +220,15 @@ Partial Public Class Transfers_2014_Form
                 Genuine_Team = Index_Team1_Transfer_Tab
 
                 ' This throws when nothing is selected. The Catch turns that, and any other
-                ' failure in this block such as text that will not convert, into the "Select a
-                ' player !" message.
+                ' failure in this block, into the "Select a player !" message.
                 index_select = ListView1.SelectedIndices.Item(0).ToString
                 index_IDTeam = index_select
+                ' The number goes into a byte of the roster, so it is checked before anything
+                ' changes.
+                If Not Byte.TryParse(TextBox_Nb_Player_1.Text, Nothing) Then
+                    MsgBox("Enter a number from 0 to 255 !")
+                    Exit Sub
+                End If
                 Main_Form.TableFormationTmp1_2014.Rows(index_IDTeam)("N°") = TextBox_Nb_Player_1.Text
 
                 ' SubItems(3) is the number column: text, position, name, number.

@@ -166,4 +166,36 @@ Public Class TransfersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Enter in a team's number box writes the number into the selected slot; a number that does
+    ''' not fit its byte (300) is refused before the list or the roster changes, and the next
+    ''' player's number is then written.
+    ''' </summary>
+    <Fact>
+    Public Sub A_shirt_number_typed_for_a_player_is_written_and_one_above_255_is_refused()
+        Teams_and_rosters(2)
+        Using Form As New Transfers_2014_Form(), Answer As New Timer With {.Interval = 200}
+            AddHandler Answer.Tick, Sub()
+                                        For Each Box In Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal).ToList()
+                                            Box.Close()
+                                        Next
+                                    End Sub
+            Answer.Start()
+            Form.Show()
+            For Each Team In {Tuple.Create(Form.ListView1, Form.TextBox_Nb_Player_1, "TextBox_Nb_Player_1_KeyUp", 0), Tuple.Create(Form.ListView2, Form.TextBox_Nb_Player_2, "TextBox_Nb_Player_2_KeyUp", 1)}
+                Team.Item1.Items(0).Selected = True
+                Team.Item2.Text = "300"
+                GetType(Transfers_2014_Form).GetMethod(Team.Item3, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, New KeyEventArgs(Keys.Enter)})
+                Assert.Equal({"7", "1"}(Team.Item4), Team.Item1.Items(0).SubItems(3).Text)
+                ' The next player's number is written.
+                Team.Item1.Items(0).Selected = False
+                Team.Item1.Items(1).Selected = True
+                Team.Item2.Text = "10"
+                GetType(Transfers_2014_Form).GetMethod(Team.Item3, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, New KeyEventArgs(Keys.Enter)})
+                Assert.Equal(10, Parametres_2014.numbers_OF2014(Team.Item4)(1))
+                Assert.Equal("10", Team.Item1.Items(1).SubItems(3).Text)
+            Next
+        End Using
+    End Sub
+
 End Class
