@@ -480,8 +480,13 @@ Partial Public Class Editeur
     Private Sub BtnSaveMapFace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveMapFace.Click
 
         Dim resultMapFace2 As String = TextBoxMapFace.Text
-        ' The target is whatever path the last load set, and it stays unset until a load button
-        ' has run. False replaces the whole file rather than appending to it.
+        ' The target is whatever path the last load set. The GDB load sets it too but leaves the
+        ' box empty, so an empty box or no load yet saves nothing. False replaces the whole file
+        ' rather than appending to it.
+        If FilenameMapFaces Is Nothing OrElse resultMapFace2 = "" Then
+            MessageBox.Show("Load the faces map before")
+            Exit Sub
+        End If
         My.Computer.FileSystem.WriteAllText(FilenameMapFaces, resultMapFace2, False, System.Text.Encoding.UTF8)
 
         MsgBox("Save done")

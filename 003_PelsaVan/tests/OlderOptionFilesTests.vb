@@ -494,4 +494,34 @@ Public Class OlderOptionFilesTests
         Assert.Equal(CByte(7), Parametres_2012.numbers_OF2012(0)(0))
     End Sub
 
+    ''' <summary>
+    ''' Editeur's kitserver faces map: Save before any load, or after only the GDB load (which sets
+    ''' the map's file name but leaves the text box empty), keeps map.txt and shows a message; Save
+    ''' of text in the box writes it.
+    ''' </summary>
+    <Fact>
+    Public Sub EditeurSavesTheFacesMapTextOnlyOnceTheMapIsLoaded()
+        Dim Map As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFileMap.txt")
+        File.WriteAllText(Map, "5786,a_face.bin")
+        Dim Answer As New Timer With {.Interval = 200}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                                        Box.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Using Form As New Editeur()
+            Form.TextBoxMapFace = New TextBox()
+            Dim Save = GetType(Editeur).GetMethod("BtnSaveMapFace_Click", BindingFlags.Instance Or BindingFlags.NonPublic)
+            Save.Invoke(Form, {Nothing, EventArgs.Empty})
+            GetType(Editeur).GetField("FilenameMapFaces", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, Map)
+            Save.Invoke(Form, {Nothing, EventArgs.Empty})
+            Assert.Equal("5786,a_face.bin", File.ReadAllText(Map))
+            Form.TextBoxMapFace.Text = "5786,b_face.bin"
+            Save.Invoke(Form, {Nothing, EventArgs.Empty})
+        End Using
+        Answer.Dispose()
+        Assert.Equal("5786,b_face.bin", File.ReadAllText(Map))
+    End Sub
+
 End Class
