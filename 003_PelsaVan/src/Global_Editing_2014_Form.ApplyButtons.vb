@@ -258,10 +258,10 @@ Partial Public Class Global_Editing_2014_Form
 
                             AgeValN4 = tableStats(i4)("Age")
 
-                            ' Caps every age at the chosen value. Younger players are left as they
-                            ' are.
+                            ' Caps every age at the chosen value, but never below the age floor of
+                            ' 15. Younger players are left as they are.
                             If tableStats(i4)("Age") > NUDStats.Value Then
-                                tableStats(i4)("Age") = NUDStats.Value
+                                tableStats(i4)("Age") = Math.Max(NUDStats.Value, 15)
                             End If
 
                             ToolStripProgressBar1.Maximum = N4 - 1
@@ -283,10 +283,10 @@ Partial Public Class Global_Editing_2014_Form
 
                             AgeValN5 = tableStats(i5)("Age")
 
-                            ' Raises every age to at least the chosen value. Older players are
-                            ' left as they are.
+                            ' Raises every age to at least the chosen value, but never above 50,
+                            ' the top of Age's scale. Older players are left as they are.
                             If tableStats(i5)("Age") < NUDStats.Value Then
-                                tableStats(i5)("Age") = NUDStats.Value
+                                tableStats(i5)("Age") = Math.Min(NUDStats.Value, 50)
                             End If
 
                             ToolStripProgressBar1.Maximum = N5 - 1

@@ -336,4 +336,40 @@ Public Class EditorsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Global editing, Age: "Minimum Value" raises ages to the chosen value but not past 50, the top
+    ''' of Age's scale (an age of 64 or more spills out of the age bits), and "Maximum Value" lowers
+    ''' them to it but not under 15.
+    ''' </summary>
+    <Fact>
+    Public Sub Global_editing_minimum_and_maximum_value_keep_ages_on_the_age_scale()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
+        Main.Table_Players_2014.Clear()
+        For Each Age In {20, 30}
+            Dim Row = Main.Table_Players_2014.NewRow()
+            Row("Index") = Main.Table_Players_2014.Rows.Count
+            Row("Team") = 0
+            Row("Age") = Age
+            Main.Table_Players_2014.Rows.Add(Row)
+        Next
+
+        Using Form As New Global_Editing_2014_Form()
+            Form.Show()
+            Form.ComboBox_Abilities.SelectedIndex = 25
+            Form.ComboBox_Abilities_Method.SelectedIndex = 6
+            Form.NUDStats.Value = 70
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal({50, 50}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Age"))).ToArray())
+
+            Form.ComboBox_Abilities_Method.SelectedIndex = 5
+            Form.NUDStats.Value = 10
+            Answer_Message("PEES Info")
+            Form.BtnStats.PerformClick()
+            Assert.Equal({15, 15}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Age"))).ToArray())
+        End Using
+    End Sub
+
 End Class
