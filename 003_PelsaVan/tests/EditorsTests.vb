@@ -372,4 +372,76 @@ Public Class EditorsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Teams 700 to 704 ("Team 0" to "Team 4", abbreviations T0 to T4) and the DB leagues data of
+    ''' two leagues, 0 with teams 700, 701, 702 and 1 with teams 703, 704, with the names of the DB
+    ''' leagues list.
+    ''' </summary>
+    Private Shared Sub Leagues_DB_of_two_leagues()
+        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
+        Main.Table_Teams_2014.Clear()
+        For i As Integer = 0 To 4
+            Dim Team = Main.Table_Teams_2014.NewRow()
+            Team("Index") = i
+            Team("ID") = 700 + i
+            Team("Order_Base") = i
+            Team("TeamAbrev") = "T" & i
+            Team("TeamName1") = "Team " & i
+            Main.Table_Teams_2014.Rows.Add(Team)
+        Next
+        ' League count, a second value, one record (offset, length, text offset) per league, then
+        ' the 2-byte team IDs.
+        Dim Data As New List(Of Byte)
+        For Each Value In {2, 0, 32, 6, 0, 38, 4, 0}
+            Data.AddRange(BitConverter.GetBytes(Value))
+        Next
+        For Each ID In {700, 701, 702, 703, 704}
+            Data.AddRange(BitConverter.GetBytes(CUShort(ID)))
+        Next
+        Parametres_2014.Leagues_DB_dt04_Unz = Data.ToArray()
+        Parametres_Generaux.Path_Leagues_Manager_cfg = Path.Combine(Path.GetTempPath(), "EditorsTests_Leagues_Manager.cfg")
+        File.WriteAllLines(Parametres_Generaux.Path_Leagues_Manager_cfg, {"League A", "League B"})
+    End Sub
+
+    ''' <summary>
+    ''' Item of Source dragged onto item Target of List, dropped as the program gets it: the target
+    ''' selected, the source list focused, List's DragDrop raised.
+    ''' </summary>
+    Private Shared Sub Drop_On(List As ListView, Target As Integer, Source As ListView, Item As Integer)
+        List.Items(Target).Selected = True
+        Source.Focus()
+        Application.DoEvents()
+        Dim Drag As New DragEventArgs(New DataObject(Source.Items(Item)), 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move)
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(List, {Drag})
+    End Sub
+
+    Private Shared Function Team_IDs(Block As Byte()) As Integer()
+        Return Enumerable.Range(0, Block.Length \ 2).Select(Function(i) CInt(BitConverter.ToUInt16(Block, 2 * i))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' [DB] Leagues Structure: team 700 dragged onto team 702 swaps them; removing team 701 then
+    ''' leaves 702, 700 in the list and in the league's data, and league 1 moves back 2 bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub Leagues_DB_a_team_removed_after_a_swap_keeps_the_swapped_order()
+        Parametres_Generaux.EDIT_MODE = "DB_MODE"
+        Leagues_DB_of_two_leagues()
+
+        Using Form As New Leagues_2014_Form()
+            Form.Lire_Leagues_Data_DB()
+            Form.Show()
+            Assert.Equal({700, 701, 702}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+
+            Drop_On(Form.ListView2, 2, Form.ListView2, 0)
+            Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+
+            Form.ListView2.Items(1).Selected = True
+            Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
+            Assert.Equal({702, 700}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+            Assert.Equal({702, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+            Assert.Equal(36, CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(1)("Offset")))
+        End Using
+    End Sub
+
 End Class
