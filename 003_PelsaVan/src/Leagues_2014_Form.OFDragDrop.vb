@@ -123,7 +123,7 @@ Partial Public Class Leagues_2014_Form
         End If
 
         LabelControl2.Text = "Nb Teams: " & ListView5.Items.Count
-        DataGridView16.DataSource = tableBlockTmp
+        DataGridView16.DataSource = tableBlockTmp_OF
         ' A changed structure can now be accepted into the OF.
         Button_Save_Leagues_Structure_OF.Enabled = (Modified_Leagues_Structure = 1)
 

@@ -118,13 +118,13 @@ Partial Public Class Leagues_2014_Form
 
         ' The table is rebuilt on every selection, so it only holds the current league's slots, in
         ' slot order, empty ones included.
-        tableBlockTmp = New DataTable()
+        tableBlockTmp_OF = New DataTable()
 
         Dim columnID As DataColumn
-        columnID = tableBlockTmp.Columns.Add("ID", Type.GetType("System.Int32"))
+        columnID = tableBlockTmp_OF.Columns.Add("ID", Type.GetType("System.Int32"))
 
-        tableBlockTmp.Columns.Add("Name", Type.GetType("System.String"))
-        tableBlockTmp.Columns.Add("Abrev", Type.GetType("System.String"))
+        tableBlockTmp_OF.Columns.Add("Name", Type.GetType("System.String"))
+        tableBlockTmp_OF.Columns.Add("Abrev", Type.GetType("System.String"))
 
         Dim vue_triee As New DataView()
 
@@ -138,7 +138,7 @@ Partial Public Class Leagues_2014_Form
         ' 19.
         For n As Integer = 0 To ((Block_Leagues_OF(index_).Length) / 2) - 1
 
-            row = tableBlockTmp.NewRow
+            row = tableBlockTmp_OF.NewRow
 
             Dim item As New ListViewItem()
 
@@ -242,7 +242,7 @@ Partial Public Class Leagues_2014_Form
 
             End If
 
-            tableBlockTmp.Rows.Add(row)
+            tableBlockTmp_OF.Rows.Add(row)
 
             item.Text = num_teams
 

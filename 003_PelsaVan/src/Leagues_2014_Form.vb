@@ -34,6 +34,9 @@ Partial Public Class Leagues_2014_Form
     ''' </summary>
     Public tableSearch As DataTable
     Private tableBlockTmp As DataTable
+    ' The [OF] list's slots, apart from the [DB] list's in tableBlockTmp, from which the [DB] list
+    ' rebuilds its league block.
+    Private tableBlockTmp_OF As DataTable
     Private row As DataRow
     ''' <summary>
     ''' At class level, Dim declares a Private field, the same as the Private fields above. These

@@ -444,4 +444,48 @@ Public Class EditorsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' An option file of 45 empty leagues whose league structure has teams 700, 701, 702 in OF league
+    ''' 0 and teams 703, 704 in OF league 1, the other slots empty.
+    ''' </summary>
+    Private Shared Sub Leagues_OF_structure_of_two_leagues()
+        Parametres_Generaux.Path_Leagues_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Leagues_OF.cfg")
+        Parametres_2014.Offset_Leagues_OF_2014 = 0
+        ModuleBase.src = New Byte(45 * Parametres_2014.Data_Leagues_Lenght_2014 - 1) {}
+        Parametres_Generaux.Path_Balls_cfg = MainWindowFixture.InFolder("cfg", "PES2014_Balls.cfg")
+        Parametres_Generaux.Main_Form.LireBalls()
+        For k As Integer = 0 To Parametres_2014.NB_Leagues_Structure_OF_2014 - 1
+            ModuleBase.Block_Leagues_OF(k) = New Byte(Parametres_2014.tb_Leagues_2014(k) * 2 - 1) {}
+        Next
+        For Each Slot In {({0, 0, 700}), ({0, 1, 701}), ({0, 2, 702}), ({1, 0, 703}), ({1, 1, 704})}
+            Buffer.BlockCopy(BitConverter.GetBytes(CUShort(Slot(2))), 0, ModuleBase.Block_Leagues_OF(Slot(0)), 2 * Slot(1), 2)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' An option file with its kitserver files shows the [OF] and the [DB] Leagues Structure: after
+    ''' OF league 1 is chosen, removing team 701 from DB league 0 leaves 700, 702 in its data.
+    ''' </summary>
+    <Fact>
+    Public Sub Leagues_DB_a_team_removed_after_an_OF_league_is_chosen_keeps_the_DB_league()
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Leagues_DB_of_two_leagues()
+        Leagues_OF_structure_of_two_leagues()
+        ' The balls table is filled as on an option file; with kitserver files it comes from the DB.
+        Parametres_Generaux.EDIT_MODE = "OF_KITSERVER_MODE"
+
+        Using Form As New Leagues_2014_Form()
+            Form.Lire_Leagues_OF()
+            Form.Lire_Leagues_Data_DB()
+            Form.Show()
+            Form.TabControl_Leagues.SelectTab(1)
+            Form.ComboBox_Leagues_Structure_OF.SelectedIndex = 1
+            Form.TabControl_Leagues.SelectTab(2)
+            Form.ListView2.Items(1).Selected = True
+            Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
+            Assert.Equal({700, 702}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+            Assert.Equal({703, 704}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(2).Select(Function(i) CInt(i.Text)).ToArray())
+        End Using
+    End Sub
+
 End Class
