@@ -113,6 +113,13 @@ Partial Public Class Leagues_2014_Form
                 ListView5.Items(id_Droped).SubItems.Item(1).Text = Abrev2
                 ListView5.Items(id_Droped).SubItems.Item(2).Text = Teamname2
 
+                tableBlockTmp_OF.Rows(id_Selected)("ID") = Sel_ID_Team
+                tableBlockTmp_OF.Rows(id_Selected)("Abrev") = Abrev
+                tableBlockTmp_OF.Rows(id_Selected)("Name") = Teamname
+                tableBlockTmp_OF.Rows(id_Droped)("ID") = Sel_ID_Team2
+                tableBlockTmp_OF.Rows(id_Droped)("Abrev") = Abrev2
+                tableBlockTmp_OF.Rows(id_Droped)("Name") = Teamname2
+
                 ' Both slots are rewritten so the league block matches the swapped rows.
                 Buffer.BlockCopy(System.BitConverter.GetBytes(Sel_ID_Team), 0, Block_Leagues_OF(Selected_Index), id_Selected * 2, 2)
                 Buffer.BlockCopy(System.BitConverter.GetBytes(Sel_ID_Team2), 0, Block_Leagues_OF(Selected_Index), id_Droped * 2, 2)

@@ -488,4 +488,27 @@ Public Class EditorsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' [OF] Leagues Structure: team 700 dragged onto team 702 swaps them in the list, in the league's
+    ''' data and in the grid of the league's slots beside it.
+    ''' </summary>
+    <Fact>
+    Public Sub Leagues_OF_a_swap_shows_in_the_grid_of_the_league()
+        Parametres_Generaux.EDIT_MODE = "OF_MODE"
+        Leagues_DB_of_two_leagues()
+        Leagues_OF_structure_of_two_leagues()
+
+        Using Form As New Leagues_2014_Form()
+            Form.Lire_Leagues_OF()
+            Form.Show()
+            Form.TabControl_Leagues.SelectTab(1)
+            Drop_On(Form.ListView5, 2, Form.ListView5, 0)
+            Assert.Equal({702, 701, 700}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(3).Select(Function(i) CInt(i.Text)).ToArray())
+            Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_OF(0)).Take(3).ToArray())
+            Dim Grid = CType(Form.DataGridView16.DataSource, DataTable)
+            Assert.Equal({702, 701, 700}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CInt(r("ID"))).ToArray())
+            Assert.Equal({"Team 2", "Team 1", "Team 0"}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CStr(r("Name"))).ToArray())
+        End Using
+    End Sub
+
 End Class
