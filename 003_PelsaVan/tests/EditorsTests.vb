@@ -425,23 +425,29 @@ Public Class EditorsTests
     ''' </summary>
     <Fact>
     Public Sub Leagues_DB_a_team_removed_after_a_swap_keeps_the_swapped_order()
-        Parametres_Generaux.EDIT_MODE = "DB_MODE"
-        Leagues_DB_of_two_leagues()
+        ' The tests after this one find the mode as it was.
+        Dim Mode As String = Parametres_Generaux.EDIT_MODE
+        Try
+            Parametres_Generaux.EDIT_MODE = "DB_MODE"
+            Leagues_DB_of_two_leagues()
 
-        Using Form As New Leagues_2014_Form()
-            Form.Lire_Leagues_Data_DB()
-            Form.Show()
-            Assert.Equal({700, 701, 702}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+            Using Form As New Leagues_2014_Form()
+                Form.Lire_Leagues_Data_DB()
+                Form.Show()
+                Assert.Equal({700, 701, 702}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
 
-            Drop_On(Form.ListView2, 2, Form.ListView2, 0)
-            Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+                Drop_On(Form.ListView2, 2, Form.ListView2, 0)
+                Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
 
-            Form.ListView2.Items(1).Selected = True
-            Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
-            Assert.Equal({702, 700}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
-            Assert.Equal({702, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
-            Assert.Equal(36, CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(1)("Offset")))
-        End Using
+                Form.ListView2.Items(1).Selected = True
+                Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
+                Assert.Equal({702, 700}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+                Assert.Equal({702, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+                Assert.Equal(36, CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(1)("Offset")))
+            End Using
+        Finally
+            Parametres_Generaux.EDIT_MODE = Mode
+        End Try
     End Sub
 
     ''' <summary>
@@ -468,24 +474,30 @@ Public Class EditorsTests
     ''' </summary>
     <Fact>
     Public Sub Leagues_DB_a_team_removed_after_an_OF_league_is_chosen_keeps_the_DB_league()
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Leagues_DB_of_two_leagues()
-        Leagues_OF_structure_of_two_leagues()
-        ' The balls table is filled as on an option file; with kitserver files it comes from the DB.
-        Parametres_Generaux.EDIT_MODE = "OF_KITSERVER_MODE"
+        ' The tests after this one find the mode as it was.
+        Dim Mode As String = Parametres_Generaux.EDIT_MODE
+        Try
+            Parametres_Generaux.EDIT_MODE = "OF_MODE"
+            Leagues_DB_of_two_leagues()
+            Leagues_OF_structure_of_two_leagues()
+            ' The balls table is filled as on an option file; with kitserver files it comes from the DB.
+            Parametres_Generaux.EDIT_MODE = "OF_KITSERVER_MODE"
 
-        Using Form As New Leagues_2014_Form()
-            Form.Lire_Leagues_OF()
-            Form.Lire_Leagues_Data_DB()
-            Form.Show()
-            Form.TabControl_Leagues.SelectTab(1)
-            Form.ComboBox_Leagues_Structure_OF.SelectedIndex = 1
-            Form.TabControl_Leagues.SelectTab(2)
-            Form.ListView2.Items(1).Selected = True
-            Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
-            Assert.Equal({700, 702}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
-            Assert.Equal({703, 704}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(2).Select(Function(i) CInt(i.Text)).ToArray())
-        End Using
+            Using Form As New Leagues_2014_Form()
+                Form.Lire_Leagues_OF()
+                Form.Lire_Leagues_Data_DB()
+                Form.Show()
+                Form.TabControl_Leagues.SelectTab(1)
+                Form.ComboBox_Leagues_Structure_OF.SelectedIndex = 1
+                Form.TabControl_Leagues.SelectTab(2)
+                Form.ListView2.Items(1).Selected = True
+                Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
+                Assert.Equal({700, 702}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+                Assert.Equal({703, 704}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(2).Select(Function(i) CInt(i.Text)).ToArray())
+            End Using
+        Finally
+            Parametres_Generaux.EDIT_MODE = Mode
+        End Try
     End Sub
 
     ''' <summary>
