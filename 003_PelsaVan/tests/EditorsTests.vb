@@ -181,7 +181,8 @@ Public Class EditorsTests
     ''' <summary>
     ''' Global editing, abilities: " =" on Form writes a value of its 1 to 8 scale, "Limits Check"
     ''' on Speed brings the ratings of its range into the Min / Max values, and " =" keeps the
-    ''' lowest value of Speed (chosen after the method) and of Age on their scales.
+    ''' lowest value of Speed (chosen after the method) and of Age on their scales, as do "Minimum
+    ''' Value" and "Maximum Value" on Age.
     ''' </summary>
     <Fact>
     Public Sub Global_editing_abilities_keep_the_scale_and_values_of_the_chosen_ability()
@@ -232,6 +233,16 @@ Public Class EditorsTests
             Answer_Message("PEES Info")
             Form.BtnStats.PerformClick()
             Assert.Equal(15, CInt(Main.Table_Players_2014.Rows(0)("Age")))
+
+            ' "Minimum Value" and "Maximum Value" keep ages on Age's scale too: 70 gives 50 (64 and
+            ' more spill out of the age bits), 10 gives 15.
+            For Each Method In {Tuple.Create(6, 70, 50), Tuple.Create(5, 10, 15)}
+                Form.ComboBox_Abilities_Method.SelectedIndex = Method.Item1
+                Form.NUDStats.Value = Method.Item2
+                Answer_Message("PEES Info")
+                Form.BtnStats.PerformClick()
+                Assert.Equal({Method.Item3, Method.Item3, Method.Item3}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Age"))).ToArray())
+            Next
         End Using
     End Sub
 
@@ -333,42 +344,6 @@ Public Class EditorsTests
                 Assert.Equal("", Form.ToolStripTextRecherche.Text)
                 Assert.Equal(Shown, Form.ToolStripList_Countries.SelectedItem)
             Next
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' Global editing, Age: "Minimum Value" raises ages to the chosen value but not past 50, the top
-    ''' of Age's scale (an age of 64 or more spills out of the age bits), and "Maximum Value" lowers
-    ''' them to it but not under 15.
-    ''' </summary>
-    <Fact>
-    Public Sub Global_editing_minimum_and_maximum_value_keep_ages_on_the_age_scale()
-        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Parametres_2014.DLC_Version_Checksum_Data_OF2014 = New Byte(&H4F) {}
-        Main.Table_Players_2014.Clear()
-        For Each Age In {20, 30}
-            Dim Row = Main.Table_Players_2014.NewRow()
-            Row("Index") = Main.Table_Players_2014.Rows.Count
-            Row("Team") = 0
-            Row("Age") = Age
-            Main.Table_Players_2014.Rows.Add(Row)
-        Next
-
-        Using Form As New Global_Editing_2014_Form()
-            Form.Show()
-            Form.ComboBox_Abilities.SelectedIndex = 25
-            Form.ComboBox_Abilities_Method.SelectedIndex = 6
-            Form.NUDStats.Value = 70
-            Answer_Message("PEES Info")
-            Form.BtnStats.PerformClick()
-            Assert.Equal({50, 50}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Age"))).ToArray())
-
-            Form.ComboBox_Abilities_Method.SelectedIndex = 5
-            Form.NUDStats.Value = 10
-            Answer_Message("PEES Info")
-            Form.BtnStats.PerformClick()
-            Assert.Equal({15, 15}, Main.Table_Players_2014.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Age"))).ToArray())
         End Using
     End Sub
 
