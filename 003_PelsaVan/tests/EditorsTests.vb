@@ -395,37 +395,6 @@ Public Class EditorsTests
     End Function
 
     ''' <summary>
-    ''' [DB] Leagues Structure: team 700 dragged onto team 702 swaps them; removing team 701 then
-    ''' leaves 702, 700 in the list and in the league's data, and league 1 moves back 2 bytes.
-    ''' </summary>
-    <Fact>
-    Public Sub Leagues_DB_a_team_removed_after_a_swap_keeps_the_swapped_order()
-        ' The tests after this one find the mode as it was.
-        Dim Mode As String = Parametres_Generaux.EDIT_MODE
-        Try
-            Parametres_Generaux.EDIT_MODE = "DB_MODE"
-            Leagues_DB_of_two_leagues()
-
-            Using Form As New Leagues_2014_Form()
-                Form.Lire_Leagues_Data_DB()
-                Form.Show()
-                Assert.Equal({700, 701, 702}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
-
-                Drop_On(Form.ListView2, 2, Form.ListView2, 0)
-                Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
-
-                Form.ListView2.Items(1).Selected = True
-                Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
-                Assert.Equal({702, 700}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
-                Assert.Equal({702, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
-                Assert.Equal(36, CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(1)("Offset")))
-            End Using
-        Finally
-            Parametres_Generaux.EDIT_MODE = Mode
-        End Try
-    End Sub
-
-    ''' <summary>
     ''' An option file of 45 empty leagues whose league structure has teams 700, 701, 702 in OF league
     ''' 0 and teams 703, 704 in OF league 1, the other slots empty.
     ''' </summary>
@@ -444,11 +413,14 @@ Public Class EditorsTests
     End Sub
 
     ''' <summary>
-    ''' An option file with its kitserver files shows the [OF] and the [DB] Leagues Structure: after
-    ''' OF league 1 is chosen, removing team 701 from DB league 0 leaves 700, 702 in its data.
+    ''' An option file with its kitserver files shows the [OF] and the [DB] Leagues Structure. In
+    ''' the [OF] list, team 700 dragged onto team 702 swaps them in the list, the league's data and
+    ''' the grid beside it. The same swap in DB league 0, then OF league 1 chosen and team 701
+    ''' removed from the [DB] list, leave 702, 700 in that list and its data, and DB league 1 moves
+    ''' back 2 bytes.
     ''' </summary>
     <Fact>
-    Public Sub Leagues_DB_a_team_removed_after_an_OF_league_is_chosen_keeps_the_DB_league()
+    Public Sub Leagues_swaps_and_removals_keep_each_list_and_its_league_data_alike()
         ' The tests after this one find the mode as it was.
         Dim Mode As String = Parametres_Generaux.EDIT_MODE
         Try
@@ -463,39 +435,28 @@ Public Class EditorsTests
                 Form.Lire_Leagues_Data_DB()
                 Form.Show()
                 Form.TabControl_Leagues.SelectTab(1)
-                Form.ComboBox_Leagues_Structure_OF.SelectedIndex = 1
+                Drop_On(Form.ListView5, 2, Form.ListView5, 0)
+                Assert.Equal({702, 701, 700}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(3).Select(Function(i) CInt(i.Text)).ToArray())
+                Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_OF(0)).Take(3).ToArray())
+                Dim Grid = CType(Form.DataGridView16.DataSource, DataTable)
+                Assert.Equal({702, 701, 700}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CInt(r("ID"))).ToArray())
+                Assert.Equal({"Team 2", "Team 1", "Team 0"}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CStr(r("Name"))).ToArray())
+
                 Form.TabControl_Leagues.SelectTab(2)
+                Assert.Equal({700, 701, 702}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+                Drop_On(Form.ListView2, 2, Form.ListView2, 0)
+                Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+                Form.ComboBox_Leagues_Structure_OF.SelectedIndex = 1
+                Form.ListView2.SelectedItems.Clear()
                 Form.ListView2.Items(1).Selected = True
                 Form.RemoveSelectedTeamToolStripMenuItem.PerformClick()
-                Assert.Equal({700, 702}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
-                Assert.Equal({703, 704}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(2).Select(Function(i) CInt(i.Text)).ToArray())
+                Assert.Equal({702, 700}, Form.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Text)).ToArray())
+                Assert.Equal({702, 700}, Team_IDs(ModuleBase.Block_Leagues_DB(0)))
+                Assert.Equal(36, CInt(Parametres_Generaux.Main_Form.Table_Leagues_DB.Rows(1)("Offset")))
             End Using
         Finally
             Parametres_Generaux.EDIT_MODE = Mode
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' [OF] Leagues Structure: team 700 dragged onto team 702 swaps them in the list, in the league's
-    ''' data and in the grid of the league's slots beside it.
-    ''' </summary>
-    <Fact>
-    Public Sub Leagues_OF_a_swap_shows_in_the_grid_of_the_league()
-        Parametres_Generaux.EDIT_MODE = "OF_MODE"
-        Leagues_DB_of_two_leagues()
-        Leagues_OF_structure_of_two_leagues()
-
-        Using Form As New Leagues_2014_Form()
-            Form.Lire_Leagues_OF()
-            Form.Show()
-            Form.TabControl_Leagues.SelectTab(1)
-            Drop_On(Form.ListView5, 2, Form.ListView5, 0)
-            Assert.Equal({702, 701, 700}, Form.ListView5.Items.Cast(Of ListViewItem)().Take(3).Select(Function(i) CInt(i.Text)).ToArray())
-            Assert.Equal({702, 701, 700}, Team_IDs(ModuleBase.Block_Leagues_OF(0)).Take(3).ToArray())
-            Dim Grid = CType(Form.DataGridView16.DataSource, DataTable)
-            Assert.Equal({702, 701, 700}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CInt(r("ID"))).ToArray())
-            Assert.Equal({"Team 2", "Team 1", "Team 0"}, Grid.Rows.Cast(Of DataRow)().Take(3).Select(Function(r) CStr(r("Name"))).ToArray())
-        End Using
     End Sub
 
 End Class
