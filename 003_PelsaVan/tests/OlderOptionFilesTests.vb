@@ -478,13 +478,7 @@ Public Class OlderOptionFilesTests
             Form.TableFormationTmp1 = Squad
             Form.table = Players
             Form.TextBox283 = New TextBox With {.Text = "300"}
-            Dim Answer As New Timer With {.Interval = 200}
-            AddHandler Answer.Tick, Sub()
-                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                            Box.Close()
-                                        Next
-                                    End Sub
-            Answer.Start()
+            Dim Answer As Timer = Close_Message_Boxes()
             GetType(Editeur).GetMethod("TextBox283_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Form, {Nothing, New KeyEventArgs(Keys.Enter)})
             Answer.Dispose()
         End Using
@@ -503,13 +497,7 @@ Public Class OlderOptionFilesTests
     Public Sub EditeurSavesTheFacesMapTextOnlyOnceTheMapIsLoaded()
         Dim Map As String = IO.Path.Combine(IO.Path.GetTempPath(), "OlderOptionFileMap.txt")
         File.WriteAllText(Map, "5786,a_face.bin")
-        Dim Answer As New Timer With {.Interval = 200}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-                                        Box.Close()
-                                    Next
-                                End Sub
-        Answer.Start()
+        Dim Answer As Timer = Close_Message_Boxes()
         Using Form As New Editeur()
             Form.TextBoxMapFace = New TextBox()
             Dim Save = GetType(Editeur).GetMethod("BtnSaveMapFace_Click", BindingFlags.Instance Or BindingFlags.NonPublic)
