@@ -13,11 +13,15 @@ Public Class PackingTests
     End Function
 
     <Fact>
-    Public Sub Stadium_name_is_cleared_within_its_60_bytes()
+    Public Sub Stadium_name_is_cleared_and_cut_within_its_60_bytes()
         Dim s As New Stadium14 With {.StadiumData = Filled(128, &HFF)}
         s.Stadium_Name = "Anfield"
         Assert.Equal("Anfield", s.Stadium_Name)
         Assert.Equal(0, CInt(s.StadiumData(63)))
+        Assert.Equal(&HFF, CInt(s.StadiumData(64)))
+        ' 40 accented letters take 80 bytes, so the name is cut to 30 of them.
+        s.Stadium_Name = New String("é"c, 40)
+        Assert.Equal(New String("é"c, 30), s.Stadium_Name)
         Assert.Equal(&HFF, CInt(s.StadiumData(64)))
     End Sub
 
@@ -176,14 +180,6 @@ Public Class PackingTests
             Next
         Next
         Assert.All(seen, Sub(b) Assert.Equal(255, CInt(b)))
-    End Sub
-
-    <Fact>
-    Public Sub Stadium_name_of_many_accented_letters_stays_in_its_60_bytes()
-        Dim s As New Stadium14 With {.StadiumData = Filled(128, &HFF)}
-        s.Stadium_Name = New String("é"c, 40)
-        Assert.Equal(New String("é"c, 30), s.Stadium_Name)
-        Assert.Equal(&HFF, CInt(s.StadiumData(64)))
     End Sub
 
     <Fact>
