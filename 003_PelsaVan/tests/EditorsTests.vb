@@ -47,7 +47,8 @@ Public Class EditorsTests
 
     ''' <summary>
     ''' COUNTRIES, search mode ID: Enter selects the country of that ID in the ID-sorted list; an ID
-    ''' that no country has shows "No Country find !" and keeps the selection.
+    ''' that no country has, or text that is no number, shows "No Country find !" and keeps the
+    ''' selection.
     ''' </summary>
     <Fact>
     Public Sub Countries_search_by_ID_or_Index_selects_that_country_and_a_miss_keeps_it()
@@ -73,6 +74,21 @@ Public Class EditorsTests
             Form.ToolStripTextRecherche.Text = "0"
             GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
             Assert.Equal("Zembla", Form.ToolStripList_Countries.SelectedItem)
+
+            ' Text that is no number, in mode ID (list sorted by ID) and Index (sorted by Index), is
+            ' a miss too, as in the other sort.
+            For Each Mode In {1, 2}
+                Form.ToolStripComboBox1.SelectedIndex = 2 - Mode
+                Form.ToolStripComboBox_Search_Mode.SelectedIndex = Mode
+                Form.ToolStripList_Countries.SelectedIndex = 1
+                Dim Shown = Form.ToolStripList_Countries.SelectedItem
+                Form.ToolStripTextRecherche.Text = "Zembla"
+                Answer_Message("PEES Infos")
+                GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
+                ' The miss clears the search text after its message.
+                Assert.Equal("", Form.ToolStripTextRecherche.Text)
+                Assert.Equal(Shown, Form.ToolStripList_Countries.SelectedItem)
+            Next
         End Using
     End Sub
 
@@ -317,34 +333,6 @@ Public Class EditorsTests
                                     Next
                                 End Sub
         Answer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' COUNTRIES, search modes ID (list sorted by ID) and Index (list sorted by Index): Enter on text
-    ''' that is no number shows "No Country find !" and keeps the selection, as in the other sort.
-    ''' </summary>
-    <Fact>
-    Public Sub Countries_search_by_ID_or_Index_for_a_name_shows_no_country_found()
-        Dim Main As Main_2014_Form = Parametres_Generaux.Main_Form
-        Main.Table_Nationalites_2014.Clear()
-        Main.Table_Nationalites_2014.Rows.Add(Country(0, 7, "Zembla", "ZEM"))
-        Main.Table_Nationalites_2014.Rows.Add(Country(1, 3, "Atlantis", "ATL"))
-
-        Using Form As New Countries_2014_Form()
-            Form.Show()
-            For Each Mode In {1, 2}
-                Form.ToolStripComboBox1.SelectedIndex = 2 - Mode
-                Form.ToolStripComboBox_Search_Mode.SelectedIndex = Mode
-                Form.ToolStripList_Countries.SelectedIndex = 1
-                Dim Shown = Form.ToolStripList_Countries.SelectedItem
-                Form.ToolStripTextRecherche.Text = "Zembla"
-                Answer_Message("PEES Infos")
-                GetType(ToolStripControlHost).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Form.ToolStripTextRecherche, {New KeyEventArgs(Keys.Enter)})
-                ' The miss clears the search text after its message.
-                Assert.Equal("", Form.ToolStripTextRecherche.Text)
-                Assert.Equal(Shown, Form.ToolStripList_Countries.SelectedItem)
-            Next
-        End Using
     End Sub
 
     ''' <summary>
